@@ -1,0 +1,284 @@
+using System.ComponentModel.DataAnnotations;
+using System.ComponentModel.DataAnnotations.Schema;
+using Microsoft.EntityFrameworkCore;
+
+namespace SyriVio.Models;
+
+/// <summary>
+/// Scheda presenze
+/// </summary>
+[PrimaryKey("CodErogante", "Peri", "CodDipendente", "Codi")]
+[Table("P_GesPresenzeLU")]
+public class PGesPresenzeLu
+{
+    /// <summary>
+    /// Codice dei candidati erogati (per ogni candidato c'è l'associazione dell'erogante che lo ha trasmesso sia per la resipscreening, sia per la disponibilità)
+    /// </summary>
+    [Key]
+    public int CodErogante { get; set; }
+
+    /// <summary>
+    /// Periodo di riferimento
+    /// </summary>
+    [Key]
+    [StringLength(7)]
+    public string Peri { get; set; } = null!;
+
+    /// <summary>
+    /// Primary Key
+    /// </summary>
+    [Key]
+    public int CodDipendente { get; set; }
+
+    /// <summary>
+    /// Id della riga
+    /// </summary>
+    [Key]
+    public int Codi { get; set; }
+
+    /// <summary>
+    /// Ore convenzionali mensili
+    /// </summary>
+    [Column("tVmor")]
+    public float? TVmor { get; set; }
+
+    /// <summary>
+    /// Ore lavorate giornaliere
+    /// </summary>
+    [Column("tVmgg")]
+    public float? TVmgg { get; set; }
+
+    /// <summary>
+    /// Giorno 1
+    /// </summary>
+    [Column("g01")]
+    [StringLength(5)]
+    public string? G01 { get; set; }
+
+    /// <summary>
+    /// Giorno 2
+    /// </summary>
+    [Column("g02")]
+    [StringLength(5)]
+    public string? G02 { get; set; }
+
+    /// <summary>
+    /// Giorno 3
+    /// </summary>
+    [Column("g03")]
+    [StringLength(5)]
+    public string? G03 { get; set; }
+
+    /// <summary>
+    /// Giorno 4
+    /// </summary>
+    [Column("g04")]
+    [StringLength(5)]
+    public string? G04 { get; set; }
+
+    /// <summary>
+    /// Giorno 5
+    /// </summary>
+    [Column("g05")]
+    [StringLength(5)]
+    public string? G05 { get; set; }
+
+    /// <summary>
+    /// Giorno 6
+    /// </summary>
+    [Column("g06")]
+    [StringLength(5)]
+    public string? G06 { get; set; }
+
+    /// <summary>
+    /// Giorno 7
+    /// </summary>
+    [Column("g07")]
+    [StringLength(5)]
+    public string? G07 { get; set; }
+
+    /// <summary>
+    /// Giorno 8
+    /// </summary>
+    [Column("g08")]
+    [StringLength(5)]
+    public string? G08 { get; set; }
+
+    /// <summary>
+    /// Giorno 9
+    /// </summary>
+    [Column("g09")]
+    [StringLength(5)]
+    public string? G09 { get; set; }
+
+    /// <summary>
+    /// Giorno 10
+    /// </summary>
+    [Column("g10")]
+    [StringLength(5)]
+    public string? G10 { get; set; }
+
+    /// <summary>
+    /// Giorno 11
+    /// </summary>
+    [Column("g11")]
+    [StringLength(5)]
+    public string? G11 { get; set; }
+
+    /// <summary>
+    /// Giorno 12
+    /// </summary>
+    [Column("g12")]
+    [StringLength(5)]
+    public string? G12 { get; set; }
+
+    /// <summary>
+    /// Giorno 13
+    /// </summary>
+    [Column("g13")]
+    [StringLength(5)]
+    public string? G13 { get; set; }
+
+    /// <summary>
+    /// Giorno 14
+    /// </summary>
+    [Column("g14")]
+    [StringLength(5)]
+    public string? G14 { get; set; }
+
+    /// <summary>
+    /// Giorno 15
+    /// </summary>
+    [Column("g15")]
+    [StringLength(5)]
+    public string? G15 { get; set; }
+
+    /// <summary>
+    /// Giorno 16
+    /// </summary>
+    [Column("g16")]
+    [StringLength(5)]
+    public string? G16 { get; set; }
+
+    /// <summary>
+    /// Giorno 17
+    /// </summary>
+    [Column("g17")]
+    [StringLength(5)]
+    public string? G17 { get; set; }
+
+    /// <summary>
+    /// Giorno 18
+    /// </summary>
+    [Column("g18")]
+    [StringLength(5)]
+    public string? G18 { get; set; }
+
+    /// <summary>
+    /// Giorno 19
+    /// </summary>
+    [Column("g19")]
+    [StringLength(5)]
+    public string? G19 { get; set; }
+
+    /// <summary>
+    /// Giorno 20
+    /// </summary>
+    [Column("g20")]
+    [StringLength(5)]
+    public string? G20 { get; set; }
+
+    /// <summary>
+    /// Giorno 21
+    /// </summary>
+    [Column("g21")]
+    [StringLength(5)]
+    public string? G21 { get; set; }
+
+    /// <summary>
+    /// Giorno 22
+    /// </summary>
+    [Column("g22")]
+    [StringLength(5)]
+    public string? G22 { get; set; }
+
+    /// <summary>
+    /// Giorno 23
+    /// </summary>
+    [Column("g23")]
+    [StringLength(5)]
+    public string? G23 { get; set; }
+
+    /// <summary>
+    /// Giorno 24
+    /// </summary>
+    [Column("g24")]
+    [StringLength(5)]
+    public string? G24 { get; set; }
+
+    /// <summary>
+    /// Giorno 25
+    /// </summary>
+    [Column("g25")]
+    [StringLength(5)]
+    public string? G25 { get; set; }
+
+    /// <summary>
+    /// Giorno 26
+    /// </summary>
+    [Column("g26")]
+    [StringLength(5)]
+    public string? G26 { get; set; }
+
+    /// <summary>
+    /// Giorno 27
+    /// </summary>
+    [Column("g27")]
+    [StringLength(5)]
+    public string? G27 { get; set; }
+
+    /// <summary>
+    /// Giorno 28
+    /// </summary>
+    [Column("g28")]
+    [StringLength(5)]
+    public string? G28 { get; set; }
+
+    /// <summary>
+    /// Giorno 29
+    /// </summary>
+    [Column("g29")]
+    [StringLength(5)]
+    public string? G29 { get; set; }
+
+    /// <summary>
+    /// Giorno 30
+    /// </summary>
+    [Column("g30")]
+    [StringLength(5)]
+    public string? G30 { get; set; }
+
+    /// <summary>
+    /// Giorno 31
+    /// </summary>
+    [Column("g31")]
+    [StringLength(5)]
+    public string? G31 { get; set; }
+
+    /// <summary>
+    /// Copertura finanziaria
+    /// </summary>
+    [StringLength(16)]
+    public string? Cofi { get; set; }
+
+    /// <summary>
+    /// Blocco/Non blocco dell'utenza
+    /// </summary>
+    public bool? Blocco { get; set; }
+
+    /// <summary>
+    /// Descrizione del dipendente
+    /// </summary>
+    [StringLength(255)]
+    public string? Descrizione { get; set; }
+}

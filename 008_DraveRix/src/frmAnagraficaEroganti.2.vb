@@ -1,0 +1,7 @@
+Imports FeniceUCCore
+
+Partial Public Class frmAnagraficaEroganti
+    Inherits Form
+
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmMalattia
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,2 @@
+Partial Class APWGEN_GF
+End Class

@@ -1,0 +1,6 @@
+''' <summary>
+''' id stays 0 until a payment method is assigned.
+''' </summary>
+Public Class PaymentMethodClass
+    Public Property id As Integer
+End Class

@@ -1,0 +1,7 @@
+''' <summary>
+''' Starts empty, so a response without companies leaves it empty, not Nothing.
+''' </summary>
+Public Class UserCompany
+    Public Property companies As New List(Of CompaniesClass)
+
+End Class

@@ -1,0 +1,191 @@
+using System.ComponentModel.DataAnnotations;
+using System.ComponentModel.DataAnnotations.Schema;
+using Microsoft.EntityFrameworkCore;
+
+namespace MiriMex.Models;
+
+[PrimaryKey("AnnoMese", "CodErogante", "Peri", "CodDipendente", "Codi")]
+[Table("P_GesPresenzeLU_11")]
+public partial class PGesPresenzeLu11
+{
+    /// <summary>
+    /// One of five key columns; the key order comes from the PrimaryKey attribute on the class, not
+    /// from these Key markers. Changing that order changes the composite key. The value is limited
+    /// to 6 characters.
+    /// </summary>
+    [Key]
+    [StringLength(6)]
+    public string AnnoMese { get; set; } = null!;
+
+    [Key]
+    public int CodErogante { get; set; }
+
+    /// <summary>
+    /// Limited to 7 characters. As part of the key it can never be null, so the null! default must
+    /// be replaced before saving.
+    /// </summary>
+    [Key]
+    [StringLength(7)]
+    public string Peri { get; set; } = null!;
+
+    [Key]
+    public int CodDipendente { get; set; }
+
+    /// <summary>
+    /// Codi completes the key, so one worker can hold several rows in the same period with
+    /// different Codi values.
+    /// </summary>
+    [Key]
+    public int Codi { get; set; }
+
+    /// <summary>
+    /// A nullable float maps to a SQL Server real, which is single precision. Null here means the
+    /// total is not set, which is different from zero.
+    /// </summary>
+    [Column("tVmor")]
+    public float? TVmor { get; set; }
+
+    [Column("tVmgg")]
+    public float? TVmgg { get; set; }
+
+    /// <summary>
+    /// Each of g01 to g31 holds one day of the month and is capped at 5 characters. The C# names
+    /// are upper case while the column names stay lower case. Days past the end of a shorter month
+    /// may simply stay null.
+    /// </summary>
+    [Column("g01")]
+    [StringLength(5)]
+    public string? G01 { get; set; }
+
+    [Column("g02")]
+    [StringLength(5)]
+    public string? G02 { get; set; }
+
+    [Column("g03")]
+    [StringLength(5)]
+    public string? G03 { get; set; }
+
+    [Column("g04")]
+    [StringLength(5)]
+    public string? G04 { get; set; }
+
+    [Column("g05")]
+    [StringLength(5)]
+    public string? G05 { get; set; }
+
+    [Column("g06")]
+    [StringLength(5)]
+    public string? G06 { get; set; }
+
+    [Column("g07")]
+    [StringLength(5)]
+    public string? G07 { get; set; }
+
+    [Column("g08")]
+    [StringLength(5)]
+    public string? G08 { get; set; }
+
+    [Column("g09")]
+    [StringLength(5)]
+    public string? G09 { get; set; }
+
+    [Column("g10")]
+    [StringLength(5)]
+    public string? G10 { get; set; }
+
+    [Column("g11")]
+    [StringLength(5)]
+    public string? G11 { get; set; }
+
+    [Column("g12")]
+    [StringLength(5)]
+    public string? G12 { get; set; }
+
+    [Column("g13")]
+    [StringLength(5)]
+    public string? G13 { get; set; }
+
+    [Column("g14")]
+    [StringLength(5)]
+    public string? G14 { get; set; }
+
+    [Column("g15")]
+    [StringLength(5)]
+    public string? G15 { get; set; }
+
+    [Column("g16")]
+    [StringLength(5)]
+    public string? G16 { get; set; }
+
+    [Column("g17")]
+    [StringLength(5)]
+    public string? G17 { get; set; }
+
+    [Column("g18")]
+    [StringLength(5)]
+    public string? G18 { get; set; }
+
+    [Column("g19")]
+    [StringLength(5)]
+    public string? G19 { get; set; }
+
+    [Column("g20")]
+    [StringLength(5)]
+    public string? G20 { get; set; }
+
+    [Column("g21")]
+    [StringLength(5)]
+    public string? G21 { get; set; }
+
+    [Column("g22")]
+    [StringLength(5)]
+    public string? G22 { get; set; }
+
+    [Column("g23")]
+    [StringLength(5)]
+    public string? G23 { get; set; }
+
+    [Column("g24")]
+    [StringLength(5)]
+    public string? G24 { get; set; }
+
+    [Column("g25")]
+    [StringLength(5)]
+    public string? G25 { get; set; }
+
+    [Column("g26")]
+    [StringLength(5)]
+    public string? G26 { get; set; }
+
+    [Column("g27")]
+    [StringLength(5)]
+    public string? G27 { get; set; }
+
+    [Column("g28")]
+    [StringLength(5)]
+    public string? G28 { get; set; }
+
+    [Column("g29")]
+    [StringLength(5)]
+    public string? G29 { get; set; }
+
+    [Column("g30")]
+    [StringLength(5)]
+    public string? G30 { get; set; }
+
+    [Column("g31")]
+    [StringLength(5)]
+    public string? G31 { get; set; }
+
+    [StringLength(16)]
+    public string? Cofi { get; set; }
+
+    /// <summary>
+    /// Nullable, so a row can be locked, unlocked or unset; a false check alone treats unset as
+    /// unlocked.
+    /// </summary>
+    public bool? Blocco { get; set; }
+
+    [StringLength(255)]
+    public string? Descrizione { get; set; }
+}

@@ -1,0 +1,29 @@
+using System.ComponentModel.DataAnnotations;
+using System.ComponentModel.DataAnnotations.Schema;
+using Microsoft.EntityFrameworkCore;
+
+namespace MiriMex.Models
+{
+    /// <summary>
+    /// There is one row per entity, period and Mese. The key order is fixed by [PrimaryKey].
+    /// </summary>
+    [Table("Z_TabIRPEFTFR")]
+    [PrimaryKey(nameof(CodErogante), nameof(AnnoMese), nameof(Mese))]
+    public class ZTabIrpeftfr
+    {
+        [Key]
+        [StringLength(6)]
+        public string AnnoMese { get; set; }
+        [Key]
+        public int CodErogante { get; set; }
+        [Key]
+        public int Mese { get; set; }
+        /// <summary>
+        /// Both values are stored as real, single precision. Null means no value has been stored.
+        /// </summary>
+        [Column("RIDU")]
+        public float? Ridu { get; set; }
+        [Column("COEF")]
+        public float? Coef { get; set; }
+    }
+}

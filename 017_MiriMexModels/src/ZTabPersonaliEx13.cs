@@ -1,0 +1,131 @@
+using System.ComponentModel.DataAnnotations;
+using System.ComponentModel.DataAnnotations.Schema;
+using Microsoft.EntityFrameworkCore;
+
+namespace MiriMex.Models;
+
+/// <summary>
+/// Composite key declared by PrimaryKey. Its order, not the order of the Key attributes, fixes the
+/// argument order for Find.
+/// </summary>
+[PrimaryKey("AnnoMese", "CodErogante", "Idtab", "Riga")]
+[Table("Z_TabPersonaliEx_13")]
+public class ZTabPersonaliEx13
+{
+    /// <summary>
+    /// Up to 6 characters and never null in the database. The null! initializer only satisfies
+    /// nullable analysis.
+    /// </summary>
+    [Key]
+    [StringLength(6)]
+    public string AnnoMese { get; set; } = null!;
+
+    [Key]
+    public int CodErogante { get; set; }
+
+    /// <summary>
+    /// Maps to column IDTab. Dropping the Column attribute would point EF at a column named Idtab.
+    /// </summary>
+    [Key]
+    [Column("IDTab")]
+    public int Idtab { get; set; }
+
+    [Key]
+    public int Riga { get; set; }
+
+    [StringLength(30)]
+    public string? Tito { get; set; }
+
+    [StringLength(45)]
+    public string? Descri { get; set; }
+
+    [Column("DP")]
+    public int? Dp { get; set; }
+
+    [StringLength(15)]
+    public string? Conto { get; set; }
+
+    [StringLength(1)]
+    public string? DaAv { get; set; }
+
+    public int? Tipo { get; set; }
+
+    public bool? Preferito { get; set; }
+
+    public int? Ordine { get; set; }
+
+    [Column("DP2")]
+    public int? Dp2 { get; set; }
+
+    /// <summary>
+    /// StringLength 255 sets the column size and validation. Overlong values fail on save.
+    /// </summary>
+    [StringLength(255)]
+    public string? Formula { get; set; }
+
+    [Column("DPCodifica")]
+    public int? Dpcodifica { get; set; }
+
+    [Column("DPCodifica1")]
+    [StringLength(30)]
+    public string? Dpcodifica1 { get; set; }
+
+    [Column("DPCodifica2")]
+    [StringLength(30)]
+    public string? Dpcodifica2 { get; set; }
+
+    [Column("DPCodifica3")]
+    [StringLength(30)]
+    public string? Dpcodifica3 { get; set; }
+
+    [Column("DPCodifica4")]
+    [StringLength(30)]
+    public string? Dpcodifica4 { get; set; }
+
+    [Column("DPCodifica5")]
+    [StringLength(30)]
+    public string? Dpcodifica5 { get; set; }
+
+    [Column("DPCodifica6")]
+    [StringLength(30)]
+    public string? Dpcodifica6 { get; set; }
+
+    [Column("DPCodifica7")]
+    [StringLength(30)]
+    public string? Dpcodifica7 { get; set; }
+
+    [Column("DPCodifica8")]
+    [StringLength(30)]
+    public string? Dpcodifica8 { get; set; }
+
+    [Column("DPCodifica9")]
+    [StringLength(30)]
+    public string? Dpcodifica9 { get; set; }
+
+    /// <summary>
+    /// Mapped by name to DPCodifica0, so its position between 9 and 10 does not matter.
+    /// </summary>
+    [Column("DPCodifica0")]
+    [StringLength(30)]
+    public string? Dpcodifica0 { get; set; }
+
+    [Column("DPCodifica10")]
+    [StringLength(30)]
+    public string? Dpcodifica10 { get; set; }
+
+    [Column("DPCodifica11")]
+    [StringLength(30)]
+    public string? Dpcodifica11 { get; set; }
+
+    [Column("DPCodifica12")]
+    [StringLength(30)]
+    public string? Dpcodifica12 { get; set; }
+
+    [Column("DPCodifica13")]
+    [StringLength(30)]
+    public string? Dpcodifica13 { get; set; }
+
+    [Column("DPCodifica14")]
+    [StringLength(30)]
+    public string? Dpcodifica14 { get; set; }
+}

@@ -1,0 +1,7 @@
+Partial Public Class DataSet1
+    Partial Class G_AnaErogDataTable
+
+
+    End Class
+
+End Class

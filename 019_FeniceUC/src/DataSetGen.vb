@@ -1,0 +1,2 @@
+Partial Class DataSetGen
+End Class

@@ -1,0 +1,88 @@
+Imports System.Xml
+Imports System.ComponentModel
+Imports C1.Win.FlexReport
+Imports C1.Win.FlexViewer
+Imports C1.Win.C1Document
+
+
+Public Class frmVisualizzaReport
+
+
+    Private _nomeReport As String
+    Public Sub New(nomeReport As String, ByVal PercorsoReport As String, ByVal stsql As List(Of String), ByVal ConnectionString As String, Optional ByVal PercorsoLogo As String = "", Optional ByVal titolo As String = "", Optional ByVal licenza As String = "", Optional ByVal programma As String = "")
+        ' Chiamata richiesta dalla finestra di progettazione.
+        Try
+            InitializeComponent()
+            Dim Rep As C1FlexReport = New C1FlexReport
+
+            Dim xml As XmlDocument = New XmlDocument()
+            xml.Load(PercorsoReport)
+
+            Dim nodoErrato As XmlNode
+            Dim nodoRegistroNominativo As XmlNode
+            Dim nodoDataSource As XmlNode
+            Dim nodoConnection As XmlNode
+            Dim nodoStatement As XmlNode
+
+            Dim listofDBConnectionConstants As XmlNode = xml.SelectSingleNode("Reports")
+            Dim listofDBConstants As XmlNodeList = listofDBConnectionConstants.SelectNodes("Report")
+
+            'CICLO FOR PER CAMBIARE LA STRINGA DI CONNESSIONE E LA STRINGA SQL
+            Dim x As Integer = 0
+            Do While x < listofDBConstants.Count
+                'RICERCA delle singole informazioni de cambiare ed e la ConnectionString
+                nodoRegistroNominativo = listofDBConstants(x) 'report attuale
+
+                nodoDataSource = nodoRegistroNominativo.SelectSingleNode("DataSources") 'nodo DataSources
+                nodoConnection = nodoDataSource.SelectSingleNode("DataSource") 'nodo DataSource
+
+                'CAMBIO DEL NODO CONNECTIONSTRING
+                nodoErrato = nodoConnection.SelectSingleNode("ConnectionString")
+                'sistemo la stringa di connessione
+                nodoErrato.InnerText = ConnectionString &
+                                       "Provider=SQLOLEDB.1;" &
+                                       "Persist Security Info=True;Auto Translate=True"
+
+                'CAMBIO DEL NODO STRINGA SQL
+                nodoStatement = nodoConnection.SelectSingleNode("RecordSource")  'PRENDO IL NODO DOVE È PRESENTE LA MIA QUERY SQL
+                nodoStatement.InnerText = stsql(x)
+                x = x + 1 'INCREMENTO CONTATORE
+            Loop
+
+            'QUI SERVE PER DISATTIVARE IL DOCUMENTO CON GLI INFO O CON IL VECCHIO PERCORSO 
+            Me.C1FlexViewer1.DocumentSource = Nothing
+
+            'CARICO IL DOCUMENTO CON LA NUOVA QUERY E IL DATASET NEL REPORT
+            Rep.Load(xml, nomeReport)
+
+            _nomeReport = nomeReport
+
+            'SEZIONE PER LA SOSTITUZIONE DEI PARAMETRI--------------
+            Rep.DataSource.ParentReport.Parameters.FindByName("Title").Value = titolo
+            Rep.DataSource.ParentReport.Parameters.FindByName("License").Value = licenza
+            Rep.DataSource.ParentReport.Parameters.FindByName("Program").Value = programma
+            If PercorsoLogo <> "" Then
+                Rep.DataSource.ParentReport.Parameters.FindByName("ImagePath").Value = PercorsoLogo
+            End If
+
+            '------------------------------
+
+            Me.C1FlexViewer1.DocumentSource = Rep
+        Catch ex As Exception
+            Exit Sub
+        End Try
+
+    End Sub
+    Public Sub chiudi()
+        Me.Close()
+    End Sub
+
+    Public Function GetNomeReport() As String
+        Return _nomeReport
+    End Function
+
+    Public Sub cambiaNome(ByVal nuovoNome As String)
+        Me.Text = nuovoNome
+    End Sub
+
+End Class

@@ -1,0 +1,6 @@
+Partial Class DataSetIndirizzi
+    Partial Class vw_AnaIndirizziDataTable
+
+    End Class
+
+End Class

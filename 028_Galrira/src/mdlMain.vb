@@ -1,0 +1,15 @@
+Module mdlMain
+    <STAThread()> _
+    Public Sub Main()
+        Dim i As SistemaElaborazione
+
+        i = New SistemaElaborazione
+        ' Any exception from init or the dialog is swallowed, and the program ends.
+        Try
+            i.init()
+            i.ShowDialog()
+        Catch ex As Exception
+        End Try
+
+    End Sub
+End Module

@@ -1,0 +1,14 @@
+using C1.Framework;
+
+/// <summary>
+/// First row of RibbonTabStrip; it holds the ordinary tabs.
+/// </summary>
+internal class RibbonTabRow : RowPanel
+{
+	private RibbonTabStrip _tabStrip;
+
+	internal RibbonTabRow( RibbonTabStrip strip )
+	{
+		_tabStrip = strip;
+	}
+}

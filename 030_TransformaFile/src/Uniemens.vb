@@ -1,0 +1,105 @@
+Imports System.Xml
+Imports APWUtility
+
+''' <summary>
+''' Keeps each loaded document with its sender and address, in insertion order; add allows the same
+''' sender more than once.
+''' </summary>
+Public Class Uniemens
+    Public Structure Uniemen
+        Public mittente As String
+        Public documento As XmlDocument
+        Public indirizzo As String
+    End Structure
+    Private Uniemenstemp As New List(Of Uniemen)
+    Public Property mittente(Index As Integer) As String
+        Get
+            Return Uniemenstemp.Item(Index).mittente
+        End Get
+        Set(value As String)
+            ' List.Remove matches by value, comparing all three fields, so this rebuilds the
+            ' current entry to find it. The changed entry goes back at the end: with 3 entries,
+            ' setting mittente(0) moves it to index 2.
+            Dim temp As Uniemen
+            temp.mittente = mittente(Index)
+            temp.documento = documento(Index)
+            temp.indirizzo = indirizzo(Index)
+            Uniemenstemp.Remove(temp)
+            temp.mittente = value
+            Uniemenstemp.Add(temp)
+        End Set
+    End Property
+    Public Property documento(Index As Integer) As XmlDocument
+        Get
+            Return Uniemenstemp.Item(Index).documento
+        End Get
+        Set(value As XmlDocument)
+            Dim temp As Uniemen
+            temp.mittente = mittente(Index)
+            temp.documento = documento(Index)
+            temp.indirizzo = indirizzo(Index)
+            Uniemenstemp.Remove(temp)
+            temp.documento = value
+            Uniemenstemp.Add(temp)
+        End Set
+    End Property
+    Public ReadOnly Property index(mittente As String) As Integer
+        Get
+            ' Returns the first match. With no match the getter ends without Return and yields 0,
+            ' so call contains first to tell a miss from position 0.
+            For i = 0 To Uniemenstemp.Count - 1
+                If Uniemenstemp.Item(i).mittente = mittente Then
+                    Return i
+                End If
+            Next
+        End Get
+    End Property
+    Public Property indirizzo(Index As Integer) As String
+        Get
+            Return Uniemenstemp.Item(Index).indirizzo
+        End Get
+        Set(value As String)
+            Dim temp As Uniemen
+            temp.mittente = mittente(Index)
+            temp.documento = documento(Index)
+            temp.indirizzo = indirizzo(Index)
+            Uniemenstemp.Remove(temp)
+            temp.indirizzo = value
+            Uniemenstemp.Add(temp)
+
+        End Set
+    End Property
+    Public Sub add(mittente As String, document As XmlDocument, indirizzo As String)
+        Dim temp As New Uniemen
+        temp.mittente = mittente
+        temp.documento = document
+        temp.indirizzo = indirizzo
+        Uniemenstemp.Add(temp)
+    End Sub
+    Public Sub removeAt(index As Integer)
+        Uniemenstemp.RemoveAt(index)
+    End Sub
+    Public Function contains(mittente As String) As Boolean
+        contains = False
+        For i = 0 To Uniemenstemp.Count - 1
+            If Uniemenstemp.Item(i).mittente = mittente Then
+                contains = True
+            End If
+        Next
+    End Function
+    Public Sub remove(mittente As String)
+        Dim temp As Boolean = False
+        Dim index As Integer = 0
+        ' Only the first entry with this sender is removed; later duplicates stay.
+        While Not temp And index < Uniemenstemp.Count
+            If Uniemenstemp.Item(index).mittente = mittente Then
+                temp = True
+                Uniemenstemp.RemoveAt(index)
+            End If
+            index += 1
+        End While
+    End Sub
+    Public Function count() As Integer
+        Return Uniemenstemp.Count
+    End Function
+End Class
