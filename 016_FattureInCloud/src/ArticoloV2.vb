@@ -21,3 +21,8 @@ Public Class ArticoloV2
     Public Property description As String = String.Empty
     Public Property not_taxable As Boolean
 End Class
+
+Public Class VatClass
+    Public Property id As Integer
+    Public Property value As Decimal
+End Class

@@ -74,3 +74,9 @@ Public Class DefaultPaymentMethodClass
     Property ei_payment_method As String
 
 End Class
+
+Public Class DefaultPaymentAccountClass
+End Class
+
+Public Class DetailsClass
+End Class

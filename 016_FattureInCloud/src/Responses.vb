@@ -21,3 +21,11 @@ Public Class DataV2Class
     Property data As Object = New Object()
 
 End Class
+
+''' <summary>
+''' Id and date of an issued document, as requested with fields=id,date (the date as the service writes it, year first).
+''' </summary>
+Public Class NumerazioneFattura
+    Property id As Integer
+    Property [date] As String
+End Class

@@ -5,3 +5,7 @@ Public Class UserCompany
     Public Property companies As New List(Of CompaniesClass)
 
 End Class
+
+Public Class CompaniesClass
+    Public Property id As Integer
+End Class

@@ -22,7 +22,7 @@ namespace QuaneLix
         /// <returns></returns>
         public static Color ColoreFromString(string colore)
         { 
-            string[] parti = colore.Split(",");
+            string[] parti = colore.Split(',');
 
             return Color.FromArgb(int.Parse(parti[0]), int.Parse(parti[1]), int.Parse(parti[2]));
         }

@@ -77,7 +77,7 @@ namespace QuaneLix
             {
                 using (ZipArchive archive = System.IO.Compression.ZipFile.Open(pathFileCompresso, ZipArchiveMode.Create))
                 {
-                    archive.CreateEntryFromFile(pathFileOrigine, Path.GetFileName(pathFileOrigine), System.IO.Compression.CompressionLevel.SmallestSize);
+                    archive.CreateEntryFromFile(pathFileOrigine, Path.GetFileName(pathFileOrigine), System.IO.Compression.CompressionLevel.Optimal);
                 }
             }
             catch (Exception)
