@@ -17,16 +17,13 @@ Public Class Uniemens
             Return Uniemenstemp.Item(Index).mittente
         End Get
         Set(value As String)
-            ' List.Remove matches by value, comparing all three fields, so this rebuilds the
-            ' current entry to find it. The changed entry goes back at the end: with 3 entries,
-            ' setting mittente(0) moves it to index 2.
+            ' The changed entry stays at its index, so the caller's index keeps pointing at it.
             Dim temp As Uniemen
             temp.mittente = mittente(Index)
             temp.documento = documento(Index)
             temp.indirizzo = indirizzo(Index)
-            Uniemenstemp.Remove(temp)
             temp.mittente = value
-            Uniemenstemp.Add(temp)
+            Uniemenstemp(Index) = temp
         End Set
     End Property
     Public Property documento(Index As Integer) As XmlDocument
@@ -38,9 +35,8 @@ Public Class Uniemens
             temp.mittente = mittente(Index)
             temp.documento = documento(Index)
             temp.indirizzo = indirizzo(Index)
-            Uniemenstemp.Remove(temp)
             temp.documento = value
-            Uniemenstemp.Add(temp)
+            Uniemenstemp(Index) = temp
         End Set
     End Property
     Public ReadOnly Property index(mittente As String) As Integer
@@ -63,9 +59,8 @@ Public Class Uniemens
             temp.mittente = mittente(Index)
             temp.documento = documento(Index)
             temp.indirizzo = indirizzo(Index)
-            Uniemenstemp.Remove(temp)
             temp.indirizzo = value
-            Uniemenstemp.Add(temp)
+            Uniemenstemp(Index) = temp
 
         End Set
     End Property

@@ -1,4 +1,4 @@
-Imports System.Xml
+﻿Imports System.Xml
 Imports System.Windows.Forms
 Imports System.Text.RegularExpressions
 Imports APWUtility
@@ -192,19 +192,19 @@ Public Class frm_AggiornaXML
 
             'Salva nella lista completa solo i files non unificati
             For g As Integer = 0 To listaEsaminata.count - 1
-                Dim chiave As String = listaEsaminata.get_mittente(g)
+                Dim chiave As String = listaEsaminata.mittente(g)
                 If laListaDeiMittenti.contains(chiave) Then
-                    Dim indice As Integer = laListaDeiMittenti.get_index(chiave)
-                    Dim file_s As XmlDocument = listaEsaminata.get_documento(g)
-                    Dim file_p As XmlDocument = laListaDeiMittenti.get_documento(indice)
+                    Dim indice As Integer = laListaDeiMittenti.index(chiave)
+                    Dim file_s As XmlDocument = listaEsaminata.documento(g)
+                    Dim file_p As XmlDocument = laListaDeiMittenti.documento(indice)
                     ' The result replaces the stored document. The stored path, and so the output
                     ' name, stays that of the first file of this sender.
                     Dim valore As XmlDocument = UnisciperMittente(file_s, file_p)
-                    laListaDeiMittenti.set_mittente(indice, chiave)
-                    laListaDeiMittenti.set_documento(indice, valore)
-                    laListaDeiMittenti.set_indirizzo(indice, laListaDeiMittenti.get_indirizzo(indice))
+                    laListaDeiMittenti.mittente(indice) = chiave
+                    laListaDeiMittenti.documento(indice) = valore
+                    laListaDeiMittenti.indirizzo(indice) = laListaDeiMittenti.indirizzo(indice)
                 Else
-                    laListaDeiMittenti.add(listaEsaminata.get_mittente(g), listaEsaminata.get_documento(g), listaEsaminata.get_indirizzo(g))
+                    laListaDeiMittenti.add(listaEsaminata.mittente(g), listaEsaminata.documento(g), listaEsaminata.indirizzo(g))
                 End If
             Next
 
@@ -212,18 +212,18 @@ Public Class frm_AggiornaXML
             'il file main
             Dim filePercorso As String
             For q As Integer = 0 To laListaDeiMittenti.count - 1
-                laListaDeiMittenti.set_documento(q, OrdinaFile(laListaDeiMittenti.get_documento(q)))
-                filePercorso = laListaDeiMittenti.get_indirizzo(q)
+                laListaDeiMittenti.documento(q) = OrdinaFile(laListaDeiMittenti.documento(q))
+                filePercorso = laListaDeiMittenti.indirizzo(q)
 
                 filePercorso = filePercorso.Split("\").Last
 
-                Dim save_file As XmlDocument = laListaDeiMittenti.get_documento(q)
+                Dim save_file As XmlDocument = laListaDeiMittenti.documento(q)
                 save_file.CreateXmlDeclaration("1.0", "UTF-8", "no")
                 ' One output per sender, named U_ plus the name of the first selected file of that
                 ' sender. An existing file with that name is overwritten.
                 save_file.Save(TextBox1.Text + "\U_" + filePercorso)
 
-                compilaLog("UNIFICATO - " + laListaDeiMittenti.get_indirizzo(q) + filePercorso)
+                compilaLog("UNIFICATO - " + laListaDeiMittenti.indirizzo(q) + filePercorso)
             Next
 
         Catch ex As Exception
