@@ -103,10 +103,11 @@ Public Class frmRegistroEventi
         Dim ColElenco As New Generic.List(Of Integer)
 
 
-        ' Row 0 is the header; with no row selected an empty ID is passed on.
+        ' Row 0 is the header; with no row selected the detail does not open.
         If Grid.RowSel > 0 Then
             iIDRegistro = Grid.GetData(Grid.RowSel, "IDRegistro").ToString
         End If
+        If iIDRegistro = "" Then Exit Sub
 
         If Grid.Rows.Count > 0 Then
             ' Only visible rows are collected, so the detail window moves through what the grid
@@ -254,8 +255,8 @@ Public Class frmRegistroEventi
     End Function
     Public Shared Function PerformQuery(ByVal SQLText As String) As DataTable
         Dim dt As New DataTable
-        Using connection As New System.Data.OleDb.OleDbConnection("Provider=SQLOLEDB;" & GlobConnString)
-            Using adapter As New System.Data.OleDb.OleDbDataAdapter(SQLText, connection)
+        Using connection As New System.Data.SqlClient.SqlConnection(GlobConnString)
+            Using adapter As New System.Data.SqlClient.SqlDataAdapter(SQLText, connection)
                 adapter.Fill(dt)
             End Using
 

@@ -33,7 +33,7 @@ namespace RalroVex
                 string strStartPath = args[2];
 
 
-                string fBaseURL = "https://suite.portal.example";
+                string fBaseURL = System.Configuration.ConfigurationManager.AppSettings["PortalURL"] ?? "https://suite.portal.example";
 
 
                 string strAddPath = string.Concat("%2f", strStartPath);
@@ -58,7 +58,7 @@ namespace RalroVex
  
                 }
 
-                Process.Start(fURLParam);
+                if (Environment.OSVersion.Platform == PlatformID.Unix) Process.Start("xdg-open", "\"" + fURLParam + "\""); else Process.Start(fURLParam);
 
             }
             catch (Exception ae)
@@ -68,7 +68,7 @@ namespace RalroVex
         }
         private static String GeneraToken(String Login, String Password)
         {
-            String fURLToken = "https://suite.portal.example/token";
+            String fURLToken = (System.Configuration.ConfigurationManager.AppSettings["PortalURL"] ?? "https://suite.portal.example") + "/token";
 
             String fTokenVal = string.Empty;
 

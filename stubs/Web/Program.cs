@@ -1,0 +1,40 @@
+// stubs/Web: stand-ins on loopback (127.0.0.1) for the remote services the suite calls; not the real servers.
+// Start:  mono Web.exe SERVICE=PORT [SERVICE=PORT ...]     e.g.  mono Web.exe token=5080
+// Services:
+//   token  the portal's token service and login page (004_RalroVex), TokenService.cs
+// It runs until it is stopped (Ctrl+C).
+using System;
+using System.Threading;
+
+namespace Stubs.Web
+{
+    internal static class Program
+    {
+        private static int Main(string[] args)
+        {
+            if (args.Length == 0)
+            {
+                Console.Error.WriteLine("usage: Web.exe SERVICE=PORT [SERVICE=PORT ...]   services: token");
+                return 2;
+            }
+            foreach (string arg in args)
+            {
+                string[] p = arg.Split('=');
+                int port;
+                if (p.Length != 2 || !int.TryParse(p[1], out port))
+                {
+                    Console.Error.WriteLine("bad argument: " + arg);
+                    return 2;
+                }
+                switch (p[0].ToLowerInvariant())
+                {
+                    case "token": new TokenService().Start(port); break;
+                    default: Console.Error.WriteLine("unknown service: " + p[0]); return 2;
+                }
+                Console.WriteLine(p[0] + " service on http://127.0.0.1:" + port + "/");
+            }
+            Thread.Sleep(Timeout.Infinite);
+            return 0;
+        }
+    }
+}
