@@ -1,12 +1,13 @@
 using System;
 using System.Windows.Forms;
 using C1.Win.Calendar.DateEdit;
+using C1.Win.Input;
 using C1.Win.Input.Base.Editors;
 
 /// <summary>
 /// Represents editor-specific controls in support of the date/time editing.
 /// </summary>
-internal class C1DateEditorHost : InputTextEditor,
+internal partial class C1DateEditorHost : InputTextEditor,
 	DateTextBox, ICalendarCultureProvider, IEditModeHost
 {
 	private DateEditOwner _dateEditor;

@@ -3,12 +3,15 @@ using System.Collections.Generic;
 using System.ComponentModel;
 using System.Drawing;
 using System.Linq;
+using C1.Framework;
+using C1.Win.Calendar;
+using C1.CalendarView;
 
 /// <summary>
 /// Multi-month panel. Month views are kept in _monthPanels, keyed and sorted by month start date.
 /// Children holds those views and, when ShowToday is on, the today link as the last child.
 /// </summary>
-internal class CalendarControl : C1.Framework.BasePanel, IHostedControl, IDisposable, C1.Framework.Accessibility.IAccessibleElementsHolder
+internal partial class CalendarControl : C1.Framework.BasePanel, IHostedControl, IDisposable, C1.Framework.Accessibility.IAccessibleElementsHolder
 {
     private const int MonthSpacing = 10;
     private TodayLink _todayLink;

@@ -6,7 +6,7 @@ using C1.Win.Calendar;
 /// <summary>
 /// Represents the window which acts as a host for <see cref="CalendarHostElement"/>
 /// </summary>
-internal class CalendarPanelBuilder : XView, CalendarPanelHost
+internal partial class CalendarPanelBuilder : XView, CalendarPanelHost
 {
 	/// <summary>
 	/// Holding Alt repeats key down; this flag makes the prefix toggle once per press until key up

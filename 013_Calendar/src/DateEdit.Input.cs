@@ -8,6 +8,7 @@ using System.Windows.Forms;
 using C1.Globalization;
 using C1.Win.Calendar;
 using C1.Win.Input;
+using DateEdit = C1.Win.Calendar.DateEdit;
 
 internal partial class DateTimeEditor : DateFieldController
 {

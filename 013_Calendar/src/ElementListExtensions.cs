@@ -3,7 +3,7 @@ using System.Linq;
 using C1.Framework;
 using C1.Framework.Accessibility;
 
-internal static class ElementListExtensions
+internal static partial class ElementListExtensions
 {
 	/// <summary>
 	/// Returns a snapshot list of the elements that are both visible and accessible. Later changes

@@ -1,5 +1,6 @@
 using System;
 using System.Collections.Generic;
+using C1.Win.Calendar;
 
 /// <summary>
 /// Lists every caption as a rolling window that starts six entries before the current one and wraps

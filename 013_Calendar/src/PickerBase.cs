@@ -2,12 +2,13 @@ using System;
 using System.Collections.Generic;
 using System.Windows.Forms;
 using C1.Framework.Accessibility;
+using C1.Win.Calendar;
 
 /// <summary>
 /// Base for month drop-downs. Subclasses map the selected list index to a date and back, relative
 /// to BaseDate.
 /// </summary>
-internal abstract class PickerBase : DropDownListPanel, NavigatorBase, IAccessibleElement, IDisposable
+internal abstract partial class PickerBase : DropDownListPanel, NavigatorBase, IAccessibleElement, IDisposable
 {
     private int _currentIndex;
     private bool _displayFormattedString;

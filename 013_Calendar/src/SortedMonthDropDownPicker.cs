@@ -1,5 +1,6 @@
 using System;
 using System.Collections.Generic;
+using C1.Win.Calendar;
 
 /// <summary>
 /// Lists the captions in their stored order, with keys starting at 0.

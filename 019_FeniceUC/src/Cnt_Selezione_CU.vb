@@ -368,6 +368,14 @@ Public Class cnt_Selezione_CU
 
     End Sub
 
+    Private Sub OrdinE_Click(sender As Object, e As EventArgs) Handles OrdinEA.Click, OrdinEC.Click
+        Ordine_Click(0)
+    End Sub
+
+    Private Sub cmdTuttiA_Click(sender As Object, e As EventArgs) Handles cmdTuttiA.Click
+        cmdTutte_Click(4)
+    End Sub
+
 
     '' routine di avvio dell'oggetto
     Public Sub Init(ByVal ErogDefault As Integer, ByVal SceltaPerc As Boolean, ByVal SceltaPercCert As Boolean, ByVal ConnectionStringCOR As String, ByVal ConnectionStringTMP As String, ByVal ConnectionStringCU As String, ByVal Anno As String, IDUtente As Integer, Optional ByVal vuoto As Boolean = False, Optional ByVal ElencoE As String = "", Optional ByVal ElencoP As String = "")

@@ -1,6 +1,26 @@
 Public Class clsAggiornamenti
 
     ''' <summary>
+    ''' Set by the short form of VerificaAggiornamenti: True when the user chose to download the
+    ''' update and the program must close.
+    ''' </summary>
+    Public TerminaSubito As Boolean
+    ''' <summary>
+    ''' Set by the short form of VerificaAggiornamenti: True when a newer version is available.
+    ''' </summary>
+    Public InUpdate As Boolean
+
+    ''' <summary>
+    ''' Short form: the outcome is left in TerminaSubito and InUpdate.
+    ''' </summary>
+    Public Function VerificaAggiornamenti(ByVal UID As String, ByVal PWD As String, ByVal IDApplicazione As Integer, ByVal VersioneProgramma As String, ByVal PercorsoAggiornamento As String, ByRef NonRicordareAggiornamento As Boolean) As Boolean
+        Dim StatoAggiornamenti As Integer
+        TerminaSubito = False
+        InUpdate = False
+        Return VerificaAggiornamenti(UID, PWD, IDApplicazione, VersioneProgramma, PercorsoAggiornamento, NonRicordareAggiornamento, StatoAggiornamenti, InUpdate, TerminaSubito)
+    End Function
+
+    ''' <summary>
     ''' Funzione per verificare la presenza di aggiornamenti disponobili
     ''' </summary>
     ''' <param name="UID">Deve corrispondere alla MAC Address della macchina</param>

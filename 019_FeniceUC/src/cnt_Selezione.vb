@@ -528,6 +528,14 @@ Public Class cnt_Selezione
 
     End Sub
 
+    ''' <summary>
+    ''' Archive read for the payees (TipoArch): 0 is the permanent archive (ArchiP), 1 the
+    ''' processed one (ArchiE).
+    ''' </summary>
+    Public Enum enumTipoArch
+        EsecutoriDB = 0
+    End Enum
+
     Public Property TipoArch() As Integer
         Get
             Return TipoArchivio

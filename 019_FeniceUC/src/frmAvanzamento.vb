@@ -15,9 +15,10 @@ Public Class frmAvanzamento
     Private CCM_SETBKCOLOR As Long = CCM_FIRST + 1
     Private PBM_SETBKCOLOR As Long = CCM_SETBKCOLOR
     Private PBM_SETBARCOLOR As Long = WM_USER + 9
-    Public Declare Function SendMessage Lib "user32" Alias _
-        "SendMessageA" (ByVal hwnd As Long, ByVal wMsg As Long, ByVal _
+    Public Function SendMessage(ByVal hwnd As Long, ByVal wMsg As Long, ByVal _
         wParam As Long, ByVal lParam As Long) As Long
+        Return Win32.User32.SendMessage(hwnd, wMsg, wParam, lParam)
+    End Function
     ''' <summary>
     ''' Rebuilds the caption prefixes from LocType. Types 5 to 7 take them from the texts passed to
     ''' Init, and an unset prefix stays empty.
@@ -244,7 +245,7 @@ Public Class frmAvanzamento
 
     End Sub
 
-    Private Sub Form_Load()
+    Private Sub Form_Load() Handles MyBase.Load
         ' Imposta il colore delle barre
         Call pbarForeColor(PBPrima.Handle, 255)   'RED
         Call pbarForeColor(PBSeco.Handle, 49152)  'GREEN

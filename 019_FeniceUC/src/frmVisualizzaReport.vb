@@ -73,6 +73,31 @@ Public Class frmVisualizzaReport
         End Try
 
     End Sub
+    ''' <summary>
+    ''' For report files that keep their own connection: report x of the file reads stsql(x) where
+    ''' one is given; the period and the title go to the report's parameters PeriodoDa, PeriodoA and
+    ''' Title where the report has them.
+    ''' </summary>
+    Public Sub New(nomeReport As String, ByVal PercorsoReport As String, ByVal stsql As String(), ByVal PeriodoDa As String, ByVal PeriodoA As String, ByVal titolo As String)
+        InitializeComponent()
+        Dim Rep As C1FlexReport = New C1FlexReport
+        Dim xml As XmlDocument = New XmlDocument()
+        xml.Load(PercorsoReport)
+        Dim x As Integer = 0
+        For Each nodoReport As XmlNode In xml.SelectSingleNode("Reports").SelectNodes("Report")
+            If x < stsql.Length AndAlso Not String.IsNullOrEmpty(stsql(x)) Then
+                nodoReport.SelectSingleNode("DataSources/DataSource/RecordSource").InnerText = stsql(x)
+            End If
+            x = x + 1
+        Next
+        Rep.Load(xml, nomeReport)
+        _nomeReport = nomeReport
+        For Each parametro In {New With {.Nome = "PeriodoDa", .Valore = PeriodoDa}, New With {.Nome = "PeriodoA", .Valore = PeriodoA}, New With {.Nome = "Title", .Valore = titolo}}
+            If Rep.Parameters.FindByName(parametro.Nome) IsNot Nothing Then Rep.Parameters.FindByName(parametro.Nome).Value = parametro.Valore
+        Next
+        Me.C1FlexViewer1.DocumentSource = Rep
+    End Sub
+
     Public Sub chiudi()
         Me.Close()
     End Sub

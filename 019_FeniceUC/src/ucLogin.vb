@@ -36,8 +36,8 @@ Public Class ucLogin
 
 #Region "Proprietà pubbliche"
 
-    Public Function get_GlobUtente() As T_Utente
-        get_GlobUtente = Utente
+    Public Function GlobUtente() As T_Utente
+        GlobUtente = Utente
     End Function
 
 #End Region

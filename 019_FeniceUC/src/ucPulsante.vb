@@ -22,6 +22,13 @@ Public Class ucPulsante
 
 	End Enum
 
+	''' <summary>
+	''' Button style, passed where the state goes: a command button is enabled and visible.
+	''' </summary>
+	Public Enum TipoStileBottoneEnum As Byte
+		CommandButton = StatoBottone.AbilitatoVisibile
+	End Enum
+
 	Public Event TastoPremuto()
 
 	''' <summary>

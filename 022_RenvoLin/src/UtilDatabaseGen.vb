@@ -221,7 +221,7 @@ Public Module UtilDatabaseGen
             ' *** Azzera Ordinamenti
             Call AzzeraOrdinamenti(Ordi)
             ' *** Cancella W_Ordinamenti
-            Call UtilDatabase.EseguiSQL("DELETE FROM W_ORDINAMENTI WHERE Idutente = " & IDUtente, lcn, True, "")
+            Call UtilDatabase.EseguiSQL("DELETE FROM W_ORDINAMENTI WHERE Idutente = " & IDUtente, lcnc, True, "")
             lStr = "SELECT * FROM vw_OrdinamentoElaborati "
             ' Nuri is the last two digits of Tipo written with three digits. For example, Tipo 107
             ' gives "107", then "07", then 7, and Tipo 9 gives "009", then "09", then 9.

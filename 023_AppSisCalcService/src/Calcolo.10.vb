@@ -7,13 +7,12 @@ Imports sc_SisCalc
 ''' These routines take no employee or item arguments. They read the module fields Erogante, Percip,
 ''' Covo, VM and GenDP, which must already hold the current values.
 ''' </summary>
-Module Calcolo
+Partial Module Calcolo
 
     Private VM() As sc_SisCalc.T_NumDP
     Private SC() As T_SC
     Private RV() As Decimal
     Private MaxRighe As Integer
-    Private Caption As String
     Private SCNota As String
     Private Covo As Integer
     Private Rivo As Integer
@@ -23,7 +22,6 @@ Module Calcolo
     Private PercipienteCorrente As String
     Private cElab As clsElaborazione
     Private CSC As clsSistemaCalcolo
-    Private GenDP() As UtilDatabaseGen.T_GenDP
 
     Public Enum E_TCC
         Descrizione = 1

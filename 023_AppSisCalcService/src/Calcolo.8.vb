@@ -1,7 +1,7 @@
 Imports RenvoLin
 Imports APWUtility
 
-Module Calcolo
+Partial Module Calcolo
 
     'Dati per l'elaborazione
     Private VisElab As T_Vis
@@ -9,35 +9,21 @@ Module Calcolo
     Private Precisio As Integer
     Private ErroreGlob As Integer
     Private Ripeti As Boolean
-    Private SCNota As String
-    Private Covo As Integer
     Private CovoPosizione As Integer
-    Private MaxRighe As Integer
-    Private Rivo As Integer
     Private VersioneAliquote As String
     'Variabili per Testata
     Private st(,) As Decimal
     Private st5() As String
-    Private RV() As Decimal
     Private TiDe() As T_Voce
-    Private VM() As sc_SisCalc.T_NumDP
     'DataTables
     Private AE As clsAnagraficaEroganti
-    Private cElab As clsElaborazione
     Private cTC As clsTabellaCategoria
-    Private SC() As T_SC
     Private SCRighe() As T_SCRighe
     Private Ris As clsRisultatiElaborazioni
     'Variabili passate ad altre procedure
-    Private Erogante As Integer
-    Private Percip As Integer
-    Private CSC As clsSistemaCalcolo
     Private cSCR As clsSistemaCalcolo
     Private Elab As T_Elab
     Private chiusura As Boolean
-    Private Caption As String
-    Private GenDP() As T_GenDP
-    Private MaxVersioneAliquote As String
 
     Public Function f_Elabora() As Integer
         Dim Errore As Integer

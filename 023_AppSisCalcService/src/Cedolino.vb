@@ -1635,7 +1635,7 @@ Module Cedolino
     ''' </summary>
     Public Function StampaLUL(chiamataBuffer As Chiamata) As Integer
         g_chiamata = chiamataBuffer
-        Dim parametri As Parametri = g_chiamata.p_Parametri
+        Dim parametri As Chiamata.T_Parametri = g_chiamata.p_Parametri
         StampaLibroUnico()
         Return 2 * 1000
     End Function

@@ -37,8 +37,8 @@ Module TabPersonalizzati
         ''' matching these members. For codes above 127 both conversions go through the system ANSI
         ''' code page.
         ''' </summary>
-        MaggioreUguale = Asc("³")
-        MinoreUguale = Asc("£")
+        MaggioreUguale = AscW("³")
+        MinoreUguale = AscW("£")
     End Enum
 
     ''' <summary>
@@ -838,7 +838,7 @@ Module TabPersonalizzati
     ''' Clears totals from level Tipo through level 3, so resetting an outer level also resets every
     ''' inner one.
     ''' </summary>
-    Private Sub AzzeraTotali(Tipo As Integer)
+    Friend Sub AzzeraTotali(Tipo As Integer)
         Dim I As Integer
         Dim J As Integer
         For J = Tipo To 3

@@ -332,6 +332,8 @@ Partial Module UniEMENS
 			While RSG.Read
 				giornaliera = New TGiornalieraMalattia
 				giornaliera.IDPratica = RSG("IDPratica")
+				giornaliera.IDDipendente = CodDipendente
+				giornaliera.CodiceErogante = CodErogante
 				giornaliera.Data = RSG("Data")
 				giornaliera.TipoCopertura = RSG("TipoCoperturaGiorno")
 				' Null certificate fields become empty strings, which the empty-string fallbacks

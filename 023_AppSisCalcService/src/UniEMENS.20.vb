@@ -15,6 +15,8 @@ Partial Module UniEMENS
         Public Protocollo As String
         Public DataInizio As String
         Public RetribuzionePersa As Double
+        Public IDDipendente As Integer
+        Public CodiceErogante As Integer
     End Structure
 
     Private Structure TMittente

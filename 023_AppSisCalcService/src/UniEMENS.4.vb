@@ -16,7 +16,7 @@ Partial Module UniEMENS
         ' Precario is only set by the 1775 to 1778 and 1797 to 1800 groups.
         Dim Precario As Boolean
 
-        Dim rsTrascodifiche As AdoClassiche.Recordset
+        Dim rsTrascodifiche As Object
 
         Try
             RetVal = ""
@@ -168,7 +168,7 @@ Partial Module UniEMENS
                     ' An empty S07 is looked up as "ITALIA". The code found is converted to
                     ' Integer and formatted to three digits, so 1 becomes "001".
                     Dim pSearch As String = IIf(ps07 = "", "ITALIA", Nz(AP.AnagraficaDP.Rows(0).Item("S07"), ""))
-                    cod_cittadinanza = Trim(L_CO_Nazioni.Find(AddressOf pSearch.Equals).Cod_Cittadinanza)
+                    cod_cittadinanza = Trim(cCONazioni.L_CO_Nazioni.Find(AddressOf pSearch.Equals).Cod_Cittadinanza)
                     RetVal = Format(cod_cittadinanza, "000")
 
                 Case "612", "1026"  ' matricola impresa
@@ -350,7 +350,7 @@ Partial Module UniEMENS
                         Case ""
                             ' When s46 is empty, the category comes from the job table keyed on
                             ' 428, and it is sent only if it is not empty.
-                            Dim tbCatMansione = L_TabMansioni.Find(Function(x) x.IDMans.Equals(CInt(GenDP(428).valore)))
+                            Dim tbCatMansione = cTabMansioni.L_TabMansioni.Find(Function(x) x.IDMans.Equals(CInt(GenDP(428).valore)))
                             Dim Cat = tbCatMansione.Categoria
                             If Cat <> "" Then RetVal = Cat
                         Case Else
@@ -374,7 +374,7 @@ Partial Module UniEMENS
                             RetVal = APL.CNEL
                         Else
                             If APL.CCon <> "" Then
-                                Dim tbCCon = L_CodContratti.Find(Function(x) x.Codice.Equals(APL.CCon))
+                                Dim tbCCon = cCodContratti.L_CodContratti.Find(Function(x) x.Codice.Equals(APL.CCon))
                                 RetVal = tbCCon.CodiceCNEL
                             Else
                                 RetVal = ""

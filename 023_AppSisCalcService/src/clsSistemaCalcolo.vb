@@ -1,7 +1,7 @@
 Imports APWUtility.Utilità
-Imports db = UtilDatabaseGen
-Imports utilDB = mdlUtilDatabase
-Imports sc = sc_SisCalc
+Imports db = AppSisCalc_Service.UtilDatabaseGen
+Imports utilDB = AppSisCalc_Service.mdlUtilDatabase
+Imports sc = AppSisCalc_Service.sc_SisCalc
 
 Public Class clsSistemaCalcolo
 

@@ -28,6 +28,7 @@ Public Class cls_M_100_Trascodifica
         Dim Descrizione As String       'CHARACTER 100
         Dim Inizio As String            'CHARACTER 10
         Dim Fine As String              'CHARACTER 10
+        Dim SituazRedd As Integer
     End Structure
     Public L_100_Trascodifica As List(Of T_100_Trascodifica)
 

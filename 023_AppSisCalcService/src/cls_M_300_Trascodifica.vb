@@ -15,6 +15,7 @@ Public Class cls_M_300_Trascodifica
 		Dim Codifica As String 				'Valore Codifica
 		Dim Inizio As String 			'Inizio Validità Variabile e Codifica
 		Dim Fine As String			'Fine Validità Variabile e Codifica
+		Dim Val_CCost As Integer
 	End Structure
 
 	Public L_300_Trascodifica As New List(Of T_300_Trascodifica)

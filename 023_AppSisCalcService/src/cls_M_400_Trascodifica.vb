@@ -16,6 +16,8 @@ Public Class cls_M_400_Trascodifica
 		Dim Contatore As String 			'ID dell'Evento da gestire
 		Dim Inizio As String 			'Inizio Validità Variabile e Codifica
 		Dim Fine As String				'Fine Validità Variabile e Codifica
+		Dim ContrUECrediti As Integer
+		Dim CampoMu As UniEMENS.T_CampoMu
 	End Structure
 
 

@@ -29,6 +29,9 @@ Public Class cls_M_500_Trascodifica
 		Dim Operazione As String
 		Dim Inizio As String 			'Inizio Validità Variabile e Codifica
 		Dim Fine As String				'Fine Validità Variabile e Codifica
+		Dim Caratteristica As Integer
+		Dim ValPerCalcCass As Integer
+		Dim CampoMu As UniEMENS.T_CampoMu
 	End Structure
 
 	'=======================================================================================================================

@@ -26,6 +26,9 @@ Public Class cls_M_600_Trascodifica
 		Dim Operazione As String
 		Dim Inizio As String 					'Inizio Validità Evento
 		Dim Fine As String						'Fine Validità Evento
+		Dim Caratteristica As Integer
+		Dim Origine As Integer
+		Dim ValCalcQuotaRegGen As Integer
 	End Structure
 
 	'=======================================================================================================================

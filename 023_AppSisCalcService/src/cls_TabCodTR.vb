@@ -36,5 +36,6 @@ Public Class cls_TabCodTR
         Public Nuri As Integer
         Public Codi As String
         Public Descri As String
+        Public IW6 As Integer
     End Structure
 End Class

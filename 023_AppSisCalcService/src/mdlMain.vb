@@ -77,7 +77,7 @@ Module mdlMain
                         ' Permissions are reloaded for every request, so changes made while the
                         ' queue drains are picked up.
                         abilitaz = New RenvoLin.Abilitazioni(GlobGen)
-                        abilitaz.CaricaAbilitazioni()
+                        abilitaz.CaricaAbilitazioni(Proprietario, "", "")
 
                         Dim aux As DataRow = dt.Rows(0)
                         chiamataObj = New Chiamata(aux("CodiceSessione"),

@@ -1,5 +1,9 @@
-Public Module Utilita
-    Public Sub GestisciErrore(ByVal ex As Exception, ByVal NomeFunzione As String)
+''' <summary>
+''' Message helpers called as Utilita.X; a class, so that its names do not clash with the same
+''' members of GestioneMessaggi when callers write them unqualified.
+''' </summary>
+Public NotInheritable Class Utilita
+    Public Shared Sub GestisciErrore(ByVal ex As Exception, ByVal NomeFunzione As String)
         ' Only the message and style are passed, so the other options keep their defaults; an
         ' example message is "File not found in Salva".
         FinestraMessaggio(ex.Message + " in " + NomeFunzione, MsgBoxStyle.Exclamation, , , , , , , , , , )
@@ -9,7 +13,7 @@ Public Module Utilita
         Public TastoPremuto As MsgBoxResult
         Public ApplicaATutti As Boolean
     End Class
-    Public Function FinestraMessaggio(ByVal messaggio As String, Optional ByVal button As MsgBoxStyle = vbInformation, Optional ByVal titolo As String = "", Optional ByVal AbilitaTimer As Integer = 0,
+    Public Shared Function FinestraMessaggio(ByVal messaggio As String, Optional ByVal button As MsgBoxStyle = vbInformation, Optional ByVal titolo As String = "", Optional ByVal AbilitaTimer As Integer = 0,
                                       Optional ByVal FontSize As Single = 14.0!, Optional ByVal KeyPrev As Boolean = True, Optional ByVal MostraApplicaTutti As Boolean = False, Optional ByVal TestoBtn1 As String = "",
                                       Optional ByVal TestoBtn2 As String = "", Optional ByVal TestoBtn3 As String = "", Optional ByVal TestoBtn4 As String = "", Optional ByVal TestoBtn5 As String = "") As MsgBoxRisultato
         ' A new dialog is made on every call; ApplicaATutti is read after Init has returned the
@@ -22,4 +26,4 @@ Public Module Utilita
     End Function
 
 
-End Module
+End Class

@@ -31,6 +31,20 @@ Public Class clsButtonProperty
   Public Tooltip As String = String.Empty
 
   ''' <summary>
+  ''' Kind of entry, passed where the button's state goes: a plain button is enabled and visible.
+  ''' </summary>
+  Public Enum Tipo As Byte
+    Bottone = ucPulsantiera.StatoBottone.AbilitatoVisibile
+  End Enum
+  ''' <summary>
+  ''' Text placement, passed where the button's state goes: the centred button is enabled and
+  ''' visible (the button's text is centred by Configura when it has no image).
+  ''' </summary>
+  Public Enum E_Allineamento As Byte
+    MiddleCenter = ucPulsantiera.StatoBottone.AbilitatoVisibile
+  End Enum
+
+  ''' <summary>
   ''' Crea un nuovo elemento
   ''' </summary>
   Public Sub New()

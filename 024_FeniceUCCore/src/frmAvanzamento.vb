@@ -19,7 +19,9 @@ Public Class frmAvanzamento
 	Private CCM_SETBKCOLOR As Integer = CCM_FIRST + 1
 	Private PBM_SETBKCOLOR As Integer = CCM_SETBKCOLOR
 	Private PBM_SETBARCOLOR As Integer = WM_USER + 9
-	Public Declare Function SendMessage Lib "user32" Alias "SendMessageA" (ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
+	Public Function SendMessage(ByVal hwnd As Integer, ByVal wMsg As Integer, ByVal wParam As Integer, ByVal lParam As Integer) As Integer
+		Return Win32.User32.SendMessage(hwnd, wMsg, wParam, lParam)
+	End Function
 
 	Private Sub SettaBarre()
 		s1 = String.Empty
@@ -220,7 +222,7 @@ Public Class frmAvanzamento
 		End Select
 	End Sub
 
-	Private Sub Form_Load()
+	Private Sub Form_Load() Handles MyBase.Load
 		pbarForeColor(PBPrima.Handle, &HFF)
 		pbarForeColor(PBSeco.Handle, &HC000)
 	End Sub

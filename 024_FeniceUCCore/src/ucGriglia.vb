@@ -224,6 +224,9 @@ Public Class ucGriglia
     Public Event GridRigheCopia()
     Public Event GridRigheIncolla()
     Public Event GridRigheInserisci()
+    Private Sub Grid1_SelChange(sender As Object, e As EventArgs)
+        RaiseEvent GridSelChange(sender, e)
+    End Sub
     Private Sub Grid1_CellChanged(sender As Object, e As RowColEventArgs) Handles Grid1.CellChanged
         RaiseEvent GridCellChanged(sender, e)
     End Sub

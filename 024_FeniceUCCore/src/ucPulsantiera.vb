@@ -143,6 +143,28 @@ Public Class ucPulsantiera
         NonVisibile = 8
         AbilitatoVisibile = Abilitato + Visibile
         DisabilitatoVisibile = Disabilitato + Visibile
+        Attivo = AbilitatoVisibile
+        Disattivato = DisabilitatoVisibile
+        Invisibile = NonVisibile
+        NonAbilitato = Disabilitato
+    End Enum
+    ''' <summary>
+    ''' Buttons of the login toolbar.
+    ''' </summary>
+    Public Enum enumPulsanti
+        Login = 1
+        Annulla = 2
+    End Enum
+    ''' <summary>
+    ''' Buttons of the event-log toolbar, in the places the older toolbar gave them.
+    ''' </summary>
+    Public Enum Tasti
+        Esci = 1
+        Dettaglio = 2
+        AnnullaFiltri = 3
+        Aggiorna = 4
+        ARP = 5
+        AD = 6
     End Enum
     Private Tips As New clsToolTip
     Private mDistanzaTasti As Integer

@@ -43,7 +43,7 @@ Public Class ucSelezionePercorso
 
     Private Function PercorsoValido() As Boolean
         ' Path.Exists is also true for an existing file, not only a folder.
-        Return IO.Path.Exists(txtPercorso.Text)
+        Return IO.Directory.Exists(txtPercorso.Text) OrElse IO.File.Exists(txtPercorso.Text)
     End Function
 
     Public Property PercorsoSelezionato As String

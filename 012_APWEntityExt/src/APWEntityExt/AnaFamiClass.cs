@@ -1,6 +1,6 @@
 using SyriVio;
 using SyriVio.Models;
-using FeniceUCCore;
+using APWUtility;
 using Microsoft.EntityFrameworkCore;
 using System.Data;
 

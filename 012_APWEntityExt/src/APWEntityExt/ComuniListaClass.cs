@@ -1,7 +1,7 @@
 using SyriVio.Models;
 using EvmeLin;
 using EvmeLin.Models;
-using FeniceUCCore;
+using APWUtility;
 using System.Collections.Generic;
 using System.ComponentModel.DataAnnotations;
 using System.Linq;

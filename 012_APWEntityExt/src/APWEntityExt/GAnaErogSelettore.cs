@@ -1,5 +1,5 @@
 using SyriVio.Models;
-using FeniceUCCore;
+using APWUtility;
 using System.ComponentModel.DataAnnotations;
 using System.Runtime.CompilerServices;
 

@@ -2,7 +2,7 @@ using System;
 using System.Collections.Generic;
 using System.Linq;
 using SyriVio;
-using FeniceUCCore;
+using APWUtility;
 
 namespace APWEntityExt
 {

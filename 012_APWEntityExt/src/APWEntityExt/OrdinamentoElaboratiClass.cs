@@ -2,7 +2,7 @@ using SyriVio;
 using SyriVio.Models;
 using EvmeLin;
 using EvmeLin.Models;
-using FeniceUCCore;
+using APWUtility;
 using Microsoft.EntityFrameworkCore;
 using System;
 using System.Collections.Generic;
@@ -66,8 +66,8 @@ namespace APWEntityExt
                             newItem.Liv3 = item.Liv3;
                             // A null, empty or blank Dett or Cres is shown as "C", so the grid
                             // never holds an empty value for them.
-                            newItem.Dett = Utilità.Nz(item.Dett, string.Empty, true).Trim() == string.Empty ? "C" : item.Dett;
-                            newItem.Cres = Utilità.Nz(item.Cres, string.Empty, true).Trim() == string.Empty ? "C" : item.Cres;
+                            newItem.Dett = Utilità.Nz(item.Dett, string.Empty, true).ToString().Trim() == string.Empty ? "C" : item.Dett;
+                            newItem.Cres = Utilità.Nz(item.Cres, string.Empty, true).ToString().Trim() == string.Empty ? "C" : item.Cres;
                             listaDati.Add(newItem);
                         }
                     }

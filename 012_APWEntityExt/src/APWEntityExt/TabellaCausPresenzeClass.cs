@@ -1,8 +1,6 @@
 using SyriVio;
-using APWEntity.ArchEnt;
-using APWEntity.Interface;
 using SyriVio.Models;
-using FeniceUCCore;
+using APWUtility;
 using Microsoft.EntityFrameworkCore.Query;
 using Microsoft.EntityFrameworkCore;
 using System;

@@ -1,6 +1,4 @@
 using SyriVio;
-using APWEntity.ArchEnt;
-using APWEntity.Interface;
 using SyriVio.Models;
 using System;
 using System.Collections.Generic;

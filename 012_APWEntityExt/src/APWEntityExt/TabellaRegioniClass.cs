@@ -1,7 +1,4 @@
 using SyriVio;
-using APWEntity.ArchEnt;
-using APWEntity.ArchEnt.Models;
-using APWEntity.Interface;
 using SyriVio.Models;
 using EvmeLin;
 using EvmeLin.Models;

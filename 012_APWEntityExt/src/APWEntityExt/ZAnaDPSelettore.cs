@@ -1,4 +1,4 @@
-using FeniceUCCore;
+using APWUtility;
 using System.ComponentModel.DataAnnotations;
 
 namespace APWEntityExt {

@@ -1,4 +1,3 @@
-using APWEntity.Interface;
 using SyriVio.Models;
 using System.ComponentModel.DataAnnotations;
 using System.Reflection;

@@ -5,7 +5,7 @@ using SyriVio;
 using SyriVio.Models;
 using EvmeLin;
 using EvmeLin.Models;
-using FeniceUCCore;
+using APWUtility;
 using System.Reflection;
 using Microsoft.EntityFrameworkCore;
 

@@ -3,7 +3,7 @@ using System.Collections.Generic;
 using System.Linq;
 using EvmeLin;
 using EvmeLin.Models;
-using APWUtilityCore;
+using APWUtility;
 
 namespace APWEntityExt
 {

@@ -1,4 +1,4 @@
-Namespace AppSisCalc_Service.AppGenTableAdapters
+Namespace AppGenTableAdapters
 ''' <summary>
 ''' Declares no members; the monitor methods use the AppGen2TableAdapters adapter instead.
 ''' </summary>

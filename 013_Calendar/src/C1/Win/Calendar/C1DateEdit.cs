@@ -24,7 +24,7 @@ namespace C1.Win.Calendar
 	[C1Description("C1DateEdit", "Represents an editor with a drop-down that displays and edits date and/or time values.")]
 	[DefaultEvent("ValueChanged")]
 	[Designer("C1.Win.Design.C1ControlDesigner")]
-	public class C1DateEdit : C1DropDownEditorBase, DateEditOwner, ICalendarCultureProvider, IInputEditor, IEmbeddedEditor, IC1ThemeControl
+	public partial class C1DateEdit : C1DropDownEditorBase, DateEditOwner, ICalendarCultureProvider, IInputEditor, IEmbeddedEditor, IC1ThemeControl
 	{
 		/// <summary>
 		/// Returns this control itself, so the calendar culture and calendar are always read

@@ -9,7 +9,7 @@ namespace C1.Win.Calendar
 {
 	// Summary:
 	// Represents the list of drop-down items.
-	internal class ItemListPanel : C1.Framework.BasePanel, IAccessibleElementsHolder
+	internal partial class ItemListPanel : C1.Framework.BasePanel, IAccessibleElementsHolder
 	{
 		private readonly DropDownListPanel owner;
 		private readonly ButtonElement upButton;

@@ -2,6 +2,7 @@ using System;
 using System.Windows.Forms;
 using System.Collections.Generic;
 using C1.Framework;
+using Accessibility = C1.Framework.Accessibility;
 namespace C1.Win.Calendar
 {
 	/// <summary>

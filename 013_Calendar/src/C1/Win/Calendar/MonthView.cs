@@ -3,6 +3,7 @@ using System.Collections.Generic;
 using System.Windows.Forms;
 using System.Linq;
 using C1.Framework;
+using Accessibility = C1.Framework.Accessibility;
 namespace C1.Win.Calendar
 {
 	/// <summary>
@@ -526,7 +527,7 @@ namespace C1.Win.Calendar
 			{
 				// Month index comes from the control's current calendar system, not the Gregorian
 				// month of the DateTime.
-				return "Month view '" + Calendar.Months[Calendar.DateInfo.Calendar.GetMonth(Month)].Name + "'";
+				return "Month view '" + Calendar.Captions[Calendar.DateInfo.Calendar.GetMonth(Month) - 1].Name + "'";
 			}
 		}
 		string Accessibility.IAccessibleElement.Value { get; set; }

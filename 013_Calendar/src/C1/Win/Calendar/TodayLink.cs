@@ -2,6 +2,7 @@ using System;
 using System.Collections.Generic;
 using System.Windows.Forms;
 using C1.Framework;
+using Accessibility = C1.Framework.Accessibility;
 using C1.Win.Localization;
 
 namespace C1.Win.Calendar

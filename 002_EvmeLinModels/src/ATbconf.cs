@@ -1,0 +1,21 @@
+// Entity class missing from the first commit (named by APWGENContext and its callers); columns from
+// the context's configuration and from what the callers read and write.
+using System;
+using System.Collections.Generic;
+using System.ComponentModel.DataAnnotations;
+using System.ComponentModel.DataAnnotations.Schema;
+using Microsoft.EntityFrameworkCore;
+
+namespace EvmeLin.Models;
+
+[Table("A_TBConf", Schema = "dbo")]
+public partial class ATbconf
+{
+    [StringLength(50)]
+    public string Chiave { get; set; } = null!;
+
+    [Column("IDUtente")]
+    public int Idutente { get; set; }
+
+    public string? Valore { get; set; }
+}

@@ -1,0 +1,20 @@
+// Entity class missing from the first commit (named by APWGENContext and ApwstoricoContext); columns from
+// the context's configuration and from what the callers read and write.
+using System;
+using System.Collections.Generic;
+using System.ComponentModel.DataAnnotations;
+using System.ComponentModel.DataAnnotations.Schema;
+using Microsoft.EntityFrameworkCore;
+
+namespace MiriMex.Models;
+
+[Table("A_GlobSetup", Schema = "dbo")]
+public partial class AGlobSetup
+{
+    [Key]
+    [Column("ID")]
+    public int Id { get; set; }
+
+    [Column("O11")]
+    public int? O11 { get; set; }
+}

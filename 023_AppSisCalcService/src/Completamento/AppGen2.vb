@@ -1,0 +1,50 @@
+' Completes the typed DataSet AppGen2: the members its designer pieces call and that no piece holds (no .xsd exists).
+' Written by hand from the columns the pieces, the adapters and the SQL name.
+Option Strict Off
+Option Explicit On
+
+Partial Public Class AppGen2
+
+    Partial Public Class Y_MonitorDataTable
+
+        Public Overloads Function AddY_MonitorRow(ByVal ID As Integer, ByVal CodiceSessione As Guid, ByVal IDUtente As Integer, ByVal Attivita As Integer, ByVal Stato As Integer, ByVal CodErogante As Integer, ByVal CodDipendente As Integer, ByVal DescrizioneStato As String, ByVal DataStato As Date) As Y_MonitorRow
+            Dim row As Y_MonitorRow = CType(Me.NewRow(), Y_MonitorRow)
+            row.ItemArray = New Object() {ID, CodiceSessione, IDUtente, Attivita, Stato, CodErogante, CodDipendente, DescrizioneStato, DataStato}
+            Me.Rows.Add(row)
+            Return row
+        End Function
+    End Class
+
+    Partial Public Class W_TmpStampaDataTable
+
+        Public Overloads Function AddW_TmpStampaRow(ByVal IDUtente As Integer, ByVal IDRiga As Long, ByVal CodErogante As Integer, ByVal CodDipendente As Integer, ByVal Pagina As Integer, ByVal Modello As Integer, ByVal Quadro As Integer, ByVal Livello1 As String, ByVal Livello2 As String, ByVal Livello3 As String, ByVal TipoOrdinamento As String, ByVal Ordinamento As String, ByVal TMP001 As String, ByVal TMP002 As String, ByVal TMP003 As String, ByVal TMP004 As String, ByVal TMP005 As String, ByVal TMP006 As String, ByVal TMP007 As String, ByVal TMP008 As String, ByVal TMP009 As String, ByVal TMP010 As String, ByVal TMP011 As String, ByVal TMP012 As String, ByVal TMP013 As String, ByVal TMP014 As String, ByVal TMP015 As String, ByVal TMP016 As String, ByVal TMP017 As String, ByVal TMP018 As String, ByVal TMP019 As String, ByVal TMP020 As String, ByVal TMP021 As String, ByVal TMP022 As String, ByVal TMP023 As String, ByVal TMP024 As String, ByVal TMP025 As String, ByVal TMP026 As String, ByVal TMP027 As String, ByVal TMP028 As String, ByVal TMP029 As String, ByVal TMP030 As String, ByVal TMP031 As String, ByVal TMP032 As String, ByVal TMP033 As String, ByVal TMP034 As String, ByVal TMP035 As String, ByVal TMP036 As String, ByVal TMP037 As String, ByVal TMP038 As String, ByVal TMP039 As String, ByVal TMP040 As String, ByVal TMP041 As String, ByVal TMP042 As String, ByVal TMP043 As String, ByVal TMP044 As String, ByVal TMP045 As String, ByVal TMP046 As String, ByVal TMP047 As String, ByVal TMP048 As String, ByVal TMP049 As String, ByVal TMP050 As String, ByVal TMP051 As String, ByVal TMP052 As String, ByVal TMP053 As String, ByVal TMP054 As String, ByVal TMP055 As String, ByVal TMP056 As String, ByVal TMP057 As String, ByVal TMP058 As String, ByVal TMP059 As String, ByVal TMP060 As String, ByVal TMP061 As String, ByVal TMP062 As String, ByVal TMP063 As String, ByVal TMP064 As String, ByVal TMP065 As String, ByVal TMP066 As String, ByVal TMP067 As String, ByVal TMP068 As String, ByVal TMP069 As String, ByVal TMP070 As String, ByVal TMP071 As String, ByVal TMP072 As String, ByVal TMP073 As String, ByVal TMP074 As String, ByVal TMP075 As String, ByVal TMP076 As String, ByVal TMP077 As String, ByVal TMP078 As String, ByVal TMP079 As String, ByVal TMP080 As String, ByVal TMP081 As String, ByVal TMP082 As String, ByVal TMP083 As String, ByVal TMP084 As String, ByVal TMP085 As String, ByVal TMP086 As String, ByVal TMP087 As String, ByVal TMP088 As String, ByVal TMP089 As String, ByVal TMP090 As String, ByVal TMP091 As String, ByVal TMP092 As String, ByVal TMP093 As String, ByVal TMP094 As String, ByVal TMP095 As String, ByVal TMP096 As String, ByVal TMP097 As String, ByVal TMP098 As String, ByVal TMP099 As String, ByVal TMP100 As String, ByVal TMP101 As String, ByVal TMP102 As String, ByVal TMP103 As String, ByVal TMP104 As String, ByVal TMP105 As String, ByVal TMP106 As String, ByVal TMP107 As String, ByVal TMP108 As String, ByVal TMP109 As String, ByVal TMP110 As String, ByVal TMP111 As String, ByVal TMP112 As String, ByVal TMP113 As String, ByVal TMP114 As String, ByVal TMP115 As String, ByVal TMP116 As String, ByVal TMP117 As String, ByVal TMP118 As String, ByVal TMP119 As String, ByVal TMP120 As String, ByVal TMP121 As String, ByVal TMP122 As String, ByVal TMP123 As String, ByVal TMP124 As String, ByVal TMP125 As String, ByVal TMP126 As String, ByVal TMP127 As String, ByVal TMP128 As String, ByVal TMP129 As String, ByVal TMP130 As String, ByVal TMP131 As String, ByVal TMP132 As String, ByVal TMP133 As String, ByVal TMP134 As String, ByVal TMP135 As String, ByVal TMP136 As String, ByVal TMP137 As String, ByVal TMP138 As String, ByVal TMP139 As String, ByVal TMP140 As String, ByVal TMP141 As String, ByVal TMP142 As String, ByVal TMP143 As String, ByVal TMP144 As String, ByVal TMP145 As String, ByVal TMP146 As String, ByVal TMP147 As String, ByVal TMP148 As String, ByVal TMP149 As String, ByVal TMP150 As String, ByVal TMP151 As String, ByVal TMP152 As String, ByVal TMP153 As String, ByVal TMP154 As String, ByVal TMP155 As String, ByVal TMP156 As String, ByVal TMP157 As String, ByVal TMP158 As String, ByVal TMP159 As String, ByVal TMP160 As String, ByVal TMP161 As String, ByVal TMP162 As String, ByVal TMP163 As String, ByVal TMP164 As String, ByVal TMP165 As String, ByVal TMP166 As String, ByVal TMP167 As String, ByVal TMP168 As String, ByVal TMP169 As String, ByVal TMP170 As String, ByVal TMP171 As String, ByVal TMP172 As String, ByVal TMP173 As String, ByVal TMP174 As String, ByVal TMP175 As String, ByVal TMP176 As String, ByVal TMP177 As String, ByVal TMP178 As String, ByVal TMP179 As String, ByVal TMP180 As String, ByVal TMP181 As String, ByVal TMP182 As String, ByVal TMP183 As String, ByVal TMP184 As String, ByVal TMP185 As String, ByVal TMP186 As String, ByVal TMP187 As String, ByVal TMP188 As String, ByVal TMP189 As String, ByVal TMP190 As String, ByVal TMP191 As String, ByVal TMP192 As String, ByVal TMP193 As String, ByVal TMP194 As String, ByVal TMP195 As String, ByVal TMP196 As String, ByVal TMP197 As String, ByVal TMP198 As String, ByVal TMP199 As String, ByVal TMP200 As String, ByVal Note As String, ByVal t01 As Boolean, ByVal t02 As Boolean, ByVal t03 As Boolean, ByVal t04 As Boolean, ByVal t05 As Boolean, ByVal t06 As Boolean, ByVal t07 As Boolean, ByVal t08 As Boolean, ByVal t09 As Boolean, ByVal t10 As Boolean, ByVal t11 As Boolean, ByVal t12 As Boolean, ByVal t13 As Boolean, ByVal t14 As Boolean, ByVal t15 As Boolean, ByVal t16 As Boolean, ByVal t17 As Boolean, ByVal t18 As Boolean, ByVal t19 As Boolean, ByVal t20 As Boolean, ByVal t21 As Boolean, ByVal t22 As Boolean, ByVal t23 As Boolean, ByVal t24 As Boolean, ByVal t25 As Boolean, ByVal t26 As Boolean, ByVal t27 As Boolean, ByVal t28 As Boolean, ByVal t29 As Boolean, ByVal t30 As Boolean, ByVal n01 As Decimal, ByVal n02 As Decimal, ByVal n03 As Decimal, ByVal n04 As Decimal, ByVal n05 As Decimal, ByVal n06 As Decimal, ByVal n07 As Decimal, ByVal n08 As Decimal, ByVal n09 As Decimal, ByVal n10 As Decimal, ByVal n11 As Decimal, ByVal n12 As Decimal, ByVal n13 As Decimal, ByVal n14 As Decimal, ByVal n15 As Decimal, ByVal Logo As Byte()) As W_TmpStampaRow
+            Dim row As W_TmpStampaRow = CType(Me.NewRow(), W_TmpStampaRow)
+            row.ItemArray = New Object() {IDUtente, IDRiga, CodErogante, CodDipendente, Pagina, Modello, Quadro, Livello1, Livello2, Livello3, TipoOrdinamento, Ordinamento, TMP001, TMP002, TMP003, TMP004, TMP005, TMP006, TMP007, TMP008, TMP009, TMP010, TMP011, TMP012, TMP013, TMP014, TMP015, TMP016, TMP017, TMP018, TMP019, TMP020, TMP021, TMP022, TMP023, TMP024, TMP025, TMP026, TMP027, TMP028, TMP029, TMP030, TMP031, TMP032, TMP033, TMP034, TMP035, TMP036, TMP037, TMP038, TMP039, TMP040, TMP041, TMP042, TMP043, TMP044, TMP045, TMP046, TMP047, TMP048, TMP049, TMP050, TMP051, TMP052, TMP053, TMP054, TMP055, TMP056, TMP057, TMP058, TMP059, TMP060, TMP061, TMP062, TMP063, TMP064, TMP065, TMP066, TMP067, TMP068, TMP069, TMP070, TMP071, TMP072, TMP073, TMP074, TMP075, TMP076, TMP077, TMP078, TMP079, TMP080, TMP081, TMP082, TMP083, TMP084, TMP085, TMP086, TMP087, TMP088, TMP089, TMP090, TMP091, TMP092, TMP093, TMP094, TMP095, TMP096, TMP097, TMP098, TMP099, TMP100, TMP101, TMP102, TMP103, TMP104, TMP105, TMP106, TMP107, TMP108, TMP109, TMP110, TMP111, TMP112, TMP113, TMP114, TMP115, TMP116, TMP117, TMP118, TMP119, TMP120, TMP121, TMP122, TMP123, TMP124, TMP125, TMP126, TMP127, TMP128, TMP129, TMP130, TMP131, TMP132, TMP133, TMP134, TMP135, TMP136, TMP137, TMP138, TMP139, TMP140, TMP141, TMP142, TMP143, TMP144, TMP145, TMP146, TMP147, TMP148, TMP149, TMP150, TMP151, TMP152, TMP153, TMP154, TMP155, TMP156, TMP157, TMP158, TMP159, TMP160, TMP161, TMP162, TMP163, TMP164, TMP165, TMP166, TMP167, TMP168, TMP169, TMP170, TMP171, TMP172, TMP173, TMP174, TMP175, TMP176, TMP177, TMP178, TMP179, TMP180, TMP181, TMP182, TMP183, TMP184, TMP185, TMP186, TMP187, TMP188, TMP189, TMP190, TMP191, TMP192, TMP193, TMP194, TMP195, TMP196, TMP197, TMP198, TMP199, TMP200, Note, t01, t02, t03, t04, t05, t06, t07, t08, t09, t10, t11, t12, t13, t14, t15, t16, t17, t18, t19, t20, t21, t22, t23, t24, t25, t26, t27, t28, t29, t30, n01, n02, n03, n04, n05, n06, n07, n08, n09, n10, n11, n12, n13, n14, n15, Logo}
+            Me.Rows.Add(row)
+            Return row
+        End Function
+    End Class
+
+    Partial Public Class W_TmpStampaRow
+
+        Public Function IsIDUtenteNull() As Boolean
+            Return Me.IsNull(Me.tableW_TmpStampa.IDUtenteColumn)
+        End Function
+
+        Public Sub SetIDUtenteNull()
+            Me(Me.tableW_TmpStampa.IDUtenteColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+
+    Partial Public Class A_TBConfRow
+
+        Public Function IsIDUtenteNull() As Boolean
+            Return Me.IsNull(Me.tableA_TBConf.IDUtenteColumn)
+        End Function
+
+        Public Sub SetIDUtenteNull()
+            Me(Me.tableA_TBConf.IDUtenteColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+
+End Class

@@ -1,0 +1,19 @@
+' Completes the typed DataSet ZScaTe: the members its designer pieces call and that no piece holds (no .xsd exists).
+' Written by hand from the columns the pieces, the adapters and the SQL name.
+Option Strict Off
+Option Explicit On
+
+Partial Public Class ZScaTe
+
+    Partial Public Class Z_SCaTeRow
+
+        Public Function IsCodEroganteNull() As Boolean
+            Return Me.IsNull(Me.tableZ_SCaTe.CodEroganteColumn)
+        End Function
+
+        Public Sub SetCodEroganteNull()
+            Me(Me.tableZ_SCaTe.CodEroganteColumn) = Global.System.Convert.DBNull
+        End Sub
+    End Class
+
+End Class

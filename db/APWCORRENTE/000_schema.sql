@@ -1,0 +1,3 @@
+-- Catalog APWCORRENTE for the SQL Server stand-in (stubs/SqlServer): the .sql files of this folder run in name order
+-- when the stand-in first opens the catalog. Parts add their tables, views, procedures and seed rows as
+-- NNN_<topic>.sql files beside this one.

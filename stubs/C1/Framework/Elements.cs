@@ -1,0 +1,248 @@
+// Stand-in for the ComponentOne C1.Framework element kinds: text, image, buttons, a text box
+// element and an element that hosts a WinForms control.
+using System;
+using System.Collections.Generic;
+using System.Drawing;
+using System.Drawing.Text;
+using System.Windows.Forms;
+
+namespace C1.Framework
+{
+    /// <summary>An element that shows a line of text.</summary>
+    public class TextElement : Element
+    {
+        private string _text;
+        public TextElement() { }
+        public TextElement(string text) { _text = text; }
+        public TextElement(Style style) : base(style) { }
+        public TextElement(Style style, string text) : base(style) { _text = text; }
+
+        public virtual string Text
+        {
+            get => _text;
+            set { if (_text != value) { _text = value; SetDirty(true); } }
+        }
+
+        internal static TextFormatFlags Flags(Style s)
+        {
+            var f = TextFormatFlags.NoPadding | TextFormatFlags.SingleLine;
+            if (s.HotkeyPrefix == HotkeyPrefix.Hide) f |= TextFormatFlags.HidePrefix;
+            else if (s.HotkeyPrefix == HotkeyPrefix.None) f |= TextFormatFlags.NoPrefix;
+            return f;
+        }
+
+        internal Font GetFont() => Style.Font ?? HostControl?.Font ?? Control.DefaultFont;
+
+        protected override Size MeasureContent(Graphics g)
+        {
+            var s = Style;
+            var size = TextRenderer.MeasureText(g, string.IsNullOrEmpty(Text) ? " " : Text, GetFont(), Size.Empty, Flags(s));
+            if (string.IsNullOrEmpty(Text)) size.Width = 0;
+            if (s.FontPadding) size.Width += 2;
+            return size;
+        }
+
+        protected override void RenderContent(Graphics g, Style style, Rectangle content)
+        {
+            if (string.IsNullOrEmpty(Text)) return;
+            var f = Flags(style) | TextFormatFlags.EndEllipsis;
+            switch (style.HorizontalAlignment) { case Alignment.Center: case Alignment.Spread: f |= TextFormatFlags.HorizontalCenter; break; case Alignment.Far: f |= TextFormatFlags.Right; break; }
+            switch (style.VerticalAlignment) { case Alignment.Near: break; case Alignment.Far: f |= TextFormatFlags.Bottom; break; default: f |= TextFormatFlags.VerticalCenter; break; }
+            var color = style.ForeColor.IsEmpty ? (HostControl?.ForeColor ?? SystemColors.ControlText) : style.ForeColor;
+            if (!Enabled) color = SystemColors.GrayText;
+            TextRenderer.DrawText(g, Text, style.Font ?? GetFont(), content, color, f);
+        }
+    }
+
+    /// <summary>An element that shows an image.</summary>
+    public class ImageElement : Element
+    {
+        private Image _image;
+        public ImageElement() { }
+        public ImageElement(Image image) { _image = image; }
+        public ImageElement(Style style) : base(style) { }
+
+        public virtual Image Image
+        {
+            get => _image;
+            set { if (_image != value) { _image = value; SetDirty(true); } }
+        }
+
+        protected override Size MeasureContent(Graphics g) => _image?.Size ?? Size.Empty;
+
+        protected override void RenderContent(Graphics g, Style style, Rectangle content)
+        {
+            if (_image == null) return;
+            var sz = _image.Size;
+            var at = new Point(content.X + Math.Max(0, (content.Width - sz.Width) / 2), content.Y + Math.Max(0, (content.Height - sz.Height) / 2));
+            if (Enabled) g.DrawImage(_image, new Rectangle(at, sz));
+            else ControlPaint.DrawImageDisabled(g, _image, at.X, at.Y, Color.Transparent);
+        }
+    }
+
+    /// <summary>A button made of elements: an image and a text element in a row; raises Click.</summary>
+    public class ButtonElement : RowPanel
+    {
+        private readonly TextElement _text;
+        private readonly ImageElement _image;
+
+        public ButtonElement() : this((string)null) { }
+        public ButtonElement(string text)
+        {
+            HitTestable = true;
+            _image = new ImageElement { Visible = false };
+            _text = new TextElement(text);
+            Children.Add(_image);
+            Children.Add(_text);
+        }
+        public ButtonElement(Style style) : this((string)null) { Style = style; }
+
+        public event EventHandler Click;
+
+        public virtual string Text { get => _text.Text; set => _text.Text = value; }
+        public Image Image { get => _image.Image; set { _image.Image = value; _image.Visible = value != null; } }
+
+        public TextElement GetTextElement() => _text;
+        public ImageElement GetImageElement() => _image;
+
+        public override Element HitTest(Point p)
+        {
+            // a button takes the hit for its parts
+            if (!Visible || !Bounds.Contains(p)) return null;
+            return this;
+        }
+
+        public override void OnClick(EventArgs e) => Click?.Invoke(this, e);
+
+        /// <summary>Raises Click as if the button were pressed.</summary>
+        public void PerformClick() => OnClick(EventArgs.Empty);
+    }
+
+    /// <summary>A button that keeps raising Click while it is held down.</summary>
+    public class RepeatButtonElement : ButtonElement
+    {
+        private Timer _timer;
+
+        public RepeatButtonElement() { }
+        public RepeatButtonElement(string text) : base(text) { }
+
+        public int Delay { get; set; } = 400;
+        public int Interval { get; set; } = 60;
+
+        public override void OnMouseDown(MouseEventArgs e)
+        {
+            base.OnMouseDown(e);
+            if (e.Button != MouseButtons.Left || !Enabled) return;
+            OnClick(EventArgs.Empty);
+            _timer?.Dispose();
+            _timer = new Timer { Interval = Delay };
+            _timer.Tick += (s, a) => { _timer.Interval = Interval; if (IsPressed && IsHot) OnClick(EventArgs.Empty); };
+            _timer.Start();
+        }
+
+        public override void OnMouseUp(MouseEventArgs e)
+        {
+            _timer?.Dispose();
+            _timer = null;
+            IsPressed = false;
+            Invalidate();
+        }
+    }
+
+    /// <summary>An element whose box is filled by a WinForms control.</summary>
+    public interface IControlHostElement
+    {
+        Control Control { get; }
+        void UpdateControlBounds();
+    }
+
+    /// <summary>An element that places a WinForms control on its host at its own bounds.</summary>
+    public class ControlHostElement : Element, IControlHostElement
+    {
+        private Control _control;
+
+        public ControlHostElement() { }
+        public ControlHostElement(Control control) { Control = control; }
+
+        public virtual Control Control
+        {
+            get => _control;
+            set { _control = value; SetDirty(true); }
+        }
+
+        protected override Size MeasureContent(Graphics g)
+        {
+            if (_control == null) return Size.Empty;
+            return _control.AutoSize ? _control.GetPreferredSize(Size.Empty) : _control.Size;
+        }
+
+        public override void Render(Graphics g, Rectangle r)
+        {
+            base.Render(g, r);
+            UpdateControlBounds();
+        }
+
+        public virtual void UpdateControlBounds()
+        {
+            var host = HostControl;
+            if (_control == null) return;
+            if (host == null || !IsVisible) { _control.Visible = false; return; }
+            if (_control.Parent != host) _control.Parent = host;
+            var b = host is XView v ? v.GetBounds(this, true, true) : GetBoundsInHost();
+            if (_control.Bounds != b) _control.Bounds = b;
+            if (!_control.Visible) _control.Visible = true;
+        }
+    }
+
+    /// <summary>A text element that is edited through a TextBox placed over it while it has the focus.</summary>
+    public class TextBoxElement : ControlHostElement
+    {
+        private readonly TextBox _box;
+
+        public TextBoxElement()
+        {
+            Focusable = true;
+            _box = new TextBox { BorderStyle = BorderStyle.None };
+            _box.TextChanged += (s, e) => OnTextChanged(e);
+            Control = _box;
+        }
+
+        public TextBox TextBox => _box;
+        public virtual string Text { get => _box.Text; set => _box.Text = value; }
+
+        public event EventHandler TextChanged;
+        protected virtual void OnTextChanged(EventArgs e) => TextChanged?.Invoke(this, e);
+
+        protected override Size MeasureContent(Graphics g) => new Size(_box.PreferredSize.Width, _box.PreferredHeight);
+
+        /// <summary>Aligns the text of the box as the style's horizontal alignment says.</summary>
+        protected void UpdateAlignment()
+        {
+            switch (Style.HorizontalAlignment)
+            {
+                case Alignment.Center: _box.TextAlign = HorizontalAlignment.Center; break;
+                case Alignment.Far: _box.TextAlign = HorizontalAlignment.Right; break;
+                default: _box.TextAlign = HorizontalAlignment.Left; break;
+            }
+            if (Style.Font != null) _box.Font = Style.Font;
+        }
+    }
+
+    /// <summary>Keeps tinted copies of named images (a blank placeholder image for each name here).</summary>
+    public class TintedImageLoader
+    {
+        private readonly Dictionary<string, Image> _cache = new Dictionary<string, Image>();
+
+        public Image GetTintedImage(string name, Color color)
+        {
+            string key = name + "|" + color.ToArgb();
+            if (!_cache.TryGetValue(key, out var img))
+            {
+                // The art is not shipped: a blank placeholder of the usual glyph size.
+                img = new Bitmap(16, 16);
+                _cache[key] = img;
+            }
+            return img;
+        }
+    }
+}

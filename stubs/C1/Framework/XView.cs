@@ -1,0 +1,162 @@
+// Stand-in for the ComponentOne C1.Framework XView: the WinForms control that shows a tree of
+// elements, lays it out to its client area, paints it and passes mouse and keys to the elements.
+using System;
+using System.Drawing;
+using System.Drawing.Text;
+using System.Windows.Forms;
+
+namespace C1.Framework
+{
+    public class XView : Control, IHostedControl
+    {
+        private Element _element;
+        private Element _hovered, _captured, _focused;
+        private bool _layoutDirty = true;
+
+        public XView()
+        {
+            SetStyle(ControlStyles.AllPaintingInWmPaint | ControlStyles.OptimizedDoubleBuffer | ControlStyles.ResizeRedraw | ControlStyles.UserPaint | ControlStyles.Selectable, true);
+        }
+
+        Control IHostedControl.HostControl => this;
+
+        public BorderStyle BorderStyle { get; set; } = BorderStyle.None;
+        public ScrollBars ScrollBars { get; set; } = ScrollBars.None;
+        public TextRenderingHint TextRenderingHint { get; set; } = TextRenderingHint.SystemDefault;
+
+        /// <summary>The root element shown by this view.</summary>
+        public Element Element
+        {
+            get => _element;
+            set
+            {
+                if (_element != null) _element.HostControl = null;
+                _element = value;
+                if (_element != null) _element.HostControl = this;
+                _hovered = _captured = _focused = null;
+                PerformElementLayout();
+            }
+        }
+
+        public Element HoveredElement => _hovered;
+        public Element CapturedElement { get => _captured; set => _captured = value; }
+        public Element FocusedElement
+        {
+            get => _focused;
+            set
+            {
+                if (_focused == value) return;
+                var old = _focused;
+                _focused = value;
+                old?.OnLostFocus(EventArgs.Empty);
+                value?.OnGotFocus(EventArgs.Empty);
+            }
+        }
+
+        /// <summary>Lays the root element out (at its own size, or the client size when it has none fixed).</summary>
+        public void PerformElementLayout()
+        {
+            if (_element == null) return;
+            using (var g = CreateGraphics())
+                _element.Layout(g);
+            _layoutDirty = false;
+            Invalidate();
+        }
+
+        /// <summary>Bounds of an element in client coordinates.</summary>
+        public Rectangle GetBounds(Element element) => element?.GetBoundsInHost() ?? Rectangle.Empty;
+
+        /// <summary>Bounds of an element in client coordinates, optionally without border and padding.</summary>
+        public Rectangle GetBounds(Element element, bool excludeBorder, bool excludePadding)
+        {
+            var r = GetBounds(element);
+            if (element == null) return r;
+            var s = element.Style;
+            if (excludeBorder) r = s.Border.Shrink(r);
+            if (excludePadding) r = s.Padding.Shrink(r);
+            return r;
+        }
+
+        /// <summary>Updates the hot element to the one under the mouse.</summary>
+        public void CheckHover()
+        {
+            var p = PointToClient(Cursor.Position);
+            SetHovered(ClientRectangle.Contains(p) ? _element?.HitTest(p) : null);
+        }
+
+        private void SetHovered(Element e)
+        {
+            if (_hovered == e) return;
+            _hovered?.SetHot(false);
+            _hovered = e;
+            _hovered?.SetHot(true);
+        }
+
+        protected override void OnSizeChanged(EventArgs e)
+        {
+            base.OnSizeChanged(e);
+            _layoutDirty = true;
+            Invalidate();
+        }
+
+        protected override void OnPaint(PaintEventArgs e)
+        {
+            base.OnPaint(e);
+            if (_element == null) return;
+            if (_layoutDirty || _element.IsDirty)
+            {
+                _element.Layout(e.Graphics);
+                _layoutDirty = false;
+            }
+            e.Graphics.TextRenderingHint = TextRenderingHint;
+            _element.Render(e.Graphics, _element.Bounds);
+        }
+
+        protected override void OnMouseMove(MouseEventArgs e)
+        {
+            base.OnMouseMove(e);
+            if (_element == null) return;
+            if (_captured == null) SetHovered(_element.HitTest(e.Location));
+            else _captured.SetHotIf(_element.HitTest(e.Location) == _captured);
+            (_captured ?? _hovered)?.OnMouseMove(e);
+        }
+
+        protected override void OnMouseLeave(EventArgs e)
+        {
+            base.OnMouseLeave(e);
+            if (_captured == null) SetHovered(null);
+        }
+
+        protected override void OnMouseDown(MouseEventArgs e)
+        {
+            base.OnMouseDown(e);
+            if (_element == null) return;
+            var hit = _element.HitTest(e.Location);
+            SetHovered(hit);
+            _captured = hit;
+            if (hit != null && hit.Focusable) FocusedElement = hit;
+            hit?.OnMouseDown(e);
+        }
+
+        protected override void OnMouseUp(MouseEventArgs e)
+        {
+            base.OnMouseUp(e);
+            var target = _captured;
+            _captured = null;
+            target?.OnMouseUp(e);
+            if (_element != null) SetHovered(_element.HitTest(e.Location));
+        }
+
+        protected override void OnKeyDown(KeyEventArgs e)
+        {
+            base.OnKeyDown(e);
+            if (!e.Handled) _focused?.OnKeyDown(e);
+        }
+
+        protected override void OnKeyPress(KeyPressEventArgs e)
+        {
+            base.OnKeyPress(e);
+            if (!e.Handled) _focused?.OnKeyPress(e);
+        }
+    }
+}

@@ -1,0 +1,76 @@
+using System;
+using System.Globalization;
+using System.Linq;
+using System.Reflection;
+using System.Threading;
+using System.Windows.Forms;
+using C1.Win.Calendar;
+using Xunit;
+
+public class C1DateEditTests
+{
+    // Keys reach the editor the way the window does: through its KeyDown/KeyPress handlers.
+    static readonly MethodInfo KeyDown = typeof(Control).GetMethod("OnKeyDown", BindingFlags.Instance | BindingFlags.NonPublic);
+    static readonly MethodInfo KeyPress = typeof(Control).GetMethod("OnKeyPress", BindingFlags.Instance | BindingFlags.NonPublic);
+
+    static void Type(Control box, string text)
+    {
+        foreach (char c in text)
+        {
+            KeyDown.Invoke(box, new object[] { new KeyEventArgs((Keys)char.ToUpperInvariant(c)) });
+            KeyPress.Invoke(box, new object[] { new KeyPressEventArgs(c) });
+        }
+    }
+
+    static void Press(Control box, Keys key) => KeyDown.Invoke(box, new object[] { new KeyEventArgs(key) });
+
+    static (Form, C1DateEdit, TextBox) Open()
+    {
+        Thread.CurrentThread.CurrentCulture = new CultureInfo("it-IT");
+        var form = new Form();
+        var edit = new C1DateEdit { FormatType = C1.Win.Input.FormatType.ShortDate };
+        form.Controls.Add(edit);
+        form.Show();
+        var box = edit.Controls.OfType<TextBox>().Single();
+        box.Focus();
+        Application.DoEvents();
+        return (form, edit, box);
+    }
+
+    [Fact]
+    public void TypedDateBecomesTheValueAndRaisesValueChanged()
+    {
+        var (form, edit, box) = Open();
+        using (form)
+        {
+            int changed = 0;
+            edit.ValueChanged += (s, e) => changed++;
+
+            Type(box, "15032024");
+            Press(box, Keys.Enter);
+
+            Assert.Equal("15/03/2024", box.Text);
+            Assert.Equal(new DateTime(2024, 3, 15), ((DateTime)edit.Value).Date);
+            Assert.Equal(1, changed);
+        }
+    }
+
+    [Fact]
+    public void ValueNothingEmptiesTheEditor()
+    {
+        var (form, edit, box) = Open();
+        using (form)
+        {
+            edit.Value = new DateTime(2024, 3, 15);
+            Assert.Equal("15/03/2024", box.Text);
+            int changed = 0;
+            edit.ValueChanged += (s, e) => changed++;
+
+            edit.Value = null;
+
+            Assert.IsType<DBNull>(edit.Value);
+            Assert.Equal("", box.Text);
+            Assert.Equal(1, changed);
+        }
+    }
+}

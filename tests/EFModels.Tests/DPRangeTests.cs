@@ -1,0 +1,32 @@
+using System.Linq;
+using APWEntityExt;
+using EvmeLin;
+using EvmeLin.Models;
+using TestSupport;
+using Xunit;
+
+namespace EFModels.Tests
+{
+    public class DPRangeTests
+    {
+        [Fact]
+        public void CaricaDPRange_GivesOnlyTheFieldsRangeInRowOrder()
+        {
+            // 008 ucDPRange.CaricaDati: the values of one payroll field only, in Riga order.
+            string gen = SqlStandIn.Shared.ConnectionString("APWGEN");
+            using (var db = new APWGENContext(gen))
+            {
+                db.TCampiDpRanges.Add(new TCampiDpRange { Dp = 901, Riga = 2, Valore = "B", Descrizione = null });
+                db.TCampiDpRanges.Add(new TCampiDpRange { Dp = 901, Riga = 1, Valore = "A", Descrizione = "primo" });
+                db.TCampiDpRanges.Add(new TCampiDpRange { Dp = 902, Riga = 1, Valore = "Z", Descrizione = "altro campo" });
+                db.SaveChanges();
+            }
+
+            var righe = new DPRangeClass().CaricaDPRange(1, 901, SqlStandIn.Shared.ConnectionString("APWCORRENTE"), gen, "").Cast<DPRangeGrid>().ToList();
+
+            Assert.Equal(new[] { "A", "B" }, righe.Select(r => r.Valore));
+            Assert.All(righe, r => Assert.Equal(901, r.DP));
+            Assert.Equal(new[] { "primo", "" }, righe.Select(r => r.Descrizione));
+        }
+    }
+}
