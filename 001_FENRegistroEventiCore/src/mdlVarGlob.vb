@@ -1,4 +1,4 @@
-Module mdlVarGlob
+Public Module mdlVarGlob
     Public Const GlobDBACOR As String = "APWCORRENTE"
     Public Const GlobDBATMP As String = "APWTMP"
     Public Const GlobDBACU As String = "APWCUD"

@@ -31,11 +31,12 @@ Public Class Transitorie
     End Enum
 
     ''' <summary>
-    ''' Both folders are two levels above the executable's folder. The plain JSON is written and
+    ''' Both folders are two levels above the executable's folder (the entry assembly's: under Mono the process's
+    ''' main module is the runtime itself). The plain JSON is written and
     ''' extracted there, while the .jdt lives in mPercorsoFile.
     ''' </summary>
-    Private PathZipFiles As String = System.IO.Path.GetDirectoryName(System.Diagnostics.Process.GetCurrentProcess.MainModule.FileName) & "\..\..\ZipFiles\"
-    Private PathZipFilesDittaBase As String = System.IO.Path.GetDirectoryName(System.Diagnostics.Process.GetCurrentProcess.MainModule.FileName) & "\..\..\aggiornamenti\"
+    Private PathZipFiles As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetEntryAssembly.Location) & "\..\..\ZipFiles\"
+    Private PathZipFilesDittaBase As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetEntryAssembly.Location) & "\..\..\aggiornamenti\"
 
     ''' <summary>
     ''' PercorsoFile is the folder of the .jdt, given without a trailing backslash since one is
@@ -371,6 +372,11 @@ Public Class Transitorie
                                 Ava.IncBar("S", 1, , "Tabella: ZTabMalattia")
                                 For Each p As Models.ZTabMalattium In erogante.ZTabMalattia
                                     ctx.ZTabMalattia.Add(p)
+                                Next
+
+                                Ava.IncBar("S", 1, , "Tabella: ZTabMalattiaGiornaliera")
+                                For Each p As Models.ZTabMalattiaGiornaliera In erogante.ZTabMalattiaGiornalieras
+                                    ctx.ZTabMalattiaGiornalieras.Add(p)
                                 Next
 
                                 Ava.IncBar("S", 1, , "Tabella: ZTabMansioni")

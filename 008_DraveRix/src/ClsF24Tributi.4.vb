@@ -207,8 +207,8 @@ Partial Public Class ClsF24Tributi
             Dim ls As IEnumerable(Of F24.F24Dati)
             ' A null ListaTributi makes both sums null, and they then count as 0.
             ls = If(Sezione = Variabili.F24Sezione.Tutte, F24.ListaTributi, F24.ListaTributi?.Where(Function(t) t.Sezione = Sezione))
-            Dim TotDebCapienza As Double? = If(Foglio <> Nothing, ls?.Where(Function(t) t.NuFo = Foglio).Sum(Function(t) t.ImDe), ls?.Sum(Function(t) t.ImDe))
-            Dim TotCrCapienza As Double? = If(Foglio <> Nothing, ls?.Where(Function(t) t.NuFo = Foglio).Sum(Function(t) t.ImCr), ls?.Sum(Function(t) t.ImCr))
+            Dim TotDebCapienza As Double? = If(Foglio <> Nothing, ls?.Where(Function(t) t.Foglio = Foglio).Sum(Function(t) t.ImDe), ls?.Sum(Function(t) t.ImDe))
+            Dim TotCrCapienza As Double? = If(Foglio <> Nothing, ls?.Where(Function(t) t.Foglio = Foglio).Sum(Function(t) t.ImCr), ls?.Sum(Function(t) t.ImCr))
             Capienza = TotDebCapienza.GetValueOrDefault() - TotCrCapienza.GetValueOrDefault()
         Catch ex As Exception
             GestioneMessaggi.GestisciErrore(ex, "CapienzaF24")

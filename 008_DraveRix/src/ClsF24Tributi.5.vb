@@ -23,7 +23,7 @@ Partial Public Class ClsF24Tributi
 
                 For Each Tributo In TrbEnti
 
-                    Dim aa As New FF24enti
+                    Dim aa As New QUARETROEntity.Models.FF24enti
 
                     aa.CodErogante = Tributo.CodErogante
                     ' The key is the period followed by the page as two digits, for example Peri

@@ -655,7 +655,7 @@ Public Class ClsGenDPVM
                         ' count as zero. For example, 0.3 minus 0.1 minus 0.2 gives about
                         ' -2.8E-17, which rounds to 0 and deletes the row. Variable amounts keep 2
                         ' decimals and DP numbers keep 5.
-                        AnaEla.ValoreVm = Math.Round(AnaEla.ValoreVm, 2)
+                        AnaEla.ValoreVm = Math.Round(CDbl(AnaEla.ValoreVm), 2)
                         'Controllo di 0
                         If AnaEla.ValoreVm = 0 Then
                             ' Removing an entity that was added in this same context only detaches
@@ -693,7 +693,7 @@ Public Class ClsGenDPVM
                             Case "D"
                                 AnaNum.ValoreDp -= CDbl(itm.Valore)
                         End Select
-                        AnaNum.ValoreDp = Math.Round(AnaNum.ValoreDp, 5)
+                        AnaNum.ValoreDp = Math.Round(CDbl(AnaNum.ValoreDp), 5)
                         'Controllo di 0
                         If AnaNum.ValoreDp = 0 Then
                             Ctx.ZNumDpPers.Remove(AnaNum)
@@ -727,7 +727,7 @@ Public Class ClsGenDPVM
                             Case "D"
                                 AnaNumEla.ValoreDp -= CDbl(itm.Valore)
                         End Select
-                        AnaNumEla.ValoreDp = Math.Round(AnaNumEla.ValoreDp, 5)
+                        AnaNumEla.ValoreDp = Math.Round(CDbl(AnaNumEla.ValoreDp), 5)
                         'Controllo di 0
                         If AnaNumEla.ValoreDp = 0 Then
                             Ctx.ZNumDpElas.Remove(AnaNumEla)

@@ -60,7 +60,7 @@ Public Class ClsIndirizzo
                         ' Dat2 is read as dd/MM/yyyy: Mid(DataPag, 4, 2) is the month and the last
                         ' four characters are the year. AC3112 gives that month's last day; every
                         ' other type gives its first day.
-                        Ris = FeniceUCCore.Utilità.FineMese(CInt(Mid(DataPag, 4, 2)), CInt(Right(DataPag, 4))) & "/" & Mid(DataPag, 4, 2) & "/" & Right(DataPag, 4)
+                        Ris = APWUtility.Utilità.FineMese(CInt(Mid(DataPag, 4, 2)), CInt(Right(DataPag, 4))) & "/" & Mid(DataPag, 4, 2) & "/" & Right(DataPag, 4)
                     Case Else
                         Ris = "01/" & Mid(DataPag, 4, 2) & "/" & Right(DataPag, 4)
                 End Select
@@ -135,8 +135,8 @@ Public Class ClsIndirizzo
                         ' is taken from the town registry.
                         Reg = dbCoc.CoProvincies.FirstOrDefault(Function(x) x.Pr.Equals(Ris.Indirizzo.Pvre))
                         If IsNothing(Reg) = False Then
-                            Ris.RegioneCod = FeniceUCCore.Utilità.Nz(Reg.Idreg, String.Empty)
-                            Ris.RegioneDescr = FeniceUCCore.Utilità.Nz(Reg.Regione, String.Empty)
+                            Ris.RegioneCod = APWUtility.Utilità.Nz(Reg.Idreg, String.Empty)
+                            Ris.RegioneDescr = APWUtility.Utilità.Nz(Reg.Regione, String.Empty)
                         End If
 
 
@@ -144,10 +144,10 @@ Public Class ClsIndirizzo
                         ' town code is not found they stay empty.
                         Coc = dbCoc.CoAnagraficas.FirstOrDefault(Function(x) x.Codice.Equals(Ris.Indirizzo.Coco))
                         If IsNothing(Coc) = False Then
-                            Ris.Cmre = FeniceUCCore.Utilità.Nz(Coc.Comune, String.Empty)
-                            Ris.Pvre = FeniceUCCore.Utilità.Nz(Coc.Provincia, String.Empty)
-                            Ris.Coco = FeniceUCCore.Utilità.Nz(Coc.Codice, String.Empty)
-                            Ris.CAP = FeniceUCCore.Utilità.Nz(Coc.Cap, String.Empty)
+                            Ris.Cmre = APWUtility.Utilità.Nz(Coc.Comune, String.Empty)
+                            Ris.Pvre = APWUtility.Utilità.Nz(Coc.Provincia, String.Empty)
+                            Ris.Coco = APWUtility.Utilità.Nz(Coc.Codice, String.Empty)
+                            Ris.CAP = APWUtility.Utilità.Nz(Coc.Cap, String.Empty)
                         End If
                     End Using
                 End If

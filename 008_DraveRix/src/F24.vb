@@ -570,11 +570,11 @@ Public Module F24
                     ' CCC604 and CCC605 produce separate rows with causali 'CXX' and 'C10', using
                     ' the Fila code instead of Main.
                     If Nz(pxG.CCC604, 0, True) > 0 Then
-                        Riga_F24 = New F24Dati(Variabili.F24Sezione.INPS, String.Empty, String.Empty, String.Empty, String.Empty, 0, Arrotonda(Math.Abs(pxG.CCC604), 0), 0, 0, 0, 0, False, False, True, Filiale_Csap, "CXX", Filiale_Fila, Peri_Pnup) With {
+                        Riga_F24 = New F24Dati(Variabili.F24Sezione.INPS, String.Empty, String.Empty, String.Empty, String.Empty, 0, Arrotonda(Math.Abs(CDbl(pxG.CCC604)), 0), 0, 0, 0, 0, False, False, True, Filiale_Csap, "CXX", Filiale_Fila, Peri_Pnup) With {
                                 .CentriDiCosto = "-1"
                             }
                     ElseIf Nz(pxG.CCC604, 0, True) < 0 Then
-                        Riga_F24 = New F24Dati(Variabili.F24Sezione.INPS, String.Empty, String.Empty, String.Empty, String.Empty, 0, 0, Arrotonda(Math.Abs(pxG.CCC604), 0), 0, 0, 0, False, False, True, Filiale_Csap, "CXX", Filiale_Fila, Peri_Pnup) With {
+                        Riga_F24 = New F24Dati(Variabili.F24Sezione.INPS, String.Empty, String.Empty, String.Empty, String.Empty, 0, 0, Arrotonda(Math.Abs(CDbl(pxG.CCC604)), 0), 0, 0, 0, False, False, True, Filiale_Csap, "CXX", Filiale_Fila, Peri_Pnup) With {
                                 .CentriDiCosto = "-1"
                             }
                     End If
@@ -583,11 +583,11 @@ Public Module F24
                     Riga_F24 = Nothing
 
                     If Nz(pxG.CCC605, 0, True) > 0 Then
-                        Riga_F24 = New F24Dati(Variabili.F24Sezione.INPS, String.Empty, String.Empty, String.Empty, String.Empty, 0, Arrotonda(Math.Abs(pxG.CCC605), 0), 0, 0, 0, 0, False, False, True, Filiale_Csap, "C10", Filiale_Fila, Peri_Pnup) With {
+                        Riga_F24 = New F24Dati(Variabili.F24Sezione.INPS, String.Empty, String.Empty, String.Empty, String.Empty, 0, Arrotonda(Math.Abs(CDbl(pxG.CCC605)), 0), 0, 0, 0, 0, False, False, True, Filiale_Csap, "C10", Filiale_Fila, Peri_Pnup) With {
                                 .CentriDiCosto = "-1"
                             }
                     ElseIf Nz(pxG.CCC605, 0, True) < 0 Then
-                        Riga_F24 = New F24Dati(Variabili.F24Sezione.INPS, String.Empty, String.Empty, String.Empty, String.Empty, 0, 0, Arrotonda(Math.Abs(pxG.CCC605), 0), 0, 0, 0, False, False, True, Filiale_Csap, "C10", Filiale_Fila, Peri_Pnup) With {
+                        Riga_F24 = New F24Dati(Variabili.F24Sezione.INPS, String.Empty, String.Empty, String.Empty, String.Empty, 0, 0, Arrotonda(Math.Abs(CDbl(pxG.CCC605)), 0), 0, 0, 0, False, False, True, Filiale_Csap, "C10", Filiale_Fila, Peri_Pnup) With {
                                 .CentriDiCosto = "-1"
                             }
                     End If
@@ -930,7 +930,7 @@ Public Module F24
             Dim lstCC() As String
             If ElencoCC <> String.Empty Then
                 ' Entries are not trimmed, so '1, 2' yields '1' and ' 2'.
-                lstCC = ElencoCC.Split(",", StringSplitOptions.None)
+                lstCC = ElencoCC.Split({","}, StringSplitOptions.None)
                 For Each RigaCC In lstCC
                     Elenco.Add(RigaCC)
                 Next

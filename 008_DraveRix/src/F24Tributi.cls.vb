@@ -30,7 +30,7 @@ Partial Public Class ClsF24Tributi
 
 					' Capped at what CapienzaF24 returns for all sections. With 400 open and 250
 					' returned, 250 is used. A zero or negative result adds nothing.
-					creditoDaRecuperare = FeniceUCCore.Utilità.Min(creditoDaRecuperare, CapienzaF24(Variabili.F24Sezione.Tutte, 0))
+					creditoDaRecuperare = APWUtility.Utilità.Min(creditoDaRecuperare, CapienzaF24(Variabili.F24Sezione.Tutte, 0))
 					If creditoDaRecuperare > 0 Then
 						' Only these section and code pairs build a line. Any other credit leaves
 						' tributo Nothing, so it gets no form line and no recovery row.

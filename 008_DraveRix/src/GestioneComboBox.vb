@@ -1,6 +1,6 @@
 Module GestioneComboBox
 
-    Public Sub AssegnaDataSourceAndMember(ByRef DataSource As List(Of Object), ByVal cmbBox As ucComboBox, ByVal NullValue As Object)
+    Public Sub AssegnaDataSourceAndMember(ByRef DataSource As List(Of Object), ByVal cmbBox As ucComboBox, Optional ByVal NullValue As Object = Nothing)
         'Resetto l'oggetto databindings
         Const propertyToBind = "SelectedValue"
 

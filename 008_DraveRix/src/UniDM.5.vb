@@ -13,16 +13,16 @@ Partial Public Module UniDM
                     With mGenDP
                         ' A null or zero element number means the row has no
                         ' additional-contribution element, so nothing is looked up.
-                        If FeniceUCCore.Utilità.Nz(tCig.CtrAdd, 0, True) <> 0 Then
+                        If APWUtility.Utilità.Nz(tCig.CtrAdd, 0, True) <> 0 Then
                             If .CercaElemento(tCig.CtrAdd).Valore <> 0 Then
                                 ' "D" marks the additional contribution and "C" marks the
                                 ' adjustment below. The sort value is padded to 5 digits, so 42
                                 ' becomes "00042" and text order matches numeric order.
                                 Dim tDp1 As New List(Of String) From {"D", Format(.CercaElemento(DPOrdinamento).Valore, "00000"), .CercaElemento(1065).Valore}
-                                Dim tDesc1 As New List(Of String) From {$"{FeniceUCCore.Utilità.Nz(tCig.Codice, "", True)} IND", $"N. autorizzazione: {FeniceUCCore.Utilità.Nz(tCig.Autorizzazione, "", True)}", .CercaElemento(160).Valore, .CercaElemento(149).Valore, .CercaElemento(152).Valore}
+                                Dim tDesc1 As New List(Of String) From {$"{APWUtility.Utilità.Nz(tCig.Codice, "", True)} IND", $"N. autorizzazione: {APWUtility.Utilità.Nz(tCig.Autorizzazione, "", True)}", .CercaElemento(160).Valore, .CercaElemento(149).Valore, .CercaElemento(152).Valore}
                                 ' The amount goes in the middle of the three values. It is rounded
                                 ' to 2 decimals, so 12.345 becomes 12.35 under the usual rounding.
-                                Dim tValori As New List(Of Double) From {0, FeniceUCCore.Utilità.Arrotonda(.CercaElemento(tCig.CtrAdd).Valore, 2), 0}
+                                Dim tValori As New List(Of Double) From {0, APWUtility.Utilità.Arrotonda(.CercaElemento(tCig.CtrAdd).Valore, 2), 0}
                                 ' This runs on tValori before InserisciRecord, so it acts on the
                                 ' list before that list is written.
                                 InserisciDPRicorrenti(tValori)
@@ -30,11 +30,11 @@ Partial Public Module UniDM
                             End If
                         End If
 
-                        If FeniceUCCore.Utilità.Nz(tCig.Cigcong, 0, True) <> 0 Then
+                        If APWUtility.Utilità.Nz(tCig.Cigcong, 0, True) <> 0 Then
                             If .CercaElemento(tCig.Cigcong).Valore <> 0 Then
                                 Dim tDp1 As New List(Of String) From {"C", Format(.CercaElemento(DPOrdinamento).Valore, "00000"), .CercaElemento(1065).Valore}
-                                Dim tDesc1 As New List(Of String) From {$"{FeniceUCCore.Utilità.Nz(tCig.Codice, "", True)}", $"N. autorizzazione: {FeniceUCCore.Utilità.Nz(tCig.Autorizzazione, "", True)}", .CercaElemento(160).Valore, .CercaElemento(149).Valore, .CercaElemento(152).Valore}
-                                Dim tValori As New List(Of Double) From {0, FeniceUCCore.Utilità.Arrotonda(.CercaElemento(tCig.Cigcong).Valore, 2), 0}
+                                Dim tDesc1 As New List(Of String) From {$"{APWUtility.Utilità.Nz(tCig.Codice, "", True)}", $"N. autorizzazione: {APWUtility.Utilità.Nz(tCig.Autorizzazione, "", True)}", .CercaElemento(160).Valore, .CercaElemento(149).Valore, .CercaElemento(152).Valore}
+                                Dim tValori As New List(Of Double) From {0, APWUtility.Utilità.Arrotonda(.CercaElemento(tCig.Cigcong).Valore, 2), 0}
                                 InserisciDPRicorrenti(tValori)
                                 DBStampe.InserisciRecord(CodErogante, CodPercipiente, 18, 0, tDp1, tDesc1, tValori, New List(Of Boolean) From {False})
                             End If
@@ -60,20 +60,20 @@ Partial Public Module UniDM
                 If lstANF.Any Then
                     For Each t As SyriVio.Models.ZAnfarretrati1 In lstANF
                         ' Rows with a null or zero amount produce no record.
-                        If FeniceUCCore.Utilità.Nz(t.Importo, 0, True) <> 0 Then
+                        If APWUtility.Utilità.Nz(t.Importo, 0, True) <> 0 Then
                             ' Debit takes precedence when both causale codes are set. When neither
                             ' is set, the row is still written, with an empty sign and code.
-                            If Trim(FeniceUCCore.Utilità.Nz(t.CodiceCausaleDebito, "", True)) <> String.Empty Then
+                            If Trim(APWUtility.Utilità.Nz(t.CodiceCausaleDebito, "", True)) <> String.Empty Then
                                 CausaleDeb = "D"
                                 CodCausale = t.CodiceCausaleDebito.Trim
-                            ElseIf Trim(FeniceUCCore.Utilità.Nz(t.CodiceCausaleCredito, "", True)) <> String.Empty Then
+                            ElseIf Trim(APWUtility.Utilità.Nz(t.CodiceCausaleCredito, "", True)) <> String.Empty Then
                                 CausaleDeb = "C"
                                 CodCausale = t.CodiceCausaleCredito.Trim
                             Else
                                 CausaleDeb = String.Empty
                                 CodCausale = String.Empty
                             End If
-                            PeriodoANF = FeniceUCCore.Utilità.Nz(t.Periodo, "", True)
+                            PeriodoANF = APWUtility.Utilità.Nz(t.Periodo, "", True)
                             If PeriodoANF <> String.Empty Then
                                 ' Mid is 1-based, so a dd/mm/yyyy value is reordered to yyyy-mm.
                                 ' For "15/03/2023" this gives "2023-03".
@@ -82,10 +82,10 @@ Partial Public Module UniDM
 
                             With mGenDP
                                 Dim tDp1 As New List(Of String) From {CausaleDeb, Format(.CercaElemento(DPOrdinamento).Valore, "00000"), .CercaElemento(1065).Valore}
-                                Dim tDesc1 As New List(Of String) From {CodCausale, $"Periodo: {PeriodoANF} - {FeniceUCCore.Utilità.Nz(t.IdentMotivoUtilizzoCausale, "", True)}", .CercaElemento(160).Valore, .CercaElemento(149).Valore, .CercaElemento(152).Valore}
+                                Dim tDesc1 As New List(Of String) From {CodCausale, $"Periodo: {PeriodoANF} - {APWUtility.Utilità.Nz(t.IdentMotivoUtilizzoCausale, "", True)}", .CercaElemento(160).Valore, .CercaElemento(149).Valore, .CercaElemento(152).Valore}
                                 ' The amount is used as stored, without the 2-decimal rounding
                                 ' that the wage-supplement lines get.
-                                Dim tValori As New List(Of Double) From {0, CDbl(FeniceUCCore.Utilità.Nz(t.Importo, 0, True)), 0}
+                                Dim tValori As New List(Of Double) From {0, CDbl(APWUtility.Utilità.Nz(t.Importo, 0, True)), 0}
                                 InserisciDPRicorrenti(tValori)
                                 DBStampe.InserisciRecord(CodErogante, CodPercipiente, 18, 0, tDp1, tDesc1, tValori, New List(Of Boolean) From {False})
 

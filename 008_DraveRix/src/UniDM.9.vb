@@ -18,7 +18,7 @@ Partial Public Module UniDM
     ''' Otherwise it also sets mGenDP, which TotalizzaPercipiente compares against. If building it
     ''' throws, True is still returned and mGenDP keeps its previous value.
     ''' </summary>
-    Private Function VerificaStatoPercipiente(AP As ZAnaDp) As Boolean
+    Private Function VerificaStatoPercipiente(AP As QUARETROEntity.Models.ZAnaDp) As Boolean
         Dim aReturn As Boolean = True
         Try
             If Nz(AP.Flst, True, True) Then
@@ -54,7 +54,7 @@ Partial Public Module UniDM
                 Next
                 ' With no matching payee the result is 0.
                 If Not lElenco.Any Then Exit Function
-                Dim lEleNum As IQueryable(Of ZNumDpEla) = From x In dbCtx.ZNumDpElas
+                Dim lEleNum As IQueryable(Of QUARETROEntity.Models.ZNumDpEla) = From x In dbCtx.ZNumDpElas
                                                           Where x.CodErogante = CodErogante And x.CodDp = DP
                 For Each iElem As Integer In lElenco
                     Dim lDpPe As Double = 0

@@ -51,9 +51,9 @@ Public Class clsRegioni
                     Dim elem1 As New clsRegioni.TRegioni
                     elem1.IDReg = ris.Idreg
                     ' A null code becomes empty and null amounts become 0.
-                    elem1.Cod = FeniceUCCore.Utilità.Nz(ris.Core, String.Empty)
-                    elem1.ImpAC = FeniceUCCore.Utilità.Nz(ris.Imac, 0)
-                    elem1.ImpAP = FeniceUCCore.Utilità.Nz(ris.Imap, 0)
+                    elem1.Cod = APWUtility.Utilità.Nz(ris.Core, String.Empty)
+                    elem1.ImpAC = APWUtility.Utilità.Nz(ris.Imac, 0)
+                    elem1.ImpAP = APWUtility.Utilità.Nz(ris.Imap, 0)
                     CaricaRegioni.Add(elem1)
                 Next
             End Using

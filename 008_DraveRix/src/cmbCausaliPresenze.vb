@@ -23,7 +23,7 @@ Public Class cmbCausaliPresenze
 
                 ' Keep the same property names and types as the rows of Arr, or Union no longer
                 ' compiles.
-                Dim DefaultItem = New With {.Codice = 0, .Descri = "Non Specificata", .C = "000 - Non Specificata"}
+                Dim DefaultItem = New With {Key .Codice = 0, Key .Descri = "Non Specificata", Key .C = "000 - Non Specificata"}
 
                 Dim ListaCausali = Arr.Union({DefaultItem}).OrderBy(Function(a) a.C).ToList
 

@@ -188,7 +188,7 @@ Partial Public Class frmAnagraficaPercipienti
             ' The modified flags are cleared only when InsDPVM reports success. On failure they
             ' stay set, so the next Conferma sends the same rows again.
             If cDPVM.InsDPVM(Parametri.CodErogante, SelDip.Percipiente.CodDipendente, listaDP) Then
-                GridDP.ResetModificheDP(GestioneDPGrid.TipoArch.Permanente, GestioneDPGrid.TipoArch.Elaborato)
+                GridDP.ResetModificheDP(ColonneDP.ValoreDPPer, ColonneDP.ValoreDPEla)
             End If
 
         Catch ex As Exception

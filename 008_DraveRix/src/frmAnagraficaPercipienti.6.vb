@@ -21,6 +21,7 @@ Partial Public Class frmAnagraficaPercipienti
     ''' </summary>
     Private Sub ControlloColoreFamiliari(ByVal Riga As Integer, Optional ByVal MsgControlloCF As Boolean = True)
         Try
+            Dim GestGriglia As FeniceUCCore.GestioneGriglie = GridFamiliari.GestGriglia
             Dim StrCF As String
             Dim intCofm As Integer
             Dim intMsfa As Integer
@@ -359,6 +360,7 @@ Partial Public Class frmAnagraficaPercipienti
 
                     End If
 
+                    bnCF.ti = .ti
                     With bnCF
 
                         Using ctx As New APWGENContext(Parametri.ConnStringGen)

@@ -13,6 +13,7 @@ Partial Public Class frmAnagraficaPercipienti
         Public Property ModDtna As Boolean
         Public Property ModSesso As Boolean
         Public Property ErroreComune As Boolean
+        Public Property ti As String
     End Class
 
     Private Sub TestMatricolaENPALS(Matricola As String)
@@ -95,7 +96,7 @@ Partial Public Class frmAnagraficaPercipienti
         Return Colore
     End Function
 
-    Private Sub InserisciMotivoPermesso(sender As Object) Handles btnSceltaMotivo.TastoPremuto
+    Private Sub InserisciMotivoPermesso() Handles btnSceltaMotivo.TastoPremuto
         Dim frm As New frmPermessoSoggiorno
 
         Dim codSto04 As String
@@ -139,7 +140,7 @@ Partial Public Class frmAnagraficaPercipienti
             End Select
 
             ' The clicked field's current text is the starting value for the municipality search.
-            tDatiComune = frm.Init(FeniceUCCore.Utilità.Nz(PrelevaValoriComune(sender.name), "", True), Parametri.CodErogante, Parametri.ConnStringLav, Parametri.ConnStringGen, True, tipoRicerca)
+            tDatiComune = frm.Init(APWUtility.Utilità.Nz(PrelevaValoriComune(sender.name), "", True), Parametri.CodErogante, Parametri.ConnStringLav, Parametri.ConnStringGen, True, tipoRicerca)
 
             ' mComune must be assigned before ImpostaValoriComune runs, because that method reads
             ' only this field. It is overwritten even when the search returns Nothing or the user
@@ -244,6 +245,8 @@ Partial Public Class frmAnagraficaPercipienti
         Descrizione = 7
         ValoreDPPer = 8
         ValoreDPEla = 9
+        ID = Riga
+        Numero = CodDP
     End Enum
 
     Private Enum ColonneFami
@@ -264,6 +267,7 @@ Partial Public Class frmAnagraficaPercipienti
         cAffDet100 = 15
         cNMesiDetrGenFeb = 16
         cNMesiDetr21Anni = 17
+        Fami_ID = Riga
     End Enum
 
     Private Enum ColonneIndirizzi

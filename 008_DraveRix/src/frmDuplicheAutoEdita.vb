@@ -775,7 +775,7 @@ Public Class frmDuplicheAutoEdita
                     ' Opzioni. The checks below can only set it to True, never clear it.
                     Oggetto.errore = GridDuplicheDett.PresenzaErrore(sender.RowSel, Colonne.D1, Colonne.Opzioni)
                     'COLONNA TR: errore
-                    If FeniceUCCore.Utilità.Nz(GridDuplicheDett.OutGrid(sender.RowSel, Colonne.Tabella), "", True).ToString = String.Empty Then
+                    If APWUtility.Utilità.Nz(GridDuplicheDett.OutGrid(sender.RowSel, Colonne.Tabella), "", True).ToString = String.Empty Then
                         'Il campo è vuoto e non va bene
                         GridDuplicheDett.SetCellStyle(sender.RowSel, Colonne.Tabella, .StiliCella.csErrore)
                         Oggetto.errore = True
@@ -783,7 +783,7 @@ Public Class frmDuplicheAutoEdita
                     'OPZIONE IN BASE AL TIPO DI TEST
                     Select Case sender.ColSel
                         Case Colonne.Opzioni, Colonne.D1, Colonne.A1, Colonne.D2, Colonne.A2
-                            Dim str As String = FeniceUCCore.Utilità.Nz(GridDuplicheDett.OutGrid(sender.RowSel, sender.ColSel), "", True)
+                            Dim str As String = APWUtility.Utilità.Nz(GridDuplicheDett.OutGrid(sender.RowSel, sender.ColSel), "", True)
                             ' TipoTestValoriConsentiti and DictionaryValoriConsentiti are not
                             ' rebuilt here. They come from the last CreaDictionaryValoriValidi
                             ' call, made by GridClick, so the check uses the rules of the cell
@@ -802,7 +802,7 @@ Public Class frmDuplicheAutoEdita
                                         If CInt(str) < CInt(DictionaryValoriConsentiti.Keys(0)) Or CInt(str) > CInt(DictionaryValoriConsentiti.Keys(1)) Then
                                             GridDuplicheDett.SetCellStyle(sender.RowSel, sender.ColSel, .StiliCella.csErrore)
                                             Oggetto.errore = True
-                                        ElseIf FeniceUCCore.Utilità.Nz(GridDuplicheDett.OutGrid(sender.RowSel, Colonne.D1), 0, True) > CInt(FeniceUCCore.Utilità.Nz(GridDuplicheDett.OutGrid(sender.RowSel, Colonne.A1), 0, True)) Then
+                                        ElseIf APWUtility.Utilità.Nz(GridDuplicheDett.OutGrid(sender.RowSel, Colonne.D1), 0, True) > CInt(APWUtility.Utilità.Nz(GridDuplicheDett.OutGrid(sender.RowSel, Colonne.A1), 0, True)) Then
                                             GridDuplicheDett.SetCellStyle(sender.RowSel, sender.ColSel, .StiliCella.csErrore)
                                             Oggetto.errore = True
                                         End If

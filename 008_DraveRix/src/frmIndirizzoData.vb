@@ -70,7 +70,7 @@ Public Class frmIndirizzoData
                 For Each item In listData
                     ' Keeps the latest DataInizio among the employee's addresses. A missing start
                     ' date counts as 01/01/1900, so it never raises the limit.
-                    MinData = If(MinData > FeniceUCCore.Utilità.Nz(item.DataInizio, "01/01/1900", True), MinData, item.DataInizio)
+                    MinData = If(MinData > APWUtility.Utilità.Nz(item.DataInizio, "01/01/1900", True), MinData, item.DataInizio)
                 Next
             End Using
             ' With no addresses on file the limit stays at 01/01/1900 plus giorni.

@@ -40,15 +40,15 @@ Partial Public Class frmMalattia
                             ' With Tn01 up to 3, row one covers the whole absence.
                             Case Is <= 3
                                 'Riga uno
-                                FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos, "00"), .Dt01)
-                                FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato, "00"), .Dt02)
-                                .Tn03 = DateDiff(DateInterval.Day, FeniceUCCore.Utilità.GetProp(ListaDati(0), "Dt" + Format(APos, "00")), FeniceUCCore.Utilità.GetProp(ListaDati(0), "Dt" + Format(AStato, "00"))) + 1
+                                APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos, "00"), .Dt01)
+                                APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato, "00"), .Dt02)
+                                .Tn03 = DateDiff(DateInterval.Day, APWUtility.Utilità.GetProp(ListaDati(0), "Dt" + Format(APos, "00")), APWUtility.Utilità.GetProp(ListaDati(0), "Dt" + Format(AStato, "00"))) + 1
                             Case Else
                                 'Riga uno 
-                                FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos, "00"), .Dt01)
+                                APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos, "00"), .Dt01)
                                 ' Row one runs from Dt01 to Dt01 + 2, so Tn03 is 3.
-                                FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato, "00"), CStr(DateAdd(DateInterval.Day, 2, ListaDati(0).Dt01)))
-                                .Tn03 = DateDiff(DateInterval.Day, FeniceUCCore.Utilità.GetProp(ListaDati(0), "Dt" + Format(APos, "00")), FeniceUCCore.Utilità.GetProp(ListaDati(0), "Dt" + Format(AStato, "00"))) + 1
+                                APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato, "00"), CStr(DateAdd(DateInterval.Day, 2, ListaDati(0).Dt01)))
+                                .Tn03 = DateDiff(DateInterval.Day, APWUtility.Utilità.GetProp(ListaDati(0), "Dt" + Format(APos, "00")), APWUtility.Utilità.GetProp(ListaDati(0), "Dt" + Format(AStato, "00"))) + 1
                         End Select
                 End Select
 
@@ -62,16 +62,16 @@ Partial Public Class frmMalattia
                                 iPeriodi = 2
                                 ' The covered period starts on the fourth day, right after the
                                 ' waiting days.
-                                FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos + (iPeriodi - 1) * 2, "00"), CStr(DateAdd(DateInterval.Day, 3, .Dt01)))
-                                FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato + (iPeriodi - 1) * 2, "00"), .Dt02)
+                                APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos + (iPeriodi - 1) * 2, "00"), CStr(DateAdd(DateInterval.Day, 3, .Dt01)))
+                                APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato + (iPeriodi - 1) * 2, "00"), .Dt02)
                                 Indennizzabili(iPeriodi - 1)
                             Case Else
                                 'Riga uno 
                                 iPeriodi = 2
-                                FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos + (iPeriodi - 1) * 2, "00"), CStr(DateAdd(DateInterval.Day, 3, .Dt01)))
+                                APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos + (iPeriodi - 1) * 2, "00"), CStr(DateAdd(DateInterval.Day, 3, .Dt01)))
                                 ' The first covered row stops at Dt01 + 19, the twentieth day. The
                                 ' rest goes to a later row.
-                                FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato + (iPeriodi - 1) * 2, "00"), CStr(DateAdd(DateInterval.Day, 19, .Dt01)))
+                                APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato + (iPeriodi - 1) * 2, "00"), CStr(DateAdd(DateInterval.Day, 19, .Dt01)))
                                 Indennizzabili(iPeriodi - 1)
 
                                 'Riga due 
@@ -81,9 +81,9 @@ Partial Public Class frmMalattia
                                     ' 2), so row two must be written first. With Dt01 on the 1st,
                                     ' row one covers the 1st to the 3rd, row two the 4th to the
                                     ' 20th, and row four starts on the 21st.
-                                    FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos + (iPeriodi - 1) * 2, "00"), CStr(DateAdd(DateInterval.Day, 1, Utilità.GetProp(ListaDati(0), "Dt" + Format(AStato + 2, "00")))))
+                                    APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos + (iPeriodi - 1) * 2, "00"), CStr(DateAdd(DateInterval.Day, 1, Utilità.GetProp(ListaDati(0), "Dt" + Format(AStato + 2, "00")))))
                                 End If
-                                FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato + (iPeriodi - 1) * 2, "00"), .Dt02)
+                                APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato + (iPeriodi - 1) * 2, "00"), .Dt02)
                                 Indennizzabili(iPeriodi - 1)
                         End Select
 
@@ -96,8 +96,8 @@ Partial Public Class frmMalattia
                                 iPeriodi = 8
                                 ' Code 2 puts the whole covered period in row index 7, which code
                                 ' 3 also uses for its second row.
-                                FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos + (iPeriodi - 1) * 2, "00"), CStr(DateAdd(DateInterval.Day, 3, .Dt01)))
-                                FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato + (iPeriodi - 1) * 2, "00"), .Dt02)
+                                APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos + (iPeriodi - 1) * 2, "00"), CStr(DateAdd(DateInterval.Day, 3, .Dt01)))
+                                APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato + (iPeriodi - 1) * 2, "00"), .Dt02)
                                 Indennizzabili(iPeriodi - 1)
 
                         End Select
@@ -109,14 +109,14 @@ Partial Public Class frmMalattia
                             Case Is <= 20
                                 'Riga uno 
                                 iPeriodi = 6
-                                FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos + (iPeriodi - 1) * 2, "00"), CStr(DateAdd(DateInterval.Day, 3, .Dt01)))
-                                FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato + (iPeriodi - 1) * 2, "00"), .Dt02)
+                                APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos + (iPeriodi - 1) * 2, "00"), CStr(DateAdd(DateInterval.Day, 3, .Dt01)))
+                                APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato + (iPeriodi - 1) * 2, "00"), .Dt02)
                                 Indennizzabili(iPeriodi - 1)
                             Case Else
                                 'Riga uno 
                                 iPeriodi = 6
-                                FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos + (iPeriodi - 1) * 2, "00"), CStr(DateAdd(DateInterval.Day, 3, .Dt01)))
-                                FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato + (iPeriodi - 1) * 2, "00"), CStr(DateAdd(DateInterval.Day, 19, .Dt01)))
+                                APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos + (iPeriodi - 1) * 2, "00"), CStr(DateAdd(DateInterval.Day, 3, .Dt01)))
+                                APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato + (iPeriodi - 1) * 2, "00"), CStr(DateAdd(DateInterval.Day, 19, .Dt01)))
                                 Indennizzabili(iPeriodi - 1)
 
                                 'Riga due 
@@ -125,9 +125,9 @@ Partial Public Class frmMalattia
                                     ' Row eight starts the day after row six's end (slot AStato +
                                     ' 10). If that slot holds no date, row eight's start keeps its
                                     ' old value.
-                                    FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos + (iPeriodi - 1) * 2, "00"), CStr(DateAdd(DateInterval.Day, 1, Utilità.GetProp(ListaDati(0), "Dt" + Format(AStato + 10, "00")))))
+                                    APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos + (iPeriodi - 1) * 2, "00"), CStr(DateAdd(DateInterval.Day, 1, Utilità.GetProp(ListaDati(0), "Dt" + Format(AStato + 10, "00")))))
                                 End If
-                                FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato + (iPeriodi - 1) * 2, "00"), .Dt02)
+                                APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato + (iPeriodi - 1) * 2, "00"), .Dt02)
                                 Indennizzabili(iPeriodi - 1)
                         End Select
 
@@ -135,15 +135,15 @@ Partial Public Class frmMalattia
                         '      =========
                         iPeriodi = 10
                         ' Codes 4 and 5 copy the full Dt01–Dt02 range into rows 9 and 10.
-                        FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos + (iPeriodi - 1) * 2, "00"), .Dt01)
-                        FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato + (iPeriodi - 1) * 2, "00"), .Dt02)
+                        APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos + (iPeriodi - 1) * 2, "00"), .Dt01)
+                        APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato + (iPeriodi - 1) * 2, "00"), .Dt02)
                         Indennizzabili(iPeriodi - 1)
 
                     Case 5 ' codice 5
                         '      =========
                         iPeriodi = 11
-                        FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos + (iPeriodi - 1) * 2, "00"), .Dt01)
-                        FeniceUCCore.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato + (iPeriodi - 1) * 2, "00"), .Dt02)
+                        APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(APos + (iPeriodi - 1) * 2, "00"), .Dt01)
+                        APWUtility.Utilità.SetProp(ListaDati(0), "Dt" + Format(AStato + (iPeriodi - 1) * 2, "00"), .Dt02)
                         Indennizzabili(iPeriodi - 1)
                 End Select
             End With
@@ -243,15 +243,15 @@ Partial Public Class frmMalattia
                                             ' × 50 ÷ 100 × 10 = 250. Aliquote is read from index
                                             ' 1, so it needs at least UltimoNDSezINPS -
                                             ' PrimoNDSezINPS items.
-                                            ImportoCalcolato = .Nd18 * Aliquote.Item(Cont - cCostantiLocali.PrimoNDSezINPS + 1) / 100 * FeniceUCCore.Utilità.GetProp(ListaDati(0), "Tn" + Format((Cont - cCostantiLocali.PrimoNDSezINPS + 1) * 2, "00"))
+                                            ImportoCalcolato = .Nd18 * Aliquote.Item(Cont - cCostantiLocali.PrimoNDSezINPS + 1) / 100 * APWUtility.Utilità.GetProp(ListaDati(0), "Tn" + Format((Cont - cCostantiLocali.PrimoNDSezINPS + 1) * 2, "00"))
                                         Else
                                             ImportoCalcolato = 0
                                         End If
-                                        FeniceUCCore.Utilità.SetProp(ListaDati(0), "Nd" + Format(Cont, "00"), Math.Round(ImportoCalcolato, cCostantiLocali.NumDecImporti))
+                                        APWUtility.Utilità.SetProp(ListaDati(0), "Nd" + Format(Cont, "00"), Math.Round(ImportoCalcolato, cCostantiLocali.NumDecImporti))
                                     ' The last slot is not recalculated. Its stored value is only
                                     ' added to the total.
                                     Case Else
-                                        ImportoCalcolato = CDbl(FeniceUCCore.Utilità.GetProp(ListaDati(0), "Nd" + Format(Cont, "00")))
+                                        ImportoCalcolato = CDbl(APWUtility.Utilità.GetProp(ListaDati(0), "Nd" + Format(Cont, "00")))
                                 End Select
                                 ' The unrounded amount is added, so Nd32 can differ from the sum
                                 ' of the rounded Nd slots.

@@ -41,7 +41,7 @@ Partial Public Class frmMalattia
                     ' import never carry over to this one.
                     ReDim GenDP(4000)
                     UtilDatabaseGen.CaricaDPGen(Parametri.ConnStringLav, Parametri.CodErogante, TipoArch, GenDP, SelDip.Percipiente.CodDipendente)
-                    Dim VariantiM As List(Of ZVarDp)
+                    Dim VariantiM As List(Of QUARETROEntity.Models.ZVarDp)
                     VariantiM = (New VariantiMensiliClass).CaricaValori(Parametri.CodErogante, SelDip.Percipiente.CodDipendente, Parametri.ConnStringLav)
                     Using ContestoGen As New APWGENContext(Parametri.ConnStringGen)
                         '------------------------------------------------------------------------------

@@ -94,5 +94,6 @@ Partial Public Class frmMalattia
         ''' </summary>
         Verde = 0
         Rosso = 1
+        Grigio = Verde
     End Enum
 End Class

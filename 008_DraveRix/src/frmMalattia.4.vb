@@ -78,7 +78,7 @@ Partial Public Class frmMalattia
                 If DatiMalattiaLoc.TipoEvento = 1 Then
                     DatiMalattia = DatiMalattiaLoc
                 Else
-                    FeniceUCCore.Utilità.StampaErr(0, "La pratica di continuazione non ha una pratica precedente collegata!", "RestituisciPraticaOrigine")
+                    APWUtility.Utilità.StampaErr(0, "La pratica di continuazione non ha una pratica precedente collegata!", "RestituisciPraticaOrigine")
                 End If
             Else
                 Using Ctx As New APWCORRENTEContext(Parametri.ConnStringLav)
@@ -108,13 +108,13 @@ Partial Public Class frmMalattia
                                 TentativiFatti = TentativiFatti + 1
                             End If
                         Else
-                            FeniceUCCore.Utilità.StampaErr(0, "La pratica precedente non esiste!", "RestituisciPraticaOrigine")
+                            APWUtility.Utilità.StampaErr(0, "La pratica precedente non esiste!", "RestituisciPraticaOrigine")
                             Exit While
                         End If
                     End While
 
                     If Not TrovataOriginale Then
-                        FeniceUCCore.Utilità.StampaErr(0, "La pratica precedente non esiste!" & vbNewLine & "Sono stati effettuati " & TentativiFatti & " tentativi.", "RestituisciPraticaOrigine")
+                        APWUtility.Utilità.StampaErr(0, "La pratica precedente non esiste!" & vbNewLine & "Sono stati effettuati " & TentativiFatti & " tentativi.", "RestituisciPraticaOrigine")
                     End If
                 End Using
             End If
@@ -191,7 +191,7 @@ Partial Public Class frmMalattia
                 Case 5
                     ' Printing only writes the handoff file and closes when the form runs under an
                     ' external application. Otherwise this button does nothing.
-                    If Parametri.APPEsterna() Then
+                    If Parametri.APPEsterna Then
                         CreaFileTMP(1)
                         Me.Close()
                     End If

@@ -211,14 +211,14 @@ Partial Public Class frmMalattia
                                 For i = 30 To 40
                                     SetProp(DatiMalattiaNew, "Tn" + Format(i, "00"), GetProp(DatiMalattiaPrec, "Tn" + Format(i, "00")))
                                 Next
-                                .Nd43 = Math.Round(DatiMalattiaPrec.Nd43, cCostantiLocali.NumDecCompensi)
-                                .Nd33 = Math.Round(DatiMalattiaPrec.Nd33, cCostantiLocali.NumDecCompensi)
-                                .Nd35 = Math.Round(DatiMalattiaPrec.Nd35, cCostantiLocali.NumDecCompensi)
-                                .Nd37 = Math.Round(DatiMalattiaPrec.Nd37, cCostantiLocali.NumDecCompensi)
-                                .Nd39 = Math.Round(DatiMalattiaPrec.Nd39, cCostantiLocali.NumDecCompensi)
-                                .Nd55 = Math.Round(DatiMalattiaPrec.Nd55, cCostantiLocali.NumDecCompensi)
-                                .Nd57 = Math.Round(DatiMalattiaPrec.Nd57, cCostantiLocali.NumDecCompensi)
-                                .Nd59 = Math.Round(DatiMalattiaPrec.Nd59, cCostantiLocali.NumDecCompensi)
+                                .Nd43 = Math.Round(CDbl(DatiMalattiaPrec.Nd43), cCostantiLocali.NumDecCompensi)
+                                .Nd33 = Math.Round(CDbl(DatiMalattiaPrec.Nd33), cCostantiLocali.NumDecCompensi)
+                                .Nd35 = Math.Round(CDbl(DatiMalattiaPrec.Nd35), cCostantiLocali.NumDecCompensi)
+                                .Nd37 = Math.Round(CDbl(DatiMalattiaPrec.Nd37), cCostantiLocali.NumDecCompensi)
+                                .Nd39 = Math.Round(CDbl(DatiMalattiaPrec.Nd39), cCostantiLocali.NumDecCompensi)
+                                .Nd55 = Math.Round(CDbl(DatiMalattiaPrec.Nd55), cCostantiLocali.NumDecCompensi)
+                                .Nd57 = Math.Round(CDbl(DatiMalattiaPrec.Nd57), cCostantiLocali.NumDecCompensi)
+                                .Nd59 = Math.Round(CDbl(DatiMalattiaPrec.Nd59), cCostantiLocali.NumDecCompensi)
 
                             End If
                         End If

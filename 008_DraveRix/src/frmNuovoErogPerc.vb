@@ -131,7 +131,7 @@ Public Class frmNuovoErogPerc
                 Using LocalDB = New APWCORRENTEContext(Parametri.ConnStringLav)
 
                     ' estraggo l'elenco dei codici eroganti attualmente presenti
-                    Dim ElencoCodici = LocalDB.GAnaErogs.Select(Function(x) x.CodErogante).ToList
+                    Dim ElencoCodici = LocalDB.GAnaErogs.Select(Function(x) CInt(x.CodErogante)).ToList
                     ' parametri di lavoro
                     Dim dalCod As Integer
                     Dim alCod As Integer

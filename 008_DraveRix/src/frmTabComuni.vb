@@ -181,7 +181,7 @@ Public Class frmTabComuni
 
             If Not IsNothing(rsErog) Then
                 ' A version set for the company in S57 takes precedence over the newest one.
-                Parametri.VersioneComuni = FeniceUCCore.Utilità.Nz(rsErog.S57, "", True)
+                Parametri.VersioneComuni = APWUtility.Utilità.Nz(rsErog.S57, "", True)
             End If
 
             'solo se non ho preso i comuni da aziende

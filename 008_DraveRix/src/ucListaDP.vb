@@ -36,7 +36,7 @@ Public Class ucListaDP
     Catch expA As Exception
       ' Load errors are reported, not thrown, leaving the grid with whatever rows were already
       ' added.
-      FeniceUCCore.Utilità.StampaErr(0, expA.Message.ToString & " in CaricaDati of ucListaDP", "", "")
+      APWUtility.Utilità.StampaErr(0, expA.Message.ToString & " in CaricaDati of ucListaDP", "", "")
     End Try
 
   End Sub

@@ -392,7 +392,7 @@ Public Class frmMainXLSEsegui
                 Dim clsTabPers As New clsTabPersonaliEx
                 Dim decoDP As String
                 Dim cCampiDP As New clsCampiDP
-                Dim dr As SqlDataReader = clsTabPers.CaricaDati(mdlMain.CodErogante, txtCodiceSchema.Text, 1)
+                Dim dr As SqlDataReader = clsTabPers.CaricaDati(mdlMain.CodErogante, CInt(txtCodiceSchema.Text), 1)
 
                 'carica la struttura del foglio XLS
                 '-------------------------------------

@@ -9,6 +9,7 @@ Public Class ucPulsantiera
         Disabilitato = 2
         Visibile = 4
         NonVisibile = 8
+        Nascosto = NonVisibile
         AbilitatoVisibile = 5
         DisabilitatoVisibile = 6
     End Enum

@@ -23,8 +23,8 @@ Partial Class frmAgibilita
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Pulsantiera = New FeniceUCCore.ucPulsantiera()
-        Me.C1StatusBar1 = New C1.Win.Ribbon.C1StatusBar()
-        Me.RibbonLabel1 = New C1.Win.Ribbon.RibbonLabel()
+        Me.C1StatusBar1 = New C1.Win.MellaRa.C1StatusBar()
+        Me.RibbonLabel1 = New C1.Win.MellaRa.RibbonLabel()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.lblErogante = New System.Windows.Forms.Label()
@@ -49,7 +49,7 @@ Partial Class frmAgibilita
         Me.txtIndirizzo = New System.Windows.Forms.TextBox()
         Me.txtNote = New System.Windows.Forms.TextBox()
         Me.txtPercorso = New System.Windows.Forms.TextBox()
-        Me.ListaComuni = New FeniceUCCore.ucListaComuni()
+        Me.ListaComuni = New DraveRix.ucListaComuni()
         CType(Me.C1StatusBar1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.PanelDate.SuspendLayout()
         Me.SuspendLayout()
@@ -357,7 +357,7 @@ Partial Class frmAgibilita
 
 End Sub
     Friend WithEvents Pulsantiera As FeniceUCCore.ucPulsantiera
-    Friend WithEvents C1StatusBar1 As C1.Win.Ribbon.C1StatusBar
+    Friend WithEvents C1StatusBar1 As C1.Win.MellaRa.C1StatusBar
     Friend WithEvents Label1 As Label
     Friend WithEvents Label2 As Label
     Friend WithEvents lblErogante As Label
@@ -380,8 +380,8 @@ End Sub
     Friend WithEvents txtIndirizzo As TextBox
     Friend WithEvents txtNote As TextBox
     Friend WithEvents txtPercorso As TextBox
-    Friend WithEvents RibbonLabel1 As C1.Win.Ribbon.RibbonLabel
+    Friend WithEvents RibbonLabel1 As C1.Win.MellaRa.RibbonLabel
     Friend WithEvents DTFine As DateTimePicker
     Friend WithEvents DTInizio As DateTimePicker
-    Friend WithEvents ListaComuni As FeniceUCCore.ucListaComuni
+    Friend WithEvents ListaComuni As DraveRix.ucListaComuni
 End Class

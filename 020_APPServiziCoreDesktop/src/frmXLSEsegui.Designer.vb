@@ -24,13 +24,13 @@ Partial Class frmXLSEsegui
     Private Sub InitializeComponent()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmXLSEsegui))
         Me.Panel1 = New System.Windows.Forms.Panel()
-        Me.ListaDP1 = New FeniceUCCore.ucListaDP()
+        Me.ListaDP1 = New DraveRix.ucListaDP()
         Me.lblContaRighe = New System.Windows.Forms.Label()
         Me.btnAddRow = New System.Windows.Forms.Button()
         Me.Grid1 = New C1.Win.FlexGrid.C1FlexGrid()
         Me.Grid2 = New C1.Win.FlexGrid.C1FlexGrid()
-        Me.C1StatusBar1 = New C1.Win.Ribbon.C1StatusBar()
-        Me.RibbonLabel1 = New C1.Win.Ribbon.RibbonLabel()
+        Me.C1StatusBar1 = New C1.Win.MellaRa.C1StatusBar()
+        Me.RibbonLabel1 = New C1.Win.MellaRa.RibbonLabel()
         Me.Pulsantiera = New FeniceUCCore.ucPulsantiera()
         Me.chkLogEsteso = New System.Windows.Forms.CheckBox()
         Me.Label4 = New System.Windows.Forms.Label()
@@ -267,8 +267,8 @@ Partial Class frmXLSEsegui
     End Sub
     Friend WithEvents Panel1 As Panel
     Friend WithEvents Grid2 As C1.Win.FlexGrid.C1FlexGrid
-    Friend WithEvents C1StatusBar1 As C1.Win.Ribbon.C1StatusBar
-    Friend WithEvents RibbonLabel1 As C1.Win.Ribbon.RibbonLabel
+    Friend WithEvents C1StatusBar1 As C1.Win.MellaRa.C1StatusBar
+    Friend WithEvents RibbonLabel1 As C1.Win.MellaRa.RibbonLabel
     Friend WithEvents Pulsantiera As FeniceUCCore.ucPulsantiera
     Friend WithEvents Grid1 As C1.Win.FlexGrid.C1FlexGrid
     Friend WithEvents lblContaRighe As Label
@@ -282,6 +282,6 @@ Partial Class frmXLSEsegui
     Friend WithEvents txtCodiceSchema As TextBox
     Friend WithEvents txtNomeSchema As TextBox
     Friend WithEvents OpenFileDialog1 As OpenFileDialog
-    Friend WithEvents ListaDP1 As FeniceUCCore.ucListaDP
+    Friend WithEvents ListaDP1 As DraveRix.ucListaDP
     Friend WithEvents chkInizializzaPercipienti As CheckBox
 End Class

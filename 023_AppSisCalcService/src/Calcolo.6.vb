@@ -247,7 +247,7 @@ fineval:
                 If Err = 0 Then
                     If g_chiamata.p_Parametri.EsclVerDupliche = False Then
 
-                        If g_chiamata.p_Parametri.TipoDittaBase = 1 And g_chiamata.p_Archivio = "APWCORRENTE" And Not Nz(AE.estrai("o10", Erogante, False), False) Then
+                        If g_chiamata.p_Parametri.TipoDittaBase = 1 And g_chiamata.p_Archivio = "APWCORRENTE" And Not CBool(Nz(AE.estrai("o10", Erogante, False), False)) Then
                             'Controllo sulla versione per singolo Erogante
                             EseguiSQLRS("SELECT * FROM T_VersioniDupliche " & _
                                         "WHERE Periodo = '" & Replace(CStr(AM.GetVal(2)), "'", "''") & "'", rec, GlobGen.CreateCommand)

@@ -17,7 +17,7 @@ Public Class cls_M_400_Trascodifica
 		Dim Inizio As String 			'Inizio Validità Variabile e Codifica
 		Dim Fine As String				'Fine Validità Variabile e Codifica
 		Dim ContrUECrediti As Integer
-		Dim CampoMu As UniEMENS.T_CampoMu
+		Dim CampoMu As T_CampoMu
 	End Structure
 
 

@@ -31,7 +31,7 @@ Public Class cls_M_500_Trascodifica
 		Dim Fine As String				'Fine Validità Variabile e Codifica
 		Dim Caratteristica As Integer
 		Dim ValPerCalcCass As Integer
-		Dim CampoMu As UniEMENS.T_CampoMu
+		Dim CampoMu As T_CampoMu
 	End Structure
 
 	'=======================================================================================================================

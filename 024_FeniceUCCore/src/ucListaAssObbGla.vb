@@ -19,7 +19,7 @@ Public Class ucListaAssObbGla
 
                 ' The "000 - Nessuno" row is projected once per table row; Union reduces it to
                 ' one, but an empty table gives an empty list.
-                AssObbTA = (From a In dbContext.TTabGlaAssObbs
+                AssObbTA = (From a In dbContext.TTabGlaAssObbs.AsEnumerable()
                             Select New With {Key .Codice = "000", Key .Descri = "", Key .C = "000 - Nessuno"}).Union(
                             From a In dbContext.TTabGlaAssObbs
                             Select New With {Key .Codice = a.Codice, Key .Descri = a.Descri, Key .C = (a.Codice + " - " + a.Descri)}).OrderBy(Function(a) a.C).ToList

@@ -18,7 +18,7 @@ Public Class ucListaCodAttGla
                 ' "Nessuno" entry; an empty table gives no entries at all. Sorting is on the
                 ' joined text, so "10 - ..." comes before "9 - ...". ToList runs the query before
                 ' the context is disposed.
-                CodAttTA = (From a In Db.TTabGlaCodAtts _
+                CodAttTA = (From a In Db.TTabGlaCodAtts.AsEnumerable() _
                            Select Codice = "00", Descri = "", C = "00" & " - " & "Nessuno").Union(From a In Db.TTabGlaCodAtts Select Codice = a.Codice, Descri = a.Descri, C = a.Codice & " - " & a.Descri).OrderBy(Function(a) a.C).ToList
 
                 cmbCodAtt.ItemsValueMember = "Codice"

@@ -18,7 +18,7 @@ Public Class ucListaCodAttUniEMENS
                 ' "Nessuno" entry; an empty table gives no entries at all. Sorting is on the
                 ' joined text, so "10 - ..." comes before "9 - ...". ToList runs the query before
                 ' the context is disposed.
-                CodAttTA = (From a In Db.TTabEmensCodAtts _
+                CodAttTA = (From a In Db.TTabEmensCodAtts.AsEnumerable() _
                            Select Codice = "00", Descri = "", C = "00" & " - " & "Nessuno").Union(From a In Db.TTabEmensCodAtts Select Codice = a.Codice, Descri = a.Descri, C = a.Codice & " - " & a.Descri).OrderBy(Function(a) a.C).ToList
 
                 cmbCodAtt.ItemsValueMember = "Codice"

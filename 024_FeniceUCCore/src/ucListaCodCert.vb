@@ -18,8 +18,8 @@ Public Class ucListaCodCert
             Using genctx As New EvmeLin.APWGENContext(ConnString)
                 'CodCertTA
                 CodCertTA =
-                    (From a In genctx.TTabEmensCodCerts.Select(Function(a) New With {.Codice = "000", .Descri = "", .C = "000 - Nessuno"}).Union(
-                        genctx.TTabEmensCodCerts.Select(Function(a) New With {.Codice = a.Codice, .Descri = a.Descri, .C = $"{a.Codice} - {a.Descri}"})).OrderBy(Function(a) a.C)
+                    (From a In genctx.TTabEmensCodCerts.AsEnumerable().Select(Function(a) New With {Key .Codice = "000", Key .Descri = "", Key .C = "000 - Nessuno"}).Union(
+                        genctx.TTabEmensCodCerts.Select(Function(a) New With {Key .Codice = a.Codice, Key .Descri = a.Descri, Key .C = $"{a.Codice} - {a.Descri}"})).OrderBy(Function(a) a.C)
                     ).ToList()
                 cmbCodCert.ItemsValueMember = "Codice"
                 cmbCodCert.ItemsDisplayMember = "C"

@@ -22,7 +22,7 @@ Public Class ucListaLivelliIstruzione
                 ' The first query yields one blank row per record, which Union merges into a
                 ' single blank entry. Sorting on the "Id - Description" text puts that blank first
                 ' and orders ids as text, so "10 - ..." comes before "2 - ...".
-                LivelliIstruzioneTA = (From a In _ctx.CoLivellostudios Select IdLivello = "", DesLivello = "", C = "").Union(From a In _ctx.CoLivellostudios Select IdLivello = CStr(a.Idlivello), DesLivello = CStr(a.DesLivello), C = CStr(a.Idlivello) & " - " & CStr(a.DesLivello)).OrderBy(Function(a) a.C).ToList()
+                LivelliIstruzioneTA = (From a In _ctx.CoLivellostudios.AsEnumerable() Select IdLivello = "", DesLivello = "", C = "").Union(From a In _ctx.CoLivellostudios Select IdLivello = CStr(a.Idlivello), DesLivello = CStr(a.DesLivello), C = CStr(a.Idlivello) & " - " & CStr(a.DesLivello)).OrderBy(Function(a) a.C).ToList()
                 cmbLivelliIstruzione.ItemsValueMember = "IdLivello"
                 cmbLivelliIstruzione.ItemsDisplayMember = "C"
                 cmbLivelliIstruzione.ItemsDataSource = LivelliIstruzioneTA

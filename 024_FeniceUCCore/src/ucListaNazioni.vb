@@ -20,7 +20,7 @@ Public Class ucListaNazioni
                 ' Union merges the per-record blanks into one empty entry, which sorts first by
                 ' description. Both selects must use the same field names and types for Union to
                 ' accept them.
-                NazioniTA = (From a In _ctx.CoNazionis Select DesNazione = String.Empty, Cod770 = String.Empty, FlgUe = String.Empty).Union(From a In _ctx.CoNazionis Select DesNazione = CStr(a.DesNazione), Cod770 = CStr(a.Cod770), FlgUe = CStr(a.FlgUe)).OrderBy(Function(a) a.DesNazione).ToList()
+                NazioniTA = (From a In _ctx.CoNazionis.AsEnumerable() Select DesNazione = String.Empty, Cod770 = String.Empty, FlgUe = String.Empty).Union(From a In _ctx.CoNazionis Select DesNazione = CStr(a.DesNazione), Cod770 = CStr(a.Cod770), FlgUe = CStr(a.FlgUe)).OrderBy(Function(a) a.DesNazione).ToList()
 
                 ' Value and display are both the description, so Nazione carries the country name,
                 ' not Cod770.

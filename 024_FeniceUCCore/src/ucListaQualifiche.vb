@@ -25,7 +25,7 @@ Public Class ucListaQualifiche
                 ' collapses the copies to one. With no matching records the list is empty, with no
                 ' Non specificata entry. Sorting is on display text as strings, so code 10 comes
                 ' before 2.
-                QualificheTA = (From q In x.ZTabQualifiches
+                QualificheTA = (From q In x.ZTabQualifiches.AsEnumerable()
                                 Where q.CodErogante.Equals(db)
                                 Select Codice = "0", Descrizione = "Non specificata", C = "0 - Non specificata").Union(
                                (From a In x.ZTabQualifiches

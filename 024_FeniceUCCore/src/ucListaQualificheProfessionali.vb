@@ -17,7 +17,7 @@ Public Class ucListaQualificheProfessionali
                 ' Each constant row is repeated per matching record, and Union keeps one copy. The
                 ' blank row sorts ahead of every other row, since its text is empty. If no record
                 ' matches the filter, the list has no entries at all.
-                QualificheTA = (From q In ctx.TTabQualificaProfessionales.Where(Function(x) x.DataInizio.Equals("02/04/2025"))
+                QualificheTA = (From q In ctx.TTabQualificaProfessionales.AsEnumerable().Where(Function(x) x.DataInizio.Equals("02/04/2025"))
                                 Select Codice = "", Descrizione = "", C = "").Union(
                                 (From q In ctx.TTabQualificaProfessionales.Where(Function(x) x.DataInizio.Equals("02/04/2025"))
                                 Select Codice = "0.0.0.0.0", Descrizione = "Codice non specificato", C = "0.0.0.0.0 - Codice non specificato")).Union(

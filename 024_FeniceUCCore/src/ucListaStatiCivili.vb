@@ -21,8 +21,8 @@ Public Class ucListaStatiCivili
                 ' The "0 - Nessuno" row is built once per table row and Union drops the copies, so
                 ' it appears once, and not at all if the table is empty. Sorting is on the text C,
                 ' so "10 - ..." comes before "2 - ...".
-                StatiCiviliTA = dbGen.TTabStatoCiviles.Select(Function(a) New With {.Codice = "0", .Descrizione = "", .C = "0 - Nessuno"}) _
-                                                .Union(dbGen.TTabStatoCiviles.Select(Function(a) New With {.Codice = CStr(a.Codice), .Descrizione = a.Descrizione, .C = CStr(a.Codice) & " - " & a.Descrizione})).OrderBy(Function(a) a.C).ToList
+                StatiCiviliTA = dbGen.TTabStatoCiviles.AsEnumerable().Select(Function(a) New With {Key .Codice = "0", Key .Descrizione = "", Key .C = "0 - Nessuno"}) _
+                                                .Union(dbGen.TTabStatoCiviles.Select(Function(a) New With {Key .Codice = CStr(a.Codice), Key .Descrizione = a.Descrizione, Key .C = CStr(a.Codice) & " - " & a.Descrizione})).OrderBy(Function(a) a.C).ToList
 
                 cmbStatiCivili.ItemsValueMember = "Codice"
                 cmbStatiCivili.ItemsDisplayMember = "C"

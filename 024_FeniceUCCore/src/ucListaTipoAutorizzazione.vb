@@ -14,7 +14,7 @@ Public Class ucListaTipoAutorizzazione
       Using ctx1 As New APWGENContext(ConnString)
         ' Union collapses the per-row blank entries into one, which sorts first. An empty table
         ' gives no blank entry. ToList runs the query before the context closes.
-        AutorizzazioniTA = ctx1.CoTipoAutorizzaziones.Select(Function(a) New With {.TipoPermessoSoggiorno = String.Empty}).Union(ctx1.CoTipoAutorizzaziones.Select(Function(a) New With {.TipoPermessoSoggiorno = a.TipoPermessoSoggiorno})).OrderBy(Function(a) a.TipoPermessoSoggiorno).ToList
+        AutorizzazioniTA = ctx1.CoTipoAutorizzaziones.AsEnumerable().Select(Function(a) New With {Key .TipoPermessoSoggiorno = String.Empty}).Union(ctx1.CoTipoAutorizzaziones.Select(Function(a) New With {Key .TipoPermessoSoggiorno = a.TipoPermessoSoggiorno})).OrderBy(Function(a) a.TipoPermessoSoggiorno).ToList
         ' Value and display share one field, so the bound value is the permit type text, or an
         ' empty string.
         cmbAutorizzazioni.ItemsValueMember = "TipoPermessoSoggiorno"

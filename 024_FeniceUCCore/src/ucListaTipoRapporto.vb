@@ -15,7 +15,7 @@ Public Class ucListaTipoRapporto
         ' Union collapses the per-row "00 - Nessuno" entries into one. A table row coded "00" with
         ' another description remains a separate item. Sorting is by the combined text. An empty
         ' table gives no none entry.
-        TipoRappTA = ctx1.TTabEmensTipoRapps.Select(Function(a) New With {.Codice = "00", .Descri = "", .C = "00 - Nessuno"}).Union(ctx1.TTabEmensTipoRapps.Select(Function(a) New With {.Codice = a.Codice, .Descri = a.Descri, .C = a.Codice & " - " & a.Descri})).OrderBy(Function(a) a.C).ToList
+        TipoRappTA = ctx1.TTabEmensTipoRapps.AsEnumerable().Select(Function(a) New With {Key .Codice = "00", Key .Descri = "", Key .C = "00 - Nessuno"}).Union(ctx1.TTabEmensTipoRapps.Select(Function(a) New With {Key .Codice = a.Codice, Key .Descri = a.Descri, Key .C = a.Codice & " - " & a.Descri})).OrderBy(Function(a) a.C).ToList
         cmbTipoRapp.ItemsValueMember = "Codice"
         cmbTipoRapp.ItemsDisplayMember = "C"
         cmbTipoRapp.ItemsDataSource = TipoRappTA

@@ -105,7 +105,7 @@ Public Class ucPulsantiera
             ' the designer.
             pb.Left = ((LarghezzaTasto + Me.mDistanzaTasti) * (i - 1))
             If pb.Visible Then
-                tmax = i
+                tmax = Math.Max(tmax, i)
             End If
         Next
         ' With width 112, gap 5 and tmax 3, the width is 112*4 + 5*3 = 463.

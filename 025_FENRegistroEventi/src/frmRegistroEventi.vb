@@ -242,9 +242,9 @@ Public Class frmRegistroEventi
 
     Public Function PerformQuery(ByVal SQLText As String) As DataTable
 
-        ' The provider is prefixed here because GlobConnString carries none.
-        Dim OleDbConnection As New OleDb.OleDbConnection("Provider=SQLOLEDB;" & GlobConnString)
-        Dim OleDbDataAdapter As New OleDb.OleDbDataAdapter(SQLText, OleDbConnection)
+        ' GlobConnString carries no provider: the SQL goes through SqlClient.
+        Dim OleDbConnection As New SqlClient.SqlConnection(GlobConnString)
+        Dim OleDbDataAdapter As New SqlClient.SqlDataAdapter(SQLText, OleDbConnection)
         Dim dt As New DataTable
 
         Using OleDbConnection

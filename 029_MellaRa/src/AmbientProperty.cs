@@ -2,6 +2,7 @@ using System;
 using System.Collections;
 using System.Reflection;
 using System.Windows.Forms;
+using C1.Win.MellaRa;
 
 /// <summary>
 /// A value that, until set explicitly, is read from the nearest parent control exposing a public

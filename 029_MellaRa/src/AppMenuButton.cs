@@ -1,3 +1,4 @@
+using C1.Win.MellaRa;
 internal class AppMenuButton : DropDownElementBase
 {
     private AppMenuPanel2 menuPanel;

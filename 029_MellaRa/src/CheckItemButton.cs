@@ -1,3 +1,4 @@
+using C1.Win.MellaRa;
 /// <summary>
 /// Checkable ribbon button. While checked it shows its own small and large images in place of the
 /// normal ones. IsTextWrapped and IsImageScaled act as ownership flags: when set, checkedImage and

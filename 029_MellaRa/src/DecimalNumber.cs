@@ -1,6 +1,7 @@
 using System;
 using System.Text;
 using System.Globalization;
+using C1.Win.MellaRa;
 
 /// <summary>
 /// Holds a number as up to 29 significant digits (each 0-9, most significant first) with a sign and

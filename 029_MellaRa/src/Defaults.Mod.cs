@@ -2,6 +2,7 @@ using System;
 using System.Drawing;
 using System.Windows.Forms;
 using PA = C1.Win.MellaRa.Localization.Strings.MiscStrings;
+using C1.Win.MellaRa;
 
 /// <summary>
 /// Shared default layout and behaviour values.

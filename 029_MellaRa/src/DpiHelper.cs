@@ -11,6 +11,7 @@ using System.Windows.Forms;
 using System.Windows.Forms.VisualStyles;
 using C1.Framework;
 using C1.Util.Win;
+using C1.Win.MellaRa;
 
 internal static class DpiHelper
 {

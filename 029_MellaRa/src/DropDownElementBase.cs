@@ -8,7 +8,7 @@ using C1.Framework;
 using C1.Win.MellaRa;
 using C1.Win.C1SuperTooltip;
 
-internal abstract class DropDownElementBase : RibbonElement, IMnemonicElement, AccessibleChild, IKeyTipSource
+internal abstract partial class DropDownElementBase : RibbonElement, IMnemonicElement, AccessibleChild, IKeyTipSource
 {
     private PopupWindow _popup;
     private RibbonPanelBase _childPanel;

@@ -1,6 +1,7 @@
 using System.Drawing;
 using System.Windows.Forms;
 using C1.Framework;
+using C1.Win.MellaRa;
 
 /// <summary>
 /// Drag strip that resizes the popup window, its host view and the scroll panel by the same mouse

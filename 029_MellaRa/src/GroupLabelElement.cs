@@ -2,6 +2,7 @@ using System.Text;
 using System.Drawing;
 using C1.Framework;
 using System.Windows.Forms;
+using C1.Win.MellaRa;
 
 /// <summary>
 /// Caption text of a group; when the label is trimmed it draws the text shortened with an ellipsis

@@ -2,6 +2,7 @@ using System;
 using System.Drawing;
 using System.Windows.Forms;
 using C1.Framework;
+using C1.Win.MellaRa;
 
 /// <summary>
 /// Horizontal form of VerticalScrollablePanel; it uses widths and the X scroll position.

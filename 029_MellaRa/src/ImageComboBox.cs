@@ -5,6 +5,7 @@ using System.Drawing.Design;
 using System.ComponentModel;
 using C1.Util.Design;
 using System.Windows.Forms.Design;
+using C1.Win.MellaRa;
 
 /// <summary>
 /// ImageList images editor.

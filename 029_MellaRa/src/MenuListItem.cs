@@ -11,7 +11,7 @@ using C1.Win.MellaRa;
 
 // Represents an item of a RibbonListItem.
 // Activation is delegated to the RibbonListItem.
-internal class MenuListItem : RibbonElement, AccessibleChild
+internal partial class MenuListItem : RibbonElement, AccessibleChild
 {
 	/// <summary>
 	/// Key tip text for this item; never null unless Caption is set to null.

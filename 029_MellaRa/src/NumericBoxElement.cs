@@ -1,3 +1,4 @@
+using C1.Win.MellaRa;
 /// <summary>
 /// A numeric editor that never lets the TextBox hold free text. The value is kept as digit strings
 /// in parts: Caption holds integer digits, Tooltip holds fraction digits, and Description holds
@@ -5,7 +6,7 @@
 /// in step with the text and tags each character with one of the codes below, so that cursor moves
 /// and deletions can be mapped back onto the digit strings.
 /// </summary>
-internal class NumericBoxElement : RibbonElement, C1.Framework.IMnemonicElement, AccessibleChild, IFocusableItem
+internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonicElement, AccessibleChild, IFocusableItem
 {
     /// <summary>
     /// The codes from here to LiteralChar are the tags stored in charMap. The methods test for the

@@ -1,3 +1,4 @@
+using C1.Win.MellaRa;
 internal class RepeatButtonElement2 : C1.Framework.ButtonElement {
 	private System.Windows.Forms.Timer repeatTimer;
 

@@ -2,6 +2,7 @@ using System;
 using System.Drawing;
 using System.Windows.Forms;
 using C1.Framework;
+using C1.Win.MellaRa;
 
 /// <summary>
 /// Holds one split button's settings and copies each change to every element in base.items, so all

@@ -4,7 +4,7 @@ using System.Windows.Forms;
 using C1.Framework;
 using C1.Win.MellaRa;
 
-internal class RibbonButtonElement : RibbonElement, C1.Framework.IMnemonicElement, AccessibleChild
+internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemonicElement, AccessibleChild
 {
 
 	#region FIELDS

@@ -1,3 +1,4 @@
+using C1.Win.MellaRa;
 internal class RibbonCheckBoxElement : CheckItemButton {
 	/// <summary>
 	/// Index 1 selects the check box glyph for the shared check element.

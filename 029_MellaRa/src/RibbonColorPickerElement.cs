@@ -1,3 +1,4 @@
+using C1.Win.MellaRa;
 internal class RibbonColorPickerElement : RibbonElement {
 	private ColorPalettePicker palettePicker;
 

@@ -7,7 +7,7 @@ using C1.Win.MellaRa;
 /// Menu entry built around a check button; it lays out image, label, optional paragraph, shortcut
 /// and submenu arrow, and colours itself by hot, pressed, checked and enabled state.
 /// </summary>
-internal class RibbonMenuItemButton : RibbonElement, C1.Framework.IMnemonicElement, AccessibleChild
+internal partial class RibbonMenuItemButton : RibbonElement, C1.Framework.IMnemonicElement, AccessibleChild
 {
     private const C1.Framework.Element.ElementFlags ImageScaleFlag = (C1.Framework.Element.ElementFlags)4;
     private const C1.Framework.Element.ElementFlags ImageAlignFlag = (C1.Framework.Element.ElementFlags)8;

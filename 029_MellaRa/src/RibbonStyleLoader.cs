@@ -1,3 +1,4 @@
+using C1.Win.MellaRa;
 internal static class RibbonStyleLoader
 {
     private const string DefaultState = "Default\\";

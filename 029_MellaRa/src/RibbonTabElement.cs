@@ -11,7 +11,7 @@ using System.Diagnostics;
 using System.ComponentModel.Design;
 using System.ComponentModel;
 
-internal class RibbonTabElement : RadioButtonElement, IRibbonElementHolder, IToolTipElement, AccessibleChild, IKeyTipSource, IAccessibleElement
+internal partial class RibbonTabElement : RadioButtonElement, IRibbonElementHolder, IToolTipElement, AccessibleChild, IKeyTipSource, IAccessibleElement
 {
 	private IRibbonElement ribbonItem;
 	private TabAccessibleObject accessibleObject;

@@ -1,4 +1,5 @@
 using C1.Framework;
+using C1.Win.MellaRa;
 
 /// <summary>
 /// First row of RibbonTabStrip; it holds the ordinary tabs.

@@ -1,6 +1,7 @@
 using System;
 using System.Globalization;
 using System.Windows.Forms;
+using C1.Win.MellaRa;
 
 /// <summary>
 /// Holds one text box item's settings and copies each change to every element in base.items; typed

@@ -9,7 +9,7 @@ using System.Drawing;
 /// <summary>
 /// Display the text input box.
 /// </summary>
-internal class RibbonTextBoxItem : RibbonElement, IMnemonicElement, AccessibleChild, IFocusableItem
+internal partial class RibbonTextBoxItem : RibbonElement, IMnemonicElement, AccessibleChild, IFocusableItem
 {
 	internal RibbonTextBoxItem(IRibbonElement owner) : base(owner) {}
 	#region ** properties

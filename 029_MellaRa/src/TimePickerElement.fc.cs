@@ -3,6 +3,7 @@ using System.Text;
 using System.Globalization;
 using System.Collections.Specialized;
 using System.Windows.Forms;
+using C1.Win.MellaRa;
 
 partial class TimePickerElement
 {

@@ -2,6 +2,7 @@ using System;
 using System.Drawing;
 using System.Windows.Forms;
 using C1.Framework;
+using C1.Win.MellaRa;
 
 /// <summary>
 /// Vertical scroll host that keeps a newly shown item in view when the scroll buttons first appear,

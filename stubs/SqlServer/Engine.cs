@@ -127,7 +127,7 @@ sealed partial class Session
                     var tr = new Translator(this);
                     var sql = tr.Translate(sel);
                     tr.CollectHints(sel.QueryExpression, sc);
-                    Query(sql, sc, tr.Hints);
+                    Query(sql, sc, tr.Hints, unnamed: tr.Unnamed);
                 }
                 return Flow.Next;
             case InsertStatement or UpdateStatement or DeleteStatement:
@@ -227,6 +227,16 @@ sealed partial class Session
                 or AlterRoleStatement or EnableDisableTriggerStatement or SetIdentityInsertStatement or SetTransactionIsolationLevelStatement
                 or CheckpointStatement or DbccStatement or SetCommandStatement:
                 return Flow.Next;
+            case DeclareTableVariableStatement dt:
+                {
+                    // a table variable: a TEMP table named after it, made anew at each DECLARE
+                    var tr = new Translator(this);
+                    tr.Prepare(dt);
+                    var name = "temp." + Translator.Quote(dt.Body.VariableName.Value.ToLowerInvariant());
+                    NonQuery("DROP TABLE IF EXISTS " + name, sc);
+                    NonQuery("CREATE TABLE " + name + " (" + string.Join(", ", dt.Body.Definition.ColumnDefinitions.Select(tr.ColumnDef)) + ")", sc);
+                    return Flow.Next;
+                }
             case DeclareVariableStatement dv:
                 foreach (var el in dv.Declarations)
                 {
@@ -328,8 +338,9 @@ sealed partial class Session
                     NonQuery(tr.Translate(st), sc);
                     return Flow.Next;
                 }
-            case MergeStatement:
-                throw new TsqlError(40000, "MERGE is not supported by the stand-in.");
+            case MergeStatement me:
+                Merge(me, sc);
+                return Flow.Next;
             default:
                 {
                     var tr = new Translator(this);
@@ -491,12 +502,20 @@ sealed partial class Session
         public string BaseTable, BaseColumn, BaseCatalog;
     }
 
-    void Query(string sql, Scope sc, Dictionary<int, TdsType> hints, int curCmd = TdsWriter.CmdSelect)
+    void Query(string sql, Scope sc, Dictionary<int, TdsType> hints, int curCmd = TdsWriter.CmdSelect, HashSet<int> unnamed = null)
+    {
+        var (cols, rows, affected) = Collect(sql, sc, hints);
+        if (cols == null) { RowCount = affected; DoneCount(sc, curCmd, Math.Max(0, affected)); return; }
+        if (unnamed != null) foreach (var i in unnamed) if (i < cols.Length) cols[i].Name = "";
+        WriteResult(cols, rows, sc, curCmd);
+    }
+
+    (Column[] cols, List<object[]> rows, int affected) Collect(string sql, Scope sc, Dictionary<int, TdsType> hints)
     {
         using var cmd = Command(sql, sc);
         using var rd = cmd.ExecuteReader();
         int n = rd.FieldCount;
-        if (n == 0) { RowCount = rd.RecordsAffected; DoneCount(sc, curCmd, Math.Max(0, rd.RecordsAffected)); return; }
+        if (n == 0) return (null, null, rd.RecordsAffected);
         var cols = new Column[n];
         DataTable schema = null;
         try { schema = rd.GetSchemaTable(); } catch { }
@@ -531,6 +550,12 @@ sealed partial class Session
                 rows.Add(vals);
             }
         rd.Close();
+        return (cols, rows, rows.Count);
+    }
+
+    void WriteResult(Column[] cols, List<object[]> rows, Scope sc, int curCmd)
+    {
+        int n = cols.Length;
         for (int i = 0; i < n; i++)
         {
             if (cols[i].Type == null) cols[i].Type = Infer(rows, i);
@@ -717,6 +742,59 @@ sealed partial class Session
     }
 
     readonly Dictionary<int, string> prepared = new();
+
+    // MERGE T USING (VALUES ...) AS i (...) ON 1=0 WHEN NOT MATCHED THEN INSERT ... [OUTPUT ...]: the shape EF Core's
+    // batched inserts send; each source row becomes an INSERT (RETURNING the OUTPUT columns)
+    void Merge(MergeStatement st, Scope sc)
+    {
+        var ms = st.MergeSpecification;
+        if (ms.TableReference is not InlineDerivedTable src || ms.ActionClauses.Count != 1 || ms.ActionClauses[0].Condition != MergeCondition.NotMatched
+            || ms.ActionClauses[0].Action is not InsertMergeAction ins || ms.Target is not NamedTableReference target)
+            throw new TsqlError(40000, "Only MERGE ... WHEN NOT MATCHED THEN INSERT with a VALUES source is supported by the stand-in.");
+        if (FmtOnly) return;
+        var tr = new Translator(this) { SubstAlias = src.Alias.Value };
+        tr.Prepare(st);
+        var srcCols = src.Columns.Select(c => c.Value).ToList();
+        var insCols = string.Join(", ", ins.Columns.Select(c => Translator.Quote(c.MultiPartIdentifier.Identifiers.Last().Value)));
+        var values = (ins.Source as ValuesInsertSource)?.RowValues.FirstOrDefault()?.ColumnValues;
+        var output = ms.OutputClause?.SelectColumns ?? ms.OutputIntoClause?.SelectColumns;
+        Column[] cols = null;
+        var rows = new List<object[]>();
+        long count = 0;
+        foreach (var row in src.RowValues)
+        {
+            tr.SubstRow = new Dictionary<string, ScalarExpression>(StringComparer.OrdinalIgnoreCase);
+            for (int k = 0; k < srcCols.Count && k < row.ColumnValues.Count; k++) tr.SubstRow[srcCols[k]] = row.ColumnValues[k];
+            var sql = "INSERT INTO " + tr.TableName(target.SchemaObject) + (values == null ? " DEFAULT VALUES" : " (" + insCols + ") VALUES (" + string.Join(", ", values.Select(tr.Render)) + ")");
+            if (output == null) { count += NonQuery(sql, sc); continue; }
+            sql += " RETURNING " + string.Join(", ", output.Select(c => Regex.Replace(tr.Render(c), "^\\s*\"?(inserted|deleted)\"?\\.", "", RegexOptions.IgnoreCase)));
+            var (cs, rs, _) = Collect(sql, sc, null);
+            cols ??= cs;
+            rows.AddRange(rs);
+            count++;
+        }
+        RowCount = count;
+        if (ms.OutputIntoClause is OutputIntoClause oi)
+        {
+            var into = oi.IntoTable switch
+            {
+                VariableTableReference v => "temp." + Translator.Quote(v.Variable.Name.ToLowerInvariant()),
+                NamedTableReference n => tr.TableName(n.SchemaObject),
+                _ => throw new TsqlError(40000, "This OUTPUT INTO target is not supported by the stand-in.")
+            };
+            var intoCols = oi.IntoTableColumns.Count > 0 ? " (" + string.Join(", ", oi.IntoTableColumns.Select(c => Translator.Quote(c.MultiPartIdentifier.Identifiers.Last().Value))) + ")" : "";
+            foreach (var r in rows)
+            {
+                using var cmd = Conn.CreateCommand();
+                cmd.CommandText = $"INSERT INTO {into}{intoCols} VALUES ({string.Join(", ", r.Select((_, k) => "@o" + k))})";
+                for (int k = 0; k < r.Length; k++) cmd.Parameters.AddWithValue("@o" + k, r[k] ?? DBNull.Value);
+                cmd.ExecuteNonQuery();
+            }
+            DoneCount(sc, TdsWriter.CmdInsert, count);
+        }
+        else if (cols != null) WriteResult(cols, rows, sc, TdsWriter.CmdInsert);
+        else DoneCount(sc, TdsWriter.CmdInsert, count);
+    }
 
     void TempView(CreateViewStatement cv, string catalog)
     {

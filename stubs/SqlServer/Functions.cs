@@ -152,6 +152,8 @@ static class Functions
 
     public static void Register(Session s)
     {
+        // text columns compare as SQL Server's default collation does: case-insensitive, trailing spaces ignored
+        s.Conn.CreateCollation("TSQL", (a, b) => string.Compare(a.TrimEnd(' '), b.TrimEnd(' '), StringComparison.OrdinalIgnoreCase));
         F(s, "tsql_add", a => Add(a[0], a[1]));
         F(s, "tsql_datelit", a => a[0] is string cv && a[1] is string lit && cv.Length == 23 && cv[4] == '-' && cv[10] == ' '
             && DateTime.TryParseExact(lit.Trim(), DateForms, Inv, DateTimeStyles.None, out var ld) ? ld : a[1]);

@@ -178,6 +178,7 @@ sealed partial class Session : IDisposable
         var r = new TdsReader(d);
         r.SkipAllHeaders();
         int req = r.UShort();
+        if (Program.Verbose) Console.Error.WriteLine($"[{Spid}] transaction request {req}");
         try
         {
             switch (req)
@@ -250,6 +251,36 @@ sealed partial class Session : IDisposable
                 try { Attach(other); } catch (Exception e) { Console.Error.WriteLine($"attach {other}: {e.Message}"); }
         Functions.RegisterUser(this, "main");
         LoadTempViews();
+        CatalogViews();
+    }
+
+    // sys.* and INFORMATION_SCHEMA.* views over the current catalog, as TEMP views
+    void CatalogViews()
+    {
+        const string user = "FROM main.sqlite_master m WHERE m.type IN ('table', 'view') AND m.name NOT LIKE '\\_\\_tds%' ESCAPE '\\' AND m.name NOT LIKE 'sqlite%'";
+        const string cols = "FROM main.sqlite_master m JOIN pragma_table_info(m.name, 'main') p WHERE m.type IN ('table', 'view') AND m.name NOT LIKE '\\_\\_tds%' ESCAPE '\\' AND m.name NOT LIKE 'sqlite%'";
+        const string dtype = "lower(CASE WHEN p.type = 'INTEGER' THEN 'int' WHEN instr(p.type, '(') > 0 THEN trim(substr(p.type, 1, instr(p.type, '(') - 1)) ELSE p.type END)";
+        var dbs = new[] { "master", "tempdb", "model", "msdb" }.Concat(Catalogs.Known())
+            .Concat(Directory.GetFiles(Catalogs.DataDir, "*.sqlite").Select(Path.GetFileNameWithoutExtension))
+            .Distinct(StringComparer.OrdinalIgnoreCase).ToList();
+        var q = Current.Replace("'", "''");
+        foreach (var v in new[]
+        {
+            $"information_schema_tables AS SELECT '{q}' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, m.name COLLATE NOCASE AS TABLE_NAME, CASE m.type WHEN 'view' THEN 'VIEW' ELSE 'BASE TABLE' END AS TABLE_TYPE {user}",
+            $"information_schema_columns AS SELECT '{q}' AS TABLE_CATALOG, 'dbo' AS TABLE_SCHEMA, m.name COLLATE NOCASE AS TABLE_NAME, p.name COLLATE NOCASE AS COLUMN_NAME, p.cid + 1 AS ORDINAL_POSITION, p.dflt_value AS COLUMN_DEFAULT, " +
+                $"CASE WHEN p.\"notnull\" = 1 OR p.pk = 1 THEN 'NO' ELSE 'YES' END AS IS_NULLABLE, {dtype} AS DATA_TYPE, " +
+                "CASE WHEN lower(p.type) LIKE '%char%' OR lower(p.type) LIKE '%binary%' THEN CAST(substr(p.type, instr(p.type, '(') + 1) AS INTEGER) END AS CHARACTER_MAXIMUM_LENGTH, " +
+                "CASE WHEN lower(p.type) LIKE 'decimal%' OR lower(p.type) LIKE 'numeric%' THEN CAST(substr(p.type, instr(p.type, '(') + 1) AS INTEGER) END AS NUMERIC_PRECISION, " +
+                $"CASE WHEN instr(p.type, ',') > 0 THEN CAST(substr(p.type, instr(p.type, ',') + 1) AS INTEGER) END AS NUMERIC_SCALE {cols}",
+            "sys_tables AS SELECT m.name COLLATE NOCASE AS name, m.rowid AS object_id, 1 AS schema_id, 'U' AS type, 'USER_TABLE' AS type_desc FROM main.sqlite_master m WHERE m.type = 'table' AND m.name NOT LIKE '\\_\\_tds%' ESCAPE '\\' AND m.name NOT LIKE 'sqlite%'",
+            "sys_views AS SELECT m.name COLLATE NOCASE AS name, m.rowid AS object_id, 1 AS schema_id, 'V' AS type, 'VIEW' AS type_desc FROM main.sqlite_master m WHERE m.type = 'view'",
+            "sys_objects AS SELECT m.name COLLATE NOCASE AS name, m.rowid AS object_id, 1 AS schema_id, CASE m.type WHEN 'view' THEN 'V' ELSE 'U' END AS type, CASE m.type WHEN 'view' THEN 'VIEW' ELSE 'USER_TABLE' END AS type_desc " +
+                "FROM main.sqlite_master m WHERE m.type IN ('table', 'view') AND m.name NOT LIKE '\\_\\_tds%' ESCAPE '\\' AND m.name NOT LIKE 'sqlite%' " +
+                "UNION ALL SELECT name, 1000000 + rowid, 1, type, CASE type WHEN 'P' THEN 'SQL_STORED_PROCEDURE' ELSE 'SQL_SCALAR_FUNCTION' END FROM main.__tds_modules WHERE type IN ('P', 'FN')",
+            $"sys_columns AS SELECT m.rowid AS object_id, p.name COLLATE NOCASE AS name, p.cid + 1 AS column_id, CASE WHEN p.\"notnull\" = 1 OR p.pk = 1 THEN 0 ELSE 1 END AS is_nullable {cols}",
+            "sys_databases AS " + string.Join(" UNION ALL ", dbs.Select((d, i) => $"SELECT '{d.Replace("'", "''")}' COLLATE NOCASE AS name, {i + 1} AS database_id")),
+        })
+            try { Exec("CREATE TEMP VIEW IF NOT EXISTS " + v); } catch (Exception e) { Console.Error.WriteLine("catalog view: " + e.Message); }
     }
 
     public string Attach(string name)

@@ -11,6 +11,7 @@ sealed class Translator : TSqlFragmentVisitor
     readonly Dictionary<int, List<Repl>> repls = new();
     readonly HashSet<Repl> active = new();
     public readonly Dictionary<int, TdsType> Hints = new();   // result column types known from the select list
+    public readonly HashSet<int> Unnamed = new();              // select-list expressions with no name (SQL Server sends "")
 
     sealed class Repl { public int Start, End; public Func<string> Gen; }
 
@@ -72,7 +73,7 @@ sealed class Translator : TSqlFragmentVisitor
             case TSqlTokenType.HexLiteral: return t.Text.Length <= 2 ? "X''" : "X'" + t.Text.Substring(2) + "'";
             case TSqlTokenType.Identifier:
                 if (t.Text.StartsWith("#")) return Quote(t.Text);
-                if (PrevSignificant(i) is int p && toks[p].TokenType == TSqlTokenType.Collate) return "NOCASE";
+                if (PrevSignificant(i) is int p && toks[p].TokenType == TSqlTokenType.Collate) return "TSQL";
                 return t.Text;
         }
         return t.Text;
@@ -103,6 +104,9 @@ sealed class Translator : TSqlFragmentVisitor
     {
         var name = n.BaseIdentifier.Value;
         if (name.StartsWith("#")) return Quote(name);
+        var sch = n.SchemaIdentifier?.Value;
+        if (sch != null && (sch.Equals("sys", StringComparison.OrdinalIgnoreCase) || sch.Equals("INFORMATION_SCHEMA", StringComparison.OrdinalIgnoreCase)))
+            return Quote(sch.ToLowerInvariant() + "_" + name.ToLowerInvariant()); // catalog views: TEMP views made by Session.CatalogViews
         var db = n.DatabaseIdentifier?.Value;
         if (string.IsNullOrEmpty(db) || db.Equals("tempdb", StringComparison.OrdinalIgnoreCase)) db = s.ContextCatalog;
         if (db != null && !db.Equals(s.Current, StringComparison.OrdinalIgnoreCase))
@@ -117,9 +121,21 @@ sealed class Translator : TSqlFragmentVisitor
         Add(node, () => TableName(node.SchemaObject) + (node.Alias != null ? " AS " + Quote(node.Alias.Value) : ""));
     }
 
+    public string SubstAlias;                              // MERGE source alias whose columns take the current row's values
+    public Dictionary<string, ScalarExpression> SubstRow;
+
+    public override void Visit(VariableTableReference node)
+        => Add(node, () => "temp." + Quote(node.Variable.Name.ToLowerInvariant()) + (node.Alias != null ? " AS " + Quote(node.Alias.Value) : ""));
+
     public override void Visit(ColumnReferenceExpression node)
     {
         var ids = node.MultiPartIdentifier?.Identifiers;
+        if (SubstAlias != null && ids != null && ids.Count == 2 && ids[0].Value.Equals(SubstAlias, StringComparison.OrdinalIgnoreCase))
+        {
+            var col = ids[1].Value;
+            Add(node, () => SubstRow != null && SubstRow.TryGetValue(col, out var e) ? "(" + Render(e) + ")" : "NULL");
+            return;
+        }
         if (ids != null && ids.Count >= 3)
             Add(node, () => Quote(ids[ids.Count - 2].Value) + "." + Quote(ids[ids.Count - 1].Value));
     }
@@ -358,6 +374,7 @@ sealed class Translator : TSqlFragmentVisitor
         {
             if (el is not SelectScalarExpression se) return;
             var t = HintOf(se.Expression, scope);
+            if (se.ColumnName == null && se.Expression is not ColumnReferenceExpression) Unnamed.Add(i);
             if (t != null) Hints[i] = t;
             i++;
         }
@@ -468,7 +485,7 @@ sealed class Translator : TSqlFragmentVisitor
             }
             if (c.DefaultConstraint != null) sb.Append(" DEFAULT (" + Render(c.DefaultConstraint.Expression) + ")");
             var tt = TdsType.FromDecl(decl);
-            if (cn != identity && (tt == null || tt.Kind is Kind.NVarChar or Kind.Guid)) sb.Append(" COLLATE NOCASE");
+            if (cn != identity && (tt == null || tt.Kind is Kind.NVarChar or Kind.Guid)) sb.Append(" COLLATE TSQL");
             parts.Add(sb.ToString());
         }
         if (pkCols.Count > 1 || (pkCols.Count == 1 && identity != null && pkCols[0] != identity))
@@ -487,7 +504,7 @@ sealed class Translator : TSqlFragmentVisitor
         var sb = new StringBuilder(Quote(c.ColumnIdentifier.Value) + " " + decl);
         if (c.DefaultConstraint != null) sb.Append(" DEFAULT (" + Render(c.DefaultConstraint.Expression) + ")");
         var tt = TdsType.FromDecl(decl);
-        if (tt == null || tt.Kind is Kind.NVarChar or Kind.Guid) sb.Append(" COLLATE NOCASE");
+        if (tt == null || tt.Kind is Kind.NVarChar or Kind.Guid) sb.Append(" COLLATE TSQL");
         return sb.ToString();
     }
 

@@ -2,6 +2,7 @@
 // Start:  mono Web.exe SERVICE=PORT [SERVICE=PORT ...]     e.g.  mono Web.exe token=5080
 // Services:
 //   token  the portal's token service and login page (004_RalroVex), TokenService.cs
+//   smtp   an SMTP sink: each message is kept in smtp/N.eml under the current folder (005), SmtpService.cs
 // It runs until it is stopped (Ctrl+C).
 using System;
 using System.Threading;
@@ -29,9 +30,10 @@ namespace Stubs.Web
                 switch (p[0].ToLowerInvariant())
                 {
                     case "token": new TokenService().Start(port); break;
+                    case "smtp": new SmtpService().Start(port); break;
                     default: Console.Error.WriteLine("unknown service: " + p[0]); return 2;
                 }
-                Console.WriteLine(p[0] + " service on http://127.0.0.1:" + port + "/");
+                Console.WriteLine(p[0] + " service on 127.0.0.1:" + port);
             }
             Thread.Sleep(Timeout.Infinite);
             return 0;

@@ -40,6 +40,7 @@ namespace C1.Win.C1Document
     public abstract class C1DocumentSource : Component
     {
         public abstract PrintDocument CreatePrintDocument();
+        public abstract System.Collections.Generic.List<Image> RenderPages();
     }
 }
 
@@ -152,54 +153,79 @@ namespace C1.Win.FlexReport
             return title ?? Convert.ToString(Parameters.FindByName("Title")?.Value, Culture) ?? ReportName;
         }
 
-        public override PrintDocument CreatePrintDocument()
+        List<ReportField> cols; Font font, bold, big; Image logo;
+
+        void Prepare()
         {
             if (data == null) Render();
-            var cols = fields.Count > 0 ? fields.Where(f => data.Columns.Contains(f.Name)).ToList()
+            cols = fields.Count > 0 ? fields.Where(f => data.Columns.Contains(f.Name)).ToList()
                 : data.Columns.Cast<DataColumn>().Select(c => new ReportField { Name = c.ColumnName, Caption = c.ColumnName, Align = IsNumeric(c.DataType) ? StringAlignment.Far : StringAlignment.Near }).ToList();
+            font = new Font("Arial", 8f); bold = new Font("Arial", 8f, FontStyle.Bold); big = new Font("Arial", 12f, FontStyle.Bold);
+            var imgPath = Convert.ToString(Parameters.FindByName("ImagePath")?.Value);
+            logo = null;
+            try { if (!string.IsNullOrEmpty(imgPath) && File.Exists(imgPath)) logo = Image.FromFile(imgPath); } catch { }
+        }
+
+        public override PrintDocument CreatePrintDocument()
+        {
+            Prepare();
             var doc = new PrintDocument { DocumentName = ReportName };
             int next = 0, page = 0;
-            var font = new Font("Arial", 8f); var bold = new Font("Arial", 8f, FontStyle.Bold); var big = new Font("Arial", 12f, FontStyle.Bold);
-            var imgPath = Convert.ToString(Parameters.FindByName("ImagePath")?.Value);
-            Image logo = null;
-            try { if (!string.IsNullOrEmpty(imgPath) && File.Exists(imgPath)) logo = Image.FromFile(imgPath); } catch { }
             doc.BeginPrint += (s, e) => { next = 0; page = 0; };
-            doc.PrintPage += (s, e) =>
-            {
-                var g = e.Graphics; var m = e.MarginBounds; float y = m.Top; page++;
-                if (logo != null) { g.DrawImage(logo, m.Left, y, Math.Min(logo.Width, 200), Math.Min(logo.Height, 60)); y += Math.Min(logo.Height, 60) + 4; }
-                g.DrawString(HeaderText(), big, Brushes.Black, m.Left, y); y += big.GetHeight(g) + 2;
-                foreach (var p in Parameters.Where(p => !string.Equals(p.Name, "Title", StringComparison.OrdinalIgnoreCase) && !string.Equals(p.Name, "ImagePath", StringComparison.OrdinalIgnoreCase) && !string.IsNullOrEmpty(Convert.ToString(p.Value))))
-                { g.DrawString(Convert.ToString(p.Value, Culture), font, Brushes.Black, m.Left, y); y += font.GetHeight(g); }
-                y += 6;
-                float total = cols.Sum(c => c.Width > 0 ? c.Width : 0); int auto = cols.Count(c => c.Width <= 0);
-                float autoW = auto == 0 ? 0 : Math.Max(30, (m.Width - total) / auto);
-                var widths = cols.Select(c => c.Width > 0 ? c.Width : autoW).ToList();
-                float scale = widths.Sum() > m.Width ? m.Width / widths.Sum() : 1;
-                float lh = font.GetHeight(g) + 3;
-                void Row(Func<int, string> text, Font f)
-                {
-                    float x = m.Left;
-                    for (int i = 0; i < cols.Count; i++)
-                    {
-                        var w = widths[i] * scale;
-                        using (var sf = new StringFormat { Alignment = cols[i].Align, Trimming = StringTrimming.EllipsisCharacter, FormatFlags = StringFormatFlags.NoWrap })
-                            g.DrawString(text(i), f, Brushes.Black, new RectangleF(x, y, w - 2, lh), sf);
-                        x += w;
-                    }
-                    y += lh;
-                }
-                Row(i => cols[i].Caption, bold);
-                g.DrawLine(Pens.Black, m.Left, y - 1, m.Right, y - 1);
-                while (next < data.Rows.Count && y + lh < m.Bottom - lh)
-                {
-                    var r = data.Rows[next++];
-                    Row(i => Format(r[cols[i].Name], cols[i].Format), font);
-                }
-                g.DrawString(string.Format(Culture, "{0:d}    Pag. {1}", DateTime.Now, page), font, Brushes.Black, m.Left, m.Bottom - lh + 4);
-                e.HasMorePages = next < data.Rows.Count;
-            };
+            doc.PrintPage += (s, e) => { e.HasMorePages = DrawPage(e.Graphics, e.MarginBounds, ref next, ++page); };
             return doc;
+        }
+
+        /// <summary>Draws one page (header, parameters, column headings, rows from next on); true while rows remain.</summary>
+        bool DrawPage(Graphics g, Rectangle m, ref int next, int page)
+        {
+                                if (m.Width < 100 || m.Height < 200) m = new Rectangle(50, 50, 727, 1069); // no printer: an A4 page
+            float y = m.Top; int first = next;
+            if (logo != null) { g.DrawImage(logo, m.Left, y, Math.Min(logo.Width, 200), Math.Min(logo.Height, 60)); y += Math.Min(logo.Height, 60) + 4; }
+            g.DrawString(HeaderText(), big, Brushes.Black, m.Left, y); y += big.GetHeight(g) + 2;
+            foreach (var p in Parameters.Where(p => !string.Equals(p.Name, "Title", StringComparison.OrdinalIgnoreCase) && !string.Equals(p.Name, "ImagePath", StringComparison.OrdinalIgnoreCase) && !string.IsNullOrEmpty(Convert.ToString(p.Value))))
+            { g.DrawString(Convert.ToString(p.Value, Culture), font, Brushes.Black, m.Left, y); y += font.GetHeight(g); }
+            y += 6;
+            float total = cols.Sum(c => c.Width > 0 ? c.Width : 0); int auto = cols.Count(c => c.Width <= 0);
+            float autoW = auto == 0 ? 0 : Math.Max(30, (m.Width - total) / auto);
+            var widths = cols.Select(c => c.Width > 0 ? c.Width : autoW).ToList();
+            float scale = widths.Sum() > m.Width ? m.Width / widths.Sum() : 1;
+            float lh = font.GetHeight(g) + 3;
+            void Row(Func<int, string> text, Font f)
+            {
+                float x = m.Left;
+                for (int i = 0; i < cols.Count; i++)
+                {
+                    var w = widths[i] * scale;
+                    using (var sf = new StringFormat { Alignment = cols[i].Align, Trimming = StringTrimming.EllipsisCharacter, FormatFlags = StringFormatFlags.NoWrap })
+                        g.DrawString(text(i), f, Brushes.Black, new RectangleF(x, y, w - 2, lh), sf);
+                    x += w;
+                }
+                y += lh;
+            }
+            Row(i => cols[i].Caption, bold);
+            g.DrawLine(Pens.Black, m.Left, y - 1, m.Right, y - 1);
+            while (next < data.Rows.Count && (next == first || y + lh < m.Bottom - lh))
+            {
+                var r = data.Rows[next++];
+                Row(i => Format(r[cols[i].Name], cols[i].Format), font);
+            }
+            g.DrawString(string.Format(Culture, "{0:d}    Pag. {1}", DateTime.Now, page), font, Brushes.Black, m.Left, m.Bottom - lh + 4);
+            return next < data.Rows.Count;
+        }
+
+        /// <summary>The pages as images (A4 at 100 dpi), for the viewer.</summary>
+        public override List<Image> RenderPages()
+        {
+            Prepare();
+            var pages = new List<Image>(); int next = 0, page = 0; bool more;
+            do
+            {
+                var bmp = new Bitmap(827, 1169);
+                using (var g = Graphics.FromImage(bmp)) { g.Clear(Color.White); more = DrawPage(g, new Rectangle(50, 50, 727, 1069), ref next, ++page); }
+                pages.Add(bmp);
+            } while (more);
+            return pages;
         }
 
         string Format(object v, string fmt)
@@ -220,22 +246,20 @@ namespace C1.Win.FlexViewer
     public class ParameterElement { public bool Visible { get; set; } = true; }
     public class RibbonElements { public ParameterElement Parameters { get; } = new ParameterElement(); }
 
-    /// <summary>Viewer of a document source: print preview with Print, zoom and page buttons.</summary>
+    /// <summary>Viewer of a document source: its pages one under the other, with Print and zoom buttons.</summary>
     public class C1FlexViewer : UserControl, ISupportInitialize
     {
-        readonly PrintPreviewControl preview = new PrintPreviewControl { Dock = DockStyle.Fill, Zoom = 1.0, UseAntiAlias = true };
+        readonly FlowLayoutPanel pages = new FlowLayoutPanel { Dock = DockStyle.Fill, AutoScroll = true, FlowDirection = FlowDirection.TopDown, WrapContents = false, BackColor = SystemColors.AppWorkspace };
         readonly ToolStrip bar = new ToolStrip { Dock = DockStyle.Top, GripStyle = ToolStripGripStyle.Hidden };
-        object source;
+        object source; double zoom = 1.0;
 
         public C1FlexViewer()
         {
             bar.Items.Add(new ToolStripButton("Stampa", null, (s, e) => PrintDocument()));
             bar.Items.Add(new ToolStripSeparator());
-            bar.Items.Add(new ToolStripButton("Zoom +", null, (s, e) => preview.Zoom = Math.Min(preview.Zoom * 1.25, 5)));
-            bar.Items.Add(new ToolStripButton("Zoom -", null, (s, e) => preview.Zoom = Math.Max(preview.Zoom / 1.25, 0.2)));
-            bar.Items.Add(new ToolStripButton("<", null, (s, e) => preview.StartPage = Math.Max(0, preview.StartPage - 1)));
-            bar.Items.Add(new ToolStripButton(">", null, (s, e) => preview.StartPage = preview.StartPage + 1));
-            Controls.Add(preview);
+            bar.Items.Add(new ToolStripButton("Zoom +", null, (s, e) => SetZoom(zoom * 1.25)));
+            bar.Items.Add(new ToolStripButton("Zoom -", null, (s, e) => SetZoom(zoom / 1.25)));
+            Controls.Add(pages);
             Controls.Add(bar);
         }
 
@@ -247,16 +271,28 @@ namespace C1.Win.FlexViewer
             set
             {
                 source = value;
-                preview.Document = (value as C1.Win.C1Document.C1DocumentSource)?.CreatePrintDocument();
-                preview.InvalidatePreview();
+                foreach (Control c in pages.Controls.Cast<Control>().ToList()) c.Dispose();
+                pages.Controls.Clear();
+                if (value is C1.Win.C1Document.C1DocumentSource doc)
+                    foreach (var img in doc.RenderPages())
+                        pages.Controls.Add(new PictureBox { Image = img, SizeMode = PictureBoxSizeMode.Zoom, Size = Scale(img.Size), Margin = new Padding(8) });
             }
         }
 
+        Size Scale(Size s) => new Size((int)(s.Width * zoom), (int)(s.Height * zoom));
+        void SetZoom(double z) { zoom = Math.Max(0.2, Math.Min(z, 5)); foreach (PictureBox p in pages.Controls) p.Size = Scale(p.Image.Size); }
+
+        /// <summary>Prints the document on the printer chosen in the print dialog.</summary>
         public void PrintDocument()
         {
-            if (preview.Document == null) return;
-            using (var dlg = new PrintDialog { Document = preview.Document, UseEXDialog = true })
-                if (dlg.ShowDialog(this) == DialogResult.OK) preview.Document.Print();
+            if (!(source is C1.Win.C1Document.C1DocumentSource doc)) return;
+            try
+            {
+                var pd = doc.CreatePrintDocument();
+                using (var dlg = new PrintDialog { Document = pd, UseEXDialog = true })
+                    if (dlg.ShowDialog(this) == DialogResult.OK) pd.Print();
+            }
+            catch (InvalidPrinterException ex) { MessageBox.Show(this, ex.Message, Text, MessageBoxButtons.OK, MessageBoxIcon.Exclamation); }
         }
 
         public void BeginInit() { }

@@ -29,8 +29,10 @@ namespace C1.Win.Input
         All = 15
     }
 
-    public class C1Button : C1.Framework.XViewLight
+    public class C1Button : C1.Framework.XViewLight, ISupportInitialize
     {
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
         public C1Button() { UseVisualStyleBackColor = true; }
         public object VisualStyle { get; set; }
         public bool VisualStyleBaseStyle { get; set; }
@@ -38,8 +40,10 @@ namespace C1.Win.Input
 
     /// <summary>Text box holding a typed Value (DataType) shown with a display format and bound through
     /// DataSource/DataMember to the Value.</summary>
-    public class C1TextBox : TextBox
+    public class C1TextBox : TextBox, ISupportInitialize
     {
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
         object dataSource; string dataMember = "";
         Type dataType = typeof(string);
         bool settingText;
@@ -217,8 +221,10 @@ namespace C1.Win.Input
 
     /// <summary>Combo box whose items come from ItemsDataSource (ItemsDisplayMember/ItemsValueMember) and whose
     /// Value can be bound through DataSource/DataMember.</summary>
-    public class C1ComboBox : ComboBox
+    public class C1ComboBox : ComboBox, ISupportInitialize
     {
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
         object dataSource; string dataMember = "";
         readonly Dictionary<object, string> renamed = new Dictionary<object, string>();
 

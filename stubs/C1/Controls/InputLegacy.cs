@@ -21,8 +21,10 @@ namespace C1.Win.C1Input
 
     public class C1PictureBox : PictureBox { }
 
-    public class C1CheckBox : CheckBox
+    public class C1CheckBox : CheckBox, ISupportInitialize
     {
+        void ISupportInitialize.BeginInit() { }
+        void ISupportInitialize.EndInit() { }
         public C1CheckBox() { CheckedChanged += (s, e) => ValueChanged?.Invoke(this, e); }
         /// <summary>The check state as a Boolean value (DBNull when indeterminate).</summary>
         [Bindable(true)]

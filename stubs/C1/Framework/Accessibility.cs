@@ -76,3 +76,15 @@ namespace C1.Framework.Accessibility
         public override AccessibleObject GetChild(int index) => Elements()?[index].AccessibleObject;
     }
 }
+
+namespace C1.Win.C1SuperTooltip
+{
+    /// <summary>A hyperlink in a super tooltip was clicked.</summary>
+    public class C1SuperLabelLinkClickedEventArgs : EventArgs
+    {
+        public C1SuperLabelLinkClickedEventArgs(string hRef) { HRef = hRef; }
+        public string HRef { get; }
+    }
+
+    public delegate void C1SuperLabelLinkClickedEventHandler(object sender, C1SuperLabelLinkClickedEventArgs e);
+}

@@ -74,7 +74,7 @@ namespace C1.Framework
             if ((flags & ElementFlags.Focusable) != 0) Focusable = value;
         }
 
-        public bool IsEnabled => Enabled;
+        public virtual bool IsEnabled => Enabled;
 
         public bool IsHot { get; protected set; }
         public bool IsPressed { get; set; }
@@ -142,7 +142,7 @@ namespace C1.Framework
             Invalidate();
         }
 
-        public void OnClick() => OnClick(EventArgs.Empty);
+        public virtual void OnClick() => OnClick(EventArgs.Empty);
 
         public virtual void SetDirty(bool parents)
         {

@@ -67,9 +67,6 @@ namespace C1.Win.Input
     /// <summary>Why a text could not become a value.</summary>
     public enum ErrorReason { None, Parsing, PreValidation, PostValidation, DataType }
 
-    /// <summary>Whether the text of a drop-down editor can be typed.</summary>
-    public enum DropDownStyle { Default, DropDownList }
-
     public class UpDownButtonClickEventArgs : EventArgs
     {
         public UpDownButtonClickEventArgs(int delta) { Delta = delta; }
@@ -115,7 +112,7 @@ namespace C1.Win.Input
     }
 
     /// <summary>The base drop-down editor: a view with a text editor and buttons, a typed Value and a drop-down.</summary>
-    public class C1DropDownEditorBase : C1DropDownControlBase
+    public class C1DropDownEditorBase : C1DropDownControlBase, ISupportInitialize
     {
         private DropDownEditorViewBase _view;
         private InputTextEditor _editor;
@@ -155,6 +152,15 @@ namespace C1.Win.Input
 
         public event EventHandler ValueChanged;
         protected virtual void OnValueChanged(EventArgs e) => ValueChanged?.Invoke(this, e);
+
+        /// <summary>Between BeginInit and EndInit (designer code) the text is not reformatted.</summary>
+        public void BeginInit() { if (_editor != null) _editor.SetInitialization(true); }
+        public void EndInit()
+        {
+            if (_editor == null) return;
+            _editor.SetInitialization(false);
+            _editor.UpdateText();
+        }
 
         /// <summary>The value: a value of DataType, or DBNull when empty.</summary>
         [Bindable(true)]
@@ -415,6 +421,29 @@ namespace C1.Win.Input.Base.Views
         public bool Custom { get; set; }
     }
 
+    /// <summary>A small button that draws a scroll arrow (up/down and drop-down buttons of an editor).</summary>
+    internal class ArrowButton : Control
+    {
+        private readonly ScrollButton _kind;
+        private bool _pressed;
+
+        public ArrowButton(ScrollButton kind)
+        {
+            _kind = kind;
+            TabStop = false;
+            SetStyle(ControlStyles.Selectable, false);
+            SetStyle(ControlStyles.AllPaintingInWmPaint | ControlStyles.OptimizedDoubleBuffer | ControlStyles.ResizeRedraw | ControlStyles.UserPaint, true);
+        }
+
+        protected override void OnPaint(PaintEventArgs e)
+        {
+            ControlPaint.DrawScrollButton(e.Graphics, ClientRectangle, _kind, _pressed ? ButtonState.Pushed : ButtonState.Flat);
+        }
+
+        protected override void OnMouseDown(MouseEventArgs e) { base.OnMouseDown(e); _pressed = true; Invalidate(); }
+        protected override void OnMouseUp(MouseEventArgs e) { base.OnMouseUp(e); _pressed = false; Invalidate(); }
+    }
+
     /// <summary>The part of a view that edits the text.</summary>
     public interface IInputEditorElement
     {
@@ -468,18 +497,19 @@ namespace C1.Win.Input.Base.Views
             int x = 0;
             if (Buttons.UpDown)
             {
-                var up = new Button { Text = "▲", Width = 16, Dock = DockStyle.Top, Height = 10, FlatStyle = FlatStyle.Flat, TabStop = false };
-                var down = new Button { Text = "▼", Width = 16, Dock = DockStyle.Bottom, Height = 10, FlatStyle = FlatStyle.Flat, TabStop = false };
+                var up = new ArrowButton(ScrollButton.Up) { Dock = DockStyle.Top, Height = 10 };
+                var down = new ArrowButton(ScrollButton.Down) { Dock = DockStyle.Fill };
                 up.Click += (s, e) => owner.RaiseUpDown(1);
                 down.Click += (s, e) => owner.RaiseUpDown(-1);
                 var pair = new Panel { Width = 16, Dock = DockStyle.Right };
-                pair.Controls.Add(up); pair.Controls.Add(down);
+                pair.Controls.Add(down); pair.Controls.Add(up);
+                pair.Resize += (s, e) => up.Height = pair.Height / 2;
                 _buttons.Controls.Add(pair);
                 x += 16;
             }
             if (Buttons.DropDown)
             {
-                var drop = new Button { Text = "▾", Width = 16, Dock = DockStyle.Right, FlatStyle = FlatStyle.Flat, TabStop = false };
+                var drop = new ArrowButton(ScrollButton.Down) { Width = 16, Dock = DockStyle.Right };
                 drop.Click += (s, e) => owner.DroppedDown = !owner.DroppedDown;
                 _buttons.Controls.Add(drop);
                 x += 16;

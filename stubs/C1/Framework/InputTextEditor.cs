@@ -38,8 +38,12 @@ namespace C1.Win.Input.Base.Editors
         /// <summary>True while the text is being changed by the editor itself rather than by typing.</summary>
         protected bool InternalTextChanging { get; set; }
 
-        /// <summary>True while the control is being initialized (never, once created).</summary>
-        protected bool Initialization => false;
+        private bool _initializing;
+
+        /// <summary>True between BeginInit and EndInit of the owning control.</summary>
+        protected bool Initialization => _initializing;
+
+        internal void SetInitialization(bool value) => _initializing = value;
 
         /// <summary>True between StartEditing and StopEditing.</summary>
         public bool EditMode => _editMode;

@@ -20,8 +20,8 @@ namespace C1.Framework
 
         Control IHostedControl.HostControl => this;
 
-        public BorderStyle BorderStyle { get; set; } = BorderStyle.None;
-        public ScrollBars ScrollBars { get; set; } = ScrollBars.None;
+        public virtual BorderStyle BorderStyle { get; set; } = BorderStyle.None;
+        public virtual ScrollBars ScrollBars { get; set; } = ScrollBars.None;
         public TextRenderingHint TextRenderingHint { get; set; } = TextRenderingHint.SystemDefault;
 
         /// <summary>The root element shown by this view.</summary>

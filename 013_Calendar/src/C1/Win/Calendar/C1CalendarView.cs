@@ -37,7 +37,7 @@ namespace C1.Win.Calendar
             _context.PropertyChanged += (s, e) =>
             {
                 if (e.PropertyName == "CurrentMonth" || e.PropertyName == "CalendarDimensions")
-                    OnDisplayRangeChanged(new DateRangeEventArgs(_context.FirstRowInView.Date, DateUtilities.GetRowEnd(_context.LastRowInView.Date)));
+                    OnDisplayRangeChanged(new DateRangeEventArgs(_context.FirstRowInView.Date, _context.AddMonths(_context.LastRowInView.Date, 1).AddDays(-1)));
             };
             _view.MouseDown += (s, e) => OnMouseDown(e);
             _view.MouseUp += OnViewMouseUp;

@@ -382,11 +382,11 @@ namespace C1.Win.Calendar
 
         private DateTime FirstMonth => NormalizeMonth(AddMonths(_currentMonth, -_offset));
 
-        /// <summary>The first week row of the first month shown.</summary>
-        public CalendarDay FirstRowInView => new CalendarDay(RowStart(FirstMonth), true, false);
+        /// <summary>The first month shown (its first day).</summary>
+        public CalendarDay FirstRowInView => new CalendarDay(FirstMonth, true, false);
 
-        /// <summary>The first week row of the last month shown.</summary>
-        public CalendarDay LastRowInView => new CalendarDay(RowStart(NormalizeMonth(AddMonths(FirstMonth, Math.Max(1, VisibleMonthCount) - 1))), true, false);
+        /// <summary>The last month shown (its first day).</summary>
+        public CalendarDay LastRowInView => new CalendarDay(NormalizeMonth(AddMonths(FirstMonth, Math.Max(1, VisibleMonthCount) - 1)), true, false);
 
         public bool InRange(DateTime d) => d.Date >= MinDate.Date && d.Date <= MaxDate.Date;
 
@@ -438,7 +438,7 @@ namespace C1.Win.Calendar
                 for (int c = 0; c < 7; c++, d = d.AddDays(1))
                 {
                     bool inMonth = cal.GetMonth(d) == month;
-                    var day = new CalendarDay(d, inMonth || r < 6, !inMonth);
+                    var day = new CalendarDay(d, true, !inMonth);
                     day.IsWeekend = !_workDays.IsWorkDay(d.DayOfWeek);
                     Selection.Fill(day);
                     days[c] = day;

@@ -29,7 +29,7 @@ namespace C1.Win.MellaRa
 	 ToolboxBitmap(typeof(C1StatusBar), "C1StatusBar.png"),
 	 C1Description("C1StatusBar", "Used with MellaRa control to display various types of status information in a classic ribbon-style status bar."),
 	 LicenseProvider(),
-	 Designer(typeof(Ds.C1StatusBarDesigner)),
+	 Designer("C1.Win.MellaRa.Design.C1StatusBarDesigner"),
 	 System.Runtime.InteropServices.ClassInterface(System.Runtime.InteropServices.ClassInterfaceType.AutoDispatch),
 	 System.Runtime.InteropServices.ComVisible(true)]
 	public class C1StatusBar : XView, IRibbonHostView, RibbonHost, IRibbonElement, ISupportInitialize, IC1ThemeControl

@@ -611,7 +611,7 @@ namespace C1.Win.MellaRa
 
         [Localization.C1Category("Behavior")]
         [Localization.C1Description("RibbonContextualTabGroup.ToolTip", "Gets or sets the ToolTip string.")]
-        [Editor(typeof(ToolTipEditor), typeof(UITypeEditor))]
+        [Editor("C1.Win.MellaRa.Design.ToolTipEditor", typeof(UITypeEditor))]
         [DefaultValue("")]
         [Localizable(true)]
         public string ToolTip

@@ -973,7 +973,7 @@ namespace C1.Win.MellaRa
         /// </value>
         [Localization.C1Category("Behavior")]
         [Localization.C1Description("RibbonGroup.LauncherToolTip", "Specifies the tooltip string for the dialog launcher button.")]
-        [System.ComponentModel.Editor(typeof(C1.Win.MellaRa.Design.ToolTipEditor), typeof(System.Drawing.Design.UITypeEditor))]
+        [System.ComponentModel.Editor("C1.Win.MellaRa.Design.ToolTipEditor", typeof(System.Drawing.Design.UITypeEditor))]
         [System.ComponentModel.DefaultValue("")]
         [System.ComponentModel.Localizable(true)]
         public string LauncherToolTip
@@ -999,7 +999,7 @@ namespace C1.Win.MellaRa
         /// </remarks>
         [Localization.C1Category("Behavior")]
         [Localization.C1Description("RibbonGroup.GroupToolTip", "Specifies the tooltip string for the collapsed group button.")]
-        [System.ComponentModel.Editor(typeof(C1.Win.MellaRa.Design.ToolTipEditor), typeof(System.Drawing.Design.UITypeEditor))]
+        [System.ComponentModel.Editor("C1.Win.MellaRa.Design.ToolTipEditor", typeof(System.Drawing.Design.UITypeEditor))]
         [System.ComponentModel.DefaultValue("")]
         [System.ComponentModel.Localizable(true)]
         public string GroupToolTip
@@ -1414,7 +1414,7 @@ namespace C1.Win.MellaRa
         [Localization.C1Description("RibbonGroup.Image", "Gets or sets the small image (16 x 16) used when the group is collapsed.")]
         [System.ComponentModel.DefaultValue(null)]
         [System.ComponentModel.RefreshPropertiesAttribute(System.ComponentModel.RefreshProperties.Repaint)]
-        [System.ComponentModel.Editor(typeof(C1.Win.MellaRa.Design.SmallImageUITypeEditor), typeof(System.Drawing.Design.UITypeEditor))]
+        [System.ComponentModel.Editor("C1.Win.MellaRa.Design.SmallImageUITypeEditor", typeof(System.Drawing.Design.UITypeEditor))]
         public System.Drawing.Image Image
         {
             get { return _impl.Image;}

@@ -1330,7 +1330,7 @@ namespace C1.Win.MellaRa
         /// Gets or sets the small image of the item.
         /// </summary>
         [C1Category("Appearance"), DefaultValue(null)]
-        [Editor(typeof(SmallImageUITypeEditor), typeof(UITypeEditor))]
+        [Editor("C1.Win.MellaRa.Design.SmallImageUITypeEditor", typeof(UITypeEditor))]
         [C1Description("RibbonItem.SmallImage", "Gets or sets the small image.")]
         [RefreshProperties(RefreshProperties.Repaint)]
         public virtual Image SmallImage
@@ -1423,7 +1423,7 @@ namespace C1.Win.MellaRa
         /// Gets or sets the large image of the item.
         /// </summary>
         [C1Category("Appearance"), DefaultValue(null)]
-        [Editor(typeof(LargeImageUITypeEditor), typeof(UITypeEditor))]
+        [Editor("C1.Win.MellaRa.Design.LargeImageUITypeEditor", typeof(UITypeEditor))]
         [C1Description("RibbonItem.LargeImage", "Gets or sets the large image.")]
         [RefreshProperties(RefreshProperties.Repaint)]
         public virtual Image LargeImage
@@ -1552,7 +1552,7 @@ namespace C1.Win.MellaRa
         /// <summary>
         /// Gets or sets the tool tip string. 
         /// </summary>
-        [C1Category("Behavior"), Localizable(true), Editor(typeof(ToolTipEditor), typeof(UITypeEditor))]
+        [C1Category("Behavior"), Localizable(true), Editor("C1.Win.MellaRa.Design.ToolTipEditor", typeof(UITypeEditor))]
         [C1Description("RibbonItem.ToolTip", "Gets or sets the ToolTip string.")]
         public virtual string ToolTip
         {

@@ -295,7 +295,7 @@ namespace C1.Win.MellaRa
 		[C1Category("Behavior")]
 		[C1Description("RibbonQat.Items", "Gets the collection of items in the QAT.")]
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
-		[Editor(typeof(C1.Win.MellaRa.Design.QatItemsUITypeEditor), typeof(UITypeEditor))]
+		[Editor("C1.Win.MellaRa.Design.QatItemsUITypeEditor", typeof(UITypeEditor))]
 		public RibbonQatItemCollection Items => (RibbonQatItemCollection)this.ChildItems;
 
 
@@ -313,7 +313,7 @@ namespace C1.Win.MellaRa
 		[C1Category("Behavior")]
 		[C1Description("RibbonQat.MenuItems", "Gets the collection of items in the QAT menu.")]
 		[DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
-		[Editor(typeof(C1.Win.MellaRa.Design.QatMenuItemsUITypeEditor), typeof(UITypeEditor))]
+		[Editor("C1.Win.MellaRa.Design.QatMenuItemsUITypeEditor", typeof(UITypeEditor))]
 		public RibbonQatItemCollection MenuItems => this.menuItems;
 
 		/// <summary>

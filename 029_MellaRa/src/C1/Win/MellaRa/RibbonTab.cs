@@ -673,7 +673,7 @@ namespace C1.Win.MellaRa
 		C1Description("RibbonTab.Image", "The small image (16 x 16) that appears on the tab."),
 		C1Category("Appearance"),
 		RefreshProperties(RefreshProperties.Repaint),
-		Editor(typeof(SmallImageUITypeEditor), typeof(UITypeEditor)),
+		Editor("C1.Win.MellaRa.Design.SmallImageUITypeEditor", typeof(UITypeEditor)),
 		DefaultValue(null)
 		]
 		public Image Image
@@ -759,7 +759,7 @@ namespace C1.Win.MellaRa
 		C1Description("RibbonTab.ToolTip", "Gets or sets the ToolTip string."),
 		C1Category("Behavior"),
 		Localizable(true),
-		Editor(typeof(ToolTipEditor), typeof(UITypeEditor)),
+		Editor("C1.Win.MellaRa.Design.ToolTipEditor", typeof(UITypeEditor)),
 		DefaultValue("")
 		]
 		public string ToolTip

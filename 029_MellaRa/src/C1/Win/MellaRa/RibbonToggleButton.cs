@@ -190,7 +190,7 @@ namespace C1.Win.MellaRa
 		[C1Description("RibbonItem.SmallPressedImage", "Gets or sets the small image of pressed state.")]
 		[DefaultValue(null)]
 		[RefreshProperties(RefreshProperties.Repaint)]
-		[Editor(typeof(SmallPressedImageUITypeEditor), typeof(UITypeEditor))]
+		[Editor("C1.Win.MellaRa.Design.SmallPressedImageUITypeEditor", typeof(UITypeEditor))]
 		public Image SmallPressedImage
 		{
 			get
@@ -262,7 +262,7 @@ namespace C1.Win.MellaRa
 		[C1Description("RibbonItem.LargePressedImage", "Gets or sets the large image of pressed state.")]
 		[DefaultValue(null)]
 		[RefreshProperties(RefreshProperties.Repaint)]
-		[Editor(typeof(LargePressedImageUITypeEditor), typeof(UITypeEditor))]
+		[Editor("C1.Win.MellaRa.Design.LargePressedImageUITypeEditor", typeof(UITypeEditor))]
 		public Image LargePressedImage
 		{
 			get

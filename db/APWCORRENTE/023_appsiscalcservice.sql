@@ -1,0 +1,278 @@
+-- 023_AppSisCalcService: the archive tables the calculation worker reads and writes beyond those of 022: the calculation
+-- system (Z_SCaTe item headers, Z_SCaRi formula rows), the results (Z_TabRisultati), the category, job, monthly
+-- auxiliary and state tables, attendance and causes, sickness, family and the UniEMENS log. Columns from the
+-- worker's typed DataSets (AppEro, ZScaTe, AppEro2) and its SQL.
+CREATE TABLE Z_SCaTe (
+    [CodErogante] int NULL,
+    [Covo] smallint NULL,
+    [Devo] nvarchar(255) NULL,
+    [Tipo] nvarchar(255) NULL,
+    [INPS] nvarchar(255) NULL,
+    [IRPE] nvarchar(255) NULL,
+    [TFRA] nvarchar(255) NULL,
+    [D201] nvarchar(255) NULL,
+    [D202] nvarchar(255) NULL,
+    [D203] nvarchar(255) NULL,
+    [D204] nvarchar(255) NULL,
+    [D205] nvarchar(255) NULL,
+    [D206] nvarchar(255) NULL,
+    [D207] nvarchar(255) NULL,
+    [D208] nvarchar(255) NULL,
+    [D209] nvarchar(255) NULL,
+    [D210] nvarchar(255) NULL,
+    [Qual] int NULL,
+    [Inib] int NULL,
+    [Stdc] bit NULL,
+    [Prot] bit NULL,
+    [STCe] bit NULL,
+    [STBo] bit NULL,
+    [Modificata] datetime NULL,
+    [Utente] nvarchar(255) NULL,
+    [T_Modifica] tinyint NULL,
+    [Origine] smallint NULL,
+    [Protezione] nvarchar(255) NULL,
+    [Annotazioni] nvarchar(255) NULL,
+    [Istruzioni] nvarchar(255) NULL,
+    [NoSum] bit NULL,
+    [Totalizzatori] nvarchar(10) NULL
+)
+GO
+CREATE TABLE Z_SCaRi (
+    [CodErogante] int NULL,
+    [CoVo] smallint NULL,
+    [NuRi] smallint NULL,
+    [DePa] nvarchar(255) NULL,
+    [Dein] nvarchar(255) NULL,
+    [OpP1] nvarchar(255) NULL,
+    [OpI1] nvarchar(255) NULL,
+    [OpP2] nvarchar(255) NULL,
+    [OpI2] nvarchar(255) NULL,
+    [Istr] nvarchar(255) NULL,
+    [Oper] nvarchar(255) NULL
+)
+GO
+CREATE TABLE Z_TabRisultati (
+    [CodErogante] int NULL,
+    [CodDipendente] int NULL,
+    [Voce] smallint NULL,
+    [Tipo] nvarchar(255) NULL,
+    [Desc] nvarchar(255) NULL,
+    [RV] decimal(18,4) NULL,
+    [InIr] nvarchar(255) NULL,
+    [ST0] decimal(18,4) NULL,
+    [ST1] decimal(18,4) NULL,
+    [ST2] decimal(18,4) NULL,
+    [ST3] decimal(18,4) NULL,
+    [ST4] decimal(18,4) NULL,
+    [STCe] bit NULL,
+    [STBo] bit NULL,
+    [ST5] nvarchar(255) NULL
+)
+GO
+CREATE TABLE Z_TabCatDati (
+    [CodErogante] int NULL,
+    [Qudi] nvarchar(255) NULL,
+    [Lidi] nvarchar(255) NULL,
+    [Deta] smallint NULL,
+    [Aeta] smallint NULL,
+    [Danz] smallint NULL,
+    [Aanz] smallint NULL,
+    [IM01] decimal(18,4) NULL,
+    [IM02] decimal(18,4) NULL,
+    [IM03] decimal(18,4) NULL,
+    [IM04] decimal(18,4) NULL,
+    [IM05] decimal(18,4) NULL,
+    [IM06] decimal(18,4) NULL,
+    [IM07] decimal(18,4) NULL,
+    [IM08] decimal(18,4) NULL,
+    [IM09] decimal(18,4) NULL,
+    [IM10] decimal(18,4) NULL,
+    [IM11] decimal(18,4) NULL,
+    [IM12] decimal(18,4) NULL,
+    [IM13] decimal(18,4) NULL,
+    [IM14] decimal(18,4) NULL,
+    [IM15] decimal(18,4) NULL,
+    [IM16] decimal(18,4) NULL,
+    [IM17] decimal(18,4) NULL,
+    [IM18] decimal(18,4) NULL,
+    [IM19] decimal(18,4) NULL,
+    [IM20] decimal(18,4) NULL,
+    [IM21] decimal(18,4) NULL,
+    [IM22] decimal(18,4) NULL,
+    [IM23] decimal(18,4) NULL,
+    [IM24] decimal(18,4) NULL,
+    [IM25] decimal(18,4) NULL,
+    [IM26] decimal(18,4) NULL,
+    [IM27] decimal(18,4) NULL,
+    [IM28] decimal(18,4) NULL,
+    [IM29] decimal(18,4) NULL,
+    [IM30] decimal(18,4) NULL,
+    [IM31] decimal(18,4) NULL,
+    [IM32] decimal(18,4) NULL,
+    [IM33] decimal(18,4) NULL,
+    [IM34] decimal(18,4) NULL,
+    [IM35] decimal(18,4) NULL,
+    [IM36] decimal(18,4) NULL,
+    [IM37] decimal(18,4) NULL,
+    [IM38] decimal(18,4) NULL,
+    [IM39] decimal(18,4) NULL,
+    [IM40] decimal(18,4) NULL
+)
+GO
+CREATE TABLE Z_TabCatDes (
+    [CodErogante] int NULL,
+    [IDDeco] int NULL,
+    [Deco] nvarchar(255) NULL
+)
+GO
+CREATE TABLE Z_TabMansioni (
+    [CodErogante] int NULL,
+    [IDMans] int NULL,
+    [DeMa] nvarchar(255) NULL,
+    [CodEnpals] nvarchar(255) NULL,
+    [Livello] nvarchar(255) NULL,
+    [Minimo] real NULL,
+    [CodCont] nvarchar(255) NULL,
+    [DescENPALS] nvarchar(255) NULL,
+    [Categoria] nvarchar(255) NULL
+)
+GO
+CREATE TABLE Z_AusMeseDes (
+    [CodErogante] int NULL,
+    [IDDeco] int NULL,
+    [Deco] nvarchar(255) NULL
+)
+GO
+CREATE TABLE Z_ControlloStato (
+    [CodErogante] int NULL,
+    [F1] bit NULL,
+    [F2] bit NULL,
+    [F3] bit NULL,
+    [F4] bit NULL,
+    [F5] bit NULL,
+    [F6] bit NULL,
+    [F7] bit NULL,
+    [F8] bit NULL,
+    [F9] bit NULL,
+    [F10] bit NULL,
+    [F11] bit NULL,
+    [F12] bit NULL,
+    [F13] bit NULL,
+    [F14] bit NULL,
+    [F15] bit NULL,
+    [F16] bit NULL,
+    [F17] bit NULL,
+    [F18] bit NULL,
+    [LibMat] nvarchar(255) NULL,
+    [F19] bit NULL
+)
+GO
+CREATE TABLE P_GesPresenzeLU (
+    [CodErogante] int NULL,
+    [Peri] nvarchar(255) NULL,
+    [CodDipendente] int NULL,
+    [Codi] int NULL,
+    [tVmor] real NULL,
+    [tVmgg] real NULL,
+    [g01] nvarchar(255) NULL,
+    [g02] nvarchar(255) NULL,
+    [g03] nvarchar(255) NULL,
+    [g04] nvarchar(255) NULL,
+    [g05] nvarchar(255) NULL,
+    [g06] nvarchar(255) NULL,
+    [g07] nvarchar(255) NULL,
+    [g08] nvarchar(255) NULL,
+    [g09] nvarchar(255) NULL,
+    [g10] nvarchar(255) NULL,
+    [g11] nvarchar(255) NULL,
+    [g12] nvarchar(255) NULL,
+    [g13] nvarchar(255) NULL,
+    [g14] nvarchar(255) NULL,
+    [g15] nvarchar(255) NULL,
+    [g16] nvarchar(255) NULL,
+    [g17] nvarchar(255) NULL,
+    [g18] nvarchar(255) NULL,
+    [g19] nvarchar(255) NULL,
+    [g20] nvarchar(255) NULL,
+    [g21] nvarchar(255) NULL,
+    [g22] nvarchar(255) NULL,
+    [g23] nvarchar(255) NULL,
+    [g24] nvarchar(255) NULL,
+    [g25] nvarchar(255) NULL,
+    [g26] nvarchar(255) NULL,
+    [g27] nvarchar(255) NULL,
+    [g28] nvarchar(255) NULL,
+    [g29] nvarchar(255) NULL,
+    [g30] nvarchar(255) NULL,
+    [g31] nvarchar(255) NULL,
+    [Cofi] nvarchar(255) NULL,
+    [Blocco] bit NULL,
+    [Descrizione] nvarchar(255) NULL
+)
+GO
+CREATE TABLE Z_TabPersonaliEx (
+    [CodErogante] int NULL,
+    [IDTab] int NULL,
+    [Riga] int NULL,
+    [Tito] nvarchar(255) NULL,
+    [Descri] nvarchar(255) NULL,
+    [DP] int NULL,
+    [Conto] nvarchar(255) NULL,
+    [DaAv] nvarchar(255) NULL,
+    [Tipo] int NULL,
+    [Preferito] bit NULL,
+    [Ordine] int NULL
+)
+GO
+CREATE TABLE Z_TabSerDati (
+    [CodErogante] int NOT NULL,
+    [IdRi] int NOT NULL,
+    [IDCo] int NOT NULL,
+    [Impo] decimal(18,4) NULL
+)
+GO
+CREATE TABLE Z_TabDate (
+    [CodErogante] int NOT NULL,
+    [Nuri] int NOT NULL,
+    [Data] nvarchar(10) NULL
+)
+GO
+CREATE TABLE Z_TabCIG (
+    [CodErogante] int NOT NULL,
+    [IDCig] int NOT NULL,
+    [Codice] nvarchar(20) NULL,
+    [Autorizzazione] nvarchar(50) NULL,
+    [DataAutorizzazione] nvarchar(10) NULL,
+    [DP] int NULL,
+    [NoTicket] int NULL,
+    [CIGCong] int NULL,
+    [CtrAdd] int NULL,
+    [PeriodoDal] nvarchar(10) NULL,
+    [PeriodoAl] nvarchar(10) NULL,
+    [CodCausUniEmens] nvarchar(10) NULL
+)
+GO
+-- The employee's address valid at a date (dd/MM/yyyy text): the latest Z_AnaIndirizzi row in force then.
+CREATE PROCEDURE RS_IndirizzoCorrente @CodErogante int, @CodDipendente int, @Data nvarchar(10)
+AS
+BEGIN
+    SELECT TOP 1 CodErogante, CodDipendente, Indd, Capd, Cmre AS Comune, Coco, Pvre AS Provincia,
+           0 AS IDreg, '' AS Regione, '' AS CodArea, Blocco, DataInizio, DataFine
+    FROM Z_AnaIndirizzi
+    WHERE CodErogante = @CodErogante AND CodDipendente = @CodDipendente
+      AND (DataInizio IS NULL OR DataInizio <= CONVERT(datetime, @Data, 103))
+      AND (DataFine IS NULL OR DataFine >= CONVERT(datetime, @Data, 103))
+    ORDER BY DataInizio DESC
+END
+GO
+CREATE TABLE Z_TabIRPEF (
+    [CodErogante] int NOT NULL,
+    [NuTa] int NOT NULL,
+    [Nuri] int NOT NULL,
+    [Scan] decimal(18,4) NULL,
+    [Scme] decimal(18,4) NULL,
+    [Iman] decimal(18,4) NULL,
+    [Imme] decimal(18,4) NULL,
+    [Perc] decimal(18,4) NULL
+)
+GO

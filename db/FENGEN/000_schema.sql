@@ -1,0 +1,2 @@
+-- Catalog FENGEN for the SQL Server stand-in (stubs/SqlServer): the general database that 025's
+-- RegistraEvento(Operazione, IDUtente, IDProdotto, Server, ...) writes its events to.

@@ -1,0 +1,133 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports APPArchiviazione
+Imports PdfSharpCore.Pdf
+Imports PdfSharpCore.Pdf.IO
+Imports TestSupport
+Imports Xunit
+
+' 005's public calls through the SQL Server stand-in (db/APWARCH1 D_Archiviazione, db/APWGEN A_TBConf).
+' Paths are written with backslashes by the library: the run needs MONO_IOMAP=all, as .ci/run sets.
+Public Class APPArchiviazioneTests
+
+    Private Shared Function NuovaCartella() As String
+        Dim d As String = Path.Combine(Path.GetTempPath(), "arch005-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(d)
+        Return d
+    End Function
+
+    Private Shared Function Leggi(ByVal cs As String, ByVal sql As String) As Object
+        Using cn As New SqlConnection(cs)
+            cn.Open()
+            Using cmd As New SqlCommand(sql, cn)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Private Shared Sub CreaPdf(ByVal nome As String)
+        Dim doc As New PdfDocument()
+        doc.AddPage()
+        doc.Save(nome)
+    End Sub
+
+    ' Without ArchPath the document goes into the Filearch column and comes back with the same bytes.
+    <Fact>
+    Public Sub SalvaDocumento_PoiEstraiFile_RestituisceGliStessiByte()
+        Dim cs As String = SqlStandIn.Shared.ConnectionString("APWARCH1")
+        Dim cartella As String = NuovaCartella()
+        Dim origine As String = Path.Combine(cartella, "cedolino.pdf")
+        Dim dati As Byte() = {37, 80, 68, 70, 0, 1, 2, 255}
+        File.WriteAllBytes(origine, dati)
+
+        clsArchiviazione.APPSalvaDocumento(cs, "ST1", origine, 5, 9, "03", "2024", "CE", True, "01234567890", False, "ROSSI SRL", "VERDI", "LUCA", "VRDLCU80A01H501U", "mario")
+
+        Dim id As Object = Leggi(cs, "SELECT MAX(ID) FROM D_Archiviazione WHERE CodErogante = 5 AND CodDipendente = 9")
+        Dim uscita As String = Path.Combine(cartella, "uscita")
+        Dim nome As String = clsArchiviazione.APPEstraiFile(cs, CStr(id), uscita, 2)
+
+        Assert.Equal("VRDLCU80A01H501U.pdf", nome)
+        Assert.Equal(dati, File.ReadAllBytes(Path.Combine(uscita, nome)))
+    End Sub
+
+    ' APPDeleteFile removes the rows of that employee, period and type only.
+    <Fact>
+    Public Sub DeleteFile_CancellaSoloIlDocumentoIndicato()
+        Dim cs As String = SqlStandIn.Shared.ConnectionString("APWARCH1")
+        Dim cartella As String = NuovaCartella()
+        Dim origine As String = Path.Combine(cartella, "cu.pdf")
+        File.WriteAllBytes(origine, {1, 2, 3})
+        clsArchiviazione.APPSalvaDocumento(cs, "ST2", origine, 6, 1, "12", "2023", "CUD", True)
+        clsArchiviazione.APPSalvaDocumento(cs, "ST2", origine, 6, 1, "12", "2023", "CE", True)
+
+        clsArchiviazione.APPDeleteFile(cs, "ST2", 6, 1, "202312", "CUD", True)
+
+        Assert.Equal(0, CInt(Leggi(cs, "SELECT COUNT(*) FROM D_Archiviazione WHERE CodErogante = 6 AND TipoDoc = 'CUD'")))
+        Assert.Equal(1, CInt(Leggi(cs, "SELECT COUNT(*) FROM D_Archiviazione WHERE CodErogante = 6 AND TipoDoc = 'CE'")))
+    End Sub
+
+    ' With ArchPath the file is kept on the share as ArchPath\PiCf\Cofi\AnnoMese\<GuidFile>; APPEstraiFileVela
+    ' names two CU documents of one tax code and year alike and merges the second into the first.
+    <Fact>
+    Public Sub ConArchPath_IlFileStaSullaCondivisione_EVelaUnisceLeCU()
+        Using sql As SqlStandIn = SqlStandIn.Start()
+            Dim cs As String = sql.ConnectionString("APWARCH1")
+            Dim condivisione As String = NuovaCartella()
+            Using cn As New SqlConnection(sql.ConnectionString("APWGEN"))
+                cn.Open()
+                Using cmd As New SqlCommand("INSERT INTO A_TBConf (Chiave, Valore, IDUtente) VALUES ('ArchPath', @v, 0)", cn)
+                    cmd.Parameters.AddWithValue("@v", condivisione)
+                    cmd.ExecuteNonQuery()
+                End Using
+            End Using
+            Dim cartella As String = NuovaCartella()
+            Dim origine As String = Path.Combine(cartella, "cu.pdf")
+            CreaPdf(origine)
+            clsArchiviazione.APPSalvaDocumento(cs, "ST3", origine, 7, 1, "12", "2023", "CUD", True, "01234567890", False, "", "", "", "BNCMRA70A01H501X")
+            clsArchiviazione.APPSalvaDocumento(cs, "ST3", origine, 7, 1, "12", "2023", "CUD", True, "01234567890", False, "", "", "", "BNCMRA70A01H501X")
+
+            Assert.Equal(2, Directory.GetFiles(Path.Combine(condivisione, "01234567890", "BNCMRA70A01H501X", "202312")).Length)
+            Assert.Equal(DBNull.Value, Leggi(cs, "SELECT MAX(Filearch) FROM D_Archiviazione"))
+
+            Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "ZalberixPagPLUS"))
+            Dim uscita As String = NuovaCartella()
+            Dim nome As String = ""
+            For Each id As Integer In {1, 2}
+                nome = clsArchiviazione.APPEstraiFileVela(cs, CStr(id), uscita)
+            Next
+
+            Assert.Equal("CU_BNCMRA70A01H501X_2023.pdf", nome)
+            Assert.Equal(2, PdfReader.Open(Path.Combine(uscita, nome), PdfDocumentOpenMode.Import).PageCount)
+        End Using
+    End Sub
+
+    ' InviaMail sends through the SMTP server given, with the attachment; the SMTP sink of stubs/Web keeps it.
+    <Fact>
+    Public Sub InviaMail_ConsegnaAlServerSmtp()
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        Dim porta As Integer = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        l.Stop()
+        Dim vecchia As String = Environment.CurrentDirectory
+        Dim cartella As String = NuovaCartella()
+        Environment.CurrentDirectory = cartella
+        Try
+            Using smtp As New Stubs.Web.SmtpService()
+                smtp.Start(porta)
+                Dim allegato As String = Path.Combine(cartella, "cedolino.txt")
+                File.WriteAllText(allegato, "cedolino marzo")
+                Dim m As New clsInviaMail With {.Smtp = "127.0.0.1", .NumPortaSMTP = CStr(porta), .MailMittente = "ufficio@studio.it",
+                    .MailDestinatario = "a@ditta.it;b@ditta.it", .MailDestinatarioCC = "c@ditta.it", .OggettoMail = "Cedolino",
+                    .TestoMail = "In allegato il cedolino", .NomeAllegato = allegato, .UserSMTPMittente = "", .PasswordMittente = ""}
+                m.InviaMail()
+            End Using
+            Dim eml As String = File.ReadAllText(Path.Combine(cartella, "smtp", "1.eml"))
+            Assert.Contains("Subject: Cedolino", eml)
+            Assert.Contains("b@ditta.it", eml)
+            Assert.Contains("cedolino.txt", eml)
+        Finally
+            Environment.CurrentDirectory = vecchia
+        End Try
+    End Sub
+
+End Class
