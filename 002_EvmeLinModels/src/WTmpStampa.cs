@@ -1047,4 +1047,6 @@ public partial class WTmpStampa
     /// </summary>
     [Column(TypeName = "image")]
     public byte[]? Logo { get; set; }
+
+    public string? CodSede { get; set; }
 }

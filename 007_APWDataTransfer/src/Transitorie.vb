@@ -31,12 +31,12 @@ Public Class Transitorie
     End Enum
 
     ''' <summary>
-    ''' Both folders are two levels above the executable's folder (the entry assembly's: under Mono the process's
+    ''' Both folders are two levels above the executable's folder (the application base: under Mono the process's
     ''' main module is the runtime itself). The plain JSON is written and
     ''' extracted there, while the .jdt lives in mPercorsoFile.
     ''' </summary>
-    Private PathZipFiles As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetEntryAssembly.Location) & "\..\..\ZipFiles\"
-    Private PathZipFilesDittaBase As String = System.IO.Path.GetDirectoryName(System.Reflection.Assembly.GetEntryAssembly.Location) & "\..\..\aggiornamenti\"
+    Private PathZipFiles As String = System.IO.Path.GetDirectoryName(System.AppDomain.CurrentDomain.BaseDirectory) & "\..\..\ZipFiles\"
+    Private PathZipFilesDittaBase As String = System.IO.Path.GetDirectoryName(System.AppDomain.CurrentDomain.BaseDirectory) & "\..\..\aggiornamenti\"
 
     ''' <summary>
     ''' PercorsoFile is the folder of the .jdt, given without a trailing backslash since one is

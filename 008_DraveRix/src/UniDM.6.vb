@@ -134,13 +134,13 @@ Partial Public Module UniDM
                                 Dim Key As List(Of String) = {
                                 Nz(rr.Codifica, "-1", True), Format(.CercaElemento(DPOrdinamento).Valore, "00000"),
                                 .CercaElemento(DP.Ogsocieta).Valore
-                            }.ToList
+                            }.Select(Function(x) CStr(x)).ToList
                                 Dim Record As List(Of String) = {
                                 ChiaveRif, Left(Nz(rr.Descrizione, "", True), 100),
                                 .CercaElemento(DP.Tributolavoro).Valore,
                                 .CercaElemento(DP.Tributoazienda).Valore,
                                 .CercaElemento(DP.Numerorata).Valore
-                            }.ToList
+                            }.Select(Function(x) CStr(x)).ToList
                                 ' The order is taxable base, contribution, then days/hours. Both
                                 ' calls below receive this same list.
                                 Dim imp As List(Of Double) = {

@@ -5,14 +5,9 @@ Public Class clsExcel
         frmMain.Cursor = Cursors.WaitCursor
 
         Try
-            Dim oconn As OleDbConnection = New OleDbConnection("provider=Microsoft.ACE.OLEDB.12.0;data source=" & fileName & ";Extended Properties=Excel 12.0;")
-            oconn.Open()
-
-            Dim nometable As String = oconn.GetOleDbSchemaTable(System.Data.OleDb.OleDbSchemaGuid.Tables, Nothing).Rows(0)("TABLE_NAME").ToString
-            ds = New DataSet
-            Dim oda As OleDbDataAdapter = New OleDbDataAdapter("select * from [" & nometable & "]", oconn)
-            oda.Fill(ds)
-            oconn.Close()
+            ' The ACE OLE DB provider is not there under Mono: stubs/Excel reads the first sheet (as the
+            ' provider lists them) into the same DataSet, the first row naming the columns.
+            ds = Excel.ExcelReader.ReadFirstSheet(fileName)
 
         Catch ex As Exception
             MsgBox(ex.Message & vbCrLf & "in ApriExcel", vbExclamation)

@@ -98,6 +98,40 @@ Public Class frmVisualizzaReport
         Me.C1FlexViewer1.DocumentSource = Rep
     End Sub
 
+    ''' <summary>
+    ''' Writes the report shown to a PDF file: each report page is drawn on an A4 page image
+    ''' (100 dpi, so a pixel is the hundredth of an inch that printing uses; 1 inch margins) and
+    ''' placed on a page of the PDF.
+    ''' </summary>
+    Public Sub EsportaPDF(ByVal NomeFilePDF As String)
+        Dim Rep As C1FlexReport = TryCast(Me.C1FlexViewer1.DocumentSource, C1FlexReport)
+        If Rep Is Nothing Then Exit Sub
+        Dim Documento As Printing.PrintDocument = Rep.CreatePrintDocument()
+        Dim Flag As Reflection.BindingFlags = Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance
+        GetType(Printing.PrintDocument).GetMethod("OnBeginPrint", Flag).Invoke(Documento, {New Printing.PrintEventArgs()})
+        Using Pdf As New PdfSharpCore.Pdf.PdfDocument()
+            Dim AltrePagine As Boolean = True
+            While AltrePagine
+                Using Immagine As New Bitmap(827, 1169), Png As New IO.MemoryStream()
+                    Immagine.SetResolution(100, 100)
+                    Using g As Graphics = Graphics.FromImage(Immagine)
+                        g.Clear(Color.White)
+                        Dim Pagina As New Printing.PrintPageEventArgs(g, New Rectangle(100, 100, 627, 969), New Rectangle(0, 0, 827, 1169), Nothing)
+                        GetType(Printing.PrintDocument).GetMethod("OnPrintPage", Flag).Invoke(Documento, {Pagina})
+                        AltrePagine = Pagina.HasMorePages
+                    End Using
+                    Immagine.Save(Png, Imaging.ImageFormat.Png)
+                    Dim PaginaPdf As PdfSharpCore.Pdf.PdfPage = Pdf.AddPage()
+                    PaginaPdf.Size = PdfSharpCore.PageSize.A4
+                    Using xg As PdfSharpCore.Drawing.XGraphics = PdfSharpCore.Drawing.XGraphics.FromPdfPage(PaginaPdf)
+                        xg.DrawImage(PdfSharpCore.Drawing.XImage.FromStream(Function() New IO.MemoryStream(Png.ToArray())), 0, 0, PaginaPdf.Width.Point, PaginaPdf.Height.Point)
+                    End Using
+                End Using
+            End While
+            Pdf.Save(NomeFilePDF)
+        End Using
+    End Sub
+
     Public Sub chiudi()
         Me.Close()
     End Sub

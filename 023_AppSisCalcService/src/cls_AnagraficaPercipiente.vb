@@ -36,10 +36,8 @@ Public Class cls_AnagraficaPercipiente
         Try
             L_AnaDP.Clear()
             Dim cmd As SqlClient.SqlCommand = GlobEro.CreateCommand
-            cmd.CommandText = "SELECT * FROM Z_AnaDP WHERE CodErogante = @CodErogante"
             cmd.Parameters.AddWithValue("@CodErogante", CodErogante)
-            If cmd.Connection.State <> ConnectionState.Open Then cmd.Connection.Open()
-            rsDP = cmd.ExecuteReader()
+            EseguiSQLRS("SELECT * FROM Z_AnaDP WHERE CodErogante = @CodErogante", rsDP, cmd)
             While rsDP.Read()
                 aDP.Percipiente = rsDP("CodDipendente")
                 aDP.CCon = APWUtility.Nz(rsDP("CCon"), "", True)

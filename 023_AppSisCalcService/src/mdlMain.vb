@@ -144,6 +144,8 @@ Module mdlMain
                         ' the row Modified and the second Update runs as well.
                         chiamataObj.p_Stato = stato
                         dt.Rows(0).Item("Stato") = chiamataObj.p_Stato
+                        ' A job may leave a reader open on GlobGen: closed first, as the query helpers do.
+                        GlobGen.Close()
                         adt.UpdateCommand = GlobGen.CreateCommand()
                         adt.UpdateCommand.CommandText =
                             "UPDATE dbo.Y_ChiamateServer SET Stato= " & chiamataObj.p_Stato & ", DataStato=GETDATE(), AvvisaMonitor = 1 WHERE " &

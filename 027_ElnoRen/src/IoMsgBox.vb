@@ -2,8 +2,7 @@ Imports System.ComponentModel
 Imports System.Runtime.InteropServices
 Imports System.Security.Permissions
 Imports Microsoft.VisualBasic.ControlChars
-<ComClass(IoMsgBox.ClassId, IoMsgBox.InterfaceId, IoMsgBox.EventsId), _
-ClassInterface(ClassInterfaceType.None)> _
+<ComClass(IoMsgBox.ClassId, IoMsgBox.InterfaceId, IoMsgBox.EventsId)> _
 Public Class IoMsgBox
     Inherits UserControl
 

@@ -3,10 +3,9 @@ Imports System.ComponentModel
 Imports System.Security.Permissions
 
 ''' <summary>
-''' This GUID must stay equal to ClassId.
+''' ComClass takes the class GUID from ClassId.
 ''' </summary>
-<Guid("eaa3df37-c63c-4a98-a909-6adf8855939c"), _
- ComClass(cntAvanzamentoRidotta.ClassId, cntAvanzamentoRidotta.InterfaceId, cntAvanzamentoRidotta.EventsId)> _
+<ComClass(cntAvanzamentoRidotta.ClassId, cntAvanzamentoRidotta.InterfaceId, cntAvanzamentoRidotta.EventsId)> _
 Public Class cntAvanzamentoRidotta
 
 #Region "COM GUIDs"
@@ -40,18 +39,8 @@ Public Class cntAvanzamentoRidotta
 #Region "COM Events for Click and DblClick"
 
     ''' <summary>
-    ''' The GUID here must stay equal to EventsId given to ComClass, and COM event sinks bind to
-    ''' these DispIds, so renumbering them breaks existing hosts.
-    ''' </summary>
-    <ComVisible(True), InterfaceType(ComInterfaceType.InterfaceIsIDispatch), Guid(cntAvanzamentoRidotta.EventsId)> _
-    Public Interface __cntAvanzamentoRidotta
-        <DispId(1)> Sub Click()
-        <DispId(2)> Sub DblClick()
-    End Interface
-
-    ''' <summary>
     ''' These parameterless events are what COM hosts receive; their names match the members of the
-    ''' events interface above.
+    ''' events interface that ComClass declares.
     ''' </summary>
     Public Event Click()
     Public Event DblClick()

@@ -1,5 +1,4 @@
-<Global.System.Runtime.InteropServices.ComSourceInterfacesAttribute("ElnoRen.cntCreaEroganti+__cntCreaEroganti"), _
- Global.Microsoft.VisualBasic.ComClassAttribute("4400eddf-f02b-43f2-b47c-2b8474502c4a", "c6d28fea-6e42-464f-b395-713e3e9780ed", "5a4956dd-48cb-4668-9f13-dcb1abf63a78"), _
+<Global.Microsoft.VisualBasic.ComClassAttribute("4400eddf-f02b-43f2-b47c-2b8474502c4a", "c6d28fea-6e42-464f-b395-713e3e9780ed", "5a4956dd-48cb-4668-9f13-dcb1abf63a78"), _
  Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class cntCreaEroganti
     Inherits System.Windows.Forms.UserControl

@@ -10,8 +10,7 @@ Imports System.Data.Odbc
 ''' COM-visible user control that hands F24 electronic file generation to FENF24, using the
 ''' credentials set on its properties.
 ''' </summary>
-<ComClass(cntF24.ClassId, cntF24.InterfaceId, cntF24.EventsId), _
-    ClassInterface(ClassInterfaceType.None)> _
+<ComClass(cntF24.ClassId, cntF24.InterfaceId, cntF24.EventsId)> _
 Public Class cntF24
     Inherits System.Windows.Forms.UserControl
 

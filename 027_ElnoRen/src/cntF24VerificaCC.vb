@@ -9,8 +9,7 @@ Imports System.Data.SqlClient
 ''' COM-visible user control that checks the selected cost centres against the F24 records of the
 ''' same payer and period, and returns the month where one is already used.
 ''' </summary>
-<ComClass(cntF24VerificaCC.ClassId, cntF24VerificaCC.InterfaceId, cntF24VerificaCC.EventsId), _
-    ClassInterface(ClassInterfaceType.None)> _
+<ComClass(cntF24VerificaCC.ClassId, cntF24VerificaCC.InterfaceId, cntF24VerificaCC.EventsId)> _
 Public Class cntF24VerificaCC
     Inherits System.Windows.Forms.UserControl
 

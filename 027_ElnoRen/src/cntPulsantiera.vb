@@ -2,9 +2,7 @@ Option Explicit On
 Imports Microsoft.Win32
 
 
-<System.Runtime.InteropServices.ClassInterfaceAttribute(System.Runtime.InteropServices.ClassInterfaceType.None), _
- System.Runtime.InteropServices.Guid("da5b1e24-e07a-4af1-b1f6-6c4851ef1ac1"), _
- Microsoft.VisualBasic.ComClass(cntPulsantiera.ClassId, cntPulsantiera.InterfaceId, cntPulsantiera.EventsId)> _
+<Microsoft.VisualBasic.ComClass(cntPulsantiera.ClassId, cntPulsantiera.InterfaceId, cntPulsantiera.EventsId)> _
 Public Partial Class cntPulsantiera
 
 #Region "COM GUIDs"

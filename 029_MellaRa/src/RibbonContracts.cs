@@ -44,7 +44,7 @@ internal interface IRibbonElement
 /// <summary>An element that stands for a ribbon component.</summary>
 internal interface IRibbonElementHolder
 {
-    RibbonItem Element2 { get; }
+    IRibbonElement Element2 { get; }
 }
 
 /// <summary>An element with a tooltip text.</summary>

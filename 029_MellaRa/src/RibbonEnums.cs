@@ -17,7 +17,6 @@ namespace C1.Win.MellaRa
     public enum RibbonTabColor { None, Default, Blue, Cyan, Green, Orange, Red, Violet, Yellow }
     public enum ContextualTabColor { Blue, Cyan, Green, Magenta, Orange, Purple, Red, Violet, Yellow }
     public enum QatItemAction { ItemAdded, ItemRemoved, Reset }
-    public enum RibbonItemType { NumericBox }
     public enum RibbonDateFormat { ShortDate, LongDate, MonthDay, YearMonth, Custom }
     public enum RibbonTimeFormat { ShortTime, LongTime, Custom }
     public enum RibbonNumberFormat { General, Number, Decimal, FixedPoint, Currency, Percent, Scientific, Hexadecimal, Custom }

@@ -276,3 +276,87 @@ CREATE TABLE Z_TabIRPEF (
     [Perc] decimal(18,4) NULL
 )
 GO
+CREATE TABLE P_TabCauPre (
+    [CodErogante] int NOT NULL,
+    [Codi] int NOT NULL,
+    [CodExt] nvarchar(20) NULL,
+    [Caus] nvarchar(100) NULL,
+    [Vmor] int NULL,
+    [Vmgg] int NULL,
+    [Cagg] nvarchar(20) NULL,
+    [Ope] nvarchar(10) NULL,
+    [Blocco] int NULL,
+    [Stampa] nvarchar(10) NULL,
+    [Tipo] nvarchar(10) NULL,
+    [TipoCopertura] nvarchar(10) NULL,
+    [Evento] nvarchar(20) NULL,
+    [Lavorato] bit NULL,
+    [Preferita] bit NULL,
+    [PreferitaWEB] bit NULL,
+    [Sessantesimi] bit NULL,
+    [EsportaExcel] bit NULL
+)
+GO
+CREATE TABLE Z_TabCodTR (
+    [CodErogante] int NOT NULL,
+    [NuRi] int NOT NULL,
+    [Codi] nvarchar(20) NULL,
+    [Descri] nvarchar(100) NULL
+)
+GO
+CREATE TABLE Z_AnaFami (
+    [CodErogante] int NOT NULL,
+    [CodDipendente] int NOT NULL,
+    [Progr] int NOT NULL,
+    [C1] int NULL,
+    [C2] int NULL,
+    [C3] int NULL,
+    [CoFi] nvarchar(16) NULL,
+    [Mesi] int NULL,
+    [Min3] int NULL,
+    [Perc] int NULL,
+    [Codi] nvarchar(10) NULL,
+    [Affi] nvarchar(10) NULL,
+    [MesiDetraz1] int NULL,
+    [MesiDetraz2] int NULL
+)
+GO
+-- Sickness: the certificates by day (vw_TabMalattiaGiornaliera) and the monthly allowance (ND32).
+CREATE TABLE Z_TabMalattia (
+    [CodErogante] int NOT NULL,
+    [CodDipendente] int NOT NULL,
+    [Anno] int NULL,
+    [Mese] int NULL,
+    [IDPratica] int NULL,
+    [Data] datetime NULL,
+    [TipoCoperturaGiorno] int NULL,
+    [PUC] nvarchar(50) NULL,
+    [Protocollo] nvarchar(50) NULL,
+    [DataInizio] nvarchar(10) NULL,
+    [RetribuzionePersa] float NULL,
+    [ND32] float NULL
+)
+GO
+CREATE VIEW vw_TabMalattiaGiornaliera AS
+    SELECT CodErogante, CodDipendente, Anno, Mese, IDPratica, Data, TipoCoperturaGiorno, PUC, Protocollo, DataInizio, RetribuzionePersa
+    FROM Z_TabMalattia
+GO
+-- Who sent each month's UniEMENS of an employer, and when.
+CREATE TABLE G_MemoEMENS (
+    [CodErogante] int NOT NULL PRIMARY KEY,
+    [Mese01] nvarchar(50) NULL, [Data01] nvarchar(10) NULL, [Mese02] nvarchar(50) NULL, [Data02] nvarchar(10) NULL,
+    [Mese03] nvarchar(50) NULL, [Data03] nvarchar(10) NULL, [Mese04] nvarchar(50) NULL, [Data04] nvarchar(10) NULL,
+    [Mese05] nvarchar(50) NULL, [Data05] nvarchar(10) NULL, [Mese06] nvarchar(50) NULL, [Data06] nvarchar(10) NULL,
+    [Mese07] nvarchar(50) NULL, [Data07] nvarchar(10) NULL, [Mese08] nvarchar(50) NULL, [Data08] nvarchar(10) NULL,
+    [Mese09] nvarchar(50) NULL, [Data09] nvarchar(10) NULL, [Mese10] nvarchar(50) NULL, [Data10] nvarchar(10) NULL,
+    [Mese11] nvarchar(50) NULL, [Data11] nvarchar(10) NULL, [Mese12] nvarchar(50) NULL, [Data12] nvarchar(10) NULL
+)
+GO
+-- Z_AnaDP (022) without the UniEMENS fields that cls_AnagraficaPercipiente reads.
+ALTER TABLE Z_AnaDP ADD [CNEL] nvarchar(10) NULL
+GO
+ALTER TABLE Z_AnaDP ADD [s46] nvarchar(50) NULL, [s47] nvarchar(50) NULL, [s48] nvarchar(50) NULL, [s49] nvarchar(50) NULL,
+    [s50] nvarchar(50) NULL, [s51] nvarchar(50) NULL, [s52] nvarchar(50) NULL, [s54] nvarchar(50) NULL, [s55] nvarchar(50) NULL,
+    [s56] nvarchar(50) NULL, [s58] nvarchar(50) NULL, [s60] nvarchar(50) NULL, [s61] nvarchar(50) NULL, [s69] nvarchar(50) NULL,
+    [s70] nvarchar(50) NULL, [s71] nvarchar(50) NULL
+GO

@@ -22,8 +22,7 @@ namespace C1.Framework
         private Rectangle _bounds;
         private Size _fixedSize;
         private bool _dirty = true;
-        private bool _visible = true;
-        private bool _enabled = true;
+        private ElementFlags _flags = ElementFlags.Visible | ElementFlags.IsEnabled;
         private Control _hostControl;
 
         public Element() { }
@@ -45,16 +44,16 @@ namespace C1.Framework
 
         public bool Visible
         {
-            get => _visible;
-            set { if (_visible != value) { _visible = value; SetDirty(true); OnVisibleChanged(); } }
+            get => (_flags & ElementFlags.Visible) != 0;
+            set { if (Visible != value) { SetFlags(ElementFlags.Visible, value); SetDirty(true); OnVisibleChanged(); } }
         }
         public bool Enabled
         {
-            get => _enabled && (Parent == null || Parent.Enabled);
-            set { if (_enabled != value) { _enabled = value; Invalidate(); } }
+            get => (_flags & ElementFlags.IsEnabled) != 0 && (Parent == null || Parent.Enabled);
+            set { if (((_flags & ElementFlags.IsEnabled) != 0) != value) { SetFlags(ElementFlags.IsEnabled, value); Invalidate(); } }
         }
-        public bool HitTestable { get; set; }
-        public bool Focusable { get; set; }
+        public bool HitTestable { get => GetFlags(ElementFlags.AcceptsMouse); set => SetFlags(ElementFlags.AcceptsMouse, value, false); }
+        public bool Focusable { get => GetFlags(ElementFlags.Focusable); set => SetFlags(ElementFlags.Focusable, value, false); }
         public bool ShowFocusRectangle { get; set; } = true;
         private bool? _rtl;
         /// <summary>Right-to-left layout: set on the element, else the host control's.</summary>
@@ -64,20 +63,55 @@ namespace C1.Framework
             set { if (RightToLeft != value) { _rtl = value; SetDirty(true); OnRightToLeftChanged(); } }
         }
 
-        /// <summary>Behaviour flags of an element.</summary>
+        /// <summary>State and behaviour flags of an element.</summary>
         [Flags]
-        public enum ElementFlags { None = 0, AcceptsMouse = 1, Focusable = 2 }
-
-        public void SetFlags(ElementFlags flags, bool value)
+        public enum ElementFlags
         {
-            if ((flags & ElementFlags.AcceptsMouse) != 0) HitTestable = value;
-            if ((flags & ElementFlags.Focusable) != 0) Focusable = value;
+            None = 0,
+            AcceptsMouse = 1 << 0,
+            Focusable = 1 << 1,
+            // bits 2, 3, 10 and 11 are left to derived elements for their own states
+            Visible = 1 << 4,
+            IsEnabled = 1 << 5,
+            Pressed = 1 << 6,
+            IsPressed = Pressed,
+            Dirty = 1 << 7,
+            Measure = 1 << 8,
+            Hot = 1 << 9,
+            IsHot = Hot,
+            FixedWidth = 1 << 12,
+            Hidden = 1 << 13,
+            HotChanged = 1 << 14,
+            PressedChanged = 1 << 15,
+            HotTracking = 1 << 16,
+            LeftAligned = 1 << 17,
+            QatEnabled = 1 << 18,
+            ResetChildrenInvalid = 1 << 19,
+            SizeToContent = 1 << 20,
+            TopParent = 1 << 21,
+            ExcludePanelEvent = 1 << 22,
         }
+
+        /// <summary>The current state flags.</summary>
+        public ElementFlags Flags => _flags;
+
+        public bool GetFlags(ElementFlags flags) => (_flags & flags) == flags;
+
+        /// <summary>Sets or clears flags; a change raises OnStateChanged when <paramref name="notify"/>.</summary>
+        public void SetFlags(ElementFlags flags, bool val, bool notify = true)
+        {
+            var old = _flags;
+            _flags = val ? _flags | flags : _flags & ~flags;
+            if (old != _flags && notify) OnStateChanged(old);
+        }
+
+        /// <summary>Called after the state flags changed; <paramref name="oldFlags"/> are the flags before.</summary>
+        protected internal virtual void OnStateChanged(ElementFlags oldFlags) => Invalidate();
 
         public virtual bool IsEnabled => Enabled;
 
-        public bool IsHot { get; protected set; }
-        public bool IsPressed { get; set; }
+        public bool IsHot { get => GetFlags(ElementFlags.Hot); protected set => SetFlags(ElementFlags.Hot, value); }
+        public bool IsPressed { get => GetFlags(ElementFlags.Pressed); set => SetFlags(ElementFlags.Pressed, value); }
         public bool IsDirty => _dirty;
 
         /// <summary>The control that shows this element (its own, or the nearest parent's).</summary>
@@ -134,7 +168,7 @@ namespace C1.Framework
         public void SetDirty() => SetDirty(true);
 
         /// <summary>Lays the element out with a graphics of its host (or the screen).</summary>
-        public void Layout()
+        public virtual void Layout()
         {
             var host = HostControl;
             using (var g = host != null && host.IsHandleCreated ? host.CreateGraphics() : Graphics.FromHwnd(IntPtr.Zero))
@@ -142,7 +176,7 @@ namespace C1.Framework
             Invalidate();
         }
 
-        public virtual void OnClick() => OnClick(EventArgs.Empty);
+        protected internal virtual void OnClick() => OnClick(EventArgs.Empty);
 
         public virtual void SetDirty(bool parents)
         {
@@ -222,7 +256,13 @@ namespace C1.Framework
             RenderBackground(g, style, r);
             var cb = ContentBounds;
             cb.Offset(r.Location);
-            RenderContent(g, style, cb);
+            RenderContent(g, cb);
+            RenderChildren(g, r);
+        }
+
+        /// <summary>Paints the children of an element painted into <paramref name="r"/>.</summary>
+        public virtual void RenderChildren(Graphics g, Rectangle r)
+        {
             if (_children != null)
                 foreach (Element c in _children)
                     if (c != null) c.Render(g, new Rectangle(r.X + c.Left, r.Y + c.Top, c.Width, c.Height));
@@ -309,7 +349,7 @@ namespace C1.Framework
         }
 
         /// <summary>Paints what is inside the border and padding (nothing for a plain element).</summary>
-        protected virtual void RenderContent(Graphics g, Style style, Rectangle content) { }
+        public virtual void RenderContent(Graphics g, Rectangle content) { }
 
         // ---- input ----
 
@@ -343,6 +383,13 @@ namespace C1.Framework
         public virtual void OnClick(EventArgs e) { }
         public virtual void OnKeyDown(KeyEventArgs e) { }
         public virtual void OnKeyPress(KeyPressEventArgs e) { }
+        public virtual void OnMouseLostCapture(MouseEventArgs e) { IsPressed = false; }
+        public virtual void OnMouseEnterHover(EventArgs e) { }
+        public virtual void OnMouseLeaveHover(EventArgs e) { }
+        /// <summary>The wheel turned over the element; true when it used it.</summary>
+        public virtual bool OnMouseWheel(MouseEventArgs e) => false;
+        /// <summary>True when the element handles <paramref name="keyData"/> itself (arrows, Tab...).</summary>
+        public virtual bool IsInputKey(Keys keyData) => false;
         protected virtual void OnVisibleChanged() { }
         protected virtual void OnRightToLeftChanged() { }
 

@@ -42,8 +42,9 @@ namespace C1.Framework
             return size;
         }
 
-        protected override void RenderContent(Graphics g, Style style, Rectangle content)
+        public override void RenderContent(Graphics g, Rectangle content)
         {
+            var style = RenderStyle;
             if (string.IsNullOrEmpty(Text)) return;
             var f = Flags(style) | TextFormatFlags.EndEllipsis;
             switch (style.HorizontalAlignment) { case Alignment.Center: case Alignment.Spread: f |= TextFormatFlags.HorizontalCenter; break; case Alignment.Far: f |= TextFormatFlags.Right; break; }
@@ -70,7 +71,7 @@ namespace C1.Framework
 
         protected override Size MeasureContent(Graphics g) => _image?.Size ?? Size.Empty;
 
-        protected override void RenderContent(Graphics g, Style style, Rectangle content)
+        public override void RenderContent(Graphics g, Rectangle content)
         {
             if (_image == null) return;
             var sz = _image.Size;
@@ -170,6 +171,9 @@ namespace C1.Framework
             set { _control = value; SetDirty(true); }
         }
 
+        /// <summary>The control placed on the host: the hosted control itself unless a panel wraps it.</summary>
+        protected virtual Control HostPanel => _control;
+
         protected override Size MeasureContent(Graphics g)
         {
             if (_control == null) return Size.Empty;
@@ -185,12 +189,13 @@ namespace C1.Framework
         public virtual void UpdateControlBounds()
         {
             var host = HostControl;
-            if (_control == null) return;
-            if (host == null || !IsVisible) { _control.Visible = false; return; }
-            if (_control.Parent != host) _control.Parent = host;
+            var panel = HostPanel;
+            if (panel == null) return;
+            if (host == null || !IsVisible) { panel.Visible = false; return; }
+            if (panel.Parent != host) panel.Parent = host;
             var b = host is XView v ? v.GetBounds(this, true, true) : GetBoundsInHost();
-            if (_control.Bounds != b) _control.Bounds = b;
-            if (!_control.Visible) _control.Visible = true;
+            if (panel.Bounds != b) panel.Bounds = b;
+            if (!panel.Visible) panel.Visible = true;
         }
     }
 
@@ -202,12 +207,16 @@ namespace C1.Framework
         public TextBoxElement()
         {
             Focusable = true;
-            _box = new TextBox { BorderStyle = BorderStyle.None };
+            _box = CreateTextBoxControl();
+            _box.BorderStyle = BorderStyle.None;
             _box.TextChanged += (s, e) => OnTextChanged(e);
             Control = _box;
         }
 
         public TextBox TextBox => _box;
+
+        /// <summary>Creates the text box of the element.</summary>
+        protected virtual TextBox CreateTextBoxControl() => new TextBox();
         public virtual string Text { get => _box.Text; set => _box.Text = value; }
 
         public event EventHandler TextChanged;

@@ -20,8 +20,20 @@ namespace C1.Framework
 
         Control IHostedControl.HostControl => this;
 
+        /// <summary>Called when the super tooltip of the view is replaced, to move event handlers from the old to the new one.</summary>
+        protected virtual void ResubscribeTooltip(C1.Win.C1SuperTooltip.C1SuperTooltipBase oldTooltip, C1.Win.C1SuperTooltip.C1SuperTooltipBase newTooltip) { }
+
         public virtual BorderStyle BorderStyle { get; set; } = BorderStyle.None;
         public virtual ScrollBars ScrollBars { get; set; } = ScrollBars.None;
+        /// <summary>True when the content follows the scroll thumb while it is dragged.</summary>
+        public virtual bool ScrollTrack { get; set; } = true;
+        /// <summary>The size of the scrollable content.</summary>
+        public virtual Size ScrollSize { get; set; }
+        /// <summary>The scroll offset of the content.</summary>
+        public virtual Point ScrollPosition { get; set; }
+
+        /// <summary>True when the mouse is over the view.</summary>
+        protected virtual bool IsMouseInsideXView() => IsHandleCreated && ClientRectangle.Contains(PointToClient(Cursor.Position));
         public TextRenderingHint TextRenderingHint { get; set; } = TextRenderingHint.SystemDefault;
 
         /// <summary>The root element shown by this view.</summary>

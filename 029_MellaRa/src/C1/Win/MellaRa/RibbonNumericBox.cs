@@ -10,6 +10,7 @@ namespace C1.Win.MellaRa
 	using System.Xml;
 	using C1.Win.MellaRa.Localization;
 	using StringList = System.Collections.Specialized.StringCollection;
+	using RibbonItemType = C1.Win.MellaRa.ItemKind;
 	using C1.Framework;
 
 	/// <summary>

@@ -9,6 +9,8 @@ using System;
 
 using C1.Win.Localization;
 using C1.Win.MellaRa.Localization;
+using C1CategoryAttribute = C1.Win.MellaRa.Localization.C1CategoryAttribute;
+using C1DescriptionAttribute = C1.Win.MellaRa.Localization.C1DescriptionAttribute;
 using C1.Framework;
 
 namespace C1.Win.MellaRa
