@@ -285,7 +285,7 @@ Partial Public Class frmAnagraficaEroganti
         End If
     End Sub
     ' ==========================================================================
-    Private Sub btnGestioneLogin_TastoPremuto() Handles btnGestioneLogin.TastoPremuto, btnGestioneLogin3.TastoPremuto, btnGestioneLogin2.TastoPremuto
+    Private Sub btnGestioneLogin_TastoPremuto(ByVal sender As Object) Handles btnGestioneLogin.TastoPremuto, btnGestioneLogin3.TastoPremuto, btnGestioneLogin2.TastoPremuto
         ' Only an empty fiscal code is refused here; its validity is not checked.
         If CFPicf.Testo <> String.Empty Then
             Dim IndEmail As String = String.Empty

@@ -96,7 +96,7 @@ Partial Public Class frmAnagraficaPercipienti
         Return Colore
     End Function
 
-    Private Sub InserisciMotivoPermesso() Handles btnSceltaMotivo.TastoPremuto
+    Private Sub InserisciMotivoPermesso(sender As Object) Handles btnSceltaMotivo.TastoPremuto
         Dim frm As New frmPermessoSoggiorno
 
         Dim codSto04 As String

@@ -76,14 +76,14 @@ Public Class frmOreCentriCosto
 
         Using APWContext As New APWCORRENTEContext(GlobParametri.ConnStrings.Lav)
             For Each r As Row In Grid1.Rows
-                Dim TestoCC = r("Ore_CC").ToString
+                Dim TestoCC = r("Ore").ToString
                 ' Only numeric values above zero are stored, so a blank, zero or non-numeric cell
                 ' leaves that cost centre without allocation. The header row has no numeric text
                 ' and is skipped here too.
                 If IsNumeric(TestoCC) AndAlso CDbl(TestoCC) > 0 Then
                     Dim NewANACC As New ZAnaOreCc With {.CodErogante = GlobParametri.CodErogante,
                                                         .CodDipendente = GlobParametri.CodPercipiente,
-                                                        .Idcent = CInt(r("Cod_CC").ToString),
+                                                        .Idcent = CInt(r("Idcent").ToString),
                                                         .Valore = CDbl(TestoCC)
                         }
 
@@ -104,13 +104,13 @@ Public Class frmOreCentriCosto
         If Lista.Any Then
             Using APWContext
                 For Each r As Row In Grid1.Rows
-                    Dim ControllaVoce = r("Cod_CC").ToString
+                    Dim ControllaVoce = r("Idcent").ToString
                     ' Skips the header row and rows without a positive centre code.
                     If IsNumeric(ControllaVoce) AndAlso CDbl(ControllaVoce) > 0 Then
                         ' If several saved rows share a centre, only the first one found is shown.
                         Dim TrovaVoce = Lista.Find(Function(x) x.Idcent.Equals(CInt(ControllaVoce)))
                         If Not IsNothing(TrovaVoce) Then
-                            r("Ore_CC") = TrovaVoce.Valore
+                            r("Ore") = TrovaVoce.Valore
                         End If
                     End If
                 Next

@@ -38,6 +38,7 @@ Module CopiaST
             For i = 0 To tErog.Count - 1
                 AggiornaMonitor(g_chiamata, tErog(i), 0, 1000, "", 0)
                 Errore = AzzeraDatiAP(CInt(tErog(i)))
+                AggiornaMonitor(g_chiamata, tErog(i), 0, IIf(Errore = 0, 2000, Errore), "", 0)
             Next
             If Errore = 0 Then Errore = 2000
         Catch ex As Exception

@@ -1,4 +1,4 @@
-﻿Module Utilità
+Module Utilità
 
 
     '############# FUNZIONE #############
@@ -176,7 +176,6 @@
 
     '############# SUB #############
     Public Sub RegistraErrore(Messaggio As String, Modulo As String)
-        Console.Error.WriteLine("DEBUGREG " & Messaggio & ": " & If(Err.GetException() Is Nothing, "", Err.GetException().ToString())) 'DEBUGTMP
 
         ' Single quotes are doubled so the text stays inside the SQL literals.
         EseguiSQL("INSERT INTO [Y_RegErrori] ([Messaggio], [Classe]) VALUES ('" & Replace(Messaggio, "'", "''") & "','" & Replace(Modulo, "'", "''") & "')", GlobGen.CreateCommand(), False)

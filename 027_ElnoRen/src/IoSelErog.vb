@@ -21,7 +21,7 @@ Public Class IoSelErog
 
     Public Event SceltaEffettuata()
 
-    Dim GlobERO As New OleDb.OleDbConnection
+    Dim GlobERO As New SqlClient.SqlConnection
 
     'Registration and UnRegistration of the COM Control.
 #Region "Registration and UnRegistration of the COM Control"
@@ -386,13 +386,13 @@ Public Class IoSelErog
     ' DESCRIZIONE:	apre una connessione OleDb (SQLOLEDB) con la stringa di connessione del controllo
     ' ARGOMENTI:    path, pwd, e il tipo
     '***************************************************************************************************************
-    Public Function ImpostaConnOleDb(ByVal path As String, Optional ByVal Pwd As String = "", Optional ByVal tipo As Integer = 1) As OleDb.OleDbConnection
-        Dim ConnectionOleDb As New OleDb.OleDbConnection()
+    Public Function ImpostaConnOleDb(ByVal path As String, Optional ByVal Pwd As String = "", Optional ByVal tipo As Integer = 1) As SqlClient.SqlConnection
+        Dim ConnectionOleDb As New SqlClient.SqlConnection()
         Try
 
             ' m_ConnString must not contain its own Provider key, because SQLOLEDB is prefixed
             ' here. path is used only in the error message.
-            ConnectionOleDb.ConnectionString = "Provider=SQLOLEDB;" + m_ConnString
+            ConnectionOleDb.ConnectionString = m_ConnString
             ConnectionOleDb.Open()
             ImpostaConnOleDb = ConnectionOleDb
         Catch e As Exception
@@ -403,7 +403,7 @@ Public Class IoSelErog
 
     Public Function EseguiSQL(ByVal stSQL As String) As Boolean
 
-        Dim Cmd As New OleDb.OleDbCommand()
+        Dim Cmd As New SqlClient.SqlCommand()
         Try
             Cmd.CommandText = stSQL
             ' Requires GlobERO to be open; the command does not open it.
@@ -417,8 +417,8 @@ Public Class IoSelErog
         End Try
     End Function
 
-    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As OleDb.OleDbDataReader)
-        Dim cmd As New OleDb.OleDbCommand()
+    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As SqlClient.SqlDataReader)
+        Dim cmd As New SqlClient.SqlCommand()
         Try
             cmd.CommandText = stSQL
             ' On failure, rs is left unchanged and only a message box reports the error.
@@ -435,7 +435,7 @@ Public Class IoSelErog
     ''' error.
     ''' </summary>
     Private Function CaricaPeriodoAM(ByVal CodErogante As Long) As String
-        Dim NR As OleDb.OleDbDataReader = Nothing
+        Dim NR As SqlClient.SqlDataReader = Nothing
         Dim DataAM As String
         Dim stSQL As String
 

@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports System.Data.SqlClient
 ''' <summary>
 ''' These GUIDs must stay equal to ClassId, InterfaceId and EventsId below; registered COM clients
 ''' find the control by them.
@@ -21,7 +21,7 @@ Public Class IoSelPerc
         Me.OnCreateControl()
     End Sub
     '----------
-    Private GlobERO As New OleDbConnection
+    Private GlobERO As New SqlConnection
     '------------membri privati che conterranno la conoscenza dei clienti scelti
     Private m_CodErogante As Integer
     Private m_CodDipendente As Long

@@ -1,5 +1,5 @@
 Imports System.ComponentModel
-Imports System.Data.OleDb
+Imports System.Data.SqlClient
 Imports System.Runtime.InteropServices
 Imports System.Security.Permissions
 
@@ -33,7 +33,7 @@ Imports System.Security.Permissions
     Private m_OrdinPercAlf As Boolean
     Private m_OrdinErogAlf As Boolean
     Private m_IDUtente As Integer
-    Private GlobERO As New System.Data.OleDb.OleDbConnection
+    Private GlobERO As New System.Data.SqlClient.SqlConnection
     Private m_Carica As Boolean = False
     'Evento Click
     Public Event Click()

@@ -28,7 +28,7 @@ Public Class cntComune
     End Structure
 
     Private m_ConnString As String
-    Private GlobERO As New OleDb.OleDbConnection
+    Private GlobERO As New SqlClient.SqlConnection
     Public Event SceltaEffettuata()
     Public Event DoppioClick()
     Dim NClick As Integer = 0
@@ -110,11 +110,11 @@ Public Class cntComune
     ''' Returns an open connection, or Nothing after a message box. The provider is prefixed here,
     ''' so ParametriConnessione must hold the rest of the string without it.
     ''' </summary>
-    Private Function ImpostaConnOleDb() As OleDb.OleDbConnection
+    Private Function ImpostaConnOleDb() As SqlClient.SqlConnection
 
-        Dim cn As New OleDb.OleDbConnection
+        Dim cn As New SqlClient.SqlConnection
         Try
-            cn.ConnectionString = "Provider=SQLOLEDB;" & m_ConnString
+            cn.ConnectionString = m_ConnString
             cn.Open()
             Return cn
 
@@ -130,7 +130,7 @@ Public Class cntComune
     ''' showing the error.
     ''' </summary>
     Public Function EseguiSQL(ByVal stSQL As String) As Boolean
-        Dim gmCommand As New OleDb.OleDbCommand
+        Dim gmCommand As New SqlClient.SqlCommand
 
         Try
             gmCommand.CommandText = stSQL
@@ -148,8 +148,8 @@ Public Class cntComune
     ''' <summary>
     ''' On failure rs keeps whatever value the caller passed in. The caller must close the reader.
     ''' </summary>
-    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As OleDb.OleDbDataReader)
-        Dim gmCommand As New OleDb.OleDbCommand
+    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As SqlClient.SqlDataReader)
+        Dim gmCommand As New SqlClient.SqlCommand
 
         Try
             gmCommand.CommandText = stSQL
@@ -189,7 +189,7 @@ Public Class cntComune
     Private Sub cmbComune_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbComune.SelectedIndexChanged
 
         Dim SQL As String
-        Dim rsComune As OleDb.OleDbDataReader = Nothing
+        Dim rsComune As SqlClient.SqlDataReader = Nothing
         Try
 
             GlobERO = ImpostaConnOleDb()
@@ -201,11 +201,10 @@ Public Class cntComune
             Indirizzo.Prov = ""
 
 
-            SQL = "SELECT * FROM CO_Anagrafica WHERE Codice = ?"
+            SQL = "SELECT * FROM CO_Anagrafica WHERE Codice = @Codice"
 
-            Dim cmdComune As New OleDb.OleDbCommand(SQL, GlobERO)
-            ' Appending "" turns a Nothing SelectedValue into an empty code. OLE DB binds "?" by
-            ' position, so the parameter name is not used.
+            Dim cmdComune As New SqlClient.SqlCommand(SQL, GlobERO)
+            ' Appending "" turns a Nothing SelectedValue into an empty code.
             cmdComune.Parameters.AddWithValue("@Codice", CStr(Me.cmbComune.SelectedValue & ""))
             rsComune = cmdComune.ExecuteReader()
 

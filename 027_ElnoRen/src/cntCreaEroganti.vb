@@ -1,4 +1,4 @@
-Imports System.Data.OleDb
+Imports System.Data.SqlClient
 
 Partial Public Class cntCreaEroganti
 
@@ -101,7 +101,7 @@ Partial Public Class cntCreaEroganti
     Private m_Percorso As String = String.Empty
     Private m_IDUtente As Integer
 
-    Private GlobERO As New OleDbConnection
+    Private GlobERO As New SqlConnection
     Private Const MaxEroganti As Integer = 999
     ''' <summary>
     ''' Zeros as wide as MaxEroganti: 999 gives "000", so code 7 shows as "007". The three-character
@@ -213,13 +213,13 @@ Partial Public Class cntCreaEroganti
     End Sub
 
     Public Function ImpostaConnOleDb(ByVal path As String, Optional ByVal Pwd As String = "", _
-        Optional ByVal tipo As Integer = 1) As OleDbConnection
+        Optional ByVal tipo As Integer = 1) As SqlConnection
 
-        Dim lrsConn As New OleDbConnection
+        Dim lrsConn As New SqlConnection
         Try
             ' The host's connection string must not carry its own provider, because SQLOLEDB is
             ' prefixed here.
-            lrsConn.ConnectionString = "Provider=SQLOLEDB;" & m_ConnString
+            lrsConn.ConnectionString = m_ConnString
             lrsConn.Open()
             Return lrsConn
 
@@ -231,7 +231,7 @@ Partial Public Class cntCreaEroganti
 
     Public Function EseguiSQL(ByVal stSQL As String) As Boolean
 
-        Dim ins As New OleDbCommand
+        Dim ins As New SqlCommand
         Try
             ins.CommandText = stSQL
             ins.Connection = GlobERO
@@ -244,9 +244,9 @@ Partial Public Class cntCreaEroganti
         End Try
     End Function
 
-    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As OleDbDataReader)
+    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As SqlDataReader)
 
-        Dim ins As New OleDbCommand
+        Dim ins As New SqlCommand
         Try
             ins.CommandText = stSQL
             ins.Connection = GlobERO
@@ -263,8 +263,8 @@ Partial Public Class cntCreaEroganti
         Dim v(999) As Boolean
         Dim DalIDErogante As Integer
         Dim AlIDErogante As Integer
-        Dim rsTMP As OleDbDataReader = Nothing
-        Dim rsERO As OleDbDataReader = Nothing
+        Dim rsTMP As SqlDataReader = Nothing
+        Dim rsERO As SqlDataReader = Nothing
 
         ' Any error below ends the load silently, keeping the labels and the items added so far.
         Try

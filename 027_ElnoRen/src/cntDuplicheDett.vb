@@ -1,7 +1,7 @@
 Imports ElnoRen.ComRegistration
 Imports System.ComponentModel
 Imports System.Runtime.InteropServices
-Imports System.Data.OleDb
+Imports System.Data.SqlClient
 
 
 <Microsoft.VisualBasic.ComClass("72ad0ad4-355f-457e-b0e5-63e78ec0cbaf", "5d00cf21-0c1f-4ec2-b9ec-ab36e38393cd", "bab09c7b-352e-412e-94cc-59bff5ca9537")> _
@@ -10,7 +10,7 @@ Partial Public Class cntDuplicheDett
     Dim m_ConnString As String
     Dim m_CodErogante As String
     Dim m_ID As String
-    Dim GlobERO As OleDbConnection = New OleDbConnection()
+    Dim GlobERO As SqlConnection = New SqlConnection()
 
 
     Public Const ClassId As String = "72ad0ad4-355f-457e-b0e5-63e78ec0cbaf"
@@ -261,7 +261,7 @@ Partial Public Class cntDuplicheDett
 
     Public Sub InserisciRiga()
         Dim Nuri As Integer = 0
-        Dim RS As OleDbDataReader = Nothing
+        Dim RS As SqlDataReader = Nothing
         Dim SQL As String = ""
         GlobERO = ImpostaConnOleDb("")
         SQL = "SELECT MAX(Nuri) as M FROM Z_TabDuplicheDett WHERE CodErogante = " & m_CodErogante & " AND ID = " & m_ID
@@ -276,11 +276,11 @@ Partial Public Class cntDuplicheDett
     End Sub
 
 
-    Function ImpostaConnOleDb(ByVal path As String, Optional ByVal Pwd As String = "", Optional ByVal tipo As Integer = 1) As Data.OleDb.OleDbConnection
+    Function ImpostaConnOleDb(ByVal path As String, Optional ByVal Pwd As String = "", Optional ByVal tipo As Integer = 1) As Data.SqlClient.SqlConnection
 
-        ImpostaConnOleDb = New Data.OleDb.OleDbConnection
+        ImpostaConnOleDb = New Data.SqlClient.SqlConnection
         Try
-            ImpostaConnOleDb.ConnectionString = "Provider=SQLOLEDB;" & m_ConnString
+            ImpostaConnOleDb.ConnectionString = m_ConnString
             ImpostaConnOleDb.Open()
         Catch E As Exception
             MsgBox(E.Message & " in procedure ImpostaConnOleDb" & vbCrLf & path)
@@ -290,7 +290,7 @@ Partial Public Class cntDuplicheDett
     End Function
 
     Function EseguiSQL(ByVal stSQL As String) As Boolean
-        Dim rs As New Data.OleDb.OleDbCommand
+        Dim rs As New Data.SqlClient.SqlCommand
         Try
             rs.CommandText = stSQL
             rs.Connection = GlobERO
@@ -304,8 +304,8 @@ Partial Public Class cntDuplicheDett
         Return EseguiSQL
     End Function
 
-    Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As OleDb.OleDbDataReader)
-        Dim cmd As New OleDbCommand
+    Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As SqlClient.SqlDataReader)
+        Dim cmd As New SqlCommand
         Try
             cmd.CommandText = stSQL
             cmd.Connection = GlobERO

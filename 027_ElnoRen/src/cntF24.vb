@@ -2,7 +2,6 @@ Imports System.Math
 Imports System.ComponentModel
 Imports System
 Imports System.Runtime.InteropServices
-Imports System.Data.OleDb
 Imports System.Data.SqlClient
 Imports System.Data.Odbc
 

@@ -2,7 +2,6 @@ Imports System.Math
 Imports System
 Imports System.ComponentModel
 Imports System.Runtime.InteropServices
-Imports System.Data.OleDb
 Imports System.Data.SqlClient
 
 ''' <summary>
@@ -22,7 +21,7 @@ Public Class cntF24VerificaCC
     ''' Replaced on every VerificaCentriCosto call by ImpostaConnOleDb; EseguiSQLRS runs its
     ''' commands on whatever this holds at that moment.
     ''' </summary>
-    Private GlobERO As New OleDb.OleDbConnection
+    Private GlobERO As New SqlClient.SqlConnection
     Private m_ConnString As String
 
     ''' <summary>
@@ -241,7 +240,7 @@ Public Class cntF24VerificaCC
         Dim aCC() As String = CentriCostoSelezionati.Split(CChar(","))
         Dim Mese As Integer = 0
 
-        Dim rsA As OleDbDataReader = Nothing
+        Dim rsA As SqlDataReader = Nothing
         Try
             ' The connection is opened even when the selection turns out to be empty.
             GlobERO = ImpostaConnOleDb()
@@ -304,8 +303,8 @@ Public Class cntF24VerificaCC
     ''' If the command fails, a message is shown and rs keeps its previous value, Nothing on the
     ''' first pass.
     ''' </summary>
-    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As OleDbDataReader)
-        Dim cmd As New OleDbCommand
+    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As SqlDataReader)
+        Dim cmd As New SqlCommand
         Try
             cmd.CommandText = stSQL
             cmd.Connection = GlobERO
@@ -320,11 +319,11 @@ Public Class cntF24VerificaCC
     ''' Returns an open connection, or Nothing after a message box. Only ParametriConnessione is
     ''' used; Server, Database, UserID and PWD are ignored here.
     ''' </summary>
-    Private Function ImpostaConnOleDb() As OleDb.OleDbConnection
-        Dim Conn As OleDb.OleDbConnection = New OleDbConnection
+    Private Function ImpostaConnOleDb() As SqlClient.SqlConnection
+        Dim Conn As SqlClient.SqlConnection = New SqlConnection
 
         Try
-            Conn.ConnectionString = "Provider=SQLOLEDB;" & m_ConnString
+            Conn.ConnectionString = m_ConnString
             Conn.Open()
             ImpostaConnOleDb = Conn
         Catch ex As Exception

@@ -1,5 +1,5 @@
 Imports Microsoft.InteropFormTools
-Imports System.Data.OleDb
+Imports System.Data.SqlClient
 
 <ComClass(cntFlagPresenzeWEB.ClassId, cntFlagPresenzeWEB.InterfaceId, cntFlagPresenzeWEB.EventsId)> _
 Partial Public Class cntFlagPresenzeWEB
@@ -184,8 +184,8 @@ Partial Public Class cntFlagPresenzeWEB
         End If
     End Sub
 
-    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As OleDbDataReader)
-        Dim cmd As New OleDbCommand
+    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As SqlDataReader)
+        Dim cmd As New SqlCommand
         Try
             cmd.CommandText = stSQL
             cmd.Connection = GlobERO
@@ -196,12 +196,12 @@ Partial Public Class cntFlagPresenzeWEB
         End Try
     End Sub
 
-    Private Sub EseguiSQLRSPeri(ByVal stSQL As String, ByRef rs As OleDbDataReader, ByVal Peri As String)
-        Dim cmd As New OleDbCommand
+    Private Sub EseguiSQLRSPeri(ByVal stSQL As String, ByRef rs As SqlDataReader, ByVal Peri As String)
+        Dim cmd As New SqlCommand
         Try
             cmd.CommandText = stSQL
             cmd.Connection = GlobERO
-            ' OleDb parameters are matched to "?" by position, not by name. A Nothing period is
+            ' A Nothing period is
             ' sent as an empty string, so the parameter always has a value.
             cmd.Parameters.AddWithValue("@Peri", If(Peri, ""))
 
@@ -211,12 +211,10 @@ Partial Public Class cntFlagPresenzeWEB
         End Try
     End Sub
 
-    Private Function ImpostaConnOleDb() As OleDbConnection
-        Dim cn As New OleDbConnection
+    Private Function ImpostaConnOleDb() As SqlConnection
+        Dim cn As New SqlConnection
         Try
-            ' The provider is fixed here, so ParametriConnessione supplies only the remaining
-            ' keywords.
-            cn.ConnectionString = "Provider=SQLOLEDB;" & m_ConnString
+            cn.ConnectionString = m_ConnString
             cn.Open()
             ImpostaConnOleDb = cn
         Catch err As Exception
@@ -226,8 +224,8 @@ Partial Public Class cntFlagPresenzeWEB
     End Function
 
     Public Sub CambiaFlag()
-        Dim rs As OleDbDataReader = Nothing
-        Dim rs1 As OleDbDataReader = Nothing
+        Dim rs As SqlDataReader = Nothing
+        Dim rs1 As SqlDataReader = Nothing
         Try
             Dim stSql As String
             ' A new connection is opened on every call. If it cannot be opened, the reader stays
@@ -236,7 +234,7 @@ Partial Public Class cntFlagPresenzeWEB
 
             ' m_CodErogante is an Integer, so only digits are concatenated here; the period is
             ' bound to the "?" placeholder instead.
-            stSql = "SELECT * FROM P_GesPresenzeLU_Date WHERE CodErogante = " & m_CodErogante & " AND Peri = ?"
+            stSql = "SELECT * FROM P_GesPresenzeLU_Date WHERE CodErogante = " & m_CodErogante & " AND Peri = @Peri"
             EseguiSQLRSPeri(stSql, rs, m_Peri)
             ' Any row for this provider and period decides between red and green; with no rows,
             ' the provider's preferred web causes decide between red and gray.
@@ -284,5 +282,5 @@ Partial Public Class cntFlagPresenzeWEB
         m_IDUtente = IDUtente
     End Sub
 
-    Dim GlobERO As New OleDbConnection
+    Dim GlobERO As New SqlConnection
 End Class

@@ -1,7 +1,7 @@
 Imports System.Windows.Forms
 Imports System.Drawing
 Imports System.Net.Mail
-Imports System.Data.OleDb
+Imports System.Data.SqlClient
 Imports System.IO
 
 
@@ -34,7 +34,7 @@ Public Class cntInviaEmailLogin
     ''' <summary>
     ''' This is created without a connection string.
     ''' </summary>
-    Private GlobERO As OleDb.OleDbConnection = New OleDb.OleDbConnection()
+    Private GlobERO As SqlClient.SqlConnection = New SqlClient.SqlConnection()
 
     Public Const ClassId As String = "513e3afd-15f2-40e7-b8ad-825e1634abbd"
     Public Const InterfaceId As String = "935d200a-9369-4c41-a881-c3954c421abf"
@@ -355,11 +355,11 @@ Public Class cntInviaEmailLogin
     ''' It returns the open connection, which the caller must close, or Nothing after a message box.
     ''' path appears only in the error text.
     ''' </summary>
-    Public Function ImpostaConnOleDb(ByVal path As String, Optional ByVal Pwd As String = "", Optional ByVal tipo As Integer = 1) As OleDbConnection
-        Dim tmpCnn As New OleDb.OleDbConnection()
+    Public Function ImpostaConnOleDb(ByVal path As String, Optional ByVal Pwd As String = "", Optional ByVal tipo As Integer = 1) As SqlConnection
+        Dim tmpCnn As New SqlClient.SqlConnection()
 
         Try
-            tmpCnn.ConnectionString = "Provider=SQLOLEDB;" & m_ConnString
+            tmpCnn.ConnectionString = m_ConnString
             tmpCnn.Open()
             ImpostaConnOleDb = tmpCnn
             Exit Function
@@ -374,7 +374,7 @@ Public Class cntInviaEmailLogin
     ''' returns False instead of throwing.
     ''' </summary>
     Public Function EseguiSQL(ByVal stSQL As String) As Boolean
-        Dim myExecCmd As OleDbCommand = New OleDbCommand()
+        Dim myExecCmd As SqlCommand = New SqlCommand()
         Try
             myExecCmd.CommandText = stSQL
             myExecCmd.Connection = GlobERO
@@ -393,8 +393,8 @@ Public Class cntInviaEmailLogin
     ''' On failure rs keeps whatever value it had before. On success the caller must close the
     ''' reader.
     ''' </summary>
-    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As OleDbDataReader)
-        Dim myExecCmd As OleDbCommand = New OleDbCommand()
+    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As SqlDataReader)
+        Dim myExecCmd As SqlCommand = New SqlCommand()
         Try
             myExecCmd.CommandText = stSQL
             myExecCmd.Connection = GlobERO

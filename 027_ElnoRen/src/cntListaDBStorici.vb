@@ -1,7 +1,6 @@
 Imports System.ComponentModel
 Imports System.Runtime.InteropServices
 Imports System.Data.SqlClient
-Imports System.Data.OleDb
 
 <ComClass(cntListaDBStorici.ClassId, cntListaDBStorici.InterfaceId, cntListaDBStorici.EventsId)> _
 Public Class cntListaDBStorici
@@ -113,7 +112,7 @@ Public Class cntListaDBStorici
     End Property
 
     Private m_ConnString As String
-    Private GlobERO As New OleDbConnection
+    Private GlobERO As New SqlConnection
     Public Property ParametriConnessione As String
         Get
             Return m_ConnString
@@ -214,7 +213,7 @@ Public Class cntListaDBStorici
     Public Sub CaricaDBStorici()
         Using con As New SqlConnection(m_ConnString)
             Dim i As Integer
-            Dim rs As OleDbDataReader = Nothing
+            Dim rs As SqlDataReader = Nothing
             Dim st As String = ""
             Try
                 ' Items are removed from the end so the remaining indexes stay valid while the
@@ -245,12 +244,12 @@ Public Class cntListaDBStorici
         End Using
     End Sub
 
-    Private Function ImpostaConnOleDb() As OleDbConnection
-        Dim conn As New OleDbConnection
+    Private Function ImpostaConnOleDb() As SqlConnection
+        Dim conn As New SqlConnection
         Try
             ' The OLE DB provider is fixed here, so ParametriConnessione must hold only the
             ' remaining keyword pairs, without its own Provider entry.
-            conn.ConnectionString = "Provider=SQLOLEDB;" & m_ConnString
+            conn.ConnectionString = m_ConnString
             conn.Open()
             Return conn
         Catch ex As Exception
@@ -262,8 +261,8 @@ Public Class cntListaDBStorici
     ''' If the command fails, rs is left as it came in, so a caller passing Nothing gets Nothing
     ''' back. The caller owns the reader and must close it.
     ''' </summary>
-    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As OleDbDataReader)
-        Dim cmdr As New OleDbCommand
+    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As SqlDataReader)
+        Dim cmdr As New SqlCommand
         Try
             With cmdr
                 .CommandText = stSQL

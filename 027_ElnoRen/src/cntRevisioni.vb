@@ -4,7 +4,7 @@ Imports Microsoft.InteropFormTools
 Imports System.Runtime.InteropServices
 Imports APPArchiviazione
 Imports ICSharpCode.SharpZipLib.Zip
-Imports System.Data.OleDb
+Imports System.Data.SqlClient
 
 ''' <summary>
 ''' These three GUIDs must stay equal to ClassId, InterfaceId and EventsId below. Changing any of

@@ -1,11 +1,11 @@
-Imports System.Data.OleDb
+Imports System.Data.SqlClient
 Imports System.Xml
 Imports System.Text
 
 <ComClass(cntSEPA.ClassId, cntSEPA.InterfaceId, cntSEPA.EventsId)> _
 Public Class cntSEPA
 
-    Private GlobERO As OleDbConnection = New OleDbConnection
+    Private GlobERO As SqlConnection = New SqlConnection
     Private m_ConnString As String
     Private Periodo As String
     Private ImportoTot As Double
@@ -13,8 +13,8 @@ Public Class cntSEPA
     Private CountDisp As Long
     Private TotImp As Double
     Private FileName As String
-    Private rsText As OleDbDataReader
-    Private rsNume As OleDbDataReader
+    Private rsText As SqlDataReader
+    Private rsNume As SqlDataReader
     Public Banca As T_Banche
     ''' <summary>
     ''' Indexes run from 0 to 4000. Slots 1-250 are text, 251-300 are "D", 301-2000 are numeric, and
@@ -205,13 +205,13 @@ Public Class cntSEPA
 
 #End Region
 
-    Private Function ImpostaConnOleDb() As OleDbConnection
+    Private Function ImpostaConnOleDb() As SqlConnection
 
-        Dim Conn As New OleDbConnection
+        Dim Conn As New SqlConnection
         Try
             ' m_ConnString must not contain its own Provider, because SQLOLEDB is prefixed here.
             ' On failure the error is shown and Nothing is returned.
-            Conn.ConnectionString = "Provider=SQLOLEDB;" + m_ConnString
+            Conn.ConnectionString = m_ConnString
             Conn.Open()
             Return Conn
 
@@ -228,7 +228,7 @@ Public Class cntSEPA
     ''' </summary>
     Public Function EseguiSQL(ByVal stSQL As String) As Boolean
 
-        Dim cmd As New OleDbCommand
+        Dim cmd As New SqlCommand
 
         Try
             cmd.CommandText = stSQL
@@ -246,9 +246,9 @@ Public Class cntSEPA
     ''' <summary>
     ''' On failure rs keeps whatever the caller passed in, so a following Read on it throws.
     ''' </summary>
-    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As OleDbDataReader)
+    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As SqlDataReader)
 
-        Dim cmd As New OleDbCommand
+        Dim cmd As New SqlCommand
 
         Try
             cmd.CommandText = stSQL
@@ -273,8 +273,8 @@ Public Class cntSEPA
 
         Dim CodErogante As Long, CodDip As Long
         Dim stSQL As String, Nome As String
-        Dim rsE As OleDb.OleDbDataReader = Nothing, rs As OleDb.OleDbDataReader = Nothing
-        Dim rsI As OleDb.OleDbDataReader = Nothing, rsA As OleDb.OleDbDataReader = Nothing
+        Dim rsE As SqlClient.SqlDataReader = Nothing, rs As SqlClient.SqlDataReader = Nothing
+        Dim rsI As SqlClient.SqlDataReader = Nothing, rsA As SqlClient.SqlDataReader = Nothing
         Dim n22 As Integer
         Dim i As Double, j As Double
 
@@ -740,7 +740,7 @@ Public Class cntSEPA
 
     End Function
 
-    Private Function VerificaStatoPercipiente(ByRef rs As OleDbDataReader, ByVal Tipo As Integer, ByVal CentroCosto As Long, ByVal Mansione As Long, ByVal Escludi As Boolean, _
+    Private Function VerificaStatoPercipiente(ByRef rs As SqlDataReader, ByVal Tipo As Integer, ByVal CentroCosto As Long, ByVal Mansione As Long, ByVal Escludi As Boolean, _
                                               Optional ByVal TipoPagamento As String = "", Optional ByVal TipoCedolino As String = "", _
                                               Optional ByVal Acconto As Boolean = False) As Boolean
 
@@ -840,7 +840,7 @@ Public Class cntSEPA
 
     Private Sub CaricaGenPerc(ByVal CodErogante As Long)
 
-        Dim rs As OleDb.OleDbDataReader = Nothing
+        Dim rs As SqlClient.SqlDataReader = Nothing
 
         Try
 
@@ -864,7 +864,7 @@ Public Class cntSEPA
     Private Function CaricaDPGen(ByVal Erogante As Long, ByVal TipoArch As Integer, _
                                  Optional ByVal Percipiente As Long = 0) As Boolean
 
-        Dim CodDP As Long, rs As OleDbDataReader = Nothing, stSQL As String
+        Dim CodDP As Long, rs As SqlDataReader = Nothing, stSQL As String
         Dim rPresValore As Boolean
 
         Try
@@ -1076,7 +1076,7 @@ Public Class cntSEPA
 
     Private Sub SelDatiBanca(ByVal CodErogante As Long, ByVal CodBanca As Integer)
 
-        Dim rs As OleDb.OleDbDataReader = Nothing
+        Dim rs As SqlClient.SqlDataReader = Nothing
 
         ' The fields are cleared first, so when no bank row matches, empty strings are written
         ' rather than the previous employer's data.

@@ -8,7 +8,7 @@ Partial Public Class cntSincronizzazioni
 
     
 
-    Private GlobERO As New OleDb.OleDbConnection  'Connessione Enti Erogati
+    Private GlobERO As New SqlClient.SqlConnection  'Connessione Enti Erogati
     ' <snippet2>
 #Region "COM Registration"
 
@@ -254,12 +254,12 @@ Partial Public Class cntSincronizzazioni
 
 #End Region
     ' </snippet7>
-    Private Function ImpostaConnOleDb() As OleDb.OleDbConnection
-        Dim ConnOleDb As New OleDb.OleDbConnection
+    Private Function ImpostaConnOleDb() As SqlClient.SqlConnection
+        Dim ConnOleDb As New SqlClient.SqlConnection
         Try
 
             'Creo la connessione aperta
-            ConnOleDb.ConnectionString = "Provider=SQLOLEDB;" + m_ConnString
+            ConnOleDb.ConnectionString = m_ConnString
             ConnOleDb.Open()
             Return ConnOleDb
         Catch ex As Exception
@@ -271,8 +271,8 @@ Partial Public Class cntSincronizzazioni
     End Function
     Public Function EseguiSQL(ByVal stSQL As String) As Boolean
         'esegue una stSQL di Inserimento/Cancellazione/Aggiornamento
-        Dim Cm As OleDb.OleDbCommand
-        Cm = New OleDb.OleDbCommand
+        Dim Cm As SqlClient.SqlCommand
+        Cm = New SqlClient.SqlCommand
         Try
             Cm.CommandText = stSQL
             Cm.Connection = GlobERO
@@ -286,10 +286,10 @@ Partial Public Class cntSincronizzazioni
         End Try
     End Function
 
-    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As OleDb.OleDbDataReader)
+    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As SqlClient.SqlDataReader)
         'Esegue una StSQL di Selezione e ritorna UN recordset
-        Dim Cm As OleDb.OleDbCommand
-        Cm = New OleDb.OleDbCommand
+        Dim Cm As SqlClient.SqlCommand
+        Cm = New SqlClient.SqlCommand
         Try
             Cm.CommandText = stSQL
             Cm.Connection = GlobERO
@@ -300,7 +300,7 @@ Partial Public Class cntSincronizzazioni
     End Sub
     Public Function Sincronizza(ByVal Tipo As Integer, Optional ByVal CodErogante As Integer = 0, Optional ByVal PeriodoDal As String = "", Optional ByVal PeriodoAl As String = "") As Boolean
         Dim Query As String = ""
-        Dim rs As OleDb.OleDbDataReader = Nothing
+        Dim rs As SqlClient.SqlDataReader = Nothing
         Dim Errore As Boolean = True
         Try
             GlobERO = ImpostaConnOleDb()

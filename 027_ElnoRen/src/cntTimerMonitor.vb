@@ -222,7 +222,7 @@ Public Class cntTimerMonitor
     ''' Keyed by session code, so adding the same code twice throws.
     ''' </summary>
     Dim ListaAttivita As New Collection
-    Dim GlobGEN As New Data.OleDb.OleDbConnection
+    Dim GlobGEN As New Data.SqlClient.SqlConnection
 
 
     Public Sub AggiungiAttivita(ByVal CodiceSessione As String)
@@ -243,15 +243,14 @@ Public Class cntTimerMonitor
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim K As String = ""
-        Dim rs As Data.OleDb.OleDbDataReader = Nothing
+        Dim rs As Data.SqlClient.SqlDataReader = Nothing
         Dim Y As Object
         Dim myException As Exception
         Try
             For Each Y In ListaAttivita
                 K = CStr(Y)
-                ' A row counts as finished when Stato is neither 0 nor 1000. OleDb binds the "?"
-                ' by position, so the parameter name is ignored.
-                EseguiSQLRS("SELECT * FROM Y_ChiamateServer WHERE CodiceSessione = ? AND NOT Stato IN (0, 1000)", rs, K)
+                ' A row counts as finished when Stato is neither 0 nor 1000.
+                EseguiSQLRS("SELECT * FROM Y_ChiamateServer WHERE CodiceSessione = @CodiceSessione AND NOT Stato IN (0, 1000)", rs, K)
                 If rs.Read Then
                     RaiseEvent AttivitaTerminata(K)
                 End If
@@ -279,12 +278,12 @@ Public Class cntTimerMonitor
     ''' The caller owns the returned reader and must close it. If the query fails, rs is left
     ''' unchanged.
     ''' </summary>
-    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As Data.OleDb.OleDbDataReader)
+    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As Data.SqlClient.SqlDataReader)
         EseguiSQLRS(stSQL, rs, Nothing)
     End Sub
 
-    Private Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As Data.OleDb.OleDbDataReader, ByVal Parametro As String)
-        Dim Command As New Data.OleDb.OleDbCommand
+    Private Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As Data.SqlClient.SqlDataReader, ByVal Parametro As String)
+        Dim Command As New Data.SqlClient.SqlCommand
         Try
             Command.CommandText = stSQL
             Command.Connection = GlobGEN
@@ -301,11 +300,11 @@ Public Class cntTimerMonitor
     ''' This local shadows the field. The new connection is returned to the caller, or Nothing after
     ''' a message box.
     ''' </summary>
-    Private Function ImpostaConnOleDb() As Data.OleDb.OleDbConnection
-        Dim GlobGEN As New Data.OleDb.OleDbConnection
+    Private Function ImpostaConnOleDb() As Data.SqlClient.SqlConnection
+        Dim GlobGEN As New Data.SqlClient.SqlConnection
         Dim myException As Exception
         Try
-            GlobGEN.ConnectionString = "Provider=SQLOLEDB;" & m_ConnString
+            GlobGEN.ConnectionString = m_ConnString
             GlobGEN.Open()
             ImpostaConnOleDb = GlobGEN
         Catch myException

@@ -2,7 +2,7 @@ Imports System.ComponentModel
 Imports System.Runtime.InteropServices
 Imports System.Windows.Forms
 Imports Microsoft.InteropFormTools
-Imports System.Data.OleDb
+Imports System.Data.SqlClient
 Imports System.Xml
 
 <ComClass(cntXMLArchibox.ClassId, cntXMLArchibox.InterfaceId, cntXMLArchibox.EventsId)> _
@@ -147,8 +147,8 @@ Partial Public Class cntXMLArchibox
     Private m_ConnString As String
     Private m_ConnStringGEN As String
     Private m_ALAPAGPLUSPath As String
-    Private GlobERO As New OleDbConnection  'Connessione allo studio
-    Private GlobGEN As New OleDbConnection  'Connessione a DBGEN
+    Private GlobERO As New SqlConnection  'Connessione allo studio
+    Private GlobGEN As New SqlConnection  'Connessione a DBGEN
 
     Public Property ImpostaConnectionString() As String
         Get
@@ -376,8 +376,8 @@ Partial Public Class cntXMLArchibox
             GlobERO = ImpostaConnOleDb()
             GlobGEN = ImpostaConnOleDbGEN()
 
-            Dim rsStampa As OleDbDataReader
-            Dim rsTmpAppoggio As OleDbDataReader
+            Dim rsStampa As SqlDataReader
+            Dim rsTmpAppoggio As SqlDataReader
             Dim T_AB As T_ArchiboxContainer
             Dim XMLFileName As String
             Dim i As Integer
@@ -416,7 +416,7 @@ Partial Public Class cntXMLArchibox
                     T_AB.CodPerc = CLng(rsStampa("CodDipendente"))
 
                     ' rsStampa is still open on GlobGEN, so this lookup goes through GlobERO. An
-                    ' OleDbConnection allows only one open reader, so rsTmpAppoggio must be closed
+                    ' SqlConnection allows only one open reader, so rsTmpAppoggio must be closed
                     ' at the end of each pass before the next ExecuteReader on GlobERO.
                     EseguiSQLRS("SELECT Cogd, Nomd, CodErogante, CodDipendente FROM Z_AnaDP WHERE CodErogante = " & rsStampa("CodErogante") & " AND CodDipendente = " & rsStampa("CodDipendente"), rsTmpAppoggio)
                     If rsTmpAppoggio.Read Then
@@ -543,7 +543,7 @@ Partial Public Class cntXMLArchibox
         Dim ds1 As New DataSet
         Dim XMLFileName As String
         Dim strSQL As String
-        Dim rs As OleDbDataReader
+        Dim rs As SqlDataReader
         Dim i As Integer
 
         strSQL = "SELECT * FROM G_AnaErog WHERE CodErogante = " & m_CodErogante
@@ -630,7 +630,7 @@ Partial Public Class cntXMLArchibox
         Dim ds1 As New DataSet
         Dim XMLFileName As String
         Dim strSQL As String
-        Dim rs As OleDbDataReader
+        Dim rs As SqlDataReader
         Dim i As Integer
 
         strSQL = "SELECT * FROM G_AnaErog WHERE CodErogante = " & m_CodErogante
@@ -729,7 +729,7 @@ Partial Public Class cntXMLArchibox
         Dim ds1 As New DataSet
         Dim XMLFileName As String
         Dim strSQL As String
-        Dim rs As OleDbDataReader
+        Dim rs As SqlDataReader
         Dim i As Integer
 
         strSQL = "SELECT * FROM G_AnaErog WHERE CodErogante = " & m_CodErogante
@@ -870,11 +870,11 @@ Partial Public Class cntXMLArchibox
     ''' On failure it shows the message and returns Nothing. Commands then run against that
     ''' connection fail inside EseguiSQLRS, and reading the reader fails in the caller's catch.
     ''' </summary>
-    Function ImpostaConnOleDb() As OleDbConnection
-        Dim CONNERO As New OleDbConnection
+    Function ImpostaConnOleDb() As SqlConnection
+        Dim CONNERO As New SqlConnection
 
         Try
-            CONNERO.ConnectionString = "Provider=SQLOLEDB;" & m_ConnString
+            CONNERO.ConnectionString = m_ConnString
             CONNERO.Open()
             ImpostaConnOleDb = CONNERO
         Catch ex As Exception
@@ -883,11 +883,11 @@ Partial Public Class cntXMLArchibox
         End Try
     End Function
 
-    Function ImpostaConnOleDbGEN() As OleDbConnection
-        Dim CONNERO As New OleDbConnection
+    Function ImpostaConnOleDbGEN() As SqlConnection
+        Dim CONNERO As New SqlConnection
 
         Try
-            CONNERO.ConnectionString = "Provider=SQLOLEDB;" & m_ConnStringGEN
+            CONNERO.ConnectionString = m_ConnStringGEN
             CONNERO.Open()
             ImpostaConnOleDbGEN = CONNERO
         Catch ex As Exception
@@ -901,7 +901,7 @@ Partial Public Class cntXMLArchibox
     ''' False.
     ''' </summary>
     Function EseguiSQL(ByVal stSQL As String) As Boolean
-        Dim objCmd As New OleDbCommand
+        Dim objCmd As New SqlCommand
 
         Try
             objCmd.CommandText = stSQL
@@ -916,7 +916,7 @@ Partial Public Class cntXMLArchibox
     End Function
 
     Function EseguiSQLGEN(ByVal stSQL As String) As Boolean
-        Dim objCmd As New OleDbCommand
+        Dim objCmd As New SqlCommand
 
         Try
             objCmd.CommandText = stSQL
@@ -934,8 +934,8 @@ Partial Public Class cntXMLArchibox
     ''' On error rs is left as it was, either Nothing or an earlier reader, and the caller's Read
     ''' decides what happens next.
     ''' </summary>
-    Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As OleDbDataReader)
-        Dim objCmd As New OleDbCommand
+    Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As SqlDataReader)
+        Dim objCmd As New SqlCommand
 
         Try
             objCmd.CommandText = stSQL
@@ -946,8 +946,8 @@ Partial Public Class cntXMLArchibox
         End Try
     End Sub
 
-    Sub EseguiSQLRSGEN(ByVal stSQL As String, ByRef rs As OleDbDataReader)
-        Dim objCmd As New OleDbCommand
+    Sub EseguiSQLRSGEN(ByVal stSQL As String, ByRef rs As SqlDataReader)
+        Dim objCmd As New SqlCommand
 
         Try
             objCmd.CommandText = stSQL

@@ -261,8 +261,8 @@ Public Class cntZenlario
 
     Public Function GetValore(ByVal Chiave As String, Optional ByVal IDUtente As Long = 0, _
                          Optional ByVal ValDefault As String = "") As String
-        Dim rs As OleDb.OleDbDataReader
-        Dim cn As New OleDb.OleDbConnection
+        Dim rs As SqlClient.SqlDataReader
+        Dim cn As New SqlClient.SqlConnection
         Try
             cn.ConnectionString = m_ConnString
             cn.Open()
@@ -287,8 +287,8 @@ Public Class cntZenlario
         End Try
     End Function
     Public Function GetAbilitazione(ByVal IDProg As Integer) As String
-        Dim rs As OleDb.OleDbDataReader
-        Dim cn As New OleDb.OleDbConnection
+        Dim rs As SqlClient.SqlDataReader
+        Dim cn As New SqlClient.SqlConnection
         Try
             cn.ConnectionString = m_ConnString
             cn.Open()
@@ -305,8 +305,8 @@ Public Class cntZenlario
             MsgBox("Error " & Err.Number & " (" & Err.Description & ") in procedure GetValore")
         End Try
     End Function
-    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As OleDb.OleDbDataReader, ByRef cn As OleDb.OleDbConnection)
-        Dim objCMD As New OleDb.OleDbCommand
+    Public Sub EseguiSQLRS(ByVal stSQL As String, ByRef rs As SqlClient.SqlDataReader, ByRef cn As SqlClient.SqlConnection)
+        Dim objCMD As New SqlClient.SqlCommand
         Try
             objCMD.CommandText = stSQL
             objCMD.Connection = cn
@@ -318,8 +318,8 @@ Public Class cntZenlario
             MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
-    Public Function EseguiSQL(ByVal stSQL As String, ByRef cn As OleDb.OleDbConnection) As Boolean
-        Dim objCMD As New OleDb.OleDbCommand
+    Public Function EseguiSQL(ByVal stSQL As String, ByRef cn As SqlClient.SqlConnection) As Boolean
+        Dim objCMD As New SqlClient.SqlCommand
         Try
             objCMD.CommandText = stSQL
             objCMD.Connection = cn

@@ -210,20 +210,6 @@ CREATE TABLE P_GesPresenzeLU (
     [Descrizione] nvarchar(255) NULL
 )
 GO
-CREATE TABLE Z_TabPersonaliEx (
-    [CodErogante] int NULL,
-    [IDTab] int NULL,
-    [Riga] int NULL,
-    [Tito] nvarchar(255) NULL,
-    [Descri] nvarchar(255) NULL,
-    [DP] int NULL,
-    [Conto] nvarchar(255) NULL,
-    [DaAv] nvarchar(255) NULL,
-    [Tipo] int NULL,
-    [Preferito] bit NULL,
-    [Ordine] int NULL
-)
-GO
 CREATE TABLE Z_TabSerDati (
     [CodErogante] int NOT NULL,
     [IdRi] int NOT NULL,
@@ -251,19 +237,6 @@ CREATE TABLE Z_TabCIG (
     [PeriodoAl] nvarchar(10) NULL,
     [CodCausUniEmens] nvarchar(10) NULL
 )
-GO
--- The employee's address valid at a date (dd/MM/yyyy text): the latest Z_AnaIndirizzi row in force then.
-CREATE PROCEDURE RS_IndirizzoCorrente @CodErogante int, @CodDipendente int, @Data nvarchar(10)
-AS
-BEGIN
-    SELECT TOP 1 CodErogante, CodDipendente, Indd, Capd, Cmre AS Comune, Coco, Pvre AS Provincia,
-           0 AS IDreg, '' AS Regione, '' AS CodArea, Blocco, DataInizio, DataFine
-    FROM Z_AnaIndirizzi
-    WHERE CodErogante = @CodErogante AND CodDipendente = @CodDipendente
-      AND (DataInizio IS NULL OR DataInizio <= CONVERT(datetime, @Data, 103))
-      AND (DataFine IS NULL OR DataFine >= CONVERT(datetime, @Data, 103))
-    ORDER BY DataInizio DESC
-END
 GO
 CREATE TABLE Z_TabIRPEF (
     [CodErogante] int NOT NULL,
@@ -359,4 +332,13 @@ ALTER TABLE Z_AnaDP ADD [s46] nvarchar(50) NULL, [s47] nvarchar(50) NULL, [s48] 
     [s50] nvarchar(50) NULL, [s51] nvarchar(50) NULL, [s52] nvarchar(50) NULL, [s54] nvarchar(50) NULL, [s55] nvarchar(50) NULL,
     [s56] nvarchar(50) NULL, [s58] nvarchar(50) NULL, [s60] nvarchar(50) NULL, [s61] nvarchar(50) NULL, [s69] nvarchar(50) NULL,
     [s70] nvarchar(50) NULL, [s71] nvarchar(50) NULL
+GO
+-- Results of one employee: mode 0 deletes them before a new calculation (clsRisultatiElaborazioni.Delete);
+-- mode 1 runs after they are saved (projections and rate table: not modelled here, nothing to do).
+CREATE PROCEDURE de_TabRisultati @Tipo int, @CodErogante int, @CodDipendente int
+AS
+BEGIN
+    IF @Tipo = 0
+        DELETE FROM Z_TabRisultati WHERE CodErogante = @CodErogante AND CodDipendente = @CodDipendente
+END
 GO

@@ -2,6 +2,8 @@
 // Start:  mono Web.exe SERVICE=PORT [SERVICE=PORT ...]     e.g.  mono Web.exe token=5080
 // Services:
 //   token  the portal's token service and login page (004_RalroVex), TokenService.cs
+//   revisioni  the revisions/licence SOAP service (019, 027): always refuses, WSRevisioniService.cs;
+//              019's setting names http://127.0.0.1:8085/WSRevisioni/Service.asmx, so: revisioni=8085
 //   smtp   an SMTP sink: each message is kept in smtp/N.eml under the current folder (005), SmtpService.cs
 // It runs until it is stopped (Ctrl+C).
 using System;
@@ -15,7 +17,7 @@ namespace Stubs.Web
         {
             if (args.Length == 0)
             {
-                Console.Error.WriteLine("usage: Web.exe SERVICE=PORT [SERVICE=PORT ...]   services: token");
+                Console.Error.WriteLine("usage: Web.exe SERVICE=PORT [SERVICE=PORT ...]   services: token, smtp, revisioni");
                 return 2;
             }
             foreach (string arg in args)
@@ -31,6 +33,7 @@ namespace Stubs.Web
                 {
                     case "token": new TokenService().Start(port); break;
                     case "smtp": new SmtpService().Start(port); break;
+                    case "revisioni": new WSRevisioniService().Start(port); break;
                     default: Console.Error.WriteLine("unknown service: " + p[0]); return 2;
                 }
                 Console.WriteLine(p[0] + " service on 127.0.0.1:" + port);

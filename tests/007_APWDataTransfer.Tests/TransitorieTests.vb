@@ -45,7 +45,15 @@ Public Class TransitorieTests
         t.SetApartmentState(ApartmentState.STA)
         t.IsBackground = True
         t.Start()
-        Assert.True(t.Join(TimeSpan.FromMinutes(3)), "Transitorie non ha finito (messaggio di errore aperto?)")
+        If Not t.Join(TimeSpan.FromMinutes(2)) Then
+            Dim testi As String = ""
+            For Each f As Form In Application.OpenForms
+                For Each c As Control In f.Controls
+                    testi &= c.Text & " | "
+                Next
+            Next
+            Assert.True(False, "Transitorie non ha finito: " & testi)
+        End If
         If errore IsNot Nothing Then Throw errore
     End Sub
 

@@ -31,12 +31,12 @@ Friend Module Dialoghi
     Private WithEvents Timer As Timer
     Private Registra As Action(Of String)
 
+    ''' <summary>Starts answering on the calling (UI) thread.</summary>
     Sub Avvia(ByVal registra As Action(Of String))
         Dialoghi.Registra = registra
-        If Timer Is Nothing Then
-            Timer = New Timer With {.Interval = 100}
-            Timer.Start()
-        End If
+        If Timer IsNot Nothing Then Timer.Dispose()
+        Timer = New Timer With {.Interval = 100}
+        Timer.Start()
     End Sub
 
     Private Sub Timer_Tick(sender As Object, e As EventArgs) Handles Timer.Tick

@@ -2,11 +2,14 @@ Imports Xunit
 
 Public Class LoginTests
 
-    ' The licence service (My.Settings FeniceUC_WSRevisioni1_Service, 127.0.0.1) gives no positive answer here, so
-    ' the online check must refuse.
+    ' The licence service (My.Settings FeniceUC_WSRevisioni1_Service, 127.0.0.1:8085) is the stubs/Web stand-in,
+    ' which refuses: the online check must refuse.
     <Fact>
-    Public Sub VerificaLogin_OnlineSenzaConfermaDelServizioRifiuta()
-        Assert.Equal(-1, New clsLogin().VerificaLogin("utente", "password", 109, "1.0", False, "FeniceUCTest", False))
+    Public Sub VerificaLogin_OnlineIlServizioRifiuta()
+        Using servizio As New Stubs.Web.WSRevisioniService()
+            servizio.Start(8085)
+            Assert.Equal(-1, New clsLogin().VerificaLogin("utente", "password", 109, "1.0", False, "FeniceUCTest", False))
+        End Using
     End Sub
 
     <Fact>

@@ -266,12 +266,6 @@ Partial Public Class AMDataSet
             End Get
         End Property
 
-        Public ReadOnly Property Num17Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnNum17
-            End Get
-        End Property
-
         Public ReadOnly Property Num18Column() As Global.System.Data.DataColumn
             Get
                 Return Me.columnNum18
@@ -588,321 +582,9 @@ Partial Public Class AMDataSet
             Me(Me.tableZ_AusMeseTab.CodEroganteColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Property Desp() As String
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.DespColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Desp' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.DespColumn) = value
-            End Set
-        End Property
-
-        Public Property Dat1() As String
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Dat1Column), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Dat1' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Dat1Column) = value
-            End Set
-        End Property
-
-        Public Property Dat2() As String
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Dat2Column), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Dat2' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Dat2Column) = value
-            End Set
-        End Property
-
-        Public Property Dat3() As String
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Dat3Column), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Dat3' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Dat3Column) = value
-            End Set
-        End Property
-
-        Public Property Dat4() As String
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Dat4Column), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Dat4' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Dat4Column) = value
-            End Set
-        End Property
-
-        Public Property Num1() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num1Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num1' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num1Column) = value
-            End Set
-        End Property
-
-        Public Property Num2() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num2Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num2' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num2Column) = value
-            End Set
-        End Property
-
-        Public Property Num3() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num3Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num3' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num3Column) = value
-            End Set
-        End Property
-
-        Public Property Num4() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num4Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num4' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num4Column) = value
-            End Set
-        End Property
-
-        Public Property Num5() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num5Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num5' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num5Column) = value
-            End Set
-        End Property
-
-        Public Property Num6() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num6Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num6' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num6Column) = value
-            End Set
-        End Property
-
-        Public Property Num7() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num7Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num7' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num7Column) = value
-            End Set
-        End Property
-
-        Public Property Num8() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num8Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num8' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num8Column) = value
-            End Set
-        End Property
-
-        Public Property Num9() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num9Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num9' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num9Column) = value
-            End Set
-        End Property
-
-        Public Property Num10() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num10Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num10' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num10Column) = value
-            End Set
-        End Property
-
-        Public Property Num11() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num11Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num11' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num11Column) = value
-            End Set
-        End Property
-
-        Public Property Num12() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num12Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num12' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num12Column) = value
-            End Set
-        End Property
-
-        Public Property Num13() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num13Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num13' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num13Column) = value
-            End Set
-        End Property
-
-        Public Property Num14() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num14Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num14' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num14Column) = value
-            End Set
-        End Property
-
-        Public Property Num15() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num15Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num15' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num15Column) = value
-            End Set
-        End Property
-
-        Public Property Num16() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num16Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num16' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num16Column) = value
-            End Set
-        End Property
-
-        Public Property Num17() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num17Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num17' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num17Column) = value
-            End Set
-        End Property
-
-        Public Property Num18() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num18Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num18' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num18Column) = value
-            End Set
-        End Property
-
         Public Sub SetNum18Null()
             Me(Me.tableZ_AusMeseTab.Num18Column) = Global.System.Convert.DBNull
         End Sub
-
-        Public Property Num19() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num19Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num19' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num19Column) = value
-            End Set
-        End Property
 
         Public Function IsNum19Null() As Boolean
             Return Me.IsNull(Me.tableZ_AusMeseTab.Num19Column)
@@ -912,19 +594,6 @@ Partial Public Class AMDataSet
             Me(Me.tableZ_AusMeseTab.Num19Column) = Global.System.Convert.DBNull
         End Sub
 
-        Public Property Num20() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num20Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num20' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num20Column) = value
-            End Set
-        End Property
-
         Public Function IsNum20Null() As Boolean
             Return Me.IsNull(Me.tableZ_AusMeseTab.Num20Column)
         End Function
@@ -932,19 +601,6 @@ Partial Public Class AMDataSet
         Public Sub SetNum20Null()
             Me(Me.tableZ_AusMeseTab.Num20Column) = Global.System.Convert.DBNull
         End Sub
-
-        Public Property Num21() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num21Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num21' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num21Column) = value
-            End Set
-        End Property
 
         Public Function IsNum21Null() As Boolean
             Return Me.IsNull(Me.tableZ_AusMeseTab.Num21Column)
@@ -954,19 +610,6 @@ Partial Public Class AMDataSet
             Me(Me.tableZ_AusMeseTab.Num21Column) = Global.System.Convert.DBNull
         End Sub
 
-        Public Property Num22() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num22Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num22' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num22Column) = value
-            End Set
-        End Property
-
         Public Function IsNum22Null() As Boolean
             Return Me.IsNull(Me.tableZ_AusMeseTab.Num22Column)
         End Function
@@ -974,19 +617,6 @@ Partial Public Class AMDataSet
         Public Sub SetNum22Null()
             Me(Me.tableZ_AusMeseTab.Num22Column) = Global.System.Convert.DBNull
         End Sub
-
-        Public Property Num23() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num23Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num23' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num23Column) = value
-            End Set
-        End Property
 
         Public Function IsNum23Null() As Boolean
             Return Me.IsNull(Me.tableZ_AusMeseTab.Num23Column)
@@ -996,19 +626,6 @@ Partial Public Class AMDataSet
             Me(Me.tableZ_AusMeseTab.Num23Column) = Global.System.Convert.DBNull
         End Sub
 
-        Public Property Num24() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num24Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num24' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num24Column) = value
-            End Set
-        End Property
-
         Public Function IsNum24Null() As Boolean
             Return Me.IsNull(Me.tableZ_AusMeseTab.Num24Column)
         End Function
@@ -1016,19 +633,6 @@ Partial Public Class AMDataSet
         Public Sub SetNum24Null()
             Me(Me.tableZ_AusMeseTab.Num24Column) = Global.System.Convert.DBNull
         End Sub
-
-        Public Property Num25() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num25Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num25' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num25Column) = value
-            End Set
-        End Property
 
         Public Function IsNum25Null() As Boolean
             Return Me.IsNull(Me.tableZ_AusMeseTab.Num25Column)
@@ -1038,19 +642,6 @@ Partial Public Class AMDataSet
             Me(Me.tableZ_AusMeseTab.Num25Column) = Global.System.Convert.DBNull
         End Sub
 
-        Public Property Num26() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num26Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num26' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num26Column) = value
-            End Set
-        End Property
-
         Public Function IsNum26Null() As Boolean
             Return Me.IsNull(Me.tableZ_AusMeseTab.Num26Column)
         End Function
@@ -1058,19 +649,6 @@ Partial Public Class AMDataSet
         Public Sub SetNum26Null()
             Me(Me.tableZ_AusMeseTab.Num26Column) = Global.System.Convert.DBNull
         End Sub
-
-        Public Property Num27() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num27Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num27' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num27Column) = value
-            End Set
-        End Property
 
         Public Function IsNum27Null() As Boolean
             Return Me.IsNull(Me.tableZ_AusMeseTab.Num27Column)
@@ -1080,19 +658,6 @@ Partial Public Class AMDataSet
             Me(Me.tableZ_AusMeseTab.Num27Column) = Global.System.Convert.DBNull
         End Sub
 
-        Public Property Num28() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num28Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num28' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num28Column) = value
-            End Set
-        End Property
-
         Public Function IsNum28Null() As Boolean
             Return Me.IsNull(Me.tableZ_AusMeseTab.Num28Column)
         End Function
@@ -1100,19 +665,6 @@ Partial Public Class AMDataSet
         Public Sub SetNum28Null()
             Me(Me.tableZ_AusMeseTab.Num28Column) = Global.System.Convert.DBNull
         End Sub
-
-        Public Property Num29() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num29Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num29' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num29Column) = value
-            End Set
-        End Property
 
         Public Function IsNum29Null() As Boolean
             Return Me.IsNull(Me.tableZ_AusMeseTab.Num29Column)
@@ -1122,19 +674,6 @@ Partial Public Class AMDataSet
             Me(Me.tableZ_AusMeseTab.Num29Column) = Global.System.Convert.DBNull
         End Sub
 
-        Public Property Num30() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num30Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num30' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num30Column) = value
-            End Set
-        End Property
-
         Public Function IsNum30Null() As Boolean
             Return Me.IsNull(Me.tableZ_AusMeseTab.Num30Column)
         End Function
@@ -1142,19 +681,6 @@ Partial Public Class AMDataSet
         Public Sub SetNum30Null()
             Me(Me.tableZ_AusMeseTab.Num30Column) = Global.System.Convert.DBNull
         End Sub
-
-        Public Property Num31() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num31Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num31' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num31Column) = value
-            End Set
-        End Property
 
         Public Function IsNum31Null() As Boolean
             Return Me.IsNull(Me.tableZ_AusMeseTab.Num31Column)
@@ -1164,19 +690,6 @@ Partial Public Class AMDataSet
             Me(Me.tableZ_AusMeseTab.Num31Column) = Global.System.Convert.DBNull
         End Sub
 
-        Public Property Num32() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num32Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num32' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num32Column) = value
-            End Set
-        End Property
-
         Public Function IsNum32Null() As Boolean
             Return Me.IsNull(Me.tableZ_AusMeseTab.Num32Column)
         End Function
@@ -1184,19 +697,6 @@ Partial Public Class AMDataSet
         Public Sub SetNum32Null()
             Me(Me.tableZ_AusMeseTab.Num32Column) = Global.System.Convert.DBNull
         End Sub
-
-        Public Property Num33() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num33Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num33' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num33Column) = value
-            End Set
-        End Property
 
         Public Function IsNum33Null() As Boolean
             Return Me.IsNull(Me.tableZ_AusMeseTab.Num33Column)
@@ -1206,19 +706,6 @@ Partial Public Class AMDataSet
             Me(Me.tableZ_AusMeseTab.Num33Column) = Global.System.Convert.DBNull
         End Sub
 
-        Public Property Num34() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num34Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num34' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num34Column) = value
-            End Set
-        End Property
-
         Public Function IsNum34Null() As Boolean
             Return Me.IsNull(Me.tableZ_AusMeseTab.Num34Column)
         End Function
@@ -1226,19 +713,6 @@ Partial Public Class AMDataSet
         Public Sub SetNum34Null()
             Me(Me.tableZ_AusMeseTab.Num34Column) = Global.System.Convert.DBNull
         End Sub
-
-        Public Property Num35() As Decimal
-            Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.Num35Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Num35' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableZ_AusMeseTab.Num35Column) = value
-            End Set
-        End Property
 
         Public Function IsNum35Null() As Boolean
             Return Me.IsNull(Me.tableZ_AusMeseTab.Num35Column)

@@ -851,66 +851,6 @@ Partial Public Class AppGen
             End Get
         End Property
 
-        Public ReadOnly Property e2Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columne2
-            End Get
-        End Property
-
-        Public ReadOnly Property e3Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columne3
-            End Get
-        End Property
-
-        Public ReadOnly Property e4Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columne4
-            End Get
-        End Property
-
-        Public ReadOnly Property e5Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columne5
-            End Get
-        End Property
-
-        Public ReadOnly Property e6Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columne6
-            End Get
-        End Property
-
-        Public ReadOnly Property e7Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columne7
-            End Get
-        End Property
-
-        Public ReadOnly Property e8Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columne8
-            End Get
-        End Property
-
-        Public ReadOnly Property e9Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columne9
-            End Get
-        End Property
-
-        Public ReadOnly Property e10Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columne10
-            End Get
-        End Property
-
-        Public ReadOnly Property st30Column() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnst30
-            End Get
-        End Property
-
         Public ReadOnly Property LogoColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnLogo
@@ -1223,136 +1163,6 @@ Partial Public Class AppGen
             Me(Me.tableA_GlobSetup.st5Column) = Global.System.Convert.DBNull
         End Sub
 
-        Public Property e2() As Single
-            Get
-                Try
-                    Return CType(Me(Me.tableA_GlobSetup.e2Column), Single)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'e2' nella tabella 'A_GlobSetup' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableA_GlobSetup.e2Column) = value
-            End Set
-        End Property
-
-        Public Property e3() As Single
-            Get
-                Try
-                    Return CType(Me(Me.tableA_GlobSetup.e3Column), Single)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'e3' nella tabella 'A_GlobSetup' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableA_GlobSetup.e3Column) = value
-            End Set
-        End Property
-
-        Public Property e4() As Single
-            Get
-                Try
-                    Return CType(Me(Me.tableA_GlobSetup.e4Column), Single)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'e4' nella tabella 'A_GlobSetup' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableA_GlobSetup.e4Column) = value
-            End Set
-        End Property
-
-        Public Property e5() As Single
-            Get
-                Try
-                    Return CType(Me(Me.tableA_GlobSetup.e5Column), Single)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'e5' nella tabella 'A_GlobSetup' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableA_GlobSetup.e5Column) = value
-            End Set
-        End Property
-
-        Public Property e6() As Single
-            Get
-                Try
-                    Return CType(Me(Me.tableA_GlobSetup.e6Column), Single)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'e6' nella tabella 'A_GlobSetup' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableA_GlobSetup.e6Column) = value
-            End Set
-        End Property
-
-        Public Property e7() As Single
-            Get
-                Try
-                    Return CType(Me(Me.tableA_GlobSetup.e7Column), Single)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'e7' nella tabella 'A_GlobSetup' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableA_GlobSetup.e7Column) = value
-            End Set
-        End Property
-
-        Public Property e8() As Single
-            Get
-                Try
-                    Return CType(Me(Me.tableA_GlobSetup.e8Column), Single)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'e8' nella tabella 'A_GlobSetup' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableA_GlobSetup.e8Column) = value
-            End Set
-        End Property
-
-        Public Property e9() As Single
-            Get
-                Try
-                    Return CType(Me(Me.tableA_GlobSetup.e9Column), Single)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'e9' nella tabella 'A_GlobSetup' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableA_GlobSetup.e9Column) = value
-            End Set
-        End Property
-
-        Public Property e10() As Single
-            Get
-                Try
-                    Return CType(Me(Me.tableA_GlobSetup.e10Column), Single)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'e10' nella tabella 'A_GlobSetup' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableA_GlobSetup.e10Column) = value
-            End Set
-        End Property
-
-        Public Property st30() As String
-            Get
-                Try
-                    Return CType(Me(Me.tableA_GlobSetup.st30Column), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'st30' nella tabella 'A_GlobSetup' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableA_GlobSetup.st30Column) = value
-            End Set
-        End Property
-
         Public Property Logo() As Byte()
             Get
                 Try
@@ -1455,19 +1265,6 @@ Partial Public Class AppGen
             Me(Me.tableW_Ordinamenti.CodDipendenteColumn) = Global.System.Convert.DBNull
         End Sub
 
-        Public Property Liv1() As String
-            Get
-                Try
-                    Return CType(Me(Me.tableW_Ordinamenti.Liv1Column), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Liv1' nella tabella 'W_Ordinamenti' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableW_Ordinamenti.Liv1Column) = value
-            End Set
-        End Property
-
         Public Function IsLiv1Null() As Boolean
             Return Me.IsNull(Me.tableW_Ordinamenti.Liv1Column)
         End Function
@@ -1475,19 +1272,6 @@ Partial Public Class AppGen
         Public Sub SetLiv1Null()
             Me(Me.tableW_Ordinamenti.Liv1Column) = Global.System.Convert.DBNull
         End Sub
-
-        Public Property Liv2() As String
-            Get
-                Try
-                    Return CType(Me(Me.tableW_Ordinamenti.Liv2Column), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Liv2' nella tabella 'W_Ordinamenti' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableW_Ordinamenti.Liv2Column) = value
-            End Set
-        End Property
 
         Public Function IsLiv2Null() As Boolean
             Return Me.IsNull(Me.tableW_Ordinamenti.Liv2Column)
@@ -1497,19 +1281,6 @@ Partial Public Class AppGen
             Me(Me.tableW_Ordinamenti.Liv2Column) = Global.System.Convert.DBNull
         End Sub
 
-        Public Property Liv3() As String
-            Get
-                Try
-                    Return CType(Me(Me.tableW_Ordinamenti.Liv3Column), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Liv3' nella tabella 'W_Ordinamenti' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableW_Ordinamenti.Liv3Column) = value
-            End Set
-        End Property
-
         Public Function IsLiv3Null() As Boolean
             Return Me.IsNull(Me.tableW_Ordinamenti.Liv3Column)
         End Function
@@ -1517,19 +1288,6 @@ Partial Public Class AppGen
         Public Sub SetLiv3Null()
             Me(Me.tableW_Ordinamenti.Liv3Column) = Global.System.Convert.DBNull
         End Sub
-
-        Public Property Dipe() As String
-            Get
-                Try
-                    Return CType(Me(Me.tableW_Ordinamenti.DipeColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Dipe' nella tabella 'W_Ordinamenti' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableW_Ordinamenti.DipeColumn) = value
-            End Set
-        End Property
     End Class
 
     Public Delegate Sub W_OrdinamentiRowChangeEventHandler(ByVal sender As Object, ByVal e As W_OrdinamentiRowChangeEvent)
@@ -5682,19 +5440,6 @@ Partial Public Class AppGen
             MyBase.New(rb)
             Me.tableMaxVersioneAliquote = CType(Me.Table, MaxVersioneAliquoteDataTable)
         End Sub
-
-        Public Property M() As String
-            Get
-                Try
-                    Return CType(Me(Me.tableMaxVersioneAliquote.MColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'M' nella tabella 'MaxVersioneAliquote' è DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tableMaxVersioneAliquote.MColumn) = value
-            End Set
-        End Property
     End Class
 
     Public Delegate Sub MaxVersioneAliquoteRowChangeEventHandler(ByVal sender As Object, ByVal e As MaxVersioneAliquoteRowChangeEvent)

@@ -37,6 +37,8 @@ namespace C1.Framework
 
         public Element Parent { get; internal set; }
         public object Tag { get; set; }
+        /// <summary>The tooltip text of the element.</summary>
+        public string ToolTipText { get; set; } = string.Empty;
         public string Name { get; set; }
 
         public ElementList Children => _children ?? (_children = new ElementList(this));

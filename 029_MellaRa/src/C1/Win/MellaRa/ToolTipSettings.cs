@@ -7,7 +7,7 @@ using C1.Framework;
 using C1.Win.MellaRa;
 using C1.Win.MellaRa.Localization;
 using C1.Win.C1SuperTooltip;
-using C1.Win.MellaRa.Localization.Strings;
+using static C1.Win.MellaRa.Localization.Strings;
 
 namespace C1.Win.MellaRa
 {
