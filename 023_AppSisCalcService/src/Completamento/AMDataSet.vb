@@ -563,11 +563,7 @@ Partial Public Class AMDataSet
 
         Public Property CodErogante() As Integer
             Get
-                Try
-                    Return CType(Me(Me.tableZ_AusMeseTab.CodEroganteColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'CodErogante' nella tabella 'Z_AusMeseTab' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_AusMeseTab.CodEroganteColumn), Integer)
             End Get
             Set
                 Me(Me.tableZ_AusMeseTab.CodEroganteColumn) = value

@@ -654,11 +654,7 @@ Partial Public Class AppEro
 
         Public Property Cods() As String
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabFiliali.CodsColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Cods' nella tabella 'Z_TabFiliali' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabFiliali.CodsColumn), String)
             End Get
             Set
                 Me(Me.tableZ_TabFiliali.CodsColumn) = value
@@ -675,11 +671,7 @@ Partial Public Class AppEro
 
         Public Property Chac() As String
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabFiliali.ChacColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Chac' nella tabella 'Z_TabFiliali' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabFiliali.ChacColumn), String)
             End Get
             Set
                 Me(Me.tableZ_TabFiliali.ChacColumn) = value
@@ -696,11 +688,7 @@ Partial Public Class AppEro
 
         Public Property Chpe() As String
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabFiliali.ChpeColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Chpe' nella tabella 'Z_TabFiliali' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabFiliali.ChpeColumn), String)
             End Get
             Set
                 Me(Me.tableZ_TabFiliali.ChpeColumn) = value
@@ -717,11 +705,7 @@ Partial Public Class AppEro
 
         Public Property s58() As String
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabFiliali.s58Column), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 's58' nella tabella 'Z_TabFiliali' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabFiliali.s58Column), String)
             End Get
             Set
                 Me(Me.tableZ_TabFiliali.s58Column) = value
@@ -738,11 +722,7 @@ Partial Public Class AppEro
 
         Public Property s59() As String
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabFiliali.s59Column), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 's59' nella tabella 'Z_TabFiliali' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabFiliali.s59Column), String)
             End Get
             Set
                 Me(Me.tableZ_TabFiliali.s59Column) = value
@@ -759,11 +739,7 @@ Partial Public Class AppEro
 
         Public Property s60() As String
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabFiliali.s60Column), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 's60' nella tabella 'Z_TabFiliali' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabFiliali.s60Column), String)
             End Get
             Set
                 Me(Me.tableZ_TabFiliali.s60Column) = value
@@ -780,11 +756,7 @@ Partial Public Class AppEro
 
         Public Property s61() As String
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabFiliali.s61Column), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 's61' nella tabella 'Z_TabFiliali' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabFiliali.s61Column), String)
             End Get
             Set
                 Me(Me.tableZ_TabFiliali.s61Column) = value
@@ -801,11 +773,7 @@ Partial Public Class AppEro
 
         Public Property s62() As String
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabFiliali.s62Column), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 's62' nella tabella 'Z_TabFiliali' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabFiliali.s62Column), String)
             End Get
             Set
                 Me(Me.tableZ_TabFiliali.s62Column) = value
@@ -822,11 +790,7 @@ Partial Public Class AppEro
 
         Public Property s63() As String
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabFiliali.s63Column), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 's63' nella tabella 'Z_TabFiliali' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabFiliali.s63Column), String)
             End Get
             Set
                 Me(Me.tableZ_TabFiliali.s63Column) = value
@@ -843,11 +807,7 @@ Partial Public Class AppEro
 
         Public Property s64() As String
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabFiliali.s64Column), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 's64' nella tabella 'Z_TabFiliali' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabFiliali.s64Column), String)
             End Get
             Set
                 Me(Me.tableZ_TabFiliali.s64Column) = value
@@ -864,11 +824,7 @@ Partial Public Class AppEro
 
         Public Property s65() As String
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabFiliali.s65Column), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 's65' nella tabella 'Z_TabFiliali' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabFiliali.s65Column), String)
             End Get
             Set
                 Me(Me.tableZ_TabFiliali.s65Column) = value
@@ -924,11 +880,7 @@ Partial Public Class AppEro
 
         Public Property CodErogante() As Integer
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabMansioni.CodEroganteColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'CodErogante' nella tabella 'Z_TabMansioni' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabMansioni.CodEroganteColumn), Integer)
             End Get
             Set
                 Me(Me.tableZ_TabMansioni.CodEroganteColumn) = value
@@ -945,11 +897,7 @@ Partial Public Class AppEro
 
         Public Property IDMans() As Integer
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabMansioni.IDMansColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'IDMans' nella tabella 'Z_TabMansioni' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabMansioni.IDMansColumn), Integer)
             End Get
             Set
                 Me(Me.tableZ_TabMansioni.IDMansColumn) = value
@@ -958,11 +906,7 @@ Partial Public Class AppEro
 
         Public Property DeMa() As String
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabMansioni.DeMaColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'DeMa' nella tabella 'Z_TabMansioni' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabMansioni.DeMaColumn), String)
             End Get
             Set
                 Me(Me.tableZ_TabMansioni.DeMaColumn) = value
@@ -971,11 +915,7 @@ Partial Public Class AppEro
 
         Public Property CodEnpals() As String
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabMansioni.CodEnpalsColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'CodEnpals' nella tabella 'Z_TabMansioni' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabMansioni.CodEnpalsColumn), String)
             End Get
             Set
                 Me(Me.tableZ_TabMansioni.CodEnpalsColumn) = value
@@ -984,11 +924,7 @@ Partial Public Class AppEro
 
         Public Property Livello() As String
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabMansioni.LivelloColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Livello' nella tabella 'Z_TabMansioni' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabMansioni.LivelloColumn), String)
             End Get
             Set
                 Me(Me.tableZ_TabMansioni.LivelloColumn) = value
@@ -997,11 +933,7 @@ Partial Public Class AppEro
 
         Public Property Minimo() As Single
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabMansioni.MinimoColumn), Single)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Minimo' nella tabella 'Z_TabMansioni' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabMansioni.MinimoColumn), Single)
             End Get
             Set
                 Me(Me.tableZ_TabMansioni.MinimoColumn) = value
@@ -1010,11 +942,7 @@ Partial Public Class AppEro
 
         Public Property CodCont() As String
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabMansioni.CodContColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'CodCont' nella tabella 'Z_TabMansioni' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabMansioni.CodContColumn), String)
             End Get
             Set
                 Me(Me.tableZ_TabMansioni.CodContColumn) = value
@@ -1023,11 +951,7 @@ Partial Public Class AppEro
 
         Public Property DescENPALS() As String
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabMansioni.DescENPALSColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'DescENPALS' nella tabella 'Z_TabMansioni' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabMansioni.DescENPALSColumn), String)
             End Get
             Set
                 Me(Me.tableZ_TabMansioni.DescENPALSColumn) = value
@@ -1036,11 +960,7 @@ Partial Public Class AppEro
 
         Public Property Categoria() As String
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabMansioni.CategoriaColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Categoria' nella tabella 'Z_TabMansioni' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabMansioni.CategoriaColumn), String)
             End Get
             Set
                 Me(Me.tableZ_TabMansioni.CategoriaColumn) = value
@@ -1778,11 +1698,7 @@ Partial Public Class AppEro
 
         Public Property CodErogante() As Integer
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabRisultati.CodEroganteColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'CodErogante' nella tabella 'Z_TabRisultati' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabRisultati.CodEroganteColumn), Integer)
             End Get
             Set
                 Me(Me.tableZ_TabRisultati.CodEroganteColumn) = value
@@ -1799,11 +1715,7 @@ Partial Public Class AppEro
 
         Public Property CodDipendente() As Integer
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabRisultati.CodDipendenteColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'CodDipendente' nella tabella 'Z_TabRisultati' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabRisultati.CodDipendenteColumn), Integer)
             End Get
             Set
                 Me(Me.tableZ_TabRisultati.CodDipendenteColumn) = value
@@ -1820,11 +1732,7 @@ Partial Public Class AppEro
 
         Public Property Voce() As Short
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabRisultati.VoceColumn), Short)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Voce' nella tabella 'Z_TabRisultati' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabRisultati.VoceColumn), Short)
             End Get
             Set
                 Me(Me.tableZ_TabRisultati.VoceColumn) = value
@@ -1833,11 +1741,7 @@ Partial Public Class AppEro
 
         Public Property Tipo() As String
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabRisultati.TipoColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Tipo' nella tabella 'Z_TabRisultati' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabRisultati.TipoColumn), String)
             End Get
             Set
                 Me(Me.tableZ_TabRisultati.TipoColumn) = value
@@ -1854,11 +1758,7 @@ Partial Public Class AppEro
 
         Public Property InIr() As String
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabRisultati.InIrColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'InIr' nella tabella 'Z_TabRisultati' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabRisultati.InIrColumn), String)
             End Get
             Set
                 Me(Me.tableZ_TabRisultati.InIrColumn) = value
@@ -1867,11 +1767,7 @@ Partial Public Class AppEro
 
         Public Property STCe() As Boolean
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabRisultati.STCeColumn), Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'STCe' nella tabella 'Z_TabRisultati' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabRisultati.STCeColumn), Boolean)
             End Get
             Set
                 Me(Me.tableZ_TabRisultati.STCeColumn) = value
@@ -1880,11 +1776,7 @@ Partial Public Class AppEro
 
         Public Property STBo() As Boolean
             Get
-                Try
-                    Return CType(Me(Me.tableZ_TabRisultati.STBoColumn), Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'STBo' nella tabella 'Z_TabRisultati' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_TabRisultati.STBoColumn), Boolean)
             End Get
             Set
                 Me(Me.tableZ_TabRisultati.STBoColumn) = value
@@ -2228,11 +2120,7 @@ Partial Public Class AppEro
 
         Public Property CodErogante() As Integer
             Get
-                Try
-                    Return CType(Me(Me.tableZ_ControlloStato.CodEroganteColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'CodErogante' nella tabella 'Z_ControlloStato' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_ControlloStato.CodEroganteColumn), Integer)
             End Get
             Set
                 Me(Me.tableZ_ControlloStato.CodEroganteColumn) = value
@@ -8056,11 +7944,7 @@ Partial Public Class AppEro
 
         Public Property CodDipendente() As Integer
             Get
-                Try
-                    Return CType(Me(Me.tableZ_AnaDP1.CodDipendenteColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'CodDipendente' nella tabella 'Z_AnaDP1' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_AnaDP1.CodDipendenteColumn), Integer)
             End Get
             Set
                 Me(Me.tableZ_AnaDP1.CodDipendenteColumn) = value
@@ -8077,11 +7961,7 @@ Partial Public Class AppEro
 
         Public Property CoNo() As String
             Get
-                Try
-                    Return CType(Me(Me.tableZ_AnaDP1.CoNoColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'CoNo' nella tabella 'Z_AnaDP1' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_AnaDP1.CoNoColumn), String)
             End Get
             Set
                 Me(Me.tableZ_AnaDP1.CoNoColumn) = value
@@ -8090,11 +7970,7 @@ Partial Public Class AppEro
 
         Public Property CodErogante() As Integer
             Get
-                Try
-                    Return CType(Me(Me.tableZ_AnaDP1.CodEroganteColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'CodErogante' nella tabella 'Z_AnaDP1' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableZ_AnaDP1.CodEroganteColumn), Integer)
             End Get
             Set
                 Me(Me.tableZ_AnaDP1.CodEroganteColumn) = value
@@ -8475,11 +8351,7 @@ Partial Public Class AppEro
 
         Public Property CodErogante() As Integer
             Get
-                Try
-                    Return CType(Me(Me.tableP_GesPresenzeLU.CodEroganteColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'CodErogante' nella tabella 'P_GesPresenzeLU' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableP_GesPresenzeLU.CodEroganteColumn), Integer)
             End Get
             Set
                 Me(Me.tableP_GesPresenzeLU.CodEroganteColumn) = value
@@ -8496,11 +8368,7 @@ Partial Public Class AppEro
 
         Public Property Peri() As String
             Get
-                Try
-                    Return CType(Me(Me.tableP_GesPresenzeLU.PeriColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Peri' nella tabella 'P_GesPresenzeLU' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableP_GesPresenzeLU.PeriColumn), String)
             End Get
             Set
                 Me(Me.tableP_GesPresenzeLU.PeriColumn) = value
@@ -8509,11 +8377,7 @@ Partial Public Class AppEro
 
         Public Property CodDipendente() As Integer
             Get
-                Try
-                    Return CType(Me(Me.tableP_GesPresenzeLU.CodDipendenteColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'CodDipendente' nella tabella 'P_GesPresenzeLU' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableP_GesPresenzeLU.CodDipendenteColumn), Integer)
             End Get
             Set
                 Me(Me.tableP_GesPresenzeLU.CodDipendenteColumn) = value
@@ -8530,11 +8394,7 @@ Partial Public Class AppEro
 
         Public Property Codi() As Integer
             Get
-                Try
-                    Return CType(Me(Me.tableP_GesPresenzeLU.CodiColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Codi' nella tabella 'P_GesPresenzeLU' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableP_GesPresenzeLU.CodiColumn), Integer)
             End Get
             Set
                 Me(Me.tableP_GesPresenzeLU.CodiColumn) = value
@@ -8543,11 +8403,7 @@ Partial Public Class AppEro
 
         Public Property tVmor() As Single
             Get
-                Try
-                    Return CType(Me(Me.tableP_GesPresenzeLU.tVmorColumn), Single)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'tVmor' nella tabella 'P_GesPresenzeLU' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableP_GesPresenzeLU.tVmorColumn), Single)
             End Get
             Set
                 Me(Me.tableP_GesPresenzeLU.tVmorColumn) = value
@@ -8556,11 +8412,7 @@ Partial Public Class AppEro
 
         Public Property tVmgg() As Single
             Get
-                Try
-                    Return CType(Me(Me.tableP_GesPresenzeLU.tVmggColumn), Single)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'tVmgg' nella tabella 'P_GesPresenzeLU' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableP_GesPresenzeLU.tVmggColumn), Single)
             End Get
             Set
                 Me(Me.tableP_GesPresenzeLU.tVmggColumn) = value
@@ -8569,11 +8421,7 @@ Partial Public Class AppEro
 
         Public Property g01() As String
             Get
-                Try
-                    Return CType(Me(Me.tableP_GesPresenzeLU.g01Column), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'g01' nella tabella 'P_GesPresenzeLU' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableP_GesPresenzeLU.g01Column), String)
             End Get
             Set
                 Me(Me.tableP_GesPresenzeLU.g01Column) = value
@@ -8621,11 +8469,7 @@ Partial Public Class AppEro
 
         Public Property CodDipendente() As Integer
             Get
-                Try
-                    Return CType(Me(Me.tableP_GesPresenzeLU1.CodDipendenteColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'CodDipendente' nella tabella 'P_GesPresenzeLU1' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableP_GesPresenzeLU1.CodDipendenteColumn), Integer)
             End Get
             Set
                 Me(Me.tableP_GesPresenzeLU1.CodDipendenteColumn) = value

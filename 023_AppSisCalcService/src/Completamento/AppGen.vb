@@ -1165,11 +1165,7 @@ Partial Public Class AppGen
 
         Public Property Logo() As Byte()
             Get
-                Try
-                    Return CType(Me(Me.tableA_GlobSetup.LogoColumn), Byte())
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Logo' nella tabella 'A_GlobSetup' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableA_GlobSetup.LogoColumn), Byte())
             End Get
             Set
                 Me(Me.tableA_GlobSetup.LogoColumn) = value
@@ -1225,11 +1221,7 @@ Partial Public Class AppGen
 
         Public Property IdUtente() As Integer
             Get
-                Try
-                    Return CType(Me(Me.tableW_Ordinamenti.IdUtenteColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'IdUtente' nella tabella 'W_Ordinamenti' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_Ordinamenti.IdUtenteColumn), Integer)
             End Get
             Set
                 Me(Me.tableW_Ordinamenti.IdUtenteColumn) = value
@@ -1246,11 +1238,7 @@ Partial Public Class AppGen
 
         Public Property CodDipendente() As Integer
             Get
-                Try
-                    Return CType(Me(Me.tableW_Ordinamenti.CodDipendenteColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'CodDipendente' nella tabella 'W_Ordinamenti' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_Ordinamenti.CodDipendenteColumn), Integer)
             End Get
             Set
                 Me(Me.tableW_Ordinamenti.CodDipendenteColumn) = value
@@ -2937,11 +2925,7 @@ Partial Public Class AppGen
 
         Public Property IDUtente() As Integer
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.IDUtenteColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'IDUtente' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.IDUtenteColumn), Integer)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.IDUtenteColumn) = value
@@ -2958,11 +2942,7 @@ Partial Public Class AppGen
 
         Public Property IDRiga() As Long
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.IDRigaColumn), Long)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'IDRiga' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.IDRigaColumn), Long)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.IDRigaColumn) = value
@@ -2971,11 +2951,7 @@ Partial Public Class AppGen
 
         Public Property CodErogante() As Integer
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.CodEroganteColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'CodErogante' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.CodEroganteColumn), Integer)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.CodEroganteColumn) = value
@@ -2992,11 +2968,7 @@ Partial Public Class AppGen
 
         Public Property CodDipendente() As Integer
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.CodDipendenteColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'CodDipendente' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.CodDipendenteColumn), Integer)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.CodDipendenteColumn) = value
@@ -3013,11 +2985,7 @@ Partial Public Class AppGen
 
         Public Property Pagina() As Integer
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.PaginaColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Pagina' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.PaginaColumn), Integer)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.PaginaColumn) = value
@@ -3034,11 +3002,7 @@ Partial Public Class AppGen
 
         Public Property Modello() As Integer
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.ModelloColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Modello' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.ModelloColumn), Integer)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.ModelloColumn) = value
@@ -3055,11 +3019,7 @@ Partial Public Class AppGen
 
         Public Property Quadro() As Integer
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.QuadroColumn), Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Quadro' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.QuadroColumn), Integer)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.QuadroColumn) = value
@@ -3076,11 +3036,7 @@ Partial Public Class AppGen
 
         Public Property Livello1() As String
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.Livello1Column), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Livello1' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.Livello1Column), String)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.Livello1Column) = value
@@ -3097,11 +3053,7 @@ Partial Public Class AppGen
 
         Public Property Livello2() As String
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.Livello2Column), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Livello2' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.Livello2Column), String)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.Livello2Column) = value
@@ -3118,11 +3070,7 @@ Partial Public Class AppGen
 
         Public Property Livello3() As String
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.Livello3Column), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Livello3' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.Livello3Column), String)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.Livello3Column) = value
@@ -3139,11 +3087,7 @@ Partial Public Class AppGen
 
         Public Property TipoOrdinamento() As String
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.TipoOrdinamentoColumn), String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'TipoOrdinamento' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.TipoOrdinamentoColumn), String)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.TipoOrdinamentoColumn) = value
@@ -4984,11 +4928,7 @@ Partial Public Class AppGen
 
         Public Property t27() As Boolean
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.t27Column), Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 't27' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.t27Column), Boolean)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.t27Column) = value
@@ -5005,11 +4945,7 @@ Partial Public Class AppGen
 
         Public Property t28() As Boolean
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.t28Column), Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 't28' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.t28Column), Boolean)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.t28Column) = value
@@ -5026,11 +4962,7 @@ Partial Public Class AppGen
 
         Public Property t29() As Boolean
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.t29Column), Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 't29' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.t29Column), Boolean)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.t29Column) = value
@@ -5047,11 +4979,7 @@ Partial Public Class AppGen
 
         Public Property t30() As Boolean
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.t30Column), Boolean)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 't30' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.t30Column), Boolean)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.t30Column) = value
@@ -5068,11 +4996,7 @@ Partial Public Class AppGen
 
         Public Property n01() As Decimal
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.n01Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'n01' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.n01Column), Decimal)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.n01Column) = value
@@ -5089,11 +5013,7 @@ Partial Public Class AppGen
 
         Public Property n02() As Decimal
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.n02Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'n02' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.n02Column), Decimal)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.n02Column) = value
@@ -5110,11 +5030,7 @@ Partial Public Class AppGen
 
         Public Property n03() As Decimal
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.n03Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'n03' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.n03Column), Decimal)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.n03Column) = value
@@ -5131,11 +5047,7 @@ Partial Public Class AppGen
 
         Public Property n04() As Decimal
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.n04Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'n04' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.n04Column), Decimal)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.n04Column) = value
@@ -5152,11 +5064,7 @@ Partial Public Class AppGen
 
         Public Property n05() As Decimal
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.n05Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'n05' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.n05Column), Decimal)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.n05Column) = value
@@ -5173,11 +5081,7 @@ Partial Public Class AppGen
 
         Public Property n06() As Decimal
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.n06Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'n06' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.n06Column), Decimal)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.n06Column) = value
@@ -5194,11 +5098,7 @@ Partial Public Class AppGen
 
         Public Property n07() As Decimal
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.n07Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'n07' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.n07Column), Decimal)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.n07Column) = value
@@ -5215,11 +5115,7 @@ Partial Public Class AppGen
 
         Public Property n08() As Decimal
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.n08Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'n08' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.n08Column), Decimal)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.n08Column) = value
@@ -5236,11 +5132,7 @@ Partial Public Class AppGen
 
         Public Property n09() As Decimal
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.n09Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'n09' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.n09Column), Decimal)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.n09Column) = value
@@ -5257,11 +5149,7 @@ Partial Public Class AppGen
 
         Public Property n10() As Decimal
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.n10Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'n10' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.n10Column), Decimal)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.n10Column) = value
@@ -5278,11 +5166,7 @@ Partial Public Class AppGen
 
         Public Property n11() As Decimal
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.n11Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'n11' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.n11Column), Decimal)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.n11Column) = value
@@ -5299,11 +5183,7 @@ Partial Public Class AppGen
 
         Public Property n12() As Decimal
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.n12Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'n12' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.n12Column), Decimal)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.n12Column) = value
@@ -5320,11 +5200,7 @@ Partial Public Class AppGen
 
         Public Property n13() As Decimal
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.n13Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'n13' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.n13Column), Decimal)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.n13Column) = value
@@ -5341,11 +5217,7 @@ Partial Public Class AppGen
 
         Public Property n14() As Decimal
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.n14Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'n14' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.n14Column), Decimal)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.n14Column) = value
@@ -5362,11 +5234,7 @@ Partial Public Class AppGen
 
         Public Property n15() As Decimal
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.n15Column), Decimal)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'n15' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.n15Column), Decimal)
             End Get
             Set
                 Me(Me.tableW_TmpStampa.n15Column) = value
@@ -5383,11 +5251,7 @@ Partial Public Class AppGen
 
         Public Property Logo() As Byte()
             Get
-                Try
-                    Return CType(Me(Me.tableW_TmpStampa.LogoColumn), Byte())
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("Il valore della colonna 'Logo' nella tabella 'W_TmpStampa' è DBNull.", e)
-                End Try
+                Return CType(Me(Me.tableW_TmpStampa.LogoColumn), Byte())
             End Get
             Set
                 Me(Me.tableW_TmpStampa.LogoColumn) = value
