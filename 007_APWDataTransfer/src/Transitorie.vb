@@ -64,7 +64,7 @@ Public Class Transitorie
             Using ctx As New APWCORRENTEContext(mConnectionString)
                 ' Find returns Nothing when employer 1 is absent. Reading Atfr then throws, the
                 ' catch swallows it and the function returns False, so no restore happens.
-                Dim VersioneCorrente As Object = Nz(ctx.GAnaErogs.Find(mCodErogante).Atfr, 0, True)
+                Dim VersioneCorrente As Object = Nz(ctx.GAnaErogs.Find(CShort(mCodErogante)).Atfr, 0, True)
                 Dim TipoDB = Nz(ctx.AVersiones(0).Tipo, String.Empty, True)
                 ' Nothing is offered unless the file's version is numeric and the database type is
                 ' COR, or CUD with an archive labelled "C". A copy taken when Atfr was null
@@ -655,7 +655,7 @@ Public Class Transitorie
                 ' Find returns Nothing for an unknown code. The label below is then left unfilled
                 ' and the file carries no gErogante, which makes its restore throw at the code
                 ' comparison.
-                erogante.gErogante = ctx.GAnaErogs.Find(mCodErogante)
+                erogante.gErogante = ctx.GAnaErogs.Find(CShort(mCodErogante))
                 Ava.IncBar("S", 1, , "Tabella: Etichetta")
                 If Not IsNothing(erogante.gErogante) Then
                     ' Atfr becomes the version string compared on a base-company restore. Null

@@ -13,7 +13,7 @@ Public Class cmb770Stati
                 ' Union merges the blank rows into one empty entry, which sorts first. With an
                 ' empty table there is no blank entry. Sorting is by text, so "10 - ..." comes
                 ' before "9 - ...".
-                StatiTA = (From a As TTabStato In ctx.TTabStatos
+                StatiTA = (From a As TTabStato In ctx.TTabStatos.AsEnumerable()
                            Select Codice = "", Descrizione = "", C = ""
                       ).Union(From a As TTabStato In ctx.TTabStatos
                               Select Codice = CStr(a.Codice),

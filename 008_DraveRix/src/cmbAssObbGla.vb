@@ -12,7 +12,7 @@ Public Class cmbAssObbGla
             Using ctx As New APWGENContext(ConnString)
                 ' Union adds the "000 - Nessuno" entry once, and it sorts by its text among the
                 ' real entries. With an empty table the list has no such entry.
-                AssObbTA = (From a As TTabGlaAssObb In ctx.TTabGlaAssObbs
+                AssObbTA = (From a As TTabGlaAssObb In ctx.TTabGlaAssObbs.AsEnumerable()
                             Select Codice = "000", Descri = "", C = "000 - Nessuno"
                       ).Union(From a As TTabGlaAssObb In ctx.TTabGlaAssObbs
                               Select Codice = a.Codice,

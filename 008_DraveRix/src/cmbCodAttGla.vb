@@ -10,7 +10,7 @@ Public Class cmbCodAttGla
             Using bo As New APWGENContext(ConnString)
                 ' This yields one identical row per table row; the Union below, run in the
                 ' database, keeps one. An empty table gives no "Nessuno" entry.
-                Dim DefaultCodAttItem = (From a In bo.TTabGlaCodAtts
+                Dim DefaultCodAttItem = (From a In bo.TTabGlaCodAtts.AsEnumerable()
                                          Select Codice = "00", Descri = "", C = "00 - Nessuno")
 
                 Me.CodAttTA = DefaultCodAttItem.Union((From a In bo.TTabGlaCodAtts

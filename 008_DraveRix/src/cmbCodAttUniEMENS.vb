@@ -10,7 +10,7 @@ Public Class cmbCodAttUniEMENS
             Using bo As New APWGENContext(ConnString)
                 ' One identical row per table row; the database Union keeps just one. With an
                 ' empty table the "Nessuno" entry is missing too.
-                Dim DefaultCodAttItem = (From a In bo.TTabEmensCodAtts
+                Dim DefaultCodAttItem = (From a In bo.TTabEmensCodAtts.AsEnumerable()
                                          Select Codice = "00", Descri = "", C = "00 - Nessuno")
 
                 Me.CodAttTA = DefaultCodAttItem.Union((From a In bo.TTabEmensCodAtts

@@ -20,7 +20,7 @@ Public Class cmbCodCert
                 ' Union keeps a single copy of the constant "Nessuno" row, and that row exists
                 ' only if the table has rows. ToList runs the query before Using closes the
                 ' context.
-                CodCertTA = (From a In dbGen.TTabEmensCodCerts
+                CodCertTA = (From a In dbGen.TTabEmensCodCerts.AsEnumerable()
                              Select Codice = "000", Descri = "", C = "000 - Nessuno").Union(
                             From a In dbGen.TTabEmensCodCerts
                              Select Codice = a.Codice, Descri = a.Descri, C = a.Codice & " - " & a.Descri

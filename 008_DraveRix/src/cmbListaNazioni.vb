@@ -26,7 +26,7 @@ Public Class cmbListaNazioni
 
                 ' Union keeps a single blank row, present only when the table has rows. Sorting by
                 ' DesNazione puts the empty name first.
-                NazioniTA = (From a In dbGen.CoNazionis
+                NazioniTA = (From a In dbGen.CoNazionis.AsEnumerable()
                              Select DesNazione = String.Empty, Cod770 = String.Empty, FlgUe = String.Empty
                              ).Union(
                            From a In dbGen.CoNazionis

@@ -16,7 +16,7 @@ Public Class cmbLivelliIstruzione
             Using dbGen As New APWGENContext(ConnString)
                 ' CStr makes IdLivello a string in both branches, so Union can merge them. The
                 ' empty row sorts first. C sorts as text, so "10 - …" comes before "2 - …".
-                LivelliIstruzioneTA = (From a In dbGen.CoLivellostudios
+                LivelliIstruzioneTA = (From a In dbGen.CoLivellostudios.AsEnumerable()
                                        Select IdLivello = "", DesLivello = "", C = ""
                              ).Union(
                            From a In dbGen.CoLivellostudios

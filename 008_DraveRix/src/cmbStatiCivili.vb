@@ -12,7 +12,7 @@ Public Class cmbStatiCivili
                 ' The placeholder comes from one projection per table row, and UNION removes the
                 ' duplicates so only one is left. An empty table gives no rows, and so no
                 ' placeholder either.
-                Dim ent = context.TTabStatoCiviles.Select(Function(a) New With {.Codice = "0", .Descrizione = "", .C = "0 - Nessuno"}).Union(context.TTabStatoCiviles.Select(Function(a) New With {.Codice = CStr(a.Codice), .Descrizione = a.Descrizione, .C = a.Codice & " - " & a.Descrizione}))
+                Dim ent = context.TTabStatoCiviles.AsEnumerable().Select(Function(a) New With {Key .Codice = "0", Key .Descrizione = "", Key .C = "0 - Nessuno"}).Union(context.TTabStatoCiviles.Select(Function(a) New With {Key .Codice = CStr(a.Codice), Key .Descrizione = a.Descrizione, Key .C = a.Codice & " - " & a.Descrizione}))
 
                 ' This is a text sort, so "10 - ..." comes before "2 - ...".
                 StatiCiviliTA = ent.OrderBy(Function(a) a.C).ToList()

@@ -16,9 +16,9 @@ Public Class cmbTabSituaz
             ' first. An empty table yields no blank row.
             Using ctx As New APWGENContext(ConnString)
                 'Popola l'elenco
-                StatiTA = ctx.TTabSituazs.Select(Function(a) New With {.Codice = "", .Descrizione = "", .C = ""}).Union(
-                ctx.TTabSituazs.Select(Function(a) New With {.Codice = CStr(a.Codice), .Descrizione = a.Descrizione,
-                    .C = a.Codice & " - " & a.Descrizione})).OrderBy(Function(a) a.Codice).ToList()
+                StatiTA = ctx.TTabSituazs.AsEnumerable().Select(Function(a) New With {Key .Codice = "", Key .Descrizione = "", Key .C = ""}).Union(
+                ctx.TTabSituazs.Select(Function(a) New With {Key .Codice = CStr(a.Codice), Key .Descrizione = a.Descrizione,
+                    Key .C = a.Codice & " - " & a.Descrizione})).OrderBy(Function(a) a.Codice).ToList()
                 cmbBox.ItemsValueMember = "Codice"
                 cmbBox.ItemsDisplayMember = "C"
                 cmbBox.ItemsDataSource = StatiTA

@@ -14,8 +14,8 @@ Public Class cmbTipoAutorizzazione
             ' so each appears once. The blank entry exists only if the table has rows.
             Using ctx As APWGENContext = New APWGENContext(ConnString)
                 'Popola l'elenco
-                AutorizzazioniTA = ctx.CoTipoAutorizzaziones.Select(Function(a) New With {.TipoPermessoSoggiorno = String.Empty}).Union(
-                ctx.CoTipoAutorizzaziones.Select(Function(a) New With {.TipoPermessoSoggiorno = a.TipoPermessoSoggiorno})).OrderBy(Function(a) a.TipoPermessoSoggiorno).ToList()
+                AutorizzazioniTA = ctx.CoTipoAutorizzaziones.AsEnumerable().Select(Function(a) New With {Key .TipoPermessoSoggiorno = String.Empty}).Union(
+                ctx.CoTipoAutorizzaziones.Select(Function(a) New With {Key .TipoPermessoSoggiorno = a.TipoPermessoSoggiorno})).OrderBy(Function(a) a.TipoPermessoSoggiorno).ToList()
                 cmbBox.ItemsValueMember = "TipoPermessoSoggiorno"
                 cmbBox.ItemsDisplayMember = "TipoPermessoSoggiorno"
                 cmbBox.ItemsDataSource = AutorizzazioniTA

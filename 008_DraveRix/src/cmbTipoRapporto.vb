@@ -12,8 +12,8 @@ Public Class cmbTipoRapporto
             ' 00 code with another description appears twice.
             Using ctx As New APWGENContext(ConnString)
                 'Popola l'elenco
-                TipoRappTA = ctx.TTabEmensTipoRapps.Select(Function(a) New With {.Codice = "00", .Descri = "", .C = "00 - Nessuno"}).Union(
-                ctx.TTabEmensTipoRapps.Select(Function(a) New With {.Codice = a.Codice, .Descri = a.Descri, .C = a.Codice & " - " & a.Descri})).OrderBy(Function(a) a.C).ToList()
+                TipoRappTA = ctx.TTabEmensTipoRapps.AsEnumerable().Select(Function(a) New With {Key .Codice = "00", Key .Descri = "", Key .C = "00 - Nessuno"}).Union(
+                ctx.TTabEmensTipoRapps.Select(Function(a) New With {Key .Codice = a.Codice, Key .Descri = a.Descri, Key .C = a.Codice & " - " & a.Descri})).OrderBy(Function(a) a.C).ToList()
                 cmbBox.ItemsValueMember = "Codice"
                 cmbBox.ItemsDisplayMember = "C"
                 cmbBox.ItemsDataSource = TipoRappTA

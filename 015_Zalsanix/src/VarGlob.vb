@@ -38,13 +38,13 @@ Module VarGlob
 
   Public Const IDProdotto As Integer = 109
 
-  Public Const GlobDBA As String = "APWBRANIX"
+  Public Const GlobDBA As String = "APWZalsaNix"
   Public Const GlobDBAGen As String = "APWGEN"
   Public Const GlobDBACOR As String = "APWCORRENTE"
   Public Const GlobDBATMP As String = "APWTMP"
   Public Const GlobDBACU As String = "APWCUD"
 
-  Public Const APPServiziCoreDesktop As String = "C:\alapagwin\ralvilor\APPEstensioni\APPServiziCoreDesktop\APPServiziCoreDesktop.exe"
+  Public ReadOnly APPServiziCoreDesktop As String = My.Settings.APPServiziCoreDesktop
 
   Public daAggiungere As Generic.List(Of String)
 

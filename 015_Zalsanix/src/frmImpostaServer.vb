@@ -1,7 +1,7 @@
 Public Class frmImpostaServer
   Private Sub frmImpostaServer_Load(sender As System.Object, e As [System].EventArgs) Handles MyBase.Load
     Try
-      UcImpostaServer1.Init("ZalberixPagPLUS")
+      UcImpostaServer1.Init("RalviLorPLUS")
     Catch ex As Exception
       ' A failed Init is logged under event 2000 and not rethrown, so the form still opens.
       mdlEventi.RegistraEvento(2000, "", "", "", "frmImpostaServer_Load - frmImpostaServer", ex.Message, True)

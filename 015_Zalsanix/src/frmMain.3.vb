@@ -294,7 +294,7 @@ Partial Public Class frmMain
             Exit Sub
         End If
 
-        Cn.ConnectionString = VarGlob.GlobUtente.ConStr()
+        Cn.ConnectionString = VarGlob.GlobUtente.ConStr
         Try
             Cn.Open()
 

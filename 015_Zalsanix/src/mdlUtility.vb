@@ -315,7 +315,7 @@ Module mdlUtility
                 ' DataFine is the first day of the following month. The query uses a half-open
                 ' range, Data >= start and < DataFine, so the last day of the month is included
                 ' whatever its time.
-                Dim DataFine As String = DateAdd(DateInterval.Month, 1, DataInizio)
+                Dim DataFine As String = DateAdd(DateInterval.Month, 1, CDate(DataInizio))
                 Dim cn2 As SqlConnection = New SqlConnection(GlobUtente.ConStr)
                 cn2.Open()
                 Dim cmd As SqlCommand = cn2.CreateCommand
@@ -437,7 +437,7 @@ Module mdlUtility
                 PulisciOutput("00/" & Mid(PeriodoDestinazione, 4), True)
                 ' Recordings dated up to 24 months before PeriodoDal are loaded, because a
                 ' recording keeps collecting sales for 24 months from its date.
-                PeriodoSoglia = DateAdd(DateInterval.Month, -24, PeriodoDal)
+                PeriodoSoglia = DateAdd(DateInterval.Month, -24, CDate(PeriodoDal))
                 dtBC = tvbc.GetDataByPeriodo(PeriodoSoglia, PeriodoAl)
                 Avanzamento.Init(My.Resources.splash_mirrored, My.Resources.logo245x67_ombra, dtBC.Count, 5, 0, "Generazione rilevazioni periodiche", "", Color.White, Nothing)
                 For i As Integer = 0 To dtBC.Count - 1
@@ -610,7 +610,7 @@ Module mdlUtility
         Dim ok As Boolean
         Try
             ok = False
-            If File.Exists("C:\alapagwin\ralvilor\APPEstensioni\APPServiziCoreDesktop\APPServiziCoreDesktop.exe") Then
+            If File.Exists(APPServiziCoreDesktop) Then
 
                 sQuery = "FUNZ=" & TipoFunzione
                 sQuery = sQuery & " IDU=" & GlobUtente.IDUtente & " SRV=" & GlobSVR
@@ -676,7 +676,7 @@ Module mdlUtility
                 sQuery = sQuery & " INCLUDIDMU=" & IIf(IncludiDMU, 1, 0)
                 ' The service is started without waiting for it. Returns False if the executable
                 ' is absent or cannot be started.
-                Process.Start("C:\alapagwin\ralvilor\APPEstensioni\APPServiziCoreDesktop\APPServiziCoreDesktop.exe", sQuery)
+                Process.Start(APPServiziCoreDesktop, sQuery)
 
                 ok = True
             End If

@@ -7,7 +7,7 @@ Imports System.Text
 Public Class FattureInCloud
 
     Private EndPointURL As String = "https://api.fattureincloud.it:443/v1"
-    Private EndPointURL2 As String = "https://api-v2.fattureincloud.it"
+    Private EndPointURL2 As String = My.Settings.EndPointURL2
     Public Property api_uid As String = ""
     Public Property api_key As String = ""
     Public Property api_token As String = ""

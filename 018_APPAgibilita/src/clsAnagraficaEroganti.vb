@@ -43,7 +43,6 @@ Public Class clsAnagraficaEroganti
                     stSQL &= " ORDER BY CodErogante"
             End Select
             cmd.CommandText = stSQL
-            cmd.Connection.Open()
             rs = cmd.ExecuteReader(CommandBehavior.CloseConnection)
             Init = rs.Read
         Catch ex As Exception

@@ -422,8 +422,11 @@ Public Class IoSelErog
         Try
             cmd.CommandText = stSQL
             ' On failure, rs is left unchanged and only a message box reports the error.
-            cmd.Connection = GlobERO
-            rs = cmd.ExecuteReader()
+            ' Each reader on a connection of its own, closed with it, as the OLE DB provider gave: the
+            ' readers are open several at once.
+            cmd.Connection = New SqlClient.SqlConnection(m_ConnString)
+            cmd.Connection.Open()
+            rs = cmd.ExecuteReader(CommandBehavior.CloseConnection)
 
         Catch e As Exception
             MsgBox(e.Message + " in EseguiSQLRS")

@@ -242,7 +242,8 @@ Imports System.Security.Permissions
         ' List_Click and loads that entity's payees like a user click would.
         AggiornaList = True
         If ErogSel > 0 Then
-            List0.SelectedValue = ErogSel
+            ' The value member CodErogante is a Short: the value is matched as one.
+            List0.SelectedValue = CShort(ErogSel)
         End If
         lblQuantiE.Text = "Selezionati 0 di " & List0.Items.Count
         Me.Cursor = Cursors.Default

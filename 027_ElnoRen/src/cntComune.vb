@@ -153,8 +153,11 @@ Public Class cntComune
 
         Try
             gmCommand.CommandText = stSQL
-            gmCommand.Connection = GlobERO
-            rs = gmCommand.ExecuteReader()
+            ' Each reader on a connection of its own, closed with it, as the OLE DB provider gave: the
+            ' readers are open several at once.
+            gmCommand.Connection = New SqlClient.SqlConnection(m_ConnString)
+            gmCommand.Connection.Open()
+            rs = gmCommand.ExecuteReader(CommandBehavior.CloseConnection)
 
         Catch ex As Exception
 

@@ -249,8 +249,11 @@ Partial Public Class cntCreaEroganti
         Dim ins As New SqlCommand
         Try
             ins.CommandText = stSQL
-            ins.Connection = GlobERO
-            rs = ins.ExecuteReader
+            ' Each reader on a connection of its own, closed with it, as the OLE DB provider gave: the
+            ' readers are open several at once.
+            ins.Connection = New SqlClient.SqlConnection(m_ConnString)
+            ins.Connection.Open()
+            rs = ins.ExecuteReader(CommandBehavior.CloseConnection)
 
             Exit Sub
         Catch ex As Exception

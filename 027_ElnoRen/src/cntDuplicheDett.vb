@@ -308,8 +308,11 @@ Partial Public Class cntDuplicheDett
         Dim cmd As New SqlCommand
         Try
             cmd.CommandText = stSQL
-            cmd.Connection = GlobERO
-            rs = cmd.ExecuteReader
+            ' Each reader on a connection of its own, closed with it, as the OLE DB provider gave: the
+            ' readers are open several at once.
+            cmd.Connection = New SqlClient.SqlConnection(m_ConnString)
+            cmd.Connection.Open()
+            rs = cmd.ExecuteReader(CommandBehavior.CloseConnection)
         Catch E As Exception
             MsgBox(E.Message & " in EseguiSQLRS")
         End Try

@@ -307,9 +307,11 @@ Public Class cntF24VerificaCC
         Dim cmd As New SqlCommand
         Try
             cmd.CommandText = stSQL
-            cmd.Connection = GlobERO
-
-            rs = cmd.ExecuteReader()
+            ' Each reader on a connection of its own, closed with it, as the OLE DB provider gave: the
+            ' readers are open several at once.
+            cmd.Connection = New SqlClient.SqlConnection(m_ConnString)
+            cmd.Connection.Open()
+            rs = cmd.ExecuteReader(CommandBehavior.CloseConnection)
         Catch exc As Exception
             MsgBox(exc.Message & " in EseguiSQLRS")
         End Try

@@ -188,9 +188,11 @@ Partial Public Class cntFlagPresenzeWEB
         Dim cmd As New SqlCommand
         Try
             cmd.CommandText = stSQL
-            cmd.Connection = GlobERO
-
-            rs = cmd.ExecuteReader
+            ' Each reader on a connection of its own, closed with it, as the OLE DB provider gave: the
+            ' readers are open several at once.
+            cmd.Connection = New SqlClient.SqlConnection(m_ConnString)
+            cmd.Connection.Open()
+            rs = cmd.ExecuteReader(CommandBehavior.CloseConnection)
         Catch err As Exception
             MsgBox(err.Message & " in EseguiSQLRS of cntFlagPresenzeWEB")
         End Try
@@ -200,12 +202,15 @@ Partial Public Class cntFlagPresenzeWEB
         Dim cmd As New SqlCommand
         Try
             cmd.CommandText = stSQL
-            cmd.Connection = GlobERO
+            ' Each reader on a connection of its own, closed with it, as the OLE DB provider gave: the
+            ' readers are open several at once.
+            cmd.Connection = New SqlClient.SqlConnection(m_ConnString)
+            cmd.Connection.Open()
             ' A Nothing period is
             ' sent as an empty string, so the parameter always has a value.
             cmd.Parameters.AddWithValue("@Peri", If(Peri, ""))
 
-            rs = cmd.ExecuteReader
+            rs = cmd.ExecuteReader(CommandBehavior.CloseConnection)
         Catch err As Exception
             MsgBox(err.Message & " in EseguiSQLRS of cntFlagPresenzeWEB")
         End Try

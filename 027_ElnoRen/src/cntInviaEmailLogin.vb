@@ -397,8 +397,11 @@ Public Class cntInviaEmailLogin
         Dim myExecCmd As SqlCommand = New SqlCommand()
         Try
             myExecCmd.CommandText = stSQL
-            myExecCmd.Connection = GlobERO
-            rs = myExecCmd.ExecuteReader()
+            ' Each reader on a connection of its own, closed with it, as the OLE DB provider gave: the
+            ' readers are open several at once.
+            myExecCmd.Connection = New SqlClient.SqlConnection(m_ConnString)
+            myExecCmd.Connection.Open()
+            rs = myExecCmd.ExecuteReader(CommandBehavior.CloseConnection)
 
         Catch ex As Exception
             MsgBox(ex.Message & " in EseguiSQLRS")

@@ -266,8 +266,11 @@ Public Class cntListaDBStorici
         Try
             With cmdr
                 .CommandText = stSQL
-                .Connection = GlobERO
-                rs = .ExecuteReader
+                ' Each reader on a connection of its own, closed with it, as the OLE DB provider gave: the
+                ' readers are open several at once.
+                .Connection = New SqlClient.SqlConnection(m_ConnString)
+                .Connection.Open()
+                rs = .ExecuteReader(CommandBehavior.CloseConnection)
             End With
         Catch ex As Exception
             MsgBox(ex.Message + " in EseguiSQLRS")

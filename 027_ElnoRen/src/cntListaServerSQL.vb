@@ -30,15 +30,23 @@ Public Class cntListaServerSQL
         ''' ANSI entry points, so section, key and value strings are converted to the system code
         ''' page on the way in and out.
         ''' </summary>
-        Private Declare Function GetPrivateProfileString Lib "kernel32.dll" Alias "GetPrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As System.Text.StringBuilder, ByVal nSize As Int32, ByVal lpFileName As String) As Int32
-        Private Declare Function WritePrivateProfileString Lib "kernel32.dll" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Int32
-        Private Declare Function GetPrivateProfileInt Lib "kernel32.dll" Alias "GetPrivateProfileIntA" (ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal nDefault As Int32, ByVal lpFileName As String) As Int32
+        Private Function GetPrivateProfileString(ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpDefault As String, ByVal lpReturnedString As System.Text.StringBuilder, ByVal nSize As Int32, ByVal lpFileName As String) As Int32
+            Return Global.Win32.Kernel32.GetPrivateProfileString(lpApplicationName, lpKeyName, lpDefault, lpReturnedString, nSize, lpFileName)
+        End Function
+        Private Function WritePrivateProfileString(ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal lpString As String, ByVal lpFileName As String) As Int32
+            Return Global.Win32.Kernel32.WritePrivateProfileString(lpApplicationName, lpKeyName, lpString, lpFileName)
+        End Function
+        Private Function GetPrivateProfileInt(ByVal lpApplicationName As String, ByVal lpKeyName As String, ByVal nDefault As Int32, ByVal lpFileName As String) As Int32
+            Return Global.Win32.Kernel32.GetPrivateProfileInt(lpApplicationName, lpKeyName, nDefault, lpFileName)
+        End Function
 
         ''' <summary>
-        ''' Aliasing the same ANSI entry point with Int32 parameters lets Flush pass null for
-        ''' section, key and value; Windows then flushes its cached copy of this file to disk.
+        ''' WritePrivateProfileString with null section, key and value, so Flush flushes the cached
+        ''' copy of this file to disk.
         ''' </summary>
-        Private Declare Function FlushPrivateProfileString Lib "kernel32.dll" Alias "WritePrivateProfileStringA" (ByVal lpApplicationName As Int32, ByVal lpKeyName As Int32, ByVal lpString As Int32, ByVal lpFileName As String) As Int32
+        Private Function FlushPrivateProfileString(ByVal lpApplicationName As Int32, ByVal lpKeyName As Int32, ByVal lpString As Int32, ByVal lpFileName As String) As Int32
+            Return Global.Win32.Kernel32.WritePrivateProfileString(Nothing, Nothing, Nothing, lpFileName)
+        End Function
 
         Public Sub New(ByVal Filename As String)
             strFilename = Filename

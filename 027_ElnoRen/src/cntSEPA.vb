@@ -209,7 +209,6 @@ Public Class cntSEPA
 
         Dim Conn As New SqlConnection
         Try
-            ' m_ConnString must not contain its own Provider, because SQLOLEDB is prefixed here.
             ' On failure the error is shown and Nothing is returned.
             Conn.ConnectionString = m_ConnString
             Conn.Open()
@@ -252,8 +251,10 @@ Public Class cntSEPA
 
         Try
             cmd.CommandText = stSQL
-            cmd.Connection = GlobERO
-            rs = cmd.ExecuteReader
+            ' Each reader on a connection of its own, closed with it: the readers here are open
+            ' several at once.
+            cmd.Connection = ImpostaConnOleDb()
+            rs = cmd.ExecuteReader(CommandBehavior.CloseConnection)
         Catch ex As Exception
             MsgBox(ex.Message + " in EseguiSQLRS")
         End Try

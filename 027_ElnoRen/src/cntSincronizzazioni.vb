@@ -292,8 +292,11 @@ Partial Public Class cntSincronizzazioni
         Cm = New SqlClient.SqlCommand
         Try
             Cm.CommandText = stSQL
-            Cm.Connection = GlobERO
-            rs = Cm.ExecuteReader
+            ' Each reader on a connection of its own, closed with it, as the OLE DB provider gave: the
+            ' readers are open several at once.
+            Cm.Connection = New SqlClient.SqlConnection(m_ConnString)
+            Cm.Connection.Open()
+            rs = Cm.ExecuteReader(CommandBehavior.CloseConnection)
         Catch ex As Exception
             MsgBox(ex.Message & " in EseguiSQLRS")
         End Try

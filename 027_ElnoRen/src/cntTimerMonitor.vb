@@ -286,11 +286,14 @@ Public Class cntTimerMonitor
         Dim Command As New Data.SqlClient.SqlCommand
         Try
             Command.CommandText = stSQL
-            Command.Connection = GlobGEN
+            ' Each reader on a connection of its own, closed with it, as the OLE DB provider gave: the
+            ' readers are open several at once.
+            Command.Connection = New SqlClient.SqlConnection(m_ConnString)
+            Command.Connection.Open()
             If Parametro IsNot Nothing Then
                 Command.Parameters.AddWithValue("@CodiceSessione", Parametro)
             End If
-            rs = Command.ExecuteReader()
+            rs = Command.ExecuteReader(CommandBehavior.CloseConnection)
         Catch myException As Exception
             MsgBox(myException.Message & " in EseguiSQLRS")
         End Try

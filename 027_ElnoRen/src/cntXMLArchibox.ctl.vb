@@ -939,8 +939,11 @@ Partial Public Class cntXMLArchibox
 
         Try
             objCmd.CommandText = stSQL
-            objCmd.Connection = GlobERO
-            rs = objCmd.ExecuteReader
+            ' Each reader on a connection of its own, closed with it, as the OLE DB provider gave: the
+            ' readers are open several at once.
+            objCmd.Connection = New SqlClient.SqlConnection(m_ConnString)
+            objCmd.Connection.Open()
+            rs = objCmd.ExecuteReader(CommandBehavior.CloseConnection)
         Catch ex As Exception
             MsgBox(ex.Message & " in EseguiSQLRS")
         End Try
@@ -951,8 +954,11 @@ Partial Public Class cntXMLArchibox
 
         Try
             objCmd.CommandText = stSQL
-            objCmd.Connection = GlobGEN
-            rs = objCmd.ExecuteReader
+            ' Each reader on a connection of its own, closed with it, as the OLE DB provider gave: the
+            ' readers are open several at once.
+            objCmd.Connection = New SqlClient.SqlConnection(m_ConnStringGEN)
+            objCmd.Connection.Open()
+            rs = objCmd.ExecuteReader(CommandBehavior.CloseConnection)
         Catch ex As Exception
             MsgBox(ex.Message & " in EseguiSQLRSGEN")
         End Try

@@ -22,12 +22,12 @@ Public Class cntZenlario
     Private m_CodErogante As Integer
     Private m_Path As String 'ALAKIT o ALAPAG
 
-    Private Const APPZenlario As String = "\APPEstensioni\APPeDotto\APPeDotto.exe"
-    Private Const APPGalrira As String = "\APPEstensioni\APPGalrira\APPGalrira.exe"
+    Private ReadOnly APPZenlario As String = My.Settings.PathAPPeDotto
+    Private ReadOnly APPGalrira As String = My.Settings.PathAPPGalrira
     ''' <summary>
-    ''' This is absolute and does not depend on PathAPP.
+    ''' This is absolute (setting PathAPPMonitor) and does not depend on PathAPP.
     ''' </summary>
-    Private Const pathMonitor As String = "C:\AlapagWin\Alapag\APPEstensioni\APPMonitor\APPMonitor.exe"
+    Private ReadOnly pathMonitor As String = My.Settings.PathAPPMonitor
     Private Const processNameMonitor As String = "APPMonitor"
     ''' <summary>
     ''' These are bit values, but Init never tests single bits. Each ";" entry must equal exactly

@@ -237,11 +237,13 @@ Partial Public Class GestioneFormule
             Dim testata As Boolean = Me.TestataChecked
             If errori.Count = 0 And testata = True Then
                 Dim riga As Integer = 1
-                ' Nothing here is committed until ts.Complete(); any exception before it, such as
+                ' Nothing here is committed until ts.Commit(); any exception before it, such as
                 ' a too short parse result or a line number above the Short range, rolls back
-                ' every row and header write.
-                Using ts As TransactionScope = New TransactionScope()
-                    Z_SCaRiTableAdapter.Connection.ConnectionString = GlobConnString
+                ' every row and header write (one SqlTransaction on one connection for both adapters).
+                Using cnSalva As New SqlConnection(GlobConnString)
+                cnSalva.Open()
+                Using ts As SqlTransaction = cnSalva.BeginTransaction()
+                    Z_SCaRiTableAdapter.Connection = cnSalva : Z_SCaRiTableAdapter.Transaction = ts
 
 
                     ' Runs before fctbCodice.Lines is read, so the line counts and row numbers
@@ -370,7 +372,7 @@ Partial Public Class GestioneFormule
                     End If
 
                     'Salvataggio
-                    Z_SCaTeTableAdapter.Connection = GlobConn
+                    Z_SCaTeTableAdapter.Connection = cnSalva : Z_SCaTeTableAdapter.Transaction = ts
 
                     If nuovaVoceFlag = True Then
                         Z_SCaTeTableAdapter.InsertQuery(CodE, CShort(Covo), Tipo, Tipo2, Previdenza, Irpef, TFR, Dp1201, Dp1202, Dp1203, Dp1204, Dp1205, Dp1206, Dp1207, Dp1208, DP1209, Dp1210, qualifiche, inibizioni, ArrotondaEcc, QtaValuta, PTI, Anomali, dataOggi, GlobU.name, idUtente, stato, protezione, Annotazioni, FondoPensione, TotDpn)
@@ -400,7 +402,8 @@ Partial Public Class GestioneFormule
                     SistemaElaborazione.SelettoreCovDev1.Aggiorna()
                     SistemaElaborazione.txtNuovaVoce.Visible = False
                     SistemaElaborazione.rbnGFnuovaVoce.Enabled = True
-                    ts.Complete()
+                    ts.Commit()
+                End Using
                 End Using
 
                 ' Logged after the commit, so it is written only for a committed save, and for a

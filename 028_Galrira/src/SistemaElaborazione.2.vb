@@ -88,7 +88,7 @@ Partial Public Class SistemaElaborazione
     End Sub
 
 
-    Private Sub SistemaElaborazione_Load(sender As Object, e As System.EventArgs)
+    Private Sub SistemaElaborazione_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         pfc.AddFontFile(Application.StartupPath & "\MISSISSA.ttf")
         Me.LinkLabel1.Font = New Font(pfc.Families(0), 18, FontStyle.Regular)
 
@@ -180,7 +180,7 @@ Partial Public Class SistemaElaborazione
             CodE = SelErog_Main.CodE
         End If
     End Sub
-    Private Sub SistemaElaborazione_ResizeEnd(sender As Object, e As System.EventArgs)
+    Private Sub SistemaElaborazione_ResizeEnd(sender As Object, e As System.EventArgs) Handles Me.ResizeEnd
         Dim x As Integer = Panel1.Size.Width
         Dim y As Integer = Panel1.Size.Height - 50
         x = (Me.Size.Width / 2) - (x / 2) - 7

@@ -454,6 +454,7 @@ Partial Public Class SistemaElaborazione
             Dim riga, b As Integer
             riga = 0
             b = 0
+            trTe = [daTe].GetDataCoVoeDescr(CodE)
             For i As Integer = 0 To trTe.Rows.Count - 1
                 trRi = daRi.GetDataBy11(CodE, CType(trTe.Rows(i)!CoVo, Short))
                 'Si inizia ogni ciclo con un numero di righe esatto
@@ -473,7 +474,7 @@ Partial Public Class SistemaElaborazione
                     End If
                     'a completamento del ciclo si deve conoscere
                     'il numero esatto di errori
-                    Call check(trRi.Rows(j)!Nuri, text, Covo)
+                    Call check(trRi.Rows(j)!Nuri, text, trTe.Rows(i)!CoVo)
                     ' riga and b advance together, so each listed row takes the next description
                     ' and the matching Error_Warning entry.
                     If descrizioneErrori.Count > b Then

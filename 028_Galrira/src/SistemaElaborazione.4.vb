@@ -181,7 +181,7 @@ Partial Public Class SistemaElaborazione
     ''' hides all the others. The SelectedTabIndex values (2, 4, 5, 6, 7, 8) are fixed tab
     ''' positions, so reordering ribbon tabs changes which tab each window selects.
     ''' </summary>
-    Private Sub SistemaElaborazione_MdiChildActivate(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub SistemaElaborazione_MdiChildActivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.MdiChildActivate
         Dim frmFiglio As Object
 
         ' After the last child closes, ActiveMdiChild is Nothing. The Else branch then hides every

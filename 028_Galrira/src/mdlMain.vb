@@ -3,7 +3,7 @@ Module mdlMain
     Public Sub Main()
         Dim i As SistemaElaborazione
 
-        i = New SistemaElaborazione
+        i = SistemaElaborazione
         ' Any exception from init or the dialog is swallowed, and the program ends.
         Try
             i.init()

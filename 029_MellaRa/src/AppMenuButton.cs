@@ -1,5 +1,5 @@
 using C1.Win.MellaRa;
-internal class AppMenuButton : DropDownElementBase
+internal partial class AppMenuButton : DropDownElementBase
 {
     private AppMenuPanel2 menuPanel;
 

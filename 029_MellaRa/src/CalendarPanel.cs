@@ -8,7 +8,7 @@ using C1.Framework;
 using C1.Win.MellaRa;
 using C1.Win.MellaRa.Localization;
 
-internal class CalendarPanel : GridPanel
+internal partial class CalendarPanel : GridPanel
 {
   private DatePickerItem m_month;
   private DockPanel m_prevNextBar;
@@ -610,7 +610,7 @@ internal class CalendarPanel : GridPanel
     }
   }
 
-  internal class DayCell2 : ValueElement
+  internal partial class DayCell2 : ValueElement
   {
     private CalendarPanel m_calendarPane;
     private System.DateTime m_date;

@@ -4,7 +4,7 @@ using C1.Win.MellaRa;
 /// normal ones. IsTextWrapped and IsImageScaled act as ownership flags: when set, checkedImage and
 /// checkedLargeImage were created here by scaling and must be disposed here.
 /// </summary>
-internal class CheckItemButton : RibbonButtonElement
+internal partial class CheckItemButton : RibbonButtonElement
 {
 	private System.Drawing.Image checkedImage;
 

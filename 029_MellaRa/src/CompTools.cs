@@ -96,7 +96,7 @@ internal class ConfigToolBarElement : RibbonElement
 #endregion
 
 #region ContextualTabGroupElement
-internal class ContextualTabGroupElement : StackPanel, IRibbonElementHolder, IToolTipElement, IAccessibleElement
+internal partial class ContextualTabGroupElement : StackPanel, IRibbonElementHolder, IToolTipElement, IAccessibleElement
 {
     private IRibbonElement _owner;
     private TabAccessibleObject _accObj;

@@ -6,7 +6,7 @@ using C1.Win.MellaRa;
 /// <summary>
 /// Row for the tabs of one contextual group, backed by that group's color.
 /// </summary>
-internal class ContextualTabRowPanel : RowPanel
+internal partial class ContextualTabRowPanel : RowPanel
 {
 	private ContextualTabGroupElement	_qatTab;
 

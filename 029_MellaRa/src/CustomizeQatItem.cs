@@ -10,7 +10,7 @@ using C1.Win.MellaRa;
 /// Drop-down button at the end of the quick-access bar whose menu lists the bar's commands with
 /// check marks, then the above/below toggle and the minimize toggle.
 /// </summary>
-internal class CustomizeQatItem : DropDownElementBase
+internal partial class CustomizeQatItem : DropDownElementBase
 {
 	/// <summary>
 	/// Raw flag value set once on the check button in the styled path; the same value is declared

@@ -14,7 +14,7 @@ using C1.Win.MellaRa;
 /// Date entry box made of segments parsed from the date format. Typed and stepped values live in
 /// state until committed into date via CommitValue or discarded via CancelEdit.
 /// </summary>
-internal class DatePickerItem : DropDownElementBase, IFocusableItem
+internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 {
 	private HoverRowPanel comboPanel;
 	private ClickRowPanel textPanel;

@@ -7,7 +7,7 @@ using C1.Win.MellaRa;
 /// <summary>
 /// Shared default layout and behaviour values.
 /// </summary>
-internal static class RibbonSizes
+internal static partial class RibbonSizes
 {
 	internal const int b = 800;
 	internal const int c = 350;

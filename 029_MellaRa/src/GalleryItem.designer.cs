@@ -132,7 +132,7 @@ internal abstract class GalleryItemBase : RibbonElement
     #endregion
 }
 
-internal class GalleryItemElement : GalleryItemBase
+internal partial class GalleryItemElement : GalleryItemBase
 {
     #region Children
 

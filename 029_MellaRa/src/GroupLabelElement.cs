@@ -8,7 +8,7 @@ using C1.Win.MellaRa;
 /// Caption text of a group; when the label is trimmed it draws the text shortened with an ellipsis
 /// and shows the full text as a tooltip.
 /// </summary>
-internal class GroupLabelElement : TextElement, IToolTipElement
+internal partial class GroupLabelElement : TextElement, IToolTipElement
 {
     RibbonGroupElement _owner;
     bool _clipped;

@@ -7,7 +7,7 @@ using C1.Win.MellaRa;
 /// <summary>
 /// Horizontal form of VerticalScrollablePanel; it uses widths and the X scroll position.
 /// </summary>
-internal class HorizontalScrollablePanel : ScrollableStackPanel
+internal partial class HorizontalScrollablePanel : ScrollableStackPanel
 {
 	#region Fields (2)
 

@@ -14,7 +14,7 @@ using C1.Win.MellaRa;
 /// A label with an optional image and text whose colors and size depend on where it sits; long text
 /// is shortened with an ellipsis and the full text becomes the tooltip.
 /// </summary>
-internal class MenuLabelElement : RibbonElement, IMnemonicElement
+internal partial class MenuLabelElement : RibbonElement, IMnemonicElement
 {
 	private ImageElement m_image;
 	private LabelTextElement m_text;
@@ -543,7 +543,7 @@ internal class MenuLabelElement : RibbonElement, IMnemonicElement
 		return bResult;
 	}
 
-	internal class LabelTextElement : TextElement
+	internal partial class LabelTextElement : TextElement
 	{
 		private bool m_useVisualStyles;
 		private int m_minWidth;

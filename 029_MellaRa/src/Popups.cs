@@ -17,7 +17,7 @@ using C1.Win.MellaRa;
 /// Drop-down popup for a ribbon group shown as a single button, either because the ribbon is too
 /// narrow or from the quick access toolbar.
 /// </summary>
-internal class RibbonDropDownPopup : PopupWindow
+internal partial class RibbonDropDownPopup : PopupWindow
 {
 	public RibbonDropDownPopup(DropDownElementBase owner)
 		: base(owner)
@@ -303,7 +303,7 @@ internal class RibbonDropDownPopup : PopupWindow
 /// Scrolling drop-down popup for menus and galleries. It tracks a keyboard-selected item and
 /// handles arrow, Home, End, Enter, Escape and mnemonic keys.
 /// </summary>
-internal class GalleryPopup2 : PopupWindow
+internal partial class GalleryPopup2 : PopupWindow
 {
 	protected VerticalScrollStack Owner2;
 	private RibbonElement _activeItem;
@@ -974,7 +974,7 @@ internal class GalleryPopup2 : PopupWindow
 /// Drop-down popup showing a horizontally scrolling panel. It is clipped to the screen width, and
 /// the excess is removed from the scroll panel.
 /// </summary>
-internal class RibbonPanelPopup : PopupWindow
+internal partial class RibbonPanelPopup : PopupWindow
 {
 	private HorizontalScrollStack _stack;
 	public RibbonPanelPopup(DropDownElementBase owner)
@@ -1068,7 +1068,7 @@ internal class RibbonPanelPopup : PopupWindow
 /// Popup that shows a tab's content while the ribbon is collapsed. It spans the ribbon control's
 /// width just under the tab strip.
 /// </summary>
-internal class TabPopup2 : PopupWindow
+internal partial class TabPopup2 : PopupWindow
 {
 	public TabPopup2(RibbonTabPanel owner)
 		: base(owner)

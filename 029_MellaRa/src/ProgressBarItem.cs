@@ -4,7 +4,7 @@ using System.Windows.Forms;
 using C1.Framework;
 using C1.Win.MellaRa;
 
-internal class ProgressBarItem : RibbonElement
+internal partial class ProgressBarItem : RibbonElement
 {
 	#region fields
 

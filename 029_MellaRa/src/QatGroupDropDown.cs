@@ -7,7 +7,7 @@ using C1.Win.MellaRa;
 /// <summary>
 /// Bar button standing for a whole ribbon group; its drop-down shows that group's contents.
 /// </summary>
-internal class QatGroupDropDown : DropDownElementBase
+internal partial class QatGroupDropDown : DropDownElementBase
 {
 	private ImageElement _image;
 	private RibbonGroupElement _qatGroupButton;

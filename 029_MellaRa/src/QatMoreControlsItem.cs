@@ -7,7 +7,7 @@ using C1.Win.MellaRa;
 /// <summary>
 /// Overflow chevron on the quick-access bar; its popup holds commands in a horizontal scroll stack.
 /// </summary>
-internal class QatMoreControlsItem : DropDownElementBase
+internal partial class QatMoreControlsItem : DropDownElementBase
 {
 	private const Element.ElementFlags AdaptToScaleFlag = (Element.ElementFlags)4;
 

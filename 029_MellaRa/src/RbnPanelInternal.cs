@@ -10,7 +10,7 @@ using CF = C1.Framework;
 /// <summary>
 /// Drop-down element that shows a tab's groups in a popup while the ribbon is collapsed.
 /// </summary>
-internal class RibbonTabPanel : DropDownElementBase
+internal partial class RibbonTabPanel : DropDownElementBase
 {
 	internal RibbonTabPanel(IRibbonElement owner)
 		: base(owner)

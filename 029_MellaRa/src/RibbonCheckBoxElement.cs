@@ -1,5 +1,5 @@
 using C1.Win.MellaRa;
-internal class RibbonCheckBoxElement : CheckItemButton {
+internal partial class RibbonCheckBoxElement : CheckItemButton {
 	/// <summary>
 	/// Index 1 selects the check box glyph for the shared check element.
 	/// </summary>

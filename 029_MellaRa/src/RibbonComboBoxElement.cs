@@ -6,7 +6,7 @@ using System.Windows.Forms;
 using C1.Framework;
 using C1.Win.MellaRa;
 
-internal class RibbonComboBoxElement : DropDownElementBase, IFocusableItem
+internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableItem
 {
 	private RowPanel imagePanel;
 

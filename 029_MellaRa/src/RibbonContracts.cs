@@ -14,7 +14,7 @@ using C1.Win.C1SuperTooltip;
 using C1.Win.MellaRa;
 
 /// <summary>A ribbon component (tab, group, item, status bar...) as the ribbon sees it.</summary>
-internal interface IRibbonElement
+internal partial interface IRibbonElement
 {
     void Refresh();
     bool CanAccept(IRibbonElement item, ItemCollectionKind strip);
@@ -54,7 +54,7 @@ internal interface IToolTipElement
 }
 
 /// <summary>An element that answers to accessibility clients.</summary>
-internal interface IAccessibleElement
+internal partial interface IAccessibleElement
 {
     Element Element { get; }
     AccessibleObject AccessibilityObject { get; }
@@ -78,7 +78,7 @@ internal interface IKeyTipSource
 }
 
 /// <summary>An element that shows a key tip and opens a popup with key tips.</summary>
-internal interface AccessibleChild
+internal partial interface AccessibleChild
 {
     string GetAccessibleKeyboardShortcut();
     string GetDropDownToolTip();
@@ -181,7 +181,7 @@ internal interface ChangeNotifier
 }
 
 /// <summary>The control that hosts ribbon components (MellaRa, C1StatusBar): styles, images, tooltips, events, refresh.</summary>
-internal interface RibbonHost
+internal partial interface RibbonHost
 {
     bool IsInitializing { get; }
     bool IsUpdating { get; }

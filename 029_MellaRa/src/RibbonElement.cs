@@ -9,7 +9,7 @@ using C1.Framework;
 using C1.Util.Win;
 using C1.Win.MellaRa;
 
-internal abstract class RibbonElement : StackPanel, IRibbonElementHolder, IToolTipElement, IAccessibleElement
+internal abstract partial class RibbonElement : StackPanel, IRibbonElementHolder, IToolTipElement, IAccessibleElement
 {
 	private class ThreadEntry
 	{

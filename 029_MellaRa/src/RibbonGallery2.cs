@@ -9,7 +9,7 @@ using GalleryEventHandler = C1.Win.MellaRa.GalleryEventHandler;
 /// Holds settings shared by every on-screen copy of one gallery and pushes each change to all
 /// copies in items.
 /// </summary>
-internal class RibbonGallery2 : RibbonDropDownBase2 {
+internal partial class RibbonGallery2 : RibbonDropDownBase2 {
     private EventHandler SelectedIndexChanged;
     private GalleryEventHandler HighlightedItemChanged;
     /// <summary>

@@ -13,7 +13,7 @@ using TextImageRelation = C1.Win.MellaRa.TextImageRelation;
 /// <summary>
 /// Implements the ribbon gallery element.
 /// </summary>
-internal class RibbonGalleryElement : DropDownElementBase
+internal partial class RibbonGalleryElement : DropDownElementBase
 {
 	const Element.ElementFlags	AutoWidthFlag	= (Element.ElementFlags)4;
 	const Element.ElementFlags	AutoHeightFlag	= (Element.ElementFlags)8;
@@ -2841,7 +2841,7 @@ internal class RibbonGalleryElement : DropDownElementBase
 	/// Implements accessibility for a scroll button.
 	/// </summary>
 
-	private class ScrollButtonAccessor : IAccessibleElement
+	private partial class ScrollButtonAccessor : IAccessibleElement
 	{
 		ButtonElement		button;
 		TabAccessibleObject	accessible;

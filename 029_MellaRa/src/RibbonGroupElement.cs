@@ -16,7 +16,7 @@ using SDD = System.Drawing.Drawing2D;
 /// Ribbon group element docked as divider on the right, caption strip on the bottom and the command
 /// flow in the remaining space; also serves as the group's accessible toolbar node.
 /// </summary>
-internal class RibbonGroupElement : DockPanel, IRibbonElementHolder, IAccessibleElement
+internal partial class RibbonGroupElement : DockPanel, IRibbonElementHolder, IAccessibleElement
 {
 
     #region Fields

@@ -6,7 +6,7 @@ using C1.Win.MellaRa;
 /// <summary>
 /// Group of similar Items styled in the same way.
 /// </summary>    
-internal class RibbonItemGroup
+internal partial class RibbonItemGroup
 {
     #region Declaration Section
 

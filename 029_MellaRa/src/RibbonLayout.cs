@@ -7,7 +7,7 @@ using C1.Win.MellaRa;
 
 #region RibbonLayout
 
-internal class RibbonLayout : ColumnPanel
+internal partial class RibbonLayout : ColumnPanel
 {
 	// ** fields
 	C1.Win.MellaRa.MellaRa ribbon;

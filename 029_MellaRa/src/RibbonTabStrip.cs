@@ -8,7 +8,7 @@ using C1.Win.MellaRa;
 /// Tab strip whose child 0 is always the ordinary tab row and every later child a
 /// ContextualTabRowPanel; the casts below depend on that order.
 /// </summary>
-internal class RibbonTabStrip : RowPanel, IAccessibleElement
+internal partial class RibbonTabStrip : RowPanel, IAccessibleElement
 {
 	private MellaRa			_r;
 	private TabAccessibleObject	_accRow;

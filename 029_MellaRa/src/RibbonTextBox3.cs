@@ -7,7 +7,7 @@ using C1.Win.MellaRa;
 /// Holds one text box item's settings and copies each change to every element in base.items; typed
 /// text is also shared between those elements.
 /// </summary>
-internal class RibbonTextBox3 : RibbonItemGroup
+internal partial class RibbonTextBox3 : RibbonItemGroup
 {
 	private HorizontalAlignment labelAlignment;
 	private char passwordChar;

@@ -5,7 +5,7 @@ using System.Collections;
 using C1.Win.MellaRa;
 using C1.Framework;
 
-internal class RibbonTrackBarElement : RibbonElement
+internal partial class RibbonTrackBarElement : RibbonElement
 {
 	private DockPanel dockPanel;
 	private RepeatPressButton minusButton;

@@ -7,7 +7,7 @@ using Style = C1.Framework.Style;
 /// <summary>
 /// Represent a separator element of toolbar in an item group of  a tab.
 /// </summary>
-internal class SeparatorItem : RibbonElement
+internal partial class SeparatorItem : RibbonElement
 {
 	#region fields
 

@@ -5,7 +5,7 @@ using System.Windows.Forms;
 using C1.Framework;
 using C1.Win.MellaRa;
 
-internal class SplitButtonElement : DropDownElementBase
+internal partial class SplitButtonElement : DropDownElementBase
 {
     protected C1.Framework.DockPanel MenuDock;
     protected C1.Framework.DockPanel SubmenuDock;

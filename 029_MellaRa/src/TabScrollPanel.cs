@@ -8,7 +8,7 @@ using C1.Win.MellaRa;
 /// Horizontal scroller around the tab strip with empty-text prev and next buttons that show only
 /// arrow images.
 /// </summary>
-internal class TabScrollPanel : ScrollableStackPanel
+internal partial class TabScrollPanel : ScrollableStackPanel
 {
 	private ImageElement _imgNext;		
 	private ImageElement _imgPrev;

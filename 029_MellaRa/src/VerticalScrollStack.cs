@@ -7,7 +7,7 @@ using C1.Win.MellaRa;
 /// <summary>
 /// Defines a vertical stack panel that uses a scrollable stack panel for displaying its children.
 /// </summary>
-internal class VerticalScrollStack : RibbonPanelBase
+internal partial class VerticalScrollStack : RibbonPanelBase
 {
 	#region Fields (10)
 

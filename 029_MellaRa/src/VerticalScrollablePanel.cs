@@ -8,7 +8,7 @@ using C1.Win.MellaRa;
 /// Vertical scroll host that keeps a newly shown item in view when the scroll buttons first appear,
 /// and keeps a button hot and pressed across relayout when the mouse is still over it.
 /// </summary>
-internal class VerticalScrollablePanel : ScrollableStackPanel
+internal partial class VerticalScrollablePanel : ScrollableStackPanel
 {
 	#region Fields (2)
 

@@ -8,7 +8,7 @@ using C1.Win.MellaRa;
 /// <summary>
 /// Displays the combo box items in the popup window.
 /// </summary>
-internal class TextDropDownPopup : PopupWindow
+internal partial class TextDropDownPopup : PopupWindow
 {
 	private RibbonComboBoxElement _textbox;
 	private RibbonDropDownPanel _popupManager;
@@ -375,7 +375,7 @@ internal class ContextMenuPopup : GalleryPopup2
 /// <summary>
 /// Displays the date picker drop-down in the popup window.
 /// </summary>
-internal class ButtonDropDownPopup : PopupWindow
+internal partial class ButtonDropDownPopup : PopupWindow
 {
 	public ButtonDropDownPopup(DatePickerItem datePicker) : base(datePicker)
 	{
@@ -481,14 +481,14 @@ internal class ButtonDropDownPopup : PopupWindow
 		}
 	}
 
-	private class CaptureFreePanel : ScrollPanelBase
+	private partial class CaptureFreePanel : ScrollPanelBase
 	{
 		public CaptureFreePanel()
 		{
 			SmallChange = new Size(0, 0);
 		}
 
-		protected override void OnMouseDown(MouseEventArgs e)
+		public override void OnMouseDown(MouseEventArgs e)
 		{
 			base.OnMouseDown(e);
 			// A captured day cell is released right after the mouse down so later mouse moves
@@ -502,7 +502,7 @@ internal class ButtonDropDownPopup : PopupWindow
 /// <summary>
 /// Displays RibbonGallery in the popup.
 /// </summary>
-internal class GalleryPopup : PopupWindow
+internal partial class GalleryPopup : PopupWindow
 {
 	private RibbonGalleryElement _gallery;
 	private GalleryScrollPanel _content;

@@ -12,7 +12,7 @@ using C1.Win.MellaRa;
 /// container. A bottom area holds the bottom pane. In WholeForm mode with a collapsed ribbon, the
 /// menu fills the host client area and uses the icon-panel layout.
 /// </summary>
-internal class AppMenuPanel2 : RibbonPanelBase
+internal partial class AppMenuPanel2 : RibbonPanelBase
 {
     private AppMenuButton m_handler;
     private FormWindowButtons m_WindowButtons;
@@ -980,7 +980,7 @@ internal class AppMenuPanel2 : RibbonPanelBase
     /// Scroll panel for the middle content. Each scroll-bar line button holds a ValueElement, so
     /// arrow glyphs can be styled by reference. The panel starts with vertical scrolling only.
     /// </summary>
-    private class AppMenuScrollPanel : ScrollBarPanel
+    private partial class AppMenuScrollPanel : ScrollBarPanel
     {
         ValueElement up;
         ValueElement down;

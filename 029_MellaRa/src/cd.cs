@@ -7,7 +7,7 @@ using C1.Win.MellaRa;
 using C1.Win.MellaRa.Localization;
 using C1.Framework;
 
-internal class RibbonQatContextMenu : RibbonButton3 {
+internal partial class RibbonQatContextMenu : RibbonButton3 {
 	internal RibbonQatContextMenu(IRibbonElement owner) : base(owner) {
 		this.addRemoveButton = new RibbonButtonElement(owner);
 		this.addRemoveButton.HasVisibleChildren += this.OnAddRemoveClick;
@@ -264,7 +264,7 @@ internal class RibbonQatContextMenu : RibbonButton3 {
 /// Button that stands for a collapsed group: image, name and a second text row with the drop-down
 /// arrow, and the group's content shown in a drop-down.
 /// </summary>
-internal class GroupButtonElement : DropDownElementBase {
+internal partial class GroupButtonElement : DropDownElementBase {
 	internal GroupButtonElement(IRibbonElement owner) : base(owner) {
 	}
 
@@ -576,7 +576,7 @@ internal class GroupButtonElement : DropDownElementBase {
 	private RibbonGroupElement groupElement;
 }
 
-internal class GroupLauncherElement : RibbonButtonElement {
+internal partial class GroupLauncherElement : RibbonButtonElement {
 	internal GroupLauncherElement(IRibbonElement owner) : base(owner) {
 	}
 

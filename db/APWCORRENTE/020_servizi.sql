@@ -585,15 +585,6 @@ CREATE TABLE [P_TabLibroMatricola] (
 )
 GO
 
-CREATE TABLE [Z_AnaOreCC] (
-    [CodErogante] int NOT NULL,
-    [CodDipendente] int NOT NULL,
-    [IDCent] int NOT NULL,
-    [Valore] float NULL,
-    CONSTRAINT [PK_Z_AnaOreCC] PRIMARY KEY ([CodErogante], [CodDipendente], [IDCent])
-)
-GO
-
 CREATE TABLE [Z_ANF_Arretrati] (
     [CodErogante] int NOT NULL,
     [CodDipendente] int NOT NULL,
@@ -655,6 +646,96 @@ CREATE TABLE [Z_ControlloAttivita] (
     [Chiusura] bit NULL,
     [INAIL] bit NULL,
     CONSTRAINT [PK_Z_ControlloAttivita] PRIMARY KEY ([CodErogante], [Peri])
+)
+GO
+
+CREATE TABLE [Z_Tab730-4] (
+    [CodErogante] int NOT NULL,
+    [CodDipendente] int NOT NULL,
+    [Progressivo] int NOT NULL,
+    [Manuale] int NULL,
+    [R000] nvarchar(60) NULL,
+    [R001] nvarchar(60) NULL,
+    [R002] nvarchar(60) NULL,
+    [R003] nvarchar(60) NULL,
+    [R004] nvarchar(60) NULL,
+    [R005] nvarchar(60) NULL,
+    [R006] nvarchar(60) NULL,
+    [R007] nvarchar(60) NULL,
+    [R008] nvarchar(60) NULL,
+    [R009] nvarchar(60) NULL,
+    [R010] nvarchar(60) NULL,
+    [R011] nvarchar(60) NULL,
+    [R012] nvarchar(60) NULL,
+    [R013] nvarchar(60) NULL,
+    [R014] nvarchar(60) NULL,
+    [R015] nvarchar(60) NULL,
+    [R101] nvarchar(60) NULL,
+    [R102] nvarchar(60) NULL,
+    [R103] nvarchar(60) NULL,
+    [R104] nvarchar(60) NULL,
+    [R105] nvarchar(60) NULL,
+    [R106] nvarchar(60) NULL,
+    [R107] nvarchar(60) NULL,
+    [R108] nvarchar(60) NULL,
+    [R109] nvarchar(60) NULL,
+    [R110] nvarchar(60) NULL,
+    [R111] nvarchar(60) NULL,
+    [R112] nvarchar(60) NULL,
+    [R113] nvarchar(60) NULL,
+    [R114] nvarchar(60) NULL,
+    [R115] nvarchar(60) NULL,
+    [R116] nvarchar(60) NULL,
+    [R117] nvarchar(60) NULL,
+    [R118] nvarchar(60) NULL,
+    [R119] nvarchar(60) NULL,
+    [R120] nvarchar(60) NULL,
+    [R121] nvarchar(60) NULL,
+    [R122] nvarchar(60) NULL,
+    [R123] nvarchar(60) NULL,
+    [R124] nvarchar(60) NULL,
+    [R125] nvarchar(60) NULL,
+    [R126] nvarchar(60) NULL,
+    [R127] nvarchar(60) NULL,
+    [R128] nvarchar(60) NULL,
+    [R129] nvarchar(60) NOT NULL,
+    [R130] nvarchar(60) NOT NULL,
+    [R131] nvarchar(60) NOT NULL,
+    [R132] nvarchar(60) NOT NULL,
+    [R133] nvarchar(60) NOT NULL,
+    [R134] nvarchar(60) NOT NULL,
+    [R135] nvarchar(60) NOT NULL,
+    [R136] nvarchar(60) NOT NULL,
+    [R137] nvarchar(60) NOT NULL,
+    [R138] nvarchar(60) NOT NULL,
+    [R139] nvarchar(60) NOT NULL,
+    [R140] nvarchar(60) NOT NULL,
+    [R141] nvarchar(60) NOT NULL,
+    [R142] nvarchar(60) NOT NULL,
+    [R143] nvarchar(60) NOT NULL,
+    [R144] nvarchar(60) NOT NULL,
+    [R145] nvarchar(60) NOT NULL,
+    [R146] nvarchar(60) NOT NULL,
+    [R147] nvarchar(60) NOT NULL,
+    [R148] nvarchar(60) NOT NULL,
+    [R149] nvarchar(60) NOT NULL,
+    [R150] nvarchar(60) NOT NULL,
+    [R151] nvarchar(60) NOT NULL,
+    [R152] nvarchar(60) NOT NULL,
+    [R153] nvarchar(60) NOT NULL,
+    [R154] nvarchar(60) NOT NULL,
+    [R155] nvarchar(60) NOT NULL,
+    [R156] nvarchar(60) NOT NULL,
+    [R157] nvarchar(60) NOT NULL,
+    [R158] nvarchar(60) NOT NULL,
+    [R159] nvarchar(60) NOT NULL,
+    [R160] nvarchar(60) NOT NULL,
+    [R161] nvarchar(60) NOT NULL,
+    [R162] nvarchar(60) NOT NULL,
+    [R163] nvarchar(60) NOT NULL,
+    [R164] nvarchar(60) NOT NULL,
+    [R165] nvarchar(60) NOT NULL,
+    CONSTRAINT [PK_Z_730-4] PRIMARY KEY ([CodErogante], [CodDipendente], [Progressivo])
 )
 GO
 
@@ -1351,87 +1432,88 @@ GO
 CREATE PROCEDURE DE_EroganteEF @Erog int, @CancellaParcelle int, @NoRest int, @Errore nvarchar(255) OUTPUT
 AS
 BEGIN
-    DELETE FROM A_NumeriLibroUnico WHERE CodErogante = @Erog
-    DELETE FROM F_F24Comuni WHERE CodErogante = @Erog
-    DELETE FROM F_F24Enti WHERE CodErogante = @Erog
-    DELETE FROM F_F24Erario WHERE CodErogante = @Erog
-    DELETE FROM F_F24Gen WHERE CodErogante = @Erog
-    DELETE FROM F_F24INAIL WHERE CodErogante = @Erog
-    DELETE FROM F_F24INPS WHERE CodErogante = @Erog
-    DELETE FROM F_F24Regioni WHERE CodErogante = @Erog
-    DELETE FROM G_AnaErog WHERE CodErogante = @Erog
-    DELETE FROM G_AnaErog2 WHERE CodErogante = @Erog
-    DELETE FROM G_AnaErogDocumenti WHERE CodErogante = @Erog
-    DELETE FROM G_CreditiF24 WHERE CodErogante = @Erog
-    DELETE FROM G_MemoEmens WHERE CodErogante = @Erog
-    DELETE FROM G_NumeriLibroUnico WHERE CodErogante = @Erog
-    DELETE FROM G_RiepINAILNew WHERE CodErogante = @Erog
-    DELETE FROM MOD_770 WHERE CodErogante = @Erog
-    DELETE FROM MOD_CU WHERE CodErogante = @Erog
-    DELETE FROM P_ContPresenze09 WHERE CodErogante = @Erog
-    DELETE FROM P_ContPresenze10 WHERE CodErogante = @Erog
-    DELETE FROM P_GesPresenzeLU WHERE CodErogante = @Erog
-    DELETE FROM P_GesPresenzeLU_Date WHERE CodErogante = @Erog
-    DELETE FROM P_GesPresenzeLU_TMP WHERE CodErogante = @Erog
-    DELETE FROM P_TabCauPre WHERE CodErogante = @Erog
-    DELETE FROM P_TabCollocamento WHERE CodErogante = @Erog
-    DELETE FROM P_TabCollocTesta WHERE CodErogante = @Erog
-    DELETE FROM P_TabLibroMatricola WHERE CodErogante = @Erog
-    DELETE FROM Z_AnaDP WHERE CodErogante = @Erog
-    DELETE FROM Z_AnaFami WHERE CodErogante = @Erog
-    DELETE FROM Z_AnaIndirizzi WHERE CodErogante = @Erog
-    DELETE FROM Z_AnaOreCC WHERE CodErogante = @Erog
-    DELETE FROM Z_ANF_Arretrati WHERE CodErogante = @Erog
-    DELETE FROM Z_ANFArretrati WHERE CodErogante = @Erog
-    DELETE FROM Z_AusMeseDes WHERE CodErogante = @Erog
-    DELETE FROM Z_AusMeseTab WHERE CodErogante = @Erog
-    DELETE FROM Z_CampiDP WHERE CodErogante = @Erog
-    DELETE FROM Z_CampiPer WHERE CodErogante = @Erog
-    DELETE FROM Z_CampiPerSchemi WHERE CodErogante = @Erog
-    DELETE FROM Z_CampiPerVM WHERE CodErogante = @Erog
-    DELETE FROM Z_ControlloAttivita WHERE CodErogante = @Erog
-    DELETE FROM Z_ControlloStato WHERE CodErogante = @Erog
-    DELETE FROM Z_NumDP_Ela WHERE CodErogante = @Erog
-    DELETE FROM Z_NumDP_Per WHERE CodErogante = @Erog
-    DELETE FROM Z_NumDP_Tmp WHERE CodErogante = @Erog
-    DELETE FROM Z_SCaRi WHERE CodErogante = @Erog
-    DELETE FROM Z_SCaTe WHERE CodErogante = @Erog
-    DELETE FROM Z_TabBanche WHERE CodErogante = @Erog
-    DELETE FROM Z_TabCatDati WHERE CodErogante = @Erog
-    DELETE FROM Z_TabCatDes WHERE CodErogante = @Erog
-    DELETE FROM Z_TabCentriCosto WHERE CodErogante = @Erog
-    DELETE FROM Z_TabCIG WHERE CodErogante = @Erog
-    DELETE FROM Z_TabCIG_SR41 WHERE CodErogante = @Erog
-    DELETE FROM Z_TabCodTR WHERE CodErogante = @Erog
-    DELETE FROM Z_TabContrattiDescr WHERE CodErogante = @Erog
-    DELETE FROM Z_TabDate WHERE CodErogante = @Erog
-    DELETE FROM Z_TabDM10 WHERE CodErogante = @Erog
-    DELETE FROM Z_TabDupliche WHERE CodErogante = @Erog
-    DELETE FROM Z_TabDuplicheDett WHERE CodErogante = @Erog
-    DELETE FROM Z_TabFiliali WHERE CodErogante = @Erog
-    DELETE FROM Z_TabINAIL WHERE CodErogante = @Erog
-    DELETE FROM Z_TabIRPEF WHERE CodErogante = @Erog
-    DELETE FROM Z_TabIRPEFTFR WHERE CodErogante = @Erog
-    DELETE FROM Z_TabMalattia WHERE CodErogante = @Erog
-    DELETE FROM Z_TabMalattiaGen WHERE CodErogante = @Erog
-    DELETE FROM Z_TabMansioni WHERE CodErogante = @Erog
-    DELETE FROM Z_TabO1M WHERE CodErogante = @Erog
-    DELETE FROM Z_TabOrdEla WHERE CodErogante = @Erog
-    DELETE FROM Z_TabPersonali WHERE CodErogante = @Erog
-    DELETE FROM Z_TabPersonaliEx WHERE CodErogante = @Erog
-    DELETE FROM Z_TabPersonaliPref WHERE CodErogante = @Erog
-    DELETE FROM Z_TabPersonaliProt WHERE CodErogante = @Erog
-    DELETE FROM Z_TabProspContabili WHERE CodErogante = @Erog
-    DELETE FROM Z_TabQualifiche WHERE CodErogante = @Erog
-    DELETE FROM Z_TabRisultati WHERE CodErogante = @Erog
-    DELETE FROM Z_TabSerDati WHERE CodErogante = @Erog
-    DELETE FROM Z_TabSerRiga WHERE CodErogante = @Erog
-    DELETE FROM Z_TabTrascodifica WHERE CodErogante = @Erog
-    DELETE FROM Z_TestiDP_Ela WHERE CodErogante = @Erog
-    DELETE FROM Z_TestiDP_Per WHERE CodErogante = @Erog
-    DELETE FROM Z_TestiDP_Tmp WHERE CodErogante = @Erog
-    DELETE FROM Z_VarDP WHERE CodErogante = @Erog
-    DELETE FROM Z_TabMalattiaGiornaliera WHERE CodErogante = @Erog
+    DELETE FROM [A_NumeriLibroUnico] WHERE CodErogante = @Erog
+    DELETE FROM [F_F24Comuni] WHERE CodErogante = @Erog
+    DELETE FROM [F_F24Enti] WHERE CodErogante = @Erog
+    DELETE FROM [F_F24Erario] WHERE CodErogante = @Erog
+    DELETE FROM [F_F24Gen] WHERE CodErogante = @Erog
+    DELETE FROM [F_F24INAIL] WHERE CodErogante = @Erog
+    DELETE FROM [F_F24INPS] WHERE CodErogante = @Erog
+    DELETE FROM [F_F24Regioni] WHERE CodErogante = @Erog
+    DELETE FROM [G_AnaErog] WHERE CodErogante = @Erog
+    DELETE FROM [G_AnaErog2] WHERE CodErogante = @Erog
+    DELETE FROM [G_AnaErogDocumenti] WHERE CodErogante = @Erog
+    DELETE FROM [G_CreditiF24] WHERE CodErogante = @Erog
+    DELETE FROM [G_MemoEmens] WHERE CodErogante = @Erog
+    DELETE FROM [G_NumeriLibroUnico] WHERE CodErogante = @Erog
+    DELETE FROM [G_RiepINAILNew] WHERE CodErogante = @Erog
+    DELETE FROM [MOD_770] WHERE CodErogante = @Erog
+    DELETE FROM [MOD_CU] WHERE CodErogante = @Erog
+    DELETE FROM [P_ContPresenze09] WHERE CodErogante = @Erog
+    DELETE FROM [P_ContPresenze10] WHERE CodErogante = @Erog
+    DELETE FROM [P_GesPresenzeLU] WHERE CodErogante = @Erog
+    DELETE FROM [P_GesPresenzeLU_Date] WHERE CodErogante = @Erog
+    DELETE FROM [P_GesPresenzeLU_TMP] WHERE CodErogante = @Erog
+    DELETE FROM [P_TabCauPre] WHERE CodErogante = @Erog
+    DELETE FROM [P_TabCollocamento] WHERE CodErogante = @Erog
+    DELETE FROM [P_TabCollocTesta] WHERE CodErogante = @Erog
+    DELETE FROM [P_TabLibroMatricola] WHERE CodErogante = @Erog
+    DELETE FROM [Z_AnaDP] WHERE CodErogante = @Erog
+    DELETE FROM [Z_AnaFami] WHERE CodErogante = @Erog
+    DELETE FROM [Z_AnaIndirizzi] WHERE CodErogante = @Erog
+    DELETE FROM [Z_AnaOreCC] WHERE CodErogante = @Erog
+    DELETE FROM [Z_ANF_Arretrati] WHERE CodErogante = @Erog
+    DELETE FROM [Z_ANFArretrati] WHERE CodErogante = @Erog
+    DELETE FROM [Z_AusMeseDes] WHERE CodErogante = @Erog
+    DELETE FROM [Z_AusMeseTab] WHERE CodErogante = @Erog
+    DELETE FROM [Z_CampiDP] WHERE CodErogante = @Erog
+    DELETE FROM [Z_CampiPer] WHERE CodErogante = @Erog
+    DELETE FROM [Z_CampiPerSchemi] WHERE CodErogante = @Erog
+    DELETE FROM [Z_CampiPerVM] WHERE CodErogante = @Erog
+    DELETE FROM [Z_ControlloAttivita] WHERE CodErogante = @Erog
+    DELETE FROM [Z_ControlloStato] WHERE CodErogante = @Erog
+    DELETE FROM [Z_NumDP_Ela] WHERE CodErogante = @Erog
+    DELETE FROM [Z_NumDP_Per] WHERE CodErogante = @Erog
+    DELETE FROM [Z_NumDP_Tmp] WHERE CodErogante = @Erog
+    DELETE FROM [Z_SCaRi] WHERE CodErogante = @Erog
+    DELETE FROM [Z_SCaTe] WHERE CodErogante = @Erog
+    DELETE FROM [Z_Tab730-4] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabBanche] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabCatDati] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabCatDes] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabCentriCosto] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabCIG] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabCIG_SR41] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabCodTR] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabContrattiDescr] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabDate] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabDM10] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabDupliche] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabDuplicheDett] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabFiliali] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabINAIL] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabIRPEF] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabIRPEFTFR] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabMalattia] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabMalattiaGen] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabMansioni] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabO1M] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabOrdEla] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabPersonali] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabPersonaliEx] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabPersonaliPref] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabPersonaliProt] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabProspContabili] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabQualifiche] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabRisultati] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabSerDati] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabSerRiga] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabTrascodifica] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TestiDP_Ela] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TestiDP_Per] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TestiDP_Tmp] WHERE CodErogante = @Erog
+    DELETE FROM [Z_VarDP] WHERE CodErogante = @Erog
+    DELETE FROM [Z_TabMalattiaGiornaliera] WHERE CodErogante = @Erog
     IF @CancellaParcelle = 1 DELETE FROM C_Parcelle WHERE IDErogante = @Erog
     SET @Errore = ''
 END

@@ -4,6 +4,7 @@
 //   token  the portal's token service and login page (004_RalroVex), TokenService.cs
 //   revisioni  the revisions/licence SOAP service (019, 027): always refuses, WSRevisioniService.cs;
 //              019's setting names http://127.0.0.1:8085/WSRevisioni/Service.asmx, so: revisioni=8085
+//   fic    the FattureInCloud REST API v2 (016, 011), FattureInCloudService.cs
 //   smtp   an SMTP sink: each message is kept in smtp/N.eml under the current folder (005), SmtpService.cs
 // It runs until it is stopped (Ctrl+C).
 using System;
@@ -17,7 +18,7 @@ namespace Stubs.Web
         {
             if (args.Length == 0)
             {
-                Console.Error.WriteLine("usage: Web.exe SERVICE=PORT [SERVICE=PORT ...]   services: token, smtp, revisioni");
+                Console.Error.WriteLine("usage: Web.exe SERVICE=PORT [SERVICE=PORT ...]   services: token, smtp, revisioni, fic");
                 return 2;
             }
             foreach (string arg in args)
@@ -34,6 +35,7 @@ namespace Stubs.Web
                     case "token": new TokenService().Start(port); break;
                     case "smtp": new SmtpService().Start(port); break;
                     case "revisioni": new WSRevisioniService().Start(port); break;
+                    case "fic": new FattureInCloudService().Start(port); break;
                     default: Console.Error.WriteLine("unknown service: " + p[0]); return 2;
                 }
                 Console.WriteLine(p[0] + " service on 127.0.0.1:" + port);

@@ -11,24 +11,13 @@ namespace Win32
     public static class Kernel32
     {
         /// <summary>Copies the value of Key in Section (or Default) into ReturnedString, at most Size - 1
-        /// characters, and returns the count copied. A null Key gives the section's key names, a null
-        /// Section the section names, each ended by a null character.</summary>
+        /// characters, and returns the count copied.</summary>
         public static int GetPrivateProfileString(string lpApplicationName, string lpKeyName, string lpDefault,
             StringBuilder lpReturnedString, int nSize, string lpFileName)
         {
-            string value;
             var lines = Read(lpFileName);
-            if (lpApplicationName == null)
-                value = Names(lines, null);
-            else if (lpKeyName == null)
-                value = Names(lines, lpApplicationName);
-            else
-            {
-                int i = Find(lines, lpApplicationName, lpKeyName);
-                value = i >= 0 ? lines[i].Substring(lines[i].IndexOf('=') + 1).Trim() : (lpDefault ?? "").Trim();
-                if (value.Length > 1 && (value[0] == '"' || value[0] == '\'') && value[value.Length - 1] == value[0])
-                    value = value.Substring(1, value.Length - 2);
-            }
+            int i = Find(lines, lpApplicationName, lpKeyName);
+            string value = i >= 0 ? lines[i].Substring(lines[i].IndexOf('=') + 1).Trim() : (lpDefault ?? "").Trim();
             if (nSize <= 0) return 0;
             if (value.Length > nSize - 1) value = value.Substring(0, nSize - 1);
             lpReturnedString.Length = 0;
@@ -51,9 +40,8 @@ namespace Win32
             return neg ? -n : n;
         }
 
-        /// <summary>Writes Key=String in Section, adding the section or key when missing. A null String
-        /// removes the key, a null Key the whole section; a null Section only flushes (the file is
-        /// always written at once here). Returns non-zero on success.</summary>
+        /// <summary>Writes Key=String in Section, adding the section or key when missing. A null Section
+        /// only flushes (the file is always written at once here). Returns non-zero on success.</summary>
         public static int WritePrivateProfileString(string lpApplicationName, string lpKeyName, string lpString, string lpFileName)
         {
             if (lpApplicationName == null) return 1;
@@ -61,30 +49,19 @@ namespace Win32
             {
                 var lines = Read(lpFileName);
                 int start = Section(lines, lpApplicationName);
-                if (lpKeyName == null)
+                int i = Find(lines, lpApplicationName, lpKeyName);
+                if (i >= 0)
+                    lines[i] = lpKeyName + "=" + lpString;
+                else if (start >= 0)
                 {
-                    if (start >= 0) lines.RemoveRange(start, End(lines, start) - start);
+                    int end = End(lines, start);
+                    while (end > start + 1 && lines[end - 1].Trim().Length == 0) end--;
+                    lines.Insert(end, lpKeyName + "=" + lpString);
                 }
                 else
                 {
-                    int i = Find(lines, lpApplicationName, lpKeyName);
-                    if (lpString == null)
-                    {
-                        if (i >= 0) lines.RemoveAt(i);
-                    }
-                    else if (i >= 0)
-                        lines[i] = lpKeyName + "=" + lpString;
-                    else if (start >= 0)
-                    {
-                        int end = End(lines, start);
-                        while (end > start + 1 && lines[end - 1].Trim().Length == 0) end--;
-                        lines.Insert(end, lpKeyName + "=" + lpString);
-                    }
-                    else
-                    {
-                        lines.Add("[" + lpApplicationName + "]");
-                        lines.Add(lpKeyName + "=" + lpString);
-                    }
+                    lines.Add("[" + lpApplicationName + "]");
+                    lines.Add(lpKeyName + "=" + lpString);
                 }
                 File.WriteAllLines(lpFileName, lines.ToArray(), Encoding.Default);
                 return 1;
@@ -128,31 +105,6 @@ namespace Win32
                 if (eq > 0 && string.Equals(lines[i].Substring(0, eq).Trim(), key, StringComparison.OrdinalIgnoreCase)) return i;
             }
             return -1;
-        }
-
-        // section names (section == null) or the key names of a section, each ended by '\0'
-        static string Names(List<string> lines, string section)
-        {
-            var sb = new StringBuilder();
-            if (section == null)
-            {
-                foreach (var l in lines)
-                {
-                    string t = l.Trim();
-                    if (t.StartsWith("[") && t.EndsWith("]")) sb.Append(t.Substring(1, t.Length - 2).Trim()).Append('\0');
-                }
-            }
-            else
-            {
-                int start = Section(lines, section);
-                if (start >= 0)
-                    for (int i = start + 1, end = End(lines, start); i < end; i++)
-                    {
-                        int eq = lines[i].IndexOf('=');
-                        if (eq > 0 && !lines[i].TrimStart().StartsWith(";")) sb.Append(lines[i].Substring(0, eq).Trim()).Append('\0');
-                    }
-            }
-            return sb.ToString();
         }
     }
 }

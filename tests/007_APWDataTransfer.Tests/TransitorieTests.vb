@@ -48,14 +48,23 @@ Public Class TransitorieTests
         If Not t.Join(TimeSpan.FromMinutes(2)) Then
             Dim testi As String = ""
             For Each f As Form In Application.OpenForms
-                For Each c As Control In f.Controls
-                    testi &= c.Text & " | "
-                Next
+                testi &= TestiDi(f)
             Next
             Assert.True(False, "Transitorie non ha finito: " & testi)
         End If
         If errore IsNot Nothing Then Throw errore
     End Sub
+
+    Private Shared Function TestiDi(ByVal c As Control) As String
+        Dim r As String = c.Text & " | "
+        ' Mono's message box draws its text: it is read from the form's field.
+        Dim campo = c.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        If campo IsNot Nothing Then r &= CStr(campo.GetValue(c)) & " | "
+        For Each figlio As Control In c.Controls
+            r &= TestiDi(figlio)
+        Next
+        Return r
+    End Function
 
     ' The copy writes 003ARC99.jdt; the restore deletes employer 3 and puts back every row the file holds,
     ' the daily sick-leave rows included.
@@ -68,7 +77,7 @@ Public Class TransitorieTests
         Esegui("INSERT INTO G_AnaErog (CodErogante, Rags) VALUES (3, 'ROSSI SRL')")
         Esegui("INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Cogd, Nomd) VALUES (3, 1, 'VERDI', 'LUCA')")
         Esegui("INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Cogd, Nomd) VALUES (3, 2, 'BIANCHI', 'ANNA')")
-        Esegui("INSERT INTO Z_TabMalattia (CodErogante, IDPratica, CodDipendente) VALUES (3, 1, 1)")
+        Esegui("INSERT INTO Z_TabMalattia (CodErogante, IDPratica, CodDipendente, Ricalcola, ScaricoDati) VALUES (3, 1, 1, 0, 0)")
         Esegui("INSERT INTO Z_TabMalattiaGiornaliera (CodErogante, IDPratica, Data, CodDipendente) VALUES (3, 1, '2024-03-04', 1)")
         Esegui("INSERT INTO Z_TabMalattiaGiornaliera (CodErogante, IDPratica, Data, CodDipendente) VALUES (3, 1, '2024-03-05', 1)")
 

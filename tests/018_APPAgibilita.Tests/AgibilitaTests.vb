@@ -8,8 +8,7 @@ Public Class AgibilitaTests
 
     <Fact>
     Public Sub Tipologia1_EsportaLAgibilitaDiDueLavoratoriValidata()
-        Esegui(CsGen, "DELETE FROM CO_Anagrafica WHERE Codice = 'Z901'",
-               "INSERT INTO CO_Anagrafica (Codice, Comune, Provincia, CAP) VALUES ('Z901', 'BORGO PROVA', 'RM', '00199')")
+        Esegui(CsGen, "INSERT INTO CO_Anagrafica (Codice, Comune, Provincia, CAP) VALUES ('Z901', 'BORGO PROVA', 'RM', '00199')")
         Esegui(CsLav, "INSERT INTO G_AnaErog (CodErogante, PiCf, Rags) VALUES (181, '01234567890', 'TEATRO PROVA SRL')",
                "INSERT INTO Z_TabFiliali (CodErogante, Codice, Main) VALUES (181, 1, '1234567890AB')",
                "INSERT INTO P_TabCollocTesta (CodErogante, CodProduzione, Produzione, INPS) VALUES (181, 7, 'AMLETO', '1234567890AB - 00001')",
@@ -19,31 +18,26 @@ Public Class AgibilitaTests
                "INSERT INTO P_TabCollocamento (CodErogante, CodProduzione, IDUtente, CodDipendente, Inizio, Fine, CodCat, Importo) VALUES (181, 7, 1801, 2, '2026-03-01', '2026-03-05', 5, 90)")
         CreaUtente(1801)
         Dim cartella As String = NuovaCartella()
-        Programma.Imposta(1, 181, 7, 1801, cartella)
-        Dim messaggi As New List(Of String)
-        Dim file As String = Path.Combine(cartella, "AGIB1810007.xml")
 
-        Using f As New frmMain()
-            f.Show()
-            Dialoghi.Avvia(AddressOf messaggi.Add)
-            f.Trova(Of FeniceUC.ucListaComuni)("ListaComuni").ImpostaComune("Z901")
-            f.Trova(Of TextBox)("txtIndirizzo").Text = "VIA DEL TEATRO 1"
-            f.Trova(Of TextBox)("txtPercorso").Text = file
-            Premi(f.Trova(Of Control)("cmd_1"))
-        End Using
+        Dim uscita As String = Lancia("1,ALAPAGPLUS,181,7,1801," & cartella & ",1.0", "AgibilitaTests.Esporta")
 
-        Assert.True(messaggi.Any(Function(d) d.Contains("File validati")), String.Join(vbLf, messaggi) & " SP=" & Application.StartupPath)
-        Dim xsd As New XmlSchemaSet()
-        xsd.Add("", Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Modelli", "AgibilitaRequest.xsd"))
+        Assert.Contains("File validati", uscita)
         Dim doc As New XmlDocument()
-        doc.Load(file)
-        doc.Schemas = xsd
+        doc.Load(Directory.GetFiles(cartella, "AGIB1810007_*.xml").Single())
+        doc.Schemas.Add("", Path.Combine(CartellaProgramma(), "Modelli", "AgibilitaRequest.xsd"))
         doc.Validate(Nothing)
         Assert.Equal("1234567890AB", doc.SelectSingleNode("//Agibilita/Matricola").InnerText)
         Assert.Equal("Z901", doc.SelectSingleNode("//Agibilita/CodiceComune").InnerText)
         Assert.Equal("2026-03-01", doc.SelectSingleNode("//Occupazione/Periodi/Periodo/DataDal").InnerText)
         Assert.Equal({"RSSMRA80A01H501U", "BNCNNA85B41H501X"}, From n As XmlNode In doc.SelectNodes("//Lavoratore/CodiceFiscale") Select n.InnerText)
         Assert.Equal("032", doc.SelectSingleNode("//Lavoratore/CodiceQualifica").InnerText)
+    End Sub
+
+    ' The user fills the place of the agibilità and presses Esporta.
+    Public Shared Sub Esporta(ByVal f As Form)
+        f.Trova(Of FeniceUC.ucListaComuni)("ListaComuni").ImpostaComune("Z901")
+        f.Trova(Of TextBox)("txtIndirizzo").Text = "VIA DEL TEATRO 1"
+        Premi(f.Trova(Of Control)("cmd_1"))
     End Sub
 
 End Class

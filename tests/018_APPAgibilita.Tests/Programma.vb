@@ -1,16 +1,16 @@
 Imports System.Data.SqlClient
+Imports System.Diagnostics
+Imports System.IO
 Imports System.Reflection
 Imports System.Runtime.CompilerServices
-Imports RenvoLin.UtilDatabase
 Imports TestSupport
 Imports Xunit
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
-''' The program's state as Main leaves it before it opens a form: the command-line values, the general
-''' connection, the user read by CaricaDatiUtente and the connection to the user's working database, on the
-''' SQL Server stand-in (catalogs from db/).
+''' The tests' side: the SQL Server stand-in (catalogs from db/), and a run of the program as its own process
+''' (this assembly's Avvio) with a command line, the stand-in as its server and a scene that works its window.
 ''' </summary>
 Friend Module Programma
 
@@ -43,23 +43,50 @@ Friend Module Programma
                "INSERT INTO A_Utenti (IDUtente, UserName, Livello, Inibito, DBLavoro) VALUES (" & idUtente & ", 'prova" & idUtente & "', 903, 0, 'APWCORRENTE')")
     End Sub
 
-    Sub Imposta(ByVal tipologia As Integer, ByVal erog As Integer, ByVal produzione As Integer, ByVal idUtente As Integer, ByVal percorso As String)
-        Dim m As Type = Avvio.ModuloProgramma
-        Dim server As String = SqlStandIn.Shared.Server
-        Dim uid As String = CStr(m.GetField("GlobUID").GetValue(Nothing))
-        Dim pwd As String = CStr(m.GetField("GlobPWD").GetValue(Nothing))
-        m.GetField("Tipologia").SetValue(Nothing, tipologia)
-        m.GetField("CodErogante").SetValue(Nothing, erog)
-        m.GetField("CodProduzione").SetValue(Nothing, produzione)
-        m.GetField("PercorsoEsportazione").SetValue(Nothing, percorso)
-        m.GetField("VersioneProgrammaAPP").SetValue(Nothing, "1.0")
-        m.GetField("GlobConnStringGEN").SetValue(Nothing, CreaConnectionString(server, "APWGEN", uid, pwd))
-        m.GetMethod("CaricaDatiUtente", BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, New Object() {idUtente, server})
-        Dim utente As APWUtility.Strutture.T_Utente = CType(m.GetField("GlobUtente").GetValue(Nothing), APWUtility.Strutture.T_Utente)
-        m.GetField("GlobConnString").SetValue(Nothing, CreaConnectionString(utente.svr, utente.DBLav, uid, pwd))
-    End Sub
+    Function NuovaCartella() As String
+        Dim c As String = Path.Combine(Path.GetTempPath(), "agib" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(c)
+        Return c
+    End Function
 
-    ''' <summary>A control of the form by name.</summary>
+    ''' <summary>The folder of this assembly, the program's exe folder in a run.</summary>
+    Function CartellaProgramma() As String
+        Return Path.GetDirectoryName(New Uri(GetType(Programma).Assembly.CodeBase).LocalPath)
+    End Function
+
+    ''' <summary>
+    ''' Runs the program with the command line and, when given, the stand-in as its server and a scene; returns
+    ''' what the run wrote (the dialogs it answered) once the program has ended by itself.
+    ''' </summary>
+    Function Lancia(ByVal comando As String, Optional ByVal scena As String = "") As String
+        Dim exe As String = Path.Combine(CartellaProgramma(), "018_APPAgibilita.Tests.exe")
+        Dim psi As New ProcessStartInfo("mono", """" & exe & """ """ & comando & """") With {
+            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True,
+            .WorkingDirectory = CartellaProgramma()}
+        ' the program's settings go to a home of its own
+        Dim casa As String = NuovaCartella()
+        psi.EnvironmentVariables("HOME") = casa
+        psi.EnvironmentVariables("MONO_IOMAP") = "all"
+        If scena <> "" Then
+            psi.EnvironmentVariables("AGIB_SERVER") = SqlStandIn.Shared.Server
+            psi.EnvironmentVariables("AGIB_SCENA") = scena
+        End If
+        Using p As Process = Process.Start(psi)
+            Dim uscita = p.StandardOutput.ReadToEndAsync()
+            Dim errori = p.StandardError.ReadToEndAsync()
+            Dim finito As Boolean = p.WaitForExit(120000)
+            If Not finito Then p.Kill()
+            p.WaitForExit()
+            Directory.Delete(casa, True)
+            Assert.True(finito, "the program did not end: " & uscita.Result & errori.Result)
+            Assert.DoesNotContain("SCENA: ", uscita.Result)
+            Return uscita.Result
+        End Using
+    End Function
+
+    ' ---- for the scenes, inside the run ----
+
+    ''' <summary>A control of the window by name.</summary>
     <Extension>
     Function Trova(Of T As Control)(ByVal f As Control, ByVal nome As String) As T
         Return CType(f.Controls.Find(nome, True)(0), T)
@@ -69,11 +96,5 @@ Friend Module Programma
     Sub Premi(ByVal tasto As Control)
         GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tasto, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
     End Sub
-
-    Function NuovaCartella() As String
-        Dim c As String = IO.Path.Combine(IO.Path.GetTempPath(), "agib" & Guid.NewGuid().ToString("N"))
-        IO.Directory.CreateDirectory(c)
-        Return c
-    End Function
 
 End Module

@@ -38,5 +38,31 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        'The address of the invoicing service's API v2 (its public address by default).
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("https://api-v2.fattureincloud.it")>
+        Public ReadOnly Property EndPointURL2() As String
+            Get
+                Return CType(Me("EndPointURL2"), String)
+            End Get
+        End Property
     End Class
+End Namespace
+
+Namespace My
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute(),
+     Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),
+     Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>
+    Friend Module MySettingsProperty
+
+        <Global.System.ComponentModel.Design.HelpKeywordAttribute("My.Settings")>
+        Friend ReadOnly Property Settings() As Global.FattureInCloud.My.MySettings
+            Get
+                Return Global.FattureInCloud.My.MySettings.Default
+            End Get
+        End Property
+    End Module
 End Namespace

@@ -1,5 +1,5 @@
-' Completes the typed DataSet AppEro4: the members its designer pieces call and that no piece holds (no .xsd exists).
-' Written by hand from the columns the pieces, the adapters and the SQL name.
+' Completes the typed DataSet AppEro4: the members that its designer pieces and the program call and that no piece
+' holds (no .xsd exists), in the shape of the generated code, from the columns the pieces, adapters and SQL name.
 Option Strict Off
 Option Explicit On
 

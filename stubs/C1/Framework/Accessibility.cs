@@ -80,7 +80,7 @@ namespace C1.Framework.Accessibility
 namespace C1.Win.C1SuperTooltip
 {
     /// <summary>A hyperlink in a super tooltip was clicked.</summary>
-    public class C1SuperLabelLinkClickedEventArgs : EventArgs
+    public partial class C1SuperLabelLinkClickedEventArgs : EventArgs
     {
         public C1SuperLabelLinkClickedEventArgs(string hRef) { HRef = hRef; }
         public string HRef { get; }

@@ -15,7 +15,7 @@ namespace C1.Framework
     }
 
     /// <summary>A visual element: a box with a style, a place and children.</summary>
-    public class Element
+    public partial class Element
     {
         private Style _style;
         private ElementList _children;
@@ -112,7 +112,7 @@ namespace C1.Framework
 
         public virtual bool IsEnabled => Enabled;
 
-        public bool IsHot { get => GetFlags(ElementFlags.Hot); protected set => SetFlags(ElementFlags.Hot, value); }
+        public bool IsHot { get => GetFlags(ElementFlags.Hot); set => SetFlags(ElementFlags.Hot, value); }
         public bool IsPressed { get => GetFlags(ElementFlags.Pressed); set => SetFlags(ElementFlags.Pressed, value); }
         public bool IsDirty => _dirty;
 
@@ -179,6 +179,14 @@ namespace C1.Framework
         }
 
         protected internal virtual void OnClick() => OnClick(EventArgs.Empty);
+
+        /// <summary>Marks the element (and optionally its parents) for layout; repaints only when asked.</summary>
+        public virtual void SetDirty(bool parents, bool invalidate)
+        {
+            _dirty = true;
+            if (parents && Parent != null) Parent.SetDirty(true, false);
+            if (invalidate) Invalidate();
+        }
 
         public virtual void SetDirty(bool parents)
         {
@@ -352,6 +360,8 @@ namespace C1.Framework
 
         /// <summary>Paints what is inside the border and padding (nothing for a plain element).</summary>
         public virtual void RenderContent(Graphics g, Rectangle content) { }
+        /// <summary>Draws content (text, for text elements) with a given style.</summary>
+        public virtual void RenderContent(Style style, Graphics g, string text, Rectangle content) { }
 
         // ---- input ----
 

@@ -9,7 +9,7 @@ using System.Windows.Forms;
 namespace C1.Framework
 {
     /// <summary>An element that shows a line of text.</summary>
-    public class TextElement : Element
+    public partial class TextElement : Element
     {
         private string _text;
         public TextElement() { }
@@ -44,14 +44,19 @@ namespace C1.Framework
 
         public override void RenderContent(Graphics g, Rectangle content)
         {
-            var style = RenderStyle;
-            if (string.IsNullOrEmpty(Text)) return;
+            RenderContent(RenderStyle, g, Text, content);
+        }
+
+        /// <summary>Draws the given text in the content rectangle with the given style.</summary>
+        public override void RenderContent(Style style, Graphics g, string text, Rectangle content)
+        {
+            if (string.IsNullOrEmpty(text)) return;
             var f = Flags(style) | TextFormatFlags.EndEllipsis;
             switch (style.HorizontalAlignment) { case Alignment.Center: case Alignment.Spread: f |= TextFormatFlags.HorizontalCenter; break; case Alignment.Far: f |= TextFormatFlags.Right; break; }
             switch (style.VerticalAlignment) { case Alignment.Near: break; case Alignment.Far: f |= TextFormatFlags.Bottom; break; default: f |= TextFormatFlags.VerticalCenter; break; }
             var color = style.ForeColor.IsEmpty ? (HostControl?.ForeColor ?? SystemColors.ControlText) : style.ForeColor;
             if (!Enabled) color = SystemColors.GrayText;
-            TextRenderer.DrawText(g, Text, style.Font ?? GetFont(), content, color, f);
+            TextRenderer.DrawText(g, text, style.Font ?? GetFont(), content, color, f);
         }
     }
 
@@ -158,7 +163,7 @@ namespace C1.Framework
     }
 
     /// <summary>An element that places a WinForms control on its host at its own bounds.</summary>
-    public class ControlHostElement : Element, IControlHostElement
+    public partial class ControlHostElement : Element, IControlHostElement
     {
         private Control _control;
 

@@ -7,7 +7,7 @@ using System.Resources;
 
 namespace C1.Win.Localization
 {
-    public static class StringsManager
+    public static partial class StringsManager
     {
         /// <summary>
         /// The string for a strings property (<paramref name="method"/> is its getter): looked up by

@@ -41,7 +41,7 @@ namespace C1.Framework
     }
 
     /// <summary>Places its children one after another, across or down.</summary>
-    public class StackPanel : BasePanel
+    public partial class StackPanel : BasePanel
     {
         public StackPanel() { }
         public StackPanel(Style style) : base(style) { }
@@ -139,7 +139,7 @@ namespace C1.Framework
     }
 
     /// <summary>Docks its children to its edges, the last Fill child taking the rest.</summary>
-    public class DockPanel : BasePanel
+    public partial class DockPanel : BasePanel
     {
         private readonly Dictionary<Element, DockStyle> _docks = new Dictionary<Element, DockStyle>();
 
@@ -250,6 +250,8 @@ namespace C1.Framework
 
     public class GridColumnCollection : List<GridColumn>
     {
+        /// <summary>Adds a new column and returns it.</summary>
+        public GridColumn Add() { var c = new GridColumn(); Add(c); return c; }
         public new GridColumn Add() { var c = new GridColumn(); base.Add(c); return c; }
     }
 
@@ -362,7 +364,7 @@ namespace C1.Framework
     }
 
     /// <summary>Shows a part of a content element that may be larger than the panel.</summary>
-    public class ScrollablePanel : BasePanel
+    public partial class ScrollablePanel : BasePanel
     {
         private Element _content;
         private Point _scroll;

@@ -8,7 +8,7 @@ namespace C1.Framework
 {
     /// <summary>Widths of the four sides of a border, padding or margin.</summary>
     [TypeConverter(typeof(ExpandableObjectConverter))]
-    public struct Thickness
+    public partial struct Thickness
     {
         public static readonly Thickness Empty = new Thickness(0);
         public int Left, Top, Right, Bottom;

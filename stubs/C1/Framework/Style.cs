@@ -8,13 +8,13 @@ using System.Drawing.Text;
 namespace C1.Framework
 {
     /// <summary>Supplies a brush for a rectangle (gradients and the like).</summary>
-    public interface IBrushProvider
+    public partial interface IBrushProvider
     {
         Brush GetBrush(Rectangle bounds);
     }
 
     /// <summary>The look of an element. Unset values fall back to the base style, if any.</summary>
-    public class Style
+    public partial class Style
     {
         private Font _font;
         private Color _foreColor = Color.Empty, _backColor = Color.Empty, _backColor2 = Color.Empty, _borderColor = Color.Empty;
@@ -96,7 +96,7 @@ namespace C1.Framework
     }
 
     /// <summary>A style computed for an element when it is drawn (its state and owner known).</summary>
-    public class DynamicStyle : Style
+    public partial class DynamicStyle : Style
     {
         public DynamicStyle() { }
         public DynamicStyle(string name) { Name = name; }

@@ -6,7 +6,7 @@ using System.Windows.Forms;
 
 namespace C1.Util.Win
 {
-    public static class Win32
+    public static partial class Win32
     {
         /// <summary>Low 16 bits of a message parameter, unsigned.</summary>
         public static int LOWORDU(IntPtr value) => (int)((long)value & 0xFFFF);

@@ -7,7 +7,7 @@ using System.Windows.Forms;
 
 namespace C1.Framework
 {
-    public class XView : Control, IHostedControl
+    public partial class XView : Control, IHostedControl
     {
         private Element _element;
         private Element _hovered, _captured, _focused;

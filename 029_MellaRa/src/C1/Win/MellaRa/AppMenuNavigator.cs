@@ -16,7 +16,7 @@ namespace C1.Win.MellaRa
 	/// indexed in navigableItems as the left-pane items, then the right-pane items, then the
 	/// bottom-pane items, and leftCount, rightCount and bottomCount mark the boundaries.
 	/// </summary>
-	internal class AppMenuNavigator : PopupWindow
+	internal partial class AppMenuNavigator : PopupWindow
 	{
 		/// <summary>
 		/// Flag that marks a child of a right-pane list item as reachable with the arrow keys.

@@ -32,7 +32,7 @@ namespace C1.Win.MellaRa
 	 Designer("C1.Win.MellaRa.Design.C1StatusBarDesigner"),
 	 System.Runtime.InteropServices.ClassInterface(System.Runtime.InteropServices.ClassInterfaceType.AutoDispatch),
 	 System.Runtime.InteropServices.ComVisible(true)]
-	public class C1StatusBar : XView, IRibbonHostView, RibbonHost, IRibbonElement, ISupportInitialize, IC1ThemeControl
+	public partial class C1StatusBar : XView, IRibbonHostView, RibbonHost, IRibbonElement, ISupportInitialize, IC1ThemeControl
 	{
 		#region fields
 

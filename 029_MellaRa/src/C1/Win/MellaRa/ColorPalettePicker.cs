@@ -6,7 +6,7 @@ using C1.Win.MellaRa.Localization;
 
 namespace C1.Win.MellaRa
 {
-    internal class ColorPalettePicker : GridPanel
+    internal partial class ColorPalettePicker : GridPanel
     {
         private const int LargeSwatchSize = 26;
         private const int SmallSwatchSize = 13;
@@ -428,7 +428,7 @@ namespace C1.Win.MellaRa
         /// A single clickable color cell. Its check state marks the selected color, and the drawing
         /// depends on whether it is first or last in a shade column.
         /// </summary>
-        private class ColorSwatch : Framework.CheckButtonElement, IToolTipElement, IAccessibleElement
+        private partial class ColorSwatch : Framework.CheckButtonElement, IToolTipElement, IAccessibleElement
         {
             private Color color;
 

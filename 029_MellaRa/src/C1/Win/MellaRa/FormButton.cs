@@ -12,7 +12,7 @@ namespace C1.Win.MellaRa
     /// <summary>
     /// This class provides a title bar button for MellaRaForms.
     /// </summary>
-    internal class FormButton
+    internal partial class FormButton
     {
         //----------------------------------------------------------------------
         #region - internal local vars (private fields)

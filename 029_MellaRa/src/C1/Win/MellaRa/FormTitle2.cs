@@ -12,7 +12,7 @@ namespace C1.Win.MellaRa
 	/// <summary>
 	/// This class provides a title bar for MellaRaForms.
 	/// </summary>
-	internal class FormTitle2
+	internal partial class FormTitle2
 	{
 		// Owner Form
 		private MellaRaForm _form;

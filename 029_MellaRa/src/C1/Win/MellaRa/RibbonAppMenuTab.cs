@@ -12,7 +12,7 @@ namespace C1.Win.MellaRa
   /// Represents a tab in the application menu, which has its content placed in the right
   /// pane, and its corresponding caption and button image in the left pane of RibbonApplicationMenu.
   /// </summary>
-  public class RibbonAppMenuTab : RibbonItem
+  public partial class RibbonAppMenuTab : RibbonItem
   {
     #region ctors
     /// <summary>

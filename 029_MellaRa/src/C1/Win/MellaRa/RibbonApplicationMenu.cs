@@ -15,7 +15,7 @@ namespace C1.Win.MellaRa
   /// Represents an application menu of the <see cref="MellaRa"/>.
   /// </summary>
   [DefaultEvent("DoubleClick")]
-  public class RibbonApplicationMenu : RibbonDropDownBase
+  public partial class RibbonApplicationMenu : RibbonDropDownBase
   {
     #region application menu
     #region ctor

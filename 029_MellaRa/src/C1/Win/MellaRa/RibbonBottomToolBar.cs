@@ -7,7 +7,7 @@ namespace C1.Win.MellaRa
 	/// <summary>
   /// Represents a tool bar at the bottom of the <see cref="RibbonForm"/>.
 	/// </summary>
-  public class RibbonBottomToolBar : RibbonItemContainer
+  public partial class RibbonBottomToolBar : RibbonItemContainer
 	{
     /// <summary>
     ///  Creates an instance of the <see cref="RibbonBottomToolBar"/> class.

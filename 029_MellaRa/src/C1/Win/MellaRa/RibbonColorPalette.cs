@@ -9,7 +9,7 @@ namespace C1.Win.MellaRa
     /// <summary>
     /// Represents a collection of <see cref="RibbonColorPaletteEntry"/> objects.
     /// </summary>
-    public class RibbonColorPalette : IEnumerable, IEnumerable<RibbonColorPaletteEntry>
+    public partial class RibbonColorPalette : IEnumerable, IEnumerable<RibbonColorPaletteEntry>
     {
         /// <summary>
         /// Entry order is the index used by the indexer, Set and IndexOf. Each entry is created

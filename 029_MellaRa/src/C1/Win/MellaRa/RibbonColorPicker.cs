@@ -11,7 +11,7 @@ namespace C1.Win.MellaRa
 	/// <summary>
 	/// Represents a <see cref="RibbonButton"/> that provides a color palette for picking a color.
 	/// </summary>
-	public class RibbonColorPicker : RibbonSplitButton
+	public partial class RibbonColorPicker : RibbonSplitButton
 	{
         #region Fields
 

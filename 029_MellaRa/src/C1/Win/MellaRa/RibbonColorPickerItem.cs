@@ -11,7 +11,7 @@ namespace C1.Win.MellaRa
 	/// <summary>
 	/// Represents the display of a color palette.
 	/// </summary>
-	public class RibbonColorPickerItem : RibbonItem
+	public partial class RibbonColorPickerItem : RibbonItem
 	{
 		#region Ctors
 

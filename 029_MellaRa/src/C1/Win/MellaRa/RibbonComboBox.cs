@@ -14,7 +14,7 @@ namespace C1.Win.MellaRa
     /// RibbonComboBox has a drop-down menu, so it lets the user expand a list of selectable items.
     /// </summary>
     [DefaultEvent("SelectedIndexChanged")]
-    public class RibbonComboBox : RibbonDropDownBase
+    public partial class RibbonComboBox : RibbonDropDownBase
     {
         #region fields and constructors
 

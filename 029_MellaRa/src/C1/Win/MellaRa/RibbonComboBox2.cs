@@ -3,7 +3,7 @@ using System.Windows.Forms;
 
 namespace C1.Win.MellaRa
 {
-	internal class RibbonComboBox2 : RibbonDropDownBase2
+	internal partial class RibbonComboBox2 : RibbonDropDownBase2
 	{
 		#region Private fields
 		private const int MaxGap = 80;

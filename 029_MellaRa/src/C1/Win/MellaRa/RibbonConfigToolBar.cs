@@ -8,7 +8,7 @@ namespace C1.Win.MellaRa
     /// Quick-toolbar container; it reports itself as ItemKind.ConfigToolBar and saves as a
     /// "configToolBar" XML element.
     /// </summary>
-    public class RibbonConfigToolBar : RibbonItemContainer
+    public partial class RibbonConfigToolBar : RibbonItemContainer
 	{
 		public RibbonConfigToolBar()
 		{

@@ -14,7 +14,7 @@ namespace C1.Win.MellaRa
     [DesignTimeVisible(false)]
 	[ToolboxItem(false)]
 	[Designer(typeof(RibbonTabGroupDesigner))]
-	public class RibbonContextualTabGroup : Component, IRibbonElement
+	public partial class RibbonContextualTabGroup : Component, IRibbonElement
     {
         private ContextualTabGroupElement groupElement;
         private RibbonTabCollection tabCollection;

@@ -19,7 +19,7 @@ namespace C1.Win.MellaRa
     /// input.
     /// </summary>
     [DefaultEvent("ValueChanged")]
-    public class RibbonDatePicker : RibbonDropDownBase
+    public partial class RibbonDatePicker : RibbonDropDownBase
     {
         #region Constructors
 

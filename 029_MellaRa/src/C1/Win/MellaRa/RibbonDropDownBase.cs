@@ -14,7 +14,7 @@ namespace C1.Win.MellaRa
     /// <summary>
     /// Represents the base class for drop-down ribbon elements.
     /// </summary>
-    public abstract class RibbonDropDownBase : RibbonItem
+    public abstract partial class RibbonDropDownBase : RibbonItem
     {
         #region Fields
 

@@ -12,7 +12,7 @@ namespace C1.Win.MellaRa
 	/// <summary>
 	/// Represents a font combo box. A font combo box is a special RibbonComboBox, that has a preset list of fonts.
 	/// </summary>
-	public class RibbonFontComboBox : RibbonComboBox
+	public partial class RibbonFontComboBox : RibbonComboBox
 	{
 		#region Static Fields
 

@@ -11,7 +11,7 @@ namespace C1.Win.MellaRa
 	/// <summary>
 	/// Gallery is a special dropdown menu with a set of gallery items.
 	/// </summary>
-	public class RibbonGallery : RibbonDropDownBase
+	public partial class RibbonGallery : RibbonDropDownBase
 	{
 		#region Fields
 

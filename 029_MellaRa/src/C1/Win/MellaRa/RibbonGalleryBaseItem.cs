@@ -7,7 +7,7 @@ namespace C1.Win.MellaRa
 	/// <summary>
 	/// Defines functionality common to all items that can be added to a RibbonGallery.
 	/// </summary>
-	public abstract class RibbonGalleryBaseItem: RibbonItem
+	public abstract partial class RibbonGalleryBaseItem: RibbonItem
 	{
 		#region Private
 

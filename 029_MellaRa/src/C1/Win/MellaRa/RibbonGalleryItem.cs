@@ -13,7 +13,7 @@ namespace C1.Win.MellaRa
 	/// Represents a gallery item for the <see cref="RibbonGallery"/>.
 	/// </summary>
 	[DefaultEvent("Click")]
-	public class RibbonGalleryItem : RibbonGalleryBaseItem
+	public partial class RibbonGalleryItem : RibbonGalleryBaseItem
 	{
         #region ** Constructor
         /// <summary>

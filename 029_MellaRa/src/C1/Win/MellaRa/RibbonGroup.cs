@@ -19,7 +19,7 @@ namespace C1.Win.MellaRa
     [System.ComponentModel.ToolboxItem(false)]
     [System.ComponentModel.Designer(typeof(C1.Win.MellaRa.Design.RibbonGroupDesigner))]
     [System.ComponentModel.DefaultEvent("DialogLauncherClick")]
-    public class RibbonGroup : System.ComponentModel.Component, IRibbonElement
+    public partial class RibbonGroup : System.ComponentModel.Component, IRibbonElement
     {
         #region Fields
         RibbonGroupElement _item;

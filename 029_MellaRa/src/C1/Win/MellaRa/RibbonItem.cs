@@ -21,7 +21,7 @@ namespace C1.Win.MellaRa
     [ToolboxItem(false)]
     [DesignTimeVisible(false)]
     [Designer(typeof(RibbonItemDesigner))]
-    public abstract class RibbonItem : Component, IRibbonElement
+    public abstract partial class RibbonItem : Component, IRibbonElement
     {
         /// <summary>
         /// One RibbonItem can be shown by several elements at once, for example in a group and on

@@ -13,7 +13,7 @@ namespace C1.Win.MellaRa
 	/// the other collections of the owner's merge list, and takes removed items off the
 	/// quick-access toolbar.
 	/// </summary>
-	public abstract class RibbonItemCollectionBase : System.Collections.CollectionBase, System.Collections.IList, System.Collections.ICollection, System.Collections.IEnumerable
+	public abstract partial class RibbonItemCollectionBase : System.Collections.CollectionBase, System.Collections.IList, System.Collections.ICollection, System.Collections.IEnumerable
 	{
 		private IRibbonElement _owner;
 		private ItemCollectionKind _usage;

@@ -13,7 +13,7 @@ namespace C1.Win.MellaRa
 	/// Abstract base for items that hold a flat list of child items. It hides the image,
 	/// description and sizing properties inherited from RibbonItem.
 	/// </summary>
-	public abstract class RibbonItemContainer : RibbonItem
+	public abstract partial class RibbonItemContainer : RibbonItem
 	{
 		/// <summary>
 		/// Created in InitializeDefaults. Every member that reads it assumes that has already run.

@@ -27,7 +27,7 @@ namespace C1.Win.MellaRa
     /// RibbonLabel label = new RibbonLabel("File");
     ///	</code>
     /// </example>
-    public class RibbonLabel : RibbonItem
+    public partial class RibbonLabel : RibbonItem
     {
         /// <summary>
         /// Initializes a new instance of the <see cref="RibbonLabel"/> class.
@@ -216,7 +216,7 @@ namespace C1.Win.MellaRa
 		{
 			// Each time the label is added to a collection, its text is overwritten with the
 			// localized default label text, including any text set earlier.
-			this.Text = MellaRa.Localization.Strings.MiscStrings.Label;
+			this.Text = C1.Win.MellaRa.Localization.Strings.MiscStrings.Label;
 		}
 
 		/// <summary>

@@ -15,7 +15,7 @@ namespace C1.Win.MellaRa
 	/// Caption label that can draw glowing text and takes its accessible name, value and state from
 	/// the owner form.
 	/// </summary>
-	internal class RibbonLabel2 : TextElement, IAccessibleElement
+	internal partial class RibbonLabel2 : TextElement, IAccessibleElement
 	{
 		/// <summary>
 		/// The owner form must implement IAccessibleElement; the accessibility members cast to it

@@ -34,7 +34,7 @@ namespace C1.Win.MellaRa
     /// RibbonListItem listItem = new RibbonListItem(button);
     ///	</code>
     /// </example>
-    public class RibbonListItem : RibbonItem
+    public partial class RibbonListItem : RibbonItem
     {
         /// <summary>
         /// Created in InitializeDefaults. Items, ReleaseResources and the XML methods all assume it

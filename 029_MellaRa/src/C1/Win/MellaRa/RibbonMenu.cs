@@ -13,7 +13,7 @@ namespace C1.Win.MellaRa
     /// <remarks>
     /// Acts as a container for other ribbon items. RibbonMenu is allowed within almost any RibbonItemContainer.
     /// </remarks>
-	public class RibbonMenu : RibbonDropDownBase
+	public partial class RibbonMenu : RibbonDropDownBase
 	{
         /// <summary>
         /// Initializes a new instance of the <see cref="RibbonMenu"/> class.
@@ -226,7 +226,7 @@ namespace C1.Win.MellaRa
 			// The default image is applied first. Then the text is overwritten with the localized
 			// default menu text on each addition to a collection.
 			this.ApplyDefaultImage(owner);
-			this.Text = MellaRa.Localization.Strings.MiscStrings.Menu;
+			this.Text = C1.Win.MellaRa.Localization.Strings.MiscStrings.Menu;
 		}
 
 		/// <summary>

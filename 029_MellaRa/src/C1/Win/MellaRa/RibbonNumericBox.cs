@@ -1,3 +1,4 @@
+using XmlLoadContext = RibbonHost;
 namespace C1.Win.MellaRa
 {
 	using System;
@@ -17,7 +18,7 @@ namespace C1.Win.MellaRa
 	/// Represents a numeric box that lets the user select a numeric value.
 	/// </summary>
 	[DefaultEvent("ValueChanged")]
-	public class RibbonNumericBox : RibbonItem
+	public partial class RibbonNumericBox : RibbonItem
 	{
 		/// <summary>
 		/// Initializes a new instance of the <see cref="RibbonNumericBox"/> class.

@@ -11,7 +11,7 @@ namespace C1.Win.MellaRa
 	/// <summary>
 	/// Represents a progress bar on the MellaRaControl.
 	/// </summary>
-	public class RibbonProgressBar : RibbonItem
+	public partial class RibbonProgressBar : RibbonItem
 	{
 		/// <summary>
 		/// Initializes a new instance of the <see cref="RibbonProgressBar"/> class.

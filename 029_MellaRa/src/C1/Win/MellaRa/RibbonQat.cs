@@ -18,7 +18,7 @@ namespace C1.Win.MellaRa
 	/// <summary>
 	/// Represents the Quick Access Toolbar (QAT).
 	/// </summary>
-	public class RibbonQat : RibbonItemContainer
+	public partial class RibbonQat : RibbonItemContainer
 	{
 		/// <summary>
 		/// These fields keep the settings even before the ribbon's root element exists.

@@ -15,7 +15,7 @@ namespace C1.Win.MellaRa
 	/// Represents a split button in a Ribbon group in an <see cref="MellaRa"/> control.
 	/// </summary>
 	[DefaultEvent("Click")]
-	public class RibbonSplitButton : RibbonDropDownBase
+	public partial class RibbonSplitButton : RibbonDropDownBase
 	{
 		#region Ctor & Init.
 

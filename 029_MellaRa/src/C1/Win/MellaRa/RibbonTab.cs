@@ -28,7 +28,7 @@ namespace C1.Win.MellaRa
 	[DesignTimeVisible(false)]
 	[ToolboxItem(false)]
 	[Designer(typeof(RibbonTabDesigner))]
-	public class RibbonTab : Component, IRibbonElement
+	public partial class RibbonTab : Component, IRibbonElement
 	{
 		#region Constructors
 		///<summary>

@@ -12,7 +12,7 @@ namespace C1.Win.MellaRa
 	/// Represents a <see cref="RibbonItem"/>that accepts text from user.
 	/// </summary>
 	[DefaultEvent("ChangeCommitted")]
-	public class RibbonTextBox : RibbonItem
+	public partial class RibbonTextBox : RibbonItem
 	{
 		/// <summary>
 		/// Initializes a new instance of the <see cref="RibbonTextBox"/>.
@@ -692,7 +692,7 @@ namespace C1.Win.MellaRa
 	/// <summary>
 	/// Represents a <see cref="RibbonItem"/>that accepts text from user.
 	/// </summary>
-	public class RibbonEditBox : RibbonTextBox
+	public partial class RibbonEditBox : RibbonTextBox
 	{
 		/// <summary>
 		/// Initializes a new instance of the <see cref="RibbonEditBox"/>.

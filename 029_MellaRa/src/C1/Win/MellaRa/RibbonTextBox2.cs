@@ -19,7 +19,7 @@ namespace C1.Win.MellaRa
 	/// Single-line ribbon text box that takes its accessible name, value and state from the owning
 	/// item.
 	/// </summary>
-	internal class RibbonTextBox2 : TextBoxElement, IAccessibleElement
+	internal partial class RibbonTextBox2 : TextBoxElement, IAccessibleElement
 	{
 		// Fields
 		private IFocusableItem _owner;

@@ -19,7 +19,7 @@ namespace C1.Win.MellaRa
 	/// a new time.
 	/// </summary>
 	[DefaultEvent("ValueChanged")]
-	public class RibbonTimePicker : RibbonItem
+	public partial class RibbonTimePicker : RibbonItem
 	{
 		/// <summary>
 		/// Initializes a new instance of the <see cref="C1.Win.MellaRa.RibbonTimePicker"/> class.

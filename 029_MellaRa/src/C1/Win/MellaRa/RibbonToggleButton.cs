@@ -16,7 +16,7 @@ namespace C1.Win.MellaRa
 	/// <summary>
 	/// Represents a toggle button with a text and image.
 	/// </summary>
-	public class RibbonToggleButton : RibbonButton
+	public partial class RibbonToggleButton : RibbonButton
 	{
 		#region Ctor and Dtor
 
@@ -965,7 +965,7 @@ namespace C1.Win.MellaRa
 	/// <summary>
 	/// Represents a toggle group of mutually exclusive toggle buttons.
 	/// </summary>
-	public class RibbonToggleGroup : RibbonItemContainer
+	public partial class RibbonToggleGroup : RibbonItemContainer
 	{
 		/// <summary>
 		/// Initializes new instance of RibbonToggleGroup with default properties values.
@@ -1186,7 +1186,7 @@ namespace C1.Win.MellaRa
 	/// <summary>
 	/// Represents a tool bar of small buttons and mutually exclusive toggle buttons.
 	/// </summary>
-	public class RibbonToolBar : RibbonItemContainer
+	public partial class RibbonToolBar : RibbonItemContainer
 	{
 		/// <summary>
 		/// Intitializes a new instance of the RibbonToolBar class.
@@ -1340,7 +1340,7 @@ namespace C1.Win.MellaRa
 	/// <summary>
 	/// Represents the top tool bar of the ribbon.
 	/// </summary>
-	public class RibbonTopToolBar : RibbonItemContainer
+	public partial class RibbonTopToolBar : RibbonItemContainer
 	{
 		/// <summary>
 		/// Initializes new instance of the RibbonTopToolBar class.

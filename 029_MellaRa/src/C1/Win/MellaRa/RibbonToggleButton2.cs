@@ -9,7 +9,7 @@ namespace C1.Win.MellaRa
 	/// <summary>
 	/// Holds the settings of a two-state button and passes them on to all of its elements.
 	/// </summary>
-	internal class RibbonToggleButton2 : ButtonTemplate
+	internal partial class RibbonToggleButton2 : ButtonTemplate
 	{
 		private bool _pressed;
 		private Image _imageLower;

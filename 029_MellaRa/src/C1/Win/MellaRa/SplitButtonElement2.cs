@@ -6,7 +6,7 @@ using C1.Framework;
 
 namespace C1.Win.MellaRa
 {
-	internal class SplitButtonElement2 : ButtonElement, IAccessibleElement
+	internal partial class SplitButtonElement2 : ButtonElement, IAccessibleElement
 	{
 		private SplitButtonElement _ribButton;
 		private TabAccessibleObject _accessibleObject;

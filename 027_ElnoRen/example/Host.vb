@@ -1,0 +1,54 @@
+Imports System.Reflection
+
+' A host of the ElnoRen controls, doing what the host program does through COM: it creates the
+' control named on the command line, sets its properties (the connection first), calls its methods
+' (Init with the host's parameters, a load, a job) and shows it on a form. Events are written out.
+'   ElnoRenHost.exe CONTROL [PROPERTY=VALUE ...] [METHOD:ARG,ARG,... ...]
+'   ElnoRenHost.exe IoSelezione "ParametriConnessione=Data Source=127.0.0.1;Initial Catalog=APWCORRENTE;User ID=sa;Password=x" Init:1,0,true
+Module Host
+
+    Sub Main(ByVal args As String())
+        If args.Length = 0 Then
+            Console.Error.WriteLine("usage: ElnoRenHost.exe CONTROL [PROPERTY=VALUE ...] [METHOD:ARG,ARG,... ...]")
+            Environment.Exit(2)
+        End If
+        Application.EnableVisualStyles()
+        Dim ctl As Control = DirectCast(Activator.CreateInstance(GetType(ElnoRen.cntComune).Assembly.GetType("ElnoRen." & args(0), True, True)), Control)
+        For Each ev As EventInfo In ctl.GetType().GetEvents(BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly)
+            Dim nome As String = ev.Name
+            Dim p = ev.EventHandlerType.GetMethod("Invoke").GetParameters().Select(Function(x) Expressions.Expression.Parameter(x.ParameterType)).ToArray()
+            Dim scrivi As Action(Of Object()) = Sub(valori) Console.WriteLine("event " & nome & "(" & String.Join(", ", valori) & ")")
+            Dim corpo = Expressions.Expression.Invoke(Expressions.Expression.Constant(scrivi),
+                Expressions.Expression.NewArrayInit(GetType(Object), p.Select(Function(x) Expressions.Expression.Convert(x, GetType(Object)))))
+            ev.AddEventHandler(ctl, Expressions.Expression.Lambda(ev.EventHandlerType, corpo, p).Compile())
+        Next
+        Dim f As New Form With {.Text = "ElnoRen - " & args(0), .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink}
+        f.Controls.Add(ctl)
+        AddHandler f.Shown, Sub() Esegui(ctl, args.Skip(1))
+        Application.Run(f)
+    End Sub
+
+    ''' <summary>PROPERTY=VALUE sets a property, METHOD:ARGS calls a method (omitted optional arguments take their defaults).</summary>
+    Private Sub Esegui(ByVal ctl As Control, ByVal comandi As IEnumerable(Of String))
+        For Each c As String In comandi
+            Dim uguale As Integer = c.IndexOf("="c), duePunti As Integer = c.IndexOf(":"c)
+            If uguale > 0 AndAlso (duePunti < 0 OrElse uguale < duePunti) Then
+                Dim p As PropertyInfo = ctl.GetType().GetProperty(c.Substring(0, uguale), BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase Or BindingFlags.DeclaredOnly)
+                p.SetValue(ctl, Converti(c.Substring(uguale + 1), p.PropertyType))
+            Else
+                Dim nome As String = If(duePunti < 0, c, c.Substring(0, duePunti))
+                Dim valori As String() = If(duePunti < 0, New String() {}, c.Substring(duePunti + 1).Split(","c))
+                Dim m As MethodInfo = ctl.GetType().GetMethods().First(Function(x) String.Equals(x.Name, nome, StringComparison.OrdinalIgnoreCase) AndAlso x.GetParameters().Length >= valori.Length)
+                Dim pars = m.GetParameters()
+                Dim argomenti = pars.Select(Function(x, i) If(i < valori.Length, Converti(valori(i), x.ParameterType), x.DefaultValue)).ToArray()
+                Dim r As Object = m.Invoke(ctl, argomenti)
+                If m.ReturnType IsNot GetType(Void) Then Console.WriteLine(nome & " = " & CStr(r))
+            End If
+        Next
+    End Sub
+
+    Private Function Converti(ByVal valore As String, ByVal tipo As Type) As Object
+        Return Convert.ChangeType(valore, tipo, Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+End Module

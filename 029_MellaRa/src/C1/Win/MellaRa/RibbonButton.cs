@@ -1,0 +1,189 @@
+// The ribbon's push button item: the class itself is missing from the part; written from how the
+// part (RibbonToggleButton derives from it, RibbonButtonElement raises its click) and the hosts use it.
+using System;
+using System.ComponentModel;
+using System.Drawing;
+using C1.Framework;
+using C1.Win.MellaRa.Localization;
+
+namespace C1.Win.MellaRa
+{
+	/// <summary>A button in a ribbon group, tool bar, menu or status bar.</summary>
+	[ToolboxItem(false), DesignTimeVisible(false), DefaultEvent("Click"), DefaultProperty("Text")]
+	public partial class RibbonButton : RibbonItem
+	{
+		public RibbonButton() { }
+		public RibbonButton(string text) { Text = text; }
+		public RibbonButton(string text, Image smallImage) { SmallImage = smallImage; Text = text; }
+		public RibbonButton(Image smallImage) { SmallImage = smallImage; }
+
+		internal override void InitializeStorage()
+		{
+			element = new RibbonButtonElement(this);
+		}
+
+		internal override void InitializeEvents()
+		{
+			state = new ButtonTemplate((RibbonButtonElement)element);
+		}
+
+		internal override ItemKind GetDisplayMode()
+		{
+			return ItemKind.Button;
+		}
+
+		/// <summary>The element of the button, as the derived buttons see it.</summary>
+		internal CheckItemButton ButtonState
+		{
+			get { return element as CheckItemButton; }
+		}
+
+		internal RibbonButtonElement ButtonElement
+		{
+			get { return (RibbonButtonElement)element; }
+		}
+
+		/// <summary>Occurs when the button is clicked.</summary>
+		[C1Category("Action")]
+		public event EventHandler Click;
+
+		/// <summary>Occurs when the button is double-clicked.</summary>
+		[C1Category("Action")]
+		public event EventHandler DoubleClick;
+
+		/// <summary>Raises the <see cref="Click"/> event.</summary>
+		protected virtual void OnClick(EventArgs e)
+		{
+			EventHandler h = Click;
+			if (h != null)
+				h(this, e);
+		}
+
+		/// <summary>Raises the <see cref="DoubleClick"/> event.</summary>
+		protected virtual void OnDoubleClick(EventArgs e)
+		{
+			EventHandler h = DoubleClick;
+			if (h != null)
+				h(this, e);
+		}
+
+		/// <summary>Raises Click and then tells the owner, as RibbonSplitButton does.</summary>
+		internal void RaiseClick()
+		{
+			if (!IsDisposed)
+			{
+				OnClick(EventArgs.Empty);
+				NotifyOwner(RibbonEventType.Click);
+			}
+		}
+
+		internal void RaiseDoubleClick()
+		{
+			if (!IsDisposed)
+				OnDoubleClick(EventArgs.Empty);
+		}
+
+		/// <summary>Clicks the button from code.</summary>
+		public void PerformClick()
+		{
+			RaiseClick();
+		}
+
+		/// <summary>Gets or sets the text of the button.</summary>
+		[C1Category("Appearance"), Localizable(true), DefaultValue("")]
+		public string Text
+		{
+			get { return ((ButtonTemplate)state).Text; }
+			set { ((ButtonTemplate)state).Text = value; }
+		}
+
+		/// <summary>The delay, in milliseconds, before a held button starts repeating its click (0: no repeat).</summary>
+		[DefaultValue(0)]
+		public virtual int RepeatPressDelay { get; set; }
+
+		/// <summary>The interval, in milliseconds, between repeated clicks of a held button.</summary>
+		[DefaultValue(150)]
+		public virtual int RepeatPressInterval { get; set; } = 150;
+
+		/// <summary>When True, a click on the button in a list item selects the button, not the list item.</summary>
+		[DefaultValue(false)]
+		public bool SelectableInListItem { get; set; }
+	}
+
+	/// <summary>A check box in a ribbon group, tool bar or status bar.</summary>
+	[ToolboxItem(false), DesignTimeVisible(false), DefaultEvent("CheckedChanged"), DefaultProperty("Text")]
+	public partial class RibbonCheckBox : RibbonItem
+	{
+		public RibbonCheckBox() { }
+		public RibbonCheckBox(string text) { Text = text; }
+
+		internal override void InitializeStorage()
+		{
+			element = new RibbonCheckBoxElement(this);
+		}
+
+		internal override void InitializeEvents()
+		{
+			state = new CheckBoxTemplate((RibbonCheckBoxElement)element);
+		}
+
+		internal override ItemKind GetDisplayMode()
+		{
+			return ItemKind.CheckBox;
+		}
+
+		internal CheckBoxTemplate CheckState2
+		{
+			get { return (CheckBoxTemplate)state; }
+		}
+	}
+
+	/// <summary>A separator line between items.</summary>
+	[ToolboxItem(false), DesignTimeVisible(false)]
+	public partial class RibbonSeparator : RibbonItem
+	{
+		public RibbonSeparator() { }
+
+		internal override void InitializeStorage()
+		{
+			element = new SeparatorItem(this);
+		}
+
+		internal override void InitializeEvents()
+		{
+			state = new RibbonCheckBox2((SeparatorItem)element);
+		}
+
+		internal override ItemKind GetDisplayMode()
+		{
+			return ItemKind.Separator;
+		}
+	}
+
+	/// <summary>A track bar (slider) item.</summary>
+	[ToolboxItem(false), DesignTimeVisible(false), DefaultEvent("ValueChanged"), DefaultProperty("Value")]
+	public partial class RibbonTrackBar : RibbonItem
+	{
+		public RibbonTrackBar() { }
+
+		internal override void InitializeStorage()
+		{
+			element = new RibbonTrackBarElement(this);
+		}
+
+		internal override void InitializeEvents()
+		{
+			state = new ScrollBarControl((RibbonTrackBarElement)element);
+		}
+
+		internal override ItemKind GetDisplayMode()
+		{
+			return ItemKind.TrackBar;
+		}
+
+		internal ScrollBarControl TrackState
+		{
+			get { return (ScrollBarControl)state; }
+		}
+	}
+}

@@ -1,0 +1,31 @@
+// Members of the part's own classes that its files use but that are defined nowhere: declared from their uses.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+using C1.Framework;
+using C1.Win.MellaRa;
+
+namespace C1.Win.MellaRa
+{
+	partial class RibbonApplicationMenu
+	{
+	}
+}
+
+namespace C1.Win.MellaRa
+{
+	partial class RibbonApplicationMenu
+	{
+	}
+}
+
+namespace C1.Win.MellaRa
+{
+	partial class RibbonApplicationMenu
+	{
+		internal AppMenuButton ViewElement;
+		internal bool IsInCaption;
+		internal AppMenuButton e;
+		internal AppMenuButton MenuButton { get { return e; } }
+	}
+}

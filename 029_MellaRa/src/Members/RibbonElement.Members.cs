@@ -1,0 +1,20 @@
+// Members of the part's own classes that its files use but that are defined nowhere: declared from their uses.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+using C1.Framework;
+using C1.Win.MellaRa;
+
+partial class RibbonElement
+{
+	internal event System.EventHandler BottomMargin;
+	internal bool ShowSelectionOnToolTip;
+	internal bool ez_;
+	internal bool QatItemVisible;
+	internal bool Wrap;
+	internal bool DefaultToolTip;
+	internal event System.EventHandler HasVisibleChildren;
+	internal event System.EventHandler Click;
+	internal bool IsInRibbonHeader;
+	internal bool _modifiedParent;
+}

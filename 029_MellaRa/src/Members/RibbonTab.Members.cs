@@ -1,0 +1,22 @@
+// Members of the part's own classes that its files use but that are defined nowhere: declared from their uses.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+using C1.Framework;
+using C1.Win.MellaRa;
+
+namespace C1.Win.MellaRa
+{
+	partial class RibbonTab
+	{
+	}
+}
+
+namespace C1.Win.MellaRa
+{
+	partial class RibbonTab
+	{
+		private object _hostImpl; object IRibbonElement.Host { get { return _hostImpl; } }
+		private RibbonHost _ribbonHostImpl; RibbonHost IRibbonElement.RibbonHost { get { return _ribbonHostImpl; } }
+	}
+}

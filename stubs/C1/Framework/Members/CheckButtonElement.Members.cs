@@ -1,0 +1,14 @@
+// Members of the framework stand-in that 029_MellaRa calls: declared from its uses.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+
+namespace C1.Framework
+{
+	partial class CheckButtonElement
+	{
+		public System.Windows.Forms.CheckState CheckState { get; set; }
+		public int CheckBoxIndex { get; set; }
+		public C1.Framework.Element CheckboxImageElement { get; set; }
+	}
+}

@@ -1,0 +1,13 @@
+// Members of the framework stand-in that 029_MellaRa calls: declared from its uses.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+
+namespace C1.Framework
+{
+	partial interface IBrushProvider
+	{
+		bool DisposeBrushAfterUse { get; }
+		System.Drawing.Color GetBrushColor();
+	}
+}

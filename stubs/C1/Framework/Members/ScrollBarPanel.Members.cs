@@ -1,0 +1,16 @@
+// Members of the framework stand-in that 029_MellaRa calls: declared from its uses.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+
+namespace C1.Framework
+{
+	partial class ScrollBarPanel
+	{
+		public System.Windows.Forms.ScrollBars ScrollBars { get; set; }
+		public C1.Framework.ScrollablePanel ScrollablePanel { get; set; }
+		public C1.Framework.FlowPanel ContentElement { get; set; }
+		public bool ForceScrollBars { get; set; }
+		public C1.Framework.ScrollBarElement ScrollBarVertical { get; set; }
+	}
+}

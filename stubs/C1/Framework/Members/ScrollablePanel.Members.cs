@@ -1,0 +1,20 @@
+// Members of the framework stand-in that 029_MellaRa calls: declared from its uses.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+
+namespace C1.Framework
+{
+	partial class ScrollablePanel
+	{
+		public bool SmoothScrolling { get; set; }
+	}
+}
+
+namespace C1.Framework
+{
+	partial class ScrollablePanel
+	{
+		public event System.EventHandler ScrollPositionChanged;
+	}
+}

@@ -1,0 +1,12 @@
+// Members of the framework stand-in that 029_MellaRa calls: declared from its uses.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+
+namespace C1.Framework
+{
+	partial struct Thickness
+	{
+		public System.Drawing.Rectangle Deflate(System.Drawing.Rectangle rect) { return Shrink(rect); }
+	}
+}

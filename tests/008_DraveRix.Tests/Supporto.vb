@@ -1,0 +1,36 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+
+''' <summary>
+''' Test helpers: SQL on the stand-in, a toolbar button pressed as the mouse does (the toolbars answer
+''' MouseUp), a control found by name on a form.
+''' </summary>
+Friend Module Supporto
+
+    Sub Esegui(ByVal cs As String, ByVal sql As String)
+        Using cn As New SqlConnection(cs)
+            cn.Open()
+            Using cmd As New SqlCommand(sql, cn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Function Leggi(ByVal cs As String, ByVal sql As String) As Object
+        Using cn As New SqlConnection(cs)
+            cn.Open()
+            Using cmd As New SqlCommand(sql, cn)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Sub Premi(ByVal Tasto As Control)
+        GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(Tasto, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+    End Sub
+
+    Function Trova(Of T As Control)(ByVal Contenitore As Control, ByVal Nome As String) As T
+        Return DirectCast(Contenitore.Controls.Find(Nome, True)(0), T)
+    End Function
+
+End Module

@@ -1,0 +1,109 @@
+Imports System.IO
+Imports System.Reflection
+Imports Xunit
+
+' The jobs of Zalsanix against the stand-in, behind the licence check: Prepara sets what Main would have set.
+Public Class ZalsanixTests
+
+    Public Sub New()
+        Prepara()
+        Esegui(Cs, "DELETE FROM Output", "DELETE FROM OutputConsolidato", "DELETE FROM StoricoBrani",
+               "DELETE FROM LabelCopyBrani", "DELETE FROM LabelCopy", "DELETE FROM BraniCantanti", "DELETE FROM Brani",
+               "DELETE FROM Cantanti", "DELETE FROM ParametriRetribuzione", "DELETE FROM Eroganti")
+    End Sub
+
+    ' No key in A_Abilitazioni (IDProg 109): the start ends at the licence check.
+    <Fact>
+    Public Sub Avvio_SenzaChiaveDiLicenza_NonEntra()
+        Dim uscita As String = Lancia()
+
+        Assert.Contains("DIALOGO: Utente non abilitato!", uscita)
+        Assert.DoesNotContain("Impossibile connettersi", uscita)
+    End Sub
+
+    ' March has one first recording (1500 sold: bracket 2) for a track already consolidated at bracket 1:
+    ' only the increase over the consolidated amounts is written, coded as the move 1 -> 2.
+    <Fact>
+    Public Sub GeneraOutputMensile_ScriveLIncrementoDellaFasciaRaggiunta()
+        Esegui(Cs,
+            "INSERT INTO ParametriRetribuzione (Fascia, Data, VenditeDa, VenditeA, CompensoPerBrano, ContribuzioneSociale) VALUES (1, '2024-01-01', 0, 999, 100, 30)",
+            "INSERT INTO ParametriRetribuzione (Fascia, Data, VenditeDa, VenditeA, CompensoPerBrano, ContribuzioneSociale) VALUES (2, '2024-01-01', 1000, 4999, 250, 75)",
+            "INSERT INTO Eroganti (PiCf, CodiceAzienda, RagioneSociale) VALUES ('01234567890', 'ITABC', 'DISCHI PROVA SRL')",
+            "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400001', '2024-03-10', 'PRIMO')",
+            "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400002', '2024-04-02', 'SECONDO')",
+            "INSERT INTO BraniCantanti (ISRC, CoFi) VALUES ('ITABC2400001', 'RSSMRA80A01H501U')",
+            "INSERT INTO BraniCantanti (ISRC, CoFi) VALUES ('ITABC2400002', 'RSSMRA80A01H501U')",
+            "INSERT INTO LabelCopy (CodLabelCopy, Titolo, Data) VALUES ('LC001', 'ALBUM', '2024-03-10')",
+            "INSERT INTO LabelCopyBrani (CodLabelCopy, ISRC) VALUES ('LC001', 'ITABC2400001')",
+            "INSERT INTO LabelCopyBrani (CodLabelCopy, ISRC) VALUES ('LC001', 'ITABC2400002')",
+            "INSERT INTO StoricoBrani (CodLabelCopy, DataInserimento, Quantita, PeriodoDal, PeriodoAl) VALUES ('LC001', '2024-03-12', 1500, '2024-03-10', '2024-03-10')",
+            "INSERT INTO OutputConsolidato (ISRC, CodiceFascia, ImponibileConvenzionale, ContributoSalaIncisione, Fascia, Periodo) VALUES ('ITABC2400001', 1, 100, 30, 1, '00/02/2024')")
+
+        Chiama("mdlUtility", "GeneraOutputMensile", "15/03/2024", False)
+
+        Dim dt = Leggi(Cs, "SELECT ISRC, CodiceFascia, ImponibileConvenzionale, ContributoSalaIncisione, Fascia, Periodo, PiCf, CoFi FROM Output")
+        Assert.Equal(1, dt.Rows.Count)
+        Dim r As DataRow = dt.Rows(0)
+        Assert.Equal("ITABC2400001", r("ISRC"))
+        Assert.Equal({2, 2}, {CInt(r("CodiceFascia")), CInt(r("Fascia"))})
+        Assert.Equal({150.0, 45.0}, {CDbl(r("ImponibileConvenzionale")), CDbl(r("ContributoSalaIncisione"))})
+        Assert.Equal({"00/03/2024", "01234567890", "RSSMRA80A01H501U"}, {r("Periodo"), r("PiCf"), r("CoFi")})
+    End Sub
+
+    ' The sales file: 41-character records (album code, date, period yymm, quantity). A line of another length
+    ' and an album that is not on file are passed over; each record read replaces the album's imported month.
+    <Fact>
+    Public Sub ImportaRilevazioni_LeggeDueRecordESaltaLaRigaMalformata()
+        Esegui(Cs, "INSERT INTO LabelCopy (CodLabelCopy, Titolo) VALUES ('LC001', 'UNO')",
+                         "INSERT INTO LabelCopy (CodLabelCopy, Titolo) VALUES ('LC002', 'DUE')")
+        Dim file As String = Path.Combine(NuovaCartella(), "vendite.txt")
+        IO.File.WriteAllLines(file, {Record("LC001", "2403", 120), Record("LC002", "2402", 35),
+                                     Record("LC001", "2403", 7).Substring(0, 40), Record("LC999", "2403", 9)})
+
+        Dim aperti = Chiudendo(Sub() Chiama("mdlMain", "ImportaRilevazioni", file))
+
+        Assert.Equal({"Importazione avvenuta con successo!"}, aperti)
+        Dim dt = Leggi(Cs, "SELECT CodLabelCopy, Quantita, PeriodoDal, PeriodoAl, Importato FROM StoricoBrani ORDER BY CodLabelCopy")
+        Assert.Equal({"LC001 120 2024-03-01 2024-03-31 True", "LC002 35 2024-02-01 2024-02-29 True"},
+                     From r As DataRow In dt.Rows
+                     Select String.Join(" ", r("CodLabelCopy"), r("Quantita"), CDate(r("PeriodoDal")).ToString("yyyy-MM-dd"),
+                                        CDate(r("PeriodoAl")).ToString("yyyy-MM-dd"), CBool(r("Importato"))))
+    End Sub
+
+    ' Consolida, confirmed: UP_ConsolidaOutput moves the output rows into OutputConsolidato.
+    <Fact>
+    Public Sub Consolida_SpostaLOutputInOutputConsolidato()
+        Esegui(Cs,
+            "INSERT INTO Output (ISRC, CodiceFascia, ImponibileConvenzionale, ContributoSalaIncisione, Fascia, Periodo, CoFi) VALUES ('ITABC2400001', 2, 150, 45, 2, '00/03/2024', 'RSSMRA80A01H501U')",
+            "INSERT INTO Output (ISRC, CodiceFascia, ImponibileConvenzionale, ContributoSalaIncisione, Fascia, Periodo, CoFi) VALUES ('ITABC2400003', 1, 100, 30, 1, '00/03/2024', 'BNCNNA85B41H501X')")
+
+        Using f As New Zalsanix.frmMain()
+            Dim aperti = Chiudendo(Sub() ChiamaForm(f, "rb_C_Consolida_Click", f, EventArgs.Empty))
+
+            Assert.Equal({"Attenzione, si è certi di voler consolidare i dati?", "Consolidamento effettuato con successo"}, aperti)
+        End Using
+        Assert.Equal(0, Leggi(Cs, "SELECT * FROM Output").Rows.Count)
+        Assert.Equal({"ITABC2400001 45", "ITABC2400003 30"},
+                     From r As DataRow In Leggi(Cs, "SELECT ISRC, ContributoSalaIncisione FROM OutputConsolidato ORDER BY ISRC").Rows
+                     Select r("ISRC") & " " & CDbl(r("ContributoSalaIncisione")))
+    End Sub
+
+    ' A record of the sales file: 12 characters of album code, the date, a blank, the period yymm, two blanks,
+    ' 13 characters of quantity and a blank (41 in all).
+    Private Shared Function Record(ByVal album As String, ByVal periodo As String, ByVal quantita As Integer) As String
+        Return album.PadRight(12) & "20240310" & " " & periodo & "  " & quantita.ToString().PadLeft(13) & " "
+    End Function
+
+    ' Runs the action answering its dialogs; returns their texts.
+    Private Function Chiudendo(ByVal azione As Action) As List(Of String)
+        Dim testi As New List(Of String)
+        Dialoghi.Avvia(Sub(t) testi.Add(t))
+        Try
+            azione()
+        Finally
+            Dialoghi.Ferma()
+        End Try
+        Return testi
+    End Function
+
+End Class

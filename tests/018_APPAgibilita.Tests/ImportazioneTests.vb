@@ -1,0 +1,46 @@
+Imports System.IO
+Imports ClosedXML.Excel
+Imports Xunit
+
+' Tipologia 3: frmMainXLSEsegui imports a sheet of employees with a saved schema (Z_TabPersonaliEx): it removes
+' and creates each employee (DE_/IN_Percipiente), writes the registry fields (T_CampiDP), the other DP values
+' (Z_TestiDP_Per) and the address (UP_IndirizziMigraDipendente), and logs what it did.
+Public Class ImportazioneTests
+
+    <Fact>
+    Public Sub Tipologia3_ImportaIlFoglioConLoSchemaSalvatoECreaIDipendenti()
+        Esegui(CsGen, "INSERT INTO T_CampiDP (IDDP, Deco, Campo, Tipo, Lung) VALUES (91, 'Cognome', 'Cogd', 'TX', 40)",
+               "INSERT INTO T_CampiDP (IDDP, Deco, Campo, Tipo, Lung) VALUES (93, 'Codice fiscale', 'Cofi', 'CF', 16)")
+        Esegui(CsLav, "INSERT INTO G_AnaErog (CodErogante, Rags) VALUES (183, 'DITTA IMPORT SRL')",
+               "INSERT INTO Z_TabPersonaliEx (CodErogante, IDTab, Riga, Tito, Descri, DP) VALUES (183, 1, 1, 'SCHEMA PROVA', 'CODICE', -1)",
+               "INSERT INTO Z_TabPersonaliEx (CodErogante, IDTab, Riga, Tito, Descri, DP) VALUES (183, 1, 2, 'SCHEMA PROVA', 'COGNOME', 91)",
+               "INSERT INTO Z_TabPersonaliEx (CodErogante, IDTab, Riga, Tito, Descri, DP) VALUES (183, 1, 3, 'SCHEMA PROVA', 'CF', 93)",
+               "INSERT INTO Z_TabPersonaliEx (CodErogante, IDTab, Riga, Tito, Descri, DP) VALUES (183, 1, 4, 'SCHEMA PROVA', 'MANSIONE', 150)")
+        CreaUtente(1803)
+        Dim cartella As String = NuovaCartella()
+        Using wb As New XLWorkbook()
+            Dim ws = wb.Worksheets.Add("Dipendenti")
+            ws.Cell(1, 1).InsertData({New Object() {"CODICE", "COGNOME", "CF", "MANSIONE"},
+                                      New Object() {1, "ROSSI", "RSSMRA80A01H501U", "ATTORE"},
+                                      New Object() {2, "BIANCHI", "BNCNNA85B41H501X", "BALLERINA"}})
+            wb.SaveAs(Path.Combine(cartella, "dipendenti.xlsx"))
+        End Using
+
+        Dim uscita As String = Lancia("3,ALAPAGPLUS,183,0,1803," & cartella & ",1.0", "ImportazioneTests.Importa")
+
+        Assert.Contains("Importazione eseguita correttamente", uscita)
+        Assert.Contains("CREAZIONE PERCIPIENTE 2", uscita)
+        Assert.Equal("ROSSI", Leggi(CsLav, "SELECT Cogd FROM Z_AnaDP WHERE CodErogante = 183 AND CodDipendente = 1"))
+        Assert.Equal("BNCNNA85B41H501X", Leggi(CsLav, "SELECT Cofi FROM Z_AnaDP WHERE CodErogante = 183 AND CodDipendente = 2"))
+        Assert.Equal("BALLERINA", Leggi(CsLav, "SELECT ValoreDP FROM Z_TestiDP_Per WHERE CodErogante = 183 AND CodDipendente = 2 AND CodDP = 150"))
+    End Sub
+
+    ' The user picks the sheet, loads schema 1 and presses Importa.
+    Public Shared Sub Importa(ByVal f As Form)
+        f.Trova(Of TextBox)("txtPercorso").Text = Path.Combine(CStr(Globale("PercorsoEsportazione")), "dipendenti.xlsx")
+        f.Trova(Of TextBox)("txtCodiceSchema").Text = "1"
+        Premi(f.Trova(Of Control)("cmd_4"))
+        Premi(f.Trova(Of Control)("cmd_1"))
+    End Sub
+
+End Class

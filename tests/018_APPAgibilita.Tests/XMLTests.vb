@@ -1,0 +1,79 @@
+Imports System.IO
+Imports System.Xml
+Imports Xunit
+
+' frmMainXML writes, for the employees chosen in cnt_Selezione: Tipologia 2 the INPS "ticket licenziamento" file
+' from their processed values (DP 2900 amount, DP 268 leaving date); Tipologia 4 the TPL Salute file from their
+' registry, processed values and current address.
+Public Class XMLTests
+
+    <Fact>
+    Public Sub Tipologia2_EsportaIlTicketDelDipendenteScelto()
+        Esegui(CsLav, "INSERT INTO G_AnaErog (CodErogante, Debr, Rags) VALUES (182, 'DITTA TICKET', 'DITTA TICKET SRL')",
+               "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi) VALUES (182, 7, 1, 'VERDI', 'LUCA', 'VRDLCU70C03H501Z')",
+               "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi) VALUES (182, 8, 1, 'NERI', 'ADA', 'NREDAA75D44H501K')",
+               "INSERT INTO Z_NumDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (182, 7, 2900, 1500.5)",
+               "INSERT INTO Z_TestiDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (182, 7, 268, '2026-03-31')")
+        CreaUtente(1802)
+        Dim cartella As String = NuovaCartella()
+
+        Dim uscita As String = Lancia("2,ALAPAGPLUS,182,0,1802," & cartella & ",1.0", "XMLTests.EsportaTicket")
+
+        Assert.Contains("Esportazione eseguita", uscita)
+        Dim doc As New XmlDocument()
+        doc.Load(Directory.GetFiles(cartella, "TICKETLICENZIAMENTO_182_*.xml").Single())
+        Dim lavoratori As XmlNodeList = doc.SelectNodes("/Lavoratori/Lavoratore")
+        Assert.Equal(1, lavoratori.Count)
+        Assert.Equal("VRDLCU70C03H501Z", lavoratori(0)("CodiceFiscale").InnerText)
+        Assert.Equal("1500.5", lavoratori(0)("ImportoTicket").InnerText.Replace(",", "."))
+        Assert.Equal("2026-03-31", lavoratori(0)("DataCessazione").InnerText)
+    End Sub
+
+    <Fact>
+    Public Sub Tipologia4_EsportaIlFlussoTPLSaluteDelDipendenteScelto()
+        Esegui(CsLav, "INSERT INTO G_AnaErog (CodErogante, Debr, Rags, Main) VALUES (184, 'DITTA TPL', 'DITTA TPL SRL', '9876543210XY')",
+               "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi, Cmna, s01) VALUES (184, 7, 1, 'GIALLI', 'LUCA', 'GLLLCU70C03H501Z', 'ROMA', 'Luca@Prova.IT')",
+               "INSERT INTO Z_TestiDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (184, 7, 266, '1970-03-03')",
+               "INSERT INTO Z_NumDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (184, 7, 407, 60)",
+               "INSERT INTO Z_AusMeseTab (CodErogante, Desp, Dat3) VALUES (184, 'MARZO 2026', '01/03/2026')",
+               "INSERT INTO Z_AnaIndirizzi (CodErogante, CodDipendente, DataInizio, Indd, Cmre, Capd) VALUES (184, 7, '2000-01-01', 'VIA ROMA 1', 'ROMA', '00100')")
+        CreaUtente(1804)
+        Dim cartella As String = NuovaCartella()
+
+        Dim uscita As String = Lancia("4,ALAPAGPLUS,184,0,1804," & cartella & ",1.0", "XMLTests.EsportaTPL")
+
+        Assert.Contains("Esportazione eseguita", uscita)
+        Dim doc As New XmlDocument()
+        doc.Load(Directory.GetFiles(cartella, "TPLSalute_184_*.xml").Single())
+        Dim dipendente As XmlNode = doc.SelectSingleNode("/ImportAzienda/Dipendente")
+        Assert.Equal("9876543210", dipendente("MatricolaINPS").InnerText)
+        Assert.Equal("1970-03-03", dipendente("DataNascita").InnerText)
+        Assert.Equal("VIA ROMA 1", dipendente("ResidenzaIndirizzo").InnerText)
+        Assert.Equal("PT", dipendente("TipologiaContratto").InnerText)
+        Assert.Equal("P03", dipendente("PercentualeParttime").InnerText)
+        Assert.Equal("luca@prova.it", dipendente("Email").InnerText)
+    End Sub
+
+    ' The user picks the employer and one of its employees, the folder, and presses Esporta (ticket is preset).
+    Public Shared Sub EsportaTicket(ByVal f As Form)
+        Esporta(f, "182", "VERDI")
+    End Sub
+
+    Public Shared Sub EsportaTPL(ByVal f As Form)
+        Esporta(f, "184", "GIALLI")
+    End Sub
+
+    Private Shared Sub Esporta(ByVal f As Form, ByVal erogante As String, ByVal dipendente As String)
+        Dim eroganti As ListBox = f.Trova(Of ListBox)("List1")
+        Dim percipienti As ListBox = f.Trova(Of ListBox)("List2")
+        eroganti.SetSelected(Indice(eroganti, erogante), True)
+        percipienti.SetSelected(Indice(percipienti, dipendente), True)
+        f.Trova(Of TextBox)("txtPercorso").Text = CStr(Globale("PercorsoEsportazione"))
+        Premi(f.Trova(Of Control)("cmd_1"))
+    End Sub
+
+    Private Shared Function Indice(ByVal lista As ListBox, ByVal testo As String) As Integer
+        Return (From i As Object In lista.Items Select lista.GetItemText(i)).ToList().FindIndex(Function(t) t.Contains(testo))
+    End Function
+
+End Class

@@ -1,0 +1,156 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports ElnoRen
+Imports TestSupport
+Imports Xunit
+
+' The controls as a host uses them: created on a form, given the host's connection (the SQL Server
+' stand-in, catalogs from db/APWGEN and db/APWCORRENTE) and driven through their public members.
+' Each test writes its own employer codes (8xx), so the tests share one stand-in.
+Public Class ElnoRenTests
+
+    Private ReadOnly csGen As String = SqlStandIn.Shared.ConnectionString("APWGEN")
+    Private ReadOnly csLav As String = SqlStandIn.Shared.ConnectionString("APWCORRENTE")
+
+    Private Shared Sub Esegui(ByVal cs As String, ByVal sql As String)
+        Using cn As New SqlConnection(cs)
+            cn.Open()
+            Using cmd As New SqlCommand(sql, cn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Private Shared Function Leggi(ByVal cs As String, ByVal sql As String) As Object
+        Using cn As New SqlConnection(cs)
+            cn.Open()
+            Using cmd As New SqlCommand(sql, cn)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ''' <summary>The host's part: the control on a shown form.</summary>
+    Private Shared Function SuForm(Of T As Control)(ByVal ctl As T) As Form
+        Dim f As New Form With {.Width = 900, .Height = 500}
+        f.Controls.Add(ctl)
+        f.Show()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    Private Shared Function Figlio(Of T As Control)(ByVal ctl As Control, ByVal nome As String) As T
+        Return DirectCast(ctl.Controls.Find(nome, True)(0), T)
+    End Function
+
+    <Fact>
+    Public Sub cntComune_ElencaIComuni_ERestituisceCodiceProvinciaECap()
+        Esegui(csGen, "INSERT INTO CO_Anagrafica (Codice, Comune, Provincia, CAP) VALUES ('Z801', 'BORGO PROVA', 'PV', '27100')")
+        Dim ctl As New cntComune
+        Using f As Form = SuForm(ctl)
+            ctl.ParametriConnessione = csGen
+            ctl.CaricaDati()
+            Assert.Contains("BORGO PROVA", Figlio(Of ComboBox)(ctl, "cmbComune").Items.Cast(Of DataRowView).Select(Function(r) CStr(r("Comune"))))
+
+            ctl.ImpostaComune("Z801")
+
+            Assert.Equal("BORGO PROVA", ctl.Comune)
+            Assert.Equal("Z801", ctl.Coco)
+            Assert.Equal("PV", ctl.Prov)
+            Assert.Equal("27100", ctl.CAP)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub cntCreaEroganti_ElencaICodiciLiberiNelRangeDellUtente()
+        Esegui(csGen, "INSERT INTO A_Utenti (IDUtente, UserName, ErogAbilitatiDal, ErogAbilitatiAl) VALUES (8271, 'elno', 811, 815)")
+        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags) VALUES (812, 'USATO UNO')")
+        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags) VALUES (814, 'USATO DUE')")
+        Dim ctl As New cntCreaEroganti
+        Using f As Form = SuForm(ctl)
+            ctl.ParametriConnessione = csLav
+            ctl.IDUtente = 8271
+            ctl.Modalita = 1
+            ctl.CaricaCodiciEroganti()
+
+            Dim lista As ListView = Figlio(Of ListView)(ctl, "List1")
+            Assert.Equal({"811", "813", "815"}, lista.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).ToArray())
+            lista.Items(0).Checked = True
+            lista.Items(2).Checked = True
+            Assert.Equal("811815", ctl.ElencoEroganti)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub cntSEPA_ScriveLXmlDeiBonificiDiUnEroganteConDueDipendenti()
+        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags, PiCf) VALUES (821, 'SEPA SRL', '01234567890')")
+        Esegui(csLav, "INSERT INTO Z_AusMeseTab (CodErogante, Desp, Dat1) VALUES (821, 'MARZO 2026', '31/03/2026')")
+        For Each d In {New With {.Cod = 1, .Nome = "ROSSI", .Iban = "IT60X0542811101000000123456", .Netto = 1500.5},
+                       New With {.Cod = 2, .Nome = "VERDI", .Iban = "IT60X0542811101000000654321", .Netto = 980.0}}
+            Esegui(csLav, "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, s09) VALUES (821, " & d.Cod & ", 1, '" & d.Nome & "', 'MARIO', '" & d.Iban & "')")
+            Esegui(csLav, "INSERT INTO Z_TestiDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (821, " & d.Cod & ", 131, 'V')")
+            Esegui(csLav, "INSERT INTO Z_NumDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (821, " & d.Cod & ", 562, " & (d.Netto + 100).ToString(Globalization.CultureInfo.InvariantCulture) & ")")
+            Esegui(csLav, "INSERT INTO Z_NumDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (821, " & d.Cod & ", 563, 100)")
+        Next
+        Dim cartella As String = Path.Combine(Path.GetTempPath(), "sepa-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(cartella)
+        Dim ctl As New cntSEPA
+        Using f As Form = SuForm(ctl)
+            ctl.ParametriConnessione = csLav
+
+            Dim nome As String = ctl.CreaXMLSEPA("821", cartella, "2026-03-31", "2026-03-31", "0000100002")
+
+            Assert.Equal("E821-VS-0326.xml", nome)
+            Dim xml = XDocument.Load(Path.Combine(cartella, nome))
+            Dim ns As XNamespace = "urn:CBI:xsd:CBIPaymentRequest.00.04.01"
+            Assert.Equal("2", xml.Descendants(ns + "NbOfTxs").First().Value)
+            Assert.Equal("2480.5", xml.Descendants(ns + "CtrlSum").First().Value)
+            Dim bonifici = xml.Descendants(ns + "CdtTrfTxInf").ToList()
+            Assert.Equal({"ROSSI MARIO", "VERDI MARIO"}, bonifici.Select(Function(b) b.Element(ns + "Cdtr").Element(ns + "Nm").Value).ToArray())
+            Assert.Equal("IT60X0542811101000000654321", bonifici(1).Descendants(ns + "IBAN").First().Value)
+            Assert.Equal("1500.5", bonifici(0).Descendants(ns + "InstdAmt").First().Value)
+        End Using
+        Directory.Delete(cartella, True)
+    End Sub
+
+    <Fact>
+    Public Sub cntSistCalcolo_SalvaCompressoERileggeIlTestoDellaVoce()
+        Dim testata As String = "<Testata><Devo>Paga base</Devo><Tipo>N</Tipo></Testata>"
+        Dim ctl As New cntSistCalcolo
+        Using f As Form = SuForm(ctl)
+            ctl.ConnectionString = csLav
+
+            Assert.True(ctl.SalvaSistCalc(testata, "<Righe/>", "note della voce", 831, 42, 1))
+
+            Assert.Equal(testata, ctl.StringaTestataSistCalc(831, 42))
+            Assert.Equal("note della voce", ctl.StringaNoteSistCalc(831, 42))
+            Dim blob As Byte() = DirectCast(Leggi(csLav, "SELECT Testata FROM Z_Sca WHERE CodErogante = 831 AND CoVo = 42"), Byte())
+            Assert.NotEqual(Text.Encoding.UTF8.GetBytes(testata), blob)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IoSelezione_RestituisceEroganteEDipendentiScelti()
+        Esegui(csGen, "INSERT INTO A_Utenti (IDUtente, UserName, ErogAbilitatiDal, ErogAbilitatiAl) VALUES (8411, 'scelta', 841, 841)")
+        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags) VALUES (841, 'SCELTA SRL')")
+        For Each d In {New With {.Cod = 5, .Nome = "ALFA"}, New With {.Cod = 7, .Nome = "BETA"}, New With {.Cod = 9, .Nome = "GAMMA"}}
+            Esegui(csLav, "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd) VALUES (841, " & d.Cod & ", 1, '" & d.Nome & "', 'X')")
+        Next
+        Dim ctl As New IoSelezione
+        Using f As Form = SuForm(ctl)
+            ctl.ParametriConnessione = csLav
+
+            ' the host passes the user and the employer to start from
+            ctl.Init(1, 841, True, False, False, 8411)
+            Assert.Equal(1, Figlio(Of ListBox)(ctl, "List0").Items.Count)
+            Assert.Equal("841", ctl.ElencoErog)
+
+            Dim dipendenti As ListBox = Figlio(Of ListBox)(ctl, "List1")
+            Assert.Equal(3, dipendenti.Items.Count)
+            dipendenti.SetSelected(0, True)
+            dipendenti.SetSelected(2, True)
+            Assert.Equal("0000500009", ctl.ElencoPerc)
+        End Using
+    End Sub
+
+End Class

@@ -1,0 +1,187 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports Galrira
+Imports TestSupport
+Imports Xunit
+
+' The formula editor's jobs through the SQL Server stand-in (db/APWCORRENTE, db/APWGEN): each test works on its own
+' employer, with the globals that the program's start sets (connections, employer, user 0).
+<Collection("Galrira")>
+Public Class GalriraTests
+
+    Private Shared ReadOnly csLav As String = SqlStandIn.Shared.ConnectionString("APWCORRENTE")
+    Private Shared ReadOnly csGen As String = SqlStandIn.Shared.ConnectionString("APWGEN")
+
+    Private Shared Sub Esegui(ByVal cs As String, ByVal sql As String)
+        Using cn As New SqlConnection(cs)
+            cn.Open()
+            Using cmd As New SqlCommand(sql, cn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Private Shared Function Righe(ByVal erog As Integer, ByVal covo As Integer) As List(Of String)
+        Dim l As New List(Of String)
+        Using cn As New SqlConnection(csLav)
+            cn.Open()
+            Using cmd As New SqlCommand($"SELECT NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2, OpI2, Istr FROM Z_SCaRi WHERE CodErogante = {erog} AND CoVo = {covo} ORDER BY NuRi", cn)
+                Using r = cmd.ExecuteReader()
+                    While r.Read()
+                        Dim campi As New List(Of String)
+                        For i As Integer = 0 To r.FieldCount - 1
+                            campi.Add(r.GetValue(i).ToString())
+                        Next
+                        l.Add(String.Join("|", campi))
+                    End While
+                End Using
+            End Using
+        End Using
+        Return l
+    End Function
+
+    ' An employer with voce 1 (result RV(1) = DP(301) X 2, neutral) and voce 2 that uses the result of voce 1.
+    Private Shared Sub CreaErogante(ByVal erog As Integer)
+        Esegui(csLav, $"INSERT INTO G_AnaErog (CodErogante, Debr) VALUES ({erog}, 'DITTA PROVA');
+INSERT INTO Z_SCaTe (CodErogante, Covo, Devo, Tipo, Qual, Inib, Stdc, Prot, STCe, STBo, NoSum, T_Modifica, Totalizzatori, Modificata, Utente) VALUES ({erog}, 1, 'PAGA BASE', 'N', 1, 0, 0, 0, 0, 0, 0, 0, '          ', '2024-01-01', 'Administrator');
+INSERT INTO Z_SCaTe (CodErogante, Covo, Devo, Tipo, Qual, Inib, Stdc, Prot, STCe, STBo, NoSum, T_Modifica, Totalizzatori, Modificata, Utente) VALUES ({erog}, 2, 'TOTALE', 'N', 1, 0, 0, 0, 0, 0, 0, 0, '          ', '2024-01-01', 'Administrator');
+INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2, OpI2, Istr, Nota) VALUES ({erog}, 1, 1, 'RV', '1', 'DP', '301', 'X', 'CN', '2', '', '');
+INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2, OpI2, Istr, Nota) VALUES ({erog}, 1, 2, 'ST', '0', 'RV', '1', '', '', '', '', '');
+INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2, OpI2, Istr, Nota) VALUES ({erog}, 2, 1, 'RV', '2', 'RV', '1', '+', 'CN', '100', '', '');
+INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2, OpI2, Istr, Nota) VALUES ({erog}, 2, 2, 'ST', '0', 'RV', '2', '', '', '', '', '')")
+        sc_SisCalc.GlobConnString = csLav
+        sc_SisCalc.GlobConnStringGen = csGen
+        sc_SisCalc.GlobEro = New SqlConnection(csLav)
+        sc_SisCalc.GlobGen = New SqlConnection(csGen)
+        sc_SisCalc.GlobGen.Open()
+        SistemaElaborazioneStart.CodE = erog
+        SistemaElaborazioneStart.GlobU.IDUtente = 0
+        SistemaElaborazioneStart.GlobU.name = "Administrator"
+        SistemaElaborazioneStart.GlobU.DBLav = "APWCORRENTE"
+    End Sub
+
+    ' Closes the message boxes that a job shows (they would wait for a user) and keeps their texts.
+    Private Shared Function ChiudiMessaggi() As List(Of String)
+        Dim testi As New List(Of String)
+        Dim t As New Timer With {.Interval = 100}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                   If f.GetType().Name.Contains("MessageBox") Then
+                                       testi.Add(String.Join(" ", f.GetType().GetFields(Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).
+                                           Where(Function(c) c.FieldType Is GetType(String)).Select(Function(c) c.GetValue(f))))
+                                       f.Close()
+                                   End If
+                               Next
+                           End Sub
+        t.Start()
+        Return testi
+    End Function
+
+    <Fact>
+    Public Sub Checker_AccettaUnaFormulaBenFormata_ESegnalaRigaETipoDiUnErrore()
+        Dim formula As String() = {
+            "IF DP(301) = 0 GOTO 004",
+            "KK(1) = DP(301) X 2 'doppio",
+            "KK(2) = Arrotonda(0.01, KK(1))",
+            "Azzera(KD(1, 3))",
+            "KD(1) = Storico(DP(255), ""01/01/2015"")",
+            "RV(7) = KK(2) + TS(44.05) OUT"}
+        Checker.numeroRiga = formula.Length
+        Checker.vociInUso = New List(Of Integer) From {7}
+        Checker.descrizioneErrori.Clear() : Checker.Error_Warning.Clear() : Checker.posizioneErrori.Clear()
+        For i As Integer = 0 To formula.Length - 1
+            Assert.True(Checker.check(i + 1, formula(i), 7), formula(i))
+        Next
+        Assert.Empty(Checker.descrizioneErrori)
+        Assert.Equal("Confronto", Checker.syntax(1, formula(0)))
+        Assert.Equal("Arrotonda", Checker.syntax(3, formula(2)))
+
+        ' A comparison without its jump, and a jump past the last line.
+        Assert.False(Checker.check(2, "IF DP(301) = 0", 7))
+        Assert.False(Checker.check(5, "KK(1) = 3 GOTO 9", 7))
+        Assert.Equal({"E", "E"}, Checker.Error_Warning.ToArray())
+        Assert.Equal({2, 5}, Checker.posizioneErrori.ToArray())
+        Assert.Contains("salto", Checker.descrizioneErrori(0))
+        Assert.Contains("GOTO 9", Checker.descrizioneErrori(1))
+    End Sub
+
+    <Fact>
+    Public Sub RigaAccettata_SiRileggeUgualeDallaRigaSalvata()
+        ' What the editor saves (Parser.parsa_riga of the checked line) is what db2txt gives back.
+        For Each riga As String In {"IF KK(1) > 10 GOTO 3", "DP(2255) = Storico(DP(255), KD(1))", "KK(1) = ArrotondaSup(1, DP(2500))", "Azzera(DP(5, 10)) OUT", "KA(1) = ""A B"""}
+            Dim parsata As String() = Parser.parsa_riga(riga, Checker.syntax(1, riga))
+            Assert.Equal(riga, db2txt.ConvertR(parsata))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Salva_ScriveTestataERighe_EAnnullaTuttoSeFallisce()
+        CreaErogante(281)
+        Esegui(csGen, "DELETE FROM T_TabSCTipo WHERE Codice = 'N'; INSERT INTO T_TabSCTipo (Codice, Descrizione) VALUES ('N', 'Neutra')")
+        Dim messaggi = ChiudiMessaggi()
+        Using f As New GestioneFormule(1)
+            f.Show()
+            f.cmbTipo.SelectedValue = "N"
+            f.fctbCodice.Text = "RV(1) = DP(301) X 3" & vbCrLf & "ST(0) = RV(1)" & vbCrLf & "KK(1) = 5"
+            Assert.True(f.Salva_Click(Nothing, Nothing), String.Join(" / ", messaggi))
+            Assert.Equal({"1|RV|1|DP|301|X|CN|3|", "2|ST|0|RV|1||||", "3|KK|1|CN|5||||"}, Righe(281, 1).ToArray())
+
+            ' A header control that is missing makes the save fail after the lines were written: nothing stays.
+            f.GroupBox1.Controls.Remove(f.GroupBox1.Controls("cmbTot05"))
+            f.fctbCodice.Text = "RV(1) = DP(301) X 4" & vbCrLf & "ST(0) = RV(1)"
+            Assert.False(f.Salva_Click(Nothing, Nothing))
+            Assert.NotEmpty(messaggi)
+            Assert.Equal(3, Righe(281, 1).Count)
+            Assert.Equal("1|RV|1|DP|301|X|CN|3|", Righe(281, 1)(0))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EsportaEImportaUnaVoce_DannoLeStesseRighe()
+        CreaErogante(282)
+        Dim messaggi = ChiudiMessaggi()
+        Dim file As String = Path.Combine(Path.GetTempPath(), "E282_" & Guid.NewGuid().ToString("N") & ".lap")
+        Using origine As New GestioneFormule(1)
+            origine.Show()
+            IO.File.WriteAllText(file, origine.creaFiledaEsportare())
+            Using destinazione As New GestioneFormule(2)
+                destinazione.Show()
+                ' As the ribbon's Importa Voce does: the editor's checks are off while the text is replaced.
+                destinazione.p_textReady = False : destinazione.p_textLoaded = False
+                destinazione.importaDaFile(My.Computer.FileSystem.ReadAllText(file))
+                Assert.Equal(origine.fctbCodice.Lines.Where(Function(l) l <> "").ToArray(), destinazione.fctbCodice.Lines.Where(Function(l) l <> "").ToArray())
+                Assert.Contains("RV(1) = DP(301) X 2", destinazione.fctbCodice.Text)
+                Assert.Equal("PAGA BASE", destinazione.txtDescrizione.Text)
+            End Using
+        End Using
+        IO.File.Delete(file)
+    End Sub
+
+    <Fact>
+    Public Sub EliminaVoce_UsataDaUnAltra_MostraIRiferimenti()
+        CreaErogante(283)
+        Dim messaggi = ChiudiMessaggi()
+        Using f As New frmEliminaVoce(1)
+            f.Show()
+            Application.DoEvents()
+            ' Voce 2 uses RV(1): its line is listed, and the plain confirmation is not shown.
+            Assert.Equal(2, f.fgRiferimenti.Rows.Count)
+            Assert.Equal("002", f.fgRiferimenti(1, 0))
+            Assert.Equal("RV(2) = RV(1) + 100", f.fgRiferimenti(1, 3))
+            Assert.False(f.Label1.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ConfrontaVoci_ElencaLeRigheDiverse()
+        CreaErogante(284)
+        Dim messaggi = ChiudiMessaggi()
+        Using f As New ConfrontoVoci(1, 284)
+            f.eseguiConfronto(284, 2, 284, 1)
+            ' No line is common: the selected ones (red) against blanks, then the compared ones (green).
+            Assert.Equal({"RV(1) = DP(301) X 2", "ST(0) = RV(1)", "", ""}, f.fctbSelezionata.Lines.Take(4).ToArray())
+            Assert.Equal({"", "", "RV(2) = RV(1) + 100", "ST(0) = RV(2)"}, f.fctbConfronto.Lines.Take(4).ToArray())
+        End Using
+    End Sub
+
+End Class
