@@ -375,8 +375,10 @@ Public Class Transitorie
                                 Next
 
                                 Ava.IncBar("S", 1, , "Tabella: ZTabMalattiaGiornaliera")
+                                ' The daily rows of a case in the file are already added with it, through its
+                                ' navigation; Find (tracked rows first) leaves only the others to add.
                                 For Each p As Models.ZTabMalattiaGiornaliera In erogante.ZTabMalattiaGiornalieras
-                                    ctx.ZTabMalattiaGiornalieras.Add(p)
+                                    If ctx.ZTabMalattiaGiornalieras.Find(p.CodErogante, p.Idpratica, p.Data) Is Nothing Then ctx.ZTabMalattiaGiornalieras.Add(p)
                                 Next
 
                                 Ava.IncBar("S", 1, , "Tabella: ZTabMansioni")

@@ -68,9 +68,8 @@ Public Class frmIndirizzoData
                 listData = dbLav.ZAnaIndirizzis.Where(Function(x) x.CodErogante.Equals(Parametri.CodErogante) And x.CodDipendente.Equals(m_CodDipendente)).ToList
 
                 For Each item In listData
-                    ' Keeps the latest DataInizio among the employee's addresses. A missing start
-                    ' date counts as 01/01/1900, so it never raises the limit.
-                    MinData = If(MinData > APWUtility.Utilità.Nz(item.DataInizio, "01/01/1900", True), MinData, item.DataInizio)
+                    ' Keeps the latest DataInizio among the employee's addresses.
+                    MinData = If(MinData > New Date(item.DataInizio.Year, item.DataInizio.Month, item.DataInizio.Day), MinData, New Date(item.DataInizio.Year, item.DataInizio.Month, item.DataInizio.Day))
                 Next
             End Using
             ' With no addresses on file the limit stays at 01/01/1900 plus giorni.

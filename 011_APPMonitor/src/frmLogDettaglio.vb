@@ -145,7 +145,7 @@ Public Class frmLogDettaglio
 
     End Function
 
-    Private Sub btnScarica_Click(sender As Object, e As EventArgs)
+    Private Sub btnScarica_Click(sender As Object, e As EventArgs) Handles btnScarica.Click
         SalvataggioFile(cs, param, "")
     End Sub
 

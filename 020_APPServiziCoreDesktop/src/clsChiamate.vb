@@ -209,7 +209,7 @@ Public Class clsChiamate
             Me.Stato = .Stato
         End With
         ' Must follow the IDUtente assignment, since the name is looked up from it.
-        Me.NomeUtente = APWUtilityCore.Utilita.EstraiNomeUtente(Me.IDUtente)
+        Me.NomeUtente = Utilita.EstraiNomeUtente(Me.IDUtente)
     End Sub
 
     ''' <summary>

@@ -301,7 +301,7 @@ Public Class frmAgibilita
             End Using
 
             'ESEGUE VALIDAZIONE
-            APWUtilityCore.Validazione.EseguiValidazione(9, txtPercorso.Text, Application.StartupPath)
+            FeniceUCCore.Validazione.EseguiValidazione(9, txtPercorso.Text, Application.StartupPath)
         Catch ex As Exception
             APWUtilityCore.Utilità.StampaErr(0, ex.Message, "EsportaXML of frmMain", "")
             ' Errore starts False and is only flipped here, so after any failure it is True and
@@ -316,7 +316,7 @@ Public Class frmAgibilita
         Else
             ' The outcome comes from the result file written by validation, not from the XML
             ' itself.
-            If APWUtilityCore.Validazione.VerificaXML(NomeRisultatoValidazione) = False Then
+            If FeniceUCCore.Validazione.VerificaXML(NomeRisultatoValidazione) = False Then
                 If MsgBoxResult.Yes = MsgBox("Esportazione eseguita." & vbCrLf & vbCrLf & "FILE NON VALIDATI!" & vbCrLf & vbCrLf & "Si desidera aprire il rapporto di esportazione?", MsgBoxStyle.YesNo + MsgBoxStyle.Critical + MsgBoxStyle.Question) Then
                     ' Explorer opens the report with the program associated with .txt files.
                     If IO.File.Exists(NomeRisultatoValidazione) Then Process.Start("explorer.exe", NomeRisultatoValidazione)

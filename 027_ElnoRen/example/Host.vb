@@ -2,14 +2,15 @@ Imports System.Reflection
 
 ' A host of the ElnoRen controls, doing what the host program does through COM: it creates the
 ' control named on the command line, sets its properties (the connection first), calls its methods
-' (Init with the host's parameters, a load, a job) and shows it on a form. Events are written out.
-'   ElnoRenHost.exe CONTROL [PROPERTY=VALUE ...] [METHOD:ARG,ARG,... ...]
+' (Init with the host's parameters, a load, a job) and shows it on a form. Events, results and the
+' properties named alone are written out.
+'   ElnoRenHost.exe CONTROL [PROPERTY=VALUE ...] [METHOD:ARG,ARG,... ...] [PROPERTY ...]
 '   ElnoRenHost.exe IoSelezione "ParametriConnessione=Data Source=127.0.0.1;Initial Catalog=APWCORRENTE;User ID=sa;Password=x" Init:1,0,true
 Module Host
 
     Sub Main(ByVal args As String())
         If args.Length = 0 Then
-            Console.Error.WriteLine("usage: ElnoRenHost.exe CONTROL [PROPERTY=VALUE ...] [METHOD:ARG,ARG,... ...]")
+            Console.Error.WriteLine("usage: ElnoRenHost.exe CONTROL [PROPERTY=VALUE ...] [METHOD:ARG,ARG,... ...] [PROPERTY ...]")
             Environment.Exit(2)
         End If
         Application.EnableVisualStyles()
@@ -34,15 +35,23 @@ Module Host
             Dim uguale As Integer = c.IndexOf("="c), duePunti As Integer = c.IndexOf(":"c)
             If uguale > 0 AndAlso (duePunti < 0 OrElse uguale < duePunti) Then
                 Dim p As PropertyInfo = ctl.GetType().GetProperty(c.Substring(0, uguale), BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase Or BindingFlags.DeclaredOnly)
+                If p Is Nothing Then Console.WriteLine(c.Substring(0, uguale) & ": no such property") : Continue For
                 p.SetValue(ctl, Converti(c.Substring(uguale + 1), p.PropertyType))
+            ElseIf duePunti < 0 AndAlso ctl.GetType().GetProperty(c, BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase Or BindingFlags.DeclaredOnly) IsNot Nothing Then
+                Console.WriteLine(c & " = " & CStr(ctl.GetType().GetProperty(c, BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase Or BindingFlags.DeclaredOnly).GetValue(ctl)))
             Else
                 Dim nome As String = If(duePunti < 0, c, c.Substring(0, duePunti))
-                Dim valori As String() = If(duePunti < 0, New String() {}, c.Substring(duePunti + 1).Split(","c))
-                Dim m As MethodInfo = ctl.GetType().GetMethods().First(Function(x) String.Equals(x.Name, nome, StringComparison.OrdinalIgnoreCase) AndAlso x.GetParameters().Length >= valori.Length)
+                Dim m As MethodInfo = ctl.GetType().GetMethods().Where(Function(x) String.Equals(x.Name, nome, StringComparison.OrdinalIgnoreCase)).OrderByDescending(Function(x) x.GetParameters().Length).First()
+                ' the last argument takes the rest (a connection string holds commas)
+                Dim valori As String() = If(duePunti < 0, New String() {}, c.Substring(duePunti + 1).Split(New Char() {","c}, Math.Max(1, m.GetParameters().Length)))
                 Dim pars = m.GetParameters()
                 Dim argomenti = pars.Select(Function(x, i) If(i < valori.Length, Converti(valori(i), x.ParameterType), x.DefaultValue)).ToArray()
-                Dim r As Object = m.Invoke(ctl, argomenti)
-                If m.ReturnType IsNot GetType(Void) Then Console.WriteLine(nome & " = " & CStr(r))
+                Try
+                    Dim r As Object = m.Invoke(ctl, argomenti)
+                    If m.ReturnType IsNot GetType(Void) Then Console.WriteLine(nome & " = " & String.Join(", ", If(TryCast(r, Array)?.Cast(Of Object)(), {r})))
+                Catch ex As TargetInvocationException
+                    Console.WriteLine(nome & ": " & ex.InnerException.Message)
+                End Try
             End If
         Next
     End Sub

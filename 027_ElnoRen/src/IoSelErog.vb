@@ -160,7 +160,7 @@ Public Class IoSelErog
         Set(ByVal value As Integer)
             UCCodErog = value
             For i As Integer = 0 To Cerca0.Items.Count - 1
-                If Val(Cerca0.Items(i)) = UCCodErog Then
+                If Val(Cerca0.GetItemText(Cerca0.Items(i))) = UCCodErog Then
                     Cerca0.SelectedIndex = i
                     ' The index is set before the flag. The SelectedIndexChanged raised by that
                     ' assignment runs with the flag's previous value. If no item matches, the
@@ -333,8 +333,8 @@ Public Class IoSelErog
                     For i = 0 To Cerca1.Items.Count - 1
                         ' Links the two lists by the last three characters of the name text, so
                         ' codes are assumed to be exactly three characters long.
-                        If Cerca0.Text = Strings.Right(Cerca1.Items(i), 3) Then
-                            Cerca1.Text = Cerca1.Items(i)
+                        If Cerca0.Text = Strings.Right(Cerca1.GetItemText(Cerca1.Items(i)), 3) Then
+                            Cerca1.Text = Cerca1.GetItemText(Cerca1.Items(i))
                             VariaCerca = True
                             Exit For
                         End If
@@ -383,15 +383,15 @@ Public Class IoSelErog
 
     '***************************************************************************************************************
     ' FUNZIONE: 	ImpostaConnOleDb
-    ' DESCRIZIONE:	apre una connessione OleDb (SQLOLEDB) con la stringa di connessione del controllo
+    ' DESCRIZIONE:	apre una connessione SqlClient con la stringa di connessione del controllo
     ' ARGOMENTI:    path, pwd, e il tipo
     '***************************************************************************************************************
     Public Function ImpostaConnOleDb(ByVal path As String, Optional ByVal Pwd As String = "", Optional ByVal tipo As Integer = 1) As SqlClient.SqlConnection
         Dim ConnectionOleDb As New SqlClient.SqlConnection()
         Try
 
-            ' m_ConnString must not contain its own Provider key, because SQLOLEDB is prefixed
-            ' here. path is used only in the error message.
+            ' m_ConnString is a SqlClient string, without a Provider key. path is used only in
+            ' the error message.
             ConnectionOleDb.ConnectionString = m_ConnString
             ConnectionOleDb.Open()
             ImpostaConnOleDb = ConnectionOleDb

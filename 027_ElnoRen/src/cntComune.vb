@@ -107,8 +107,8 @@ Public Class cntComune
     End Sub
 
     ''' <summary>
-    ''' Returns an open connection, or Nothing after a message box. The provider is prefixed here,
-    ''' so ParametriConnessione must hold the rest of the string without it.
+    ''' Returns an open connection, or Nothing after a message box. ParametriConnessione is a
+    ''' SqlClient string, without a provider.
     ''' </summary>
     Private Function ImpostaConnOleDb() As SqlClient.SqlConnection
 

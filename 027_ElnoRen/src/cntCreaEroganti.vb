@@ -217,8 +217,7 @@ Partial Public Class cntCreaEroganti
 
         Dim lrsConn As New SqlConnection
         Try
-            ' The host's connection string must not carry its own provider, because SQLOLEDB is
-            ' prefixed here.
+            ' The host's connection string is a SqlClient one, without a provider.
             lrsConn.ConnectionString = m_ConnString
             lrsConn.Open()
             Return lrsConn

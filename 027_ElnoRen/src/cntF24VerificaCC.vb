@@ -335,7 +335,7 @@ Public Class cntF24VerificaCC
     End Function
 
     ''' <summary>
-    ''' Appended after "Provider=SQLOLEDB;", so it must not contain its own Provider entry.
+    ''' A SqlClient connection string, without a Provider entry.
     ''' </summary>
     Public Property ParametriConnessione() As String
         Get

@@ -238,13 +238,13 @@ Partial Public Class cntFlagPresenzeWEB
             GlobERO = ImpostaConnOleDb()
 
             ' m_CodErogante is an Integer, so only digits are concatenated here; the period is
-            ' bound to the "?" placeholder instead.
+            ' bound to the @Peri parameter instead.
             stSql = "SELECT * FROM P_GesPresenzeLU_Date WHERE CodErogante = " & m_CodErogante & " AND Peri = @Peri"
             EseguiSQLRSPeri(stSql, rs, m_Peri)
             ' Any row for this provider and period decides between red and green; with no rows,
             ' the provider's preferred web causes decide between red and gray.
             If rs.Read() Then
-                ' Appended to the same query, so the single "?" still receives the same period
+                ' Appended to the same query, so the single @Peri still receives the same period
                 ' value. Red means at least one date is not yet approved.
                 stSql = stSql & " AND ISNULL(Convalida, 0) = 0"
                 EseguiSQLRSPeri(stSql, rs1, m_Peri)

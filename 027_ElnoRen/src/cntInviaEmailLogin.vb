@@ -122,7 +122,7 @@ Public Class cntInviaEmailLogin
     End Property
 
     ''' <summary>
-    ''' This text goes after "Provider=SQLOLEDB;", so it must not name its own provider.
+    ''' A SqlClient connection string, so it names no provider.
     ''' </summary>
     Public Property ParametriConnessione() As String
         Get
@@ -351,7 +351,7 @@ Public Class cntInviaEmailLogin
         End If
     End Sub
     ''' <summary>
-    ''' This opens a new connection from ParametriConnessione with the SQLOLEDB provider put first.
+    ''' This opens a new connection from ParametriConnessione.
     ''' It returns the open connection, which the caller must close, or Nothing after a message box.
     ''' path appears only in the error text.
     ''' </summary>

@@ -247,8 +247,7 @@ Public Class cntListaDBStorici
     Private Function ImpostaConnOleDb() As SqlConnection
         Dim conn As New SqlConnection
         Try
-            ' The OLE DB provider is fixed here, so ParametriConnessione must hold only the
-            ' remaining keyword pairs, without its own Provider entry.
+            ' ParametriConnessione is a SqlClient string, without a Provider entry.
             conn.ConnectionString = m_ConnString
             conn.Open()
             Return conn

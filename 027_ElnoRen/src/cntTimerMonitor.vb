@@ -136,7 +136,7 @@ Public Class cntTimerMonitor
     End Property
 
     ''' <summary>
-    ''' Appended after "Provider=SQLOLEDB;", so this holds only the rest of the connection string.
+    ''' A SqlClient connection string, without a provider.
     ''' It is read only when a connection is opened.
     ''' </summary>
     Dim m_ConnString As String

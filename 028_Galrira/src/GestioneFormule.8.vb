@@ -123,6 +123,9 @@ Partial Public Class GestioneFormule
             End If
 
             ts_sincroDB.Text = "Sincronizzato con il database"
+            ' Under Mono the header combos bound by SelectedValue take the stored values only once the form's
+            ' bindings are live, that is here.
+            ZSCaTeBindingSource.ResetBindings(False)
             ' Clearing this after the settings are applied starts the form with no pending header
             ' change.
             testataChanged = False

@@ -104,7 +104,7 @@ internal partial class ContextualTabGroupElement : StackPanel, IRibbonElementHol
     private ContextualTabRowPanel _sizeGrip;
     private Font _font;
     private RibbonTabColor _color = RibbonTabColor.Orange;
-    private Color _foreColor = Color.Transparent;
+    private Color _foreColor = System.Drawing.Color.Transparent;
     public string toolTipText = string.Empty;
     private bool _showContent = true;
 
@@ -361,7 +361,7 @@ internal partial class ContextualTabGroupElement : StackPanel, IRibbonElementHol
         {
             // An explicit text colour overrides both the disabled colour and the per-colour theme
             // text.
-            if (this.TabTextColor != Color.Transparent)
+            if (this.TabTextColor != System.Drawing.Color.Transparent)
             {
                 newStyle.ForeColor = this.TabTextColor;
                 return true;
@@ -462,7 +462,7 @@ internal partial class ContextualTabGroupElement : StackPanel, IRibbonElementHol
         // The explicit font and colour are applied last, so they win over the theme settings set
         // above.
         if (this.TabFont != null) base.Style.Font = this.TabFont;
-        if (this.TabTextColor != Color.Transparent) base.Style.ForeColor = this.TabTextColor;
+        if (this.TabTextColor != System.Drawing.Color.Transparent) base.Style.ForeColor = this.TabTextColor;
     }
     #endregion
 

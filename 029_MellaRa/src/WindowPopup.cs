@@ -488,7 +488,7 @@ internal partial class ButtonDropDownPopup : PopupWindow
 			SmallChange = new Size(0, 0);
 		}
 
-		public override void OnMouseDown(MouseEventArgs e)
+		protected override void OnMouseDown(MouseEventArgs e)
 		{
 			base.OnMouseDown(e);
 			// A captured day cell is released right after the mouse down so later mouse moves

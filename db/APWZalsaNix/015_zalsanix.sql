@@ -111,9 +111,18 @@ AS
 INSERT INTO E_RegistroEventi (Data, IDUtente, PiCf, Cf, IDEvento, Descrizione, Dettaglio, Errore)
 VALUES (GETDATE(), @IDUtente, @PiCf, @Cf, @IDEvento, @Descrizione, @Dettaglio, CASE WHEN @Errore <> 0 THEN 1 ELSE 0 END)
 GO
--- The municipalities of APWGEN, read here by the artists' reports and the payroll import.
-CREATE VIEW CO_Anagrafica AS
-SELECT Codice, Comune, Provincia, CAP, Comune1, Comune2, Prov1, ISTAT FROM APWGEN.dbo.CO_Anagrafica
+-- The municipalities as the program reads them on its own database (artists' birthplace list, reports, payroll
+-- import); columns as APWGEN's CO_Anagrafica.
+CREATE TABLE CO_Anagrafica (
+    Codice nvarchar(4) NOT NULL PRIMARY KEY,
+    Comune nvarchar(60) NULL,
+    Provincia nvarchar(4) NULL,
+    CAP nvarchar(5) NULL,
+    Comune1 nvarchar(60) NULL,
+    Comune2 nvarchar(60) NULL,
+    Prov1 nvarchar(4) NULL,
+    ISTAT nvarchar(6) NULL
+)
 GO
 -- Monthly summary of the output (reports rb_AdL_ReportCM_*): Periodo is "00/MM/YYYY"; Periodico 0 = first
 -- recording (monthly run), 1 = periodic run; @CoFi '' = every artist.

@@ -6,6 +6,7 @@ using System.Globalization;
 namespace System
 {
     [Serializable]
+    [ComponentModel.TypeConverter(typeof(DateOnlyConverter))]
     public readonly struct DateOnly : IComparable, IComparable<DateOnly>, IEquatable<DateOnly>, IFormattable
     {
         private readonly int _dayNumber;
@@ -82,5 +83,22 @@ namespace System
         public static bool operator >(DateOnly left, DateOnly right) => left._dayNumber > right._dayNumber;
 
         public static bool operator >=(DateOnly left, DateOnly right) => left._dayNumber >= right._dayNumber;
+    }
+
+    /// <summary>The text form of a DateOnly, "yyyy-MM-dd", as .NET 6's JSON serializers write it: through this
+    /// converter Json.NET writes and reads a DateOnly as that string (e.g. 007's transitory archive).</summary>
+    public sealed class DateOnlyConverter : ComponentModel.TypeConverter
+    {
+        public override bool CanConvertFrom(ComponentModel.ITypeDescriptorContext context, Type sourceType) =>
+            sourceType == typeof(string) || base.CanConvertFrom(context, sourceType);
+
+        public override bool CanConvertTo(ComponentModel.ITypeDescriptorContext context, Type destinationType) =>
+            destinationType == typeof(string) || base.CanConvertTo(context, destinationType);
+
+        public override object ConvertFrom(ComponentModel.ITypeDescriptorContext context, CultureInfo culture, object value) =>
+            value is string s ? DateOnly.FromDateTime(DateTime.Parse(s, CultureInfo.InvariantCulture)) : base.ConvertFrom(context, culture, value);
+
+        public override object ConvertTo(ComponentModel.ITypeDescriptorContext context, CultureInfo culture, object value, Type destinationType) =>
+            destinationType == typeof(string) && value is DateOnly d ? d.ToString("yyyy-MM-dd", CultureInfo.InvariantCulture) : base.ConvertTo(context, culture, value, destinationType);
     }
 }

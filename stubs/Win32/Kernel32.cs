@@ -63,7 +63,7 @@ namespace Win32
                     lines.Add("[" + lpApplicationName + "]");
                     lines.Add(lpKeyName + "=" + lpString);
                 }
-                File.WriteAllLines(lpFileName, lines.ToArray(), Encoding.Default);
+                File.WriteAllLines(lpFileName, lines.ToArray(), Encoding.Default is UTF8Encoding ? new UTF8Encoding(false) : Encoding.Default);
                 return 1;
             }
             catch (IOException) { return 0; }

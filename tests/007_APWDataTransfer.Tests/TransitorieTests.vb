@@ -67,10 +67,10 @@ Public Class TransitorieTests
     End Function
 
     ' The copy writes 003ARC99.jdt; the restore deletes employer 3 and puts back every row the file holds,
-    ' the daily sick-leave rows included.
+    ' the daily sick-leave rows included, those of a case the file lacks as well.
     <Fact>
     Public Sub CopiaTransitoria_PoiRipristino_RestituisceLeStesseRighe()
-        Directory.CreateDirectory(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "ZipFiles"))
+        Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(AppDomain.CurrentDomain.BaseDirectory), "..", "..", "ZipFiles"))
         Dim cartella As String = Path.Combine(Path.GetTempPath(), "tr007-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(cartella)
         Esegui("INSERT INTO A_Versione (Tipo, Versione) VALUES ('COR', '24.1')")
@@ -80,6 +80,7 @@ Public Class TransitorieTests
         Esegui("INSERT INTO Z_TabMalattia (CodErogante, IDPratica, CodDipendente, Ricalcola, ScaricoDati) VALUES (3, 1, 1, 0, 0)")
         Esegui("INSERT INTO Z_TabMalattiaGiornaliera (CodErogante, IDPratica, Data, CodDipendente) VALUES (3, 1, '2024-03-04', 1)")
         Esegui("INSERT INTO Z_TabMalattiaGiornaliera (CodErogante, IDPratica, Data, CodDipendente) VALUES (3, 1, '2024-03-05', 1)")
+        Esegui("INSERT INTO Z_TabMalattiaGiornaliera (CodErogante, IDPratica, Data, CodDipendente) VALUES (3, 2, '2024-03-06', 2)")
 
         InFinestra(Sub(f) Call New Transitorie(1, 3, cs, cartella, False, "").CopiaTransitoria(f))
         Assert.True(File.Exists(Path.Combine(cartella, "003ARC99.jdt")))
@@ -92,7 +93,7 @@ Public Class TransitorieTests
 
         Assert.Equal("ROSSI SRL", CStr(Leggi("SELECT Rags FROM G_AnaErog WHERE CodErogante = 3")))
         Assert.Equal(2, CInt(Leggi("SELECT COUNT(*) FROM Z_AnaDP WHERE CodErogante = 3")))
-        Assert.Equal(2, CInt(Leggi("SELECT COUNT(*) FROM Z_TabMalattiaGiornaliera WHERE CodErogante = 3")))
+        Assert.Equal(3, CInt(Leggi("SELECT COUNT(*) FROM Z_TabMalattiaGiornaliera WHERE CodErogante = 3")))
     End Sub
 
 End Class

@@ -52,7 +52,7 @@ Friend Module Programma
 
     ''' <summary>
     ''' What Main sets before it opens frmMain, past the licence check: the server, the connections (the
-    ''' program's own CaricaGlobConnString*), the user and the views of Script\CreaVW.sql (AggiornaStrutture).
+    ''' program's own CaricaGlobConnString*), the user and the views of Script\CreaVW.sql.
     ''' </summary>
     Sub Prepara()
         Thread.CurrentThread.CurrentCulture = New CultureInfo("it-IT")
@@ -68,7 +68,11 @@ Friend Module Programma
         u.DBGen = "APWGEN"
         u.DBLav = "APWZalsaNix"
         vg.GetField("GlobUtente").SetValue(Nothing, u)
-        Chiama("mdlMain", "AggiornaStrutture")
+        ' AggiornaStrutture runs Script\CreaVW.sql from the exe's folder; under the test host that is this folder.
+        Using cn As New SqlConnection(u.ConStr)
+            cn.Open()
+            Chiama("mdlUtility", "EseguiScript", Path.Combine(CartellaProgramma(), "Script", "CreaVW.sql"), "APWZalsaNix", cn)
+        End Using
     End Sub
 
     Function NuovaCartella() As String

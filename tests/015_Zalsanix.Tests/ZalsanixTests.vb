@@ -39,7 +39,9 @@ Public Class ZalsanixTests
             "INSERT INTO StoricoBrani (CodLabelCopy, DataInserimento, Quantita, PeriodoDal, PeriodoAl) VALUES ('LC001', '2024-03-12', 1500, '2024-03-10', '2024-03-10')",
             "INSERT INTO OutputConsolidato (ISRC, CodiceFascia, ImponibileConvenzionale, ContributoSalaIncisione, Fascia, Periodo) VALUES ('ITABC2400001', 1, 100, 30, 1, '00/02/2024')")
 
-        Chiama("mdlUtility", "GeneraOutputMensile", "15/03/2024", False)
+        Dim aperti = Chiudendo(Sub() Chiama("mdlUtility", "GeneraOutputMensile", "15/03/2024", False))
+
+        Assert.Empty(aperti)
 
         Dim dt = Leggi(Cs, "SELECT ISRC, CodiceFascia, ImponibileConvenzionale, ContributoSalaIncisione, Fascia, Periodo, PiCf, CoFi FROM Output")
         Assert.Equal(1, dt.Rows.Count)
@@ -87,6 +89,56 @@ Public Class ZalsanixTests
                      From r As DataRow In Leggi(Cs, "SELECT ISRC, ContributoSalaIncisione FROM OutputConsolidato ORDER BY ISRC").Rows
                      Select r("ISRC") & " " & CDbl(r("ContributoSalaIncisione")))
     End Sub
+
+    ' The artists' card: a new card filled and saved, then a track linked to it (what frmAggiungi hands back).
+    <Fact>
+    Public Sub SchedaArtista_SalvaLaNuovaSchedaEColleghaIlBrano()
+        Esegui(Cs, "DELETE FROM CO_Anagrafica WHERE Codice = 'Z902'",
+               "INSERT INTO CO_Anagrafica (Codice, Comune, Provincia, CAP) VALUES ('Z902', 'BORGO PROVA', 'RM', '00199')")
+        Esegui(Cs, "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400009', '2024-05-02', 'BRANO PROVA')")
+
+        Dim salvata As Boolean
+        Using f As New Zalsanix.frmMain()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Apri(f)
+                    f.CallAnaCantanti()
+                    Dim scheda As Zalsanix.frmAnaCantanti = CType(Modulo("VarGlob").GetField("fCantanti").GetValue(Nothing), Zalsanix.frmAnaCantanti)
+                    scheda.AggiungiScheda()
+                    Campo(Of TextBox)(scheda, "txtCodiceFiscale").Text = "RSSMRA80A01H501U"
+                    Campo(Of TextBox)(scheda, "txtCognome").Text = "ROSSI"
+                    Campo(Of TextBox)(scheda, "txtNome").Text = "MARIO"
+                    Campo(Of TextBox)(scheda, "txtSesso").Text = "M"
+                    Campo(Of C1.Win.C1Input.C1DateEdit)(scheda, "txtData").Value = New Date(1980, 1, 1)
+                    Campo(Of FeniceUC.ucListaComuni)(scheda, "UcComuneNasc").ImpostaComune("Z902")
+                    Console.WriteLine("DBG vis=" & scheda.Visible & " items=" & Campo(Of ComboBox)(scheda, "cmbComuni").Items.Count & " data=[" & Campo(Of C1.Win.C1Input.C1DateEdit)(scheda, "txtData").Text & "] comune=[" & Campo(Of FeniceUC.ucListaComuni)(scheda, "UcComuneNasc").CodiceComune & "] cf=[" & Campo(Of TextBox)(scheda, "txtCodiceFiscale").Text & "] cog=[" & Campo(Of TextBox)(scheda, "txtCognome").Text & "]")
+                    salvata = scheda.Salva()
+                    scheda.AggiungiBrano("ITABC2400009")
+                    scheda.Close()
+                End Sub)
+
+            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
+        End Using
+        Assert.True(salvata)
+        Dim artista = Leggi(Cs, "SELECT Cogd, Nomd, Sesso, Cona, dNascita FROM Cantanti WHERE CoFi = 'RSSMRA80A01H501U'")
+        Assert.Equal({"ROSSI", "MARIO", "M", "Z902", "1980-01-01"},
+                     {artista.Rows(0)("Cogd"), artista.Rows(0)("Nomd"), artista.Rows(0)("Sesso"), artista.Rows(0)("Cona"), CDate(artista.Rows(0)("dNascita")).ToString("yyyy-MM-dd")})
+        Assert.Equal(1, Leggi(Cs, "SELECT * FROM BraniCantanti WHERE CoFi = 'RSSMRA80A01H501U' AND ISRC = 'ITABC2400009'").Rows.Count)
+    End Sub
+
+    ' frmMain shown as after its Load, without what the Load does before it (single instance, splash, update
+    ' check): the general selector is loaded.
+    Private Shared Sub Apri(ByVal f As Zalsanix.frmMain)
+        Modulo("VarGlob").GetField("fMain").SetValue(Nothing, f)
+        GetType(Form).GetEvent("Load").RemoveEventHandler(f, [Delegate].CreateDelegate(GetType(EventHandler), f, "Form1_Load"))
+        f.GetType().GetProperty("CSelettore", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f).Init()
+        f.Show()
+    End Sub
+
+    ' A control of a form by name.
+    Private Shared Function Campo(Of T As Control)(ByVal f As Control, ByVal nome As String) As T
+        Return CType(f.Controls.Find(nome, True)(0), T)
+    End Function
 
     ' A record of the sales file: 12 characters of album code, the date, a blank, the period yymm, two blanks,
     ' 13 characters of quantity and a blank (41 in all).

@@ -153,4 +153,69 @@ Public Class ElnoRenTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub cntF24_ScriveIlFileCBIDeiFogliDelPeriodo()
+        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags, PiCf) VALUES (851, 'F24 SRL', '09876543210')")
+        Esegui(csLav, "INSERT INTO F_F24Gen (CodErogante, PERI, SIA, Veic, CoUf, CoAt, TotA, TotB, SalA, Sald, Azco, Azca, DaVe, Casf) VALUES (851, '20260301', 'AB123', 'CBI01', 'T9A', '12', 1250.4, 0, 1250.4, 1250.4, '03069', '01600', '16/03/2026', 0)")
+        Esegui(csLav, "INSERT INTO F_F24Erario (CodErogante, PERI, Nuri, CoTr, Rate, Anno, ImDe, ImCr) VALUES (851, '20260301', 1, '1001', '0002', '02/2026', 1250.4, 0)")
+        Dim cartella As String = Path.Combine(Path.GetTempPath(), "f24-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(cartella)
+        Dim ctl As New cntF24
+        Using f As Form = SuForm(ctl)
+            Dim cs As New SqlConnectionStringBuilder(csLav)
+            ctl.Server = cs.DataSource
+            ctl.Database = cs.InitialCatalog
+            ctl.UserID = cs.UserID
+            ctl.PWD = cs.Password
+
+            ctl.SupportoTelematicoF24CBI("851", cartella, "202603")
+
+            ' the records where the 020 importer (F24ImportCBI) reads them
+            Dim righe As String() = File.ReadAllLines(Path.Combine(cartella, "F24CBI_851_202603.txt"))
+            Assert.All(righe, Sub(r) Assert.Equal(120, r.Length))
+            Assert.Equal({"F4", "10", "20", "40", "40", "50", "EF"}, righe.Select(Function(r) r.Substring(1, 2)).ToArray())
+            Assert.Equal("AB123", righe(0).Substring(3, 5))
+            Assert.Equal("09876543210", righe(1).Substring(10, 16).Trim())
+            Dim erario As String = righe(3)
+            Assert.Equal("01", erario.Substring(10, 2))
+            Assert.Equal("1001", erario.Substring(14, 4))
+            Assert.Equal("02/2026", erario.Substring(20, 2) & "/" & erario.Substring(22, 4))
+            Assert.Equal(1250.4, CDbl(erario.Substring(26, 15)) / 100)
+            Assert.Equal("20260316", righe(5).Substring(70, 8))
+        End Using
+        Directory.Delete(cartella, True)
+    End Sub
+
+    <Fact>
+    Public Sub cntF24_ScriveIlFileEntratelDeiFogliDelPeriodo()
+        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags, PiCf) VALUES (852, 'F24 TEL SRL', '01122334455')")
+        Esegui(csLav, "INSERT INTO F_F24Gen (CodErogante, PERI, CoUf, TotC, TotD, SalC) VALUES (852, '20260301', 'T9A', 300, 0, 300)")
+        Esegui(csLav, "INSERT INTO F_F24INPS (CodErogante, PERI, Nuri, CoSe, CaCo, Main, Peda, Peal, ImDe, ImCr) VALUES (852, '20260301', 1, '5100', 'DM10', '1234567890', '02/2026', '02/2026', 300, 0)")
+        Dim cartella As String = Path.Combine(Path.GetTempPath(), "f24-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(cartella)
+        Dim ctl As New cntF24
+        Using f As Form = SuForm(ctl)
+            Dim cs As New SqlConnectionStringBuilder(csLav)
+            ctl.Server = cs.DataSource
+            ctl.Database = cs.InitialCatalog
+            ctl.UserID = cs.UserID
+            ctl.PWD = cs.Password
+
+            ctl.SupportoTelematicoF24E("852", cartella, "202603")
+
+            ' the records where the 020 importer (F24ImportTelematico) reads them
+            Dim righe As String() = File.ReadAllLines(Path.Combine(cartella, "F24TEL_852_202603.txt"))
+            Assert.All(righe, Sub(r) Assert.Equal(1898, r.Length))
+            Assert.Equal({"A", "M", "V", "Z"}, righe.Select(Function(r) r.Substring(0, 1)).ToArray())
+            Assert.Equal("F24A0", righe(0).Substring(15, 5))
+            Assert.Equal("01122334455", righe(1).Substring(1, 16).Trim())
+            Dim v As String = righe(2)
+            Assert.Equal("5100DM101234567890", v.Substring(498, 4) & v.Substring(502, 4) & v.Substring(506, 17).Trim())
+            Assert.Equal("0000", v.Substring(498 + 67, 4))
+            Assert.Equal(300.0, CDbl(v.Substring(535, 15)) / 100)
+            Assert.Equal("P", v.Substring(796, 1))
+        End Using
+        Directory.Delete(cartella, True)
+    End Sub
+
 End Class

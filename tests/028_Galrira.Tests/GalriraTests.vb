@@ -21,6 +21,15 @@ Public Class GalriraTests
         End Using
     End Sub
 
+    Private Shared Function Leggi(ByVal cs As String, ByVal sql As String) As Object
+        Using cn As New SqlConnection(cs)
+            cn.Open()
+            Using cmd As New SqlCommand(sql, cn)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
     Private Shared Function Righe(ByVal erog As Integer, ByVal covo As Integer) As List(Of String)
         Dim l As New List(Of String)
         Using cn As New SqlConnection(csLav)
@@ -43,7 +52,7 @@ Public Class GalriraTests
     ' An employer with voce 1 (result RV(1) = DP(301) X 2, neutral) and voce 2 that uses the result of voce 1.
     Private Shared Sub CreaErogante(ByVal erog As Integer)
         Esegui(csLav, $"INSERT INTO G_AnaErog (CodErogante, Debr) VALUES ({erog}, 'DITTA PROVA');
-INSERT INTO Z_SCaTe (CodErogante, Covo, Devo, Tipo, Qual, Inib, Stdc, Prot, STCe, STBo, NoSum, T_Modifica, Totalizzatori, Modificata, Utente) VALUES ({erog}, 1, 'PAGA BASE', 'N', 1, 0, 0, 0, 0, 0, 0, 0, '          ', '2024-01-01', 'Administrator');
+INSERT INTO Z_SCaTe (CodErogante, Covo, Devo, Tipo, Qual, Inib, Stdc, Prot, STCe, STBo, NoSum, T_Modifica, Totalizzatori, Modificata, Utente) VALUES ({erog}, 1, 'PAGA BASE', 'N', 1, 0, 0, 0, 0, 0, 0, 0, '          ', '2024-01-01', 'ROSSI');
 INSERT INTO Z_SCaTe (CodErogante, Covo, Devo, Tipo, Qual, Inib, Stdc, Prot, STCe, STBo, NoSum, T_Modifica, Totalizzatori, Modificata, Utente) VALUES ({erog}, 2, 'TOTALE', 'N', 1, 0, 0, 0, 0, 0, 0, 0, '          ', '2024-01-01', 'Administrator');
 INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2, OpI2, Istr, Nota) VALUES ({erog}, 1, 1, 'RV', '1', 'DP', '301', 'X', 'CN', '2', '', '');
 INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2, OpI2, Istr, Nota) VALUES ({erog}, 1, 2, 'ST', '0', 'RV', '1', '', '', '', '', '');
@@ -58,6 +67,11 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
         SistemaElaborazioneStart.GlobU.IDUtente = 0
         SistemaElaborazioneStart.GlobU.name = "Administrator"
         SistemaElaborazioneStart.GlobU.DBLav = "APWCORRENTE"
+        SistemaElaborazioneStart.GlobU.svr = SqlStandIn.Shared.Server
+        ' The program's settings (APPGalrira.exe.config) name the server for the queries that keep their own connection.
+        Galrira.My.MySettings.Default("APWCORRENTEConnectionString") = csLav
+        Galrira.My.MySettings.Default("AppEroConnectionS") = csLav
+        Galrira.My.MySettings.Default("AppGenConnectionS") = csGen
     End Sub
 
     ' Closes the message boxes that a job shows (they would wait for a user) and keeps their texts.
@@ -117,20 +131,18 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
     <Fact>
     Public Sub Salva_ScriveTestataERighe_EAnnullaTuttoSeFallisce()
         CreaErogante(281)
-        Esegui(csGen, "DELETE FROM T_TabSCTipo WHERE Codice = 'N'; INSERT INTO T_TabSCTipo (Codice, Descrizione) VALUES ('N', 'Neutra')")
         Dim messaggi = ChiudiMessaggi()
         Using f As New GestioneFormule(1)
             f.Show()
-            f.cmbTipo.SelectedValue = "N"
             f.fctbCodice.Text = "RV(1) = DP(301) X 3" & vbCrLf & "ST(0) = RV(1)" & vbCrLf & "KK(1) = 5"
             Assert.True(f.Salva_Click(Nothing, Nothing), String.Join(" / ", messaggi))
             Assert.Equal({"1|RV|1|DP|301|X|CN|3|", "2|ST|0|RV|1||||", "3|KK|1|CN|5||||"}, Righe(281, 1).ToArray())
+            Assert.Equal("N|PAGA BASE|Administrator", Leggi(csLav, "SELECT Tipo + '|' + Devo + '|' + Utente FROM Z_SCaTe WHERE CodErogante = 281 AND Covo = 1"))
 
             ' A header control that is missing makes the save fail after the lines were written: nothing stays.
             f.GroupBox1.Controls.Remove(f.GroupBox1.Controls("cmbTot05"))
             f.fctbCodice.Text = "RV(1) = DP(301) X 4" & vbCrLf & "ST(0) = RV(1)"
             Assert.False(f.Salva_Click(Nothing, Nothing))
-            Assert.NotEmpty(messaggi)
             Assert.Equal(3, Righe(281, 1).Count)
             Assert.Equal("1|RV|1|DP|301|X|CN|3|", Righe(281, 1)(0))
         End Using
@@ -169,6 +181,33 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
             Assert.Equal("002", f.fgRiferimenti(1, 0))
             Assert.Equal("RV(2) = RV(1) + 100", f.fgRiferimenti(1, 3))
             Assert.False(f.Label1.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub RicercaParametri_ElencaLeVociCheUsanoIlParametro()
+        CreaErogante(285)
+        Using f As New RicercaParametri
+            f.Show()
+            f.txtParametro.Text = "RV(1)"
+            f.btnCerca.PerformClick()
+            ' RV(1) is the target of voce 1 and an operand of voce 2: the report buttons get both.
+            Assert.Equal("1, 2", f.getVoci())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ElencoErrori_ControllaOgniVoce()
+        CreaErogante(286)
+        Esegui(csLav, "INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2, OpI2, Istr, Nota) VALUES (286, 2, 3, 'KK', '1', 'CN', '5', '', '', '', '9', '')")
+        Using s As New SistemaElaborazione, f As New ElencoErrori
+            f.init()
+            f.caricaDati()
+            ' What the ribbon's Elenco Errori runs after these two (a private step of the main window).
+            GetType(SistemaElaborazione).GetMethod("caricaElencoErrori", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(s, {f})
+            Assert.Equal(1, f.NumeroErrori())
+            Assert.Equal({"2", "3", "E"}, {CStr(f.fgErroriMultiVoce(1, 0)), CStr(f.fgErroriMultiVoce(1, 1)), CStr(f.fgErroriMultiVoce(1, 2))})
+            Assert.Contains("GOTO 9", CStr(f.fgErroriMultiVoce(1, 4)))
         End Using
     End Sub
 

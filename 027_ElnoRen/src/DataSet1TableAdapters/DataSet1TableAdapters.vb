@@ -28,7 +28,9 @@ Namespace DataSet1TableAdapters
         Inherits TableAdapterBase
 
         Public Function FillAlfabetico(ByVal dataTable As DataSet1.G_AnaErogAlfaDataTable) As Integer
-            Return Riempi(dataTable, "SELECT ISNULL(Debr, '') AS Debr, CodErogante FROM G_AnaErog ORDER BY Debr, CodErogante")
+            ' "name - 007": IoSelErog takes the code from the last three characters
+            Return Riempi(dataTable, "SELECT ISNULL(Debr, '') + ' - ' + REPLICATE('0', 3 - LEN(CAST(CodErogante AS nvarchar))) + CAST(CodErogante AS nvarchar) AS Debr, CodErogante" &
+                " FROM G_AnaErog ORDER BY Debr, CodErogante")
         End Function
     End Class
 

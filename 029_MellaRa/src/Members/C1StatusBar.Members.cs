@@ -1,5 +1,6 @@
 // Members of the part's own classes that its files use but that are defined nowhere: declared from their uses.
 using System;
+using C1.Win.C1SuperTooltip;
 using System.Drawing;
 using System.Windows.Forms;
 using C1.Framework;
@@ -9,8 +10,26 @@ namespace C1.Win.MellaRa
 {
 	partial class C1StatusBar
 	{
+		private C1SuperTooltipBase _innerTooltip;
+
+		/// <summary>The status bar's own tooltip component (used while no other is set).</summary>
+		internal C1SuperTooltipBase InnerTooltip
+		{
+			get { return _innerTooltip ?? (_innerTooltip = new C1SuperTooltipBase()); }
+		}
+
+		/// <summary>The accessible object of the status bar.</summary>
+		internal class C1StatusBarAccessibleObject : ControlAccessibleObject
+		{
+			internal C1StatusBarAccessibleObject(C1StatusBar owner) : base(owner) { }
+
+			public override AccessibleRole Role
+			{
+				get { return AccessibleRole.StatusBar; }
+			}
+		}
+
 		internal bool ShowToolTips;
-		internal C1.Win.C1SuperTooltip.C1SuperTooltipBase InnerTooltip;
 		internal C1.Win.C1SuperTooltip.C1SuperTooltipBase SuperTooltip;
 		internal C1.Win.C1SuperTooltip.C1SuperTooltipBase EffectiveTooltip;
 		internal C1.Framework.Element HitTest(System.Drawing.Point point) { return default(C1.Framework.Element); }
@@ -34,7 +53,7 @@ namespace C1.Win.MellaRa
 		private RibbonThemeSet _stylesImpl; RibbonThemeSet RibbonHost.Styles { get { return _stylesImpl; } }
 		void RibbonHost.PerformLayout(bool a0) { }
 		void RibbonHost.PerformLayout(bool a0, bool a1) { }
-		private object _themeImpl; object RibbonHost.Theme { get { return _themeImpl; } }
+		RibbonThemeSet RibbonHost.Theme { get { return ((RibbonHost)this).ThemeSet; } }
 		void RibbonHost.cz(bool a0, bool a1) { }
 		void RibbonHost.cz(bool a0) { }
 		private RibbonThemeSet _dpImpl; RibbonThemeSet RibbonHost.dp { get { return _dpImpl; } }
@@ -58,7 +77,7 @@ namespace C1.Win.MellaRa
 		private bool _usesCustomStyleImpl; bool RibbonHost.UsesCustomStyle { get { return _usesCustomStyleImpl; } }
 		private bool _isStylerBasedImpl; bool RibbonHost.IsStylerBased { get { return _isStylerBasedImpl; } }
 		private System.Windows.Forms.Control _dyImpl; System.Windows.Forms.Control RibbonHost.dy { get { return _dyImpl; } set { _dyImpl = value; } }
-		private object _scrollBarButtonImpl; object RibbonHost.ScrollBarButton { get { return _scrollBarButtonImpl; } }
+		RibbonThemeSet RibbonHost.ScrollBarButton { get { return ((RibbonHost)this).ThemeSet; } }
 		private bool _useSharedDesignImpl; bool RibbonHost.UseSharedDesign { get { return _useSharedDesignImpl; } }
 		private C1.Win.MellaRa.RibbonStyler _sharedStylesImpl; C1.Win.MellaRa.RibbonStyler RibbonHost.SharedStyles { get { return _sharedStylesImpl; } }
 		private bool _diImpl; bool RibbonHost.di { get { return _diImpl; } }
@@ -85,7 +104,7 @@ namespace C1.Win.MellaRa
 		void RibbonHost.RaiseTabGroupEvent(C1.Win.MellaRa.RibbonContextualTabGroup a0, C1.Win.MellaRa.RibbonEventType type) { }
 		private bool _isDesignTimeImpl; bool RibbonHost.IsDesignTime { get { return _isDesignTimeImpl; } }
 		void RibbonHost.RaiseItemDeserializedEvent(C1.Win.MellaRa.ItemDeserializedEventArgs a0) { }
-		void RibbonHost.RaiseDeserializedEvent(C1.Win.MellaRa.GroupDeserializedEventArgs a0) { }
+		void RibbonHost.RaiseDeserializedEvent(System.EventArgs e) { }
 		void RibbonHost.OnItemDeserialized(C1.Win.MellaRa.ItemDeserializedEventArgs a0) { OnItemDeserialized(a0); }
 		private bool _isInitialLoadingImpl; bool RibbonHost.IsInitialLoading { get { return _isInitialLoadingImpl; } }
 		private bool _inDesignModeImpl; bool RibbonHost.InDesignMode { get { return _inDesignModeImpl; } }
@@ -103,8 +122,15 @@ namespace C1.Win.MellaRa
 		private C1.Win.MellaRa.RibbonStyler _defaultFontImpl; C1.Win.MellaRa.RibbonStyler RibbonHost.DefaultFont { get { return _defaultFontImpl; } }
 		void RibbonHost.UpdateLayoutDirection() { }
 		private C1.Win.MellaRa.RibbonStyle _currentRibbonStyleImpl; C1.Win.MellaRa.RibbonStyle RibbonHost.CurrentRibbonStyle { get { return _currentRibbonStyleImpl; } }
-		private object _hostImpl; object IRibbonElement.Host { get { return _hostImpl; } }
+		RibbonHost IRibbonElement.Host { get { return this; } }
 		private C1.Win.MellaRa.MellaRa _ribbonImpl; C1.Win.MellaRa.MellaRa IRibbonElement.Ribbon { get { return _ribbonImpl; } }
 		private RibbonHost _ribbonHostImpl; RibbonHost IRibbonElement.RibbonHost { get { return _ribbonHostImpl; } }
+	}
+}
+
+namespace C1.Win.MellaRa
+{
+	partial class C1StatusBar
+	{
 	}
 }

@@ -7,7 +7,9 @@ using C1.Win.MellaRa;
 
 partial class ContextualTabGroupElement
 {
+	/// <summary>The tab colour of the group (same as TabColor).</summary>
+	internal RibbonTabColor Color { get { return TabColor; } }
 	internal System.Drawing.Rectangle GetBounds(object a0) { return default(System.Drawing.Rectangle); }
 	internal C1.Win.MellaRa.RibbonTabColor m;
-	internal C1.Win.MellaRa.RibbonTabColor Color;
+	
 }

@@ -26,3 +26,9 @@ partial class DropDownElementBase
 {
 	System.Drawing.Point AccessibleChild.GetCenteredLocation(System.Drawing.Size size, System.Drawing.Rectangle targetBounds) { return default(System.Drawing.Point); }
 }
+
+partial class DropDownElementBase
+{
+	internal bool IsResizable;
+	internal bool IsResizeLocked;
+}

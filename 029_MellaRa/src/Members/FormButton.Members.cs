@@ -10,6 +10,8 @@ namespace C1.Win.MellaRa
 	partial class FormButton
 	{
 		internal bool j;
+		/// <summary>A form button counts as present when it is shown (j).</summary>
+		public static implicit operator bool(FormButton button) { return button != null && button.j; }
 		internal bool k;
 	}
 }

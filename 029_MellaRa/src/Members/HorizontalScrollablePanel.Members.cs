@@ -8,8 +8,8 @@ using C1.Win.MellaRa;
 partial class HorizontalScrollablePanel
 {
 	internal System.Drawing.Point ScrollPosition;
-	internal C1.Framework.Element ButtonPrevious;
-	internal C1.Framework.Element ButtonNext;
+	
+	
 	internal int ButtonSize;
 	internal bool ForceScrollButtons;
 	internal int ScrollStep;

@@ -7,7 +7,7 @@ using C1.Win.MellaRa;
 
 partial interface IRibbonElement
 {
-	object Host { get; }
+	RibbonHost Host { get; }
 	MellaRa Ribbon { get; }
 	RibbonHost RibbonHost { get; }
 }

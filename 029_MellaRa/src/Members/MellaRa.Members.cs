@@ -9,19 +9,11 @@ namespace C1.Win.MellaRa
 {
 	partial class MellaRa
 	{
-		internal RibbonApplicationMenu ApplicationMenu;
-		internal RibbonTopToolBar TopToolBar;
-		internal RibbonConfigToolBar ConfigToolBar;
-		internal RibbonTabStrip TabRowAccess;
-		internal RibbonBottomToolBar BottomToolBar;
-		internal C1.Win.MellaRa.RibbonQat Qat;
 		internal bool IsFormExpanded;
 		internal bool IsInHostForm;
 		internal bool IsStyleChanged;
 		internal void RequestRefresh(bool a0, bool a1) { }
-		internal RibbonLayout RootElementLazy;
 		internal IRibbonPart HostForm;
-		internal C1.Win.MellaRa.VisualStyle VisualStyle;
 		internal void InvalidateVisual(bool a0) { }
 		internal bool IsRightToLeftLayout;
 		internal bool HideTabHeaderRow;
@@ -36,7 +28,6 @@ namespace C1.Win.MellaRa
 		internal System.Drawing.Image GetScaledWatermark(object a0) { return default(System.Drawing.Image); }
 		internal C1.Win.MellaRa.RibbonStyle RibbonStyle;
 		internal bool HasVisibleTabs;
-		internal C1.Win.MellaRa.RibbonTab SelectedTab;
 		internal bool HasRootElement() { return default(bool); }
 		internal bool HasVisibleItems;
 		internal int HostFormOffset;
@@ -53,8 +44,7 @@ namespace C1.Win.MellaRa
 		internal System.Collections.Generic.IEnumerable<C1.Win.MellaRa.RibbonItem> ContextMenuItems;
 		internal void RaiseContextMenuCollapse() { }
 		internal bool Minimized;
-		internal RibbonRowPanel TabHeaderAreaAccess;
-		internal System.Collections.Generic.IEnumerable<C1.Win.MellaRa.RibbonContextualTabGroup> ContextualTabGroups;
+		
 		internal bool IsTopToolBarHidden;
 		internal bool IsInvalidateSuppressed;
 		internal int CaptionHeight2;
@@ -63,8 +53,7 @@ namespace C1.Win.MellaRa
 		internal void CloseAllPopups() { }
 		internal void SaveLastTabIndex() { }
 		internal bool IsActivated;
-		internal void RaiseSelectedTabChanged() { }
-		internal System.Collections.Generic.IEnumerable<C1.Win.MellaRa.RibbonTab> Tabs;
+		
 		internal bool ChildCaptionInSquareBrackets;
 		internal bool IsLoadingXml;
 		internal void UpdateAppMenuVisibility() { }
@@ -145,7 +134,7 @@ namespace C1.Win.MellaRa
 		private RibbonThemeSet _stylesImpl; RibbonThemeSet RibbonHost.Styles { get { return _stylesImpl; } }
 		void RibbonHost.PerformLayout(bool a0) { }
 		void RibbonHost.PerformLayout(bool a0, bool a1) { }
-		private object _themeImpl; object RibbonHost.Theme { get { return _themeImpl; } }
+		RibbonThemeSet RibbonHost.Theme { get { return ((RibbonHost)this).ThemeSet; } }
 		void RibbonHost.cz(bool a0, bool a1) { }
 		void RibbonHost.cz(bool a0) { }
 		private RibbonThemeSet _dpImpl; RibbonThemeSet RibbonHost.dp { get { return _dpImpl; } }
@@ -170,7 +159,7 @@ namespace C1.Win.MellaRa
 		private bool _usesCustomStyleImpl; bool RibbonHost.UsesCustomStyle { get { return _usesCustomStyleImpl; } }
 		private bool _isStylerBasedImpl; bool RibbonHost.IsStylerBased { get { return _isStylerBasedImpl; } }
 		private System.Windows.Forms.Control _dyImpl; System.Windows.Forms.Control RibbonHost.dy { get { return _dyImpl; } set { _dyImpl = value; } }
-		private object _scrollBarButtonImpl; object RibbonHost.ScrollBarButton { get { return _scrollBarButtonImpl; } }
+		RibbonThemeSet RibbonHost.ScrollBarButton { get { return ((RibbonHost)this).ThemeSet; } }
 		private bool _useSharedDesignImpl; bool RibbonHost.UseSharedDesign { get { return _useSharedDesignImpl; } }
 		private C1.Win.MellaRa.RibbonStyler _sharedStylesImpl; C1.Win.MellaRa.RibbonStyler RibbonHost.SharedStyles { get { return _sharedStylesImpl; } }
 		private bool _diImpl; bool RibbonHost.di { get { return _diImpl; } }
@@ -197,7 +186,7 @@ namespace C1.Win.MellaRa
 		void RibbonHost.RaiseTabGroupEvent(C1.Win.MellaRa.RibbonContextualTabGroup a0, C1.Win.MellaRa.RibbonEventType type) { }
 		private bool _isDesignTimeImpl; bool RibbonHost.IsDesignTime { get { return _isDesignTimeImpl; } }
 		void RibbonHost.RaiseItemDeserializedEvent(C1.Win.MellaRa.ItemDeserializedEventArgs a0) { }
-		void RibbonHost.RaiseDeserializedEvent(C1.Win.MellaRa.GroupDeserializedEventArgs a0) { }
+		void RibbonHost.RaiseDeserializedEvent(System.EventArgs e) { }
 		void RibbonHost.OnItemDeserialized(C1.Win.MellaRa.ItemDeserializedEventArgs a0) { }
 		private bool _isInitialLoadingImpl; bool RibbonHost.IsInitialLoading { get { return _isInitialLoadingImpl; } }
 		private bool _inDesignModeImpl; bool RibbonHost.InDesignMode { get { return _inDesignModeImpl; } }
@@ -236,7 +225,7 @@ namespace C1.Win.MellaRa
 		private bool _isVisibleImpl; bool IRibbonElement.IsVisible { get { return _isVisibleImpl; } }
 		private string _captionImpl; string IRibbonElement.Caption { get { return _captionImpl; } }
 		private string _tooltipImpl; string IRibbonElement.Tooltip { get { return _tooltipImpl; } }
-		private object _hostImpl; object IRibbonElement.Host { get { return _hostImpl; } }
+		RibbonHost IRibbonElement.Host { get { return this; } }
 		private C1.Win.MellaRa.MellaRa _ribbonImpl; C1.Win.MellaRa.MellaRa IRibbonElement.Ribbon { get { return _ribbonImpl; } }
 		private RibbonHost _ribbonHostImpl; RibbonHost IRibbonElement.RibbonHost { get { return _ribbonHostImpl; } }
 		public void ThemeChanged(object newTheme) { }
@@ -257,11 +246,18 @@ namespace C1.Win.MellaRa
 		private int _captionHeightImpl; int C1.Win.MellaRa.IRibbonFormHost.CaptionHeight { get { return _captionHeightImpl; } }
 		void C1.Win.MellaRa.IRibbonFormHost.SetSize(int a0, int height) { }
 		void C1.Win.MellaRa.IRibbonFormHost.SetCaption(string titleText) { }
-		private object _buttonBoundsImpl; object C1.Win.MellaRa.IRibbonFormHost.ButtonBounds { get { return _buttonBoundsImpl; } }
+		Rectangle C1.Win.MellaRa.IRibbonFormHost.ButtonBounds { get { return Rectangle.Empty; } }
 		bool C1.Win.MellaRa.IRibbonFormHost.IsPointInside(int cx, int cy) { return default(bool); }
 		void C1.Win.MellaRa.IRibbonFormHost.SetStatusText(string childText) { }
 		void C1.Win.MellaRa.IRibbonFormHost.SetBackgroundImage(System.Drawing.Image a0) { }
 		private bool _isMinimizedImpl; bool C1.Win.MellaRa.IRibbonFormHost.IsMinimized { get { return _isMinimizedImpl; } }
 		void C1.Win.MellaRa.IRibbonFormHost.ApplyRibbonStyle(C1.Win.MellaRa.RibbonStyle rs) { }
+	}
+}
+
+namespace C1.Win.MellaRa
+{
+	partial class MellaRa
+	{
 	}
 }

@@ -14,7 +14,7 @@ partial class MenuLabelElement
 	partial class LabelTextElement
 	{
 		internal System.Drawing.Size Measure(C1.Framework.Style style, System.Drawing.Graphics g, string text, int a3) { return default(System.Drawing.Size); }
-		internal void GetValue() { }
+		
 		internal int i;
 	}
 }

@@ -13,7 +13,7 @@ partial interface RibbonHost
 	RibbonThemeSet Styles { get; }
 	void PerformLayout(bool a0);
 	void PerformLayout(bool a0, bool a1);
-	object Theme { get; }
+	RibbonThemeSet Theme { get; }
 	void cz(bool a0, bool a1);
 	void cz(bool a0);
 	RibbonThemeSet dp { get; }
@@ -67,7 +67,7 @@ partial interface RibbonHost
 	void RaiseTabGroupEvent(C1.Win.MellaRa.RibbonContextualTabGroup a0, C1.Win.MellaRa.RibbonEventType type);
 	bool IsDesignTime { get; }
 	void RaiseItemDeserializedEvent(C1.Win.MellaRa.ItemDeserializedEventArgs a0);
-	void RaiseDeserializedEvent(C1.Win.MellaRa.GroupDeserializedEventArgs a0);
+	void RaiseDeserializedEvent(System.EventArgs e);
 	void OnItemDeserialized(C1.Win.MellaRa.ItemDeserializedEventArgs a0);
 	bool IsInitialLoading { get; }
 	bool InDesignMode { get; }

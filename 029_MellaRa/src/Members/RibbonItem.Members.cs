@@ -16,7 +16,7 @@ namespace C1.Win.MellaRa
 {
 	partial class RibbonItem
 	{
-		private object _hostImpl; object IRibbonElement.Host { get { return _hostImpl; } }
+		RibbonHost IRibbonElement.Host { get { return ((IRibbonElement)this).Renderer; } }
 		private RibbonHost _ribbonHostImpl; RibbonHost IRibbonElement.RibbonHost { get { return _ribbonHostImpl; } }
 	}
 }

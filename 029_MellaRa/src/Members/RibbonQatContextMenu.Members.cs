@@ -20,5 +20,8 @@ partial class RibbonQatContextMenu
 
 partial class RibbonQatContextMenu
 {
-	internal void Show(C1.Win.MellaRa.MellaRa a0, bool a1, bool a2, System.Drawing.Point a3, C1.Win.MellaRa.MellaRa a4) { }
+	/// <summary>Shows the quick access tool bar menu of the ribbon at a screen point.</summary>
+		internal void Show(C1.Win.MellaRa.MellaRa ribbon, bool isContextMenu, bool collapsed, System.Drawing.Point location, Control control) { ShowContextMenu(control, location, collapsed); }
+		/// <summary>Shows the context menu of an item at a screen point.</summary>
+		internal void ShowContextMenu(IRibbonElement item, bool isContextMenu, bool collapsed, System.Drawing.Point location, Control control) { ShowContextMenu(control, location, collapsed); }
 }

@@ -10,8 +10,8 @@ namespace C1.Win.MellaRa
 	partial class RibbonTextBox2
 	{
 		internal System.Drawing.Size Measure(C1.Framework.Style style, System.Drawing.Graphics g, string sIZING_TEXT, int a3) { return default(System.Drawing.Size); }
-		internal int GetForeColor(bool a0) { return default(int); }
-		internal int GetBackColor() { return default(int); }
+		
+		
 		internal bool SettingFont;
 		internal System.Drawing.Font GetFont() { return default(System.Drawing.Font); }
 	}

@@ -1,22 +1,40 @@
-// Members of the part's own classes that its files use but that are defined nowhere: declared from their uses.
+// StyleBrushSet: the remaining members the part calls, declared from their uses. Every variant hands out
+// the brush of the set: a theme's brush where one was set, else the neutral default.
 using System;
+using System.Collections.Generic;
 using System.Drawing;
-using System.Windows.Forms;
 using C1.Framework;
-using C1.Win.MellaRa;
 
 namespace C1.Win.MellaRa
 {
 	partial class StyleBrushSet
 	{
-		internal C1.Framework.IBrushProvider GetStyleBrush(C1.Win.MellaRa.StyleBrush dropDownHotItem) { return default(C1.Framework.IBrushProvider); }
-		internal C1.Framework.IBrushProvider b(C1.Win.MellaRa.StyleBrush hot) { return default(C1.Framework.IBrushProvider); }
-		internal C1.Framework.IBrushProvider GetTile(C1.Win.MellaRa.StyleBrush hot) { return default(C1.Framework.IBrushProvider); }
-		internal C1.Framework.IBrushProvider CreateVariableStyleBrush(C1.Win.MellaRa.StyleBrush styleBrush, System.Drawing.Rectangle a1) { return default(C1.Framework.IBrushProvider); }
-		internal C1.Framework.IBrushProvider GetBrushInMixture(C1.Win.MellaRa.StyleBrush sbrush, System.Drawing.Rectangle a1) { return default(C1.Framework.IBrushProvider); }
-		internal C1.Framework.IBrushProvider Synchronize(C1.Win.MellaRa.StyleBrush pressed) { return default(C1.Framework.IBrushProvider); }
-		internal void SetBrush(C1.Win.MellaRa.StyleBrush brush, object a1) { }
-		internal C1.Framework.IBrushProvider CreateProvider(C1.Win.MellaRa.StyleBrush formPressedButton) { return default(C1.Framework.IBrushProvider); }
-		internal C1.Framework.IBrushProvider CreateBrushProvider(C1.Win.MellaRa.StyleBrush tabBackground2) { return default(C1.Framework.IBrushProvider); }
+		private readonly Dictionary<StyleBrush, BrushValue> _brushes = new Dictionary<StyleBrush, BrushValue>();
+
+		internal void SetBrush(StyleBrush brush, BrushValue value)
+		{
+			_brushes[brush] = value;
+		}
+
+		private IBrushProvider Provider(StyleBrush brush)
+		{
+			BrushValue v;
+			if (_brushes.TryGetValue(brush, out v) && v != null)
+			{
+				IBrushProvider p = v.CreateProvider();
+				if (p != null)
+					return p;
+			}
+			return new SolidBrushProvider(DefaultColor(brush));
+		}
+
+		internal IBrushProvider GetStyleBrush(StyleBrush brush) { return Provider(brush); }
+		internal IBrushProvider b(StyleBrush brush) { return Provider(brush); }
+		internal IBrushProvider GetTile(StyleBrush brush) { return Provider(brush); }
+		internal IBrushProvider CreateVariableStyleBrush(StyleBrush brush, Rectangle bounds) { return Provider(brush); }
+		internal IBrushProvider GetBrushInMixture(StyleBrush brush, Rectangle bounds) { return Provider(brush); }
+		internal IBrushProvider Synchronize(StyleBrush brush) { return Provider(brush); }
+		internal IBrushProvider CreateProvider(StyleBrush brush) { return Provider(brush); }
+		internal IBrushProvider CreateBrushProvider(StyleBrush brush) { return Provider(brush); }
 	}
 }

@@ -7,6 +7,8 @@ using C1.Win.MellaRa;
 
 partial class VerticalScrollStack
 {
+	/// <summary>The items of the stack (its column items).</summary>
+	internal ElementList Items { get { return ColumnItems; } }
 	internal C1.Framework.ScrollablePanel ContentPanel;
 	internal C1.Framework.Element ContentFrame;
 	internal int ContentHeight;
@@ -17,5 +19,4 @@ partial class VerticalScrollStack
 
 partial class VerticalScrollStack
 {
-	internal object Items;
 }

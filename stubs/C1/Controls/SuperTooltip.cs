@@ -19,6 +19,32 @@ namespace C1.Win.C1SuperTooltip
         public PopupEventArgs(Control control) { Control = control; }
         public Control Control { get; }
         public bool Cancel { get; set; }
+        /// <summary>Where the tooltip shows, in screen coordinates; a handler may move it.</summary>
+        public Point Location { get; set; }
+    }
+
+    /// <summary>A hyperlink in a super tooltip was clicked.</summary>
+    public class C1SuperLabelLinkClickedEventArgs : EventArgs
+    {
+        public C1SuperLabelLinkClickedEventArgs(string hRef) { HRef = hRef; }
+        public string HRef { get; }
+        public MouseButtons Button { get; set; }
+        public string Target { get; set; }
+    }
+
+    public delegate void C1SuperLabelLinkClickedEventHandler(object sender, C1SuperLabelLinkClickedEventArgs e);
+
+    /// <summary>An image of the tooltip, with the key that tooltip text names it by.</summary>
+    public class ImageEntry
+    {
+        public string Key { get; set; } = string.Empty;
+        public Image Image { get; set; }
+    }
+
+    /// <summary>The images of a tooltip.</summary>
+    public class ImageCollection : List<ImageEntry>
+    {
+        public Image this[string key] => Find(e => e.Key == key)?.Image;
     }
 
     /// <summary>The tooltip component: per-control text set with SetToolTip.</summary>
@@ -47,6 +73,9 @@ namespace C1.Win.C1SuperTooltip
         public void Hide(Control control) => tip.Hide(control);
 
         public event EventHandler<PopupEventArgs> Popup;
+        /// <summary>Occurs when a hyperlink in a tooltip is clicked.</summary>
+        public event C1SuperLabelLinkClickedEventHandler LinkClicked;
+        protected virtual void OnLinkClicked(C1SuperLabelLinkClickedEventArgs e) => LinkClicked?.Invoke(this, e);
         protected virtual void OnPopup(PopupEventArgs e) => Popup?.Invoke(this, e);
 
         internal static string ToPlainText(string html)
@@ -82,7 +111,12 @@ namespace C1.Win.C1SuperTooltip
         public double Opacity { get; set; } = 1;
         public int MaximumWidth { get; set; }
         public bool HitTestVisible { get; set; }
-        public ImageList Images { get; set; }
+        /// <summary>Images that tooltip text may name, by key.</summary>
+        public ImageCollection Images { get; } = new ImageCollection();
+        /// <summary>Sets the tooltip of a control for the ribbon's own elements (same as SetToolTip).</summary>
+        public void SetToolTipInt(Control control, string text) => SetToolTip(control, text);
+        /// <summary>True while the tooltip follows the mouse.</summary>
+        public bool TrackingMode { get; set; }
         public SuperTooltipIcon ToolTipIcon { get => (SuperTooltipIcon)tip.ToolTipIcon; set => tip.ToolTipIcon = (ToolTipIcon)Math.Min((int)value, 3); }
         public string ToolTipTitle { get => tip.ToolTipTitle; set => tip.ToolTipTitle = value; }
 

@@ -77,14 +77,4 @@ namespace C1.Framework.Accessibility
     }
 }
 
-namespace C1.Win.C1SuperTooltip
-{
-    /// <summary>A hyperlink in a super tooltip was clicked.</summary>
-    public partial class C1SuperLabelLinkClickedEventArgs : EventArgs
-    {
-        public C1SuperLabelLinkClickedEventArgs(string hRef) { HRef = hRef; }
-        public string HRef { get; }
-    }
 
-    public delegate void C1SuperLabelLinkClickedEventHandler(object sender, C1SuperLabelLinkClickedEventArgs e);
-}

@@ -19,7 +19,7 @@ namespace C1.Framework
     {
         private Style _style;
         private ElementList _children;
-        private Rectangle _bounds;
+        protected Rectangle _bounds;
         private Size _fixedSize;
         private bool _dirty = true;
         private ElementFlags _flags = ElementFlags.Visible | ElementFlags.IsEnabled;

@@ -9,7 +9,16 @@ using System.Windows.Forms;
 namespace C1.Framework
 {
     /// <summary>An element that shows a line of text.</summary>
-    public partial class TextElement : Element
+    /// <summary>An element that shows content (text) and may carry a mnemonic.</summary>
+    public class ContentElement : Element
+    {
+        public ContentElement() { }
+        public ContentElement(Style style) : base(style) { }
+        /// <summary>The content shown (the text, for text elements).</summary>
+        public virtual string GetValue() => null;
+    }
+
+    public partial class TextElement : ContentElement
     {
         private string _text;
         public TextElement() { }
@@ -46,6 +55,8 @@ namespace C1.Framework
         {
             RenderContent(RenderStyle, g, Text, content);
         }
+
+        public override string GetValue() => Text;
 
         /// <summary>Draws the given text in the content rectangle with the given style.</summary>
         public override void RenderContent(Style style, Graphics g, string text, Rectangle content)
@@ -102,6 +113,8 @@ namespace C1.Framework
             Children.Add(_text);
         }
         public ButtonElement(Style style) : this((string)null) { Style = style; }
+        /// <summary>A button with a style and child elements.</summary>
+        public ButtonElement(Style style, object[] children) : this(style) { if (children != null) foreach (var c in children) if (c is Element e) Children.Add(e); }
 
         public event EventHandler Click;
 
@@ -122,6 +135,17 @@ namespace C1.Framework
 
         /// <summary>Raises Click as if the button were pressed.</summary>
         public void PerformClick() => OnClick(EventArgs.Empty);
+
+        /// <summary>The image element of the button; created and added when asked and missing.</summary>
+        public ImageElement GetImageElement(bool create)
+        {
+            foreach (Element c in Children)
+                if (c is ImageElement ie) return ie;
+            if (!create) return null;
+            var img = new ImageElement();
+            Children.Insert(0, img);
+            return img;
+        }
     }
 
     /// <summary>A button that keeps raising Click while it is held down.</summary>

@@ -46,6 +46,8 @@ namespace C1.Framework
         public StackPanel() { }
         public StackPanel(Style style) : base(style) { }
         public StackPanel(Orientation orientation) { Orientation = orientation; }
+        /// <summary>A stack with a style, vertical when <paramref name="vertical"/> is true.</summary>
+        public StackPanel(Style style, bool vertical) : base(style) { Orientation = vertical ? Orientation.Vertical : Orientation.Horizontal; }
 
         public Orientation Orientation { get; set; } = Orientation.Horizontal;
 
@@ -245,14 +247,18 @@ namespace C1.Framework
     {
         private readonly GridPanel _grid;
         internal GridRowCollection(GridPanel grid) { _grid = grid; }
-        public new GridRow Add() { var r = new GridRow(); base.Add(r); _grid.Children.Add(r); return r; }
+        /// <summary>Adds a new row; returns its index.</summary>
+        public int Add() { var r = new GridRow(); base.Add(r); _grid.Children.Add(r); return Count - 1; }
+        /// <summary>The rows as a list (a copy).</summary>
+        public static explicit operator System.Collections.ArrayList(GridRowCollection c) => new System.Collections.ArrayList(c);
     }
 
     public class GridColumnCollection : List<GridColumn>
     {
-        /// <summary>Adds a new column and returns it.</summary>
-        public GridColumn Add() { var c = new GridColumn(); Add(c); return c; }
-        public new GridColumn Add() { var c = new GridColumn(); base.Add(c); return c; }
+        /// <summary>Adds a new column; returns its index.</summary>
+        public int Add() { var c = new GridColumn(); base.Add(c); return Count - 1; }
+        /// <summary>The columns as a list (a copy).</summary>
+        public static explicit operator System.Collections.ArrayList(GridColumnCollection c) => new System.Collections.ArrayList(c);
     }
 
     /// <summary>Places cell elements in rows and columns; a cell may span several.</summary>
@@ -369,6 +375,9 @@ namespace C1.Framework
         private Element _content;
         private Point _scroll;
 
+        public ScrollablePanel() { }
+        public ScrollablePanel(Style style) : base(style) { }
+
 
         public Element ContentElement
         {
@@ -387,6 +396,16 @@ namespace C1.Framework
                 if (_content != null) _content.Location = new Point(ContentBounds.X - _scroll.X, ContentBounds.Y - _scroll.Y);
                 Invalidate();
             }
+        }
+
+        /// <summary>Scrolls so that a rectangle of the content is visible.</summary>
+        public void ScrollIntoView(Rectangle r)
+        {
+            var view = Bounds;
+            var p = ScrollPosition;
+            if (r.Top < p.Y) p.Y = r.Top; else if (r.Bottom > p.Y + view.Height) p.Y = r.Bottom - view.Height;
+            if (r.Left < p.X) p.X = r.Left; else if (r.Right > p.X + view.Width) p.X = r.Right - view.Width;
+            ScrollPosition = p;
         }
 
         public void ScrollIntoView(Element e)

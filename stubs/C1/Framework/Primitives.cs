@@ -45,14 +45,14 @@ namespace C1.Framework
     }
 
     /// <summary>How content is placed along one axis of its box.</summary>
-    public enum Alignment { Near, Center, Far, Spread, Stretch = Spread }
+    public enum Alignment { Near, Center, Far, Spread, Stretch = Spread, Left = Near, Right = Far }
 
     /// <summary>Where an image sits relative to the text or box.</summary>
-    public enum ImageAlignment { Inside, Middle, LeftTop, LeftCenter, LeftBottom, CenterTop, CenterCenter, CenterBottom, RightTop, RightCenter, RightBottom, Left, Top, Right, Bottom }
+    public enum ImageAlignment { Inside, Middle, LeftTop, LeftCenter, LeftBottom, CenterTop, CenterCenter, CenterBottom, RightTop, RightCenter, RightBottom, Left, Top, Right, Bottom, FarTop = RightTop }
 
     /// <summary>Which dimension of a control follows its element content.</summary>
-    public enum AutoSizeElement { None, Width, Height, Both }
+    public enum AutoSizeElement { None, Width, Height, Both, Horizontal = Width, Vertical = Height }
 
     /// <summary>How an image is sized into its box.</summary>
-    public enum ImageScaling { None, Clip, Stretch, Scale, Tile, TileStretch, Hide }
+    public enum ImageScaling { None, Clip, Stretch, Scale, Tile, TileStretch, Hide, AlwaysResizeFill, FitBestFit, ResizeStretch, TileStretchHorizontal, TileStretchVertical }
 }

@@ -25,6 +25,7 @@ namespace C1.Util.Win
         {
             public int x, y;
             public POINT(int x, int y) { this.x = x; this.y = y; }
+            public POINT(Point p) : this(p.X, p.Y) { }
         }
 
         [StructLayout(LayoutKind.Sequential)]
@@ -75,7 +76,8 @@ namespace C1.Util.Win
         [StructLayout(LayoutKind.Sequential)]
         public partial struct TRACKMOUSEEVENT
         {
-            public int cbSize, dwFlags;
+            public int cbSize;
+            public uint dwFlags;
             public IntPtr hwndTrack;
             public int dwHoverTime;
         }

@@ -62,6 +62,9 @@ namespace C1.Util.Win
         }
 
         /// <summary>Delivers a message to the control's window procedure.</summary>
+        /// <summary>A message with a string parameter (cue banners and the like): nothing to do here.</summary>
+        public static IntPtr SendMessage(IntPtr hwnd, int msg, IntPtr wParam, string lParam) => IntPtr.Zero;
+
         public static IntPtr SendMessage(IntPtr hwnd, int msg, IntPtr wParam, IntPtr lParam)
         {
             var c = Control.FromHandle(hwnd);

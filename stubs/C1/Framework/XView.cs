@@ -65,6 +65,13 @@ namespace C1.Framework
             }
         }
 
+        /// <summary>Focuses the view and the given element (null: the view only).</summary>
+        public void Focus(Element element)
+        {
+            Focus();
+            FocusedElement = element;
+        }
+
         /// <summary>Lays the root element out (at its own size, or the client size when it has none fixed).</summary>
         public void PerformElementLayout()
         {

@@ -61,6 +61,15 @@ namespace C1.Framework
 			return s != null ? s.ForeColor : SystemColors.ControlText;
 		}
 
+		/// <summary>The font this element renders with.</summary>
+		public Font GetFont() { return GetFont(this); }
+
+		/// <summary>The text colour this element renders with, or the disabled colour.</summary>
+		public Color GetForeColor(bool enabled) { return GetForeColor(this, enabled); }
+
+		/// <summary>The background colour this element renders with.</summary>
+		public Color GetBackColor() { Style s = RenderStyle; return s != null && !s.BackColor.IsEmpty ? s.BackColor : SystemColors.Window; }
+
 		/// <summary>True when a window of this thread has the keyboard focus.</summary>
 		public static bool ThreadHasFocus(IntPtr handle)
 		{

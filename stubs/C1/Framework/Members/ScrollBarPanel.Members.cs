@@ -9,7 +9,7 @@ namespace C1.Framework
 	{
 		public System.Windows.Forms.ScrollBars ScrollBars { get; set; }
 		public C1.Framework.ScrollablePanel ScrollablePanel { get; set; }
-		public C1.Framework.FlowPanel ContentElement { get; set; }
+		
 		public bool ForceScrollBars { get; set; }
 		public C1.Framework.ScrollBarElement ScrollBarVertical { get; set; }
 	}

@@ -7,7 +7,5 @@ namespace C1.Framework
 {
 	partial class ScrollableStackPanel
 	{
-		public object ButtonPrevious { get; set; }
-		public object ButtonNext { get; set; }
 	}
 }

@@ -49,11 +49,12 @@ namespace C1.Util.Win
 {
 	static partial class Win32
 	{
-		public static bool SystemParametersInfo(int a0, int cbSize, ref C1.Util.Win.Win32.MINIMIZEDMETRICS mmetrics, int a3) { return default(bool); }
+		public static bool SystemParametersInfo(int action, int cbSize, ref C1.Util.Win.Win32.MINIMIZEDMETRICS mmetrics, int winIni) { return false; }
+		public static bool SystemParametersInfo(int action, int cbSize, ref C1.Util.Win.Win32.ANIMATIONINFO info, int winIni) { return false; }
 		public static int RtlGetVersion(ref C1.Util.Win.Win32.OSVERSIONINFOEX vi) { return default(int); }
 		public static System.IntPtr WindowFromPoint(C1.Util.Win.Win32.POINT a0) { return default(System.IntPtr); }
 		public static void GetWindowInfo(System.IntPtr handle, ref C1.Util.Win.Win32.WINDOWINFO info) { }
-		public static void DwmExtendFrameIntoClientArea(System.IntPtr handle, ref C1.Util.Win.Win32.MARGINS margins) { }
+		public static int DwmExtendFrameIntoClientArea(System.IntPtr handle, ref C1.Util.Win.Win32.MARGINS margins) { return -1; }
 		public static void DwmGetWindowAttribute(System.IntPtr handle, int a1, ref C1.Util.Win.Win32.RECT rc, int a3) { }
 		public static System.IntPtr CreateDIBSection(System.IntPtr hdc, ref C1.Util.Win.Win32.BITMAPINFO bitmapInfo, int a2, System.IntPtr zero, System.IntPtr zero4, int a5) { return default(System.IntPtr); }
 		public static void DrawThemeTextEx(System.IntPtr handle, System.IntPtr memoryHdc, int a2, int a3, string text, int a5, int drawFlags, ref C1.Util.Win.Win32.RECT textRect, ref C1.Util.Win.Win32.DTTOPTS dttopts) { }
@@ -70,13 +71,6 @@ namespace C1.Util.Win
 		partial struct WINDOWINFO
 		{
 			public static C1.Util.Win.Win32.WINDOWINFO CreateInitialized() { return new WINDOWINFO { cbSize = Marshal.SizeOf(typeof(WINDOWINFO)) }; }
-		}
-	}
-}
-namespace C1.Util.Win
-{
-	static partial class Win32
-	{
 		}
 	}
 }

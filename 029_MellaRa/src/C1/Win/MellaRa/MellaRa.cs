@@ -15,6 +15,190 @@ namespace C1.Win.MellaRa
 	public partial class MellaRa : XView, IRibbonHostView, RibbonHost, IRibbonElement, ISupportInitialize, IC1ThemeControl, IRibbonFormHost
 	{
 		private int _initCount;
+		private RibbonApplicationMenu _applicationMenu;
+		private RibbonTopToolBar _topToolBar;
+		private RibbonConfigToolBar _configToolBar;
+		private RibbonBottomToolBar _bottomToolBar;
+		private RibbonQat _qat;
+		private RibbonTabCollection _tabs;
+		private RibbonTabGroupCollection _contextualTabGroups;
+		private RibbonTab _selectedTab;
+		private VisualStyle _visualStyle = VisualStyle.Office2007Blue;
+
+		/// <summary>Creates a ribbon: application menu, tool bars, quick access tool bar, tab strip and the layout that shows them.</summary>
+		[System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.NoInlining)]
+		public MellaRa()
+		{
+			// License validation runs before any state is built, as in C1StatusBar.
+			ProviderInfo.Validate(typeof(MellaRa), this);
+
+			SetStyle(ControlStyles.Selectable, false);
+			SetStyle(ControlStyles.OptimizedDoubleBuffer, true);
+			SetStyle(ControlStyles.Opaque, true);
+			base.ScrollBars = ScrollBars.None;
+			base.BorderStyle = BorderStyle.None;
+			base.Dock = DockStyle.Top;
+			base.TabStop = false;
+			Size = new Size(300, DpiHelper.ToDevice(StyleConstSet.DefaultValue(StyleConst.RibbonHeight)));
+
+			_initCount++;
+			_applicationMenu = new RibbonApplicationMenu();
+			_topToolBar = new RibbonTopToolBar();
+			_configToolBar = new RibbonConfigToolBar();
+			_bottomToolBar = new RibbonBottomToolBar();
+			_qat = new RibbonQat();
+			TabRowAccess = new RibbonTabStrip(this);
+			TabHeaderAreaAccess = new RibbonRowPanel(this);
+			_tabs = new RibbonTabCollection(this);
+			_contextualTabGroups = new RibbonTabGroupCollection(this);
+			_applicationMenu.SetOwner(this);
+			_topToolBar.SetOwner(this);
+			_configToolBar.SetOwner(this);
+			_bottomToolBar.SetOwner(this);
+			_qat.SetOwner(this);
+			RootElementLazy = new RibbonLayout(this);
+			Element = RootElementLazy;
+			_initCount--;
+		}
+
+		/// <summary>The layout element (header, tab strip, tab pages) shown by the ribbon.</summary>
+		internal RibbonLayout RootElementLazy;
+
+		/// <summary>The tab strip element that holds the tab headers.</summary>
+		internal RibbonTabStrip TabRowAccess;
+
+		/// <summary>The row that holds the contextual tab group headers.</summary>
+		internal RibbonRowPanel TabHeaderAreaAccess;
+
+		/// <summary>The layout, as the items that ask it for a new layout see it.</summary>
+		internal new RibbonLayout Layout
+		{
+			get { return RootElementLazy; }
+		}
+
+		/// <summary>Gets the application menu.</summary>
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public RibbonApplicationMenu ApplicationMenu
+		{
+			get { return _applicationMenu; }
+		}
+
+		/// <summary>Gets the tool bar at the top right of the ribbon.</summary>
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public RibbonTopToolBar TopToolBar
+		{
+			get { return _topToolBar; }
+		}
+
+		/// <summary>Gets the tool bar at the right of the tab strip.</summary>
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public RibbonConfigToolBar ConfigToolBar
+		{
+			get { return _configToolBar; }
+		}
+
+		/// <summary>Gets the tool bar at the bottom of the ribbon.</summary>
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public RibbonBottomToolBar BottomToolBar
+		{
+			get { return _bottomToolBar; }
+		}
+
+		/// <summary>Gets the quick access tool bar.</summary>
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public RibbonQat Qat
+		{
+			get { return _qat; }
+		}
+
+		/// <summary>Gets the tabs of the ribbon.</summary>
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public RibbonTabCollection Tabs
+		{
+			get { return _tabs; }
+		}
+
+		/// <summary>Gets the contextual tab groups of the ribbon.</summary>
+		[DesignerSerializationVisibility(DesignerSerializationVisibility.Content)]
+		public RibbonTabGroupCollection ContextualTabGroups
+		{
+			get { return _contextualTabGroups; }
+		}
+
+		/// <summary>Gets or sets the visual style of the ribbon.</summary>
+		[DefaultValue(VisualStyle.Office2007Blue)]
+		public VisualStyle VisualStyle
+		{
+			get { return _visualStyle; }
+			set
+			{
+				if (_visualStyle != value)
+				{
+					_visualStyle = value;
+					SetVisualStyleDirect(value);
+					Invalidate();
+				}
+			}
+		}
+
+		/// <summary>Occurs when the selected tab changes.</summary>
+		public event EventHandler SelectedTabChanged;
+
+		/// <summary>Raises SelectedTabChanged.</summary>
+		protected virtual void OnSelectedTabChanged(EventArgs e)
+		{
+			EventHandler h = SelectedTabChanged;
+			if (h != null)
+				h(this, e);
+		}
+
+		internal void RaiseSelectedTabChanged()
+		{
+			OnSelectedTabChanged(EventArgs.Empty);
+		}
+
+		/// <summary>Gets or sets the selected tab.</summary>
+		[Browsable(false), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
+		public RibbonTab SelectedTab
+		{
+			get
+			{
+				if (_selectedTab != null && (!_tabs.Contains(_selectedTab) || !_selectedTab.Visible))
+					_selectedTab = null;
+				if (_selectedTab == null)
+					foreach (RibbonTab t in _tabs)
+						if (t.Visible)
+						{
+							_selectedTab = t;
+							break;
+						}
+				return _selectedTab;
+			}
+			set
+			{
+				if (value != null && !_tabs.Contains(value))
+					throw new ArgumentException("The tab does not belong to this ribbon.");
+				if (_selectedTab != value)
+				{
+					_selectedTab = value;
+					RootElementLazy.SetDirty(true);
+					PerformElementLayout();
+					RaiseSelectedTabChanged();
+				}
+			}
+		}
+
+		/// <summary>Gets or sets the index of the selected tab (-1: none).</summary>
+		[Browsable(false), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
+		public int SelectedTabIndex
+		{
+			get
+			{
+				RibbonTab t = SelectedTab;
+				return t == null ? -1 : _tabs.IndexOf(t);
+			}
+			set { SelectedTab = value < 0 ? null : _tabs[value]; }
+		}
 
 		/// <summary>Starts a batch of property settings (designer code): layout waits for EndInit.</summary>
 		public void BeginInit()

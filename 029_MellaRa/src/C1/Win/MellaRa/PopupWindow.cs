@@ -141,6 +141,18 @@ namespace C1.Win.MellaRa
 				CloseOnUiThread();
 		}
 
+		/// <summary>True while the popup is closing (or, for embedded menus, must not close again).</summary>
+		internal new bool Closing { get; set; }
+
+		/// <summary>Closes the popup; when <paramref name="restoreFocus"/> is true the owner's control gets the focus back.</summary>
+		internal void Close(bool restoreFocus)
+		{
+			Control host = GetHostControl();
+			CloseOnUiThread();
+			if (restoreFocus && host != null && !host.IsDisposed && host.CanFocus)
+				host.Focus();
+		}
+
 		/// <summary>When True, a click inside keeps the popup open.</summary>
 		internal bool SkipCloseQueue { get; set; }
 

@@ -12,7 +12,7 @@ using C1.Win.MellaRa.Design;
 namespace C1.Win.MellaRa
 {
 	[ListBindable(false)]
-	[Editor(typeof(RibbonGalleryItemCollectionEditor), typeof(UITypeEditor))]
+	[Editor("C1.Win.MellaRa.Design.RibbonGalleryItemCollectionEditor", typeof(UITypeEditor))]
 	public class RibbonGalleryItemCollection : RibbonItemCollectionBase
 	{
 		internal RibbonGalleryItemCollection(IRibbonElement owner, ItemCollectionKind usage) : base(owner, usage)

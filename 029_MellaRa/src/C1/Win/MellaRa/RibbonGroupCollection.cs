@@ -13,7 +13,7 @@ using C1.Win.MellaRa.Design;
 namespace C1.Win.MellaRa
 {
 	[ListBindable(false)]
-	[Editor(typeof(RibbonGroupCollectionEditor), typeof(UITypeEditor))]
+	[Editor("C1.Win.MellaRa.Design.RibbonGroupCollectionEditor", typeof(UITypeEditor))]
 	public class RibbonGroupCollection : System.Collections.CollectionBase, System.Collections.IList, System.Collections.ICollection, System.Collections.IEnumerable
 	{
 		private RibbonTab _owner;
@@ -196,7 +196,7 @@ namespace C1.Win.MellaRa
 			RibbonGroup group = (RibbonGroup)value;
 
 			((IRibbonElement)group).AddItemsTo(_owner, this);
-			_owner.TabElementInternal.GroupElements.Insert(index, group.GroupElementInternal);
+			_owner.TabElementInternal.GroupItems.Insert(index, group.GroupElementInternal);
 			
 			UpdateGroupsElement();
 
@@ -213,7 +213,7 @@ namespace C1.Win.MellaRa
 			((IRibbonElement)group).AddItemsTo(null, null);
 			group.GroupElementInternal.SetParent(null);
 			// Removing by index relies on GroupElements being aligned with InnerList.
-			_owner.TabElementInternal.GroupElements.RemoveAt(index);
+			_owner.TabElementInternal.GroupItems.RemoveAt(index);
 			UpdateGroupsElement();
 		}
 
@@ -226,7 +226,7 @@ namespace C1.Win.MellaRa
 
 			group = (RibbonGroup)newValue;
 			((IRibbonElement)group).AddItemsTo(_owner, this);
-			_owner.TabElementInternal.GroupElements[index] = group.GroupElementInternal;
+			_owner.TabElementInternal.GroupItems[index] = group.GroupElementInternal;
 
 			this.UpdateGroupsElement();
 			this.InitContainer(group);
@@ -236,7 +236,7 @@ namespace C1.Win.MellaRa
 		{
 			// Walks GroupElements because the inner list is already empty by the time
 			// OnClearComplete runs.
-			foreach (RibbonGroupElement elem in _owner.TabElementInternal.GroupElements)
+			foreach (RibbonGroupElement elem in _owner.TabElementInternal.GroupItems)
 			{
 				IRibbonElement group = elem.Element2;
 				RemoveFromQat((RibbonGroup)group);
@@ -244,7 +244,7 @@ namespace C1.Win.MellaRa
 				elem.SetParent(null);
 			}
 
-			_owner.TabElementInternal.GroupElements.Clear();
+			_owner.TabElementInternal.GroupItems.Clear();
 			UpdateGroupsElement();
 		}
 

@@ -13,7 +13,7 @@ using C1.Win.MellaRa.Design;
 namespace C1.Win.MellaRa
 {
 	[ListBindable(false)]
-	[Editor(typeof(RibbonItemCollectionEditor), typeof(UITypeEditor))]
+	[Editor("C1.Win.MellaRa.Design.RibbonItemCollectionEditor", typeof(UITypeEditor))]
     public class RibbonItemCollection : RibbonItemCollectionBase
     {
         internal RibbonItemCollection(IRibbonElement owner, ItemCollectionKind usage) : base(owner, usage)

@@ -109,17 +109,17 @@ namespace C1.Win.MellaRa
 
 		internal IBrushProvider GetProvider(StyleBrush brush)
 		{
-			return new SolidBrushProvider(DefaultColor(brush));
+			return Provider(brush);
 		}
 
 		internal IBrushProvider GetBrushProvider(StyleBrush brush)
 		{
-			return GetProvider(brush);
+			return Provider(brush);
 		}
 
-		internal Brush GetBrush(StyleBrush brush)
+		internal IBrushProvider GetBrush(StyleBrush brush)
 		{
-			return new SolidBrush(DefaultColor(brush));
+			return Provider(brush);
 		}
 	}
 

@@ -12,7 +12,7 @@ namespace C1.Win.MellaRa
     /// Tabs of the ribbon or of one contextual tab group. The tab element list is kept at the same
     /// indexes as this list.
     /// </summary>
-    [Editor(typeof(RibbonTabCollectionEditor), typeof(UITypeEditor)), ListBindable(false)]
+    [Editor("C1.Win.MellaRa.Design.RibbonTabCollectionEditor", typeof(UITypeEditor)), ListBindable(false)]
     public class RibbonTabCollection : CollectionBase
     {
         private IRibbonElement owner;

@@ -11,7 +11,7 @@ namespace C1.Win.MellaRa
     /// Contextual tab groups of a ribbon. Each group has a header in GroupElements at the same
     /// index, and a context element in TabElements at index + 1.
     /// </summary>
-    [Editor(typeof(RibbonTabGroupCollectionEditor), typeof(UITypeEditor)), ListBindable(false)]
+    [Editor("C1.Win.MellaRa.Design.RibbonTabGroupCollectionEditor", typeof(UITypeEditor)), ListBindable(false)]
     public class RibbonTabGroupCollection : CollectionBase
     {
         private MellaRa ribbon;

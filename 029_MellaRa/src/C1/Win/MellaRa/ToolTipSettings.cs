@@ -60,7 +60,7 @@ namespace C1.Win.MellaRa
 			_SuperTooltip.AutomaticDelay = 900;
 			_SuperTooltip.AutoPopDelay = 1000000;
 			_SuperTooltip.BorderColor = _BorderColor;
-			_SuperTooltip.BackgroundGradient = _Gradient;
+			_SuperTooltip.BackgroundGradient = (C1.Win.C1SuperTooltip.BackgroundGradient)_Gradient;
 			_SuperTooltip.Font = font;
 		}
 
@@ -300,7 +300,7 @@ namespace C1.Win.MellaRa
 			set
 			{
 				if (!_customGradient)
-					_SuperTooltip.BackgroundGradient = value;
+					_SuperTooltip.BackgroundGradient = (C1.Win.C1SuperTooltip.BackgroundGradient)value;
 				_Gradient = value;
 			}
 		}
@@ -543,10 +543,10 @@ namespace C1.Win.MellaRa
 		[C1Description("ToolTipSettings.BackgroundGradient", "Specifies a background gradient for the tooltips.")]
 		public ToolTipGradient BackgroundGradient
 		{
-			get { return _SuperTooltip.BackgroundGradient; }
+			get { return (ToolTipGradient)_SuperTooltip.BackgroundGradient; }
 			set
 			{
-				_SuperTooltip.BackgroundGradient = value;
+				_SuperTooltip.BackgroundGradient = (C1.Win.C1SuperTooltip.BackgroundGradient)value;
 				_customGradient = true;
 			}
 		}
@@ -560,7 +560,7 @@ namespace C1.Win.MellaRa
 		{
 			// Resetting restores the baseline gradient and clears the custom flag, so later
 			// baseline updates reach the tooltip again.
-			_SuperTooltip.BackgroundGradient = _Gradient;
+			_SuperTooltip.BackgroundGradient = (C1.Win.C1SuperTooltip.BackgroundGradient)_Gradient;
 			_customGradient = false;
 		}
 
@@ -729,8 +729,8 @@ namespace C1.Win.MellaRa
 		[DefaultValue(BackgroundImageLayout.TileStretch)]
 		public BackgroundImageLayout BackgroundImageLayout
 		{
-			get { return _SuperTooltip.BackgroundImageLayout; }
-			set { _SuperTooltip.BackgroundImageLayout = value; }
+			get { return (BackgroundImageLayout)_SuperTooltip.BackgroundImageLayout; }
+			set { _SuperTooltip.BackgroundImageLayout = (ImageLayout)value; }
 		}
 
 		/// <summary>

@@ -1,0 +1,182 @@
+Imports System.Data.SqlClient
+Imports System.IO
+Imports System.Threading
+Imports PdfSharpCore.Pdf
+Imports PdfSharpCore.Pdf.IO
+Imports TestSupport
+Imports Xunit
+
+' APPServiziCoreDesktop as the README starts it: mono APPServiziCoreDesktop.exe SRV=... FUNZ=n ..., against the SQL
+' Server stand-in. Each run gets its own working folder, where the program writes its Serilog log (Logs\).
+' A run that shows a message box does not end by itself: it is stopped after the time given.
+Public Class ServiziTests
+
+    Private Shared ReadOnly sql As SqlStandIn = SqlStandIn.Shared
+
+    Private Shared Function Exe() As String
+        Dim d As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Do Until File.Exists(Path.Combine(d.FullName, "Enterprise.sln"))
+            d = d.Parent
+        Loop
+        Return Path.Combine(d.FullName, "020_APPServiziCoreDesktop", "src", "bin", "Debug", "net48", "APPServiziCoreDesktop.exe")
+    End Function
+
+    Private Shared Function NuovaCartella(ByVal nome As String) As String
+        Dim c As String = Path.Combine(Path.GetTempPath(), nome & "-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(c)
+        Return c
+    End Function
+
+    ''' <summary>Runs the program with the connection arguments plus those given; returns its log. True in
+    ''' Finito when it ended by itself within the time.</summary>
+    Private Shared Function Avvia(ByVal argomenti As String, ByRef Finito As Boolean, Optional ByVal secondi As Integer = 120) As String
+        Dim lavoro As String = NuovaCartella("srv020")
+        Dim psi As New ProcessStartInfo("mono", """" & Exe() & """ SRV=" & sql.Server & " DBGEN=APWGEN DBLAV=APWCORRENTE DBSTO=APWSTORICO UID=sa PWD=x " & argomenti) With {
+            .UseShellExecute = False, .WorkingDirectory = lavoro}
+        psi.EnvironmentVariables("MONO_IOMAP") = "all"
+        Using p As Process = Process.Start(psi)
+            Finito = p.WaitForExit(secondi * 1000)
+            If Not Finito Then p.Kill()
+        End Using
+        Dim testo As String = ""
+        For Each f As String In Directory.GetFiles(lavoro, "*.txt", SearchOption.AllDirectories)
+            Using r As New StreamReader(New FileStream(f, FileMode.Open, FileAccess.Read, FileShare.ReadWrite))
+                testo &= r.ReadToEnd()
+            End Using
+        Next
+        Return testo
+    End Function
+
+    Private Shared Sub Esegui(ByVal catalogo As String, ByVal testo As String, ParamArray valori() As Object)
+        Using cn As New SqlConnection(sql.ConnectionString(catalogo))
+            cn.Open()
+            Using cmd As New SqlCommand(testo, cn)
+                For i As Integer = 0 To valori.Length - 1
+                    cmd.Parameters.AddWithValue("@p" & i, valori(i))
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    Private Shared Function Leggi(ByVal catalogo As String, ByVal testo As String) As Object
+        Using cn As New SqlConnection(sql.ConnectionString(catalogo))
+            cn.Open()
+            Using cmd As New SqlCommand(testo, cn)
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    ' "?" shows the help (a message box listing the parameters) and runs nothing.
+    <Fact>
+    Public Sub PuntoInterrogativo_MostraLAiuto()
+        Dim aiuto As String = Nothing
+        Dim t As New Thread(Sub()
+                                Dim timer As New Windows.Forms.Timer With {.Interval = 200}
+                                AddHandler timer.Tick, Sub()
+                                                           For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms
+                                                               ' Mono's message box draws its text: it is read from the form's field.
+                                                               Dim campo = f.GetType.GetField("msgbox_text", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+                                                               If campo IsNot Nothing Then
+                                                                   aiuto = f.Text & vbLf & CStr(campo.GetValue(f))
+                                                                   f.Close()
+                                                                   Exit For
+                                                               End If
+                                                           Next
+                                                       End Sub
+                                timer.Start()
+                                Dim main = Reflection.Assembly.LoadFrom(Exe()).GetType("APPServiziCoreDesktop.mdlMain").GetMethod("Main")
+                                main.Invoke(Nothing, New Object() {New String() {"?"}})
+                                timer.Stop()
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
+        t.Start()
+        Assert.True(t.Join(TimeSpan.FromMinutes(1)))
+        Assert.StartsWith("HELP", aiuto)
+        Assert.Contains("FUNZ              Funzione da eseguire", aiuto)
+    End Sub
+
+    ' Without the user or the server the program refuses to run.
+    <Fact>
+    Public Sub ParametriMancanti_Rifiutati()
+        Dim finito As Boolean
+        Dim log As String = Avvia("FUNZ=15", finito, 30)
+        Assert.Contains("Parametri insufficienti!", log)
+        Assert.DoesNotContain("Inizio esportazione archivi generali", log)
+    End Sub
+
+    ' FUNZ=3 copies employer 4 to 004ARC99.jdt, FUNZ=4 restores it: the rows changed in between come back.
+    <Fact>
+    Public Sub Funz3_Poi4_CopiaERipristinaLErogante()
+        Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(Exe()), "..", "..", "ZipFiles"))
+        Dim cartella As String = NuovaCartella("jdt020")
+        Esegui("APWCORRENTE", "INSERT INTO A_Versione (Tipo, Versione) VALUES ('COR', '24.1')")
+        Esegui("APWCORRENTE", "INSERT INTO G_AnaErog (CodErogante, Rags) VALUES (4, 'ROSSI SRL')")
+        Esegui("APWCORRENTE", "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Cogd) VALUES (4, 1, 'VERDI')")
+        Esegui("APWCORRENTE", "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Cogd) VALUES (4, 2, 'NERI')")
+        Dim finito As Boolean
+
+        Avvia("IDU=20 FUNZ=3 EROG=4 PERCORSO=" & cartella, finito)
+        Assert.True(finito)
+        Assert.True(File.Exists(Path.Combine(cartella, "004ARC99.jdt")))
+
+        Esegui("APWCORRENTE", "DELETE FROM Z_AnaDP WHERE CodErogante = 4 AND CodDipendente = 2")
+        Esegui("APWCORRENTE", "UPDATE G_AnaErog SET Rags = 'ALTRA' WHERE CodErogante = 4")
+        Dim log As String = Avvia("IDU=20 FUNZ=4 EROG=4 PERCORSO=" & cartella, finito)
+
+        Assert.True(finito)
+        Assert.Contains("Fine ripristino transitoria", log)
+        Assert.Equal("ROSSI SRL", CStr(Leggi("APWCORRENTE", "SELECT Rags FROM G_AnaErog WHERE CodErogante = 4")))
+        Assert.Equal(2, CInt(Leggi("APWCORRENTE", "SELECT COUNT(*) FROM Z_AnaDP WHERE CodErogante = 4")))
+    End Sub
+
+    ' FUNZ=15 writes the general tables to ArchiviGen.jag, FUNZ=17 puts every group back from it.
+    <Fact>
+    Public Sub Funz15_Poi17_EsportaEReimportaLeTabelleGenerali()
+        Dim cartella As String = NuovaCartella("jag020")
+        Esegui("APWGEN", "INSERT INTO W_Versione (Versione, VersioneImp) VALUES (24.1, 326110)")
+        Esegui("APWGEN", "INSERT INTO T_AbiCab (ABI, CAB, BANCA) VALUES ('01005', '03200', 'BANCA DI PROVA')")
+        Esegui("APWGEN", "INSERT INTO CO_Regioni (IDReg, DERE) VALUES (7, 'LIGURIA')")
+        Dim finito As Boolean
+
+        Avvia("IDU=20 FUNZ=15 PERCORSO=" & cartella, finito)
+        Assert.True(finito)
+        Assert.True(File.Exists(Path.Combine(cartella, "ArchiviGen.jag")))
+
+        Esegui("APWGEN", "DELETE FROM T_AbiCab")
+        Esegui("APWGEN", "DELETE FROM CO_Regioni")
+        Avvia("IDU=20 FUNZ=17 PERCORSO=" & cartella, finito)
+
+        Assert.True(finito)
+        Assert.Equal("BANCA DI PROVA", CStr(Leggi("APWGEN", "SELECT BANCA FROM T_AbiCab WHERE ABI = '01005'")))
+        Assert.Equal("LIGURIA", CStr(Leggi("APWGEN", "SELECT DERE FROM CO_Regioni WHERE IDReg = 7")))
+    End Sub
+
+    ' FUNZ=21 TIPO=3 extracts two archived CU documents of one tax code and year by ID, under the name
+    ' CU_<tax code>_<year>.pdf: the second is merged into the first.
+    <Fact>
+    Public Sub Funz21_Tipo3_EstraeEUnisceIDocumenti()
+        Dim condivisione As String = NuovaCartella("arch020")
+        Esegui("APWGEN", "INSERT INTO A_TBConf (Chiave, Valore, IDUtente) VALUES ('ArchPath', @p0, 0)", condivisione)
+        Dim cartellaDoc As String = Path.Combine(condivisione, "01234567890", "BNCMRA70A01H501X", "202312")
+        Directory.CreateDirectory(cartellaDoc)
+        For i As Integer = 1 To 2
+            Dim g As Guid = Guid.NewGuid()
+            Dim doc As New PdfDocument()
+            doc.AddPage()
+            doc.Save(Path.Combine(cartellaDoc, g.ToString()))
+            Esegui("APWARCH1", "INSERT INTO D_Archiviazione (CodErogante, PiCf, CodDipendente, Cofi, AnnoMese, TipoDoc, NomeFile, GuidFile) " &
+                   "VALUES (8, '01234567890', 1, 'BNCMRA70A01H501X', '202312', 'CUD', 'cu.pdf', @p0)", g)
+        Next
+        Dim uscita As String = NuovaCartella("cu020")
+        Dim finito As Boolean
+
+        Avvia("IDU=20 FUNZ=21 TIPO=3 IDS=1,2 PERCORSO=" & uscita, finito)
+
+        Assert.True(finito)
+        Assert.Equal(2, PdfReader.Open(Path.Combine(uscita, "CU_BNCMRA70A01H501X_2023.pdf"), PdfDocumentOpenMode.Import).PageCount)
+    End Sub
+
+End Class
