@@ -944,7 +944,7 @@ Public Class frmMonitor
     End Sub
 
     ''' <summary>
-    ''' Polls the registry value ZalberixPagPLUS\Monitor\Wakeup once a second (Interval 1000 ms), and
+    ''' Polls the registry value ALAPAGPLUS\Monitor\Wakeup (written by 027 cntZenlario) once a second (Interval 1000 ms), and
     ''' only while the form is minimized. A "1" opens the Guida alla Fattura ribbon tab and shows
     ''' the window.
     ''' </summary>
@@ -952,12 +952,12 @@ Public Class frmMonitor
         Try
 
             If Me.WindowState = FormWindowState.Minimized Then
-                If GetSetting("ZalberixPagPLUS", "Monitor", "Wakeup", "0") = "1" Then
+                If GetSetting("ALAPAGPLUS", "Monitor", "Wakeup", "0") = "1" Then
                     Me.MellaRa1.SelectedTabIndex = 1
                     Massimizza()
                     ' The flag is reset after Massimizza. If Massimizza throws, the Catch swallows
                     ' it, the flag stays "1", and the next tick tries again.
-                    SaveSetting("ZalberixPagPLUS", "Monitor", "Wakeup", "0")
+                    SaveSetting("ALAPAGPLUS", "Monitor", "Wakeup", "0")
                 End If
             End If
         Catch ex As Exception

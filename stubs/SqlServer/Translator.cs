@@ -238,7 +238,22 @@ sealed class Translator : TSqlFragmentVisitor
         if (DateLike(b) && a is ColumnReferenceExpression) Add(b, () => "tsql_datelit(" + Render(a) + ", " + Render(b.FirstTokenIndex, b.LastTokenIndex) + ")");
         else if (DateLike(a) && b is ColumnReferenceExpression) Add(a, () => "tsql_datelit(" + Render(b) + ", " + Render(a.FirstTokenIndex, a.LastTokenIndex) + ")");
     }
-    public override void Visit(BooleanComparisonExpression node) => DateCompare(node.FirstExpression, node.SecondExpression);
+    public override void Visit(BooleanComparisonExpression node)
+    {
+        DateCompare(node.FirstExpression, node.SecondExpression);
+        NumberCompare(node.FirstExpression, node.SecondExpression);
+        NumberCompare(node.SecondExpression, node.FirstExpression);
+    }
+
+    // a number written as text compared with a function that gives a number (MONTH(d) = '3'): SQL Server converts
+    // the text to the number, so the literal is written as a number
+    static readonly HashSet<string> NumberFns = new(StringComparer.OrdinalIgnoreCase) { "MONTH", "YEAR", "DAY", "DATEPART", "DATEDIFF", "LEN", "DATALENGTH", "CHARINDEX", "COUNT", "ABS" };
+    static readonly System.Text.RegularExpressions.Regex NumberText = new(@"^\s*-?\d+(\.\d+)?\s*$");
+    void NumberCompare(ScalarExpression a, ScalarExpression b)
+    {
+        if (b is StringLiteral sl && NumberText.IsMatch(sl.Value) && a is FunctionCall fc && NumberFns.Contains(fc.FunctionName.Value))
+            Add(b, () => sl.Value.Trim());
+    }
     public override void Visit(BooleanTernaryExpression node)
     {
         DateCompare(node.FirstExpression, node.SecondExpression);

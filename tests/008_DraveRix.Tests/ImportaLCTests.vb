@@ -17,7 +17,7 @@ Public Class ImportaLCTests
     ''' A one-page label copy: album data and two tracks, one of the imported label (ISRC ITUM7...) and one not.
     ''' </summary>
     Private Shared Function CreaLabelCopy() As String
-        Dim Righe = {"Artist: I PROVA", "Title: ALBUM DI PROVA", "Catalog Number: LC0815", "UPC 8000000000001",
+        Dim Righe = {"Artist: I PROVA", "Title: ALBUM DI PROVA", "Catalog Number: LC0815", "UPC 8000000000001 -",
                      "1. Prima Canzone 0:03:21 ISRC: ITUM72400001 -", "2. Seconda Canzone 0:02:10 ISRC: GBAAA2400002 -"}
         Dim Builder As New PdfDocumentBuilder
         Dim Pagina = Builder.AddPage(PageSize.A4)
@@ -48,7 +48,7 @@ Public Class ImportaLCTests
             Using f As New frmImportaLC
                 AddHandler f.Shown, Sub()
                                         Trova(Of TextBox)(f, "txtNomeFile").Text = NomeFile
-                                        Trova(Of ucDT)(f, "DTRegistrazione").Testo = "01/03/2025"
+                                        Primo(Of ucDT)(f).Testo = "01/03/2025"
                                         Dim Tasti = Trova(Of Control)(f, "Pulsantiera")
                                         Premi(Trova(Of Control)(Tasti, "cmd_1"))
                                         Premi(Trova(Of Control)(Tasti, "cmd_2"))

@@ -3,7 +3,7 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Test helpers: SQL on the stand-in, a toolbar button pressed as the mouse does (the toolbars answer
-''' MouseUp), a control found by name on a form.
+''' MouseUp), a control found on a form.
 ''' </summary>
 Friend Module Supporto
 
@@ -31,6 +31,18 @@ Friend Module Supporto
 
     Function Trova(Of T As Control)(ByVal Contenitore As Control, ByVal Nome As String) As T
         Return DirectCast(Contenitore.Controls.Find(Nome, True)(0), T)
+    End Function
+
+    ''' <summary>
+    ''' The first control of type T on the form (the input boxes pass their Name on to the box inside them).
+    ''' </summary>
+    Function Primo(Of T As Control)(ByVal Contenitore As Control) As T
+        For Each c As Control In Contenitore.Controls
+            If TypeOf c Is T Then Return DirectCast(c, T)
+            Dim Interno = Primo(Of T)(c)
+            If Interno IsNot Nothing Then Return Interno
+        Next
+        Return Nothing
     End Function
 
 End Module

@@ -103,15 +103,19 @@ Public Class ZalsanixTests
                 Sub()
                     Apri(f)
                     f.CallAnaCantanti()
+                    Application.DoEvents()
+                    Console.WriteLine("DBG after call vis=" & f.Visible & " children=" & f.MdiChildren.Length)
                     Dim scheda As Zalsanix.frmAnaCantanti = CType(Modulo("VarGlob").GetField("fCantanti").GetValue(Nothing), Zalsanix.frmAnaCantanti)
+                    Console.WriteLine("DBG scheda vis=" & scheda.Visible & " h=" & scheda.IsHandleCreated)
                     scheda.AggiungiScheda()
+                    Console.WriteLine("DBG after add vis=" & f.Visible & " schedavis=" & scheda.Visible)
                     Campo(Of TextBox)(scheda, "txtCodiceFiscale").Text = "RSSMRA80A01H501U"
                     Campo(Of TextBox)(scheda, "txtCognome").Text = "ROSSI"
                     Campo(Of TextBox)(scheda, "txtNome").Text = "MARIO"
                     Campo(Of TextBox)(scheda, "txtSesso").Text = "M"
                     Campo(Of C1.Win.C1Input.C1DateEdit)(scheda, "txtData").Value = New Date(1980, 1, 1)
                     Campo(Of FeniceUC.ucListaComuni)(scheda, "UcComuneNasc").ImpostaComune("Z902")
-                    Console.WriteLine("DBG vis=" & scheda.Visible & " items=" & Campo(Of ComboBox)(scheda, "cmbComuni").Items.Count & " data=[" & Campo(Of C1.Win.C1Input.C1DateEdit)(scheda, "txtData").Text & "] comune=[" & Campo(Of FeniceUC.ucListaComuni)(scheda, "UcComuneNasc").CodiceComune & "] cf=[" & Campo(Of TextBox)(scheda, "txtCodiceFiscale").Text & "] cog=[" & Campo(Of TextBox)(scheda, "txtCognome").Text & "]")
+                    Console.WriteLine("DBG fvis=" & f.Visible & " mdic=" & f.IsMdiContainer & " disp=" & scheda.IsDisposed & " h=" & scheda.IsHandleCreated & " vis=" & scheda.Visible & " items=" & Campo(Of ComboBox)(scheda, "cmbComuni").Items.Count & " data=[" & Campo(Of C1.Win.C1Input.C1DateEdit)(scheda, "txtData").Text & "] comune=[" & Campo(Of FeniceUC.ucListaComuni)(scheda, "UcComuneNasc").CodiceComune & "] cf=[" & Campo(Of TextBox)(scheda, "txtCodiceFiscale").Text & "] cog=[" & Campo(Of TextBox)(scheda, "txtCognome").Text & "]")
                     salvata = scheda.Salva()
                     scheda.AggiungiBrano("ITABC2400009")
                     scheda.Close()
@@ -133,6 +137,8 @@ Public Class ZalsanixTests
         GetType(Form).GetEvent("Load").RemoveEventHandler(f, [Delegate].CreateDelegate(GetType(EventHandler), f, "Form1_Load"))
         f.GetType().GetProperty("CSelettore", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f).Init()
         f.Show()
+        AddHandler f.VisibleChanged, Sub() Console.WriteLine("DBG VISCHG " & f.Visible & " " & Environment.StackTrace)
+        Console.WriteLine("DBG after show vis=" & f.Visible & " h=" & f.IsHandleCreated & " ws=" & f.WindowState.ToString())
     End Sub
 
     ' A control of a form by name.

@@ -149,6 +149,29 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
     End Sub
 
     <Fact>
+    Public Sub NuovaVoce_SiSalvaERegistraLEvento40()
+        CreaErogante(288)
+        Dim messaggi = ChiudiMessaggi()
+        Using f As New GestioneFormule(0)
+            f.Show()
+            ' What the ribbon's Nuova Voce does once NuovaVoce gave number 5 and its description.
+            f.caricaDataset()
+            f.pulisciTestata()
+            f.fctbCodice.Clear()
+            f.txtDescrizione.Text = "NUOVA VOCE"
+            f.GFCovo = 5
+            f.cmbTipo.SelectedValue = "N"
+            f.clbQualifiche.SetItemChecked(0, True)
+            f.fctbCodice.Text = "RV(5) = DP(301) + 1" & vbCrLf & "ST(0) = RV(5)"
+            f.p_NuovaVoceFlag = True
+            Assert.True(f.Salva_Click(Nothing, Nothing), String.Join(" / ", messaggi))
+        End Using
+        Assert.Equal({"1|RV|5|DP|301|+|CN|1|", "2|ST|0|RV|5||||"}, Righe(288, 5).ToArray())
+        Assert.Equal("NUOVA VOCE|N|1", Leggi(csLav, "SELECT Devo + '|' + Tipo + '|' + CAST(Qual AS nvarchar(5)) FROM Z_SCaTe WHERE CodErogante = 288 AND Covo = 5"))
+        Assert.Equal("Erogante: 288 Voce: 5", Leggi(csGen, "SELECT Descrizione FROM E_RegistroEventi WHERE IDEvento = 40 AND Descrizione LIKE '%288%'"))
+    End Sub
+
+    <Fact>
     Public Sub EsportaEImportaUnaVoce_DannoLeStesseRighe()
         CreaErogante(282)
         Dim messaggi = ChiudiMessaggi()
@@ -209,6 +232,22 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
             Assert.Equal({"2", "3", "E"}, {CStr(f.fgErroriMultiVoce(1, 0)), CStr(f.fgErroriMultiVoce(1, 1)), CStr(f.fgErroriMultiVoce(1, 2))})
             Assert.Contains("GOTO 9", CStr(f.fgErroriMultiVoce(1, 4)))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub DuplicaVoce_CopiaRigheETestataSullaVoceLibera()
+        CreaErogante(287)
+        Dim messaggi = ChiudiMessaggi()
+        Using sel As New selettoreCovDev, f As New SelezionaVoceLibera
+            sel.init(287)
+            f.init(1, sel)
+            f.Show()
+            f.ComboBox1.SelectedItem = 3
+            f.btnOK.PerformClick()
+        End Using
+        ' Voce 1 copied on the free voce 3, its own result RV(1) now RV(3).
+        Assert.Equal({"1|RV|3|DP|301|X|CN|2|", "2|ST|0|RV|3||||"}, Righe(287, 3).ToArray())
+        Assert.Equal("PAGA BASE", Leggi(csLav, "SELECT Devo FROM Z_SCaTe WHERE CodErogante = 287 AND Covo = 3"))
     End Sub
 
     <Fact>

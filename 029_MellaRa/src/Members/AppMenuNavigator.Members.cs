@@ -13,7 +13,6 @@ namespace C1.Win.MellaRa
 		internal bool FocusReturn;
 		internal bool AcceptsEnter;
 		internal bool EscapeBlocked;
-		internal bool IsEmbedded;
 		internal bool HasChildPopup;
 		internal bool Restoring;
 		internal bool ParentAutoSize;

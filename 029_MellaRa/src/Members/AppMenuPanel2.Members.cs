@@ -9,12 +9,7 @@ partial class AppMenuPanel2
 {
 	partial class AppMenuScrollPanel
 	{
-		internal C1.Framework.DockPanel ContentElement;
-		internal C1.Framework.ScrollBarElement ScrollBarVertical;
-		internal C1.Framework.ScrollBarElement ScrollBarHorizontal;
-		internal System.Windows.Forms.ScrollBars ScrollBars;
 		internal void SetBounds(System.Drawing.Graphics g, System.Drawing.Rectangle rect1) { }
-		internal C1.Framework.ScrollablePanel ScrollablePanel;
 	}
 }
 partial class AppMenuPanel2

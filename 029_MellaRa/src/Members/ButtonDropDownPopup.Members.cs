@@ -14,13 +14,11 @@ partial class ButtonDropDownPopup
 	internal bool DrawsBorder;
 	internal bool DropDownsOnTop;
 	internal bool AllowActive;
-	internal void Dismiss() { }
 }
 partial class ButtonDropDownPopup
 {
 	partial class CaptureFreePanel
 	{
 		internal System.Drawing.Size SmallChange;
-		internal C1.Framework.Element CapturedElement;
 	}
 }

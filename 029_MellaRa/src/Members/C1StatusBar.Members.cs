@@ -29,10 +29,7 @@ namespace C1.Win.MellaRa
 			}
 		}
 
-		internal bool ShowToolTips;
 		internal C1.Win.C1SuperTooltip.C1SuperTooltipBase SuperTooltip;
-		internal C1.Win.C1SuperTooltip.C1SuperTooltipBase EffectiveTooltip;
-		internal C1.Framework.Element HitTest(System.Drawing.Point point) { return default(C1.Framework.Element); }
 	}
 }
 
@@ -124,7 +121,7 @@ namespace C1.Win.MellaRa
 		private C1.Win.MellaRa.RibbonStyle _currentRibbonStyleImpl; C1.Win.MellaRa.RibbonStyle RibbonHost.CurrentRibbonStyle { get { return _currentRibbonStyleImpl; } }
 		RibbonHost IRibbonElement.Host { get { return this; } }
 		private C1.Win.MellaRa.MellaRa _ribbonImpl; C1.Win.MellaRa.MellaRa IRibbonElement.Ribbon { get { return _ribbonImpl; } }
-		private RibbonHost _ribbonHostImpl; RibbonHost IRibbonElement.RibbonHost { get { return _ribbonHostImpl; } }
+		RibbonHost IRibbonElement.RibbonHost { get { return this; } }
 	}
 }
 

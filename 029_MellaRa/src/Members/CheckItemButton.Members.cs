@@ -7,17 +7,9 @@ using C1.Win.MellaRa;
 
 partial class CheckItemButton
 {
-	internal event System.EventHandler BottomMargin;
-	internal bool fg_;
-	internal bool fh_;
-	internal bool fs_;
 	internal void g() { }
-	internal bool fj_;
 	internal void j() { }
-	internal bool fn_;
-	internal bool fk_;
 	internal void f() { }
-	internal event System.EventHandler HasVisibleChildren;
 }
 
 partial class CheckItemButton

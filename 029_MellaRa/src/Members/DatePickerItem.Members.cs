@@ -7,12 +7,8 @@ using C1.Win.MellaRa;
 
 partial class DatePickerItem
 {
-	internal bool fa_;
 	internal bool fn_;
-	internal bool fj_;
-	internal bool fm_;
 	internal bool fv_;
-	internal bool ff_;
 	internal bool fd_;
 	internal bool ScriptUserValue;
 	internal string _formatString;

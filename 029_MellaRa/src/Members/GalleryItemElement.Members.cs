@@ -7,5 +7,4 @@ using C1.Win.MellaRa;
 
 partial class GalleryItemElement
 {
-	internal event System.EventHandler BottomMargin;
 }

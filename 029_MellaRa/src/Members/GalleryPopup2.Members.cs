@@ -16,5 +16,4 @@ partial class GalleryPopup2
 	internal bool DropDownsOnTop;
 	internal bool IsClosing;
 	internal object GetOwnerForm() { return default(object); }
-	internal void ApplyStyle() { }
 }

@@ -7,7 +7,6 @@ using C1.Win.MellaRa;
 
 partial class HorizontalScrollablePanel
 {
-	internal System.Drawing.Point ScrollPosition;
 	
 	
 	internal int ButtonSize;
@@ -17,5 +16,4 @@ partial class HorizontalScrollablePanel
 	internal int ScrollInterval;
 	internal int ScrollDelayHover;
 	internal C1.Framework.ScrollablePanel ScrollablePanel;
-	internal C1.Framework.RowPanel ContentElement;
 }

@@ -11,24 +11,17 @@ namespace C1.Win.MellaRa
 	{
 		internal bool IsFormExpanded;
 		internal bool IsInHostForm;
-		internal bool IsStyleChanged;
-		internal void RequestRefresh(bool a0, bool a1) { }
 		internal IRibbonPart HostForm;
-		internal void InvalidateVisual(bool a0) { }
 		internal bool IsRightToLeftLayout;
 		internal bool HideTabHeaderRow;
 		internal bool IsMeasuring;
 		internal void LayoutContextualGroups() { }
-		internal bool IsInitializingNow;
 		internal void RestoreLastTab() { }
 		internal bool Selectable;
 		internal void RaiseMinimizedChanged() { }
 		internal void RefreshHostForm() { }
 		internal System.Drawing.Image HeaderWatermark;
 		internal System.Drawing.Image GetScaledWatermark(object a0) { return default(System.Drawing.Image); }
-		internal C1.Win.MellaRa.RibbonStyle RibbonStyle;
-		internal bool HasVisibleTabs;
-		internal bool HasRootElement() { return default(bool); }
 		internal bool HasVisibleItems;
 		internal int HostFormOffset;
 		internal bool AllowContextMenu;
@@ -36,7 +29,6 @@ namespace C1.Win.MellaRa
 		internal bool RestrictedGroupSizing;
 		internal bool IsCustomStyleLayout;
 		internal bool HasApplicationForm;
-		internal void SetVisualStyleDirect(C1.Win.MellaRa.VisualStyle style) { }
 		internal void ResetVisualStyleDirect() { }
 		internal int TabPopupWidth;
 		internal void CloseKeyTipsAndPopups(bool a0, bool a1) { }
@@ -66,8 +58,6 @@ namespace C1.Win.MellaRa
 		internal void ResetDesignGlyphs() { }
 		internal bool IsKeyTipPopupVisible;
 		internal C1.Win.MellaRa.RibbonItemCollection QatItemsHolder;
-		internal void BeginUpdate() { }
-		internal void EndUpdate() { }
 		internal void StopAltTimer() { }
 		internal bool CaptureAltKeyInTerminalSession;
 		internal void HandleAltKeyUp() { }
@@ -86,7 +76,6 @@ namespace C1.Win.MellaRa
 {
 	partial class MellaRa
 	{
-		internal RibbonThemeSet ThemeSet;
 	}
 }
 
@@ -95,31 +84,13 @@ namespace C1.Win.MellaRa
 	partial class MellaRa
 	{
 		void IRibbonHostView.ApplyPartState(IRibbonPart part) { }
-		void IRibbonHostView.ApplyRibbonStyle(C1.Win.MellaRa.RibbonStyle style) { }
-		void IRibbonHostView.ApplyVisualStyle(C1.Win.MellaRa.VisualStyle style) { }
-		void IRibbonHostView.RefreshLayout() { }
-		private bool _isInitializingImpl; bool RibbonHost.IsInitializing { get { return _isInitializingImpl; } }
-		private bool _isUpdatingImpl; bool RibbonHost.IsUpdating { get { return _isUpdatingImpl; } }
-		private bool _isDesignModeImpl; bool RibbonHost.IsDesignMode { get { return _isDesignModeImpl; } }
-		private bool _isRightToLeftImpl; bool RibbonHost.IsRightToLeft { get { return _isRightToLeftImpl; } }
-		private bool _isCustomStyleImpl; bool RibbonHost.IsCustomStyle { get { return _isCustomStyleImpl; } }
 		C1.Win.MellaRa.RibbonStyle RibbonHost.RibbonStyle { get { return RibbonStyle; } }
 		RibbonThemeSet RibbonHost.ThemeSet { get { return ThemeSet; } }
-		private C1.Win.MellaRa.RibbonStyler _stylerImpl; C1.Win.MellaRa.RibbonStyler RibbonHost.Styler { get { return _stylerImpl; } }
-		private System.Windows.Forms.ImageList _smallImageListImpl; System.Windows.Forms.ImageList RibbonHost.SmallImageList { get { return _smallImageListImpl; } }
-		private System.Windows.Forms.ImageList _largeImageListImpl; System.Windows.Forms.ImageList RibbonHost.LargeImageList { get { return _largeImageListImpl; } }
 		private ChangeNotifier _designerImpl; ChangeNotifier RibbonHost.Designer { get { return _designerImpl; } }
-		private bool _hasToolTipImpl; bool RibbonHost.HasToolTip { get { return _hasToolTipImpl; } }
-		private C1.Win.C1SuperTooltip.C1SuperTooltipBase _toolTipImpl; C1.Win.C1SuperTooltip.C1SuperTooltipBase RibbonHost.ToolTip { get { return _toolTipImpl; } }
-		private C1.Win.MellaRa.ToolTipSettings _toolTipSettingsImpl; C1.Win.MellaRa.ToolTipSettings RibbonHost.ToolTipSettings { get { return _toolTipSettingsImpl; } }
 		private bool _permanentIDsImpl; bool RibbonHost.PermanentIDs { get { return _permanentIDsImpl; } }
 		private System.Windows.Forms.Control _additionalHostControlImpl; System.Windows.Forms.Control RibbonHost.AdditionalHostControl { get { return _additionalHostControlImpl; } set { _additionalHostControlImpl = value; } }
 		void RibbonHost.RegisterHotKey(RibbonItemGroup itemOrInputControl, System.Windows.Forms.Keys shortcut) { }
 		void RibbonHost.UnregisterHotKey(RibbonItemGroup itemOrInputControl) { }
-		void RibbonHost.RefreshView(bool structural) { }
-		void RibbonHost.RefreshView(bool structural, bool style) { }
-		void RibbonHost.RefreshAll() { }
-		void RibbonHost.RaiseRibbonEvent(IRibbonElement item, C1.Win.MellaRa.RibbonEventType eventType) { }
 		void RibbonHost.RaiseToolTipLinkClicked(object sender, C1.Win.C1SuperTooltip.C1SuperLabelLinkClickedEventArgs e) { }
 		void RibbonHost.ControlHostFromXmlNode(C1.Win.MellaRa.ControlHostFromXmlNodeEventArgs e) { }
 		void RibbonHost.ItemDeserialized(C1.Win.MellaRa.ItemDeserializedEventArgs e) { }
@@ -131,30 +102,17 @@ namespace C1.Win.MellaRa
 		private bool _enableClassicStyleImpl; bool RibbonHost.EnableClassicStyle { get { return _enableClassicStyleImpl; } }
 		private bool _hasChromeImpl; bool RibbonHost.HasChrome { get { return _hasChromeImpl; } }
 		private bool _isSizingContentImpl; bool RibbonHost.IsSizingContent { get { return _isSizingContentImpl; } }
-		private RibbonThemeSet _stylesImpl; RibbonThemeSet RibbonHost.Styles { get { return _stylesImpl; } }
-		void RibbonHost.PerformLayout(bool a0) { }
-		void RibbonHost.PerformLayout(bool a0, bool a1) { }
 		RibbonThemeSet RibbonHost.Theme { get { return ((RibbonHost)this).ThemeSet; } }
 		void RibbonHost.cz(bool a0, bool a1) { }
 		void RibbonHost.cz(bool a0) { }
-		private RibbonThemeSet _dpImpl; RibbonThemeSet RibbonHost.dp { get { return _dpImpl; } }
-		void RibbonHost.SetDirty(bool a0, bool a1) { }
-		void RibbonHost.SetDirty(bool a0) { }
 		private bool _ignoreVisibleImpl; bool RibbonHost.IgnoreVisible { get { return _ignoreVisibleImpl; } }
 		private bool _ignoreEnabledImpl; bool RibbonHost.IgnoreEnabled { get { return _ignoreEnabledImpl; } }
-		private C1.Win.MellaRa.RibbonStyle _styleImpl; C1.Win.MellaRa.RibbonStyle RibbonHost.Style { get { return _styleImpl; } }
 		private bool _dmImpl; bool RibbonHost.dm { get { return _dmImpl; } }
-		private C1.Win.MellaRa.RibbonStyle _dnImpl; C1.Win.MellaRa.RibbonStyle RibbonHost.dn { get { return _dnImpl; } }
 		private bool _ehImpl; bool RibbonHost.eh { get { return _ehImpl; } }
 		private bool _dkImpl; bool RibbonHost.dk { get { return _dkImpl; } }
-		private System.Windows.Forms.ImageList _drImpl; System.Windows.Forms.ImageList RibbonHost.dr { get { return _drImpl; } }
-		private System.Windows.Forms.ImageList _dsImpl; System.Windows.Forms.ImageList RibbonHost.ds { get { return _dsImpl; } }
 		private bool _styleChangingImpl; bool RibbonHost.StyleChanging { get { return _styleChangingImpl; } }
-		void RibbonHost.InvalidateRibbon(bool a0, bool a1) { }
-		void RibbonHost.InvalidateRibbon(bool a0) { }
 		private bool _sharedSizeScopeImpl; bool RibbonHost.SharedSizeScope { get { return _sharedSizeScopeImpl; } }
 		bool RibbonHost.Selectable { get { return Selectable; } }
-		private C1.Win.MellaRa.RibbonStyler _dqImpl; C1.Win.MellaRa.RibbonStyler RibbonHost.dq { get { return _dqImpl; } }
 		private bool _djImpl; bool RibbonHost.dj { get { return _djImpl; } }
 		private bool _usesCustomStyleImpl; bool RibbonHost.UsesCustomStyle { get { return _usesCustomStyleImpl; } }
 		private bool _isStylerBasedImpl; bool RibbonHost.IsStylerBased { get { return _isStylerBasedImpl; } }
@@ -164,19 +122,13 @@ namespace C1.Win.MellaRa
 		private C1.Win.MellaRa.RibbonStyler _sharedStylesImpl; C1.Win.MellaRa.RibbonStyler RibbonHost.SharedStyles { get { return _sharedStylesImpl; } }
 		private bool _diImpl; bool RibbonHost.di { get { return _diImpl; } }
 		private ChangeNotifier _dtImpl; ChangeNotifier RibbonHost.dt { get { return _dtImpl; } }
-		private System.Windows.Forms.ImageList _imagesImpl; System.Windows.Forms.ImageList RibbonHost.Images { get { return _imagesImpl; } }
 		void RibbonHost.ResetLayout(bool a0, bool a1) { }
 		private ChangeNotifier _designerOIImpl; ChangeNotifier RibbonHost.designerOI { get { return _designerOIImpl; } }
 		private ChangeNotifier _floatiesControlImpl; ChangeNotifier RibbonHost.FloatiesControl { get { return _floatiesControlImpl; } }
 		void RibbonHost.OnControlHostFromXmlNodeRequest(C1.Win.MellaRa.ControlHostFromXmlNodeEventArgs controlHostFromXmlNodeEventArgs) { }
 		void RibbonHost.RaiseItemDeserialized(C1.Win.MellaRa.ItemDeserializedEventArgs a0) { }
 		private ChangeNotifier _changeNotifierImpl; ChangeNotifier RibbonHost.ChangeNotifier { get { return _changeNotifierImpl; } }
-		void RibbonHost.Refresh(bool a0, bool a1) { }
-		void RibbonHost.Refresh(bool a0) { }
-		private bool _isInDesignModeImpl; bool RibbonHost.IsInDesignMode { get { return _isInDesignModeImpl; } }
 		void RibbonHost.OnLayoutUpdated(bool a0, bool a1) { }
-		private System.Windows.Forms.ImageList _internalSmallImageListImpl; System.Windows.Forms.ImageList RibbonHost.InternalSmallImageList { get { return _internalSmallImageListImpl; } }
-		private System.Windows.Forms.ImageList _internalLargeImageListImpl; System.Windows.Forms.ImageList RibbonHost.InternalLargeImageList { get { return _internalLargeImageListImpl; } }
 		private ChangeNotifier _headerContainerImpl; ChangeNotifier RibbonHost.HeaderContainer { get { return _headerContainerImpl; } }
 		void RibbonHost.SendTabGroupDeserialized(C1.Win.MellaRa.TabGroupDeserializedEventArgs a0) { }
 		void RibbonHost.ProcessItemEvent(C1.Win.MellaRa.RibbonItem a0, C1.Win.MellaRa.RibbonEventType eventType) { }
@@ -184,14 +136,11 @@ namespace C1.Win.MellaRa
 		private ChangeNotifier _notifierImpl; ChangeNotifier RibbonHost.Notifier { get { return _notifierImpl; } }
 		private bool _isDisposingImpl; bool RibbonHost.IsDisposing { get { return _isDisposingImpl; } }
 		void RibbonHost.RaiseTabGroupEvent(C1.Win.MellaRa.RibbonContextualTabGroup a0, C1.Win.MellaRa.RibbonEventType type) { }
-		private bool _isDesignTimeImpl; bool RibbonHost.IsDesignTime { get { return _isDesignTimeImpl; } }
 		void RibbonHost.RaiseItemDeserializedEvent(C1.Win.MellaRa.ItemDeserializedEventArgs a0) { }
 		void RibbonHost.RaiseDeserializedEvent(System.EventArgs e) { }
 		void RibbonHost.OnItemDeserialized(C1.Win.MellaRa.ItemDeserializedEventArgs a0) { }
 		private bool _isInitialLoadingImpl; bool RibbonHost.IsInitialLoading { get { return _isInitialLoadingImpl; } }
-		private bool _inDesignModeImpl; bool RibbonHost.InDesignMode { get { return _inDesignModeImpl; } }
 		void RibbonHost.RaiseEvent(C1.Win.MellaRa.RibbonTab a0, C1.Win.MellaRa.RibbonEventType eventType) { }
-		private System.Windows.Forms.ImageList _imageListImpl; System.Windows.Forms.ImageList RibbonHost.ImageList { get { return _imageListImpl; } }
 		private bool _isDisabledStateImpl; bool RibbonHost.IsDisabledState { get { return _isDisabledStateImpl; } }
 		void RibbonHost._SetFocusFromTextBoxElement() { }
 		void RibbonHost._KillFocusFromTextBoxElement() { }
@@ -203,14 +152,12 @@ namespace C1.Win.MellaRa
 		private bool _enableScalingImpl; bool RibbonHost.EnableScaling { get { return _enableScalingImpl; } }
 		private C1.Win.MellaRa.RibbonStyler _defaultFontImpl; C1.Win.MellaRa.RibbonStyler RibbonHost.DefaultFont { get { return _defaultFontImpl; } }
 		void RibbonHost.UpdateLayoutDirection() { }
-		private C1.Win.MellaRa.RibbonStyle _currentRibbonStyleImpl; C1.Win.MellaRa.RibbonStyle RibbonHost.CurrentRibbonStyle { get { return _currentRibbonStyleImpl; } }
 		bool IRibbonElement.CanAccept(IRibbonElement item, C1.Win.MellaRa.ItemCollectionKind strip) { return default(bool); }
 		C1.Framework.ElementList IRibbonElement.GetElements(C1.Win.MellaRa.ItemCollectionKind strip) { return default(C1.Framework.ElementList); }
 		C1.Win.MellaRa.RibbonItemCollectionBase IRibbonElement.GetItemCollection(C1.Win.MellaRa.ItemCollectionKind strip) { return default(C1.Win.MellaRa.RibbonItemCollectionBase); }
 		string IRibbonElement.GetItemName(C1.Win.MellaRa.ItemCollectionKind strip) { return default(string); }
 		System.Type[] IRibbonElement.GetItemTypes(C1.Win.MellaRa.ItemCollectionKind strip) { return default(System.Type[]); }
 		void IRibbonElement.AddItemsTo(IRibbonElement item, System.Collections.CollectionBase collection) { }
-		private C1.Framework.Element _surfaceImpl; C1.Framework.Element IRibbonElement.Surface { get { return _surfaceImpl; } }
 		private C1.Win.MellaRa.FontPadding _fontPaddingImpl; C1.Win.MellaRa.FontPadding IRibbonElement.FontPadding { get { return _fontPaddingImpl; } }
 		private System.Drawing.Color _foreColorDisabledImpl; System.Drawing.Color IRibbonElement.ForeColorDisabled { get { return _foreColorDisabledImpl; } }
 		private System.Drawing.Color _foreColorInnerImpl; System.Drawing.Color IRibbonElement.ForeColorInner { get { return _foreColorInnerImpl; } }
@@ -219,15 +166,9 @@ namespace C1.Win.MellaRa
 		private System.Drawing.Color _foreColorTextBoxImpl; System.Drawing.Color IRibbonElement.ForeColorTextBox { get { return _foreColorTextBoxImpl; } }
 		private System.ComponentModel.IContainer _componentsImpl; System.ComponentModel.IContainer IRibbonElement.Components { get { return _componentsImpl; } }
 		private IRibbonElement _parent2Impl; IRibbonElement IRibbonElement.Parent2 { get { return _parent2Impl; } }
-		private C1.Win.MellaRa.ItemKind _childrenImpl; C1.Win.MellaRa.ItemKind IRibbonElement.Children { get { return _childrenImpl; } }
-		private RibbonHost _rendererImpl; RibbonHost IRibbonElement.Renderer { get { return _rendererImpl; } set { _rendererImpl = value; } }
-		private bool _isSelectedImpl; bool IRibbonElement.IsSelected { get { return _isSelectedImpl; } }
-		private bool _isVisibleImpl; bool IRibbonElement.IsVisible { get { return _isVisibleImpl; } }
-		private string _captionImpl; string IRibbonElement.Caption { get { return _captionImpl; } }
 		private string _tooltipImpl; string IRibbonElement.Tooltip { get { return _tooltipImpl; } }
 		RibbonHost IRibbonElement.Host { get { return this; } }
-		private C1.Win.MellaRa.MellaRa _ribbonImpl; C1.Win.MellaRa.MellaRa IRibbonElement.Ribbon { get { return _ribbonImpl; } }
-		private RibbonHost _ribbonHostImpl; RibbonHost IRibbonElement.RibbonHost { get { return _ribbonHostImpl; } }
+		RibbonHost IRibbonElement.RibbonHost { get { return this; } }
 		public void ThemeChanged(object newTheme) { }
 		private bool _isLockedImpl; bool C1.Win.MellaRa.IRibbonFormHost.IsLocked { get { return _isLockedImpl; } set { _isLockedImpl = value; } }
 		void C1.Win.MellaRa.IRibbonFormHost.Redraw() { }

@@ -7,7 +7,6 @@ using C1.Win.MellaRa;
 
 partial class MenuListItem
 {
-	internal event System.EventHandler BottomMargin;
 }
 
 partial class MenuListItem

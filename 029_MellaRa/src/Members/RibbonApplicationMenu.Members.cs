@@ -23,9 +23,9 @@ namespace C1.Win.MellaRa
 {
 	partial class RibbonApplicationMenu
 	{
-		internal AppMenuButton ViewElement;
+		internal AppMenuButton ViewElement { get { return (AppMenuButton)element; } }
 		internal bool IsInCaption;
-		internal AppMenuButton e;
+		internal AppMenuButton e { get { return (AppMenuButton)element; } }
 		internal AppMenuButton MenuButton { get { return e; } }
 	}
 }

@@ -23,6 +23,6 @@ namespace C1.Win.MellaRa
 {
 	partial class RibbonBottomToolBar
 	{
-		internal C1.Win.MellaRa.BottomToolbar ViewElement;
+		internal C1.Win.MellaRa.BottomToolbar ViewElement { get { return (C1.Win.MellaRa.BottomToolbar)element; } }
 	}
 }

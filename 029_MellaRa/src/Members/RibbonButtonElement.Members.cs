@@ -7,7 +7,6 @@ using C1.Win.MellaRa;
 
 partial class RibbonButtonElement
 {
-	internal event System.EventHandler BottomMargin;
 	internal bool IsKeyboardSelected;
 	internal bool fo_;
 	internal bool fp_;
@@ -20,7 +19,6 @@ partial class RibbonButtonElement
 	internal bool fi_;
 	internal bool IsSplit;
 	internal void a(bool a0) { }
-	internal event System.EventHandler HasVisibleChildren;
 	internal System.Drawing.Rectangle GetBounds(C1.Framework.ScrollablePanel scrollablePanel) { return default(System.Drawing.Rectangle); }
 }
 

@@ -10,14 +10,11 @@ partial class RibbonComboBoxElement
 	internal bool IsPopupResizable;
 	internal bool IsListDroppedDown;
 	internal bool IsKeyboardSelected;
-	internal bool fb_;
 	internal bool IsEditing;
 	internal bool IsSplit;
 	internal bool fu_;
 	internal bool ft_;
-	internal bool ff_;
 	internal bool fn_;
-	internal bool fm_;
 	internal bool ey_;
 	internal bool fd_;
 	internal bool ga_;

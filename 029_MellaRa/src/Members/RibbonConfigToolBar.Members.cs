@@ -23,6 +23,6 @@ namespace C1.Win.MellaRa
 {
 	partial class RibbonConfigToolBar
 	{
-		internal ConfigToolBarElement ViewElement;
+		internal ConfigToolBarElement ViewElement { get { return (ConfigToolBarElement)element; } }
 	}
 }

@@ -10,7 +10,6 @@ partial class RibbonGalleryElement
 	internal bool IsPopupResizable;
 	internal bool IsKeyboardSelected;
 	internal void NotifyItemHotChanged(C1.Win.MellaRa.RibbonGalleryItem item) { }
-	internal bool IsResizable;
 	internal bool MenuLayout;
 	internal bool LargeMenuLayout;
 	internal bool IsSplit;

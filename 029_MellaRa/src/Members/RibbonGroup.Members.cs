@@ -17,6 +17,6 @@ namespace C1.Win.MellaRa
 	partial class RibbonGroup
 	{
 		RibbonHost IRibbonElement.Host { get { return ((IRibbonElement)this).Renderer; } }
-		private RibbonHost _ribbonHostImpl; RibbonHost IRibbonElement.RibbonHost { get { return _ribbonHostImpl; } }
+		RibbonHost IRibbonElement.RibbonHost { get { return ((IRibbonElement)this).Renderer; } }
 	}
 }

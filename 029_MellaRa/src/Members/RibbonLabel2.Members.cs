@@ -13,6 +13,5 @@ namespace C1.Win.MellaRa
 		internal bool f;
 		internal bool Glow;
 		internal bool GlowShadow;
-		internal System.Drawing.Color GetForeColor(bool a0) { return default(System.Drawing.Color); }
 	}
 }

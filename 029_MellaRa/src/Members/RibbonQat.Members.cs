@@ -9,7 +9,7 @@ namespace C1.Win.MellaRa
 {
 	partial class RibbonQat
 	{
-		internal QuickAccessToolbarItem ViewElement;
+		internal QuickAccessToolbarItem ViewElement { get { return (QuickAccessToolbarItem)element; } }
 		internal bool IsAppMenuQatBackground;
 	}
 }

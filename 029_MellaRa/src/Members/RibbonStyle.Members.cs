@@ -19,7 +19,7 @@ namespace C1.Win.MellaRa
 		internal void EndUpdate() { }
 		internal StyleFontSet FontSet;
 		internal StyleFlagSet FlagSet;
-		internal C1.Win.MellaRa.RibbonStyle Instance;
+		internal static readonly C1.Win.MellaRa.RibbonStyle Instance = new C1.Win.MellaRa.RibbonStyle();
 		internal event System.EventHandler StyleChanged;
 		internal void Dispose() { }
 		internal static readonly ThemeColor InitFlagsStandardThemeSupport = ThemeColor.Blue;

@@ -13,6 +13,5 @@ namespace C1.Win.MellaRa
 		
 		
 		internal bool SettingFont;
-		internal System.Drawing.Font GetFont() { return default(System.Drawing.Font); }
 	}
 }

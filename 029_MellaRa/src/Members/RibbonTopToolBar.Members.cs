@@ -23,6 +23,6 @@ namespace C1.Win.MellaRa
 {
 	partial class RibbonTopToolBar
 	{
-		internal RibbonTopToolBar2 ViewElement;
+		internal RibbonTopToolBar2 ViewElement { get { return (RibbonTopToolBar2)element; } }
 	}
 }

@@ -8,5 +8,4 @@ using C1.Win.MellaRa;
 partial class RibbonTrackBarElement
 {
 	internal bool IsStatusBarStyle;
-	internal bool ApplicationHasFocus(bool a0) { return default(bool); }
 }

@@ -9,7 +9,6 @@ partial class SplitButtonElement
 {
 	internal bool IsKeyboardSelected;
 	internal bool IsSplit;
-	internal bool fj_;
 	internal bool fg_;
 	internal bool fh_;
 	internal bool fs_;

@@ -8,7 +8,6 @@ using C1.Win.MellaRa;
 partial class TabScrollPanel
 {
 	internal bool ForceScrollButtons;
-	internal RibbonTabStrip ContentElement;
 	internal int ButtonSize;
 	internal C1.Framework.ScrollablePanel ScrollablePanel;
 }

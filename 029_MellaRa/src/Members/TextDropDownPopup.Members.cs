@@ -14,5 +14,4 @@ partial class TextDropDownPopup
 	internal bool EscapeBlocked;
 	internal bool DropDownsOnTop;
 	internal bool AllowActive;
-	internal bool LayoutPending;
 }

@@ -15,7 +15,4 @@ partial class VerticalScrollablePanel
 	internal int ScrollInterval;
 	internal int ScrollDelayHover;
 	internal C1.Framework.ScrollablePanel ScrollablePanel;
-	internal C1.Framework.RepeatButtonElement ButtonPrevious;
-	internal C1.Framework.RepeatButtonElement ButtonNext;
-	internal C1.Framework.ColumnPanel ContentElement;
 }

@@ -9,6 +9,6 @@ namespace C1.Framework
 	{
 		public System.Windows.Forms.CheckState CheckState { get; set; }
 		public int CheckBoxIndex { get; set; }
-		public C1.Framework.Element CheckboxImageElement { get; set; }
+		public C1.Framework.Element CheckboxImageElement { get; set; } = new C1.Framework.ImageElement();
 	}
 }

@@ -7,8 +7,8 @@ namespace C1.Framework
 {
 	partial class ScrollBarElement
 	{
-		public C1.Framework.ButtonElement LineUpButton { get; set; }
-		public C1.Framework.ButtonElement LineDownButton { get; set; }
+		public C1.Framework.ButtonElement LineUpButton { get; set; } = new C1.Framework.ButtonElement();
+		public C1.Framework.ButtonElement LineDownButton { get; set; } = new C1.Framework.ButtonElement();
 		public bool ProportionalThumb { get; set; }
 		public ButtonElement PageUpButton { get; set; } = new ButtonElement();
 		public ButtonElement PageDownButton { get; set; } = new ButtonElement();

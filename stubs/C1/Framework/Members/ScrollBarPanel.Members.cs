@@ -8,9 +8,10 @@ namespace C1.Framework
 	partial class ScrollBarPanel
 	{
 		public System.Windows.Forms.ScrollBars ScrollBars { get; set; }
-		public C1.Framework.ScrollablePanel ScrollablePanel { get; set; }
+		public C1.Framework.ScrollablePanel ScrollablePanel { get; set; } = new C1.Framework.ScrollablePanel();
 		
 		public bool ForceScrollBars { get; set; }
-		public C1.Framework.ScrollBarElement ScrollBarVertical { get; set; }
+		public C1.Framework.ScrollBarElement ScrollBarVertical { get; set; } = new C1.Framework.ScrollBarElement();
+		public C1.Framework.ScrollBarElement ScrollBarHorizontal { get; set; } = new C1.Framework.ScrollBarElement();
 	}
 }

@@ -1,0 +1,237 @@
+Imports System.Data.SqlClient
+Imports System.Reflection
+Imports APP_Monitor
+Imports TestSupport
+Imports Xunit
+
+' 011 against the SQL Server stand-in (db/) and, for the invoicing guide's FattureInCloud jobs, the stand-in of
+' stubs/Web. The program's globals (module G_ConstVar) are set as mdlUtilita.main and Form1_Load set them.
+Public Class MonitorTests
+    Implements IDisposable
+
+    Private ReadOnly csGen As String = SqlStandIn.Shared.ConnectionString("APWGEN")
+    Private ReadOnly csEro As String = SqlStandIn.Shared.ConnectionString("APWCORRENTE")
+    Private ReadOnly programma As Assembly = GetType(frmMonitor).Assembly
+    Private ReadOnly messaggi As New List(Of String)
+    Private ReadOnly risposte As New Timer With {.Interval = 100}
+    Private servizio As Stubs.Web.FattureInCloudService
+
+    Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
+        Globale("connectionString", csGen)
+        Globale("connectionStringEro", csEro)
+        Globale("globSVR", SqlStandIn.Shared.Server)
+        ImpostaUtente(7, True)
+        ' Every message box is answered Yes and its text kept.
+        AddHandler risposte.Tick, Sub()
+                                      For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                          If f.GetType().Name.Contains("MessageBox") Then
+                                              messaggi.Add(String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text)) & " " &
+                                                           String.Join(" ", f.GetType().GetFields(BindingFlags.Instance Or BindingFlags.NonPublic).Where(Function(c) c.FieldType Is GetType(String)).Select(Function(c) c.GetValue(f))))
+                                              f.DialogResult = DialogResult.Yes
+                                          End If
+                                      Next
+                                  End Sub
+        risposte.Start()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        risposte.Stop()
+        servizio?.Dispose()
+    End Sub
+
+    Private Sub Globale(ByVal nome As String, ByVal valore As Object)
+        programma.GetType("APP_Monitor.G_ConstVar").GetField(nome).SetValue(Nothing, valore)
+    End Sub
+
+    Private Sub ImpostaUtente(ByVal id As Integer, ByVal amministratore As Boolean)
+        Dim campo = programma.GetType("APP_Monitor.G_ConstVar").GetField("Utente")
+        Dim u As Object = campo.GetValue(Nothing)
+        u.GetType().GetField("IDutente").SetValue(u, id)
+        u.GetType().GetField("Nome").SetValue(u, "MONITOR")
+        u.GetType().GetField("adminGAF").SetValue(u, amministratore)
+        campo.SetValue(Nothing, u)
+    End Sub
+
+    Private Shared Function Membro(ByVal o As Object, ByVal nome As String) As Object
+        Return o.GetType().GetProperty(nome, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).GetValue(o)
+    End Function
+
+    Private Shared Function Chiama(ByVal o As Object, ByVal nome As String, ByVal ParamArray argomenti() As Object) As Object
+        Return o.GetType().GetMethod(nome, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(o, argomenti)
+    End Function
+
+    Private Shared Function Leggi(ByVal cs As String, ByVal sql As String) As DataTable
+        Dim dt As New DataTable
+        Using da As New SqlDataAdapter(sql, cs)
+            da.Fill(dt)
+        End Using
+        Return dt
+    End Function
+
+    Private Shared Sub Esegui(ByVal cs As String, ByVal ParamArray comandi() As String)
+        Using cn As New SqlConnection(cs)
+            cn.Open()
+            For Each sql As String In comandi
+                Using cmd As New SqlCommand(sql, cn)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+        End Using
+    End Sub
+
+    Private Shared Sub Attendi(ByVal condizione As Func(Of Boolean), Optional ByVal secondi As Integer = 30)
+        Dim fine = Date.Now.AddSeconds(secondi)
+        While Not condizione() AndAlso Date.Now < fine
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        End While
+    End Sub
+
+    Private Shared Function Lavoro(ByVal cs As Guid, ByVal giorni As Integer, ByVal stato As Integer) As String
+        Return String.Format("INSERT INTO Y_ChiamateServer (CodiceSessione, IDUtente, Archivio, Attivita, Priorita, ElencoErog, Parametri, DataInserimento, Stato, AvvisaMonitor) " &
+                             "VALUES ('{0}', 7, 'APWCORRENTE', 1, 0, '001', '', DATEADD(DAY, -{1}, GETDATE()), {2}, 1)", cs, giorni, stato)
+    End Function
+
+    Private Function FattureInCloud() As FattureInCloud.FattureInCloud
+        servizio = New Stubs.Web.FattureInCloudService()
+        Dim porta As Integer
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start() : porta = CType(l.LocalEndpoint, Net.IPEndPoint).Port : l.Stop()
+        servizio.Start(porta)
+        Dim impostazioni = GetType(FattureInCloud.FattureInCloud).Assembly.GetType("FattureInCloud.My.MySettings").GetProperty("Default").GetValue(Nothing)
+        CType(impostazioni, Configuration.ApplicationSettingsBase)("EndPointURL2") = "http://127.0.0.1:" & porta
+        Dim campo = programma.GetType("APP_Monitor.G_ConstVar").GetField("ficParametri")
+        Dim p As Object = campo.GetValue(Nothing)
+        p.GetType().GetField("Token").SetValue(p, "token")
+        p.GetType().GetField("CompanyID").SetValue(p, "1")
+        campo.SetValue(Nothing, p)
+        Return New FattureInCloud.FattureInCloud("", "", "token", "1")
+    End Function
+
+    <Fact>
+    Public Sub Monitor_ElencaIlLavoroInCodaEQuelloFinito_EMarcaAvvisatoIlFinito()
+        Dim inCoda = Guid.NewGuid(), finito = Guid.NewGuid()
+        Esegui(csGen, "DELETE FROM Y_Monitor", "DELETE FROM Y_ChiamateServer", Lavoro(inCoda, 0, 0), Lavoro(finito, 0, 2000))
+
+        Using f As New frmMonitor
+            Chiama(f, "Avvisi")
+            Dim elenco = CType(Membro(Membro(f, "APWGENDataSet"), "vw_Y_ChiamateServer"), DataTable)
+            Assert.Equal(2, elenco.Rows.Count)
+            Assert.Equal({"Completata", "In coda"}, elenco.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TStato"))).OrderBy(Function(s) s).ToArray())
+        End Using
+
+        Dim avvisi = Leggi(csGen, "SELECT CodiceSessione, AvvisaMonitor FROM Y_ChiamateServer")
+        Assert.False(CBool(avvisi.Select("CodiceSessione = '" & finito.ToString() & "'")(0)("AvvisaMonitor")))
+        Assert.True(CBool(avvisi.Select("CodiceSessione = '" & inCoda.ToString() & "'")(0)("AvvisaMonitor")))
+    End Sub
+
+    <Fact>
+    Public Sub DettaglioLavoro_RimuoviAttivita_EseguiDE_ChiamateServer()
+        Dim cs = Guid.NewGuid()
+        Esegui(csGen, "DELETE FROM Y_Monitor", "DELETE FROM Y_ChiamateServer", Lavoro(cs, 0, 2000),
+               "INSERT INTO Y_Monitor (CodiceSessione, CodErogante, CodDipendente, Stato) VALUES ('" & cs.ToString() & "', 1, 1, 2000)")
+        ImpostaUtente(0, True)
+
+        Using f As New frmLogDettaglio(cs)
+            Chiama(f, "btnRimuoviAttività_Click", Nothing, EventArgs.Empty)
+        End Using
+
+        Assert.Equal(0, Leggi(csGen, "SELECT * FROM Y_ChiamateServer").Rows.Count)
+        Assert.Equal(0, Leggi(csGen, "SELECT * FROM Y_Monitor").Rows.Count)
+    End Sub
+
+    <Fact>
+    Public Sub AllAvvio_EliminaILavoriPiuVecchiDiMonitorGGGiorni()
+        Dim vecchio = Guid.NewGuid(), recente = Guid.NewGuid()
+        Esegui(csGen, "DELETE FROM Y_Monitor", "DELETE FROM Y_ChiamateServer", "DELETE FROM A_TBConf WHERE Chiave = 'MonitorGG'",
+               "INSERT INTO A_TBConf (Chiave, IDUtente, Valore) VALUES ('MonitorGG', 0, '10')",
+               Lavoro(vecchio, 20, 2000), Lavoro(recente, 2, 2000),
+               "INSERT INTO Y_Monitor (CodiceSessione, Stato) VALUES ('" & vecchio.ToString() & "', 2000)",
+               "INSERT INTO Y_Monitor (CodiceSessione, Stato) VALUES ('" & recente.ToString() & "', 2000)")
+
+        programma.GetType("APP_Monitor.mdlUtilita").GetMethod("EliminaEventiVecchi").Invoke(Nothing, Nothing)
+
+        Dim rimasti = Leggi(csGen, "SELECT CodiceSessione FROM Y_ChiamateServer")
+        Assert.Equal(recente, CType(rimasti.Rows.Cast(Of DataRow).Single()(0), Guid))
+        Assert.Equal(recente, CType(Leggi(csGen, "SELECT CodiceSessione FROM Y_Monitor").Rows.Cast(Of DataRow).Single()(0), Guid))
+    End Sub
+
+    <Fact>
+    Public Sub GuidaAllaFattura_AttivitaAggiunta_PrezzoDalListinoDelClienteOppureStandard()
+        Esegui(csEro, "DELETE FROM G_AnaErog WHERE CodErogante IN (1, 2)",
+               "INSERT INTO G_AnaErog (CodErogante, Debr, Rags) VALUES (1, 'ALFA', 'ALFA SRL')",
+               "INSERT INTO G_AnaErog (CodErogante, Debr, Rags) VALUES (2, 'BETA', 'BETA SRL')")
+        Esegui(csGen, "DELETE FROM GF_AttivitaSvolte", "DELETE FROM GF_Listino", "DELETE FROM GF_Attivita", "DELETE FROM A_UtentiEroganti WHERE IdUtente = 7",
+               "INSERT INTO GF_Attivita (Descrizione, Prezzo, isPeriodo, isPercentuale) VALUES ('Consulenza', 50, 0, 0)")
+        Dim attivita = CInt(Leggi(csGen, "SELECT ID FROM GF_Attivita").Rows(0)(0))
+        Esegui(csGen, "INSERT INTO GF_Listino (IDattivita, CodErogante, Prezzo) VALUES (" & attivita & ", 1, 40)")
+
+        For Each erogante In {1, 2}
+            Using f As New frmAddAttivitaSvolta
+                f.Show()
+                CType(Membro(f, "cmbErogante"), ComboBox).SelectedValue = erogante
+                CType(Membro(f, "cmbAttivita"), ComboBox).SelectedValue = attivita
+                Membro(f, "numQuantita").Value = 2
+                Assert.Equal("", Chiama(f, "salva"))
+            End Using
+        Next
+
+        Dim prezzi = Leggi(csGen, "SELECT CodErogante, Prezzo_Applicato FROM GF_AttivitaSvolte ORDER BY CodErogante")
+        Assert.Equal({40.0, 50.0}, prezzi.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("Prezzo_Applicato"))).ToArray())
+    End Sub
+
+    <Fact>
+    Public Async Function FattureInCloud_CaricaClienti_CreaEPoiAggiornaPerPartitaIva() As Task
+        Dim fic = FattureInCloud()
+        Esegui(csEro, "DELETE FROM G_AnaErog",
+               "INSERT INTO G_AnaErog (CodErogante, Debr, Rags, PiCf, Piva, Coml) VALUES (3, 'GAMMA', 'GAMMA SRL', '01234567890', '01234567890', 'ROMA')")
+        Dim scelta As New Timer With {.Interval = 200}
+        AddHandler scelta.Tick, Sub()
+                                    Dim sel = Application.OpenForms.OfType(Of frmSelezionaEroganti).FirstOrDefault()
+                                    If sel IsNot Nothing AndAlso sel.Visible Then
+                                        CType(sel.Controls.Find("cmdTuttiE", True)(0), Button).PerformClick()
+                                        CType(Membro(sel, "btnEsegui"), Button).PerformClick()
+                                    End If
+                                End Sub
+        scelta.Start()
+
+        Using f As New frmMonitor
+            For Each ragioneSociale In {"GAMMA SRL", "GAMMA SPA"}
+                Esegui(csEro, "UPDATE G_AnaErog SET Rags = '" & ragioneSociale & "' WHERE CodErogante = 3")
+                messaggi.Clear()
+                Chiama(f, "rbn_GaF_CaricaClientiFiC_Click", Nothing, EventArgs.Empty)
+                Attendi(Function() messaggi.Count > 0)
+                Assert.Contains("correttamente", String.Join(" ", messaggi))
+            Next
+        End Using
+        scelta.Stop()
+
+        Dim clienti = CType((Await fic.ClienteListaV2()).data, IList(Of FattureInCloud.ClienteLimitatoV2))
+        Assert.Equal("GAMMA SPA", clienti.Single().name)
+    End Function
+
+    <Fact>
+    Public Async Function FattureInCloud_NuovaFattura_PrendeIlNumeroSuccessivo() As Task
+        Dim fic = FattureInCloud()
+        Dim oggi = Date.Today.ToString("yyyy-MM-dd")
+        Await fic.ClienteInserisciV2(New FattureInCloud.ClienteV2Send With {.name = "GAMMA SRL", .vat_number = "01234567890", .tax_code = "01234567890"})
+        Await fic.FatturaNuovoV2(New FattureInCloud.DocumentoEmessoV2 With {.type = "invoice", .[date] = oggi})
+        Esegui(csEro, "DELETE FROM G_AnaErog",
+               "INSERT INTO G_AnaErog (CodErogante, Debr, Rags, PiCf, Piva) VALUES (3, 'GAMMA', 'GAMMA SRL', '01234567890', '01234567890')")
+        Esegui(csGen, "DELETE FROM GF_AttivitaSvolte",
+               "INSERT INTO GF_AttivitaSvolte (CodErogante, DataInserimento, IdUtente, Attivita, Quantita, IsPeriodo, Periodo, Fatturato, Prezzo_Applicato) VALUES (3, GETDATE(), 7, 'Consulenza', 2, 0, '01/03/2026', 0, 40)")
+        Dim id = Leggi(csGen, "SELECT ID FROM GF_AttivitaSvolte").Rows(0)(0).ToString()
+
+        Using f As New frmFicFatture(New List(Of String) From {id}, 3)
+            f.Show()
+            Dim carica = CType(Membro(f, "btnCaricaFattura"), Button)
+            Attendi(Function() carica.Visible AndAlso carica.Enabled)
+            carica.PerformClick()
+            Attendi(Function() messaggi.Count > 0)
+        End Using
+
+        Assert.Equal("2/" & Date.Today.Year, Leggi(csGen, "SELECT FatturaNumero FROM GF_AttivitaSvolte").Rows(0)(0))
+    End Function
+
+End Class
