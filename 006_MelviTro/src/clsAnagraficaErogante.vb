@@ -49,7 +49,7 @@ Public Class clsAnagraficaErogante
         Dim b As Boolean = False
         Try
             Using dc = New SyriVio.APWCORRENTEContext(Parametri.ConnStringLav)
-                b = Not IsNothing(dc.GAnaErogs.Find(CodErogante))
+                b = Not IsNothing(dc.GAnaErogs.Find(CShort(CodErogante)))
             End Using
         Catch ex As Exception
             StampaErr(0, ex.Message & " in procedure TestaEsistenzaErogante of clsAnagraficaErogante", "", "")

@@ -27,7 +27,7 @@ Namespace APWGENDataSet2TableAdapters
 
         Public Function FillByCodSessioneDB(ByVal dataTable As APWGENDataSet2.vw_Y_MonitorAllDataTable, ByVal codSessione As Guid, ByVal DB As String) As Integer
             If ClearBeforeFill Then dataTable.Clear()
-            Dim da As New SqlDataAdapter("SELECT CodDipendente, CodErogante, DataStato AS Data_Out, CONVERT(TIME(0), DataStato) AS Time_Out, DescrizioneStato, ID, Stato, CoNo, Debr, TStato, DB, CodiceSessione FROM vw_Y_MonitorAll WHERE CodiceSessione = @CodSessione AND DB = @DB", Connection)
+            Dim da As New SqlDataAdapter("SELECT CodDipendente, CodErogante, DataStato AS Data_Out, CONVERT(TIME(0), DataStato) AS Time_Out, DescrizioneStato, ID, Stato, CoNo, Debr, TStato, CASE DB WHEN 'APWCORRENTE' THEN 'CORRENTE' WHEN 'APWCUD' THEN 'CU/770' WHEN 'APWTMP' THEN 'TEMPORANEO' WHEN 'APWSTORICO' THEN 'STORICO' END AS DB, CodiceSessione FROM vw_Y_MonitorAll WHERE CodiceSessione = @CodSessione AND DB = @DB", Connection)
             da.SelectCommand.Parameters.AddWithValue("@CodSessione", codSessione)
             da.SelectCommand.Parameters.AddWithValue("@DB", DB)
             Return da.Fill(dataTable)

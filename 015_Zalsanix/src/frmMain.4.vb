@@ -255,7 +255,7 @@ Partial Public Class frmMain
         fdaCantante = Log.getCantante
         fdesc = Log.getDesc
 
-        sq.Add("SELECT DISTINCT VW_log.Data," & vbTab & "VW_log.[Nome utente], VW_log.Cantante, VW_log.[ID Evento], VW_log.Descrizione, VW_log.Dettaglio, VW_log.Errore, VW_log.PiCf FROM  VW_log ORDER BY VW_log.Data DESC WHERE 1 = 1 AND;")
+        sq.Add("SELECT DISTINCT VW_log.Data," & vbTab & "VW_log.[Nome utente], VW_log.Cantante, VW_log.[ID Evento], VW_log.Descrizione, VW_log.Dettaglio, VW_log.Errore, VW_log.PiCf FROM  VW_log ORDER BY VW_log.Data DESC;")
 
         CallVisualizzaReport("LogEventi", PercorsoReports & "\B_LogEventi.flxr", sq, "Log Eventi")
 

@@ -33,7 +33,7 @@ Module F24ImportTelematico
     ''' period and starting sheet number are worked out again for each file.
     ''' </summary>
     Public Sub ImportaF24Entratel()
-        Dim frmAvanz As New frmAvanzamento
+        Dim frmAvanz As New FeniceUCCore.frmAvanzamento
         Dim Files() As String = ScegliFile()
 
         If Not IsNothing(Files) Then

@@ -27,7 +27,7 @@ Public Class frmAgibilita
             txtPercorso.Text = GlobParametri.PercorsoEsportazione & "\AGIB" & Format(GlobParametri.CodErogante, "000") & Format(GlobParametri.CodProduzione, "0000") & "_" & Format(Now, "yyyyMMdd") & ".xml"
 
             Using DBCorrente = New APWCORRENTEContext(GlobParametri.ConnStrings.Lav)
-                Dim Erog = DBCorrente.GAnaErogs.Find(GlobParametri.CodErogante)
+                Dim Erog = DBCorrente.GAnaErogs.Find(CShort(GlobParametri.CodErogante))
                 If Not IsNothing(Erog) Then
                     lblErogante.Text = Format(GlobParametri.CodErogante, "000") & " - " & APWUtilityCore.Utilità.Nz(Erog.Rags, "", True)
                     lblCFErog.Text = APWUtilityCore.Utilità.Nz(Erog.PiCf, "", True)

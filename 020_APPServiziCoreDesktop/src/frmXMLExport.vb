@@ -102,7 +102,7 @@ Public Class frmXMLExport
                 ' no iterations, and the file is still saved with an empty root.
                 For xx As Double = 1 To Len(ElencoErog) / 3
                     Erogante = Val(Mid$(ElencoErog, (xx - 1) * 3 + 1, 3))
-                    Dim OGAnaErog As SyriVio.Models.GAnaErog = DbCorrente.GAnaErogs.Find(Erogante)
+                    Dim OGAnaErog As SyriVio.Models.GAnaErog = DbCorrente.GAnaErogs.Find(CShort(Erogante))
                     ' Eroganti missing from GAnaErogs are skipped entirely. Only this export
                     ' checks for them.
                     If IsNothing(OGAnaErog) Then Continue For

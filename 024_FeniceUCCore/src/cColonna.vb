@@ -25,7 +25,7 @@ Public Class cColonna
   ''' </summary>
   Public Dict As New Dictionary(Of Integer, String)
 
-  Public Sub New(pColonna As Integer, pIntestazione As List(Of String), pAutoSize As Boolean, pAllowEditing As Boolean,
+  Public Sub New(pColonna As Integer, pIntestazione As List(Of String), Optional pAutoSize As Boolean = False, Optional pAllowEditing As Boolean = False,
                  Optional pFormato As String = "", Optional pVisibile As Boolean = True, Optional pLarghezza As Integer = -1,
                  Optional pCarattere As String = "", Optional pAllineamento As TextAlignEnum = TextAlignEnum.RightCenter,
                  Optional pMaxLength As Integer = 0, Optional pComboList As String = "", Optional pDictionary As Dictionary(Of Integer, String) = Nothing)

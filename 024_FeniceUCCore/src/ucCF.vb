@@ -19,6 +19,9 @@ Public Class ucCF
         VerificaSingolarmente
         ConIcona
         Congruenza
+        Messaggio
+        Warning
+        sceltaingresso
     End Enum
 
     Public Property MinLength As Integer = 0

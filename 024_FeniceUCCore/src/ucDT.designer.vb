@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ucDT
-    Inherits System.Windows.Forms.UserControl
+    Inherits FeniceUCCore.ucTextBox
 
     'UserControl esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -24,7 +24,7 @@ Partial Class ucDT
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ucDT))
-        Me.C1DT = New C1.Win.Input.C1TextBox()
+        Me.C1DT = MyBase.C1TX ' the text box of ucTextBox, which this control extends
         Me.C1SuperTooltip1 = New C1.Win.SuperTooltip.C1SuperTooltip(Me.components)
         CType(Me.C1DT, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -56,7 +56,6 @@ Partial Class ucDT
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Controls.Add(Me.C1DT)
         Me.Name = "ucDT"
         Me.Size = New System.Drawing.Size(112, 23)
         CType(Me.C1DT, System.ComponentModel.ISupportInitialize).EndInit()

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ucEM
-    Inherits System.Windows.Forms.UserControl
+    Inherits FeniceUCCore.ucTextBox
 
     'UserControl esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -24,7 +24,7 @@ Partial Class ucEM
     Private Sub InitializeComponent()
         components = New ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ucEM))
-        C1EM = New C1.Win.Input.C1TextBox()
+        C1EM = MyBase.C1TX ' the text box of ucTextBox, which this control extends
         C1SuperTooltip1 = New C1.Win.SuperTooltip.C1SuperTooltip(components)
         CType(C1EM, ComponentModel.ISupportInitialize).BeginInit()
         SuspendLayout()
@@ -53,7 +53,6 @@ Partial Class ucEM
         ' 
         AutoScaleDimensions = New SizeF(7F, 15F)
         AutoScaleMode = AutoScaleMode.Font
-        Controls.Add(C1EM)
         Name = "ucEM"
         Size = New Size(112, 23)
         CType(C1EM, System.ComponentModel.ISupportInitialize).EndInit()

@@ -36,6 +36,13 @@ Public Class ucGriglia
         IncollaRighe = 4
         EliminaRighe = 5
         InserisciRighe = 6
+        ResetModifiche = 7
+        Separatore = 8
+        Copia = 9
+        Incolla = 10
+        Taglia = 11
+        Separatore2 = 12
+        InserisciRiga = 13
     End Enum
     Public Sub ConfiguraMenuContestuale(listaElementiMenu As List(Of ElementiMenu))
         Dim contextMenuControl As Boolean = False

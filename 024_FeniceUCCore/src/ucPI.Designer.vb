@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ucPI
-    Inherits System.Windows.Forms.UserControl
+    Inherits FeniceUCCore.ucTextBox
 
     'UserControl esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -24,7 +24,7 @@ Partial Class ucPI
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ucPI))
-        Me.C1CF = New C1.Win.Input.C1TextBox()
+        Me.C1CF = MyBase.C1TX ' the text box of ucTextBox, which this control extends
         Me.C1SuperTooltip1 = New C1.Win.SuperTooltip.C1SuperTooltip(Me.components)
         CType(Me.C1CF, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
@@ -55,7 +55,6 @@ Partial Class ucPI
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Controls.Add(Me.C1CF)
         Me.Name = "ucPI"
         Me.Size = New System.Drawing.Size(112, 23)
         CType(Me.C1CF, System.ComponentModel.ISupportInitialize).EndInit()

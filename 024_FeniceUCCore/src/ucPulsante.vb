@@ -3,13 +3,13 @@ Public Class ucPulsante
 
 #Region "ControlEvents"
 
-    Public Event TastoPremuto()
+    Public Event TastoPremuto(ByVal sender As Object)
 
     ''' <summary>
     ''' Raised only on mouse release, so Space or Enter on the focused button does not raise it.
     ''' </summary>
     Private Sub cmd_MUp(sender As Object, e As MouseEventArgs) Handles cmd.MouseUp
-        RaiseEvent TastoPremuto()
+        RaiseEvent TastoPremuto(Me)
     End Sub
 
 #End Region

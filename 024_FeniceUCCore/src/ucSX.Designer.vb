@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ucSX
-    Inherits System.Windows.Forms.UserControl
+    Inherits FeniceUCCore.ucTextBox
 
     'UserControl overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -24,7 +24,7 @@ Partial Class ucSX
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(ucSX))
-        Me.C1SX = New C1.Win.Input.C1TextBox()
+        Me.C1SX = MyBase.C1TX ' the text box of ucTextBox, which this control extends
         Me.C1SuperTooltip1 = New C1.Win.SuperTooltip.C1SuperTooltip(Me.components)
         CType(Me.C1SX, System.ComponentModel.ISupportInitialize).BeginInit
         Me.SuspendLayout
@@ -54,7 +54,6 @@ Partial Class ucSX
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7!, 15!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Controls.Add(Me.C1SX)
         Me.Font = New System.Drawing.Font("Arial", 9!)
         Me.Name = "ucSX"
         Me.Size = New System.Drawing.Size(112, 23)

@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ucTN
-    Inherits System.Windows.Forms.UserControl
+    Inherits FeniceUCCore.ucTextBox
 
     'UserControl overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -22,7 +22,7 @@ Partial Class ucTN
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.C1TN = New C1.Win.Input.C1TextBox()
+        Me.C1TN = MyBase.C1TX ' the text box of ucTextBox, which this control extends
         CType(Me.C1TN, System.ComponentModel.ISupportInitialize).BeginInit
         Me.SuspendLayout
         '
@@ -44,7 +44,6 @@ Partial Class ucTN
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7!, 15!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Controls.Add(Me.C1TN)
         Me.Font = New System.Drawing.Font("Arial", 9!)
         Me.Name = "ucTN"
         Me.Size = New System.Drawing.Size(94, 23)

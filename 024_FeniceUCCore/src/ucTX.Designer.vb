@@ -1,6 +1,6 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Class ucTX
-    Inherits System.Windows.Forms.UserControl
+    Inherits FeniceUCCore.ucTextBox
 
     'UserControl overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> _
@@ -22,7 +22,7 @@ Partial Class ucTX
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Me.C1TX = New C1.Win.Input.C1TextBox()
+        Me.C1TX = MyBase.C1TX ' the text box of ucTextBox, which this control extends
         CType(Me.C1TX, System.ComponentModel.ISupportInitialize).BeginInit
         Me.SuspendLayout
         '
@@ -46,7 +46,6 @@ Partial Class ucTX
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(7!, 15!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
-        Me.Controls.Add(Me.C1TX)
         Me.Name = "ucTX"
         Me.Size = New System.Drawing.Size(112, 23)
         CType(Me.C1TX, System.ComponentModel.ISupportInitialize).EndInit

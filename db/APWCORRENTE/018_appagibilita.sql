@@ -1,29 +1,62 @@
 -- 018_APPAgibilita: the company tables and procedures that the agibilità export, the INPS XML exports and the
--- Excel import read and write (columns from DataSet1's tables and the SQL in the code; Z_TabPersonaliEx as the
--- SyriVio model maps it). The procedures are the plainest form of what their callers show: IN_/DE_Percipiente
--- create and remove an employee, IN_Erogante an employer, UP_IndirizziMigraDipendente moves the employee's
--- address into Z_AnaIndirizzi, RS_IndirizzoCorrente gives the address valid on a date.
+-- Excel import read and write (tables with the columns the SyriVio model maps). The procedures are the plainest
+-- form of what their callers show: IN_/DE_Percipiente create and remove an employee, IN_Erogante an employer,
+-- UP_IndirizziMigraDipendente moves the employee's address into Z_AnaIndirizzi, RS_IndirizzoCorrente gives the
+-- address valid on a date.
 
--- Production header: its name and the INPS branch (the Descr of the branch, see FilialiTableAdapter).
+-- Production header: its name and the INPS branch (Inps holds the Descr of the branch, see FilialiTableAdapter).
 CREATE TABLE P_TabCollocTesta (
     CodErogante int NOT NULL,
     CodProduzione int NOT NULL,
-    Produzione nvarchar(100) NULL,
-    INPS nvarchar(50) NULL,
+    Settore nvarchar(50) NULL,
+    Produzione nvarchar(50) NULL,
+    SedeProd nvarchar(50) NULL,
+    Ordina bit NULL,
+    Ordina1 smallint NULL,
+    CDL nvarchar(15) NULL,
+    DataPaga smalldatetime NULL,
+    Inail nvarchar(50) NULL,
+    Enpals nvarchar(50) NULL,
+    Sede int NULL,
+    Inps nvarchar(50) NULL,
     PRIMARY KEY (CodErogante, CodProduzione)
 )
 GO
--- The workers a user placed in a production, each for a period, with category and pay.
+-- The workers a user (Utente) placed in a production (Matr: line number), each for a period, with category and pay.
 CREATE TABLE P_TabCollocamento (
     CodErogante int NOT NULL,
-    CodProduzione int NOT NULL,
-    IDUtente int NOT NULL,
-    CodDipendente int NOT NULL,
-    Inizio datetime NOT NULL,
-    Fine datetime NOT NULL,
-    CodCat int NULL,
+    Matr int NOT NULL,
+    CodDipendente int NULL,
+    CoNo nvarchar(80) NULL,
+    Inizio smalldatetime NULL,
+    Fine smalldatetime NULL,
+    Tipodich nvarchar(3) NULL,
     Importo float NULL,
-    PRIMARY KEY (CodErogante, CodProduzione, IDUtente, CodDipendente, Inizio)
+    TipoRet nvarchar(1) NULL,
+    Cate nvarchar(20) NULL,
+    CodCat int NULL,
+    Maen nvarchar(10) NULL,
+    Nuff nvarchar(20) NULL,
+    Dnas smalldatetime NULL,
+    Indd nvarchar(40) NULL,
+    Cmre nvarchar(40) NULL,
+    LNas nvarchar(40) NULL,
+    Pvre nvarchar(2) NULL,
+    CodProduzione int NULL,
+    DP101 char(1) NULL,
+    DP122 char(1) NULL,
+    DP428 float NULL,
+    DP468 float NULL,
+    DP998 float NULL,
+    DP1026 float NULL,
+    Utente int NULL,
+    Stampe int NULL,
+    TipoCom int NULL,
+    CodComPrec nvarchar(16) NULL,
+    DP405 float NULL,
+    DP270 nvarchar(10) NULL,
+    CCon nvarchar(3) NULL,
+    PRIMARY KEY (CodErogante, Matr)
 )
 GO
 -- Saved import schemas: one row per sheet column (Riga), its heading (Descri) and target field (DP).

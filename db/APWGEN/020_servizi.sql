@@ -194,6 +194,30 @@ CREATE TABLE [M_Qualifica2] (
 )
 GO
 
+CREATE TABLE [M_Tabella Obbligatorio] (
+    [Obbligatorio] int NOT NULL,
+    [Descrizione] nvarchar(250) NULL,
+    CONSTRAINT [PK_M_TabellaObbligatorio] PRIMARY KEY ([Obbligatorio])
+)
+GO
+
+CREATE TABLE [M_Tabella Origine DP] (
+    [Origine] int NOT NULL,
+    [TipoOrigine] nvarchar(50) NULL,
+    [Intestazione] nvarchar(50) NULL,
+    [DatiTabella] ntext NULL,
+    [Ordinamento] int NULL,
+    CONSTRAINT [PK_M_TabellaOrigineDP] PRIMARY KEY ([Origine])
+)
+GO
+
+CREATE TABLE [M_Tabella Tipologia Campi] (
+    [Tipo] int NOT NULL,
+    [Descrizione] nvarchar(255) NULL,
+    CONSTRAINT [PK_M_Tabella Tipologia Campi] PRIMARY KEY ([Tipo])
+)
+GO
+
 CREATE TABLE [M_UNIEMENS_Attributi] (
     [Livello] int NOT NULL,
     [Ordinamento] int NOT NULL,

@@ -4,7 +4,8 @@
 // from Microsoft.EntityFrameworkCore; same parameters, same result) calls EF Core's own UseSqlServer
 // and adds EFCoreStubOptionsExtension, which registers with EF Core:
 //  - EFCoreStubConventions: [Keyless], [PrimaryKey] and [Unicode] applied as data annotations;
-//  - EFCoreStubTypeMappingSourcePlugin: DateOnly on a SQL "date" column through a DateTime converter.
+//  - EFCoreStubTypeMappingSourcePlugin: DateOnly on a SQL "date" column through a DateTime converter;
+//  - EFCoreStubMethodCallTranslatorPlugin: Visual Basic's string comparison operators (CompareStringTranslator.cs).
 using System;
 using System.Collections.Generic;
 using System.Data;
@@ -58,7 +59,8 @@ namespace Microsoft.EntityFrameworkCore.Infrastructure
         {
             new EntityFrameworkRelationalServicesBuilder(services)
                 .TryAdd<IConventionSetPlugin, EFCoreStubConventionSetPlugin>()
-                .TryAdd<IRelationalTypeMappingSourcePlugin, EFCoreStubTypeMappingSourcePlugin>();
+                .TryAdd<IRelationalTypeMappingSourcePlugin, EFCoreStubTypeMappingSourcePlugin>()
+                .TryAdd<Microsoft.EntityFrameworkCore.Query.IMethodCallTranslatorPlugin, EFCoreStubMethodCallTranslatorPlugin>();
         }
 
         public void Validate(IDbContextOptions options)

@@ -1,5 +1,9 @@
 Imports System.Data.SqlClient
 Imports System.Reflection
+Imports Xunit
+
+' The forms run on one thread, one test at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>
 ''' Test helpers: SQL on the stand-in, a toolbar button pressed as the mouse does (the toolbars answer

@@ -115,6 +115,7 @@ Public Class MonitorTests
         Esegui(csGen, "DELETE FROM Y_Monitor", "DELETE FROM Y_ChiamateServer", Lavoro(inCoda, 0, 0), Lavoro(finito, 0, 2000))
 
         Using f As New frmMonitor
+            Chiama(f, "init_Monitor")
             Chiama(f, "Avvisi")
             Dim elenco = CType(Membro(Membro(f, "APWGENDataSet"), "vw_Y_ChiamateServer"), DataTable)
             Assert.Equal(2, elenco.Rows.Count)
@@ -173,7 +174,8 @@ Public Class MonitorTests
                 CType(Membro(f, "cmbErogante"), ComboBox).SelectedValue = erogante
                 CType(Membro(f, "cmbAttivita"), ComboBox).SelectedValue = attivita
                 Membro(f, "numQuantita").Value = 2
-                Assert.Equal("", Chiama(f, "salva"))
+                Dim esito = Chiama(f, "salva")
+                Assert.True(esito = "", esito & String.Join("|", messaggi))
             End Using
         Next
 
@@ -202,7 +204,7 @@ Public Class MonitorTests
                 messaggi.Clear()
                 Chiama(f, "rbn_GaF_CaricaClientiFiC_Click", Nothing, EventArgs.Empty)
                 Attendi(Function() messaggi.Count > 0)
-                Assert.Contains("correttamente", String.Join(" ", messaggi))
+                Assert.True(String.Join(" ", messaggi).Contains("correttamente"), String.Join("|", messaggi))
             Next
         End Using
         scelta.Stop()

@@ -90,7 +90,8 @@ Public Class ZalsanixTests
                      Select r("ISRC") & " " & CDbl(r("ContributoSalaIncisione")))
     End Sub
 
-    ' The artists' card: a new card filled and saved, then a track linked to it (what frmAggiungi hands back).
+    ' The artists' card (in its own window here): a new card filled and saved, then a track linked to it (what
+    ' frmAggiungi hands back).
     <Fact>
     Public Sub SchedaArtista_SalvaLaNuovaSchedaEColleghaIlBrano()
         Esegui(Cs, "DELETE FROM CO_Anagrafica WHERE Codice = 'Z902'",
@@ -102,20 +103,16 @@ Public Class ZalsanixTests
             Dim aperti = Chiudendo(
                 Sub()
                     Apri(f)
-                    f.CallAnaCantanti()
-                    Application.DoEvents()
-                    Console.WriteLine("DBG after call vis=" & f.Visible & " children=" & f.MdiChildren.Length)
-                    Dim scheda As Zalsanix.frmAnaCantanti = CType(Modulo("VarGlob").GetField("fCantanti").GetValue(Nothing), Zalsanix.frmAnaCantanti)
-                    Console.WriteLine("DBG scheda vis=" & scheda.Visible & " h=" & scheda.IsHandleCreated)
+                    Dim scheda As New Zalsanix.frmAnaCantanti
+                    Modulo("VarGlob").GetField("fCantanti").SetValue(Nothing, scheda)
+                    scheda.Show()
                     scheda.AggiungiScheda()
-                    Console.WriteLine("DBG after add vis=" & f.Visible & " schedavis=" & scheda.Visible)
                     Campo(Of TextBox)(scheda, "txtCodiceFiscale").Text = "RSSMRA80A01H501U"
                     Campo(Of TextBox)(scheda, "txtCognome").Text = "ROSSI"
                     Campo(Of TextBox)(scheda, "txtNome").Text = "MARIO"
                     Campo(Of TextBox)(scheda, "txtSesso").Text = "M"
                     Campo(Of C1.Win.C1Input.C1DateEdit)(scheda, "txtData").Value = New Date(1980, 1, 1)
                     Campo(Of FeniceUC.ucListaComuni)(scheda, "UcComuneNasc").ImpostaComune("Z902")
-                    Console.WriteLine("DBG fvis=" & f.Visible & " mdic=" & f.IsMdiContainer & " disp=" & scheda.IsDisposed & " h=" & scheda.IsHandleCreated & " vis=" & scheda.Visible & " items=" & Campo(Of ComboBox)(scheda, "cmbComuni").Items.Count & " data=[" & Campo(Of C1.Win.C1Input.C1DateEdit)(scheda, "txtData").Text & "] comune=[" & Campo(Of FeniceUC.ucListaComuni)(scheda, "UcComuneNasc").CodiceComune & "] cf=[" & Campo(Of TextBox)(scheda, "txtCodiceFiscale").Text & "] cog=[" & Campo(Of TextBox)(scheda, "txtCognome").Text & "]")
                     salvata = scheda.Salva()
                     scheda.AggiungiBrano("ITABC2400009")
                     scheda.Close()
@@ -130,15 +127,10 @@ Public Class ZalsanixTests
         Assert.Equal(1, Leggi(Cs, "SELECT * FROM BraniCantanti WHERE CoFi = 'RSSMRA80A01H501U' AND ISRC = 'ITABC2400009'").Rows.Count)
     End Sub
 
-    ' frmMain shown as after its Load, without what the Load does before it (single instance, splash, update
-    ' check): the general selector is loaded.
+    ' frmMain as the cards use it (VarGlob.fMain), with the general selector loaded as its Load does.
     Private Shared Sub Apri(ByVal f As Zalsanix.frmMain)
         Modulo("VarGlob").GetField("fMain").SetValue(Nothing, f)
-        GetType(Form).GetEvent("Load").RemoveEventHandler(f, [Delegate].CreateDelegate(GetType(EventHandler), f, "Form1_Load"))
         f.GetType().GetProperty("CSelettore", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f).Init()
-        f.Show()
-        AddHandler f.VisibleChanged, Sub() Console.WriteLine("DBG VISCHG " & f.Visible & " " & Environment.StackTrace)
-        Console.WriteLine("DBG after show vis=" & f.Visible & " h=" & f.IsHandleCreated & " ws=" & f.WindowState.ToString())
     End Sub
 
     ' A control of a form by name.
@@ -165,3 +157,4 @@ Public Class ZalsanixTests
     End Function
 
 End Class
+

@@ -11,11 +11,11 @@ Public Class AgibilitaTests
         Esegui(CsGen, "INSERT INTO CO_Anagrafica (Codice, Comune, Provincia, CAP) VALUES ('Z901', 'BORGO PROVA', 'RM', '00199')")
         Esegui(CsLav, "INSERT INTO G_AnaErog (CodErogante, PiCf, Rags) VALUES (181, '01234567890', 'TEATRO PROVA SRL')",
                "INSERT INTO Z_TabFiliali (CodErogante, Codice, Main) VALUES (181, 1, '1234567890AB')",
-               "INSERT INTO P_TabCollocTesta (CodErogante, CodProduzione, Produzione, INPS) VALUES (181, 7, 'AMLETO', '1234567890AB - 00001')",
+               "INSERT INTO P_TabCollocTesta (CodErogante, CodProduzione, Produzione, Inps) VALUES (181, 7, 'AMLETO', '1234567890AB - 00001')",
                "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Cogd, Nomd, Cofi) VALUES (181, 1, 'ROSSI', 'MARIO', 'RSSMRA80A01H501U')",
                "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Cogd, Nomd, Cofi) VALUES (181, 2, 'BIANCHI', 'ANNA', 'BNCNNA85B41H501X')",
-               "INSERT INTO P_TabCollocamento (CodErogante, CodProduzione, IDUtente, CodDipendente, Inizio, Fine, CodCat, Importo) VALUES (181, 7, 1801, 1, '2026-03-01', '2026-03-05', 32, 85.5)",
-               "INSERT INTO P_TabCollocamento (CodErogante, CodProduzione, IDUtente, CodDipendente, Inizio, Fine, CodCat, Importo) VALUES (181, 7, 1801, 2, '2026-03-01', '2026-03-05', 5, 90)")
+               "INSERT INTO P_TabCollocamento (CodErogante, CodProduzione, Utente, Matr, CodDipendente, Inizio, Fine, CodCat, Importo) VALUES (181, 7, 1801, 1, 1, '2026-03-01', '2026-03-05', 32, 85.5)",
+               "INSERT INTO P_TabCollocamento (CodErogante, CodProduzione, Utente, Matr, CodDipendente, Inizio, Fine, CodCat, Importo) VALUES (181, 7, 1801, 2, 2, '2026-03-01', '2026-03-05', 5, 90)")
         CreaUtente(1801)
         Dim cartella As String = NuovaCartella()
 

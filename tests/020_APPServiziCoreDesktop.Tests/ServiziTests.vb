@@ -179,4 +179,71 @@ Public Class ServiziTests
         Assert.Equal(2, PdfReader.Open(Path.Combine(uscita, "CU_BNCMRA70A01H501X_2023.pdf"), PdfDocumentOpenMode.Import).PageCount)
     End Sub
 
+    ' FUNZ=12 opens the vertical Excel import: with a sheet of two employees of a new employer (code, employee,
+    ' DP, value), Importa creates the employer (006 IN_Erogante) and the two employees with their values.
+    ' The form is driven from inside the run: its file box is filled and its own buttons' handler is called.
+    <Fact>
+    Public Sub Funz12_ImportaDueDipendentiDaExcel()
+        Esegui("APWGEN", "INSERT INTO T_CampiDP (IDDP, Deco, Campo, Tipo) VALUES (1, 'Cognome', 'Cogd', 'C')")
+        Esegui("APWGEN", "INSERT INTO T_CampiDP (IDDP, Deco, Campo, Tipo) VALUES (2, 'Nome', 'Nomd', 'C')")
+        Dim foglio As String = Path.Combine(NuovaCartella("xls020"), "dipendenti.xlsx")
+        Using wb As New ClosedXML.Excel.XLWorkbook()
+            Dim ws = wb.Worksheets.Add("Foglio1")
+            Dim righe As Object()() = {
+                New Object() {"Erogante", "Dipendente", "DP", "Valore"},
+                New Object() {9, 1, 1, "ROSSI"}, New Object() {9, 1, 2, "MARIO"}, New Object() {9, 1, 301, "1500"},
+                New Object() {9, 2, 1, "BIANCHI"}, New Object() {9, 2, 2, "ANNA"}}
+            For r As Integer = 0 To righe.Length - 1
+                For c As Integer = 0 To 3
+                    ws.Cell(r + 1, c + 1).Value = ClosedXML.Excel.XLCellValue.FromObject(righe(r)(c))
+                Next
+            Next
+            wb.SaveAs(foglio)
+        End Using
+
+        Dim t As New Thread(Sub()
+                                Dim flags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
+                                Dim avvio As New Windows.Forms.Timer With {.Interval = 500}
+                                Dim chiusura As New Windows.Forms.Timer With {.Interval = 300}
+                                AddHandler avvio.Tick, Sub()
+                                                           For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms
+                                                               If f.GetType.Name = "frmXLSVerticale" AndAlso f.Visible Then
+                                                                   avvio.Stop()
+                                                                   CType(f.GetType.GetProperty("txtPercorso", flags).GetValue(f), Windows.Forms.Control).Text = foglio
+                                                                   f.GetType.GetMethod("CaricaExcelInLista", flags).Invoke(f, Nothing)
+                                                                   f.GetType.GetMethod("Pulsantiera_TastoPremuto", flags).Invoke(f, New Object() {1})
+                                                                   f.GetType.GetMethod("Pulsantiera_TastoPremuto", flags).Invoke(f, New Object() {2})
+                                                                   Exit For
+                                                               End If
+                                                           Next
+                                                       End Sub
+                                ' The closing message ("Importazione avvenuta con successo!") is a modal box: it is closed.
+                                AddHandler chiusura.Tick, Sub()
+                                                              For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms
+                                                                  If f.Modal AndAlso f.GetType.Name <> "frmXLSVerticale" Then
+                                                                      f.Close()
+                                                                      Exit For
+                                                                  End If
+                                                              Next
+                                                          End Sub
+                                avvio.Start()
+                                chiusura.Start()
+                                Dim modulo = Reflection.Assembly.LoadFrom(Exe()).GetType("APPServiziCoreDesktop.mdlMain")
+                                ' The module keeps the parameters of an earlier run in this process ("?"): they are dropped.
+                                CType(modulo.GetField("Parametri").GetValue(Nothing), IList).Clear()
+                                modulo.GetMethod("Main").Invoke(Nothing, New Object() {("SRV=" & sql.Server & " DBGEN=APWGEN DBLAV=APWCORRENTE UID=sa PWD=x IDU=20 FUNZ=12").Split(" "c)})
+                                avvio.Stop()
+                                chiusura.Stop()
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
+        t.Start()
+        Assert.True(t.Join(TimeSpan.FromMinutes(2)))
+
+        Assert.Equal(1, CInt(Leggi("APWCORRENTE", "SELECT COUNT(*) FROM G_AnaErog WHERE CodErogante = 9")))
+        Assert.Equal("ROSSI", CStr(Leggi("APWCORRENTE", "SELECT Cogd FROM Z_AnaDP WHERE CodErogante = 9 AND CodDipendente = 1")))
+        Assert.Equal("ANNA", CStr(Leggi("APWCORRENTE", "SELECT Nomd FROM Z_AnaDP WHERE CodErogante = 9 AND CodDipendente = 2")))
+        Assert.Equal(1500.0, CDbl(Leggi("APWCORRENTE", "SELECT ValoreDP FROM Z_NumDP_Per WHERE CodErogante = 9 AND CodDipendente = 1 AND CodDP = 301")))
+    End Sub
+
 End Class

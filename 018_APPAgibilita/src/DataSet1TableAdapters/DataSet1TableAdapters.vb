@@ -83,7 +83,7 @@ Namespace DataSet1TableAdapters
     Public Class PeriodiTableAdapter
         Inherits AdapterLettura
 
-        Private Const Dove As String = " FROM P_TabCollocamento WHERE CodErogante = @CodErogante AND CodProduzione = @CodProduzione AND IDUtente = @IDUtente"
+        Private Const Dove As String = " FROM P_TabCollocamento WHERE CodErogante = @CodErogante AND CodProduzione = @CodProduzione AND Utente = @IDUtente"
 
         ''' <summary>The periods of every placement, in date order.</summary>
         Public Function GetDataByErogProdUtente(ByVal CodErogante As Integer, ByVal CodProduzione As Integer, ByVal IDUtente As Integer) As DataSet1.PeriodiDataTable
@@ -105,15 +105,15 @@ Namespace DataSet1TableAdapters
     Public Class P_TabCollocamentoTableAdapter
         Inherits AdapterLettura
 
-        Private Const Seleziona As String = "SELECT Importo, CodCat, CodDipendente FROM P_TabCollocamento WHERE CodErogante = @CodErogante AND IDUtente = @IDUtente AND CodProduzione = @CodProduzione"
+        Private Const Seleziona As String = "SELECT Importo, CodCat, CodDipendente FROM P_TabCollocamento WHERE CodErogante = @CodErogante AND Utente = @IDUtente AND CodProduzione = @CodProduzione"
 
         Public Function GetDataByErogProdUtente(ByVal CodErogante As Integer, ByVal IDUtente As Integer, ByVal CodProduzione As Integer) As DataSet1.P_TabCollocamentoDataTable
-            Return Leggi(Of DataSet1.P_TabCollocamentoDataTable)(Seleziona & " ORDER BY CodDipendente",
+            Return Leggi(Of DataSet1.P_TabCollocamentoDataTable)(Seleziona & " ORDER BY Matr",
                                                                New SqlParameter("@CodErogante", CodErogante), New SqlParameter("@IDUtente", IDUtente), New SqlParameter("@CodProduzione", CodProduzione))
         End Function
 
         Public Function GetDataByErogProdUtentePeriodo(ByVal CodErogante As Integer, ByVal IDUtente As Integer, ByVal CodProduzione As Integer, ByVal Inizio As Date, ByVal Fine As Date) As DataSet1.P_TabCollocamentoDataTable
-            Return Leggi(Of DataSet1.P_TabCollocamentoDataTable)(Seleziona & " AND Inizio = @Inizio AND Fine = @Fine ORDER BY CodDipendente",
+            Return Leggi(Of DataSet1.P_TabCollocamentoDataTable)(Seleziona & " AND Inizio = @Inizio AND Fine = @Fine ORDER BY Matr",
                                                                New SqlParameter("@CodErogante", CodErogante), New SqlParameter("@IDUtente", IDUtente), New SqlParameter("@CodProduzione", CodProduzione),
                                                                New SqlParameter("@Inizio", Inizio), New SqlParameter("@Fine", Fine))
         End Function

@@ -15,5 +15,5 @@ partial class HorizontalScrollablePanel
 	internal int ScrollDelay;
 	internal int ScrollInterval;
 	internal int ScrollDelayHover;
-	internal C1.Framework.ScrollablePanel ScrollablePanel;
+	internal C1.Framework.ScrollablePanel ScrollablePanel { get { return this; } }
 }

@@ -16,7 +16,6 @@ namespace C1.Win.MellaRa
 		internal bool HideTabHeaderRow;
 		internal bool IsMeasuring;
 		internal void LayoutContextualGroups() { }
-		internal void RestoreLastTab() { }
 		internal bool Selectable;
 		internal void RaiseMinimizedChanged() { }
 		internal void RefreshHostForm() { }
@@ -33,7 +32,7 @@ namespace C1.Win.MellaRa
 		internal int TabPopupWidth;
 		internal void CloseKeyTipsAndPopups(bool a0, bool a1) { }
 		internal void RaiseContextMenuPopup() { }
-		internal System.Collections.Generic.IEnumerable<C1.Win.MellaRa.RibbonItem> ContextMenuItems;
+		internal System.Collections.Generic.IEnumerable<C1.Win.MellaRa.RibbonItem> ContextMenuItems = new C1.Win.MellaRa.RibbonItem[0];
 		internal void RaiseContextMenuCollapse() { }
 		internal bool Minimized;
 		
@@ -43,7 +42,6 @@ namespace C1.Win.MellaRa
 		internal bool IsCompact;
 		internal System.Windows.Forms.HorizontalAlignment CaptionAlignment;
 		internal void CloseAllPopups() { }
-		internal void SaveLastTabIndex() { }
 		internal bool IsActivated;
 		
 		internal bool ChildCaptionInSquareBrackets;

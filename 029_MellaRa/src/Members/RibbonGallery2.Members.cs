@@ -7,5 +7,5 @@ using C1.Win.MellaRa;
 
 partial class RibbonGallery2
 {
-	internal System.Collections.Generic.IEnumerable<RibbonGalleryElement> Items;
+	internal System.Collections.Generic.IEnumerable<RibbonGalleryElement> Items { get { foreach (RibbonElement e in items) yield return (RibbonGalleryElement)e; } }
 }

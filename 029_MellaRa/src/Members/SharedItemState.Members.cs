@@ -7,11 +7,11 @@ using C1.Win.MellaRa;
 
 partial class SharedItemState
 {
-	internal System.Collections.Generic.IEnumerable<RibbonGroupElement> MergeList;
+	internal System.Collections.Generic.List<RibbonGroupElement> MergeList { get { return Items; } }
 	internal int an;
 }
 
 partial class SharedItemState
 {
-	internal System.Collections.Generic.IEnumerable<RibbonGroupElement> x;
+	internal System.Collections.Generic.List<RibbonGroupElement> x { get { return Items; } }
 }

@@ -9,5 +9,5 @@ partial class TabScrollPanel
 {
 	internal bool ForceScrollButtons;
 	internal int ButtonSize;
-	internal C1.Framework.ScrollablePanel ScrollablePanel;
+	internal C1.Framework.ScrollablePanel ScrollablePanel { get { return this; } }
 }

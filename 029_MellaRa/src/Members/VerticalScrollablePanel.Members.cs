@@ -14,5 +14,5 @@ partial class VerticalScrollablePanel
 	internal int ScrollDelay;
 	internal int ScrollInterval;
 	internal int ScrollDelayHover;
-	internal C1.Framework.ScrollablePanel ScrollablePanel;
+	internal C1.Framework.ScrollablePanel ScrollablePanel { get { return this; } }
 }

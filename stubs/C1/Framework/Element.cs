@@ -390,7 +390,7 @@ namespace C1.Framework
             bool wasPressed = IsPressed;
             IsPressed = false;
             Invalidate();
-            if (wasPressed && e.Button == MouseButtons.Left && IsHot && Enabled) OnClick(EventArgs.Empty);
+            if (wasPressed && e.Button == MouseButtons.Left && IsHot && Enabled) OnClick();
         }
         public virtual void OnClick(EventArgs e) { }
         public virtual void OnKeyDown(KeyEventArgs e) { }

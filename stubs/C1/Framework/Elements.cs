@@ -134,7 +134,7 @@ namespace C1.Framework
         public override void OnClick(EventArgs e) => Click?.Invoke(this, e);
 
         /// <summary>Raises Click as if the button were pressed.</summary>
-        public void PerformClick() => OnClick(EventArgs.Empty);
+        public void PerformClick() => OnClick();
 
         /// <summary>The image element of the button; created and added when asked and missing.</summary>
         public ImageElement GetImageElement(bool create)

@@ -8,7 +8,7 @@ namespace C1.Framework
 	partial class ScrollBarPanel
 	{
 		public System.Windows.Forms.ScrollBars ScrollBars { get; set; }
-		public C1.Framework.ScrollablePanel ScrollablePanel { get; set; } = new C1.Framework.ScrollablePanel();
+		public C1.Framework.ScrollablePanel ScrollablePanel { get { return this; } }
 		
 		public bool ForceScrollBars { get; set; }
 		public C1.Framework.ScrollBarElement ScrollBarVertical { get; set; } = new C1.Framework.ScrollBarElement();

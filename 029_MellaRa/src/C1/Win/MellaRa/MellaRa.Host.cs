@@ -198,7 +198,7 @@ namespace C1.Win.MellaRa
 		Element IRibbonElement.Surface { get { return RootElementLazy; } }
 		RibbonHost IRibbonElement.Renderer { get { return this; } set { } }
 		bool IRibbonElement.IsSelected { get { return true; } }
-		bool IRibbonElement.IsVisible { get { return Visible; } }
+		bool IRibbonElement.IsVisible { get { return DesignMode || Disposing || IsDisposed; } }
 		string IRibbonElement.Caption { get { return Name; } }
 		MellaRa IRibbonElement.Ribbon { get { return this; } }
 		ItemKind IRibbonElement.Children { get { return ItemKind.None; } }

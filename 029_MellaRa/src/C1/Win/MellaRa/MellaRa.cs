@@ -157,35 +157,54 @@ namespace C1.Win.MellaRa
 			OnSelectedTabChanged(EventArgs.Empty);
 		}
 
-		/// <summary>Gets or sets the selected tab.</summary>
+		/// <summary>Gets or sets the selected tab (the checked tab of the tab strip).</summary>
 		[Browsable(false), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
 		public RibbonTab SelectedTab
 		{
 			get
 			{
-				if (_selectedTab != null && (!_tabs.Contains(_selectedTab) || !_selectedTab.Visible))
-					_selectedTab = null;
-				if (_selectedTab == null)
-					foreach (RibbonTab t in _tabs)
-						if (t.Visible)
-						{
-							_selectedTab = t;
-							break;
-						}
-				return _selectedTab;
+				RibbonTabElement active = RootElementLazy != null ? RootElementLazy.ActiveTab : null;
+				return active != null ? active.AsRibbonTab : null;
 			}
 			set
 			{
-				if (value != null && !_tabs.Contains(value))
+				if (value != null && !_tabs.Contains(value) && !IsContextualTab(value))
 					throw new ArgumentException("The tab does not belong to this ribbon.");
-				if (_selectedTab != value)
-				{
-					_selectedTab = value;
-					RootElementLazy.SetDirty(true);
-					PerformElementLayout();
-					RaiseSelectedTabChanged();
-				}
+				RootElementLazy.SetActiveTab(value != null ? value.TabElementInternal : null, RootElementLazy.ActiveTab);
+				RequestRefresh(true, false);
 			}
+		}
+
+		private bool IsContextualTab(RibbonTab tab)
+		{
+			foreach (RibbonContextualTabGroup g in _contextualTabGroups)
+				if (g.Tabs.Contains(tab))
+					return true;
+			return false;
+		}
+
+		private int _lastTabIndex = -1;
+
+		internal void SaveLastTabIndex()
+		{
+			_lastTabIndex = SelectedTabIndex;
+		}
+
+		/// <summary>Checks the last selected tab again, or else the first visible one, when no tab is checked.</summary>
+		internal void RestoreLastTab()
+		{
+			if (RootElementLazy == null || RootElementLazy.ActiveTab != null)
+				return;
+			RibbonTab tab = _lastTabIndex >= 0 && _lastTabIndex < _tabs.Count && _tabs[_lastTabIndex].Visible ? _tabs[_lastTabIndex] : null;
+			if (tab == null)
+				foreach (RibbonTab t in _tabs)
+					if (t.Visible)
+					{
+						tab = t;
+						break;
+					}
+			if (tab != null)
+				RootElementLazy.SetActiveTab(tab.TabElementInternal, null);
 		}
 
 		/// <summary>Gets or sets the index of the selected tab (-1: none).</summary>
@@ -198,6 +217,19 @@ namespace C1.Win.MellaRa
 				return t == null ? -1 : _tabs.IndexOf(t);
 			}
 			set { SelectedTab = value < 0 ? null : _tabs[value]; }
+		}
+
+		protected override void OnHandleCreated(EventArgs e)
+		{
+			base.OnHandleCreated(e);
+			RequestRefresh(true, true);
+		}
+
+		protected override void OnPaint(PaintEventArgs e)
+		{
+			if (RootElementLazy != null && RootElementLazy.ActiveTab == null && _initCount == 0 && _updateCount == 0)
+				RestoreLastTab();
+			base.OnPaint(e);
 		}
 
 		/// <summary>Starts a batch of property settings (designer code): layout waits for EndInit.</summary>
