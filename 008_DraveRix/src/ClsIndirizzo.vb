@@ -32,6 +32,8 @@ Public Class ClsIndirizzo
         AP3112 = 4
         AS0101 = 5
         AC3112 = 6
+        ' The residence address in force today (020's XML exports).
+        Residenza = 7
     End Enum
     ''' <summary>
     ''' restituisce la data di riferimento secondo il tipo passato (AC3112,AC0101 ecc...)

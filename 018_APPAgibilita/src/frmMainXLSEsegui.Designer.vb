@@ -40,7 +40,7 @@ Partial Class frmMainXLSEsegui
         Me.lblContaRighe = New System.Windows.Forms.Label()
         Me.chkLogEsteso = New System.Windows.Forms.CheckBox()
         Me.btnAddRow = New System.Windows.Forms.Button()
-        Me.ListaDP1 = New APPAgibilita.ucListaDP()
+        Me.ListaDP1 = New DraveRix.ucListaDP()
         CType(Me.C1StatusBar1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Grid1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.Grid2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -257,7 +257,7 @@ Partial Class frmMainXLSEsegui
     Friend WithEvents RibbonLabel1 As C1.Win.MellaRa.RibbonLabel
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents Grid1 As C1.Win.C1FlexGrid.C1FlexGrid
-    Friend WithEvents ListaDP1 As APPAgibilita.ucListaDP
+    Friend WithEvents ListaDP1 As DraveRix.ucListaDP
     Friend WithEvents txtNomeSchema As System.Windows.Forms.TextBox
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents cmbCodiceSchema As System.Windows.Forms.ComboBox

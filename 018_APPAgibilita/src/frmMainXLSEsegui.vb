@@ -28,7 +28,7 @@ Public Class frmMainXLSEsegui
         Try
             Pulsantiera.Init({"Importa", "Chiudi", "Salva schema", "Carica schema"}, {5, 5, 5, 5}, {My.Resources.OK, My.Resources.esci, My.Resources.Save24, Nothing}, {"Importa tracciato", "Chiudi", "Salva lo schema", "Carica uno schema salvato in precedenza"}, {"", ""}, 112, 0, 60)
             RibbonLabel1.Text = "Utente: " + mdlMain.GlobUtente.name + " - Server: " + mdlMain.GlobUtente.svr + " - Database: " + mdlMain.GlobUtente.DBLav
-            ListaDP1.Init(mdlMain.CodErogante)
+            ListaDP1.Init(mdlMain.CodErogante, mdlMain.GlobConnString, mdlMain.GlobConnStringGEN)
         Catch ex As Exception
             MsgBox(ex.Message + vbCrLf + "in Frm_Load of frmMainXLSEsegui")
         End Try

@@ -1355,7 +1355,7 @@ internal partial class RibbonTabElement : RadioButtonElement, IRibbonElementHold
         }
     }
 
-	internal class TabContentPanel : RowPanel, IAccessibleElement
+	internal partial class TabContentPanel : RowPanel, IAccessibleElement
 	{
 		private RibbonTabElement owner;
 		private TabAccessibleObject accessibleObject;

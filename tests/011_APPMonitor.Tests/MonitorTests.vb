@@ -44,13 +44,20 @@ Public Class MonitorTests
         programma.GetType("APP_Monitor.G_ConstVar").GetField(nome).SetValue(Nothing, valore)
     End Sub
 
+    ' The user as the program reads it (the registry values that 027 writes, re-read on each resize) and its role.
     Private Sub ImpostaUtente(ByVal id As Integer, ByVal amministratore As Boolean)
-        Dim campo = programma.GetType("APP_Monitor.G_ConstVar").GetField("Utente")
-        Dim u As Object = campo.GetValue(Nothing)
-        u.GetType().GetField("IDutente").SetValue(u, id)
-        u.GetType().GetField("Nome").SetValue(u, "MONITOR")
-        u.GetType().GetField("adminGAF").SetValue(u, amministratore)
-        campo.SetValue(Nothing, u)
+        SaveSetting("ZalberixPagPLUS", "Settings", "IDutente", id.ToString())
+        SaveSetting("ZalberixPagPLUS", "Settings", "User", "MONITOR")
+        Struttura("Utente", "IDutente", id)
+        Struttura("Utente", "Nome", "MONITOR")
+        Struttura("Utente", "adminGAF", amministratore)
+    End Sub
+
+    ' Sets a field of one of the module's structures in place.
+    Private Sub Struttura(ByVal variabile As String, ByVal campo As String, ByVal valore As Object)
+        Dim v = programma.GetType("APP_Monitor.G_ConstVar").GetField(variabile)
+        Dim assegna = Linq.Expressions.Expression.Assign(Linq.Expressions.Expression.Field(Linq.Expressions.Expression.Field(Nothing, v), campo), Linq.Expressions.Expression.Constant(valore))
+        Linq.Expressions.Expression.Lambda(Of Action)(assegna).Compile()()
     End Sub
 
     Private Shared Function Membro(ByVal o As Object, ByVal nome As String) As Object
@@ -101,11 +108,8 @@ Public Class MonitorTests
         servizio.Start(porta)
         Dim impostazioni = GetType(FattureInCloud.FattureInCloud).Assembly.GetType("FattureInCloud.My.MySettings").GetProperty("Default").GetValue(Nothing)
         CType(impostazioni, Configuration.ApplicationSettingsBase)("EndPointURL2") = "http://127.0.0.1:" & porta
-        Dim campo = programma.GetType("APP_Monitor.G_ConstVar").GetField("ficParametri")
-        Dim p As Object = campo.GetValue(Nothing)
-        p.GetType().GetField("Token").SetValue(p, "token")
-        p.GetType().GetField("CompanyID").SetValue(p, "1")
-        campo.SetValue(Nothing, p)
+        Struttura("ficParametri", "Token", "token")
+        Struttura("ficParametri", "CompanyID", "1")
         Return New FattureInCloud.FattureInCloud("", "", "token", "1")
     End Function
 

@@ -1,7 +1,7 @@
 using System;
+using System.Collections.Generic;
 using System.Drawing;
 using System.Linq;
-using System.Reflection;
 using System.Windows.Forms;
 using C1.Framework;
 using C1.Win.MellaRa;
@@ -9,9 +9,37 @@ using Xunit;
 
 public class MellaRaTests
 {
-    static (Form, MellaRa, RibbonTab, RibbonButton) Open()
+    static IEnumerable<Element> All(Element e)
+    {
+        yield return e;
+        if (e.HasChildren)
+            foreach (Element c in e.Children)
+                if (c != null)
+                    foreach (var d in All(c)) yield return d;
+    }
+
+    // The element that shows a text, as the user sees it on the control.
+    static TextElement Shown(XView view, string text) =>
+        All(view.Element).OfType<TextElement>().FirstOrDefault(t => t.Text == text);
+
+    static bool VisibleOnScreen(Element e)
+    {
+        for (; e != null; e = e.Parent)
+            if (!e.Visible) return false;
+        return true;
+    }
+
+    static Form Show(Control c)
     {
         var form = new Form { Size = new Size(800, 400) };
+        form.Controls.Add(c);
+        form.Show();
+        Application.DoEvents();
+        return form;
+    }
+
+    static (MellaRa, RibbonTab, RibbonButton) Ribbon()
+    {
         var ribbon = new MellaRa();
         var tab = new RibbonTab { Text = "Home" };
         var group = new RibbonGroup { Text = "Actions" };
@@ -19,19 +47,76 @@ public class MellaRaTests
         group.Items.Add(button);
         tab.Groups.Add(group);
         ribbon.Tabs.Add(tab);
-        form.Controls.Add(ribbon);
-        form.Show();
-        Application.DoEvents();
-        return (form, ribbon, tab, button);
+        return (ribbon, tab, button);
     }
 
     [Fact]
-    public void Smoke()
+    public void ClickingTheButtonRaisesClick()
     {
-        var (form, ribbon, tab, button) = Open();
-        using (form)
+        var (ribbon, tab, button) = Ribbon();
+        int clicks = 0;
+        button.Click += (s, e) => clicks++;
+        using (Show(ribbon))
         {
-            Assert.Same(tab, ribbon.SelectedTab);
+            var face = All(ribbon.Element).OfType<ButtonElement>().First(b => All(b).OfType<TextElement>().Any(t => t.Text == "Save"));
+            face.PerformClick();
+            Assert.Equal(1, clicks);
+        }
+    }
+
+    [Fact]
+    public void HidingAContextualTabGroupHidesItsTabs()
+    {
+        var (ribbon, home, _) = Ribbon();
+        var group = new RibbonContextualTabGroup { Text = "Tools" };
+        var tools = new RibbonTab { Text = "Format" };
+        group.Tabs.Add(tools);
+        ribbon.ContextualTabGroups.Add(group);
+        using (Show(ribbon))
+        {
+            Assert.True(VisibleOnScreen(Shown(ribbon, "Format")));
+            ribbon.SelectedTab = tools;
+
+            group.Visible = false;
+
+            Assert.False(VisibleOnScreen(Shown(ribbon, "Format")));
+            Assert.Same(home, ribbon.SelectedTab);
+        }
+    }
+
+    [Fact]
+    public void ChangingTheTabRaisesSelectedTabChanged()
+    {
+        var (ribbon, home, _) = Ribbon();
+        var view = new RibbonTab { Text = "View" };
+        ribbon.Tabs.Add(view);
+        using (Show(ribbon))
+        {
+            Assert.Same(home, ribbon.SelectedTab);
+            int changed = 0;
+            ribbon.SelectedTabChanged += (s, e) => changed++;
+
+            ribbon.SelectedTab = view;
+
+            Assert.Equal(1, changed);
+            Assert.Same(view, ribbon.SelectedTab);
+        }
+    }
+
+    [Fact]
+    public void StatusBarShowsItsLeftAndRightPaneLabels()
+    {
+        var bar = new C1StatusBar();
+        bar.LeftPaneItems.Add(new RibbonLabel("Ready"));
+        bar.RightPaneItems.Add(new RibbonLabel("User: admin"));
+        using (Show(bar))
+        {
+            bar.Refresh();
+            var left = Shown(bar, "Ready");
+            var right = Shown(bar, "User: admin");
+            Assert.True(VisibleOnScreen(left));
+            Assert.True(VisibleOnScreen(right));
+            Assert.True(left.GetBoundsInHost().Right <= right.GetBoundsInHost().Left);
         }
     }
 }

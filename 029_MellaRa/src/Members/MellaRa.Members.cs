@@ -47,7 +47,6 @@ namespace C1.Win.MellaRa
 		internal bool ChildCaptionInSquareBrackets;
 		internal bool IsLoadingXml;
 		internal void UpdateAppMenuVisibility() { }
-		internal void SelectFallbackTab(object a0) { }
 		internal void CloseKeyTips() { }
 		internal void Broadcast(bool a0, bool a1) { }
 		internal void ClearKeyTipOverlay() { }

@@ -7,7 +7,7 @@ using C1.Win.MellaRa;
 
 partial class RibbonTabElement
 {
-	internal C1.Framework.Element Host;
+	internal C1.Framework.Element Host { get { return contentPanel; } }
 }
 
 partial class RibbonTabElement
@@ -17,4 +17,18 @@ partial class RibbonTabElement
 partial class RibbonTabElement
 {
 	System.Drawing.Point AccessibleChild.GetCenteredLocation(System.Drawing.Size size, System.Drawing.Rectangle targetBounds) { return default(System.Drawing.Point); }
+}
+
+partial class RibbonTabElement
+{
+	partial class TabContentPanel
+	{
+		/// <summary>The groups are placed again (RebuildTabContent) when the panel was emptied by a change of the groups.</summary>
+		public override void Layout(System.Drawing.Graphics g)
+		{
+			if (Children.Count == 0 && owner.GroupItems.Count > 0)
+				owner.RebuildTabContent();
+			base.Layout(g);
+		}
+	}
 }

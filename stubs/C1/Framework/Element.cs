@@ -199,6 +199,7 @@ namespace C1.Framework
         public virtual void Invalidate()
         {
             var host = HostControl;
+            if (host is XView v && v.InPaint) return;
             if (host != null && !host.IsDisposed) host.Invalidate();
         }
 

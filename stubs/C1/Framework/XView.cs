@@ -118,17 +118,28 @@ namespace C1.Framework
             Invalidate();
         }
 
+        /// <summary>True while the view lays out or paints: element changes then ask for no new paint.</summary>
+        public bool InPaint { get; private set; }
+
         protected override void OnPaint(PaintEventArgs e)
         {
             base.OnPaint(e);
             if (_element == null) return;
-            if (_layoutDirty || _element.IsDirty)
+            InPaint = true;
+            try
             {
-                _element.Layout(e.Graphics);
-                _layoutDirty = false;
+                if (_layoutDirty || _element.IsDirty)
+                {
+                    _element.Layout(e.Graphics);
+                    _layoutDirty = false;
+                }
+                e.Graphics.TextRenderingHint = TextRenderingHint;
+                _element.Render(e.Graphics, _element.Bounds);
             }
-            e.Graphics.TextRenderingHint = TextRenderingHint;
-            _element.Render(e.Graphics, _element.Bounds);
+            finally
+            {
+                InPaint = false;
+            }
         }
 
         protected override void OnMouseMove(MouseEventArgs e)

@@ -7,7 +7,8 @@ namespace C1.Framework
 {
 	partial class CheckButtonElement
 	{
-		public System.Windows.Forms.CheckState CheckState { get; set; }
+		/// <summary>The check state (Checked or Unchecked) of the button.</summary>
+		public System.Windows.Forms.CheckState CheckState { get { return Checked ? System.Windows.Forms.CheckState.Checked : System.Windows.Forms.CheckState.Unchecked; } set { Checked = value != System.Windows.Forms.CheckState.Unchecked; } }
 		public int CheckBoxIndex { get; set; }
 		public C1.Framework.Element CheckboxImageElement { get; set; } = new C1.Framework.ImageElement();
 	}

@@ -123,6 +123,9 @@ namespace C1.Win.MellaRa
 			if (RootElementLazy == null || _initCount > 0 || _updateCount > 0)
 				return;
 			RootElementLazy.SetDirty(true);
+			if (InPaint)
+				return;
+			EnsureActiveTab();
 			if (IsHandleCreated)
 				PerformElementLayout();
 			Invalidate();

@@ -225,11 +225,44 @@ namespace C1.Win.MellaRa
 			RequestRefresh(true, true);
 		}
 
-		protected override void OnPaint(PaintEventArgs e)
+		/// <summary>Selects the first tab that can be seen (an ordinary tab, else a tab of a shown contextual
+		/// group) other than <paramref name="exclude"/>; used when the selected tab is hidden.</summary>
+		internal void SelectFallbackTab(object exclude)
 		{
-			if (RootElementLazy != null && RootElementLazy.ActiveTab == null && _initCount == 0 && _updateCount == 0)
+			RibbonTabElement old = RootElementLazy.ActiveTab;
+			foreach (RibbonTab t in _tabs)
+				if (t.Visible && t != exclude)
+				{
+					RootElementLazy.SetActiveTab(t.TabElementInternal, old);
+					return;
+				}
+			foreach (RibbonContextualTabGroup g in _contextualTabGroups)
+				if (g.Visible)
+					foreach (RibbonTab t in g.Tabs)
+						if (t.Visible && t != exclude)
+						{
+							RootElementLazy.SetActiveTab(t.TabElementInternal, old);
+							return;
+						}
+			RootElementLazy.SetActiveTab(null, old);
+		}
+
+		private bool _restoring;
+
+		/// <summary>Checks a tab when none is (after tabs are added or shown), once per request.</summary>
+		internal void EnsureActiveTab()
+		{
+			if (_restoring || RootElementLazy == null || _initCount > 0 || _updateCount > 0 || RootElementLazy.ActiveTab != null)
+				return;
+			_restoring = true;
+			try
+			{
 				RestoreLastTab();
-			base.OnPaint(e);
+			}
+			finally
+			{
+				_restoring = false;
+			}
 		}
 
 		/// <summary>Starts a batch of property settings (designer code): layout waits for EndInit.</summary>

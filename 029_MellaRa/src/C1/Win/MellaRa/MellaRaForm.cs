@@ -247,12 +247,12 @@ namespace C1.Win.MellaRa
 			_formStateExFI = typeof(Form).GetField("formStateEx", BindingFlags.NonPublic | BindingFlags.Instance);
 			_addMI = typeof(FormCollection).GetMethod("Add", BindingFlags.NonPublic | BindingFlags.Instance);
 
-			_heightIsClientSizeSection = (BitVector32.Section)typeof(Form).GetField(
+			_heightIsClientSizeSection = (BitVector32.Section)(typeof(Form).GetField(
 				"FormStateExWindowBoundsHeightIsClientSize",
-				BindingFlags.Static | BindingFlags.NonPublic).GetValue(null);
-			_widthIsClientSizeSection = (BitVector32.Section)typeof(Form).GetField(
+				BindingFlags.Static | BindingFlags.NonPublic)?.GetValue(null) ?? default(BitVector32.Section));
+			_widthIsClientSizeSection = (BitVector32.Section)(typeof(Form).GetField(
 				"FormStateExWindowBoundsWidthIsClientSize",
-				BindingFlags.Static | BindingFlags.NonPublic).GetValue(null);
+				BindingFlags.Static | BindingFlags.NonPublic)?.GetValue(null) ?? default(BitVector32.Section));
 		}
 
 		private static bool ReflectionOk
