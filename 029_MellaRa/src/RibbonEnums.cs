@@ -3,7 +3,7 @@ using System;
 
 namespace C1.Win.MellaRa
 {
-    public enum ItemCollectionKind { None, Default, Items, Item, Main, Primary, Secondary, Tertiary, Second, Normal, Middle, Center, Left, Right, Far, Bottom, Contents, DropDown, Gallery, HotItem, MenuItems, Popup, Accessible, LeftPane, RightPane, BottomPane, LeftPaneItems, RefItems, RefQatItems, RefTouchItems, RibbonSplitButtonItems, a, b, c }
+    public enum ItemCollectionKind { None, Default, Items, Item, Main, Primary, Secondary, Tertiary, Second, Normal, Middle, Center, Left, Right, Far, Bottom, Contents, DropDown = Items, Gallery, HotItem, MenuItems, Popup, Accessible, LeftPane, RightPane, BottomPane, LeftPaneItems, RefItems, RefQatItems, RefTouchItems, RibbonSplitButtonItems, a, b, c }
     public enum ItemKind { None, AppMenu, AppMenuTab, ApplicationMenu, BottomToolBar, Button, CheckBox, ColorPicker, ColorPickerDefaultColor, ColorPickerHighlight, ColorPickerItem, ComboBox, CommandList, ConfigToolBar, ContextMenu, ContextualTabGroup, ControlHost, DatePicker, DropDown, FontComboBox, Gallery, GalleryItem, GalleryLabel, Group, Label, ListBox, ListItem, Menu, MenuButton, NumericBox, ProgressBar, RadioButton, RibbonToggleButton, RibbonToggleGroup, RibbonToolBar, RibbonTopToolBar, Separator, SplitButton, SplitButtonMenu, StatusBar, StyleListBox, Tab2, TextBox, TimePicker, ToggleButton, ToggleGroup, ToolBar, TrackBar, aa, ab, af, ag, e, f, g, i, m, n, o, r, u, v, w, x, y }
     public enum FontPadding { Inherit, No, Yes }
     public enum SupportedGroupSizing { Automatic, Any, LargeImageOnly }

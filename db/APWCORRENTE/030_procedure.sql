@@ -12,7 +12,8 @@
 -- employee it works on in Z_NumDP_TMP/Z_TestiDP_TMP (MemorizzazioneChiu; CopiaNonElaborato copies _Per there for the
 -- ones it skips); it works on the employees with Flst set (astOrdinamenti.TestStringaPerc). So this empties the
 -- employer's _TMP tables and carries the current values (_Per) of the employees without Flst over unchanged, with one
--- W_MsgElaborazione row each: 11 "ceased" where DP 128 is 'N' (the calculation's own test, Calcolo.7), else 44.
+-- W_MsgElaborazione row each (APWGEN; Erogante holds the code, the column being int there; @EroganteCorrente, the
+-- code and name, is taken as passed): 11 "ceased" where DP 128 is 'N' (the calculation's own test, Calcolo.7), else 44.
 CREATE PROCEDURE UP_CopiaNonElaborato @Erogante int, @EroganteCorrente nvarchar(255), @IDUtente int,
     @Msg11 nvarchar(255), @Msg44 nvarchar(255)
 AS

@@ -208,7 +208,7 @@ Public Class MonitorTests
                 messaggi.Clear()
                 Chiama(f, "rbn_GaF_CaricaClientiFiC_Click", Nothing, EventArgs.Empty)
                 Attendi(Function() messaggi.Count > 0)
-                Assert.True(String.Join(" ", messaggi).Contains("correttamente"), String.Join("|", messaggi))
+                Assert.True(String.Join(" ", messaggi).Contains("correttamente"), String.Join("|", messaggi) & " forms: " & String.Join(",", Application.OpenForms.Cast(Of Form).Select(Function(x) x.GetType().Name & x.Visible)))
             Next
         End Using
         scelta.Stop()

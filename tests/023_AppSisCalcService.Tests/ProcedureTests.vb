@@ -1,6 +1,7 @@
 Imports System.Data.SqlClient
 Imports System.Globalization
 Imports System.Threading
+Imports System.Threading.Tasks
 Imports AppSisCalc_Service
 Imports TestSupport
 Imports Xunit
@@ -46,14 +47,16 @@ Public Class ProcedureTests
         scLocSto = "Data Source=" & GlobSVR & ";Initial Catalog=APWSTORICO;User ID=" & GlobUID & ";Password=" & GlobPWD
         GlobGen = New SqlConnection(GlobConnStringGen)
         LocSTO = New SqlConnection(scLocSto)
-        Assert.True(mdlMain.ProcessaDati(idUtente))
+        ' A job that ends with Stato 0 is picked up again without end: the wait turns that into a failure.
+        Dim coda As Task(Of Boolean) = Task.Run(Function() mdlMain.ProcessaDati(idUtente))
+        Assert.True(coda.Wait(120000) AndAlso coda.Result)
         Return CInt(Leggi(csGen, $"SELECT Stato FROM Y_ChiamateServer WHERE CodiceSessione = '{sessione}'"))
     End Function
 
     <Fact>
     Public Sub Attivita4_ChiusuraMensile_PortaIValoriDiChiusuraNeiPermanenti_EPassaAlMeseSuccessivo()
         ' Employee 1 (Flst) is closed through item 8701; employee 2 is not worked on and keeps its values.
-        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags, s30) VALUES (41, 'DITTA CHIUSURA', '2');
+        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags, s30, s57) VALUES (41, 'DITTA CHIUSURA', '2', '2024');
 INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi) VALUES (41, 1, 1, 'ROSSI', 'MARIO', 'RSSMRA80A01H501U');
 INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi) VALUES (41, 2, 0, 'BIANCHI', 'LUCA', 'BNCLCU80A01H501U');
 INSERT INTO Z_AnaIndirizzi (CodErogante, CodDipendente, DataInizio, Indd, Cmre, Pvre, Capd, Coco, Blocco) VALUES (41, 1, '2000-01-01', 'VIA ROMA 1', 'ROMA', 'RM', '00100', 'H501', 0);
@@ -73,6 +76,7 @@ INSERT INTO Z_TestiDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (
 INSERT INTO Z_TestiDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (41, 1, 267, '01/01/2020');
 INSERT INTO Z_NumDP_Per (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (41, 1, 301, 999);
 INSERT INTO Z_NumDP_Per (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (41, 2, 301, 500)")
+        Esegui(csGen, "INSERT INTO CO_Regioni (IDReg, DERE, CORE, ALAG) VALUES (20, 'SARDEGNA', 'SA', 1.23)")
 
         Assert.Equal(2000, Elabora(40, 4, "041", ""))
 

@@ -29,6 +29,10 @@ public class MellaRaTests
         return true;
     }
 
+    // The mouse reaches the view the way the window does: through its mouse handlers.
+    static void Mouse(Control c, string handler, MouseEventArgs e) =>
+        typeof(Control).GetMethod(handler, System.Reflection.BindingFlags.Instance | System.Reflection.BindingFlags.NonPublic).Invoke(c, new object[] { e });
+
     static Form Show(Control c)
     {
         var form = new Form { Size = new Size(800, 400) };
@@ -59,7 +63,12 @@ public class MellaRaTests
         using (Show(ribbon))
         {
             var face = All(ribbon.Element).OfType<ButtonElement>().First(b => All(b).OfType<TextElement>().Any(t => t.Text == "Save"));
-            face.PerformClick();
+            var r = face.GetBoundsInHost();
+            var at = new MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width / 2, r.Y + r.Height / 2, 0);
+            Cursor.Position = ribbon.PointToScreen(at.Location);
+            Mouse(ribbon, "OnMouseMove", at);
+            Mouse(ribbon, "OnMouseDown", at);
+            Mouse(ribbon, "OnMouseUp", at);
             Assert.Equal(1, clicks);
         }
     }

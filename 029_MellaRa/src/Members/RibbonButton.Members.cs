@@ -16,7 +16,7 @@ namespace C1.Win.MellaRa
 		internal void WriteProperties(System.Xml.XmlWriter writer) { }
 		internal event C1.Win.MellaRa.MeasureItemEventHandler MeasureItem;
 		internal event C1.Win.MellaRa.DrawItemEventHandler DrawItem;
-		internal RibbonButtonElement ButtonView;
+		internal RibbonButtonElement ButtonView { get { return (RibbonButtonElement)element; } }
 	}
 }
 

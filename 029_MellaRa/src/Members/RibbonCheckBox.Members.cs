@@ -9,8 +9,6 @@ namespace C1.Win.MellaRa
 {
 	partial class RibbonCheckBox
 	{
-		internal bool Checked;
-		internal string Text;
 	}
 }
 

@@ -9,7 +9,8 @@ namespace C1.Win.MellaRa
 {
 	partial class RibbonComboBox2
 	{
-		internal void b(int index, RibbonComboBoxElement a1) { }
+		/// <summary>Stores the selected index reported by one of the combo box elements.</summary>
+		internal void b(int index, RibbonComboBoxElement sender) { currCombobox = index; }
 		internal void a(int a0, RibbonComboBoxElement a1) { }
 	}
 }

@@ -9,13 +9,9 @@ namespace C1.Win.MellaRa
 {
 	partial class RibbonTrackBar
 	{
-		internal int Value;
-		internal int Maximum;
-		internal int Minimum;
 		internal int TickFrequency;
 		internal void HandleMouseRelease(System.Windows.Forms.MouseEventArgs a) { }
 		internal bool CancelIncrement() { return default(bool); }
-		internal int StepFrequency;
 		internal void RaiseScroll() { }
 		internal bool CancelDecrement() { return default(bool); }
 	}

@@ -76,7 +76,9 @@ namespace C1.Framework
         public void PerformElementLayout()
         {
             if (_element == null) return;
-            using (var g = CreateGraphics())
+            // Before the window exists the layout is measured on a bitmap, so that no handle is created early.
+            using (var bmp = IsHandleCreated ? null : new Bitmap(1, 1))
+            using (var g = bmp == null ? CreateGraphics() : Graphics.FromImage(bmp))
                 _element.Layout(g);
             _layoutDirty = false;
             Invalidate();

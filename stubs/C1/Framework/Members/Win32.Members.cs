@@ -10,10 +10,16 @@ namespace C1.Util.Win
 	{
 		public static void ReleaseCapture() { }
 		public static System.IntPtr CreateIC(string a0, System.IntPtr zero, System.IntPtr zero2, System.IntPtr zero3) { return default(System.IntPtr); }
-		public static int GetDeviceCaps(System.IntPtr dc, int a1) { return default(int); }
+		/// <summary>Device capabilities: the screen resolution (LOGPIXELSX 88, LOGPIXELSY 90) is 96 dpi here; other values 0.</summary>
+		public static int GetDeviceCaps(System.IntPtr dc, int index) { return index == 88 || index == 90 ? 96 : 0; }
 		public static void DeleteDC(System.IntPtr hMemoryDC) { }
 		public static int GetSystemMetrics(int a0) { return default(int); }
-		public static System.IntPtr GetParent(System.IntPtr hWndHwnd) { return default(System.IntPtr); }
+		/// <summary>The handle of the parent control (managed: from the WinForms control of the handle).</summary>
+		public static System.IntPtr GetParent(System.IntPtr hWnd)
+		{
+			Control c = Control.FromHandle(hWnd);
+			return c != null && c.Parent != null ? c.Parent.Handle : System.IntPtr.Zero;
+		}
 		public static void GetWindowThreadProcessId(System.IntPtr hWnd, ref int processId) { }
 		public static System.IntPtr GetForegroundWindow() { return default(System.IntPtr); }
 		public static System.IntPtr GetWindow(System.IntPtr firstShown, uint a1) { return default(System.IntPtr); }
@@ -52,7 +58,24 @@ namespace C1.Util.Win
 		public static bool SystemParametersInfo(int action, int cbSize, ref C1.Util.Win.Win32.MINIMIZEDMETRICS mmetrics, int winIni) { return false; }
 		public static bool SystemParametersInfo(int action, int cbSize, ref C1.Util.Win.Win32.ANIMATIONINFO info, int winIni) { return false; }
 		public static int RtlGetVersion(ref C1.Util.Win.Win32.OSVERSIONINFOEX vi) { return default(int); }
-		public static System.IntPtr WindowFromPoint(C1.Util.Win.Win32.POINT a0) { return default(System.IntPtr); }
+		/// <summary>The handle of the innermost visible control of this application under a screen point (managed: the open forms are searched).</summary>
+		public static System.IntPtr WindowFromPoint(C1.Util.Win.Win32.POINT point)
+		{
+			var p = new System.Drawing.Point(point.x, point.y);
+			foreach (Form form in Application.OpenForms)
+			{
+				if (!form.Visible || !form.Bounds.Contains(p)) continue;
+				Control c = form;
+				while (true)
+				{
+					Control child = c.GetChildAtPoint(c.PointToClient(p), GetChildAtPointSkip.Invisible);
+					if (child == null) break;
+					c = child;
+				}
+				return c.Handle;
+			}
+			return System.IntPtr.Zero;
+		}
 		public static void GetWindowInfo(System.IntPtr handle, ref C1.Util.Win.Win32.WINDOWINFO info) { }
 		public static int DwmExtendFrameIntoClientArea(System.IntPtr handle, ref C1.Util.Win.Win32.MARGINS margins) { return -1; }
 		public static void DwmGetWindowAttribute(System.IntPtr handle, int a1, ref C1.Util.Win.Win32.RECT rc, int a3) { }

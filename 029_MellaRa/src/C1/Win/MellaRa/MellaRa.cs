@@ -39,7 +39,6 @@ namespace C1.Win.MellaRa
 			base.BorderStyle = BorderStyle.None;
 			base.Dock = DockStyle.Top;
 			base.TabStop = false;
-			Size = new Size(300, DpiHelper.ToDevice(StyleConstSet.DefaultValue(StyleConst.RibbonHeight)));
 
 			_initCount++;
 			_applicationMenu = new RibbonApplicationMenu();
@@ -58,6 +57,7 @@ namespace C1.Win.MellaRa
 			_qat.SetOwner(this);
 			RootElementLazy = new RibbonLayout(this);
 			Element = RootElementLazy;
+			Size = new Size(300, DpiHelper.ToDevice(StyleConstSet.DefaultValue(StyleConst.RibbonHeight)));
 			_initCount--;
 		}
 
@@ -109,6 +109,58 @@ namespace C1.Win.MellaRa
 		public RibbonQat Qat
 		{
 			get { return _qat; }
+		}
+
+		/// <summary>The application menu component the designer code creates and hands to the ribbon.</summary>
+		[Browsable(false)]
+		public RibbonApplicationMenu ApplicationMenuHolder
+		{
+			get { return _applicationMenu; }
+			set { if (value != null && value != _applicationMenu) { _applicationMenu = value; AttachHolder(value); } }
+		}
+
+		/// <summary>The quick access tool bar component the designer code hands to the ribbon.</summary>
+		[Browsable(false)]
+		public RibbonQat QatHolder
+		{
+			get { return _qat; }
+			set { if (value != null && value != _qat) { _qat = value; AttachHolder(value); } }
+		}
+
+		/// <summary>The top tool bar component the designer code hands to the ribbon.</summary>
+		[Browsable(false)]
+		public RibbonTopToolBar TopToolBarHolder
+		{
+			get { return _topToolBar; }
+			set { if (value != null && value != _topToolBar) { _topToolBar = value; AttachHolder(value); } }
+		}
+
+		/// <summary>The configuration tool bar component the designer code hands to the ribbon.</summary>
+		[Browsable(false)]
+		public RibbonConfigToolBar ConfigToolBarHolder
+		{
+			get { return _configToolBar; }
+			set { if (value != null && value != _configToolBar) { _configToolBar = value; AttachHolder(value); } }
+		}
+
+		/// <summary>The bottom tool bar component the designer code hands to the ribbon.</summary>
+		[Browsable(false)]
+		public RibbonBottomToolBar BottomToolBarHolder
+		{
+			get { return _bottomToolBar; }
+			set { if (value != null && value != _bottomToolBar) { _bottomToolBar = value; AttachHolder(value); } }
+		}
+
+		/// <summary>Takes a replaced holder into the ribbon and builds the layout again around it.</summary>
+		private void AttachHolder(RibbonItem holder)
+		{
+			holder.SetOwner(this);
+			RootElementLazy = new RibbonLayout(this);
+			if (ClientSize.Width > 0)
+				RootElementLazy.Width = ClientSize.Width;
+			Element = RootElementLazy;
+			IsStyleChanged = true;
+			RequestRefresh(true, true);
 		}
 
 		/// <summary>Gets the tabs of the ribbon.</summary>
@@ -245,6 +297,14 @@ namespace C1.Win.MellaRa
 							return;
 						}
 			RootElementLazy.SetActiveTab(null, old);
+		}
+
+		/// <summary>The layout spans the width of the control.</summary>
+		protected override void OnSizeChanged(EventArgs e)
+		{
+			if (RootElementLazy != null && ClientSize.Width > 0)
+				RootElementLazy.Width = ClientSize.Width;
+			base.OnSizeChanged(e);
 		}
 
 		private bool _restoring;

@@ -136,6 +136,53 @@ namespace C1.Win.MellaRa
 		{
 			get { return (CheckBoxTemplate)state; }
 		}
+
+		/// <summary>Gets or sets the text of the check box.</summary>
+		[C1Category("Appearance"), Localizable(true), DefaultValue("")]
+		public string Text
+		{
+			get { return CheckState2.Text; }
+			set { CheckState2.Text = value; }
+		}
+
+		/// <summary>Gets or sets whether the check box is checked.</summary>
+		[C1Category("Appearance"), DefaultValue(false)]
+		public bool Checked
+		{
+			get { return ((CheckItemButton)element).IsChecked; }
+			set
+			{
+				if (Checked != value)
+				{
+					// The shared state copies the value to every element of the item; the element's
+					// change raises CheckedChanged.
+					CheckState2.MouseLeft = value;
+				}
+			}
+		}
+
+		/// <summary>Occurs when Checked changes (by a click or from code).</summary>
+		[C1Category("Behavior")]
+		public event EventHandler CheckedChanged;
+
+		protected virtual void OnCheckedChanged(EventArgs e)
+		{
+			EventHandler h = CheckedChanged;
+			if (h != null)
+				h(this, e);
+		}
+
+		internal override void InitializeDefaults()
+		{
+			base.InitializeDefaults();
+			((CheckItemButton)element).CheckElement.CheckedChanged += delegate
+			{
+				bool value = ((CheckItemButton)element).IsChecked;
+				if (CheckState2.MouseLeft != value)
+					CheckState2.MouseLeft = value;
+				OnCheckedChanged(EventArgs.Empty);
+			};
+		}
 	}
 
 	/// <summary>A separator line between items.</summary>
@@ -184,6 +231,62 @@ namespace C1.Win.MellaRa
 		internal ScrollBarControl TrackState
 		{
 			get { return (ScrollBarControl)state; }
+		}
+
+		/// <summary>Gets or sets the lowest value of the track bar.</summary>
+		[C1Category("Behavior"), DefaultValue(0)]
+		public int Minimum
+		{
+			get { return TrackState.Value; }
+			set { TrackState.Value = value; }
+		}
+
+		/// <summary>Gets or sets the highest value of the track bar.</summary>
+		[C1Category("Behavior"), DefaultValue(100)]
+		public int Maximum
+		{
+			get { return TrackState.Maximum; }
+			set { TrackState.Maximum = value; }
+		}
+
+		/// <summary>Gets or sets the value (the position of the thumb).</summary>
+		[C1Category("Behavior")]
+		public int Value
+		{
+			get { return TrackState.SmallImage; }
+			set
+			{
+				if (value < Minimum || value > Maximum)
+					throw new ArgumentOutOfRangeException("value");
+				if (TrackState.SmallImage != value)
+				{
+					TrackState.SmallImage = value;
+					OnValueChanged(EventArgs.Empty);
+				}
+			}
+		}
+
+		/// <summary>Gets or sets the step of the track bar (its tick frequency).</summary>
+		[C1Category("Behavior")]
+		public int StepFrequency
+		{
+			get { return TrackState.LargeImage; }
+			set { TrackState.LargeImage = value; }
+		}
+
+		/// <summary>Occurs when the value changes.</summary>
+		[C1Category("Behavior")]
+		public event EventHandler ValueChanged
+		{
+			add { TrackState.ValueModified += value; }
+			remove { TrackState.ValueModified -= value; }
+		}
+
+		protected virtual void OnValueChanged(EventArgs e)
+		{
+			EventHandler h = TrackState.GetEnterHandler();
+			if (h != null)
+				h(this, e);
 		}
 	}
 }
