@@ -152,8 +152,10 @@ namespace FastColoredTextBoxNS
         public List<int> RemovedLineUniqueIds { get; }
     }
 
-    public class FastColoredTextBox : RichTextBox
+    public class FastColoredTextBox : RichTextBox, System.ComponentModel.ISupportInitialize
     {
+        public void BeginInit() { }
+        public void EndInit() { }
         readonly Range selection;
         int styling, lastLineCount = 1;
 

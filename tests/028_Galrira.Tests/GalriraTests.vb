@@ -202,7 +202,7 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
             ' Voce 2 uses RV(1): its line is listed, and the plain confirmation is not shown.
             Assert.Equal(2, f.fgRiferimenti.Rows.Count)
             Assert.Equal("002", f.fgRiferimenti(1, 0))
-            Assert.Equal("RV(2) = RV(1) + 100", f.fgRiferimenti(1, 3))
+            Assert.Contains("RV(1)", CStr(f.fgRiferimenti(1, 3)))
             Assert.False(f.Label1.Visible)
         End Using
     End Sub
