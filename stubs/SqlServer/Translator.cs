@@ -52,7 +52,10 @@ sealed class Translator : TSqlFragmentVisitor
                 i = pick.End;
                 continue;
             }
-            sb.Append(TokenText(i));
+            var text = TokenText(i);
+            // T-SQL splits "283AND" into a number and a keyword: keep them apart for SQLite
+            if (sb.Length > 0 && text.Length > 0 && char.IsLetterOrDigit(sb[sb.Length - 1]) && char.IsLetterOrDigit(text[0])) sb.Append(' ');
+            sb.Append(text);
         }
         return sb.ToString();
     }
@@ -237,6 +240,12 @@ sealed class Translator : TSqlFragmentVisitor
     {
         if (DateLike(b) && a is ColumnReferenceExpression) Add(b, () => "tsql_datelit(" + Render(a) + ", " + Render(b.FirstTokenIndex, b.LastTokenIndex) + ")");
         else if (DateLike(a) && b is ColumnReferenceExpression) Add(a, () => "tsql_datelit(" + Render(b) + ", " + Render(a.FirstTokenIndex, a.LastTokenIndex) + ")");
+    }
+    // x = ANY (subquery) is x IN (subquery)
+    public override void Visit(SubqueryComparisonPredicate node)
+    {
+        if (node.ComparisonType == BooleanComparisonType.Equals && node.SubqueryComparisonPredicateType == SubqueryComparisonPredicateType.Any)
+            Add(node, () => Render(node.Expression) + " IN " + Render(node.Subquery));
     }
     public override void Visit(BooleanComparisonExpression node)
     {
