@@ -40,7 +40,7 @@ Public Class frmVisualizzaReport
                 nodoErrato = nodoConnection.SelectSingleNode("ConnectionString")
                 'sistemo la stringa di connessione
                 nodoErrato.InnerText = ConnectionString &
-                                       "Provider=SQLOLEDB.1;" &
+                                       ";Provider=SQLOLEDB.1;" &
                                        "Persist Security Info=True;Auto Translate=True"
 
                 'CAMBIO DEL NODO STRINGA SQL

@@ -143,6 +143,14 @@ sealed class Translator : TSqlFragmentVisitor
             Add(node, () => Quote(ids[ids.Count - 2].Value) + "." + Quote(ids[ids.Count - 1].Value));
     }
 
+    // dbo.Tabella.* -> Tabella.*
+    public override void Visit(SelectStarExpression node)
+    {
+        var ids = node.Qualifier?.Identifiers;
+        if (ids != null && ids.Count >= 2)
+            Add(node, () => Quote(ids[ids.Count - 1].Value) + ".*");
+    }
+
     public override void Visit(AssignmentSetClause node)
     {
         var ids = node.Column?.MultiPartIdentifier?.Identifiers;
