@@ -9,6 +9,7 @@ namespace C1.Win.MellaRa
 {
 	partial class RibbonItemCollectionBase
 	{
-		internal System.Collections.ArrayList l() { return default(System.Collections.ArrayList); }
+		// the items of the collection, as its callers search and walk them
+		internal System.Collections.ArrayList l() { return InnerList; }
 	}
 }

@@ -159,10 +159,13 @@ namespace C1.Win.MellaRa
       switch (items)
       {
         case ItemCollectionKind.Left:
+        case ItemCollectionKind.a:
           return ItemStore;
         case ItemCollectionKind.Right:
+        case ItemCollectionKind.b:
           return RightPaneCollection;
         case ItemCollectionKind.Bottom:
+        case ItemCollectionKind.c:
           return BottomPaneCollection;
         default:
           // Any collection kind other than the three panes has no backing collection and yields
