@@ -5,7 +5,8 @@
 // and adds EFCoreStubOptionsExtension, which registers with EF Core:
 //  - EFCoreStubConventions: [Keyless], [PrimaryKey] and [Unicode] applied as data annotations;
 //  - EFCoreStubTypeMappingSourcePlugin: DateOnly on a SQL "date" column through a DateTime converter;
-//  - EFCoreStubMethodCallTranslatorPlugin: Visual Basic's string comparison operators (CompareStringTranslator.cs).
+//  - EFCoreStubMethodCallTranslatorPlugin: Visual Basic's string comparison operators (CompareStringTranslator.cs);
+//  - EFCoreStubQueryTranslationPreprocessorFactory: ElementAt / ElementAtOrDefault on a query (ElementAtPreprocessor.cs).
 using System;
 using System.Collections.Generic;
 using System.Data;
@@ -61,6 +62,11 @@ namespace Microsoft.EntityFrameworkCore.Infrastructure
                 .TryAdd<IConventionSetPlugin, EFCoreStubConventionSetPlugin>()
                 .TryAdd<IRelationalTypeMappingSourcePlugin, EFCoreStubTypeMappingSourcePlugin>()
                 .TryAdd<Microsoft.EntityFrameworkCore.Query.IMethodCallTranslatorPlugin, EFCoreStubMethodCallTranslatorPlugin>();
+            // The provider may have put its factory in first: this one takes its place.
+            var factory = services.FirstOrDefault(d => d.ServiceType == typeof(Microsoft.EntityFrameworkCore.Query.IQueryTranslationPreprocessorFactory));
+            if (factory != null) services.Remove(factory);
+            services.Add(new ServiceDescriptor(typeof(Microsoft.EntityFrameworkCore.Query.IQueryTranslationPreprocessorFactory),
+                typeof(EFCoreStubQueryTranslationPreprocessorFactory), factory?.Lifetime ?? ServiceLifetime.Singleton));
         }
 
         public void Validate(IDbContextOptions options)
