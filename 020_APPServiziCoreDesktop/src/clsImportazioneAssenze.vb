@@ -100,7 +100,7 @@ Public Class clsImportazioneAssenze
             Dim gItemsByAnnoMese = lDatiImport.GroupBy(
         Function(x)
             Dim dataParsed As Date = Date.ParseExact(x.Data, "dd/MM/yyyy", cinfo)
-            Return New With {.Anno = dataParsed.Year, .Mese = dataParsed.Month}
+            Return New With {Key .Anno = dataParsed.Year, Key .Mese = dataParsed.Month}
         End Function
         )
 

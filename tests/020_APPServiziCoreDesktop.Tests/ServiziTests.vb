@@ -246,4 +246,119 @@ Public Class ServiziTests
         Assert.Equal(1500.0, CDbl(Leggi("APWCORRENTE", "SELECT ValoreDP FROM Z_NumDP_Per WHERE CodErogante = 9 AND CodDipendente = 1 AND CodDP = 301")))
     End Sub
 
+    Private Shared ReadOnly flags As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public
+
+    ''' <summary>Runs Main inside the test with the server arguments plus those given, so that its windows can be
+    ''' driven: every 300 ms each open form is handed to Gestisci (also while a modal box waits).</summary>
+    Private Shared Sub AvviaInterno(ByVal argomenti As String, ByVal Gestisci As Action(Of Windows.Forms.Form))
+        Dim t As New Thread(Sub()
+                                Dim timer As New Windows.Forms.Timer With {.Interval = 300}
+                                AddHandler timer.Tick, Sub()
+                                                           For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).ToList
+                                                               ' Posted, not called: a modal box it opens must not hold up the next ticks.
+                                                               Dim form As Windows.Forms.Form = f
+                                                               f.BeginInvoke(New Action(Sub() Gestisci(form)))
+                                                           Next
+                                                       End Sub
+                                timer.Start()
+                                Dim modulo = Reflection.Assembly.LoadFrom(Exe()).GetType("APPServiziCoreDesktop.mdlMain")
+                                CType(modulo.GetField("Parametri").GetValue(Nothing), IList).Clear()
+                                modulo.GetMethod("Main").Invoke(Nothing, New Object() {("SRV=" & sql.Server & " DBGEN=APWGEN DBLAV=APWCORRENTE DBSTO=APWSTORICO UID=sa PWD=x IDU=20 " & argomenti).Split(" "c)})
+                                timer.Stop()
+                            End Sub)
+        t.SetApartmentState(ApartmentState.STA)
+        t.IsBackground = True
+        t.Start()
+        Assert.True(t.Join(TimeSpan.FromMinutes(2)))
+    End Sub
+
+    ''' <summary>Calls the handler of the form's own buttons (Pulsantiera) with the button's number.</summary>
+    Private Shared Sub Premi(ByVal f As Windows.Forms.Form, ByVal tasto As Integer)
+        f.GetType.GetMethod("Pulsantiera_TastoPremuto", flags).Invoke(f, New Object() {tasto})
+    End Sub
+
+    Private Shared Function Controllo(ByVal f As Windows.Forms.Form, ByVal nome As String) As Object
+        Return f.GetType.GetProperty(nome, flags).GetValue(f)
+    End Function
+
+    Private Shared Function Foglio(ByVal nome As String, ByVal righe As Object()()) As String
+        Dim file As String = Path.Combine(NuovaCartella("xls020"), nome)
+        Using wb As New ClosedXML.Excel.XLWorkbook()
+            Dim ws = wb.Worksheets.Add("Foglio1")
+            For r As Integer = 0 To righe.Length - 1
+                For c As Integer = 0 To righe(r).Length - 1
+                    ws.Cell(r + 1, c + 1).Value = ClosedXML.Excel.XLCellValue.FromObject(righe(r)(c))
+                Next
+            Next
+            wb.SaveAs(file)
+        End Using
+        Return file
+    End Function
+
+    ' FUNZ=13 imports the CU fields of a new employer's payee from a vertical sheet (employer, tax code, module,
+    ' section, field, value): the fields, the payee's headers of module 1 and of the section DB.
+    <Fact>
+    Public Sub Funz13_ImportaLaCUVerticale()
+        Dim file As String = Foglio("cu.xlsx", {
+            New Object() {"Erogante", "CodFisc", "Modulo", "Sezione", "Campo", "Valore"},
+            New Object() {13, "RSSMRA80A01H501U", 1, "DA", 2002, "ROSSI"}, New Object() {13, "RSSMRA80A01H501U", 1, "DA", 2003, "MARIO"},
+            New Object() {13, "RSSMRA80A01H501U", 1, "DB", 1001, "25000"}})
+        Dim fatto As Boolean = False
+        AvviaInterno("FUNZ=13 ANNO=2024", Sub(f)
+                                               If Not fatto AndAlso f.GetType.Name = "frmXLSCUVerticale" AndAlso f.Visible Then
+                                                   fatto = True
+                                                   CType(Controllo(f, "txtPercorso"), Windows.Forms.Control).Text = file
+                                                   f.GetType.GetMethod("CaricaExcelInLista", flags).Invoke(f, Nothing)
+                                                   Premi(f, 1)
+                                                   Premi(f, 2)
+                                               ElseIf f.Modal AndAlso f.GetType.Name <> "frmXLSCUVerticale" Then
+                                                   f.Close()
+                                               End If
+                                           End Sub)
+
+        Assert.Equal("MARIO", CStr(Leggi("APWCORRENTE", "SELECT Valore FROM MOD_CU WHERE Anno = 2024 AND CodErogante = 13 AND Campo = 'DA002003'")))
+        Assert.Equal("25000", CStr(Leggi("APWCORRENTE", "SELECT Valore FROM MOD_CU WHERE Anno = 2024 AND CodErogante = 13 AND Campo = 'DB001001'")))
+        Assert.Equal("ROSSI MARIO", CStr(Leggi("APWCORRENTE", "SELECT Valore FROM MOD_CU WHERE Anno = 2024 AND CodErogante = 13 AND Campo = 'DB000000'")))
+    End Sub
+
+    ' FUNZ=20 reads the absences of one month from a sheet laid out as G_AnaErog2 says (columns, header rows): a new
+    ' row per reason with its days, and the days' hours taken off the employee's ordinary hours (reason N37).
+    <Fact>
+    Public Sub Funz20_ImportaLeAssenzeDelMese()
+        Esegui("APWCORRENTE", "INSERT INTO G_AnaErog2 (CodErogante, AssenzeCol2, AssenzeCol3, AssenzeCol4, AssenzeCol6, AssenzeRigaIntestazione) VALUES (20, 'A', 'B', 'C', 'D', 1)")
+        Esegui("APWCORRENTE", "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Cogd, N37) VALUES (20, 1, 'ROSSI', 1)")
+        Esegui("APWCORRENTE", "INSERT INTO P_TabCauPre (CodErogante, Codi, Caus, Vmgg, Ope, Sessantesimi) VALUES (20, 1, 'Ordinarie', 0, '', 0), (20, 2, 'Ferie', 0, '', 0)")
+        Esegui("APWCORRENTE", "INSERT INTO P_GesPresenzeLU (CodErogante, Peri, CodDipendente, Codi, g03, g04) VALUES (20, '02/2025', 1, 1, '8', '8')")
+        Dim file As String = Foglio("assenze.xlsx", {New Object() {"Dip", "Data", "Causale", "Ore"},
+            New Object() {"1", "03/02/2025", "Ferie", "8"}, New Object() {"1", "04/02/2025", "Ferie", "3"}})
+        Dim finito As Boolean
+
+        Avvia("IDU=20 FUNZ=20 EROG=20 PERIODO=202502 PERCORSO=" & file, finito, 60)
+
+        Assert.True(finito)
+        Assert.Equal(11.0, CDbl(Leggi("APWCORRENTE", "SELECT tVmor FROM P_GesPresenzeLU WHERE CodErogante = 20 AND Codi = 2")))
+        Assert.Equal("5", CStr(Leggi("APWCORRENTE", "SELECT g04 FROM P_GesPresenzeLU WHERE CodErogante = 20 AND Codi = 1")))
+    End Sub
+
+    ' FUNZ=5 restores the base company (employer 1) from 001ARC99.jdt when the user accepts the newer version it
+    ' carries (G_AnaErog.Atfr) and then deletes the file.
+    <Fact>
+    Public Sub Funz5_RipristinaLaDittaBase()
+        Directory.CreateDirectory(Path.Combine(Path.GetDirectoryName(Exe()), "..", "..", "ZipFiles"))
+        Directory.CreateDirectory(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "aggiornamenti"))
+        Dim cartella As String = NuovaCartella("base020")
+        If CInt(Leggi("APWCORRENTE", "SELECT COUNT(*) FROM A_Versione")) = 0 Then Esegui("APWCORRENTE", "INSERT INTO A_Versione (Tipo, Versione) VALUES ('COR', '24.1')")
+        Esegui("APWCORRENTE", "INSERT INTO G_AnaErog (CodErogante, Rags, Atfr) VALUES (1, 'DITTA BASE', '5')")
+        Dim finito As Boolean
+        Avvia("IDU=20 FUNZ=3 EROG=1 PERCORSO=" & cartella, finito)
+        Esegui("APWCORRENTE", "UPDATE G_AnaErog SET Rags = 'ALTRA', Atfr = '4' WHERE CodErogante = 1")
+
+        AvviaInterno("FUNZ=5 PERCORSO=" & cartella, Sub(f)
+                                                          If f.GetType.Name = "frmMsgBox" AndAlso f.Visible Then Premi(f, 1)
+                                                      End Sub)
+
+        Assert.Equal("DITTA BASE", CStr(Leggi("APWCORRENTE", "SELECT Rags FROM G_AnaErog WHERE CodErogante = 1")))
+        Assert.False(File.Exists(Path.Combine(cartella, "001ARC99.jdt")))
+    End Sub
+
 End Class
