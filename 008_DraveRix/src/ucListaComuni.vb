@@ -19,8 +19,9 @@ Public Class ucListaComuni
                 ' Union of a blank row, one row per municipality and one per non-empty alternative
                 ' name. Alternative-name rows keep the main Codice, so two entries can select the
                 ' same code. The blank row has an empty Comune, so it sorts first and gives an
-                ' empty choice.
-                ComuniTA = (From a In ctx.CoAnagraficas Select New With {.Codice = String.Empty, .Comune = String.Empty, .Provincia = String.Empty, .CAP = String.Empty, .Comune1 = String.Empty, .Comune2 = String.Empty, .Prov1 = String.Empty, .C = String.Empty}).Union(
+                ' empty choice. The blank row is made in memory from one record (EF Core 3.1 refuses a union of
+                ' text constants with columns of other sizes); the union then runs in memory.
+                ComuniTA = (From a In ctx.CoAnagraficas.Take(1).AsEnumerable() Select New With {.Codice = String.Empty, .Comune = String.Empty, .Provincia = String.Empty, .CAP = String.Empty, .Comune1 = String.Empty, .Comune2 = String.Empty, .Prov1 = String.Empty, .C = String.Empty}).Union(
                            (From a In ctx.CoAnagraficas Select New With {.Codice = a.Codice, .Comune = a.Comune, .Provincia = a.Provincia, .CAP = a.Cap, .Comune1 = a.Comune1, .Comune2 = a.Comune2, .Prov1 = a.Prov1, .C = a.Comune & " (" & a.Provincia & ")"})).Union(
                           (From a In ctx.CoAnagraficas Where a.Comune1 <> String.Empty Select New With {.Codice = a.Codice, .Comune = a.Comune1, .Provincia = a.Provincia, .CAP = a.Cap, .Comune1 = a.Comune2, .Comune2 = a.Comune, .Prov1 = a.Prov1, .C = a.Comune1 & " (" & a.Provincia & ")"})).Union(
                           (From a In ctx.CoAnagraficas Where a.Comune2 <> String.Empty Select New With {.Codice = a.Codice, .Comune = a.Comune2, .Provincia = a.Provincia, .CAP = a.Cap, .Comune1 = a.Comune1, .Comune2 = a.Comune, .Prov1 = a.Prov1, .C = a.Comune2 & " (" & a.Provincia & ")"})).OrderBy(Function(a) a.Comune).ToList()

@@ -140,7 +140,7 @@ Public Class frmAgibilita
                     Dim temp = From p In DBCorrente.PTabCollocamentos Where p.CodErogante.Equals(GlobParametri.CodErogante) And p.CodProduzione.Equals(GlobParametri.CodProduzione) And p.Utente.Equals(GlobParametri.Utente.IDUtente)
                     ' One period for each distinct (Inizio, Fine) pair among the user's rows. Two
                     ' rows with the same pair share one Occupazione.
-                    Dim gr = From p In temp Group By p.Inizio, p.Fine Into g = Group
+                    Dim gr = From p In temp.AsEnumerable() Group By p.Inizio, p.Fine Into g = Group
                     For Each riga In gr.ToList
                         Dim A As T_Periodi
                         A.Inizio = riga.Inizio

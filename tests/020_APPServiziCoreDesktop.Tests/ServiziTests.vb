@@ -252,6 +252,8 @@ Public Class ServiziTests
     ''' driven: every 300 ms each open form is handed to Gestisci (also while a modal box waits).</summary>
     Private Shared Sub AvviaInterno(ByVal argomenti As String, ByVal Gestisci As Action(Of Windows.Forms.Form))
         Dim t As New Thread(Sub()
+                                ' The program reads and writes dates as Italian text (LANG=it_IT in the README).
+                                Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
                                 Dim timer As New Windows.Forms.Timer With {.Interval = 300}
                                 AddHandler timer.Tick, Sub()
                                                            For Each f As Windows.Forms.Form In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).ToList
@@ -359,6 +361,73 @@ Public Class ServiziTests
 
         Assert.Equal("DITTA BASE", CStr(Leggi("APWCORRENTE", "SELECT Rags FROM G_AnaErog WHERE CodErogante = 1")))
         Assert.False(File.Exists(Path.Combine(cartella, "001ARC99.jdt")))
+    End Sub
+
+    ' FUNZ=8 writes the agibilità XML of a production: the employer, the place given on the form and, per period of
+    ' the user's placements, the workers with their qualification and pay.
+    <Fact>
+    Public Sub Funz8_EsportaLAgibilita()
+        Esegui("APWGEN", "INSERT INTO CO_Anagrafica (Codice, Comune, Comune1, Comune2, Provincia, CAP) VALUES ('Z802', 'BORGO OTTO', '', '', 'RM', '00188')")
+        Esegui("APWCORRENTE", "INSERT INTO G_AnaErog (CodErogante, Rags, PiCf, Main) VALUES (8, 'SPETTACOLI SRL', '01234567890', '1234567890')")
+        Esegui("APWCORRENTE", "INSERT INTO P_TabCollocTesta (CodErogante, CodProduzione, Produzione) VALUES (8, 3, 'TOURNEE ESTIVA')")
+        Esegui("APWCORRENTE", "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Cogd, Nomd, Cofi) VALUES (8, 1, 'VERDI', 'LUCA', 'VRDLCU80A01H501Z')")
+        Esegui("APWCORRENTE", "INSERT INTO P_TabCollocamento (CodErogante, Matr, CodProduzione, CodDipendente, Utente, Inizio, Fine, CodCat, Importo) " &
+               "VALUES (8, 1, 3, 1, 20, '2025-06-01', '2025-06-30', 7, 1500)")
+        Dim cartella As String = NuovaCartella("agib020")
+        Dim fatto As Boolean = False
+
+        AvviaInterno("FUNZ=8 EROG=8 PRODUZIONE=3 PERCORSO=" & cartella, Sub(f)
+                                                                             If Not fatto AndAlso f.GetType.Name = "frmAgibilita" AndAlso f.Visible Then
+                                                                                 fatto = True
+                                                                                 CType(Controllo(f, "txtIndirizzo"), Windows.Forms.Control).Text = "VIA ROMA 1"
+                                                                                 CType(Controllo(f, "ListaComuni"), DraveRix.ucListaComuni).ImpostaComune("Z802")
+                                                                                 Premi(f, 1)
+                                                                                 Premi(f, 2)
+                                                                             ElseIf f.Modal AndAlso f.GetType.Name <> "frmAgibilita" Then
+                                                                                                                  f.Close()
+                                                                             End If
+                                                                         End Sub)
+
+        Dim doc As New Xml.XmlDocument()
+        doc.Load(Directory.GetFiles(cartella, "AGIB0080003_*.xml").Single())
+        Assert.Equal("01234567890", doc.SelectSingleNode("//Agibilita/CodiceFiscaleAzienda").InnerText)
+        Assert.Equal("Z802", doc.SelectSingleNode("//Agibilita/CodiceComune").InnerText)
+        Assert.Equal("2025-06-01", doc.SelectSingleNode("//Occupazione/Periodi/Periodo/DataDal").InnerText)
+        Assert.Equal("VRDLCU80A01H501Z", doc.SelectSingleNode("//Lavoratore/CodiceFiscale").InnerText)
+        Assert.Equal("007", doc.SelectSingleNode("//Lavoratore/CodiceQualifica").InnerText)
+    End Sub
+
+    ' FUNZ=9 writes the TPL Salute XML of the employees chosen (permanent archive): their data, the address and the
+    ' working time (DP 407: 100 % gives FT).
+    <Fact>
+    Public Sub Funz9_EsportaTPLSalute()
+        Esegui("APWCORRENTE", "INSERT INTO G_AnaErog (CodErogante, Rags, Main) VALUES (91, 'SALUTE SRL', '1234567890')")
+        Esegui("APWCORRENTE", "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Cogd, Nomd, Cofi) VALUES (91, 1, 'NERI', 'ANNA', 'NRENNA80A41H501X')")
+        Esegui("APWCORRENTE", "INSERT INTO Z_NumDP_Per (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (91, 1, 407, 100)")
+        Esegui("APWCORRENTE", "INSERT INTO Z_AnaIndirizzi (CodErogante, CodDipendente, DataInizio, Indd, Coco) VALUES (91, 1, '2020-01-01', 'VIA VERDI 2', 'H501')")
+        Dim cartella As String = NuovaCartella("tpl020")
+        Dim fatto As Boolean = False
+
+        AvviaInterno("FUNZ=9 EROG=91", Sub(f)
+                                            If Not fatto AndAlso f.GetType.Name = "frmXMLExport" AndAlso f.Visible Then
+                                                fatto = True
+                                                Dim selezione As FeniceUC.cnt_Selezione = CType(f.GetType.GetField("CSelezione").GetValue(f), FeniceUC.cnt_Selezione)
+                                                selezione.ElencoErog = "091"
+                                                selezione.ElencoPerc = "00001"
+                                                selezione.TipoArch = 0
+                                                CType(Controllo(f, "txtPercorso"), Windows.Forms.Control).Text = cartella
+                                                Premi(f, 1)
+                                                Premi(f, 2)
+                                            ElseIf f.Modal AndAlso f.GetType.Name <> "frmXMLExport" Then
+                                                f.Close()
+                                            End If
+                                        End Sub)
+
+        Dim doc As New Xml.XmlDocument()
+        doc.Load(Directory.GetFiles(cartella, "TPLSalute_091_*.xml").Single())
+        Assert.Equal("NRENNA80A41H501X", doc.SelectSingleNode("//Dipendente/CodiceFiscale").InnerText)
+        Assert.Equal("VIA VERDI 2", doc.SelectSingleNode("//Dipendente/ResidenzaIndirizzo").InnerText)
+        Assert.Equal("FT", doc.SelectSingleNode("//Dipendente/RegimeOrario").InnerText)
     End Sub
 
 End Class
