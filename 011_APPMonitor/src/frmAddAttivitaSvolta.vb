@@ -241,6 +241,11 @@ Public Class frmAddAttivitaSvolta
 
             If t_missingInfo = "" And Not t_error Then
                 'salvo le modifiche effettuate
+                ' Mono's EndEdit does not pull the bound controls' values into the row as .NET's does: written here,
+                ' but for a control still empty on an empty field (.NET pulls only the changed ones).
+                For Each b As Binding In GFAttivitaSvolteBindingSource.CurrencyManager.Bindings
+                    If Not (IsDBNull(GFAttivitaSvolteBindingSource.Current(b.BindingMemberInfo.BindingField)) AndAlso "" & CallByName(b.Control, b.PropertyName, CallType.Get) = "") Then b.WriteValue()
+                Next
                 GFAttivitaSvolteBindingSource.EndEdit()
                 GF_AttivitaSvolteTableAdapter.Update(Me.APWGEN_GF.GF_AttivitaSvolte)
             ElseIf t_missingInfo <> "" Then

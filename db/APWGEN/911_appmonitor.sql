@@ -55,3 +55,7 @@ SELECT A.ID, A.Descrizione, A.isPeriodo, A.isPercentuale, A.Prezzo AS [Prezzo St
 FROM GF_Attivita A
 INNER JOIN GF_Listino L ON L.IDattivita = A.ID
 GO
+-- The invoicing guide's user list (typed table A_Utenti) holds Password as required, as SQL Server's table does:
+-- the users seeded without one get the empty password, which the logins read as they read a missing one (Nz).
+UPDATE A_Utenti SET Password = '' WHERE Password IS NULL
+GO

@@ -162,12 +162,13 @@ Public Class MonitorTests
         Assert.Equal(recente, CType(Leggi(csGen, "SELECT CodiceSessione FROM Y_Monitor").Rows.Cast(Of DataRow).Single()(0), Guid))
     End Sub
 
-    <Fact(Skip:="frmAddAttivitaSvolta's A_Utenti fill breaks a typed-table constraint on the seeded users: see the monitor report")>
+    <Fact>
     Public Sub GuidaAllaFattura_AttivitaAggiunta_PrezzoDalListinoDelClienteOppureStandard()
         Esegui(csEro, "DELETE FROM G_AnaErog WHERE CodErogante IN (1, 2)",
                "INSERT INTO G_AnaErog (CodErogante, Debr, Rags) VALUES (1, 'ALFA', 'ALFA SRL')",
                "INSERT INTO G_AnaErog (CodErogante, Debr, Rags) VALUES (2, 'BETA', 'BETA SRL')")
         Esegui(csGen, "DELETE FROM GF_AttivitaSvolte", "DELETE FROM GF_Listino", "DELETE FROM GF_Attivita", "DELETE FROM A_UtentiEroganti WHERE IdUtente = 7",
+               "DELETE FROM A_Utenti WHERE IDUtente = 7", "INSERT INTO A_Utenti (IDUtente, UserName, Password) VALUES (7, 'MONITOR', '')",
                "INSERT INTO GF_Attivita (Descrizione, Prezzo, isPeriodo, isPercentuale) VALUES ('Consulenza', 50, 0, 0)")
         Dim attivita = CInt(Leggi(csGen, "SELECT ID FROM GF_Attivita").Rows(0)(0))
         Esegui(csGen, "INSERT INTO GF_Listino (IDattivita, CodErogante, Prezzo) VALUES (" & attivita & ", 1, 40)")
@@ -187,7 +188,7 @@ Public Class MonitorTests
         Assert.Equal({40.0, 50.0}, prezzi.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("Prezzo_Applicato"))).ToArray())
     End Sub
 
-    <Fact(Skip:="Passes against a bare ribbon; with 029's MellaRa the test host ends during the dialog: see the monitor report")>
+    <Fact>
     Public Async Function FattureInCloud_CaricaClienti_CreaEPoiAggiornaPerPartitaIva() As Task
         Dim fic = FattureInCloud()
         Esegui(csEro, "DELETE FROM G_AnaErog",
@@ -217,7 +218,7 @@ Public Class MonitorTests
         Assert.Equal("GAMMA SPA", clienti.Single().name)
     End Function
 
-    <Fact(Skip:="frmFicFatture's upload leaves FatturaNumero empty here: not yet found why, see the monitor report")>
+    <Fact>
     Public Async Function FattureInCloud_NuovaFattura_PrendeIlNumeroSuccessivo() As Task
         Dim fic = FattureInCloud()
         Dim oggi = Date.Today.ToString("yyyy-MM-dd")
