@@ -298,6 +298,13 @@ sealed class Translator : TSqlFragmentVisitor
         Add(node, () => Render(node.FirstTokenIndex, top.FirstTokenIndex - 1) + Render(top.LastTokenIndex + 1, node.LastTokenIndex) + " LIMIT " + Render(top.Expression));
     }
 
+    // SQLite takes no parentheses round the parts of a UNION: each becomes a derived table
+    public override void Visit(BinaryQueryExpression node)
+    {
+        foreach (var q in new[] { node.FirstQueryExpression, node.SecondQueryExpression })
+            if (q is QueryParenthesisExpression qp) Add(qp, () => "SELECT * FROM (" + Render(qp.QueryExpression) + ")");
+    }
+
     public override void Visit(OffsetClause node)
         => Add(node, () => " LIMIT " + (node.FetchExpression != null ? Render(node.FetchExpression) : "-1") + " OFFSET " + Render(node.OffsetExpression));
 

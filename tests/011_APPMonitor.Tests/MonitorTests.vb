@@ -22,6 +22,7 @@ Public Class MonitorTests
         Globale("connectionStringEro", csEro)
         Globale("globSVR", SqlStandIn.Shared.Server)
         ImpostaUtente(7, True)
+        Esegui(csGen, "DELETE FROM A_Utenti WHERE IDUtente = 7", "INSERT INTO A_Utenti (IDUtente, UserName, Password) VALUES (7, 'MONITOR', '')")
         ' Every message box is answered Yes and its text kept.
         AddHandler risposte.Tick, Sub()
                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -168,7 +169,6 @@ Public Class MonitorTests
                "INSERT INTO G_AnaErog (CodErogante, Debr, Rags) VALUES (1, 'ALFA', 'ALFA SRL')",
                "INSERT INTO G_AnaErog (CodErogante, Debr, Rags) VALUES (2, 'BETA', 'BETA SRL')")
         Esegui(csGen, "DELETE FROM GF_AttivitaSvolte", "DELETE FROM GF_Listino", "DELETE FROM GF_Attivita", "DELETE FROM A_UtentiEroganti WHERE IdUtente = 7",
-               "DELETE FROM A_Utenti WHERE IDUtente = 7", "INSERT INTO A_Utenti (IDUtente, UserName, Password) VALUES (7, 'MONITOR', '')",
                "INSERT INTO GF_Attivita (Descrizione, Prezzo, isPeriodo, isPercentuale) VALUES ('Consulenza', 50, 0, 0)")
         Dim attivita = CInt(Leggi(csGen, "SELECT ID FROM GF_Attivita").Rows(0)(0))
         Esegui(csGen, "INSERT INTO GF_Listino (IDattivita, CodErogante, Prezzo) VALUES (" & attivita & ", 1, 40)")
@@ -219,11 +219,12 @@ Public Class MonitorTests
     End Function
 
     <Fact>
-    Public Async Function FattureInCloud_NuovaFattura_PrendeIlNumeroSuccessivo() As Task
+    Public Sub FattureInCloud_NuovaFattura_PrendeIlNumeroSuccessivo()
         Dim fic = FattureInCloud()
         Dim oggi = Date.Today.ToString("yyyy-MM-dd")
-        Await fic.ClienteInserisciV2(New FattureInCloud.ClienteV2Send With {.name = "GAMMA SRL", .vat_number = "01234567890", .tax_code = "01234567890"})
-        Await fic.FatturaNuovoV2(New FattureInCloud.DocumentoEmessoV2 With {.type = "invoice", .[date] = oggi})
+        ' Waited for here, so that the form below runs on the test's thread, where the message boxes are answered.
+        fic.ClienteInserisciV2(New FattureInCloud.ClienteV2Send With {.name = "GAMMA SRL", .vat_number = "01234567890", .tax_code = "01234567890"}).Wait()
+        fic.FatturaNuovoV2(New FattureInCloud.DocumentoEmessoV2 With {.type = "invoice", .[date] = oggi}).Wait()
         Esegui(csEro, "DELETE FROM G_AnaErog",
                "INSERT INTO G_AnaErog (CodErogante, Debr, Rags, PiCf, Piva) VALUES (3, 'GAMMA', 'GAMMA SRL', '01234567890', '01234567890')")
         Esegui(csGen, "DELETE FROM GF_AttivitaSvolte",
@@ -238,7 +239,7 @@ Public Class MonitorTests
             Attendi(Function() messaggi.Count > 0)
         End Using
 
-        Assert.Equal("2/" & Date.Today.Year, Leggi(csGen, "SELECT FatturaNumero FROM GF_AttivitaSvolte").Rows(0)(0))
-    End Function
+        Assert.Equal("2/" & Date.Today.Year, Leggi(csGen, "SELECT FatturaNumero FROM GF_AttivitaSvolte").Rows(0)(0).ToString() & String.Join("|", messaggi))
+    End Sub
 
 End Class
