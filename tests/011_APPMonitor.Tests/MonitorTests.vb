@@ -22,6 +22,7 @@ Public Class MonitorTests
         Globale("connectionStringEro", csEro)
         Globale("globSVR", SqlStandIn.Shared.Server)
         ImpostaUtente(7, True)
+        Esegui(csGen, "DELETE FROM A_Utenti WHERE IDUtente = 7", "INSERT INTO A_Utenti (IDUtente, UserName, Password) VALUES (7, 'MONITOR', '')")
         ' Every message box is answered Yes and its text kept.
         AddHandler risposte.Tick, Sub()
                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -162,7 +163,7 @@ Public Class MonitorTests
         Assert.Equal(recente, CType(Leggi(csGen, "SELECT CodiceSessione FROM Y_Monitor").Rows.Cast(Of DataRow).Single()(0), Guid))
     End Sub
 
-    <Fact(Skip:="frmAddAttivitaSvolta's A_Utenti fill breaks a typed-table constraint on the seeded users: see the monitor report")>
+    <Fact>
     Public Sub GuidaAllaFattura_AttivitaAggiunta_PrezzoDalListinoDelClienteOppureStandard()
         Esegui(csEro, "DELETE FROM G_AnaErog WHERE CodErogante IN (1, 2)",
                "INSERT INTO G_AnaErog (CodErogante, Debr, Rags) VALUES (1, 'ALFA', 'ALFA SRL')",
@@ -187,7 +188,7 @@ Public Class MonitorTests
         Assert.Equal({40.0, 50.0}, prezzi.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("Prezzo_Applicato"))).ToArray())
     End Sub
 
-    <Fact(Skip:="Passes against a bare ribbon; with 029's MellaRa the test host ends during the dialog: see the monitor report")>
+    <Fact>
     Public Async Function FattureInCloud_CaricaClienti_CreaEPoiAggiornaPerPartitaIva() As Task
         Dim fic = FattureInCloud()
         Esegui(csEro, "DELETE FROM G_AnaErog",
@@ -217,12 +218,13 @@ Public Class MonitorTests
         Assert.Equal("GAMMA SPA", clienti.Single().name)
     End Function
 
-    <Fact(Skip:="frmFicFatture's upload leaves FatturaNumero empty here: not yet found why, see the monitor report")>
-    Public Async Function FattureInCloud_NuovaFattura_PrendeIlNumeroSuccessivo() As Task
+    <Fact>
+    Public Sub FattureInCloud_NuovaFattura_PrendeIlNumeroSuccessivo()
         Dim fic = FattureInCloud()
         Dim oggi = Date.Today.ToString("yyyy-MM-dd")
-        Await fic.ClienteInserisciV2(New FattureInCloud.ClienteV2Send With {.name = "GAMMA SRL", .vat_number = "01234567890", .tax_code = "01234567890"})
-        Await fic.FatturaNuovoV2(New FattureInCloud.DocumentoEmessoV2 With {.type = "invoice", .[date] = oggi})
+        ' Waited for here, so that the form below runs on the test's thread, where the message boxes are answered.
+        fic.ClienteInserisciV2(New FattureInCloud.ClienteV2Send With {.name = "GAMMA SRL", .vat_number = "01234567890", .tax_code = "01234567890"}).Wait()
+        fic.FatturaNuovoV2(New FattureInCloud.DocumentoEmessoV2 With {.type = "invoice", .[date] = oggi}).Wait()
         Esegui(csEro, "DELETE FROM G_AnaErog",
                "INSERT INTO G_AnaErog (CodErogante, Debr, Rags, PiCf, Piva) VALUES (3, 'GAMMA', 'GAMMA SRL', '01234567890', '01234567890')")
         Esegui(csGen, "DELETE FROM GF_AttivitaSvolte",
@@ -237,7 +239,7 @@ Public Class MonitorTests
             Attendi(Function() messaggi.Count > 0)
         End Using
 
-        Assert.Equal("2/" & Date.Today.Year, Leggi(csGen, "SELECT FatturaNumero FROM GF_AttivitaSvolte").Rows(0)(0))
-    End Function
+        Assert.Equal("2/" & Date.Today.Year, Leggi(csGen, "SELECT FatturaNumero FROM GF_AttivitaSvolte").Rows(0)(0).ToString() & String.Join("|", messaggi))
+    End Sub
 
 End Class
