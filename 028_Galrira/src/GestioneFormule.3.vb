@@ -240,6 +240,7 @@ Partial Public Class GestioneFormule
                 ' Nothing here is committed until ts.Commit(); any exception before it, such as
                 ' a too short parse result or a line number above the Short range, rolls back
                 ' every row and header write (one SqlTransaction on one connection for both adapters).
+                ' The selector is refreshed after the commit: it reloads the voce through the same adapters.
                 Using cnSalva As New SqlConnection(GlobConnString)
                 cnSalva.Open()
                 Using ts As SqlTransaction = cnSalva.BeginTransaction()
@@ -395,16 +396,16 @@ Partial Public Class GestioneFormule
                     TestoOriginale = fctbCodice.Text
                     testataChanged = False
 
-                    SistemaElaborazione.SelettoreCovDev1.init(CodE)
-                    SistemaElaborazione.SelettoreCovDev1.Visible = True
-                    SistemaElaborazione.SelettoreCovDev1.Enabled = True
-                    SistemaElaborazione.SelettoreCovDev1.Covo = Covo
-                    SistemaElaborazione.SelettoreCovDev1.Aggiorna()
-                    SistemaElaborazione.txtNuovaVoce.Visible = False
-                    SistemaElaborazione.rbnGFnuovaVoce.Enabled = True
                     ts.Commit()
                 End Using
                 End Using
+                SistemaElaborazione.SelettoreCovDev1.init(CodE)
+                SistemaElaborazione.SelettoreCovDev1.Visible = True
+                SistemaElaborazione.SelettoreCovDev1.Enabled = True
+                SistemaElaborazione.SelettoreCovDev1.Covo = Covo
+                SistemaElaborazione.SelettoreCovDev1.Aggiorna()
+                SistemaElaborazione.txtNuovaVoce.Visible = False
+                SistemaElaborazione.rbnGFnuovaVoce.Enabled = True
 
                 ' Logged after the commit, so it is written only for a committed save, and for a
                 ' new formula as well as event 40.

@@ -463,8 +463,8 @@ Partial Public Class SistemaElaborazione
                 numeroRiga = trRi.Rows.Count
                 b = 0
                 riga = 0
-                ' The list is cleared for each header so that riga and b can restart at 0.
-                descrizioneErrori.Clear()
+                ' The lists are cleared for each header so that riga and b can restart at 0.
+                descrizioneErrori.Clear() : Error_Warning.Clear()
 
                 For j As Integer = 0 To trRi.Rows.Count - 1
 

@@ -222,15 +222,18 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
     <Fact>
     Public Sub ElencoErrori_ControllaOgniVoce()
         CreaErogante(286)
-        Esegui(csLav, "INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2, OpI2, Istr, Nota) VALUES (286, 2, 3, 'KK', '1', 'CN', '5', '', '', '', '9', '')")
+        ' A warning in voce 1 (result of another voce) and an error in voce 2 (jump past the last line).
+        Esegui(csLav, "INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2, OpI2, Istr, Nota) VALUES (286, 1, 3, 'RV', '9', 'CN', '5', '', '', '', '', '');
+INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2, OpI2, Istr, Nota) VALUES (286, 2, 3, 'KK', '1', 'CN', '5', '', '', '', '9', '')")
         Using s As New SistemaElaborazione, f As New ElencoErrori
             f.init()
             f.caricaDati()
             ' What the ribbon's Elenco Errori runs after these two (a private step of the main window).
             GetType(SistemaElaborazione).GetMethod("caricaElencoErrori", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(s, {f})
-            Assert.Equal(1, f.NumeroErrori())
-            Assert.Equal({"2", "3", "E"}, {CStr(f.fgErroriMultiVoce(1, 0)), CStr(f.fgErroriMultiVoce(1, 1)), CStr(f.fgErroriMultiVoce(1, 2))})
-            Assert.Contains("GOTO 9", CStr(f.fgErroriMultiVoce(1, 4)))
+            Assert.Equal(2, f.NumeroErrori())
+            Assert.Equal({"1", "3", "W"}, {CStr(f.fgErroriMultiVoce(1, 0)), CStr(f.fgErroriMultiVoce(1, 1)), CStr(f.fgErroriMultiVoce(1, 2))})
+            Assert.Equal({"2", "3", "E"}, {CStr(f.fgErroriMultiVoce(2, 0)), CStr(f.fgErroriMultiVoce(2, 1)), CStr(f.fgErroriMultiVoce(2, 2))})
+            Assert.Contains("GOTO 9", CStr(f.fgErroriMultiVoce(2, 4)))
         End Using
     End Sub
 
