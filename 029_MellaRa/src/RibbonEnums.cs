@@ -3,8 +3,36 @@ using System;
 
 namespace C1.Win.MellaRa
 {
-    public enum ItemCollectionKind { None, Default, Items, Item, Main, Primary, Secondary, Tertiary, Second, Normal, Middle, Center, Left, Right, Far, Bottom, Contents, DropDown = Items, Gallery, HotItem, MenuItems, Popup, Accessible, LeftPane, RightPane, BottomPane, LeftPaneItems, RefItems, RefQatItems, RefTouchItems, RibbonSplitButtonItems, a, b, c }
-    public enum ItemKind { None, AppMenu, AppMenuTab, ApplicationMenu, BottomToolBar, Button, CheckBox, ColorPicker, ColorPickerDefaultColor, ColorPickerHighlight, ColorPickerItem, ComboBox, CommandList, ConfigToolBar, ContextMenu, ContextualTabGroup, ControlHost, DatePicker, DropDown, FontComboBox, Gallery, GalleryItem, GalleryLabel, Group, Label, ListBox, ListItem, Menu, MenuButton, NumericBox, ProgressBar, RadioButton, RibbonToggleButton, RibbonToggleGroup, RibbonToolBar, RibbonTopToolBar, Separator, SplitButton, SplitButtonMenu, StatusBar, StyleListBox, Tab2, TextBox, TimePicker, ToggleButton, ToggleGroup, ToolBar, TrackBar, aa, ab, af, ag, e, f, g, i, m, n, o, r, u, v, w, x, y }
+    // An item has at most three child lists: a (first), b (second), c (third). The part's files name them after
+    // the owner (Left/Right/Bottom of the application menu, Items/MenuItems of a combo box or gallery, ...).
+    public enum ItemCollectionKind
+    {
+        a, b, c,
+        Primary = a, Main = a, Default = a, Normal = a, Items = a, Item = a, DropDown = a, Left = a, LeftPane = a,
+        Contents = a, RefItems = a, RibbonSplitButtonItems = a, None = a,
+        Secondary = b, Second = b, Middle = b, Right = b, RightPane = b, LeftPaneItems = b, RefQatItems = b,
+        Tertiary = c, Popup = c, Bottom = c, BottomPane = c, Center = c, MenuItems = c, HotItem = c, Accessible = c,
+        Gallery = c, RefTouchItems = c, Far = c
+    }
+    // One value per kind of item, as each item class's GetDisplayMode gives it. The other names are the part's
+    // names of the same kinds; each list's CanAccept is read against its GetItemTypes.
+    public enum ItemKind
+    {
+        None, AppMenu, AppMenuTab, BottomToolBar, Button, CheckBox, ColorPicker, ColorPickerItem, ComboBox, ConfigToolBar,
+        ContextualTabGroup, ControlHost, DatePicker, DropDown, FontComboBox, Gallery, GalleryItem, GalleryLabel, Group,
+        Label, ListItem, Menu, NumericBox, ProgressBar, Qat, RadioButton, Separator, SplitButton, StatusBar, Tab, TextBox,
+        TimePicker, ToggleButton, ToggleGroup, ToolBar, TopToolBar, TrackBar,
+        Tab2 = Tab, RibbonToggleButton = ToggleButton, RibbonToggleGroup = ToggleGroup, RibbonToolBar = ToolBar,
+        RibbonTopToolBar = TopToolBar,
+        // RibbonQat, RibbonProgressBar, SplitButtonElement
+        e = Button, f = CheckBox, g = ColorPicker, i = ComboBox, m = DatePicker, n = FontComboBox, o = Gallery, r = Group,
+        u = Menu, v = NumericBox, w = ProgressBar, x = Qat, y = RadioButton, aa = Separator, ab = SplitButton,
+        af = TimePicker, ag = ToggleButton,
+        // RibbonItemContainer, RibbonListItem
+        ListBox = Button, ColorPickerDefaultColor = CheckBox, ColorPickerHighlight = NumericBox, CommandList = ProgressBar,
+        SplitButtonMenu = Separator, StyleListBox = TextBox, MenuButton = ToggleButton, ApplicationMenu = TrackBar,
+        ContextMenu = ControlHost
+    }
     public enum FontPadding { Inherit, No, Yes }
     public enum SupportedGroupSizing { Automatic, Any, LargeImageOnly }
     public enum VisualStyle { Custom, Office2007Blue, Office2007Black, Office2007Silver, Office2010Blue, Office2010Black, Office2010Silver, Windows7 }

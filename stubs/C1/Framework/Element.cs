@@ -323,13 +323,14 @@ namespace C1.Framework
         protected internal virtual Style GetRenderStyle()
         {
             var s = Style;
+            var name = s.Name;
             if (!Enabled && s.Disabled != null) s = s.Disabled;
             else if (IsPressed && IsHot && s.HotPressed != null) s = s.HotPressed;
             else if (IsPressed && s.Pressed != null) s = s.Pressed;
             else if (IsHot && s.Hot != null) s = s.Hot;
-            if (s.Name != null)
+            if (name != null)
             {
-                var ds = new DynamicStyle(s.Name, this) { BaseStyle = s };
+                var ds = new DynamicStyle(name, this) { BaseStyle = s };
                 for (var p = Parent; p != null; p = p.Parent)
                     if (p.UpdateStyle(ds, this)) break;
                 return ds;

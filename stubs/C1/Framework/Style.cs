@@ -63,13 +63,15 @@ namespace C1.Framework
         public int ImageSpacing { get; set; }
         public StringTrimming Trimming { get; set; } = StringTrimming.EllipsisCharacter;
 
-        public Style Hot { get; set; }
-        public Style Pressed { get; set; }
-        public Style HotPressed { get; set; }
-        public Style Disabled { get; set; }
-        public Style Focused { get; set; }
-        public Style Selected { get; set; }
-        public Style Checked { get; set; }
+        // The state variants: made on first use, each falls back to this style for what it leaves unset.
+        private Style _hot, _pressed, _hotPressed, _disabled, _focused, _selected, _checked;
+        public Style Hot { get => _hot ?? (_hot = new Style(this)); set => _hot = value; }
+        public Style Pressed { get => _pressed ?? (_pressed = new Style(this)); set => _pressed = value; }
+        public Style HotPressed { get => _hotPressed ?? (_hotPressed = new Style(this)); set => _hotPressed = value; }
+        public Style Disabled { get => _disabled ?? (_disabled = new Style(this)); set => _disabled = value; }
+        public Style Focused { get => _focused ?? (_focused = new Style(this)); set => _focused = value; }
+        public Style Selected { get => _selected ?? (_selected = new Style(this)); set => _selected = value; }
+        public Style Checked { get => _checked ?? (_checked = new Style(this)); set => _checked = value; }
 
         /// <summary>Grows a content rectangle by the padding and border of this style.</summary>
         public Rectangle Inflate(Rectangle r)
@@ -79,7 +81,23 @@ namespace C1.Framework
         }
 
         /// <summary>Returns a shallow copy of this style.</summary>
-        public virtual Style Clone() => (Style)MemberwiseClone();
+        public virtual Style Clone()
+        {
+            var c = (Style)MemberwiseClone();
+            // The state variants are copied too, falling back to the copy.
+            c._hot = c.CopyState(_hot, this); c._pressed = c.CopyState(_pressed, this); c._hotPressed = c.CopyState(_hotPressed, this);
+            c._disabled = c.CopyState(_disabled, this); c._focused = c.CopyState(_focused, this); c._selected = c.CopyState(_selected, this);
+            c._checked = c.CopyState(_checked, this);
+            return c;
+        }
+
+        private Style CopyState(Style state, Style original)
+        {
+            if (state == null) return null;
+            var c = state.Clone();
+            if (c.BaseStyle == original) c.BaseStyle = this;
+            return c;
+        }
 
         /// <summary>The brush that fills the background of <paramref name="bounds"/>, or null.</summary>
         public Brush GetBackBrush(Rectangle bounds)

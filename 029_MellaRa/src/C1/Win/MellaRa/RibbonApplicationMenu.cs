@@ -82,10 +82,9 @@ namespace C1.Win.MellaRa
     /// </summary>
     internal override void InitializeDefaults()
     {
-      // The left pane is the ItemStore, made here as a left-pane collection; the right and bottom panes
-      // have collections of their own, and they must exist before anything enumerates or disposes them.
+      // The left pane reuses the base ItemStore, so only the right and bottom panes need
+      // collections of their own, and they must exist before anything enumerates or disposes them.
       base.InitializeDefaults();
-      ItemStore = new RibbonItemCollection(this, ItemCollectionKind.Left);
       this.RightPaneCollection = new RibbonItemCollection(this, ItemCollectionKind.Right);
       this.BottomPaneCollection = new RibbonItemCollection(this, ItemCollectionKind.Bottom);
     }
@@ -159,13 +158,10 @@ namespace C1.Win.MellaRa
       switch (items)
       {
         case ItemCollectionKind.Left:
-        case ItemCollectionKind.a:
           return ItemStore;
         case ItemCollectionKind.Right:
-        case ItemCollectionKind.b:
           return RightPaneCollection;
         case ItemCollectionKind.Bottom:
-        case ItemCollectionKind.c:
           return BottomPaneCollection;
         default:
           // Any collection kind other than the three panes has no backing collection and yields

@@ -131,7 +131,7 @@ namespace C1.Win.MellaRa
         {
             switch (type)
             {
-                case ItemCollectionKind.Items: case ItemCollectionKind.c: return ItemStore;
+                case ItemCollectionKind.Items: return ItemStore;
                 case ItemCollectionKind.MenuItems: return menuItemCollection;
                 default: return null;
             }

@@ -119,7 +119,7 @@ namespace C1.Win.MellaRa
 		{
 			switch (relationship)
 			{
-				case ItemCollectionKind.Items: case ItemCollectionKind.c: return ItemStore;
+				case ItemCollectionKind.Items: return ItemStore;
 				case ItemCollectionKind.MenuItems: return menuItems;
 				default: return null;
 			}
