@@ -26,9 +26,10 @@ namespace C1.Framework
         public TextElement(Style style) : base(style) { }
         public TextElement(Style style, string text) : base(style) { _text = text; }
 
+        /// <summary>The text (empty, never null).</summary>
         public virtual string Text
         {
-            get => _text;
+            get => _text ?? string.Empty;
             set { if (_text != value) { _text = value; SetDirty(true); } }
         }
 

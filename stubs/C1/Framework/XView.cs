@@ -136,6 +136,9 @@ namespace C1.Framework
                     _layoutDirty = false;
                 }
                 e.Graphics.TextRenderingHint = TextRenderingHint;
+                // An opaque view erases nothing itself: its back colour is painted under the elements.
+                using (var back = new SolidBrush(BackColor))
+                    e.Graphics.FillRectangle(back, ClientRectangle);
                 _element.Render(e.Graphics, _element.Bounds);
             }
             finally

@@ -119,21 +119,55 @@ namespace C1.Win.MellaRa
 		internal void RequestRefresh(bool structural, bool style)
 		{
 			if (style)
-				IsStyleChanged = true;
+				IsStyleChanged = _stylePending = true;
 			if (RootElementLazy == null || _initCount > 0 || _updateCount > 0)
 				return;
 			RootElementLazy.SetDirty(true);
 			if (InPaint)
 				return;
 			EnsureActiveTab();
+			ApplyPendingStyle();
 			if (IsHandleCreated)
+			{
 				PerformElementLayout();
+				FitHeight();
+			}
 			Invalidate();
+		}
+
+		/// <summary>The control is as high as its laid out ribbon.</summary>
+		private void FitHeight()
+		{
+			int h = RootElementLazy.Height;
+			if (h > 0 && ClientSize.Height != h)
+				ClientSize = new Size(ClientSize.Width, h);
 		}
 
 		internal void InvalidateVisual(bool all)
 		{
 			Invalidate();
+		}
+
+		/// <summary>True when the layout's elements must take the styles of the visual style again.</summary>
+		private bool _stylePending = true;
+
+		/// <summary>Gives the layout's elements the styles of the visual style, when they changed.</summary>
+		private void ApplyPendingStyle()
+		{
+			if (!_stylePending || RootElementLazy == null)
+				return;
+			_stylePending = false;
+			RootElementLazy.VisualStyle = _visualStyle;
+			RootElementLazy.ApplyStyle();
+		}
+
+		protected override void OnPaint(PaintEventArgs e)
+		{
+			if (_initCount == 0 && _updateCount == 0)
+				ApplyPendingStyle();
+			base.OnPaint(e);
+			if (_initCount == 0 && _updateCount == 0 && RootElementLazy != null)
+				FitHeight();
 		}
 
 		internal void SetVisualStyleDirect(VisualStyle style)

@@ -155,7 +155,11 @@ namespace C1.Win.MellaRa
 		private void AttachHolder(RibbonItem holder)
 		{
 			holder.SetOwner(this);
+			// The checked tab shows its page in the new layout too.
+			RibbonTabElement active = RootElementLazy.ActiveTab;
+			RootElementLazy.SetActiveTab(null, active);
 			RootElementLazy = new RibbonLayout(this);
+			RootElementLazy.SetActiveTab(active, null);
 			if (ClientSize.Width > 0)
 				RootElementLazy.Width = ClientSize.Width;
 			Element = RootElementLazy;
@@ -259,16 +263,25 @@ namespace C1.Win.MellaRa
 				RootElementLazy.SetActiveTab(tab.TabElementInternal, null);
 		}
 
-		/// <summary>Gets or sets the index of the selected tab (-1: none).</summary>
+		/// <summary>Gets or sets the index of the selected tab (-1: none), counting the ribbon's tabs and then
+		/// the tabs of each contextual tab group, shown or not, as the hosts number them.</summary>
 		[Browsable(false), DesignerSerializationVisibility(DesignerSerializationVisibility.Hidden)]
 		public int SelectedTabIndex
 		{
 			get
 			{
 				RibbonTab t = SelectedTab;
-				return t == null ? -1 : _tabs.IndexOf(t);
+				return t == null ? -1 : AllTabs().IndexOf(t);
 			}
-			set { SelectedTab = value < 0 ? null : _tabs[value]; }
+			set { SelectedTab = value < 0 ? null : (RibbonTab)AllTabs()[value]; }
+		}
+
+		private System.Collections.ArrayList AllTabs()
+		{
+			System.Collections.ArrayList all = new System.Collections.ArrayList(_tabs);
+			foreach (RibbonContextualTabGroup g in _contextualTabGroups)
+				all.AddRange(g.Tabs);
+			return all;
 		}
 
 		protected override void OnHandleCreated(EventArgs e)
