@@ -7,5 +7,4 @@ using C1.Win.MellaRa;
 
 partial class GroupLabelElement
 {
-	internal System.Drawing.Size Measure(C1.Framework.Style style, System.Drawing.Graphics g, string text, int a3) { return default(System.Drawing.Size); }
 }

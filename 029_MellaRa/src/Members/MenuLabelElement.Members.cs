@@ -13,7 +13,6 @@ partial class MenuLabelElement
 {
 	partial class LabelTextElement
 	{
-		internal System.Drawing.Size Measure(C1.Framework.Style style, System.Drawing.Graphics g, string text, int a3) { return default(System.Drawing.Size); }
 		
 		internal int i;
 	}

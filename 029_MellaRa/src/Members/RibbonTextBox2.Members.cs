@@ -9,7 +9,6 @@ namespace C1.Win.MellaRa
 {
 	partial class RibbonTextBox2
 	{
-		internal System.Drawing.Size Measure(C1.Framework.Style style, System.Drawing.Graphics g, string sIZING_TEXT, int a3) { return default(System.Drawing.Size); }
 		
 		
 		internal bool SettingFont;

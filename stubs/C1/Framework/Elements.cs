@@ -18,6 +18,21 @@ namespace C1.Framework
         public virtual string GetValue() => null;
     }
 
+    public partial class Element
+    {
+        /// <summary>The size of <paramref name="text"/> drawn with <paramref name="style"/>, wrapped at
+        /// <paramref name="width"/> when it is not negative and the style wraps.</summary>
+        public Size Measure(Style style, Graphics g, string text, int width)
+        {
+            var flags = TextElement.Flags(style);
+            if (style.WordWrap && width >= 0) flags = (flags & ~TextFormatFlags.SingleLine) | TextFormatFlags.WordBreak;
+            var size = TextRenderer.MeasureText(g, string.IsNullOrEmpty(text) ? " " : text, style.Font ?? GetFont(this), width >= 0 ? new Size(width, int.MaxValue) : Size.Empty, flags);
+            if (string.IsNullOrEmpty(text)) size.Width = 0;
+            if (style.FontPadding) size.Width += 2;
+            return size;
+        }
+    }
+
     public partial class TextElement : ContentElement
     {
         private string _text;

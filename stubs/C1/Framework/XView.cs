@@ -77,11 +77,20 @@ namespace C1.Framework
         {
             if (_element == null) return;
             // Before the window exists the layout is measured on a bitmap, so that no handle is created early.
+            FitElement();
             using (var bmp = IsHandleCreated ? null : new Bitmap(1, 1))
             using (var g = bmp == null ? CreateGraphics() : Graphics.FromImage(bmp))
                 _element.Layout(g);
             _layoutDirty = false;
             Invalidate();
+        }
+
+        /// <summary>The root element takes the client width and/or height, as AutoSizeElement asks.</summary>
+        private void FitElement()
+        {
+            var size = ClientSize;
+            if ((AutoSizeElement & AutoSizeElement.Width) != 0 && size.Width > 0) _element.Width = size.Width;
+            if ((AutoSizeElement & AutoSizeElement.Height) != 0 && size.Height > 0) _element.Height = size.Height;
         }
 
         /// <summary>Bounds of an element in client coordinates.</summary>
@@ -132,6 +141,7 @@ namespace C1.Framework
             {
                 if (_layoutDirty || _element.IsDirty)
                 {
+                    FitElement();
                     _element.Layout(e.Graphics);
                     _layoutDirty = false;
                 }
