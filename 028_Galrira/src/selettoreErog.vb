@@ -84,6 +84,8 @@ Public Class selettoreErog
 		' the button's initial "C".
 		G_AnaErog1TableAdapter.Connection.ConnectionString = sc_SisCalc.GlobConnString
 		G_AnaErog1TableAdapter.FillErogCD(Me.AppEro.G_AnaErog1)
+		' Mono's bound combo keeps no selection after the fill: the first employer is selected, as on Windows.
+		If cmbErog.SelectedIndex = -1 And cmbErog.Items.Count > 0 Then cmbErog.SelectedIndex = 0
 		Me.TooltipErog.RemoveAll()
 		Me.TooltipErog.SetToolTip(Me.C1Button1, Tips.CreateToolTip("Passa ad un ordinamento Alfabetico"))
 	End Sub
