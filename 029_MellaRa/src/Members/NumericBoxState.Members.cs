@@ -20,7 +20,7 @@ namespace C1.Win.MellaRa
 		internal void SyncText(C1.Win.MellaRa.NumericTextEditor editor) { }
 		internal bool ClearPendingEdit() { return default(bool); }
 		internal decimal Minimum;
-		internal decimal Maximum;
+		internal decimal Maximum = 100;
 		internal void SetValueSilently(decimal a0) { }
 		internal decimal Increment;
 		internal string Format;
