@@ -208,8 +208,11 @@ namespace FastColoredTextBoxNS
             base.OnTextChanged(e);
             if (styling > 0) return;
             int count = LinesCount, caretLine = Selection.Start.iLine;
+            Place caret = Selection.Start;
             if (count > lastLineCount) LineInserted?.Invoke(this, new LineInsertedEventArgs(Math.Max(0, caretLine - (count - lastLineCount) + 1), count - lastLineCount));
             else if (count < lastLineCount) LineRemoved?.Invoke(this, new LineRemovedEventArgs(Math.Max(0, caretLine + 1), lastLineCount - count, new List<int>()));
+            // As in FastColoredTextBox, the edit leaves the caret after its text once the line events are handled.
+            if (count != lastLineCount) Selection.Start = caret;
             lastLineCount = count;
             var args = new TextChangedEventArgs(Range);
             TextChanged?.Invoke(this, args);
@@ -232,13 +235,17 @@ namespace FastColoredTextBoxNS
         }
         public void InsertText(string text) { SelectedText = text ?? ""; }
         public void InsertText(string text, Style style) { int from = SelectionStart; InsertText(text); Styling(() => { Select(from, (text ?? "").Length); style?.Apply(this); }); }
+        /// <summary>Removes the caret's line with the line break before it (the first line with the break after it),
+        /// a break being CR LF or a lone LF as the box holds it; the caret stays where the line was joined.</summary>
         public void ClearCurrentLine()
         {
             int line = Selection.Start.iLine, first = GetFirstCharIndexFromLine(line);
             if (first < 0) return;
-            int len = GetLineText(line).Length + (line < LinesCount - 1 ? 1 : 0);
-            if (line == LinesCount - 1 && line > 0) { first--; }
-            Select(first, Math.Min(len, TextLength - first)); SelectedText = "";
+            string t = Text;
+            int end = Math.Min(first + GetLineText(line).Length, t.Length);
+            if (line > 0) first -= first >= 2 && t[first - 2] == '\r' && t[first - 1] == '\n' ? 2 : 1;
+            else if (end < t.Length) end += end + 1 < t.Length && t[end] == '\r' && t[end + 1] == '\n' ? 2 : 1;
+            Select(first, end - first); SelectedText = "";
         }
         /// <summary>Moves the caret to the start of the line and scrolls it into view.</summary>
         public void Navigate(int iLine)

@@ -149,6 +149,22 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
     End Sub
 
     <Fact>
+    Public Sub Editor_RigaScrittaInMezzo_SiCorreggeERestaAlSuoPosto()
+        CreaErogante(289)
+        Dim messaggi = ChiudiMessaggi()
+        Using f As New GestioneFormule(1)
+            f.Show()
+            ' Enter at the end of line 1, then a line typed key by key: the editor spaces it where it was typed.
+            f.fctbCodice.Selection.Start = New FastColoredTextBoxNS.Place(f.fctbCodice.GetLineText(0).Length, 0)
+            f.fctbCodice.InsertText(vbCrLf)
+            For Each c As Char In "KA(2)=1"
+                f.fctbCodice.InsertText(c)
+            Next
+            Assert.Equal({"RV(1) = DP(301) X 2", "KA(2) = 1", "ST(0) = RV(1)"}, f.fctbCodice.Lines.Where(Function(l) l <> "").ToArray())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub NuovaVoce_SiSalvaERegistraLEvento40()
         CreaErogante(288)
         Dim messaggi = ChiudiMessaggi()
