@@ -85,6 +85,7 @@ public class MellaRaTests
         {
             Assert.True(VisibleOnScreen(Shown(ribbon, "Format")));
             ribbon.SelectedTab = tools;
+            Assert.Equal(1, ribbon.SelectedTabIndex);
 
             group.Visible = false;
 
@@ -109,6 +110,32 @@ public class MellaRaTests
 
             Assert.Equal(1, changed);
             Assert.Same(view, ribbon.SelectedTab);
+        }
+    }
+
+    [Fact]
+    public void TheTopToolBarTakesASeparatorAndAButton()
+    {
+        var (ribbon, _, _) = Ribbon();
+        ribbon.TopToolBar.Items.Add(new RibbonSeparator());
+        ribbon.TopToolBar.Items.Add(new RibbonButton("Help"));
+        using (Show(ribbon))
+            Assert.True(VisibleOnScreen(Shown(ribbon, "Help")));
+    }
+
+    [Fact]
+    public void AComboBoxKeepsTheSelectedIndex()
+    {
+        var (ribbon, tab, _) = Ribbon();
+        var combo = new RibbonComboBox();
+        combo.Items.Add(new RibbonButton("one"));
+        combo.Items.Add(new RibbonButton("two"));
+        tab.Groups[0].Items.Add(combo);
+        using (Show(ribbon))
+        {
+            combo.SelectedIndex = 1;
+            Assert.Equal(1, combo.SelectedIndex);
+            Assert.Equal("two", combo.Text);
         }
     }
 
