@@ -324,18 +324,22 @@ namespace C1.Framework
         {
             var s = Style;
             var name = s.Name;
+            var theme = s.Theme;
             if (!Enabled && s.Disabled != null) s = s.Disabled;
             else if (IsPressed && IsHot && s.HotPressed != null) s = s.HotPressed;
             else if (IsPressed && s.Pressed != null) s = s.Pressed;
             else if (IsHot && s.Hot != null) s = s.Hot;
-            if (name != null)
+            // A completed (frozen) style paints with its dynamic part (the theme's brushes).
+            var b = s.Dynamic ?? s;
+            // A named style of a styler is handed, with the styler as its owner, to the parents' UpdateStyle.
+            if (name != null && theme != null)
             {
-                var ds = new DynamicStyle(name, this) { BaseStyle = s };
+                var ds = new DynamicStyle(name, theme) { BaseStyle = b };
                 for (var p = Parent; p != null; p = p.Parent)
                     if (p.UpdateStyle(ds, this)) break;
                 return ds;
             }
-            return s;
+            return b;
         }
 
         /// <summary>Lets a parent adjust the style of a descendant before it is drawn.</summary>
