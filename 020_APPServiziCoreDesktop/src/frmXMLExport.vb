@@ -220,13 +220,13 @@ Public Class frmXMLExport
                             ' DataCessazione.
                             If IsDate(Campidb(286).valore) Then
                                 nodoFiglio = xmlDoc.CreateElement("DataAssunzione")
-                                nodoFiglio.InnerText = Format(Campidb(286).valore, "yyyy-MM-dd")
+                                nodoFiglio.InnerText = Format(CDate(Campidb(286).valore), "yyyy-MM-dd")
                                 nodoPadre.AppendChild(nodoFiglio)
                             End If
 
                             If IsDate(Campidb(268).valore) Then
                                 nodoFiglio = xmlDoc.CreateElement("DataCessazione")
-                                nodoFiglio.InnerText = Format(Campidb(268).valore, "yyyy-MM-dd")
+                                nodoFiglio.InnerText = Format(CDate(Campidb(268).valore), "yyyy-MM-dd")
                                 nodoPadre.AppendChild(nodoFiglio)
                             End If
 
@@ -421,7 +421,7 @@ Public Class frmXMLExport
                         ' DataCessazione is always emitted. It is left empty when the field holds
                         ' no valid date, so every Lavoratore keeps the same three children.
                         If IsDate(Campidb(ImpQuotaTFR).valore) Then
-                            nodoFiglio.InnerText = Format(Campidb(ImpQuotaTFR).valore, "yyyy-MM-dd")
+                            nodoFiglio.InnerText = Format(CDate(Campidb(ImpQuotaTFR).valore), "yyyy-MM-dd")
                         End If
                         nodoPadre.AppendChild(nodoFiglio)
 

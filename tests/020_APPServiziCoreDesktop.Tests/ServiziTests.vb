@@ -430,4 +430,36 @@ Public Class ServiziTests
         Assert.Equal("FT", doc.SelectSingleNode("//Dipendente/RegimeOrario").InnerText)
     End Sub
 
+    ' FUNZ=10 (first choice, ticket licenziamento) writes per employee the ticket amount (DP 2900) and the end date
+    ' (DP 268) as yyyy-MM-dd.
+    <Fact>
+    Public Sub Funz10_EsportaIlTicketLicenziamento()
+        Esegui("APWCORRENTE", "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Cogd, Cofi) VALUES (92, 1, 'NERI', 'NREMRA80A01H501X')")
+        Esegui("APWCORRENTE", "INSERT INTO Z_NumDP_Per (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (92, 1, 2900, 512.5)")
+        Esegui("APWCORRENTE", "INSERT INTO Z_TestiDP_Per (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (92, 1, 268, '15/03/2025')")
+        Dim cartella As String = NuovaCartella("tck020")
+        Dim fatto As Boolean = False
+
+        AvviaInterno("FUNZ=10 EROG=92", Sub(f)
+                                             If Not fatto AndAlso f.GetType.Name = "frmXMLExport" AndAlso f.Visible Then
+                                                 fatto = True
+                                                 Dim selezione As FeniceUC.cnt_Selezione = CType(f.GetType.GetField("CSelezione").GetValue(f), FeniceUC.cnt_Selezione)
+                                                 selezione.ElencoErog = "092"
+                                                 selezione.ElencoPerc = "00001"
+                                                 selezione.TipoArch = 0
+                                                 CType(Controllo(f, "txtPercorso"), Windows.Forms.Control).Text = cartella
+                                                 Premi(f, 1)
+                                                 Premi(f, 2)
+                                             ElseIf f.Modal AndAlso f.GetType.Name <> "frmXMLExport" Then
+                                                 f.Close()
+                                             End If
+                                         End Sub)
+
+        Dim doc As New Xml.XmlDocument()
+        doc.Load(Directory.GetFiles(cartella, "TICKETLICENZIAMENTO_092_*.xml").Single())
+        Assert.Equal("NREMRA80A01H501X", doc.SelectSingleNode("//Lavoratore/CodiceFiscale").InnerText)
+        Assert.Equal(512.5, Double.Parse(doc.SelectSingleNode("//Lavoratore/ImportoTicket").InnerText, Globalization.CultureInfo.GetCultureInfo("it-IT")))
+        Assert.Equal("2025-03-15", doc.SelectSingleNode("//Lavoratore/DataCessazione").InnerText)
+    End Sub
+
 End Class
