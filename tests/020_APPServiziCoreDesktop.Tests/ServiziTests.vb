@@ -462,4 +462,33 @@ Public Class ServiziTests
         Assert.Equal("2025-03-15", doc.SelectSingleNode("//Lavoratore/DataCessazione").InnerText)
     End Sub
 
+    ' FUNZ=11 reads a sheet through a saved schema (sheet column -> employer -2, employee -1 or DP) and writes the
+    ' statements it makes for each row to the log named after the sheet (beside the program), as the code does.
+    <Fact>
+    Public Sub Funz11_ScriveNelLogLeIstruzioniDelloSchema()
+        Esegui("APWGEN", "INSERT INTO T_CampiDP (IDDP, Deco, Campo, Tipo) VALUES (1, 'Cognome', 'Cogd', 'C')")
+        Esegui("APWCORRENTE", "INSERT INTO Z_TabPersonaliEx (CodErogante, IDTab, Riga, Descri, DP) VALUES (11, 7, 1, 'Ditta', -2), (11, 7, 2, 'Matricola', -1), (11, 7, 3, 'Cognome', 1)")
+        Dim file As String = Foglio("schema11.xlsx", {New Object() {"Ditta", "Matricola", "Cognome"}, New Object() {93, 1, "ROSSI"}})
+        Dim fatto As Boolean = False
+
+        AvviaInterno("FUNZ=11 EROG=11", Sub(f)
+                                             If Not fatto AndAlso f.GetType.Name = "frmXLSEsegui" AndAlso f.Visible Then
+                                                 fatto = True
+                                                 CType(Controllo(f, "txtPercorso"), Windows.Forms.Control).Text = file
+                                                 CType(Controllo(f, "txtCodiceSchema"), Windows.Forms.Control).Text = "7"
+                                                 CType(Controllo(f, "chkLogEsteso"), Windows.Forms.CheckBox).Checked = True
+                                                 Premi(f, 4)
+                                                 Premi(f, 1)
+                                                 Premi(f, 2)
+                                             ElseIf f.Modal AndAlso f.GetType.Name <> "frmXLSEsegui" Then
+                                                 f.Close()
+                                             End If
+                                         End Sub)
+
+        Dim log As String = System.IO.File.ReadAllText(Path.Combine(Windows.Forms.Application.StartupPath, "schema11.log"))
+        Assert.Contains("CREAZIONE EROGANTE 93", log)
+        Assert.Contains("ROSSI", log)
+        Assert.Contains("EXEC UP_IndirizziMigraDipendente 93, 1, ", log)
+    End Sub
+
 End Class
