@@ -466,9 +466,9 @@ Public Class ServiziTests
     ' statements it makes for each row to the log named after the sheet (beside the program), as the code does.
     <Fact>
     Public Sub Funz11_ScriveNelLogLeIstruzioniDelloSchema()
-        Esegui("APWGEN", "INSERT INTO T_CampiDP (IDDP, Deco, Campo, Tipo) VALUES (1, 'Cognome', 'Cogd', 'C')")
-        Esegui("APWCORRENTE", "INSERT INTO Z_TabPersonaliEx (CodErogante, IDTab, Riga, Descri, DP) VALUES (11, 7, 1, 'Ditta', -2), (11, 7, 2, 'Matricola', -1), (11, 7, 3, 'Cognome', 1)")
-        Dim file As String = Foglio("schema11.xlsx", {New Object() {"Ditta", "Matricola", "Cognome"}, New Object() {93, 1, "ROSSI"}})
+        Esegui("APWGEN", "INSERT INTO T_CampiDP (IDDP, Deco, Campo, Tipo, Lung) VALUES (11, 'Codice fiscale', 'Cofi', 'CF', 16)")
+        Esegui("APWCORRENTE", "INSERT INTO Z_TabPersonaliEx (CodErogante, IDTab, Riga, Descri, DP) VALUES (11, 7, 1, 'Ditta', -2), (11, 7, 2, 'Matricola', -1), (11, 7, 3, 'CF', 11)")
+        Dim file As String = Foglio("schema11.xlsx", {New Object() {"Ditta", "Matricola", "CF"}, New Object() {93, 1, "RSSMRA80A01H501U"}})
         Dim fatto As Boolean = False
 
         AvviaInterno("FUNZ=11 EROG=11", Sub(f)
@@ -487,7 +487,7 @@ Public Class ServiziTests
 
         Dim log As String = System.IO.File.ReadAllText(Path.Combine(Windows.Forms.Application.StartupPath, "schema11.log"))
         Assert.Contains("CREAZIONE EROGANTE 93", log)
-        Assert.Contains("ROSSI", log)
+        Assert.Contains("UPDATE Z_AnaDP  SET Cofi = 'RSSMRA80A01H501U'  WHERE CodErogante = 93 AND CodDipendente = 1", log)
         Assert.Contains("EXEC UP_IndirizziMigraDipendente 93, 1, ", log)
     End Sub
 
