@@ -491,4 +491,59 @@ Public Class ServiziTests
         Assert.Contains("EXEC UP_IndirizziMigraDipendente 93, 1, ", log)
     End Sub
 
+    ' FUNZ=6 opens the event log of the program (application 100) for a user of level 1 or 2: its events are listed.
+    <Fact>
+    Public Sub Funz6_MostraIlRegistroEventi()
+        Esegui("APWGEN", "INSERT INTO E_RegistroEventi (IDUtente, IDEvento, Descrizione, IDApplicazione, Errore, DB) VALUES (20, 23, 'Evento di prova 6', 100, 0, 1)")
+        Dim righe As Integer = -1
+
+        AvviaInterno("FUNZ=6", Sub(f)
+                                    If f.GetType.Name = "frmRegistroEventi" AndAlso f.Visible AndAlso righe < 0 Then
+                                        righe = CType(Controllo(f, "Grid"), C1.Win.FlexGrid.C1FlexGrid).Rows.Count - 1
+                                        f.Close()
+                                    End If
+                                End Sub)
+
+        Assert.Equal(1, righe)
+    End Sub
+
+    ' FUNZ=16 imports from ArchiviGen.jag only the groups that W_Versione.VersioneImp still lacks (below 326110: the
+    ' tables, not the bank codes) and raises VersioneImp to VERPROG.
+    <Fact>
+    Public Sub Funz16_ImportaLeTabelleCheMancanoAllaVersione()
+        Dim cartella As String = NuovaCartella("jag16")
+        Esegui("APWGEN", "DELETE FROM W_Versione")
+        Esegui("APWGEN", "INSERT INTO W_Versione (Versione, VersioneImp) VALUES (24.1, 326100)")
+        Esegui("APWGEN", "INSERT INTO T_AbiCab (ABI, CAB, BANCA) VALUES ('01016', '01600', 'BANCA SEDICI')")
+        Esegui("APWGEN", "INSERT INTO T_TabEmensCodAtt (Codice, Descri) VALUES ('16', 'ATTIVITA SEDICI')")
+        Dim finito As Boolean
+        Avvia("IDU=20 FUNZ=15 PERCORSO=" & cartella, finito)
+        Esegui("APWGEN", "DELETE FROM T_AbiCab WHERE ABI = '01016'")
+        Esegui("APWGEN", "DELETE FROM T_TabEmensCodAtt WHERE Codice = '16'")
+
+        Avvia("IDU=20 FUNZ=16 VERPROG=326200 PERCORSO=" & cartella, finito)
+
+        Assert.True(finito)
+        Assert.Equal("ATTIVITA SEDICI", CStr(Leggi("APWGEN", "SELECT Descri FROM T_TabEmensCodAtt WHERE Codice = '16'")))
+        Assert.Equal(0, CInt(Leggi("APWGEN", "SELECT COUNT(*) FROM T_AbiCab WHERE ABI = '01016'")))
+        Assert.Equal(326200, CInt(Leggi("APWGEN", "SELECT VersioneImp FROM W_Versione")))
+    End Sub
+
+    ' FUNZ=19 copies the employers of ELENCOEROG to the history catalog under PERIODO (UP_Storicizza) and, for the
+    ' annual copy (YYYY20) with AZZERA, resets the previous year (UP_AzzeraAnnoPrecedente_2025); both are logged.
+    <Fact>
+    Public Sub Funz19_CopiaLoStoricoEAzzeraLAnnoPrecedente()
+        Esegui("APWCORRENTE", "INSERT INTO Z_AusMeseTab (CodErogante, Dat1) VALUES (19, '01/12/2024')")
+        Esegui("APWCORRENTE", "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Cogd, Cofi) VALUES (19, 1, 'VERDI', 'VRDGNN80A01H501X')")
+        Esegui("APWCORRENTE", "INSERT INTO Z_ControlloStato (CodErogante, F8, F10) VALUES (19, 0, 0)")
+        Dim finito As Boolean
+
+        Avvia("IDU=20 FUNZ=19 ELENCOEROG=019 PERIODO=201520 AZZERA=1", finito, 60)
+
+        Assert.True(finito)
+        Assert.Equal("VRDGNN80A01H501X", CStr(Leggi("APWSTORICO", "SELECT Cofi FROM Z_AnaDP WHERE AnnoMese = '201520' AND CodErogante = 19")))
+        Assert.True(CBool(Leggi("APWCORRENTE", "SELECT F10 FROM Z_ControlloStato WHERE CodErogante = 19")))
+        Assert.Equal(1, CInt(Leggi("APWGEN", "SELECT COUNT(*) FROM E_RegistroEventi WHERE IDEvento = 229 AND C1 = 19 AND Errore = 0")))
+    End Sub
+
 End Class
