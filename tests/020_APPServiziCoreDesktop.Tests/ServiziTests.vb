@@ -523,10 +523,13 @@ Public Class ServiziTests
 
         Avvia("IDU=20 FUNZ=16 VERPROG=326200 PERCORSO=" & cartella, finito)
 
+        Dim versioneImp As Integer = CInt(Leggi("APWGEN", "SELECT VersioneImp FROM W_Versione"))
+        ' The other tests put in their own version row.
+        Esegui("APWGEN", "DELETE FROM W_Versione")
         Assert.True(finito)
         Assert.Equal("ATTIVITA SEDICI", CStr(Leggi("APWGEN", "SELECT Descri FROM T_TabEmensCodAtt WHERE Codice = '16'")))
         Assert.Equal(0, CInt(Leggi("APWGEN", "SELECT COUNT(*) FROM T_AbiCab WHERE ABI = '01016'")))
-        Assert.Equal(326200, CInt(Leggi("APWGEN", "SELECT VersioneImp FROM W_Versione")))
+        Assert.Equal(326200, versioneImp)
     End Sub
 
     ' FUNZ=19 copies the employers of ELENCOEROG to the history catalog under PERIODO (UP_Storicizza) and, for the
