@@ -430,4 +430,123 @@ Public Class ServiziTests
         Assert.Equal("FT", doc.SelectSingleNode("//Dipendente/RegimeOrario").InnerText)
     End Sub
 
+    ' FUNZ=10 (first choice, ticket licenziamento) writes per employee the ticket amount (DP 2900) and the end date
+    ' (DP 268) as yyyy-MM-dd.
+    <Fact>
+    Public Sub Funz10_EsportaIlTicketLicenziamento()
+        Esegui("APWCORRENTE", "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Cogd, Cofi) VALUES (92, 1, 'NERI', 'NREMRA80A01H501X')")
+        Esegui("APWCORRENTE", "INSERT INTO Z_NumDP_Per (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (92, 1, 2900, 512.5)")
+        Esegui("APWCORRENTE", "INSERT INTO Z_TestiDP_Per (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (92, 1, 268, '15/03/2025')")
+        Dim cartella As String = NuovaCartella("tck020")
+        Dim fatto As Boolean = False
+
+        AvviaInterno("FUNZ=10 EROG=92", Sub(f)
+                                             If Not fatto AndAlso f.GetType.Name = "frmXMLExport" AndAlso f.Visible Then
+                                                 fatto = True
+                                                 Dim selezione As FeniceUC.cnt_Selezione = CType(f.GetType.GetField("CSelezione").GetValue(f), FeniceUC.cnt_Selezione)
+                                                 selezione.ElencoErog = "092"
+                                                 selezione.ElencoPerc = "00001"
+                                                 selezione.TipoArch = 0
+                                                 CType(Controllo(f, "txtPercorso"), Windows.Forms.Control).Text = cartella
+                                                 Premi(f, 1)
+                                                 Premi(f, 2)
+                                             ElseIf f.Modal AndAlso f.GetType.Name <> "frmXMLExport" Then
+                                                 f.Close()
+                                             End If
+                                         End Sub)
+
+        Dim doc As New Xml.XmlDocument()
+        doc.Load(Directory.GetFiles(cartella, "TICKETLICENZIAMENTO_092_*.xml").Single())
+        Assert.Equal("NREMRA80A01H501X", doc.SelectSingleNode("//Lavoratore/CodiceFiscale").InnerText)
+        Assert.Equal(512.5, Double.Parse(doc.SelectSingleNode("//Lavoratore/ImportoTicket").InnerText, Globalization.CultureInfo.GetCultureInfo("it-IT")))
+        Assert.Equal("2025-03-15", doc.SelectSingleNode("//Lavoratore/DataCessazione").InnerText)
+    End Sub
+
+    ' FUNZ=11 reads a sheet through a saved schema (sheet column -> employer -2, employee -1 or DP) and writes the
+    ' statements it makes for each row to the log named after the sheet (beside the program), as the code does.
+    <Fact>
+    Public Sub Funz11_ScriveNelLogLeIstruzioniDelloSchema()
+        Esegui("APWGEN", "INSERT INTO T_CampiDP (IDDP, Deco, Campo, Tipo, Lung) VALUES (11, 'Codice fiscale', 'Cofi', 'CF', 16)")
+        Esegui("APWCORRENTE", "INSERT INTO Z_TabPersonaliEx (CodErogante, IDTab, Riga, Descri, DP) VALUES (11, 7, 1, 'Ditta', -2), (11, 7, 2, 'Matricola', -1), (11, 7, 3, 'CF', 11)")
+        Dim file As String = Foglio("schema11.xlsx", {New Object() {"Ditta", "Matricola", "CF"}, New Object() {93, 1, "RSSMRA80A01H501U"}})
+        Dim fatto As Boolean = False
+
+        AvviaInterno("FUNZ=11 EROG=11", Sub(f)
+                                             If Not fatto AndAlso f.GetType.Name = "frmXLSEsegui" AndAlso f.Visible Then
+                                                 fatto = True
+                                                 CType(Controllo(f, "txtPercorso"), Windows.Forms.Control).Text = file
+                                                 CType(Controllo(f, "txtCodiceSchema"), Windows.Forms.Control).Text = "7"
+                                                 CType(Controllo(f, "chkLogEsteso"), Windows.Forms.CheckBox).Checked = True
+                                                 Premi(f, 4)
+                                                 Premi(f, 1)
+                                                 Premi(f, 2)
+                                             ElseIf f.Modal AndAlso f.GetType.Name <> "frmXLSEsegui" Then
+                                                 f.Close()
+                                             End If
+                                         End Sub)
+
+        Dim log As String = System.IO.File.ReadAllText(Path.Combine(Windows.Forms.Application.StartupPath, "schema11.log"))
+        Assert.Contains("CREAZIONE EROGANTE 93", log)
+        Assert.Contains("UPDATE Z_AnaDP  SET Cofi = 'RSSMRA80A01H501U'  WHERE CodErogante = 93 AND CodDipendente = 1", log)
+        Assert.Contains("EXEC UP_IndirizziMigraDipendente 93, 1, ", log)
+    End Sub
+
+    ' FUNZ=6 opens the event log of the program (application 100) for a user of level 1 or 2: its events are listed.
+    <Fact>
+    Public Sub Funz6_MostraIlRegistroEventi()
+        Esegui("APWGEN", "INSERT INTO E_RegistroEventi (IDUtente, IDEvento, Descrizione, IDApplicazione, Errore, DB) VALUES (20, 23, 'Evento di prova 6', 100, 0, 1)")
+        Dim righe As Integer = -1
+
+        AvviaInterno("FUNZ=6", Sub(f)
+                                    If f.GetType.Name = "frmRegistroEventi" AndAlso f.Visible AndAlso righe < 0 Then
+                                        righe = CType(Controllo(f, "Grid"), C1.Win.FlexGrid.C1FlexGrid).Rows.Count - 1
+                                        f.Close()
+                                    End If
+                                End Sub)
+
+        Assert.Equal(1, righe)
+    End Sub
+
+    ' FUNZ=16 imports from ArchiviGen.jag only the groups that W_Versione.VersioneImp still lacks (below 326110: the
+    ' tables, not the bank codes) and raises VersioneImp to VERPROG.
+    <Fact>
+    Public Sub Funz16_ImportaLeTabelleCheMancanoAllaVersione()
+        Dim cartella As String = NuovaCartella("jag16")
+        Esegui("APWGEN", "DELETE FROM W_Versione")
+        Esegui("APWGEN", "INSERT INTO W_Versione (Versione, VersioneImp) VALUES (24.1, 326100)")
+        Esegui("APWGEN", "INSERT INTO T_AbiCab (ABI, CAB, BANCA) VALUES ('01016', '01600', 'BANCA SEDICI')")
+        Esegui("APWGEN", "INSERT INTO T_TabEmensCodAtt (Codice, Descri) VALUES ('16', 'ATTIVITA SEDICI')")
+        Dim finito As Boolean
+        Avvia("IDU=20 FUNZ=15 PERCORSO=" & cartella, finito)
+        Esegui("APWGEN", "DELETE FROM T_AbiCab WHERE ABI = '01016'")
+        Esegui("APWGEN", "DELETE FROM T_TabEmensCodAtt WHERE Codice = '16'")
+
+        Avvia("IDU=20 FUNZ=16 VERPROG=326200 PERCORSO=" & cartella, finito)
+
+        Dim versioneImp As Integer = CInt(Leggi("APWGEN", "SELECT VersioneImp FROM W_Versione"))
+        ' The other tests put in their own version row.
+        Esegui("APWGEN", "DELETE FROM W_Versione")
+        Assert.True(finito)
+        Assert.Equal("ATTIVITA SEDICI", CStr(Leggi("APWGEN", "SELECT Descri FROM T_TabEmensCodAtt WHERE Codice = '16'")))
+        Assert.Equal(0, CInt(Leggi("APWGEN", "SELECT COUNT(*) FROM T_AbiCab WHERE ABI = '01016'")))
+        Assert.Equal(326200, versioneImp)
+    End Sub
+
+    ' FUNZ=19 copies the employers of ELENCOEROG to the history catalog under PERIODO (UP_Storicizza) and, for the
+    ' annual copy (YYYY20) with AZZERA, resets the previous year (UP_AzzeraAnnoPrecedente_2025); both are logged.
+    <Fact>
+    Public Sub Funz19_CopiaLoStoricoEAzzeraLAnnoPrecedente()
+        Esegui("APWCORRENTE", "INSERT INTO Z_AusMeseTab (CodErogante, Dat1) VALUES (19, '01/12/2024')")
+        Esegui("APWCORRENTE", "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Cogd, Cofi) VALUES (19, 1, 'VERDI', 'VRDGNN80A01H501X')")
+        Esegui("APWCORRENTE", "INSERT INTO Z_ControlloStato (CodErogante, F8, F10) VALUES (19, 0, 0)")
+        Dim finito As Boolean
+
+        Avvia("IDU=20 FUNZ=19 ELENCOEROG=019 PERIODO=201520 AZZERA=1", finito, 60)
+
+        Assert.True(finito)
+        Assert.Equal("VRDGNN80A01H501X", CStr(Leggi("APWSTORICO", "SELECT Cofi FROM Z_AnaDP WHERE AnnoMese = '201520' AND CodErogante = 19")))
+        Assert.True(CBool(Leggi("APWCORRENTE", "SELECT F10 FROM Z_ControlloStato WHERE CodErogante = 19")))
+        Assert.Equal(1, CInt(Leggi("APWGEN", "SELECT COUNT(*) FROM E_RegistroEventi WHERE IDEvento = 229 AND C1 = 19 AND Errore = 0")))
+    End Sub
+
 End Class
