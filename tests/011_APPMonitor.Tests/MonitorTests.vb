@@ -96,6 +96,13 @@ Public Class MonitorTests
         End While
     End Sub
 
+    ' The result of a call to the stand-in, with the messages pumped meanwhile: once a form has been made on the
+    ' test's thread, its awaits come back through that thread's message queue.
+    Private Shared Function Risultato(Of T)(ByVal chiamata As Task(Of T)) As T
+        Attendi(Function() chiamata.IsCompleted)
+        Return chiamata.Result
+    End Function
+
     Private Shared Function Lavoro(ByVal cs As Guid, ByVal giorni As Integer, ByVal stato As Integer) As String
         Return String.Format("INSERT INTO Y_ChiamateServer (CodiceSessione, IDUtente, Archivio, Attivita, Priorita, ElencoErog, Parametri, DataInserimento, Stato, AvvisaMonitor) " &
                              "VALUES ('{0}', 7, 'APWCORRENTE', 1, 0, '001', '', DATEADD(DAY, -{1}, GETDATE()), {2}, 1)", cs, giorni, stato)
@@ -189,7 +196,7 @@ Public Class MonitorTests
     End Sub
 
     <Fact>
-    Public Async Function FattureInCloud_CaricaClienti_CreaEPoiAggiornaPerPartitaIva() As Task
+    Public Sub FattureInCloud_CaricaClienti_CreaEPoiAggiornaPerPartitaIva()
         Dim fic = FattureInCloud()
         Esegui(csEro, "DELETE FROM G_AnaErog",
                "INSERT INTO G_AnaErog (CodErogante, Debr, Rags, PiCf, Piva, Coml) VALUES (3, 'GAMMA', 'GAMMA SRL', '01234567890', '01234567890', 'ROMA')")
@@ -214,17 +221,16 @@ Public Class MonitorTests
         End Using
         scelta.Stop()
 
-        Dim clienti = CType((Await fic.ClienteListaV2()).data, IList(Of FattureInCloud.ClienteLimitatoV2))
+        Dim clienti = CType(Risultato(fic.ClienteListaV2()).data, IList(Of FattureInCloud.ClienteLimitatoV2))
         Assert.Equal("GAMMA SPA", clienti.Single().name)
-    End Function
+    End Sub
 
     <Fact>
     Public Sub FattureInCloud_NuovaFattura_PrendeIlNumeroSuccessivo()
         Dim fic = FattureInCloud()
         Dim oggi = Date.Today.ToString("yyyy-MM-dd")
-        ' Waited for here, so that the form below runs on the test's thread, where the message boxes are answered.
-        fic.ClienteInserisciV2(New FattureInCloud.ClienteV2Send With {.name = "GAMMA SRL", .vat_number = "01234567890", .tax_code = "01234567890"}).Wait()
-        fic.FatturaNuovoV2(New FattureInCloud.DocumentoEmessoV2 With {.type = "invoice", .[date] = oggi}).Wait()
+        Risultato(fic.ClienteInserisciV2(New FattureInCloud.ClienteV2Send With {.name = "GAMMA SRL", .vat_number = "01234567890", .tax_code = "01234567890"}))
+        Risultato(fic.FatturaNuovoV2(New FattureInCloud.DocumentoEmessoV2 With {.type = "invoice", .[date] = oggi}))
         Esegui(csEro, "DELETE FROM G_AnaErog",
                "INSERT INTO G_AnaErog (CodErogante, Debr, Rags, PiCf, Piva) VALUES (3, 'GAMMA', 'GAMMA SRL', '01234567890', '01234567890')")
         Esegui(csGen, "DELETE FROM GF_AttivitaSvolte",
@@ -239,7 +245,7 @@ Public Class MonitorTests
             Attendi(Function() messaggi.Count > 0)
         End Using
 
-        Assert.Equal("2/" & Date.Today.Year, Leggi(csGen, "SELECT FatturaNumero FROM GF_AttivitaSvolte").Rows(0)(0).ToString() & String.Join("|", messaggi))
+        Assert.Equal("2/" & Date.Today.Year, Leggi(csGen, "SELECT FatturaNumero FROM GF_AttivitaSvolte").Rows(0)(0))
     End Sub
 
 End Class
