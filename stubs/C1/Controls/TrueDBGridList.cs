@@ -1,6 +1,8 @@
 // Stand-in for the ComponentOne C1TrueDBGrid (C1.Win.C1TrueDBGrid), C1List (C1.Win.C1List) and the
 // C1DataViewSet component (C1.C1DataExtender), written from how 011 and 015 use them, on the WinForms
 // DataGridView (bound through DataSource/DataMember). PropBag layout strings are kept as given.
+// C1TrueDBGrid: the layout string's data columns (<C1DataColumn Caption=".." DataField=".." /> under DataCols)
+// give the bound columns their captions; Columns(name) finds a column by caption, else by field.
 // C1TrueDBGrid: Columns(name).FilterText shows only the rows whose displayed text of that column starts with
 // the filter text (case-insensitive); Item(row, column) reads a value; Row is the current row.
 // C1List: multi-column list; Splits(0).DisplayColumns(i) sets column visibility/size; selection by
@@ -53,7 +55,15 @@ namespace C1.Win.C1TrueDBGrid
         C1DataColumn Wrap(DataGridViewColumn c) { if (c == null) return null; if (!map.TryGetValue(c, out var w)) map[c] = w = new C1DataColumn(grid, c); return w; }
         internal IEnumerable<C1DataColumn> Known => map.Values.Where(c => c.col.DataGridView == grid);
         public C1DataColumn this[int index] => Wrap(grid.BaseColumns[index]);
-        public C1DataColumn this[string name] => Wrap(grid.BaseColumns.Cast<DataGridViewColumn>().FirstOrDefault(c => string.Equals(c.DataPropertyName, name, StringComparison.OrdinalIgnoreCase) || string.Equals(c.HeaderText, name, StringComparison.OrdinalIgnoreCase) || string.Equals(c.Name, name, StringComparison.OrdinalIgnoreCase)));
+        public C1DataColumn this[string name]
+        {
+            get
+            {
+                var all = grid.BaseColumns.Cast<DataGridViewColumn>().ToList();
+                return Wrap(all.FirstOrDefault(c => string.Equals(c.HeaderText, name, StringComparison.OrdinalIgnoreCase))
+                    ?? all.FirstOrDefault(c => string.Equals(c.DataPropertyName, name, StringComparison.OrdinalIgnoreCase) || string.Equals(c.Name, name, StringComparison.OrdinalIgnoreCase)));
+            }
+        }
         public int Count => grid.BaseColumns.Count;
         public IEnumerator<C1DataColumn> GetEnumerator() => grid.BaseColumns.Cast<DataGridViewColumn>().Select(Wrap).GetEnumerator();
         IEnumerator IEnumerable.GetEnumerator() => GetEnumerator();
@@ -86,9 +96,21 @@ namespace C1.Win.C1TrueDBGrid
         public int RowHeight { get => RowTemplate.Height; set { if (value > 0) { RowTemplate.Height = value; foreach (DataGridViewRow r in Rows) r.Height = value; } } }
         public int LinesPerRow { get; set; } = 1;
         public string GroupByCaption { get; set; }
-        public string PropBag { get; set; }
+        public string PropBag { get => propBag; set { propBag = value; foreach (DataGridViewColumn c in BaseColumns) ApplyCaption(c); } }
+        string propBag;
         public string Caption { get; set; }
         public List<Image> Images { get; } = new List<Image>();
+
+        protected override void OnColumnAdded(DataGridViewColumnEventArgs e) { base.OnColumnAdded(e); ApplyCaption(e.Column); }
+
+        void ApplyCaption(DataGridViewColumn c)
+        {
+            if (string.IsNullOrEmpty(propBag) || string.IsNullOrEmpty(c.DataPropertyName)) return;
+            var x = new System.Xml.XmlDocument();
+            x.LoadXml(propBag);
+            foreach (System.Xml.XmlElement d in x.SelectNodes("//DataCols/C1DataColumn"))
+                if (string.Equals(d.GetAttribute("DataField"), c.DataPropertyName, StringComparison.OrdinalIgnoreCase) && d.HasAttribute("Caption")) c.HeaderText = d.GetAttribute("Caption");
+        }
         public PreviewInfo PreviewInfo { get; } = new PreviewInfo();
         public PrintInfo PrintInfo { get; } = new PrintInfo();
         public VisualStyle VisualStyle { get; set; }
