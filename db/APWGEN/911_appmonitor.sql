@@ -59,3 +59,11 @@ GO
 -- the users seeded without one get the empty password, which the logins read as they read a missing one (Nz).
 UPDATE A_Utenti SET Password = '' WHERE Password IS NULL
 GO
+-- The caption of the extra-percentage line of the activity report: the percentage activity of the standard list.
+CREATE FUNCTION PercentualeDescrizione ()
+RETURNS nvarchar(50)
+AS
+BEGIN
+    RETURN (SELECT TOP 1 Descrizione FROM GF_Attivita WHERE isPercentuale <> 0 ORDER BY ID)
+END
+GO
