@@ -67,3 +67,9 @@ BEGIN
     RETURN (SELECT TOP 1 Descrizione FROM GF_Attivita WHERE isPercentuale <> 0 ORDER BY ID)
 END
 GO
+-- The monitor's start: the server job service is installed (Servizio > 0 shows the monitor), its list refreshes by
+-- timer (queryNotification 0: the query notifications need SQL Server's Service Broker), and its user.
+INSERT INTO A_TBConf (Chiave, IDUtente, Valore) VALUES ('Servizio', 0, '1')
+INSERT INTO A_TBConf (Chiave, IDUtente, Valore) VALUES ('queryNotification', 0, '0')
+INSERT INTO A_Utenti (IDUtente, UserName, Password, Descrizione, Livello, Inibito, DBLavoro) VALUES (7, 'MONITOR', '', 'Utente di prova', 0, 0, 'APWCORRENTE')
+GO
