@@ -4,7 +4,7 @@ Imports APP_Monitor
 Imports TestSupport
 Imports Xunit
 
-' 011 against the SQL Server stand-in (db/) and, for the invoicing guide's FattureInCloud jobs, the stand-in of
+' 011 against the SQL Server stand-in (db/, with its user 7) and, for the invoicing guide's FattureInCloud jobs, the stand-in of
 ' stubs/Web. The program's globals (module G_ConstVar) are set as mdlUtilita.main and Form1_Load set them.
 Public Class MonitorTests
     Implements IDisposable
@@ -22,7 +22,6 @@ Public Class MonitorTests
         Globale("connectionStringEro", csEro)
         Globale("globSVR", SqlStandIn.Shared.Server)
         ImpostaUtente(7, True)
-        Esegui(csGen, "DELETE FROM A_Utenti WHERE IDUtente = 7", "INSERT INTO A_Utenti (IDUtente, UserName, Password) VALUES (7, 'MONITOR', '')")
         ' Every message box is answered Yes and its text kept.
         AddHandler risposte.Tick, Sub()
                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -126,9 +125,12 @@ Public Class MonitorTests
         Dim inCoda = Guid.NewGuid(), finito = Guid.NewGuid()
         Esegui(csGen, "DELETE FROM Y_Monitor", "DELETE FROM Y_ChiamateServer", Lavoro(inCoda, 0, 0), Lavoro(finito, 0, 2000))
 
+        ' The monitor part on (A_TBConf Servizio): the window's Load starts it.
+        Globale("abilitazioneMonitor", True)
         Using f As New frmMonitor
-            Chiama(f, "init_Monitor")
+            f.Show()
             Chiama(f, "Avvisi")
+            Assert.Empty(messaggi)
             Dim elenco = CType(Membro(Membro(f, "APWGENDataSet"), "vw_Y_ChiamateServer"), DataTable)
             Assert.Equal(2, elenco.Rows.Count)
             Assert.Equal({"Completata", "In coda"}, elenco.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TStato"))).OrderBy(Function(s) s).ToArray())
