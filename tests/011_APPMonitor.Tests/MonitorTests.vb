@@ -4,7 +4,7 @@ Imports APP_Monitor
 Imports TestSupport
 Imports Xunit
 
-' 011 against the SQL Server stand-in (db/) and, for the invoicing guide's FattureInCloud jobs, the stand-in of
+' 011 against the SQL Server stand-in (db/, with its user 7) and, for the invoicing guide's FattureInCloud jobs, the stand-in of
 ' stubs/Web. The program's globals (module G_ConstVar) are set as mdlUtilita.main and Form1_Load set them.
 Public Class MonitorTests
     Implements IDisposable
@@ -22,7 +22,6 @@ Public Class MonitorTests
         Globale("connectionStringEro", csEro)
         Globale("globSVR", SqlStandIn.Shared.Server)
         ImpostaUtente(7, True)
-        Esegui(csGen, "DELETE FROM A_Utenti WHERE IDUtente = 7", "INSERT INTO A_Utenti (IDUtente, UserName, Password) VALUES (7, 'MONITOR', '')")
         ' Every message box is answered Yes and its text kept.
         AddHandler risposte.Tick, Sub()
                                       For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
@@ -96,6 +95,13 @@ Public Class MonitorTests
         End While
     End Sub
 
+    ' The result of a call to the stand-in, with the messages pumped meanwhile: once a form has been made on the
+    ' test's thread, its awaits come back through that thread's message queue.
+    Private Shared Function Risultato(Of T)(ByVal chiamata As Task(Of T)) As T
+        Attendi(Function() chiamata.IsCompleted)
+        Return chiamata.Result
+    End Function
+
     Private Shared Function Lavoro(ByVal cs As Guid, ByVal giorni As Integer, ByVal stato As Integer) As String
         Return String.Format("INSERT INTO Y_ChiamateServer (CodiceSessione, IDUtente, Archivio, Attivita, Priorita, ElencoErog, Parametri, DataInserimento, Stato, AvvisaMonitor) " &
                              "VALUES ('{0}', 7, 'APWCORRENTE', 1, 0, '001', '', DATEADD(DAY, -{1}, GETDATE()), {2}, 1)", cs, giorni, stato)
@@ -119,9 +125,12 @@ Public Class MonitorTests
         Dim inCoda = Guid.NewGuid(), finito = Guid.NewGuid()
         Esegui(csGen, "DELETE FROM Y_Monitor", "DELETE FROM Y_ChiamateServer", Lavoro(inCoda, 0, 0), Lavoro(finito, 0, 2000))
 
+        ' The monitor part on (A_TBConf Servizio): the window's Load starts it.
+        Globale("abilitazioneMonitor", True)
         Using f As New frmMonitor
-            Chiama(f, "init_Monitor")
+            f.Show()
             Chiama(f, "Avvisi")
+            Assert.Empty(messaggi)
             Dim elenco = CType(Membro(Membro(f, "APWGENDataSet"), "vw_Y_ChiamateServer"), DataTable)
             Assert.Equal(2, elenco.Rows.Count)
             Assert.Equal({"Completata", "In coda"}, elenco.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("TStato"))).OrderBy(Function(s) s).ToArray())
@@ -189,7 +198,7 @@ Public Class MonitorTests
     End Sub
 
     <Fact>
-    Public Async Function FattureInCloud_CaricaClienti_CreaEPoiAggiornaPerPartitaIva() As Task
+    Public Sub FattureInCloud_CaricaClienti_CreaEPoiAggiornaPerPartitaIva()
         Dim fic = FattureInCloud()
         Esegui(csEro, "DELETE FROM G_AnaErog",
                "INSERT INTO G_AnaErog (CodErogante, Debr, Rags, PiCf, Piva, Coml) VALUES (3, 'GAMMA', 'GAMMA SRL', '01234567890', '01234567890', 'ROMA')")
@@ -214,17 +223,16 @@ Public Class MonitorTests
         End Using
         scelta.Stop()
 
-        Dim clienti = CType((Await fic.ClienteListaV2()).data, IList(Of FattureInCloud.ClienteLimitatoV2))
+        Dim clienti = CType(Risultato(fic.ClienteListaV2()).data, IList(Of FattureInCloud.ClienteLimitatoV2))
         Assert.Equal("GAMMA SPA", clienti.Single().name)
-    End Function
+    End Sub
 
     <Fact>
     Public Sub FattureInCloud_NuovaFattura_PrendeIlNumeroSuccessivo()
         Dim fic = FattureInCloud()
         Dim oggi = Date.Today.ToString("yyyy-MM-dd")
-        ' Waited for here, so that the form below runs on the test's thread, where the message boxes are answered.
-        fic.ClienteInserisciV2(New FattureInCloud.ClienteV2Send With {.name = "GAMMA SRL", .vat_number = "01234567890", .tax_code = "01234567890"}).Wait()
-        fic.FatturaNuovoV2(New FattureInCloud.DocumentoEmessoV2 With {.type = "invoice", .[date] = oggi}).Wait()
+        Risultato(fic.ClienteInserisciV2(New FattureInCloud.ClienteV2Send With {.name = "GAMMA SRL", .vat_number = "01234567890", .tax_code = "01234567890"}))
+        Risultato(fic.FatturaNuovoV2(New FattureInCloud.DocumentoEmessoV2 With {.type = "invoice", .[date] = oggi}))
         Esegui(csEro, "DELETE FROM G_AnaErog",
                "INSERT INTO G_AnaErog (CodErogante, Debr, Rags, PiCf, Piva) VALUES (3, 'GAMMA', 'GAMMA SRL', '01234567890', '01234567890')")
         Esegui(csGen, "DELETE FROM GF_AttivitaSvolte",
@@ -239,7 +247,7 @@ Public Class MonitorTests
             Attendi(Function() messaggi.Count > 0)
         End Using
 
-        Assert.Equal("2/" & Date.Today.Year, Leggi(csGen, "SELECT FatturaNumero FROM GF_AttivitaSvolte").Rows(0)(0).ToString() & String.Join("|", messaggi))
+        Assert.Equal("2/" & Date.Today.Year, Leggi(csGen, "SELECT FatturaNumero FROM GF_AttivitaSvolte").Rows(0)(0))
     End Sub
 
 End Class
