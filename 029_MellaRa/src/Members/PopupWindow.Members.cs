@@ -9,7 +9,13 @@ namespace C1.Win.MellaRa
 {
 	partial class PopupWindow
 	{
-		internal void Dismiss() { }
+		/// <summary>Closes the popup (its owner is told by CloseOnUiThread).</summary>
+		internal void Dismiss()
+		{
+			Closing = true;
+			try { CloseOnUiThread(); }
+			finally { Closing = false; }
+		}
 		internal void Reposition() { }
 		internal void ApplyStyle() { }
 		internal bool LayoutPending;
@@ -17,9 +23,25 @@ namespace C1.Win.MellaRa
 		internal bool LayingOut;
 		internal void UpdateRegion() { }
 		internal void RefreshUI() { }
-		internal void ShowPopup() { }
+		/// <summary>Shows the owner's panel under (or beside) the owner element.</summary>
+		internal void ShowPopup()
+		{
+			DropDownElementBase owner = Owner;
+			if (owner == null)
+				return;
+			if (View.Element != owner.Elements)
+				View.Element = owner.Elements;
+			Element anchor = owner.GetOwnerElement() ?? owner;
+			Control host = owner.HostControl;
+			ShowAt(host != null ? host.RectangleToScreen(anchor.GetBoundsInHost()) : Rectangle.Empty);
+		}
 		internal bool IsEmbedded;
-		internal void ShowFrom(C1.Framework.Element a0) { }
+		/// <summary>An entry of the popup was clicked: the popup closes, unless the entry opens a popup of its own.</summary>
+		internal void ShowFrom(C1.Framework.Element a0)
+		{
+			if (!(a0 is DropDownElementBase))
+				Dismiss();
+		}
 		internal void ReleaseView() { }
 	}
 }

@@ -11,7 +11,6 @@ namespace C1.Win.MellaRa
 	{
 		internal bool IsKeyboardSelected;
 		internal C1.Framework.Element ImageCellPanel;
-		internal string Text;
 		internal int LargeImageFlags;
 		internal int SmallImageFlags;
 		internal bool ArrowVisible;

@@ -14,7 +14,8 @@ partial class RibbonElement
 	internal bool Wrap;
 	internal bool DefaultToolTip;
 	internal event System.EventHandler HasVisibleChildren;
-	internal event System.EventHandler Click;
+	/// <summary>The element was clicked (raised with ElementClicked by InvokeClicked).</summary>
+	internal event System.EventHandler Click { add { ElementClicked += value; } remove { ElementClicked -= value; } }
 	internal bool IsInRibbonHeader;
 	internal bool _modifiedParent;
 }

@@ -62,8 +62,10 @@ namespace C1.Util.Win
 		public static System.IntPtr WindowFromPoint(C1.Util.Win.Win32.POINT point)
 		{
 			var p = new System.Drawing.Point(point.x, point.y);
-			foreach (Form form in Application.OpenForms)
+			// The forms opened last (popups, dialogs) lie over the earlier ones.
+			for (int i = Application.OpenForms.Count - 1; i >= 0; i--)
 			{
+				Form form = Application.OpenForms[i];
 				if (!form.Visible || !form.Bounds.Contains(p)) continue;
 				Control c = form;
 				while (true)

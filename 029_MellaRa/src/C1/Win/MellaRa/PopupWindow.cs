@@ -128,10 +128,13 @@ namespace C1.Win.MellaRa
 				BeginInvoke(new MethodInvoker(CloseOnUiThread));
 				return;
 			}
+			bool wasShown = Visible;
 			Hide();
 			if (_activePopup == this)
 				_activePopup = null;
 			NotifyHidden();
+			if (wasShown && _owner != null)
+				_owner.OnPopupClosed();
 		}
 
 		protected override void OnDeactivate(EventArgs e)
