@@ -158,7 +158,8 @@ namespace C1.Framework
 
         protected override Size MeasureContent(Graphics g)
         {
-            int w = 0, h = 0, fillW = 0, fillH = 0;
+            // Side children (left, right) stand beside the filling one; top and bottom ones above and below.
+            int sideW = 0, sideH = 0, stackW = 0, stackH = 0, fillW = 0, fillH = 0;
             foreach (Element c in Children)
             {
                 if (c == null || !c.Visible) continue;
@@ -167,12 +168,12 @@ namespace C1.Framework
                 int cw = c.Width + m.Horizontal, ch = c.Height + m.Vertical;
                 switch (GetDock(c))
                 {
-                    case DockStyle.Left: case DockStyle.Right: w += cw; h = Math.Max(h, ch); break;
-                    case DockStyle.Top: case DockStyle.Bottom: h += ch; fillW = Math.Max(fillW, cw); break;
+                    case DockStyle.Left: case DockStyle.Right: sideW += cw; sideH = Math.Max(sideH, ch); break;
+                    case DockStyle.Top: case DockStyle.Bottom: stackH += ch; stackW = Math.Max(stackW, cw); break;
                     default: fillW = Math.Max(fillW, cw); fillH = Math.Max(fillH, ch); break;
                 }
             }
-            return new Size(Math.Max(w + fillW, fillW), Math.Max(h, 0) + fillH);
+            return new Size(Math.Max(sideW + fillW, stackW), stackH + Math.Max(sideH, fillH));
         }
 
         protected override void LayoutChildren(Graphics g)
