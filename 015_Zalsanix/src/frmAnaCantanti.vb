@@ -479,7 +479,9 @@ Public Class frmAnaCantanti
     ''' </summary>
     Private Sub BindingNavigatorMove_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorMoveFirstItem.Click, BindingNavigatorMoveLastItem.Click, BindingNavigatorMoveNextItem.Click, BindingNavigatorMovePreviousItem.Click, BindingNavigatorPositionItem.TextChanged
         Try
-            BindingNavigatorPositionItem.Focus()
+            ' Not before the window exists (the designer's Text = "0" raises TextChanged): there it would
+            ' do nothing on Windows, while under Mono it takes the MDI client off the main window.
+            If IsHandleCreated Then BindingNavigatorPositionItem.Focus()
         Catch ex As Exception
             MsgBox("BindingNavigatorMove_Click - frmAnaCantanti - " & ex.Message, MsgBoxStyle.Critical)
             Call RegistraEvento(EventLogType.Eccezione, "", "", "", "BindingNavigatorMove_Click - frmAnaCantanti", ex.Message, True)

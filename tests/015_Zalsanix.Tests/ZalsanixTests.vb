@@ -106,6 +106,7 @@ Public Class ZalsanixTests
                     Dim scheda As New Zalsanix.frmAnaCantanti
                     Modulo("VarGlob").GetField("fCantanti").SetValue(Nothing, scheda)
                     scheda.Show()
+                    Application.DoEvents()
                     scheda.AggiungiScheda()
                     Campo(Of TextBox)(scheda, "txtCodiceFiscale").Text = "RSSMRA80A01H501U"
                     Campo(Of TextBox)(scheda, "txtCognome").Text = "ROSSI"

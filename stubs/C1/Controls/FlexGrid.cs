@@ -1057,6 +1057,7 @@ namespace C1.Win.FlexGrid
         public void Subtotal(AggregateEnum function, int level, int groupFrom, int groupTo, int totalOn, string caption)
         {
             if (function == AggregateEnum.Clear) { Subtotal(function); return; }
+            if (view.Columns.Count == 0) return; // no columns yet (a bound grid before its binding is set): nothing to total
             var data = Enumerable.Range(fixedRows, RowCount - fixedRows).Where(r => !GetRow(r).isNode).ToList();
             var groups = new List<List<int>>();
             foreach (var r in data)

@@ -320,7 +320,7 @@ namespace C1.Win.C1Input
     public enum FormatTypeEnum
     {
         DefaultFormat, UseEvent, CustomFormat, GeneralNumber, Currency, FixedPoint, StandardNumber, Percent, Scientific, Integer,
-        Hexadecimal, YesNo, TrueFalse, OnOff, GeneralDate, LongDate, MediumDate, ShortDate, LongTime, MediumTime, ShortTime,
+        Hexadecimal, YesNo, TrueFalse, OnOff, GeneralDate, LongDate, MediumDate, ShortDate = 18, LongTime, MediumTime, ShortTime,
         DateShortTime, DateLongPattern
     }
 
