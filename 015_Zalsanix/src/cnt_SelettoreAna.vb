@@ -229,9 +229,10 @@ Public Class cnt_SelettoreAna
 		Dim valoreBrano As String
 		Dim valoreCantante As String
 		Dim valoreLC As String
-		valoreBrano = cmbBrano.SelectedValue
-		valoreCantante = cmbCantante.SelectedValue
-		valoreLC = cmbLCopy.SelectedValue
+		' A list never shown yet has no selection under Mono (Windows selects its first, blank row): blank then.
+		valoreBrano = Nz(cmbBrano.SelectedValue, "")
+		valoreCantante = Nz(cmbCantante.SelectedValue, "")
+		valoreLC = Nz(cmbLCopy.SelectedValue, "")
 		CaricaDatiDefault()
 		cmbBrano.SelectedValue = valoreBrano
 		cmbCantante.SelectedValue = valoreCantante

@@ -109,16 +109,18 @@ Friend Module Programma
 End Module
 
 ''' <summary>
-''' Answers the program's modal dialogs: a timer on the UI thread closes each one, with Yes where it asks
-''' (the user confirms), and hands its text on.
+''' Answers the program's modal dialogs: a timer on the UI thread hands each one's text on, lets the test fill
+''' and confirm it (Risposta answers True), or else closes it, with Yes where it asks (the user confirms).
 ''' </summary>
 Friend Module Dialoghi
 
     Private WithEvents Timer As System.Windows.Forms.Timer
     Private Registra As Action(Of String)
+    Private Risposta As Func(Of Form, Boolean)
 
-    Sub Avvia(ByVal registra As Action(Of String))
+    Sub Avvia(ByVal registra As Action(Of String), Optional ByVal risposta As Func(Of Form, Boolean) = Nothing)
         Dialoghi.Registra = registra
+        Dialoghi.Risposta = risposta
         Timer = New System.Windows.Forms.Timer With {.Interval = 100}
         Timer.Start()
     End Sub
@@ -132,6 +134,7 @@ Friend Module Dialoghi
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.Modal Then
                 Registra?.Invoke(TestoDi(f))
+                If Risposta IsNot Nothing AndAlso Risposta(f) Then Continue For
                 Dim si As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes)
                 If si IsNot Nothing Then si.PerformClick() Else f.Close()
             End If

@@ -1,4 +1,5 @@
 Imports System.IO
+Imports TestSupport
 Imports System.Reflection
 Imports Xunit
 
@@ -39,9 +40,11 @@ Public Class ZalsanixTests
             "INSERT INTO StoricoBrani (CodLabelCopy, DataInserimento, Quantita, PeriodoDal, PeriodoAl) VALUES ('LC001', '2024-03-12', 1500, '2024-03-10', '2024-03-10')",
             "INSERT INTO OutputConsolidato (ISRC, CodiceFascia, ImponibileConvenzionale, ContributoSalaIncisione, Fascia, Periodo) VALUES ('ITABC2400001', 1, 100, 30, 1, '00/02/2024')")
 
-        Dim aperti = Chiudendo(Sub() Chiama("mdlUtility", "GeneraOutputMensile", "15/03/2024", False))
+        Using f = Principale()
+            Dim aperti = Chiudendo(Sub() Clic(f, "rb_C_Mensile"), AddressOf Marzo2024)
 
-        Assert.Empty(aperti)
+            Assert.StartsWith("SCELTA PERIODI", aperti(0))
+        End Using
 
         Dim dt = Leggi(Cs, "SELECT ISRC, CodiceFascia, ImponibileConvenzionale, ContributoSalaIncisione, Fascia, Periodo, PiCf, CoFi FROM Output")
         Assert.Equal(1, dt.Rows.Count)
@@ -79,8 +82,8 @@ Public Class ZalsanixTests
             "INSERT INTO Output (ISRC, CodiceFascia, ImponibileConvenzionale, ContributoSalaIncisione, Fascia, Periodo, CoFi) VALUES ('ITABC2400001', 2, 150, 45, 2, '00/03/2024', 'RSSMRA80A01H501U')",
             "INSERT INTO Output (ISRC, CodiceFascia, ImponibileConvenzionale, ContributoSalaIncisione, Fascia, Periodo, CoFi) VALUES ('ITABC2400003', 1, 100, 30, 1, '00/03/2024', 'BNCNNA85B41H501X')")
 
-        Using f As New Zalsanix.frmMain()
-            Dim aperti = Chiudendo(Sub() ChiamaForm(f, "rb_C_Consolida_Click", f, EventArgs.Empty))
+        Using f = Principale()
+            Dim aperti = Chiudendo(Sub() Clic(f, "rb_C_Consolida"))
 
             Assert.Equal({"Attenzione, si è certi di voler consolidare i dati?", "Consolidamento effettuato con successo"}, aperti)
         End Using
@@ -90,49 +93,141 @@ Public Class ZalsanixTests
                      Select r("ISRC") & " " & CDbl(r("ContributoSalaIncisione")))
     End Sub
 
-    ' The artists' card (in its own window here): a new card filled and saved, then a track linked to it (what
-    ' frmAggiungi hands back).
+    ' The artists' card from the ribbon: a new card filled and saved, then a track linked to it through the
+    ' link dialog (frmAggiungi: the track ticked and added).
     <Fact>
     Public Sub SchedaArtista_SalvaLaNuovaSchedaEColleghaIlBrano()
         Esegui(Cs, "DELETE FROM CO_Anagrafica WHERE Codice = 'Z902'",
                "INSERT INTO CO_Anagrafica (Codice, Comune, Provincia, CAP) VALUES ('Z902', 'BORGO PROVA', 'RM', '00199')")
         Esegui(Cs, "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400009', '2024-05-02', 'BRANO PROVA')")
 
-        Dim salvata As Boolean
-        Using f As New Zalsanix.frmMain()
+        Using f = Principale()
             Dim aperti = Chiudendo(
                 Sub()
-                    Apri(f)
-                    Dim scheda As New Zalsanix.frmAnaCantanti
-                    Modulo("VarGlob").GetField("fCantanti").SetValue(Nothing, scheda)
-                    scheda.Show()
-                    Application.DoEvents()
-                    scheda.AggiungiScheda()
+                    Clic(f, "rb_AdL_AnaCantanti")
+                    Clic(f, "rb_AC_AggiungiScheda")
+                    Dim scheda As Form = f.ActiveMdiChild
                     Campo(Of TextBox)(scheda, "txtCodiceFiscale").Text = "RSSMRA80A01H501U"
                     Campo(Of TextBox)(scheda, "txtCognome").Text = "ROSSI"
                     Campo(Of TextBox)(scheda, "txtNome").Text = "MARIO"
                     Campo(Of TextBox)(scheda, "txtSesso").Text = "M"
                     Campo(Of C1.Win.C1Input.C1DateEdit)(scheda, "txtData").Value = New Date(1980, 1, 1)
                     Campo(Of FeniceUC.ucListaComuni)(scheda, "UcComuneNasc").ImpostaComune("Z902")
-                    salvata = scheda.Salva()
-                    scheda.AggiungiBrano("ITABC2400009")
-                    scheda.Close()
-                End Sub)
+                    Clic(f, "rb_AC_Salva")
+                    Clic(f, "rb_AC_B_AggiungiBrano")
+                End Sub,
+                Function(d) Scegli(d, "ITABC2400009"))
 
-            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
+            Assert.Equal({"Sei sicuro di voler inserire i dati selezionati?"}, aperti.Where(Function(t) Not t.StartsWith("Aggiunta")))
         End Using
-        Assert.True(salvata)
         Dim artista = Leggi(Cs, "SELECT Cogd, Nomd, Sesso, Cona, dNascita FROM Cantanti WHERE CoFi = 'RSSMRA80A01H501U'")
         Assert.Equal({"ROSSI", "MARIO", "M", "Z902", "1980-01-01"},
                      {artista.Rows(0)("Cogd"), artista.Rows(0)("Nomd"), artista.Rows(0)("Sesso"), artista.Rows(0)("Cona"), CDate(artista.Rows(0)("dNascita")).ToString("yyyy-MM-dd")})
         Assert.Equal(1, Leggi(Cs, "SELECT * FROM BraniCantanti WHERE CoFi = 'RSSMRA80A01H501U' AND ISRC = 'ITABC2400009'").Rows.Count)
     End Sub
 
-    ' frmMain as the cards use it (VarGlob.fMain), with the general selector loaded as its Load does.
-    Private Shared Sub Apri(ByVal f As Zalsanix.frmMain)
-        Modulo("VarGlob").GetField("fMain").SetValue(Nothing, f)
-        f.GetType().GetProperty("CSelettore", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f).Init()
+    ' A report from the ribbon: the list of artists opens in the report viewer, fed by the program's SELECT.
+    <Fact>
+    Public Sub ReportElencoArtisti_MostraGliArtisti()
+        Esegui(Cs, "DELETE FROM CO_Anagrafica WHERE Codice = 'Z902'",
+               "INSERT INTO CO_Anagrafica (Codice, Comune, Provincia, CAP) VALUES ('Z902', 'BORGO PROVA', 'RM', '00199')",
+               "INSERT INTO Cantanti (CoFi, Cogd, Nomd, Cona, Sesso, dNascita) VALUES ('RSSMRA80A01H501U', 'ROSSI', 'MARIO', 'Z902', 'M', '1980-01-01')")
+
+        Using f = Principale()
+            Assert.Empty(Chiudendo(Sub() Clic(f, "rb_AdL_SoloArtisti")))
+
+            Dim rep = CType(Campo(Of C1.Win.FlexViewer.C1FlexViewer)(f.ActiveMdiChild, "C1FlexViewer1").DocumentSource, C1.Win.FlexReport.C1FlexReport)
+            Assert.Equal("ElencoArtisti", rep.ReportName)
+            Assert.Equal({"ROSSI MARIO"}, From r As DataRow In Leggi(Cs, rep.DataSource.RecordSource).Rows Select CStr(r("CognomeNome")))
+        End Using
     End Sub
+
+    ' The event log from the ribbon: the events registered, with their names; the detail of one.
+    <Fact>
+    Public Sub LogEventi_MostraGliEventiEIlDettaglio()
+        Esegui(Cs, "DELETE FROM E_RegistroEventi")
+        Chiama("mdlEventi", "RegistraEvento", 2201, "", "RSSMRA80A01H501U", "", "Scheda eliminata", "", False)
+
+        Using f = Principale()
+            Assert.Empty(Chiudendo(Sub() Clic(f, "rb_AdL_LogEventi")))
+
+            Dim griglia = Campo(Of C1.Win.C1FlexGrid.C1FlexGrid)(f.ActiveMdiChild, "GridLog")
+            Assert.Equal(2, griglia.Rows.Count)
+            Assert.Equal("Artista: scheda rimossa", griglia(1, "Evento"))
+            Using dettaglio As New Zalsanix.frmLogDettaglio(CInt(griglia(1, 11)))
+                Assert.Equal({"2201", "RSSMRA80A01H501U"}, {Campo(Of TextBox)(dettaglio, "txtIDevento").Text, Campo(Of TextBox)(dettaglio, "txtCF").Text})
+            End Using
+        End Using
+    End Sub
+
+    ' The import of album and tracks from the ribbon starts 020 (the setting's path) with FUNZ=26, the user and
+    ' the server.
+    <Fact>
+    Public Sub ImportaAlbumEBrani_AvviaIServiziConFunz26()
+        Dim cartella As String = NuovaCartella()
+        Dim servizi As String = Path.Combine(cartella, "servizi.sh")
+        IO.File.WriteAllText(servizi, "#!/bin/sh" & vbLf & "echo ""$@"" > """ & cartella & "/argomenti""" & vbLf)
+        Process.Start("chmod", "+x """ & servizi & """").WaitForExit()
+        Dim campo As FieldInfo = Modulo("VarGlob").GetField("APPServiziCoreDesktop")
+        Dim prima As Object = campo.GetValue(Nothing)
+        campo.SetValue(Nothing, servizi)
+        Try
+            Using f = Principale()
+                Assert.Empty(Chiudendo(Sub()
+                                           Clic(f, "rb_AdL_AnaBrani")
+                                           Clic(f, "rb_AB_ImportaBraniLC")
+                                       End Sub))
+            End Using
+            Dim argomenti As String = Path.Combine(cartella, "argomenti")
+            For i As Integer = 1 To 50
+                If IO.File.Exists(argomenti) AndAlso IO.File.ReadAllText(argomenti).Length > 0 Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Assert.StartsWith("FUNZ=26 IDU=1 SRV=" & SqlStandIn.Shared.Server & " DBGEN=APWGEN DBLAV=APWZalsaNix", IO.File.ReadAllText(argomenti))
+        Finally
+            campo.SetValue(Nothing, prima)
+        End Try
+    End Sub
+
+    ' frmMain as Main's Application.Run shows it, past its Load (single-instance check, splash, update check),
+    ' with the general selector loaded as its Load does.
+    Private Shared Function Principale() As Zalsanix.frmMain
+        Dim f As New Zalsanix.frmMain()
+        Modulo("VarGlob").GetField("fMain").SetValue(Nothing, f)
+        Dim chiave As Object = GetType(Form).GetField("LoadEvent", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Dim eventi = CType(GetType(System.ComponentModel.Component).GetProperty("Events", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), System.ComponentModel.EventHandlerList)
+        eventi.RemoveHandler(chiave, eventi(chiave))
+        f.Show()
+        f.GetType().GetProperty("CSelettore", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f).Init()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ' A click on a button of frmMain's ribbon.
+    Private Shared Sub Clic(ByVal f As Zalsanix.frmMain, ByVal pulsante As String)
+        CType(f.GetType().GetProperty(pulsante, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), C1.Win.MellaRa.RibbonButton).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ' frmPeriodi: March 2024 confirmed.
+    Private Shared Function Marzo2024(ByVal d As Form) As Boolean
+        If Not TypeOf d Is Zalsanix.frmPeriodi Then Return False
+        Campo(Of ComboBox)(d, "PMese").Text = "3"
+        Campo(Of ComboBox)(d, "PAnno").Text = "2024"
+        d.BeginInvoke(Sub() ChiamaForm(d, "Pulsantiera_TastoPremuto", 1))
+        Return True
+    End Function
+
+    ' frmAggiungi: the row of the code ticked and added.
+    Private Shared Function Scegli(ByVal d As Form, ByVal codice As String) As Boolean
+        If Not TypeOf d Is Zalsanix.frmAggiungi Then Return False
+        Dim lista = Campo(Of C1.Win.C1List.C1List)(d, "C1List1")
+        For i As Integer = 0 To lista.ListCount - 1
+            lista.SetSelected(i, lista.GetItemText(i, 0) = codice)
+        Next
+        d.BeginInvoke(Sub() CType(d, Zalsanix.frmAggiungi).Pulsantiera_TastoPremuto(1))
+        Return True
+    End Function
 
     ' A control of a form by name.
     Private Shared Function Campo(Of T As Control)(ByVal f As Control, ByVal nome As String) As T
@@ -146,9 +241,9 @@ Public Class ZalsanixTests
     End Function
 
     ' Runs the action answering its dialogs; returns their texts.
-    Private Function Chiudendo(ByVal azione As Action) As List(Of String)
+    Private Shared Function Chiudendo(ByVal azione As Action, Optional ByVal risposta As Func(Of Form, Boolean) = Nothing) As List(Of String)
         Dim testi As New List(Of String)
-        Dialoghi.Avvia(Sub(t) testi.Add(t))
+        Dialoghi.Avvia(Sub(t) testi.Add(t), risposta)
         Try
             azione()
         Finally
