@@ -190,10 +190,12 @@ Public Class ZalsanixTests
     End Sub
 
     ' frmMain as Main's Application.Run shows it, past its Load (single-instance check, splash, update check),
-    ' with the general selector loaded as its Load does.
+    ' with the general selector loaded as its Load does; its reports beside the program (the test host's
+    ' start folder is another).
     Private Shared Function Principale() As Zalsanix.frmMain
         Dim f As New Zalsanix.frmMain()
         Modulo("VarGlob").GetField("fMain").SetValue(Nothing, f)
+        f.GetType().GetField("PercorsoReports", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, Path.Combine(CartellaProgramma(), "Reports"))
         Dim chiave As Object = GetType(Form).GetField("LoadEvent", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
         Dim eventi = CType(GetType(System.ComponentModel.Component).GetProperty("Events", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), System.ComponentModel.EventHandlerList)
         eventi.RemoveHandler(chiave, eventi(chiave))

@@ -632,7 +632,9 @@ namespace C1.Win.FlexGrid
                 view.Columns.Clear();
                 RebuildColumnList();
                 if (boundProps == null) return;
-                foreach (PropertyDescriptor pd in boundProps)
+                // the fields that ColumnInfo places come in its order, the others after them as the list gives them
+                var placed = ParseColumnInfoByIndex(columnInfo).OrderBy(kv => kv.Key).Select(kv => kv.Value.TryGetValue("Name", out var n) ? n : null).Where(n => n != null).ToList();
+                foreach (PropertyDescriptor pd in boundProps.Cast<PropertyDescriptor>().OrderBy(p => { int i = placed.FindIndex(n => string.Equals(n, p.Name, StringComparison.OrdinalIgnoreCase)); return i < 0 ? int.MaxValue : i; }))
                 {
                     if (pd.PropertyType != typeof(string) && typeof(IList).IsAssignableFrom(pd.PropertyType)) continue;
                     if (!pd.IsBrowsable) continue;
