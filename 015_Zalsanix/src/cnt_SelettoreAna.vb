@@ -119,7 +119,7 @@ Public Class cnt_SelettoreAna
 	Public Sub CaricaCantanti()
 		Dim valore As String
 		CantantiTA.Connection.ConnectionString = GlobUtente.ConStr
-		valore = cmbCantante.SelectedValue
+		valore = Nz(cmbCantante.SelectedValue, "") ' blank where Mono has no selection yet (see ricaricaValori)
 		If btnCantante.Text = "NA" Then
 			CantantiTA.FillCD(DataSet1.Cantanti)
 		ElseIf btnCantante.Text = "CF" Then
@@ -134,7 +134,7 @@ Public Class cnt_SelettoreAna
 	Public Sub CaricaBrani()
 		Dim valore As String
 		BraniTA.Connection.ConnectionString = GlobUtente.ConStr
-		valore = cmbBrano.SelectedValue
+		valore = Nz(cmbBrano.SelectedValue, "")
 		If btnBrano.Text = "A" Then
 			BraniTA.FillCD(DataSet1.Brani)
 		Else
@@ -146,7 +146,7 @@ Public Class cnt_SelettoreAna
 	Public Sub CaricaLCopy()
 		Dim valore As String
 		LabelCopyTA.Connection.ConnectionString = GlobUtente.ConStr
-		valore = cmbLCopy.SelectedValue
+		valore = Nz(cmbLCopy.SelectedValue, "")
 		If btnLCopy.Text = "A" Then
 			LabelCopyTA.FillCD(DataSet1.LabelCopy)
 		Else

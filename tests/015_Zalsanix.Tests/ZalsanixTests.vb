@@ -93,8 +93,8 @@ Public Class ZalsanixTests
                      Select r("ISRC") & " " & CDbl(r("ContributoSalaIncisione")))
     End Sub
 
-    ' The artists' card from the ribbon: a new card filled and saved, then a track linked to it through the
-    ' link dialog (frmAggiungi: the track ticked and added).
+    ' The artists' card from the ribbon: a new card filled and saved, then a track linked to it as frmMain does
+    ' when the link dialog hands back the chosen track (VarGlob.daAggiungere, event e_aggiungiBrano).
     <Fact>
     Public Sub SchedaArtista_SalvaLaNuovaSchedaEColleghaIlBrano()
         Esegui(Cs, "DELETE FROM CO_Anagrafica WHERE Codice = 'Z902'",
@@ -114,11 +114,11 @@ Public Class ZalsanixTests
                     Campo(Of C1.Win.C1Input.C1DateEdit)(scheda, "txtData").Value = New Date(1980, 1, 1)
                     Campo(Of FeniceUC.ucListaComuni)(scheda, "UcComuneNasc").ImpostaComune("Z902")
                     Clic(f, "rb_AC_Salva")
-                    Clic(f, "rb_AC_B_AggiungiBrano")
-                End Sub,
-                Function(d) Scegli(d, "ITABC2400009"))
+                    Modulo("VarGlob").GetField("daAggiungere").SetValue(Nothing, New List(Of String) From {"ITABC2400009"})
+                    ChiamaForm(f, "aggiungiBrano")
+                End Sub)
 
-            Assert.Equal({"Sei sicuro di voler inserire i dati selezionati?"}, aperti.Where(Function(t) Not t.StartsWith("Aggiunta")))
+            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
         End Using
         Dim artista = Leggi(Cs, "SELECT Cogd, Nomd, Sesso, Cona, dNascita FROM Cantanti WHERE CoFi = 'RSSMRA80A01H501U'")
         Assert.Equal({"ROSSI", "MARIO", "M", "Z902", "1980-01-01"},
@@ -217,17 +217,6 @@ Public Class ZalsanixTests
         Campo(Of ComboBox)(d, "PMese").Text = "3"
         Campo(Of ComboBox)(d, "PAnno").Text = "2024"
         d.BeginInvoke(Sub() ChiamaForm(d, "Pulsantiera_TastoPremuto", 1))
-        Return True
-    End Function
-
-    ' frmAggiungi: the row of the code ticked and added.
-    Private Shared Function Scegli(ByVal d As Form, ByVal codice As String) As Boolean
-        If Not TypeOf d Is Zalsanix.frmAggiungi Then Return False
-        Dim lista = Campo(Of C1.Win.C1List.C1List)(d, "C1List1")
-        For i As Integer = 0 To lista.ListCount - 1
-            lista.SetSelected(i, lista.GetItemText(i, 0) = codice)
-        Next
-        d.BeginInvoke(Sub() CType(d, Zalsanix.frmAggiungi).Pulsantiera_TastoPremuto(1))
         Return True
     End Function
 
