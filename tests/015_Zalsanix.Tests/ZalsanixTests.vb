@@ -189,6 +189,76 @@ Public Class ZalsanixTests
         End Try
     End Sub
 
+    ' The periodic output from the ribbon (first half of 2024, written as June 2024): a track that reached bracket 2
+    ' within its 24 months, consolidated at bracket 1, gets the increase, marked periodic.
+    <Fact>
+    Public Sub ElaborazionePeriodica_ScriveLIncrementoDelSemestre()
+        Esegui(Cs,
+            "INSERT INTO ParametriRetribuzione (Fascia, Data, VenditeDa, VenditeA, CompensoPerBrano, ContribuzioneSociale) VALUES (1, '2023-01-01', 0, 999, 100, 30)",
+            "INSERT INTO ParametriRetribuzione (Fascia, Data, VenditeDa, VenditeA, CompensoPerBrano, ContribuzioneSociale) VALUES (2, '2023-01-01', 1000, 4999, 250, 75)",
+            "INSERT INTO Eroganti (PiCf, CodiceAzienda, RagioneSociale) VALUES ('01234567890', 'ITABC', 'DISCHI PROVA SRL')",
+            "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2300001', '2023-09-10', 'PRIMO')",
+            "INSERT INTO BraniCantanti (ISRC, CoFi) VALUES ('ITABC2300001', 'RSSMRA80A01H501U')",
+            "INSERT INTO LabelCopy (CodLabelCopy, Titolo, Data) VALUES ('LC001', 'ALBUM', '2023-09-10')",
+            "INSERT INTO LabelCopyBrani (CodLabelCopy, ISRC) VALUES ('LC001', 'ITABC2300001')",
+            "INSERT INTO StoricoBrani (CodLabelCopy, DataInserimento, Quantita, PeriodoDal, PeriodoAl) VALUES ('LC001', '2023-09-12', 600, '2023-09-10', '2023-09-10')",
+            "INSERT INTO StoricoBrani (CodLabelCopy, DataInserimento, Quantita, PeriodoDal, PeriodoAl) VALUES ('LC001', '2024-04-02', 900, '2024-03-01', '2024-03-31')",
+            "INSERT INTO OutputConsolidato (ISRC, CodiceFascia, ImponibileConvenzionale, ContributoSalaIncisione, Fascia, Periodo) VALUES ('ITABC2300001', 1, 100, 30, 1, '00/09/2023')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(Sub() Clic(f, "rb_C_Periodica"), Function(d) Periodo(d, "6", "2024", "1", "2024"))
+
+            Assert.StartsWith("SCELTA PERIODI", aperti(0))
+        End Using
+        Dim dt = Leggi(Cs, "SELECT ISRC, Fascia, ImponibileConvenzionale, ContributoSalaIncisione, Periodo, Periodico FROM Output")
+        Assert.Equal({"ITABC2300001 2 150 45 00/06/2024 True"},
+                     From r As DataRow In dt.Rows Select String.Join(" ", r("ISRC"), r("Fascia"), CDbl(r("ImponibileConvenzionale")), CDbl(r("ContributoSalaIncisione")), r("Periodo"), CBool(r("Periodico"))))
+    End Sub
+
+    ' Integra UniEMENS from the ribbon: the two files chosen (as its file buttons leave them) are merged by 021 into
+    ' the named file.
+    <Fact>
+    Public Sub IntegraUniemens_UnisceIDueFile()
+        Dim cartella As String = NuovaCartella()
+        Dim primo As String = Path.Combine(cartella, "principale.xml"), secondario As String = Path.Combine(cartella, "secondario.xml")
+        IO.File.WriteAllText(primo, Uniemens("AAA", 1500))
+        IO.File.WriteAllText(secondario, Uniemens("BBB", 250))
+        Dim scelti As Boolean
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(Sub() Clic(f, "rb_C_Integra"),
+                Function(d)
+                    If TypeOf d Is Zalsanix.frmIntegraUniemens AndAlso Not scelti Then
+                        scelti = True
+                        Campo(Of TextBox)(d, "txtFilePrincipale").Text = primo
+                        Campo(Of TextBox)(d, "txtFileSecondario").Text = secondario
+                        Campo(Of TextBox)(d, "txtDestinazione").Text = cartella
+                        Campo(Of TextBox)(d, "txtNomeFile").Text = "unito.xml"
+                        Campo(Of Button)(d, "btnIntegra").Enabled = True
+                        d.BeginInvoke(Sub() Campo(Of Button)(d, "btnIntegra").PerformClick())
+                        Return True
+                    End If
+                    ' the success message: No (the folder is not opened); the form stays until it is answered
+                    Dim no As Button = d.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = DialogResult.No)
+                    If no IsNot Nothing Then no.PerformClick() : Return True
+                    Return TypeOf d Is Zalsanix.frmIntegraUniemens AndAlso Application.OpenForms.Count > 2 AndAlso Not d.Equals(Application.OpenForms(Application.OpenForms.Count - 1))
+                End Function)
+
+            Assert.Contains("L'integrazione ha avuto successo, vuoi aprire la cartella in cui è stato creato il file?", aperti)
+        End Using
+        Dim unito As New Xml.XmlDocument()
+        unito.Load(Path.Combine(cartella, "unito.xml"))
+        Assert.Equal({"AAA", "BBB"}, From n As Xml.XmlNode In unito.SelectNodes("//DenunciaIndividuale/CFLavoratore") Select n.InnerText)
+    End Sub
+
+    ' A UniEMENS file of one employer with one worker's return.
+    Private Shared Function Uniemens(ByVal lavoratore As String, ByVal debito As Integer) As String
+        Return "<DenunceMensili><DatiMittente><CFMittente>MTT01</CFMittente></DatiMittente><Azienda><AnnoMeseDenuncia>2024-01</AnnoMeseDenuncia>" &
+               "<CFAzienda>11111111111</CFAzienda><PosContributiva><Matricola>M1</Matricola><DenunciaIndividuale><CFLavoratore>" & lavoratore &
+               "</CFLavoratore></DenunciaIndividuale><DenunciaAziendale><DatiQuadraturaRetrContr><NumDenIndiv>1</NumDenIndiv><TotaleADebito>" & debito &
+               "</TotaleADebito><TotaleACredito>0</TotaleACredito></DatiQuadraturaRetrContr></DenunciaAziendale></PosContributiva></Azienda></DenunceMensili>"
+    End Function
+
     ' frmMain as Main's Application.Run shows it, past its Load (single-instance check, splash, update check),
     ' with the general selector loaded as its Load does; its reports beside the program (the test host's
     ' start folder is another).
@@ -213,9 +283,16 @@ Public Class ZalsanixTests
 
     ' frmPeriodi: March 2024 confirmed.
     Private Shared Function Marzo2024(ByVal d As Form) As Boolean
+        Return Periodo(d, "3", "2024", "", "")
+    End Function
+
+    ' frmPeriodi: the month and year (and the half-year) confirmed.
+    Private Shared Function Periodo(ByVal d As Form, ByVal mese As String, ByVal anno As String, ByVal semestre As String, ByVal annoSemestre As String) As Boolean
         If Not TypeOf d Is Zalsanix.frmPeriodi Then Return False
-        Campo(Of ComboBox)(d, "PMese").Text = "3"
-        Campo(Of ComboBox)(d, "PAnno").Text = "2024"
+        Campo(Of ComboBox)(d, "PMese").Text = mese
+        Campo(Of ComboBox)(d, "PAnno").Text = anno
+        Campo(Of ComboBox)(d, "SMese").Text = semestre
+        Campo(Of ComboBox)(d, "SAnno").Text = annoSemestre
         d.BeginInvoke(Sub() ChiamaForm(d, "Pulsantiera_TastoPremuto", 1))
         Return True
     End Function
