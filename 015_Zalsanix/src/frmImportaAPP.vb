@@ -44,7 +44,7 @@ Public Class frmImportaAPP
                     ConnectionString = GlobConnStringCOR
                 Case "APWTMP"
                     ConnectionString = GlobConnStringTMP
-                Case "APWCU"
+                Case "APWCUD"
                     ConnectionString = GlobConnStringCU
             End Select
 

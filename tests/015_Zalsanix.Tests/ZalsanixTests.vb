@@ -259,6 +259,41 @@ Public Class ZalsanixTests
                "</TotaleADebito><TotaleACredito>0</TotaleACredito></DatiQuadraturaRetrContr></DenunciaAziendale></PosContributiva></Azienda></DenunceMensili>"
     End Function
 
+    ' The import of artists from payroll, from the ribbon: the payee chosen in the selection (cnt_Selezione) of
+    ' the current archive becomes an artist card, born in the municipality of his name and province.
+    <Fact>
+    Public Sub ImportaArtisti_DalPercipienteScelto()
+        Dim cor As String = SqlStandIn.Shared.ConnectionString("APWCORRENTE")
+        Esegui(cor, "DELETE FROM Z_TestiDP_Per WHERE CodErogante = 901", "DELETE FROM Z_AnaDP WHERE CodErogante = 901",
+               "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Cogd, Nomd, Cofi, Cmna, Pvna) VALUES (901, 7, 'VERDI*', 'ANNA', 'VRDNNA85B41Z902X', 'BORGO PROVA', 'RM')",
+               "INSERT INTO Z_TestiDP_Per (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (901, 7, 126, 'F')",
+               "INSERT INTO Z_TestiDP_Per (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (901, 7, 266, '01/02/1985')")
+        Esegui(Cs, "DELETE FROM CO_Anagrafica WHERE Codice = 'Z902'",
+               "INSERT INTO CO_Anagrafica (Codice, Comune, Provincia, CAP) VALUES ('Z902', 'BORGO PROVA', 'RM', '00199')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(Sub()
+                                       Clic(f, "rb_AdL_AnaCantanti")
+                                       Clic(f, "rb_AC_Importa")
+                                   End Sub,
+                Function(d)
+                    If Not TypeOf d Is Zalsanix.frmImportaAPP Then Return False
+                    Dim selezione = Campo(Of FeniceUC.cnt_Selezione)(d, "CSelezione")
+                    If selezione.ElencoPerc = "00007" Then Return True
+                    selezione.ElencoErog = "901"
+                    selezione.ElencoPerc = "00007"
+                    ChiamaForm(d, "CSelezione_SceltaEffettuata")
+                    d.BeginInvoke(Sub() ChiamaForm(d, "Pulsantiera_TastoPremuto", 1))
+                    Return True
+                End Function)
+
+            Assert.Equal("Importazione avvenuta con successo!", aperti.Last())
+        End Using
+        Dim artista = Leggi(Cs, "SELECT Cogd, Nomd, Sesso, Cona, dNascita, Tipo_Acquisizione FROM Cantanti WHERE CoFi = 'VRDNNA85B41Z902X'")
+        Assert.Equal({"VERDI", "ANNA", "F", "Z902", "1985-02-01", "Importato"},
+                     {artista.Rows(0)("Cogd"), artista.Rows(0)("Nomd"), artista.Rows(0)("Sesso"), artista.Rows(0)("Cona"), CDate(artista.Rows(0)("dNascita")).ToString("yyyy-MM-dd"), artista.Rows(0)("Tipo_Acquisizione")})
+    End Sub
+
     ' frmMain as Main's Application.Run shows it, past its Load (single-instance check, splash, update check),
     ' with the general selector loaded as its Load does; its reports beside the program (the test host's
     ' start folder is another).
