@@ -294,6 +294,42 @@ Public Class ZalsanixTests
                      {artista.Rows(0)("Cogd"), artista.Rows(0)("Nomd"), artista.Rows(0)("Sesso"), artista.Rows(0)("Cona"), CDate(artista.Rows(0)("dNascita")).ToString("yyyy-MM-dd"), artista.Rows(0)("Tipo_Acquisizione")})
     End Sub
 
+    ' The album card from the ribbon: the album chosen in the selector, a sale entered by hand (frmStoricoBrani, for
+    ' a period that ends in a later month than it starts) is stored and the card's sales grid shows it with the total.
+    <Fact>
+    Public Sub SchedaAlbum_RilevazioneManuale()
+        Dim inserita As Boolean
+        Esegui(Cs, "INSERT INTO LabelCopy (CodLabelCopy, Titolo, Data) VALUES ('LC009', 'ALBUM PROVA', '2024-05-02')",
+               "INSERT INTO StoricoBrani (CodLabelCopy, DataInserimento, Quantita, PeriodoDal, PeriodoAl) VALUES ('LC009', '2024-05-12', 1500, '2024-05-02', '2024-05-02')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaLabelCopy")
+                    f.GetType().GetProperty("CSelettore", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f).SetCodLC("LC009")
+                    Application.DoEvents()
+                    Clic(f, "rb_ALC_Rilevazione_Manuale")
+                End Sub,
+                Function(d)
+                    If Not TypeOf d Is Zalsanix.frmStoricoBrani OrElse inserita Then Return False
+                    inserita = True
+                    Campo(Of TextBox)(d, "txtQuantita").Text = "250"
+                    Campo(Of C1.Win.C1Input.C1DateEdit)(d, "PeriodoDAL").Value = New Date(2024, 5, 1)
+                    Campo(Of C1.Win.C1Input.C1DateEdit)(d, "PeriodoAL").Value = New Date(2024, 6, 30)
+                    d.BeginInvoke(Sub() CType(d, Zalsanix.frmStoricoBrani).Pulsantiera_TastoPremuto(1))
+                    Return True
+                End Function)
+
+            Assert.StartsWith("AGGIUNTA RILEVAZIONE DI VENDITA LC009", aperti.Single())
+            Dim griglia = Campo(Of C1.Win.C1FlexGrid.C1FlexGrid)(f.ActiveMdiChild, "GridRilevazioni")
+            Assert.Equal({"Totale 1750"}, From r As Integer In Enumerable.Range(1, griglia.Rows.Count - 1)
+                                          Where Convert.ToString(griglia(r, 2)) = "Totale" Select "Totale " & griglia(r, 6))
+        End Using
+        Assert.Equal({"1500", "250 2024-05-01 2024-06-30"},
+                     From r As DataRow In Leggi(Cs, "SELECT Quantita, PeriodoDal, PeriodoAl FROM StoricoBrani WHERE CodLabelCopy = 'LC009' ORDER BY ID").Rows
+                     Select If(CInt(r(0)) = 1500, "1500", r(0) & " " & CDate(r(1)).ToString("yyyy-MM-dd") & " " & CDate(r(2)).ToString("yyyy-MM-dd")))
+    End Sub
+
     ' frmMain as Main's Application.Run shows it, past its Load (single-instance check, splash, update check),
     ' with the general selector loaded as its Load does; its reports beside the program (the test host's
     ' start folder is another).
