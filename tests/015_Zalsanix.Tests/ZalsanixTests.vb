@@ -294,6 +294,28 @@ Public Class ZalsanixTests
                      {artista.Rows(0)("Cogd"), artista.Rows(0)("Nomd"), artista.Rows(0)("Sesso"), artista.Rows(0)("Cona"), CDate(artista.Rows(0)("dNascita")).ToString("yyyy-MM-dd"), artista.Rows(0)("Tipo_Acquisizione")})
     End Sub
 
+    ' The track card from the ribbon: a new card with its recording date (a short-date box) saved.
+    <Fact>
+    Public Sub SchedaBrano_SalvaLaNuovaScheda()
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaBrani")
+                    Clic(f, "rb_AB_AggiungiScheda")
+                    Dim scheda As Form = f.ActiveMdiChild
+                    Campo(Of TextBox)(scheda, "txtISRC").Text = "ITABC2400010"
+                    Campo(Of TextBox)(scheda, "txtTitolo").Text = "NUOVO BRANO"
+                    Campo(Of C1.Win.C1Input.C1DateEdit)(scheda, "DataRegistrazione").Value = New Date(2024, 5, 2)
+                    Clic(f, "rb_AB_Salva")
+                End Sub)
+
+            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
+        End Using
+        Assert.Equal({"NUOVO BRANO 2024-05-02 Manuale"},
+                     From r As DataRow In Leggi(Cs, "SELECT Titolo, Data, Tipo_Acquisizione FROM Brani WHERE ISRC = 'ITABC2400010'").Rows
+                     Select r("Titolo") & " " & CDate(r("Data")).ToString("yyyy-MM-dd") & " " & r("Tipo_Acquisizione"))
+    End Sub
+
     ' The album card from the ribbon: the album chosen in the selector, a sale entered by hand (frmStoricoBrani, for
     ' a period that ends in a later month than it starts) is stored and the card's sales grid shows it with the total.
     <Fact>
