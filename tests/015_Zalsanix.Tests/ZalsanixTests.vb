@@ -228,7 +228,9 @@ Public Class ZalsanixTests
         Using f = Principale()
             Dim aperti = Chiudendo(Sub() Clic(f, "rb_C_Integra"),
                 Function(d)
-                    If TypeOf d Is Zalsanix.frmIntegraUniemens AndAlso Not scelti Then
+                    If TypeOf d Is Zalsanix.frmIntegraUniemens Then
+                        ' once chosen, it stays open while its message is (frmMain, this, the message)
+                        If scelti Then Return Application.OpenForms.Count > 2
                         scelti = True
                         Campo(Of TextBox)(d, "txtFilePrincipale").Text = primo
                         Campo(Of TextBox)(d, "txtFileSecondario").Text = secondario
@@ -238,10 +240,10 @@ Public Class ZalsanixTests
                         d.BeginInvoke(Sub() Campo(Of Button)(d, "btnIntegra").PerformClick())
                         Return True
                     End If
-                    ' the success message: No (the folder is not opened); the form stays until it is answered
+                    ' the success message: No (the folder is not opened)
                     Dim no As Button = d.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = DialogResult.No)
-                    If no IsNot Nothing Then no.PerformClick() : Return True
-                    Return TypeOf d Is Zalsanix.frmIntegraUniemens AndAlso Application.OpenForms.Count > 2 AndAlso Not d.Equals(Application.OpenForms(Application.OpenForms.Count - 1))
+                    If no IsNot Nothing Then no.PerformClick()
+                    Return no IsNot Nothing
                 End Function)
 
             Assert.Contains("L'integrazione ha avuto successo, vuoi aprire la cartella in cui è stato creato il file?", aperti)
@@ -357,6 +359,7 @@ Public Class ZalsanixTests
     ' start folder is another).
     Private Shared Function Principale() As Zalsanix.frmMain
         Dim f As New Zalsanix.frmMain()
+        ' (Mono keeps a form's Load handlers under the key Form.LoadEvent)
         Modulo("VarGlob").GetField("fMain").SetValue(Nothing, f)
         f.GetType().GetField("PercorsoReports", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, Path.Combine(CartellaProgramma(), "Reports"))
         Dim chiave As Object = GetType(Form).GetField("LoadEvent", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
