@@ -5,7 +5,8 @@
 // its list (DataTable, DataView, BindingSource, List/BindingList) into rows; edits are written back to the
 // bound item; the list's changes reload the rows.
 // ColumnInfo: "Count,Fixed,...,Columns:" then tab-separated "i{Name:"x";Caption:"y";Width:n;Visible:False;
-// AllowEditing:False;Format:"f";DataType:System.Decimal;TextAlign:RightCenter;}" entries (any may be absent).
+// AllowEditing:False;Format:"f";DataType:System.Decimal;TextAlign:RightCenter;}" entries (any may be absent); a
+// bound grid places the fields it names in that order, the others after them.
 // StyleInfo is kept as given. FilterDefinition reads and writes "<ColumnFilters><ColumnFilter ColumnIndex=..
 // ColumnName=..><ConditionFilter AndConditions=..><Condition Operator=.. Parameter=.. />..".
 using System;
