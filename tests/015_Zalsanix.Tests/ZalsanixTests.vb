@@ -1,4 +1,5 @@
 Imports System.IO
+Imports TestSupport
 Imports System.Reflection
 Imports Xunit
 
@@ -39,9 +40,11 @@ Public Class ZalsanixTests
             "INSERT INTO StoricoBrani (CodLabelCopy, DataInserimento, Quantita, PeriodoDal, PeriodoAl) VALUES ('LC001', '2024-03-12', 1500, '2024-03-10', '2024-03-10')",
             "INSERT INTO OutputConsolidato (ISRC, CodiceFascia, ImponibileConvenzionale, ContributoSalaIncisione, Fascia, Periodo) VALUES ('ITABC2400001', 1, 100, 30, 1, '00/02/2024')")
 
-        Dim aperti = Chiudendo(Sub() Chiama("mdlUtility", "GeneraOutputMensile", "15/03/2024", False))
+        Using f = Principale()
+            Dim aperti = Chiudendo(Sub() Clic(f, "rb_C_Mensile"), AddressOf Marzo2024)
 
-        Assert.Empty(aperti)
+            Assert.StartsWith("SCELTA PERIODI", aperti(0))
+        End Using
 
         Dim dt = Leggi(Cs, "SELECT ISRC, CodiceFascia, ImponibileConvenzionale, ContributoSalaIncisione, Fascia, Periodo, PiCf, CoFi FROM Output")
         Assert.Equal(1, dt.Rows.Count)
@@ -79,8 +82,8 @@ Public Class ZalsanixTests
             "INSERT INTO Output (ISRC, CodiceFascia, ImponibileConvenzionale, ContributoSalaIncisione, Fascia, Periodo, CoFi) VALUES ('ITABC2400001', 2, 150, 45, 2, '00/03/2024', 'RSSMRA80A01H501U')",
             "INSERT INTO Output (ISRC, CodiceFascia, ImponibileConvenzionale, ContributoSalaIncisione, Fascia, Periodo, CoFi) VALUES ('ITABC2400003', 1, 100, 30, 1, '00/03/2024', 'BNCNNA85B41H501X')")
 
-        Using f As New Zalsanix.frmMain()
-            Dim aperti = Chiudendo(Sub() ChiamaForm(f, "rb_C_Consolida_Click", f, EventArgs.Empty))
+        Using f = Principale()
+            Dim aperti = Chiudendo(Sub() Clic(f, "rb_C_Consolida"))
 
             Assert.Equal({"Attenzione, si è certi di voler consolidare i dati?", "Consolidamento effettuato con successo"}, aperti)
         End Using
@@ -90,48 +93,305 @@ Public Class ZalsanixTests
                      Select r("ISRC") & " " & CDbl(r("ContributoSalaIncisione")))
     End Sub
 
-    ' The artists' card (in its own window here): a new card filled and saved, then a track linked to it (what
-    ' frmAggiungi hands back).
+    ' The artists' card from the ribbon: a new card filled and saved, then a track linked to it as frmMain does
+    ' when the link dialog hands back the chosen track (VarGlob.daAggiungere, event e_aggiungiBrano).
     <Fact>
     Public Sub SchedaArtista_SalvaLaNuovaSchedaEColleghaIlBrano()
         Esegui(Cs, "DELETE FROM CO_Anagrafica WHERE Codice = 'Z902'",
                "INSERT INTO CO_Anagrafica (Codice, Comune, Provincia, CAP) VALUES ('Z902', 'BORGO PROVA', 'RM', '00199')")
         Esegui(Cs, "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400009', '2024-05-02', 'BRANO PROVA')")
 
-        Dim salvata As Boolean
-        Using f As New Zalsanix.frmMain()
+        Using f = Principale()
             Dim aperti = Chiudendo(
                 Sub()
-                    Apri(f)
-                    Dim scheda As New Zalsanix.frmAnaCantanti
-                    Modulo("VarGlob").GetField("fCantanti").SetValue(Nothing, scheda)
-                    scheda.Show()
-                    scheda.AggiungiScheda()
+                    Clic(f, "rb_AdL_AnaCantanti")
+                    Clic(f, "rb_AC_AggiungiScheda")
+                    Dim scheda As Form = f.ActiveMdiChild
                     Campo(Of TextBox)(scheda, "txtCodiceFiscale").Text = "RSSMRA80A01H501U"
                     Campo(Of TextBox)(scheda, "txtCognome").Text = "ROSSI"
                     Campo(Of TextBox)(scheda, "txtNome").Text = "MARIO"
                     Campo(Of TextBox)(scheda, "txtSesso").Text = "M"
                     Campo(Of C1.Win.C1Input.C1DateEdit)(scheda, "txtData").Value = New Date(1980, 1, 1)
                     Campo(Of FeniceUC.ucListaComuni)(scheda, "UcComuneNasc").ImpostaComune("Z902")
-                    salvata = scheda.Salva()
-                    scheda.AggiungiBrano("ITABC2400009")
-                    scheda.Close()
+                    Clic(f, "rb_AC_Salva")
+                    Modulo("VarGlob").GetField("daAggiungere").SetValue(Nothing, New List(Of String) From {"ITABC2400009"})
+                    ChiamaForm(f, "aggiungiBrano")
                 End Sub)
 
             Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
         End Using
-        Assert.True(salvata)
         Dim artista = Leggi(Cs, "SELECT Cogd, Nomd, Sesso, Cona, dNascita FROM Cantanti WHERE CoFi = 'RSSMRA80A01H501U'")
         Assert.Equal({"ROSSI", "MARIO", "M", "Z902", "1980-01-01"},
                      {artista.Rows(0)("Cogd"), artista.Rows(0)("Nomd"), artista.Rows(0)("Sesso"), artista.Rows(0)("Cona"), CDate(artista.Rows(0)("dNascita")).ToString("yyyy-MM-dd")})
         Assert.Equal(1, Leggi(Cs, "SELECT * FROM BraniCantanti WHERE CoFi = 'RSSMRA80A01H501U' AND ISRC = 'ITABC2400009'").Rows.Count)
     End Sub
 
-    ' frmMain as the cards use it (VarGlob.fMain), with the general selector loaded as its Load does.
-    Private Shared Sub Apri(ByVal f As Zalsanix.frmMain)
-        Modulo("VarGlob").GetField("fMain").SetValue(Nothing, f)
-        f.GetType().GetProperty("CSelettore", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f).Init()
+    ' A report from the ribbon: the list of artists opens in the report viewer, fed by the program's SELECT.
+    <Fact>
+    Public Sub ReportElencoArtisti_MostraGliArtisti()
+        Esegui(Cs, "DELETE FROM CO_Anagrafica WHERE Codice = 'Z902'",
+               "INSERT INTO CO_Anagrafica (Codice, Comune, Provincia, CAP) VALUES ('Z902', 'BORGO PROVA', 'RM', '00199')",
+               "INSERT INTO Cantanti (CoFi, Cogd, Nomd, Cona, Sesso, dNascita) VALUES ('RSSMRA80A01H501U', 'ROSSI', 'MARIO', 'Z902', 'M', '1980-01-01')")
+
+        Using f = Principale()
+            Assert.Empty(Chiudendo(Sub() Clic(f, "rb_AdL_SoloArtisti")))
+
+            Dim rep = CType(Campo(Of C1.Win.FlexViewer.C1FlexViewer)(f.ActiveMdiChild, "C1FlexViewer1").DocumentSource, C1.Win.FlexReport.C1FlexReport)
+            Assert.Equal("ElencoArtisti", rep.ReportName)
+            Assert.Equal({"ROSSI MARIO"}, From r As DataRow In Leggi(Cs, rep.DataSource.RecordSource).Rows Select CStr(r("CognomeNome")))
+        End Using
     End Sub
+
+    ' The event log from the ribbon: the events registered, with their names; the detail of one.
+    <Fact>
+    Public Sub LogEventi_MostraGliEventiEIlDettaglio()
+        Esegui(Cs, "DELETE FROM E_RegistroEventi")
+        Chiama("mdlEventi", "RegistraEvento", 2201, "", "RSSMRA80A01H501U", "", "Scheda eliminata", "", False)
+
+        Using f = Principale()
+            Assert.Empty(Chiudendo(Sub() Clic(f, "rb_AdL_LogEventi")))
+
+            Dim griglia = Campo(Of C1.Win.C1FlexGrid.C1FlexGrid)(f.ActiveMdiChild, "GridLog")
+            Assert.Equal(2, griglia.Rows.Count)
+            Assert.Equal("Artista: scheda rimossa", griglia(1, "Evento"))
+            Using dettaglio As New Zalsanix.frmLogDettaglio(CInt(griglia(1, 11)))
+                Assert.Equal({"2201", "RSSMRA80A01H501U"}, {Campo(Of TextBox)(dettaglio, "txtIDevento").Text, Campo(Of TextBox)(dettaglio, "txtCF").Text})
+            End Using
+        End Using
+    End Sub
+
+    ' The import of album and tracks from the ribbon starts 020 (the setting's path) with FUNZ=26, the user and
+    ' the server.
+    <Fact>
+    Public Sub ImportaAlbumEBrani_AvviaIServiziConFunz26()
+        Dim cartella As String = NuovaCartella()
+        Dim servizi As String = Path.Combine(cartella, "servizi.sh")
+        IO.File.WriteAllText(servizi, "#!/bin/sh" & vbLf & "echo ""$@"" > """ & cartella & "/argomenti""" & vbLf)
+        Process.Start("chmod", "+x """ & servizi & """").WaitForExit()
+        Dim campo As FieldInfo = Modulo("VarGlob").GetField("APPServiziCoreDesktop")
+        Dim prima As Object = campo.GetValue(Nothing)
+        campo.SetValue(Nothing, servizi)
+        Try
+            Using f = Principale()
+                Assert.Empty(Chiudendo(Sub()
+                                           Clic(f, "rb_AdL_AnaBrani")
+                                           Clic(f, "rb_AB_ImportaBraniLC")
+                                       End Sub))
+            End Using
+            Dim argomenti As String = Path.Combine(cartella, "argomenti")
+            For i As Integer = 1 To 50
+                If IO.File.Exists(argomenti) AndAlso IO.File.ReadAllText(argomenti).Length > 0 Then Exit For
+                Threading.Thread.Sleep(100)
+            Next
+            Assert.StartsWith("FUNZ=26 IDU=1 SRV=" & SqlStandIn.Shared.Server & " DBGEN=APWGEN DBLAV=APWZalsaNix", IO.File.ReadAllText(argomenti))
+        Finally
+            campo.SetValue(Nothing, prima)
+        End Try
+    End Sub
+
+    ' The periodic output from the ribbon (first half of 2024, written as June 2024): a track that reached bracket 2
+    ' within its 24 months, consolidated at bracket 1, gets the increase, marked periodic.
+    <Fact>
+    Public Sub ElaborazionePeriodica_ScriveLIncrementoDelSemestre()
+        Esegui(Cs,
+            "INSERT INTO ParametriRetribuzione (Fascia, Data, VenditeDa, VenditeA, CompensoPerBrano, ContribuzioneSociale) VALUES (1, '2023-01-01', 0, 999, 100, 30)",
+            "INSERT INTO ParametriRetribuzione (Fascia, Data, VenditeDa, VenditeA, CompensoPerBrano, ContribuzioneSociale) VALUES (2, '2023-01-01', 1000, 4999, 250, 75)",
+            "INSERT INTO Eroganti (PiCf, CodiceAzienda, RagioneSociale) VALUES ('01234567890', 'ITABC', 'DISCHI PROVA SRL')",
+            "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2300001', '2023-09-10', 'PRIMO')",
+            "INSERT INTO BraniCantanti (ISRC, CoFi) VALUES ('ITABC2300001', 'RSSMRA80A01H501U')",
+            "INSERT INTO LabelCopy (CodLabelCopy, Titolo, Data) VALUES ('LC001', 'ALBUM', '2023-09-10')",
+            "INSERT INTO LabelCopyBrani (CodLabelCopy, ISRC) VALUES ('LC001', 'ITABC2300001')",
+            "INSERT INTO StoricoBrani (CodLabelCopy, DataInserimento, Quantita, PeriodoDal, PeriodoAl) VALUES ('LC001', '2023-09-12', 600, '2023-09-10', '2023-09-10')",
+            "INSERT INTO StoricoBrani (CodLabelCopy, DataInserimento, Quantita, PeriodoDal, PeriodoAl) VALUES ('LC001', '2024-04-02', 900, '2024-03-01', '2024-03-31')",
+            "INSERT INTO OutputConsolidato (ISRC, CodiceFascia, ImponibileConvenzionale, ContributoSalaIncisione, Fascia, Periodo) VALUES ('ITABC2300001', 1, 100, 30, 1, '00/09/2023')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(Sub() Clic(f, "rb_C_Periodica"), Function(d) Periodo(d, "6", "2024", "1", "2024"))
+
+            Assert.StartsWith("SCELTA PERIODI", aperti(0))
+        End Using
+        Dim dt = Leggi(Cs, "SELECT ISRC, Fascia, ImponibileConvenzionale, ContributoSalaIncisione, Periodo, Periodico FROM Output")
+        Assert.Equal({"ITABC2300001 2 150 45 00/06/2024 True"},
+                     From r As DataRow In dt.Rows Select String.Join(" ", r("ISRC"), r("Fascia"), CDbl(r("ImponibileConvenzionale")), CDbl(r("ContributoSalaIncisione")), r("Periodo"), CBool(r("Periodico"))))
+    End Sub
+
+    ' Integra UniEMENS from the ribbon: the two files chosen (as its file buttons leave them) are merged by 021 into
+    ' the named file.
+    <Fact>
+    Public Sub IntegraUniemens_UnisceIDueFile()
+        Dim cartella As String = NuovaCartella()
+        Dim primo As String = Path.Combine(cartella, "principale.xml"), secondario As String = Path.Combine(cartella, "secondario.xml")
+        IO.File.WriteAllText(primo, Uniemens("AAA", 1500))
+        IO.File.WriteAllText(secondario, Uniemens("BBB", 250))
+        Dim scelti As Boolean
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(Sub() Clic(f, "rb_C_Integra"),
+                Function(d)
+                    If TypeOf d Is Zalsanix.frmIntegraUniemens Then
+                        ' once chosen, it stays open while its message is (frmMain, this, the message)
+                        If scelti Then Return Application.OpenForms.Count > 2
+                        scelti = True
+                        Campo(Of TextBox)(d, "txtFilePrincipale").Text = primo
+                        Campo(Of TextBox)(d, "txtFileSecondario").Text = secondario
+                        Campo(Of TextBox)(d, "txtDestinazione").Text = cartella
+                        Campo(Of TextBox)(d, "txtNomeFile").Text = "unito.xml"
+                        Campo(Of Button)(d, "btnIntegra").Enabled = True
+                        d.BeginInvoke(Sub() Campo(Of Button)(d, "btnIntegra").PerformClick())
+                        Return True
+                    End If
+                    ' the success message: No (the folder is not opened)
+                    Dim no As Button = d.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = DialogResult.No)
+                    If no IsNot Nothing Then no.PerformClick()
+                    Return no IsNot Nothing
+                End Function)
+
+            Assert.Contains("L'integrazione ha avuto successo, vuoi aprire la cartella in cui è stato creato il file?", aperti)
+        End Using
+        Dim unito As New Xml.XmlDocument()
+        unito.Load(Path.Combine(cartella, "unito.xml"))
+        Assert.Equal({"AAA", "BBB"}, From n As Xml.XmlNode In unito.SelectNodes("//DenunciaIndividuale/CFLavoratore") Select n.InnerText)
+    End Sub
+
+    ' A UniEMENS file of one employer with one worker's return.
+    Private Shared Function Uniemens(ByVal lavoratore As String, ByVal debito As Integer) As String
+        Return "<DenunceMensili><DatiMittente><CFMittente>MTT01</CFMittente></DatiMittente><Azienda><AnnoMeseDenuncia>2024-01</AnnoMeseDenuncia>" &
+               "<CFAzienda>11111111111</CFAzienda><PosContributiva><Matricola>M1</Matricola><DenunciaIndividuale><CFLavoratore>" & lavoratore &
+               "</CFLavoratore></DenunciaIndividuale><DenunciaAziendale><DatiQuadraturaRetrContr><NumDenIndiv>1</NumDenIndiv><TotaleADebito>" & debito &
+               "</TotaleADebito><TotaleACredito>0</TotaleACredito></DatiQuadraturaRetrContr></DenunciaAziendale></PosContributiva></Azienda></DenunceMensili>"
+    End Function
+
+    ' The import of artists from payroll, from the ribbon: the payee chosen in the selection (cnt_Selezione) of
+    ' the current archive becomes an artist card, born in the municipality of his name and province.
+    <Fact>
+    Public Sub ImportaArtisti_DalPercipienteScelto()
+        Dim cor As String = SqlStandIn.Shared.ConnectionString("APWCORRENTE")
+        Esegui(cor, "DELETE FROM Z_TestiDP_Per WHERE CodErogante = 901", "DELETE FROM Z_AnaDP WHERE CodErogante = 901",
+               "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Cogd, Nomd, Cofi, Cmna, Pvna) VALUES (901, 7, 'VERDI*', 'ANNA', 'VRDNNA85B41Z902X', 'BORGO PROVA', 'RM')",
+               "INSERT INTO Z_TestiDP_Per (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (901, 7, 126, 'F')",
+               "INSERT INTO Z_TestiDP_Per (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (901, 7, 266, '01/02/1985')")
+        Esegui(Cs, "DELETE FROM CO_Anagrafica WHERE Codice = 'Z902'",
+               "INSERT INTO CO_Anagrafica (Codice, Comune, Provincia, CAP) VALUES ('Z902', 'BORGO PROVA', 'RM', '00199')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(Sub()
+                                       Clic(f, "rb_AdL_AnaCantanti")
+                                       Clic(f, "rb_AC_Importa")
+                                   End Sub,
+                Function(d)
+                    If Not TypeOf d Is Zalsanix.frmImportaAPP Then Return False
+                    Dim selezione = Campo(Of FeniceUC.cnt_Selezione)(d, "CSelezione")
+                    If selezione.ElencoPerc = "00007" Then Return True
+                    selezione.ElencoErog = "901"
+                    selezione.ElencoPerc = "00007"
+                    ChiamaForm(d, "CSelezione_SceltaEffettuata")
+                    d.BeginInvoke(Sub() ChiamaForm(d, "Pulsantiera_TastoPremuto", 1))
+                    Return True
+                End Function)
+
+            Assert.Equal("Importazione avvenuta con successo!", aperti.Last())
+        End Using
+        Dim artista = Leggi(Cs, "SELECT Cogd, Nomd, Sesso, Cona, dNascita, Tipo_Acquisizione FROM Cantanti WHERE CoFi = 'VRDNNA85B41Z902X'")
+        Assert.Equal({"VERDI", "ANNA", "F", "Z902", "1985-02-01", "Importato"},
+                     {artista.Rows(0)("Cogd"), artista.Rows(0)("Nomd"), artista.Rows(0)("Sesso"), artista.Rows(0)("Cona"), CDate(artista.Rows(0)("dNascita")).ToString("yyyy-MM-dd"), artista.Rows(0)("Tipo_Acquisizione")})
+    End Sub
+
+    ' The track card from the ribbon: a new card with its recording date (a short-date box) saved.
+    <Fact>
+    Public Sub SchedaBrano_SalvaLaNuovaScheda()
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaBrani")
+                    Clic(f, "rb_AB_AggiungiScheda")
+                    Dim scheda As Form = f.ActiveMdiChild
+                    Campo(Of TextBox)(scheda, "txtISRC").Text = "ITABC2400010"
+                    Campo(Of TextBox)(scheda, "txtTitolo").Text = "NUOVO BRANO"
+                    Campo(Of C1.Win.C1Input.C1DateEdit)(scheda, "DataRegistrazione").Value = New Date(2024, 5, 2)
+                    Clic(f, "rb_AB_Salva")
+                End Sub)
+
+            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
+        End Using
+        Assert.Equal({"NUOVO BRANO 2024-05-02 Manuale"},
+                     From r As DataRow In Leggi(Cs, "SELECT Titolo, Data, Tipo_Acquisizione FROM Brani WHERE ISRC = 'ITABC2400010'").Rows
+                     Select r("Titolo") & " " & CDate(r("Data")).ToString("yyyy-MM-dd") & " " & r("Tipo_Acquisizione"))
+    End Sub
+
+    ' The album card from the ribbon: the album chosen in the selector, a sale entered by hand (frmStoricoBrani, for
+    ' a period that ends in a later month than it starts) is stored and the card's sales grid shows it with the total.
+    <Fact>
+    Public Sub SchedaAlbum_RilevazioneManuale()
+        Dim inserita As Boolean
+        Esegui(Cs, "INSERT INTO LabelCopy (CodLabelCopy, Titolo, Data) VALUES ('LC009', 'ALBUM PROVA', '2024-05-02')",
+               "INSERT INTO StoricoBrani (CodLabelCopy, DataInserimento, Quantita, PeriodoDal, PeriodoAl) VALUES ('LC009', '2024-05-12', 1500, '2024-05-02', '2024-05-02')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaLabelCopy")
+                    f.GetType().GetProperty("CSelettore", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f).SetCodLC("LC009")
+                    Application.DoEvents()
+                    Clic(f, "rb_ALC_Rilevazione_Manuale")
+                End Sub,
+                Function(d)
+                    If Not TypeOf d Is Zalsanix.frmStoricoBrani OrElse inserita Then Return False
+                    inserita = True
+                    Campo(Of TextBox)(d, "txtQuantita").Text = "250"
+                    Campo(Of C1.Win.C1Input.C1DateEdit)(d, "PeriodoDAL").Value = New Date(2024, 5, 1)
+                    Campo(Of C1.Win.C1Input.C1DateEdit)(d, "PeriodoAL").Value = New Date(2024, 6, 30)
+                    d.BeginInvoke(Sub() CType(d, Zalsanix.frmStoricoBrani).Pulsantiera_TastoPremuto(1))
+                    Return True
+                End Function)
+
+            Assert.StartsWith("AGGIUNTA RILEVAZIONE DI VENDITA LC009", aperti.Single())
+            Dim griglia = Campo(Of C1.Win.C1FlexGrid.C1FlexGrid)(f.ActiveMdiChild, "GridRilevazioni")
+            Assert.Equal({"Totale 1750"}, From r As Integer In Enumerable.Range(1, griglia.Rows.Count - 1)
+                                          Where Convert.ToString(griglia(r, 2)) = "Totale" Select "Totale " & griglia(r, 6))
+        End Using
+        Assert.Equal({"1500", "250 2024-05-01 2024-06-30"},
+                     From r As DataRow In Leggi(Cs, "SELECT Quantita, PeriodoDal, PeriodoAl FROM StoricoBrani WHERE CodLabelCopy = 'LC009' ORDER BY ID").Rows
+                     Select If(CInt(r(0)) = 1500, "1500", r(0) & " " & CDate(r(1)).ToString("yyyy-MM-dd") & " " & CDate(r(2)).ToString("yyyy-MM-dd")))
+    End Sub
+
+    ' frmMain as Main's Application.Run shows it, past its Load (single-instance check, splash, update check),
+    ' with the general selector loaded as its Load does; its reports beside the program (the test host's
+    ' start folder is another).
+    Private Shared Function Principale() As Zalsanix.frmMain
+        Dim f As New Zalsanix.frmMain()
+        ' (Mono keeps a form's Load handlers under the key Form.LoadEvent)
+        Modulo("VarGlob").GetField("fMain").SetValue(Nothing, f)
+        f.GetType().GetField("PercorsoReports", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(f, Path.Combine(CartellaProgramma(), "Reports"))
+        Dim chiave As Object = GetType(Form).GetField("LoadEvent", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        Dim eventi = CType(GetType(System.ComponentModel.Component).GetProperty("Events", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), System.ComponentModel.EventHandlerList)
+        eventi.RemoveHandler(chiave, eventi(chiave))
+        f.Show()
+        f.GetType().GetProperty("CSelettore", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f).Init()
+        Application.DoEvents()
+        Return f
+    End Function
+
+    ' A click on a button of frmMain's ribbon.
+    Private Shared Sub Clic(ByVal f As Zalsanix.frmMain, ByVal pulsante As String)
+        CType(f.GetType().GetProperty(pulsante, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), C1.Win.MellaRa.RibbonButton).PerformClick()
+        Application.DoEvents()
+    End Sub
+
+    ' frmPeriodi: March 2024 confirmed.
+    Private Shared Function Marzo2024(ByVal d As Form) As Boolean
+        Return Periodo(d, "3", "2024", "", "")
+    End Function
+
+    ' frmPeriodi: the month and year (and the half-year) confirmed.
+    Private Shared Function Periodo(ByVal d As Form, ByVal mese As String, ByVal anno As String, ByVal semestre As String, ByVal annoSemestre As String) As Boolean
+        If Not TypeOf d Is Zalsanix.frmPeriodi Then Return False
+        Campo(Of ComboBox)(d, "PMese").Text = mese
+        Campo(Of ComboBox)(d, "PAnno").Text = anno
+        Campo(Of ComboBox)(d, "SMese").Text = semestre
+        Campo(Of ComboBox)(d, "SAnno").Text = annoSemestre
+        d.BeginInvoke(Sub() ChiamaForm(d, "Pulsantiera_TastoPremuto", 1))
+        Return True
+    End Function
 
     ' A control of a form by name.
     Private Shared Function Campo(Of T As Control)(ByVal f As Control, ByVal nome As String) As T
@@ -145,9 +405,9 @@ Public Class ZalsanixTests
     End Function
 
     ' Runs the action answering its dialogs; returns their texts.
-    Private Function Chiudendo(ByVal azione As Action) As List(Of String)
+    Private Shared Function Chiudendo(ByVal azione As Action, Optional ByVal risposta As Func(Of Form, Boolean) = Nothing) As List(Of String)
         Dim testi As New List(Of String)
-        Dialoghi.Avvia(Sub(t) testi.Add(t))
+        Dialoghi.Avvia(Sub(t) testi.Add(t), risposta)
         Try
             azione()
         Finally

@@ -5,7 +5,8 @@
 // its list (DataTable, DataView, BindingSource, List/BindingList) into rows; edits are written back to the
 // bound item; the list's changes reload the rows.
 // ColumnInfo: "Count,Fixed,...,Columns:" then tab-separated "i{Name:"x";Caption:"y";Width:n;Visible:False;
-// AllowEditing:False;Format:"f";DataType:System.Decimal;TextAlign:RightCenter;}" entries (any may be absent).
+// AllowEditing:False;Format:"f";DataType:System.Decimal;TextAlign:RightCenter;}" entries (any may be absent); a
+// bound grid places the fields it names in that order, the others after them.
 // StyleInfo is kept as given. FilterDefinition reads and writes "<ColumnFilters><ColumnFilter ColumnIndex=..
 // ColumnName=..><ConditionFilter AndConditions=..><Condition Operator=.. Parameter=.. />..".
 using System;
@@ -632,7 +633,9 @@ namespace C1.Win.FlexGrid
                 view.Columns.Clear();
                 RebuildColumnList();
                 if (boundProps == null) return;
-                foreach (PropertyDescriptor pd in boundProps)
+                // the fields that ColumnInfo places come in its order, the others after them as the list gives them
+                var placed = ParseColumnInfoByIndex(columnInfo).OrderBy(kv => kv.Key).Select(kv => kv.Value.TryGetValue("Name", out var n) ? n : null).Where(n => n != null).ToList();
+                foreach (PropertyDescriptor pd in boundProps.Cast<PropertyDescriptor>().OrderBy(p => { int i = placed.FindIndex(n => string.Equals(n, p.Name, StringComparison.OrdinalIgnoreCase)); return i < 0 ? int.MaxValue : i; }))
                 {
                     if (pd.PropertyType != typeof(string) && typeof(IList).IsAssignableFrom(pd.PropertyType)) continue;
                     if (!pd.IsBrowsable) continue;
@@ -1057,6 +1060,7 @@ namespace C1.Win.FlexGrid
         public void Subtotal(AggregateEnum function, int level, int groupFrom, int groupTo, int totalOn, string caption)
         {
             if (function == AggregateEnum.Clear) { Subtotal(function); return; }
+            if (view.Columns.Count == 0) return; // no columns yet (a bound grid before its binding is set): nothing to total
             var data = Enumerable.Range(fixedRows, RowCount - fixedRows).Where(r => !GetRow(r).isNode).ToList();
             var groups = new List<List<int>>();
             foreach (var r in data)
