@@ -52,7 +52,8 @@ Partial Public Class frmMalattia
                 m_SemaforoAzienda = E_Semaforo.Rosso
                 If CHRicalcola.Checked = True Or m_Ricalcola = True Then
 
-                    For Riga As Integer = cCostantiLocali.PrimaRigaSezAzienda To cCostantiLocali.UltimaRigaSezAzienda
+                    ' The section's date pairs run from PrimoDTSezAzienda to UltimoDTSezAzienda (7 rows).
+                    For Riga As Integer = cCostantiLocali.PrimaRigaSezAzienda To (cCostantiLocali.UltimoDTSezAzienda - cCostantiLocali.PrimoDTSezAzienda + 1) \ 2
 
                         ' Riga 1 clears fields PrimoDTSezAzienda and PrimoDTSezAzienda + 1.
                         SetProp(ListaDati(0), "Dt" + Format(cCostantiLocali.PrimoDTSezAzienda - 1 + (Riga * 2) - 1, "00"), String.Empty)

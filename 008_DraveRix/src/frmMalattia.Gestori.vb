@@ -32,6 +32,8 @@ Partial Public Class frmMalattia
         Try
             If m_DatiCaricati AndAlso Focused Then
                 Dim Pratica As ZTabMalattium = ListaDati(0)
+                ' The binding writes the choice back only when the combo is left.
+                Pratica.TipoEvento = CShort(CBTipoEvento.Valore)
                 Dim PraticaPrec As ZTabMalattium = Nothing
                 Try
                     PraticaPrec = cTD.CaricaMalattiaPrec(Parametri.CodErogante, Pratica.CodDipendente, Pratica.Cfis, Parametri.ConnStringLav)

@@ -294,25 +294,33 @@ CREATE TABLE Z_AnaFami (
     [MesiDetraz2] int NULL
 )
 GO
--- Sickness: the certificates by day (vw_TabMalattiaGiornaliera) and the monthly allowance (ND32).
+-- Sickness: the cases (Z_TabMalattia, as 008's frmMalattia writes them: Mese/Anno as text, key CodErogante + IDPratica;
+-- 950_colonne_modelli.sql adds the other columns) with the monthly allowance ND32, and the days of each case chain
+-- (vw_TabMalattiaGiornaliera: the rows of Z_TabMalattiaGiornaliera with the PUC TX10, protocol TX11, start DT01, days
+-- TN01, previous case TN28 and lost pay ND61 of their case; the chain starts at IDPraticaIniziale; Anno/Mese of the day).
 CREATE TABLE Z_TabMalattia (
     [CodErogante] int NOT NULL,
-    [CodDipendente] int NOT NULL,
-    [Anno] int NULL,
-    [Mese] int NULL,
-    [IDPratica] int NULL,
-    [Data] datetime NULL,
-    [TipoCoperturaGiorno] int NULL,
-    [PUC] nvarchar(50) NULL,
-    [Protocollo] nvarchar(50) NULL,
-    [DataInizio] nvarchar(10) NULL,
-    [RetribuzionePersa] float NULL,
-    [ND32] float NULL
+    [IDPratica] int NOT NULL,
+    [CodDipendente] int NULL,
+    [Anno] nvarchar(4) NULL,
+    [Mese] nvarchar(2) NULL,
+    [ND32] float NULL,
+    PRIMARY KEY (CodErogante, IDPratica)
 )
 GO
 CREATE VIEW vw_TabMalattiaGiornaliera AS
-    SELECT CodErogante, CodDipendente, Anno, Mese, IDPratica, Data, TipoCoperturaGiorno, PUC, Protocollo, DataInizio, RetribuzionePersa
-    FROM Z_TabMalattia
+    SELECT g.CodErogante, g.CodDipendente, g.Data, g.IDPratica, m.TN28 AS IDPraticaPrec, m.TX10 AS PUC, m.TN01 AS GiorniEvento,
+        ISNULL(g.IDPraticaIniziale, g.IDPratica) AS IDPraticaOrigine, o.DT01 AS DataInizioOrigine,
+        (SELECT COUNT(*) FROM Z_TabMalattiaGiornaliera c WHERE c.CodErogante = g.CodErogante
+            AND ISNULL(c.IDPraticaIniziale, c.IDPratica) = ISNULL(g.IDPraticaIniziale, g.IDPratica)) AS NGiorniMalattia,
+        (SELECT COUNT(*) FROM Z_TabMalattiaGiornaliera c WHERE c.CodErogante = g.CodErogante
+            AND ISNULL(c.IDPraticaIniziale, c.IDPratica) = ISNULL(g.IDPraticaIniziale, g.IDPratica) AND c.Data <= g.Data) AS NGiorno,
+        ISNULL(g.TipoCoperturaGiorno, 0) AS TipoCoperturaGiornoCalc, ISNULL(g.TipoCoperturaGiorno, 0) AS TipoCoperturaGiorno,
+        m.ND61 AS RetribuzionePersa, m.TX11 AS Protocollo, m.DT01 AS DataInizio,
+        CAST(YEAR(g.Data) AS nvarchar(4)) AS Anno, RIGHT('0' + CAST(MONTH(g.Data) AS nvarchar(2)), 2) AS Mese
+    FROM Z_TabMalattiaGiornaliera g
+    JOIN Z_TabMalattia m ON m.CodErogante = g.CodErogante AND m.IDPratica = g.IDPratica
+    LEFT JOIN Z_TabMalattia o ON o.CodErogante = g.CodErogante AND o.IDPratica = ISNULL(g.IDPraticaIniziale, g.IDPratica)
 GO
 -- Who sent each month's UniEMENS of an employer, and when.
 CREATE TABLE G_MemoEMENS (

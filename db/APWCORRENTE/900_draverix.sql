@@ -54,3 +54,28 @@ ALTER TABLE Z_AnaDP ADD [O17] bit NULL
 GO
 ALTER TABLE Z_AnaDP ADD [O18] bit NULL
 GO
+-- The days of a sickness case (frmMalattia's save): one row per day from @DataDal to @DataAl (dd/MM/yyyy) in
+-- Z_TabMalattiaGiornaliera, linked to the first case of the chain (@IDPraticaOrig, the case itself when 0); days
+-- already there keep their coverage type, days out of the range go.
+CREATE PROCEDURE IN_MalattiaGiornaliera @CodErogante int, @CodDipendente int, @DataDal nvarchar(10), @DataAl nvarchar(10),
+    @IDPratica int, @InserisciPratica int, @IDPraticaOrig int
+AS
+BEGIN
+    DECLARE @Giorno date
+    DECLARE @Fine date
+    SET @Giorno = CONVERT(date, @DataDal, 103)
+    SET @Fine = CONVERT(date, @DataAl, 103)
+    IF ISNULL(@IDPraticaOrig, 0) = 0 SET @IDPraticaOrig = @IDPratica
+    DELETE FROM Z_TabMalattiaGiornaliera WHERE CodErogante = @CodErogante AND IDPratica = @IDPratica
+        AND (Data < @Giorno OR Data > @Fine)
+    UPDATE Z_TabMalattiaGiornaliera SET IDPraticaIniziale = @IDPraticaOrig WHERE CodErogante = @CodErogante AND IDPratica = @IDPratica
+    IF @InserisciPratica = 1
+        WHILE @Giorno <= @Fine
+        BEGIN
+            IF NOT EXISTS (SELECT 1 FROM Z_TabMalattiaGiornaliera WHERE CodErogante = @CodErogante AND IDPratica = @IDPratica AND Data = @Giorno)
+                INSERT INTO Z_TabMalattiaGiornaliera (CodErogante, IDPratica, Data, CodDipendente, TipoCoperturaGiorno, IDPraticaIniziale)
+                VALUES (@CodErogante, @IDPratica, @Giorno, @CodDipendente, 0, @IDPraticaOrig)
+            SET @Giorno = DATEADD(day, 1, @Giorno)
+        END
+END
+GO
