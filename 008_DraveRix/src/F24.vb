@@ -507,7 +507,7 @@ Public Module F24
                                 Where x.Idutente = Parametri.IDUtente AndAlso
                                         x.Modello = 18 AndAlso
                                         x.CodErogante = Parametri.CodErogante AndAlso
-                                        x.Livello1 = "0").GroupBy(Function(x) x.N04)
+                                        x.Livello1 = "0").AsEnumerable.GroupBy(Function(x) x.N04)
 
                 Dim GR = (From g In RigheTmp
                           Select Debito = g.Sum(Function(x) x.N09),
@@ -544,7 +544,7 @@ Public Module F24
                     End If
 
                     ' Periodo yyyyMM is rewritten as MM/yyyy.
-                    Peri_Pnup = String.Concat(Parametri.Periodo.AsSpan(4, 2), "/", Parametri.Periodo.AsSpan(0, 4))
+                    Peri_Pnup = String.Concat(Parametri.Periodo.Substring(4, 2), "/", Parametri.Periodo.Substring(0, 4))
 
                     ' Debit and credit are rounded separately before netting. If they round to
                     ' 1235 and 200, the row shows 1035. A positive net becomes a debit row, a
@@ -600,7 +600,7 @@ Public Module F24
                 Dim GR9 = (From g In dbP.WTmpStampas
                            Where g.Idutente = Parametri.IDUtente AndAlso
                            g.CodErogante = Parametri.CodErogante AndAlso
-                           g.Modello = 17).GroupBy(Function(x) x.N01)
+                           g.Modello = 17).AsEnumerable.GroupBy(Function(x) x.N01)
 
                 Dim GR1 = (From g In GR9
                            Select v1 = g.Sum(Function(x) x.N02),
@@ -858,7 +858,7 @@ Public Module F24
                                     ' with CoEn cleared. The period therefore keeps a sheet-01
                                     ' header after the old ones are gone.
                                     rf24gen = R2Add.ShallowCopy
-                                    rf24gen.Peri = String.Concat(rf24gen.Peri.AsSpan(0, 6), "01")
+                                    rf24gen.Peri = String.Concat(rf24gen.Peri.Substring(0, 6), "01")
                                     rf24gen.CoEn = String.Empty
                                 End If
                                 dbt.Remove(R2Add)
@@ -1125,7 +1125,7 @@ Public Module F24
                 m_ControlloInserimenti.Erario1713 = False
                 Dim Riga1713 As Integer = dbP.FF24erarios.Where(Function(x) x.CodErogante.Equals(Parametri.CodErogante) AndAlso
                                                 x.Peri.Substring(0, 6).Equals(Parametri.Periodo) AndAlso
-                                                New String() {"1713", "1627", "6781"}.Contains(x.CoTr)).Count
+                                                New List(Of String) From {"1713", "1627", "6781"}.Contains(x.CoTr)).Count
                 m_ControlloInserimenti.Erario1713 = (Riga1713 > 0)
 
                 m_ControlloInserimenti.Inail = False
