@@ -13,6 +13,8 @@ Public Class F24Tests
     <Fact>
     Public Sub CreaF24_RiportaLeRitenuteDelMeseInErarioETotali()
         Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags, Stdm) VALUES (88, 'ROSSI SRL', 1)")
+        ' The first sheet's header, as entered for the period.
+        Esegui(csLav, "INSERT INTO F_F24Gen (CodErogante, PERI, Azcr) VALUES (88, '20250301', 'ROSSI SRL')")
         Esegui(csLav, "INSERT INTO Z_AusMeseTab (CodErogante, Dat2) VALUES (88, '01/03/2025')")
         Esegui(csLav, "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd) VALUES (88, 1, 1, 'ALFA', 'UNO'), (88, 2, 1, 'BETA', 'DUE')")
         ' IRPEF withheld (1101) 300 + 200, of which 50 refunded (1118); 160 workable hours (3035) on the main centre 0.
@@ -34,11 +36,10 @@ Public Class F24Tests
         Risposte.Stop()
 
         Assert.Empty(Messaggi)
-        IO.File.WriteAllText("/tmp/f24err.txt", String.Join(vbLf, Variabili.ListaErrori) & "|" & CStr(Leggi(csLav, "SELECT COUNT(*) FROM F_F24Erario")) & "|" & String.Join(",", F24.ListaTributi.Select(Function(t) t.CoTr & ":" & t.ImDe)))
         Assert.Equal("", String.Join(vbLf, Variabili.ListaErrori))
-        Assert.Equal(450.0, CDbl(Leggi(csLav, "SELECT ImDe FROM F_F24Erario WHERE CodErogante = 88 AND Peri = '20250301' AND CoTr = '1001'")))
+        Assert.Equal(450.0, CDbl(Leggi(csLav, "SELECT ImDe FROM F_F24Erario WHERE CodErogante = 88 AND Peri LIKE '20250301' AND CoTr = '1001'")))
         Assert.Equal("03/2025", CStr(Leggi(csLav, "SELECT Anno FROM F_F24Erario WHERE CodErogante = 88 AND CoTr = '1001'")))
-        Assert.Equal(450.0, CDbl(Leggi(csLav, "SELECT Sald FROM F_F24Gen WHERE CodErogante = 88 AND Peri = '20250301'")))
+        Assert.Equal(450.0, CDbl(Leggi(csLav, "SELECT Sald FROM F_F24Gen WHERE CodErogante = 88 AND Peri LIKE '20250301'")))
     End Sub
 
 End Class
