@@ -305,6 +305,12 @@ sealed class Translator : TSqlFragmentVisitor
             if (q is QueryParenthesisExpression qp) Add(qp, () => "SELECT * FROM (" + Render(qp.QueryExpression) + ")");
     }
 
+    // A join nested on the right with its ON clauses after it (A RIGHT JOIN B RIGHT JOIN C ON c ON b): SQLite needs it in parentheses
+    public override void Visit(QualifiedJoin node)
+    {
+        if (node.SecondTableReference is JoinTableReference j) Add(j, () => "(" + Render(j) + ")");
+    }
+
     public override void Visit(OffsetClause node)
         => Add(node, () => " LIMIT " + (node.FetchExpression != null ? Render(node.FetchExpression) : "-1") + " OFFSET " + Render(node.OffsetExpression));
 

@@ -141,6 +141,38 @@ Public Class MonitorTests
         Assert.True(CBool(avvisi.Select("CodiceSessione = '" & inCoda.ToString() & "'")(0)("AvvisaMonitor")))
     End Sub
 
+    ' The ribbon's first tab (Monitor), selected as the window shows, turns the pages to the monitor's.
+    <Fact>
+    Public Sub AllApertura_LaSchedaMonitorMostraLaPaginaDelMonitor()
+        Globale("abilitazioneMonitor", True)
+        Using f As New frmMonitor
+            f.Show()
+            Assert.Equal(0, CType(Membro(f, "MellaRa1"), C1.Win.MellaRa.MellaRa).SelectedTabIndex)
+            Assert.Same(Membro(f, "tabC_Monitor"), CType(Membro(f, "TabControl1"), TabControl).SelectedTab)
+        End Using
+    End Sub
+
+    ' An invoicing-guide administrator (Livello bit 27) opens the Listini tab: the standard price list is loaded.
+    <Fact>
+    Public Sub GuidaAllaFattura_SchedaListini_CaricaIlListinoStandard()
+        Globale("abilitazioneGuidaAllaFattura", True)
+        Esegui(csGen, "DELETE FROM GF_Listino", "DELETE FROM GF_Attivita", "UPDATE A_Utenti SET Livello = 134217728 WHERE IDUtente = 7",
+               "INSERT INTO GF_Attivita (Descrizione, Prezzo, isPeriodo, isPercentuale) VALUES ('Consulenza', 50, 0, 0)")
+        Try
+            Using f As New frmMonitor
+                f.Show()
+                CType(Membro(f, "MellaRa1"), C1.Win.MellaRa.MellaRa).SelectedTab = CType(Membro(f, "tabGuidaAllaFatturaL"), C1.Win.MellaRa.RibbonTab)
+                Assert.Empty(messaggi)
+                Assert.Same(Membro(f, "tabC_Listini"), CType(Membro(f, "TabControl1"), TabControl).SelectedTab)
+                Dim listino = CType(Membro(Membro(f, "APWGEN_GF2"), "vw_GF_AttivitaListino"), DataTable)
+                Assert.Equal("Consulenza", listino.Rows.Cast(Of DataRow).Single()("Descrizione"))
+            End Using
+        Finally
+            Esegui(csGen, "UPDATE A_Utenti SET Livello = 0 WHERE IDUtente = 7")
+            Globale("abilitazioneGuidaAllaFattura", False)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub DettaglioLavoro_RimuoviAttivita_EseguiDE_ChiamateServer()
         Dim cs = Guid.NewGuid()

@@ -126,6 +126,20 @@ Public Class ZalsanixTests
         Assert.Equal(1, Leggi(Cs, "SELECT * FROM BraniCantanti WHERE CoFi = 'RSSMRA80A01H501U' AND ISRC = 'ITABC2400009'").Rows.Count)
     End Sub
 
+    ' The card's song picker lists the label copies' songs not yet linked to the artist (its SELECT nests its RIGHT JOINs).
+    <Fact>
+    Public Sub SchedaArtista_AggiungiBrano_ElencaIBraniNonCollegati()
+        Esegui(Cs, "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400009', '2024-05-02', 'BRANO PROVA')",
+               "INSERT INTO LabelCopy (CodLabelCopy, Titolo) VALUES ('LC1', 'ALBUM PROVA')",
+               "INSERT INTO LabelCopyBrani (CodLabelCopy, ISRC) VALUES ('LC1', 'ITABC2400009')")
+        Using f As New Zalsanix.frmAggiungi
+            Dim aperti = Chiudendo(Sub() f.initBrani("form_Cantanti", "RSSMRA80A01H501U"))
+            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
+            Dim brani = CType(f.GetType().GetProperty("DataSet2", BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(f), Zalsanix.DataSet2).Brani_conLC
+            Assert.Equal("ITABC2400009", brani.Rows.Cast(Of DataRow).Single()("ISRC"))
+        End Using
+    End Sub
+
     ' A report from the ribbon: the list of artists opens in the report viewer, fed by the program's SELECT.
     <Fact>
     Public Sub ReportElencoArtisti_MostraGliArtisti()

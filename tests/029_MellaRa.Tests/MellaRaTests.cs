@@ -113,6 +113,29 @@ public class MellaRaTests
         }
     }
 
+    // As a host's designer code: the tabs are added before the pages that their Select handler turns to are set up.
+    [Fact]
+    public void TheFirstTabsSelectSeesTheFinishedForm()
+    {
+        var ribbon = new MellaRa();
+        var home = new RibbonTab { Text = "Home" };
+        var pages = new TabControl { Dock = DockStyle.Fill };
+        home.Select += (s, e) => pages.SelectedIndex = 1;
+        ((System.ComponentModel.ISupportInitialize)ribbon).BeginInit();
+        ribbon.Tabs.Add(home);
+        ribbon.Tabs.Add(new RibbonTab { Text = "View" });
+        pages.TabPages.Add(new TabPage("Guide"));
+        pages.TabPages.Add(new TabPage("Monitor"));
+        pages.SelectedIndex = 0;
+        ((System.ComponentModel.ISupportInitialize)ribbon).EndInit();
+        using (var form = Show(ribbon))
+        {
+            form.Controls.Add(pages);
+            Assert.Same(home, ribbon.SelectedTab);
+            Assert.Equal(1, pages.SelectedIndex);
+        }
+    }
+
     [Fact]
     public void TheTopToolBarTakesASeparatorAndAButton()
     {

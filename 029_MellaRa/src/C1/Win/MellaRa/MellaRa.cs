@@ -291,10 +291,13 @@ namespace C1.Win.MellaRa
 		}
 
 		/// <summary>Selects the first tab that can be seen (an ordinary tab, else a tab of a shown contextual
-		/// group) other than <paramref name="exclude"/>; used when the selected tab is hidden.</summary>
+		/// group) other than <paramref name="exclude"/>; used when the selected tab is hidden. While initializing
+		/// (BeginInit to EndInit) none is picked: EndInit's refresh checks one, so its Select sees the finished form.</summary>
 		internal void SelectFallbackTab(object exclude)
 		{
 			RibbonTabElement old = RootElementLazy.ActiveTab;
+			if (_initCount > 0 && old == null)
+				return;
 			foreach (RibbonTab t in _tabs)
 				if (t.Visible && t != exclude)
 				{
