@@ -33,6 +33,13 @@ Partial Class ucGriglia
         Me.IncollaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EliminaRigheToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.InserisciRigaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ResetModificheToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.CopiaToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.IncollaToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.TagliaToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.InserisciRigaToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Tooltip1 = New C1.Win.SuperTooltip.C1SuperTooltip(Me.components)
         CType(Me.Grid1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ContextMenuStrip1.SuspendLayout()
@@ -58,7 +65,7 @@ Partial Class ucGriglia
         '
         'ContextMenuStrip1
         '
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SelezionaTutteToolStripMenuItem, Me.ToolStripMenuItem1, Me.TagliaToolStripMenuItem, Me.CopiaToolStripMenuItem, Me.IncollaToolStripMenuItem, Me.EliminaRigheToolStripMenuItem, Me.InserisciRigaToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.SelezionaTutteToolStripMenuItem, Me.ToolStripMenuItem1, Me.TagliaToolStripMenuItem, Me.CopiaToolStripMenuItem, Me.IncollaToolStripMenuItem, Me.EliminaRigheToolStripMenuItem, Me.InserisciRigaToolStripMenuItem, Me.ResetModificheToolStripMenuItem, Me.ToolStripSeparator1, Me.CopiaToolStripMenuItem1, Me.IncollaToolStripMenuItem1, Me.TagliaToolStripMenuItem1, Me.ToolStripSeparator2, Me.InserisciRigaToolStripMenuItem1})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(200, 164)
         '
@@ -114,6 +121,53 @@ Partial Class ucGriglia
         Me.InserisciRigaToolStripMenuItem.Text = "Inserisci Riga"
         Me.InserisciRigaToolStripMenuItem.Visible = False
         '
+        'ResetModificheToolStripMenuItem
+        '
+        Me.ResetModificheToolStripMenuItem.Name = "ResetModificheToolStripMenuItem"
+        Me.ResetModificheToolStripMenuItem.Size = New System.Drawing.Size(199, 22)
+        Me.ResetModificheToolStripMenuItem.Text = "Reset Modifiche"
+        Me.ResetModificheToolStripMenuItem.Visible = False
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(196, 6)
+        Me.ToolStripSeparator1.Visible = False
+        '
+        'CopiaToolStripMenuItem1
+        '
+        Me.CopiaToolStripMenuItem1.Name = "CopiaToolStripMenuItem1"
+        Me.CopiaToolStripMenuItem1.Size = New System.Drawing.Size(199, 22)
+        Me.CopiaToolStripMenuItem1.Text = "Copia"
+        Me.CopiaToolStripMenuItem1.Visible = False
+        '
+        'IncollaToolStripMenuItem1
+        '
+        Me.IncollaToolStripMenuItem1.Name = "IncollaToolStripMenuItem1"
+        Me.IncollaToolStripMenuItem1.Size = New System.Drawing.Size(199, 22)
+        Me.IncollaToolStripMenuItem1.Text = "Incolla"
+        Me.IncollaToolStripMenuItem1.Visible = False
+        '
+        'TagliaToolStripMenuItem1
+        '
+        Me.TagliaToolStripMenuItem1.Name = "TagliaToolStripMenuItem1"
+        Me.TagliaToolStripMenuItem1.Size = New System.Drawing.Size(199, 22)
+        Me.TagliaToolStripMenuItem1.Text = "Taglia"
+        Me.TagliaToolStripMenuItem1.Visible = False
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(196, 6)
+        Me.ToolStripSeparator2.Visible = False
+        '
+        'InserisciRigaToolStripMenuItem1
+        '
+        Me.InserisciRigaToolStripMenuItem1.Name = "InserisciRigaToolStripMenuItem1"
+        Me.InserisciRigaToolStripMenuItem1.Size = New System.Drawing.Size(199, 22)
+        Me.InserisciRigaToolStripMenuItem1.Text = "Inserisci Riga"
+        Me.InserisciRigaToolStripMenuItem1.Visible = False
+        '
         'Tooltip1
         '
         Me.Tooltip1.Font = New System.Drawing.Font("Tahoma", 8.0!)
@@ -141,4 +195,11 @@ Partial Class ucGriglia
     Friend WithEvents SelezionaTutteToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem1 As ToolStripSeparator
     Friend WithEvents InserisciRigaToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ResetModificheToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As ToolStripSeparator
+    Friend WithEvents CopiaToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents IncollaToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents TagliaToolStripMenuItem1 As ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As ToolStripSeparator
+    Friend WithEvents InserisciRigaToolStripMenuItem1 As ToolStripMenuItem
 End Class

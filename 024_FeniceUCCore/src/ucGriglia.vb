@@ -399,16 +399,16 @@ Public Class ucGriglia
         EliminaRigheSelezionate()
     End Sub
 
-    Private Sub TagliaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TagliaToolStripMenuItem.Click
+    Private Sub TagliaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TagliaToolStripMenuItem.Click, TagliaToolStripMenuItem1.Click
         RaiseEvent GridRigheTaglia()
     End Sub
-    Private Sub CopiaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopiaToolStripMenuItem.Click
+    Private Sub CopiaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CopiaToolStripMenuItem.Click, CopiaToolStripMenuItem1.Click
         RaiseEvent GridRigheCopia()
     End Sub
-    Private Sub IncollaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IncollaToolStripMenuItem.Click
+    Private Sub IncollaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IncollaToolStripMenuItem.Click, IncollaToolStripMenuItem1.Click
         RaiseEvent GridRigheIncolla()
     End Sub
-    Private Sub InserisciRigaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InserisciRigaToolStripMenuItem.Click
+    Private Sub InserisciRigaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InserisciRigaToolStripMenuItem.Click, InserisciRigaToolStripMenuItem1.Click
         RaiseEvent GridRigheInserisci()
     End Sub
 
