@@ -11,11 +11,11 @@ Public Class cmbQualifiche
         ' On any failure the combo stays without items and nothing is reported.
         Try
             Using APWCORRENTE = New SyriVio.APWCORRENTEContext(ConnString)
-                ' Union drops duplicates, so the constant "0 - Non specificata" row appears once.
-                ' It appears only when the payer has at least one qualification; otherwise the
-                ' list is empty. ToList loads the rows before the context is disposed.
-                QualificheTA = (From x In APWCORRENTE.ZTabQualifiches
-                                Where x.CodErogante.Equals(CodErogante)
+                ' The constant "0 - Non specificata" row is made in memory from one record (EF Core 3.1
+                ' can't translate a union of constants), so it appears once, and only when the payer has
+                ' at least one qualification; otherwise the list is empty. ToList loads the rows before
+                ' the context is disposed.
+                QualificheTA = (From x In APWCORRENTE.ZTabQualifiches.Where(Function(q) q.CodErogante.Equals(CodErogante)).Take(1).AsEnumerable()
                                 Select New With {.Codice = "0", .Descrizione = "Non specificata", .CD = "0 - Non specificata"}).Union(
                                (From x In APWCORRENTE.ZTabQualifiches
                                 Where x.CodErogante.Equals(CodErogante)
@@ -53,14 +53,12 @@ Public Class cmbQualificheProfessionali
         If Larghezza > 0 Then cmbBox.Width = Larghezza
         Try
             Using APWGEN = New EvmeLin.APWGENContext(ConnString)
-                ' Each constant row is produced once per matching record and collapsed by Union.
-                ' The blank and "0.0.0.0.0" entries therefore exist only if some record passes the
-                ' DataInizio filter.
-                QualificheTA = (From x In APWGEN.TTabQualificaProfessionales
-                                Where x.DataInizio.Equals("02/04/2025")
+                ' Each constant row is made in memory from one matching record (EF Core 3.1 can't
+                ' translate a union of constants). The blank and "0.0.0.0.0" entries therefore exist
+                ' only if some record passes the DataInizio filter.
+                QualificheTA = (From x In APWGEN.TTabQualificaProfessionales.Where(Function(q) q.DataInizio.Equals("02/04/2025")).Take(1).AsEnumerable()
                                 Select New With {.Codice = "", .Descrizione = "", .CD = ""}).Union(
-                               (From x In APWGEN.TTabQualificaProfessionales
-                                Where x.DataInizio.Equals("02/04/2025")
+                               (From x In APWGEN.TTabQualificaProfessionales.Where(Function(q) q.DataInizio.Equals("02/04/2025")).Take(1).AsEnumerable()
                                 Select New With {.Codice = "0.0.0.0.0", .Descrizione = "Codice non specificato", .CD = "0.0.0.0.0 - Codice non specificato"})).Union(
                                (From x In APWGEN.TTabQualificaProfessionales
                                 Where x.DataInizio.Equals("02/04/2025")
@@ -83,8 +81,9 @@ Public Class cmbSediINPS
         Try
             Using APWGEN = New EvmeLin.APWGENContext(ConnString)
                 ' Sorted by Localita, not by the displayed text. The blank entry exists only when
-                ' TSediInps has rows.
-                SediINPSTA = (From a In APWGEN.TSediInps
+                ' TSediInps has rows; it is made in memory from one of them (EF Core 3.1 can't
+                ' translate a union of constants).
+                SediINPSTA = (From a In APWGEN.TSediInps.Take(1).AsEnumerable()
                               Select New With {.CodiceSede = "", .Localita = "", .CL = ""}).Union(
                               (From a In APWGEN.TSediInps
                                Select New With {.CodiceSede = a.CodiceSede, .Localita = a.Localita,

@@ -117,4 +117,15 @@ Public Class IndirizziTests
         Assert.Equal(1, CInt(Leggi(csLav, "SELECT COUNT(*) FROM Z_AnaIndirizzi WHERE CodErogante = 85 AND CodDipendente = 9")))
     End Sub
 
+    <Fact>
+    Public Sub Qualifiche_NonSpecificataPoiQuelleDellErogante()
+        Esegui(csLav, "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd) VALUES (87, 9, 1, 'GIALLI', 'EVA')")
+        Esegui(csLav, "INSERT INTO Z_TabQualifiche (CodErogante, Codice, Descrizione) VALUES (87, '1', 'OPERAIO'), (87, '2', 'IMPIEGATO')")
+        Dim Voci As List(Of String) = Nothing
+
+        ConDipendente(87, 9, New Dictionary(Of Type, Action(Of Form)), Sub(f) Voci = CType(Trova(Of cmbQualifiche)(f, "CBDP133").ItemsDataSource, IEnumerable).Cast(Of Object).Select(Function(o) CStr(o.CD)).ToList)
+
+        Assert.Equal({"0 - Non specificata", "1 - OPERAIO", "2 - IMPIEGATO"}, Voci)
+    End Sub
+
 End Class
