@@ -28,5 +28,22 @@ namespace EFModels.Tests
             Assert.All(righe, r => Assert.Equal(901, r.DP));
             Assert.Equal(new[] { "primo", "" }, righe.Select(r => r.Descrizione));
         }
+
+        [Fact]
+        public void CaricaFamiliari_AMemberWithNoPercentage_LoadsWithZero()
+        {
+            // 008's family tab (AnaFamiClass.CaricaFamiliari): a stored member whose Perc is NULL.
+            string lav = SqlStandIn.Shared.ConnectionString("APWCORRENTE");
+            using (var db = new SyriVio.APWCORRENTEContext(lav))
+            {
+                db.ZAnaFamis.Add(new SyriVio.Models.ZAnaFami { CodErogante = 41, CodDipendente = 1, Progr = 2, CoFi = "rssmra10a01h501x" });
+                db.SaveChanges();
+            }
+
+            var righe = new AnaFamiClass().CaricaFamiliari(41, 1, lav).Cast<AnaFamiGrid>().ToList();
+
+            Assert.Equal("RSSMRA10A01H501X", righe[1].Cofi);
+            Assert.Equal(0, righe[1].PercDetraz);
+        }
     }
 }

@@ -44,7 +44,7 @@ namespace APWEntityExt
                         grd.Cofi = Utilità.Nz(fnd.CoFi, "", true).ToString().ToUpper();
                         grd.Mesi = (Int32)Utilità.Nz(fnd.Mesi, 0, true);
                         grd.Min3Anni = (Int32)Utilità.Nz(fnd.Min3, 0, true);
-                        grd.PercDetraz = (Int32)Utilità.Nz(fnd.Perc, (Double)(0), true);
+                        grd.PercDetraz = (Int32)Utilità.Nz(fnd.Perc, 0, true);
                         grd.ColC = Utilità.Nz(fnd.Codi, "", true).ToString().ToUpper();
                         grd.AffDet100 = Utilità.Nz(fnd.Affi, "", true).ToString().ToUpper();
                         grd.MesiDetr1 = (Int32)Utilità.Nz(fnd.MesiDetraz1, 0, true);
