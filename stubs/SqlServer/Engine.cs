@@ -609,7 +609,7 @@ sealed partial class Session
         return map.TryGetValue(col, out var d) && !string.IsNullOrEmpty(d) ? d : null;
     }
 
-    string IdentityDecl(string catalog, string table, string col)
+    public string IdentityDecl(string catalog, string table, string col)
     {
         try
         {
