@@ -534,8 +534,7 @@ sealed partial class Session
                 c.Key = row["IsKey"] is bool k && k;
                 c.Identity = row["IsAutoIncrement"] is bool ai && ai;
                 var decl = DeclaredType(c.BaseCatalog, c.BaseTable, baseCol) ?? row["DataTypeName"] as string;
-                if (c.Identity && string.Equals(decl, "INTEGER", StringComparison.OrdinalIgnoreCase))
-                    decl = IdentityDecl(c.BaseCatalog, c.BaseTable, baseCol) ?? "int";
+                if (c.Identity && string.Equals(decl, "INTEGER", StringComparison.OrdinalIgnoreCase)) decl = "int";
                 c.Type = TdsType.FromDecl(decl);
                 if (c.Identity) c.Nullable = false;
             }
@@ -604,22 +603,19 @@ sealed partial class Session
                 while (rd.Read()) map[rd.GetString(1)] = rd.IsDBNull(2) ? null : rd.GetString(2);
             }
             catch { }
+            try
+            {
+                // an identity column is INTEGER in SQLite: its T-SQL type (int, bigint) is kept in __tds_coltypes
+                using var cmd = Conn.CreateCommand();
+                cmd.CommandText = $"SELECT col, decl FROM \"{schema}\".__tds_coltypes WHERE tbl = @t";
+                cmd.Parameters.AddWithValue("@t", table);
+                using var rd = cmd.ExecuteReader();
+                while (rd.Read()) if (map.ContainsKey(rd.GetString(0))) map[rd.GetString(0)] = rd.GetString(1);
+            }
+            catch { }
             declCache[key] = map;
         }
         return map.TryGetValue(col, out var d) && !string.IsNullOrEmpty(d) ? d : null;
-    }
-
-    public string IdentityDecl(string catalog, string table, string col)
-    {
-        try
-        {
-            var schema = string.IsNullOrEmpty(catalog) || catalog == "main" ? "" : Translator.Quote(catalog) + ".";
-            using var cmd = Conn.CreateCommand();
-            cmd.CommandText = $"SELECT decl FROM {schema}__tds_coltypes WHERE tbl = @t AND col = @c";
-            cmd.Parameters.AddWithValue("@t", table); cmd.Parameters.AddWithValue("@c", col);
-            return cmd.ExecuteScalar() as string;
-        }
-        catch { return null; }
     }
 
     void BrowseInfo(Column[] cols)

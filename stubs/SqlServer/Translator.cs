@@ -440,8 +440,6 @@ sealed class Translator : TSqlFragmentVisitor
             var db = t.SchemaObject.DatabaseIdentifier?.Value ?? s.ContextCatalog;
             var schema = db == null || db.Equals(s.Current, StringComparison.OrdinalIgnoreCase) ? "main" : s.Attach(db);
             var decl = s.DeclaredType(schema, t.SchemaObject.BaseIdentifier.Value, col);
-            // an identity column is INTEGER in SQLite: its declared T-SQL type (bigint) is kept aside
-            if (decl != null && decl.Equals("INTEGER", StringComparison.OrdinalIgnoreCase)) decl = s.IdentityDecl(schema, t.SchemaObject.BaseIdentifier.Value, col) ?? decl;
             if (decl != null) return TdsType.FromDecl(decl);
         }
         return null;
