@@ -159,7 +159,7 @@ Public Class frm_AggiornaXML
                 listaFile = dlgInput.FileNames
                 ' Selecting C:\Dati\gen.xml gives C:\Dati\Modificati, so all outputs and the log
                 ' go beside the first selected file.
-                TextBox1.Text = listaFile(0).Replace(listaFile(0).Split("\").Last, "") ' salva il path in cui verra' creato il file "modificato" ... eliminando l'ultimo "\Nome file" 
+                TextBox1.Text = listaFile(0).Replace(Path.GetFileName(listaFile(0)), "") ' salva il path in cui verra' creato il file "modificato" ... eliminando l'ultimo "\Nome file" 
                 TextBox1.Text = TextBox1.Text + "Modificati" ' Verra' creata una sottocartella ...\Modificati
                 ' inserita live nel path-nome file da salvare
             End If
@@ -215,7 +215,7 @@ Public Class frm_AggiornaXML
                 laListaDeiMittenti.documento(q) = OrdinaFile(laListaDeiMittenti.documento(q))
                 filePercorso = laListaDeiMittenti.indirizzo(q)
 
-                filePercorso = filePercorso.Split("\").Last
+                filePercorso = Path.GetFileName(filePercorso)
 
                 Dim save_file As XmlDocument = laListaDeiMittenti.documento(q)
                 save_file.CreateXmlDeclaration("1.0", "UTF-8", "no")
@@ -374,8 +374,6 @@ Public Class frm_AggiornaXML
     End Function
 
     Public Sub EsaminaFiles() ' Esamina TUTTI i file caricati ad uno ad uno e chiama rutine bonifica aziende
-        Dim _file_name As String()
-
         Try
             fileEstratto = New System.Xml.XmlDocument()
             If Not Directory.Exists(TextBox1.Text) Then Directory.CreateDirectory(TextBox1.Text)
@@ -390,14 +388,13 @@ Public Class frm_AggiornaXML
                 If modificato Then
                     ' The output name is B_ plus the input name. Files not modified are only
                     ' logged, not written.
-                    _file_name = listaFile(i).Split("\")
-                    fileEstratto.Save(TextBox1.Text + "\B_" + _file_name.Last())
-                    compilaLog("MODIFICATO - " & listaFile(i).Split("\").Last)
+                    fileEstratto.Save(TextBox1.Text + "\B_" + Path.GetFileName(listaFile(i)))
+                    compilaLog("MODIFICATO - " & Path.GetFileName(listaFile(i)))
                 Else
                     If nonvalido Then
-                        compilaLog("ERRORE - Il file non contiene una denuncia UNIEMENS - " & listaFile(i).Split("\").Last)
+                        compilaLog("ERRORE - Il file non contiene una denuncia UNIEMENS - " & Path.GetFileName(listaFile(i)))
                     Else
-                        compilaLog("INFORMAZIONE - Il file non necessita della bonifica - " & listaFile(i).Split("\").Last)
+                        compilaLog("INFORMAZIONE - Il file non necessita della bonifica - " & Path.GetFileName(listaFile(i)))
                     End If
 
                 End If

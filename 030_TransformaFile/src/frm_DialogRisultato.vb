@@ -60,13 +60,8 @@ Public Class frm_DialogRisultato
     Private Sub Pulsantiera_TastoPremuto(ByVal Tasto As Integer) Handles Pulsantiera.TastoPremuto
         Select Case Tasto
             Case 1
-                ' Derives the folder from the log path, e.g. "C:\out\log.txt" gives "\log.txt" and
-                ' then "C:\out". The path must contain a backslash, or Substring gets -1 and
-                ' throws.
-                Dim nomefile As String = percorsoFile.Split("\"c).Last
-                nomefile = "\" & nomefile
-                percorsoFile = percorsoFile.Substring(0, percorsoFile.IndexOf(nomefile))
-                Process.Start("explorer.exe", percorsoFile)
+                percorsoFile = IO.Path.GetDirectoryName(percorsoFile)
+                If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", """" & percorsoFile & """") Else Process.Start("explorer.exe", percorsoFile)
                 Me.Close()
             Case 2
                 Me.Close()

@@ -5,17 +5,18 @@ Imports TransformaFile
 Imports Xunit
 
 ' The three runs of frm_AggiornaXML (/b, /u, /d) as the Bonifica/Unisci/Importa button starts them, on made-up
-' UniEMENS files. Paths are written with backslashes as the program builds them (MONO_IOMAP=all).
+' UniEMENS files. The chosen files' paths have forward slashes, as the program's file dialog gives them here; the
+' program adds its own with backslashes (MONO_IOMAP=all).
 Public Class AggiornaXMLTests
 
     Private Shared Function Cartella() As String
         Dim dir As String = Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())
         Directory.CreateDirectory(dir)
-        Return dir.Replace("/", "\")
+        Return dir
     End Function
 
     Private Shared Function Scrivi(ByVal dir As String, ByVal nome As String, ByVal mittente As String, ByVal aziende As String) As String
-        Dim p As String = dir & "\" & nome
+        Dim p As String = dir & "/" & nome
         File.WriteAllText(p, "<DenunceMensili><Mittente><CFPersonaMittente>" & mittente & "</CFPersonaMittente></Mittente>" & aziende & "</DenunceMensili>")
         Return p
     End Function
