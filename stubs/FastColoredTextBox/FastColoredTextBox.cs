@@ -2,7 +2,7 @@
 // (GestioneFormule, ConfrontoVoci) uses it, on a WinForms RichTextBox: lines and places (iChar, iLine), ranges
 // whose SetStyle(style, regex)/ClearStyle colour the text, TextChanged with the changed range (the whole text),
 // LineInserted/LineRemoved from the change of the line count, KeyPressing, Navigate, find/replace dialogs, and
-// an autocomplete popup listing AutocompleteItems whose text starts with the word at the caret.
+// an autocomplete popup listing AutocompleteItems whose text starts with the word at the caret, worked from the text box.
 using System;
 using System.Collections;
 using System.Collections.Generic;
@@ -162,7 +162,7 @@ namespace FastColoredTextBoxNS
         public FastColoredTextBox()
         {
             selection = new Range(this) { live = true };
-            DetectUrls = false; HideSelection = false; AcceptsTab = true;
+            DetectUrls = false; HideSelection = false; AcceptsTab = true; WordWrap = false; // no wrap, as FastColoredTextBox: a place's line is a line of the text
         }
 
         public Range Selection => selection;
@@ -207,13 +207,13 @@ namespace FastColoredTextBoxNS
         {
             base.OnTextChanged(e);
             if (styling > 0) return;
-            int count = LinesCount, caretLine = Selection.Start.iLine;
+            int count = LinesCount, caretLine = Selection.Start.iLine, last = lastLineCount;
             Place caret = Selection.Start;
-            if (count > lastLineCount) LineInserted?.Invoke(this, new LineInsertedEventArgs(Math.Max(0, caretLine - (count - lastLineCount) + 1), count - lastLineCount));
-            else if (count < lastLineCount) LineRemoved?.Invoke(this, new LineRemovedEventArgs(Math.Max(0, caretLine + 1), lastLineCount - count, new List<int>()));
+            lastLineCount = count; // before the line events: a handler that sets Text again comes back here
+            if (count > last) LineInserted?.Invoke(this, new LineInsertedEventArgs(Math.Max(0, caretLine - (count - last) + 1), count - last));
+            else if (count < last) LineRemoved?.Invoke(this, new LineRemovedEventArgs(Math.Max(0, caretLine + 1), last - count, new List<int>()));
             // As in FastColoredTextBox, the edit leaves the caret after its text once the line events are handled.
-            if (count != lastLineCount) Selection.Start = caret;
-            lastLineCount = count;
+            if (count != last) Selection.Start = caret;
             var args = new TextChangedEventArgs(Range);
             TextChanged?.Invoke(this, args);
             TextChangedDelayed?.Invoke(this, args);
@@ -390,14 +390,23 @@ namespace FastColoredTextBoxNS
             this.tb = tb;
             Items = new AutocompleteMenuItems(this);
             AutoClose = true; AutoSize = false; Padding = Padding.Empty;
-            var host = new ToolStripControlHost(list) { AutoSize = false, Margin = Padding.Empty, Padding = Padding.Empty };
+            var host = new ToolStripControlHost(list) { AutoSize = false, Margin = Padding.Empty, Padding = Padding.Empty, ControlAlign = ContentAlignment.TopLeft };
             base.Items.Add(host);
             Size = new Size(250, 160); host.Size = Size; list.Size = Size;
             list.DoubleClick += (s, e) => Choose();
             list.KeyDown += (s, e) => { if (e.KeyCode == Keys.Enter || e.KeyCode == Keys.Tab) { e.Handled = true; Choose(); } else if (e.KeyCode == Keys.Escape) Close(); };
-            list.SelectedIndexChanged += (s, e) => { if (list.SelectedItem is AutocompleteItem i && !string.IsNullOrEmpty(i.ToolTipText)) { tip.ToolTipTitle = i.ToolTipTitle ?? ""; tip.Show(i.ToolTipText, this, Width + 2, 0, ToolTipDuration); } };
+            list.SelectedIndexChanged += (s, e) => { if (list.SelectedItem is AutocompleteItem i && !string.IsNullOrEmpty(i.ToolTipText)) { tip.ToolTipTitle = i.ToolTipTitle ?? ""; tip.Show(i.ToolTipText, tb, tb.PointToClient(new Point(Right + 2, Top)), ToolTipDuration); } };
+            Closed += (s, e) => tip.Hide(tb);
+            tb.KeyPress += (s, e) => { if (Visible && !Regex.IsMatch(e.KeyChar.ToString(), SearchPattern)) Close(); };
             tb.KeyUp += (s, e) => { if (char.IsLetterOrDigit((char)e.KeyValue) && !e.Control) Show(false); };
-            tb.KeyDown += (s, e) => { if (e.Control && e.KeyCode == Keys.Space) { e.Handled = true; e.SuppressKeyPress = true; Show(true); } };
+            tb.KeyDown += (s, e) =>
+            {
+                if (e.Control && e.KeyCode == Keys.Space) { e.Handled = true; e.SuppressKeyPress = true; Show(true); }
+                // As in FastColoredTextBox, the text box keeps the focus: the arrows move in the open list, Enter/Tab choose.
+                else if (Visible && (e.KeyCode == Keys.Up || e.KeyCode == Keys.Down)) { e.Handled = true; list.SelectedIndex = Math.Max(0, Math.Min(list.Items.Count - 1, list.SelectedIndex + (e.KeyCode == Keys.Down ? 1 : -1))); }
+                else if (Visible && (e.KeyCode == Keys.Enter || e.KeyCode == Keys.Tab)) { e.Handled = true; e.SuppressKeyPress = true; Choose(); }
+                else if (Visible && e.KeyCode == Keys.Escape) Close();
+            };
         }
 
         public new AutocompleteMenuItems Items { get; }
@@ -406,7 +415,7 @@ namespace FastColoredTextBoxNS
         public int MinFragmentLength { get; set; } = 2;
         public string SearchPattern { get; set; } = @"[\w\.]";
         public bool AllowTabKey { get; set; }
-        public new Size MinimumSize { get => base.MinimumSize; set { base.MinimumSize = value; if (Width < value.Width || Height < value.Height) { Size = new Size(Math.Max(Width, value.Width), Math.Max(Height, value.Height)); list.Size = Size; base.Items[0].Size = Size; } } }
+        public new Size MinimumSize { get => base.MinimumSize; set { base.MinimumSize = value; Size = new Size(Math.Max(Width, value.Width), Math.Max(Height, value.Height)); list.Size = Size; base.Items[0].Size = Size; } }
 
         /// <summary>Shows the popup for the word before the caret (always when forced, else from MinFragmentLength chars).</summary>
         public void Show(bool forced)
@@ -420,10 +429,11 @@ namespace FastColoredTextBoxNS
             if (visible.Count == 0) { Close(); return; }
             fragmentStart = start;
             list.BeginUpdate(); list.Items.Clear(); foreach (var i in visible) list.Items.Add(i); list.EndUpdate();
-            list.SelectedIndex = 0;
             var pt = tb.GetPositionFromCharIndex(caret);
             Show(tb, new Point(pt.X, pt.Y + tb.Font.Height + 2));
-            list.Focus();
+            // Mono's drop-down takes the keyboard when shown; the text box keeps it, as with FastColoredTextBox.
+            typeof(ToolStrip).GetProperty("KeyboardActive", System.Reflection.BindingFlags.NonPublic | System.Reflection.BindingFlags.Instance)?.SetValue(this, false);
+            list.SelectedIndex = 0;
         }
 
         void Choose()
