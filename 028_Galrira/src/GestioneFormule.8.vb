@@ -58,8 +58,6 @@ Partial Public Class GestioneFormule
                 SaveSetting("ALAPAGPLUS", "Galrira", "distanzaGOTO", sc_SisCalc.distanzaGOTO)
                 SaveSetting("ALAPAGPLUS", "Galrira", "distanzaNote", sc_SisCalc.distanzaCommenti)
 
-                Return False
-
             End If
 
         Catch ex As Exception

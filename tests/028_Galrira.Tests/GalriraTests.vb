@@ -91,6 +91,17 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
         Return testi
     End Function
 
+    ' Types into the control as the keyboard does: key down, character and key up for each key (Enter is vbCr).
+    Private Shared Sub Digita(ByVal c As Control, ByVal testo As String)
+        For Each ch As Char In testo
+            Dim tasto As New IntPtr(If(Char.IsLetterOrDigit(ch) OrElse ch = vbCr, AscW(Char.ToUpper(ch)), 0))
+            For Each m As Message In {Message.Create(c.Handle, &H100, tasto, IntPtr.Zero), Message.Create(c.Handle, &H102, New IntPtr(AscW(ch)), IntPtr.Zero), Message.Create(c.Handle, &H101, tasto, IntPtr.Zero)}
+                If c.PreProcessControlMessage(m) <> PreProcessControlState.MessageProcessed Then c.WindowTarget.OnMessage(m)
+            Next
+            Application.DoEvents()
+        Next
+    End Sub
+
     <Fact>
     Public Sub Checker_AccettaUnaFormulaBenFormata_ESegnalaRigaETipoDiUnErrore()
         Dim formula As String() = {
@@ -156,11 +167,21 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
             f.Show()
             ' Enter at the end of line 1, then a line typed key by key: the editor spaces it where it was typed.
             f.fctbCodice.Selection.Start = New FastColoredTextBoxNS.Place(f.fctbCodice.GetLineText(0).Length, 0)
-            f.fctbCodice.InsertText(vbCrLf)
-            For Each c As Char In "KA(2)=1"
-                f.fctbCodice.InsertText(c)
-            Next
+            Digita(f.fctbCodice, vbCr & "KA(2)=1")
             Assert.Equal({"RV(1) = DP(301) X 2", "KA(2) = 1", "ST(0) = RV(1)"}, f.fctbCodice.Lines.Where(Function(l) l <> "").ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Editor_DueLettereDiUnaTabella_ApronoIlMenuEInvioNeScriveLaVoce()
+        CreaErogante(290)
+        Dim messaggi = ChiudiMessaggi()
+        Using f As New GestioneFormule(1)
+            f.Show()
+            ' On the empty last line: "KK" opens the list of the tables with its tip, Enter writes the chosen "KK(".
+            f.fctbCodice.Selection.Start = New FastColoredTextBoxNS.Place(0, 2)
+            Digita(f.fctbCodice, "KK" & vbCr & "1)=5")
+            Assert.Equal({"RV(1) = DP(301) X 2", "ST(0) = RV(1)", "KK(1) = 5"}, f.fctbCodice.Lines.Where(Function(l) l <> "").ToArray())
         End Using
     End Sub
 
@@ -221,6 +242,40 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
             Assert.Contains("RV(1)", CStr(f.fgRiferimenti(1, 3)))
             Assert.False(f.Label1.Visible)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub EliminaVoce_ChiusaGestioneFormule_SiRiapreSenzaLaVoceEliminata()
+        CreaErogante(291)
+        Dim messaggi = ChiudiMessaggi()
+        ' The user answers Si in the delete dialog.
+        Dim conferma As New Timer With {.Interval = 100}
+        AddHandler conferma.Tick, Sub()
+                                      For Each d In Application.OpenForms.OfType(Of frmEliminaVoce)().ToList()
+                                          d.btmSi.PerformClick()
+                                      Next
+                                  End Sub
+        conferma.Start()
+        ' The main window's Load first reads its font beside the program (here the test host's folder): that error
+        ' is let pass, as Continue in the error dialog; the connections and employer are the ones set above.
+        Dim continua As Threading.ThreadExceptionEventHandler = Sub(o, e) Return
+        Using s As New SistemaElaborazione
+            Dim premi = Sub(nome As String) GetType(SistemaElaborazione).GetProperty(nome, Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(s).PerformClick()
+            AddHandler Application.ThreadException, continua
+            s.Show()
+            RemoveHandler Application.ThreadException, continua
+            premi("rbnGestioneFormule")
+            s.SelettoreCovDev1.Covo = 1
+            s.SelettoreCovDev1.Aggiorna()
+            premi("rbnGFeliminaV")
+            ' Closed with no changes, then opened again: it opens on no voce, not on the deleted one.
+            premi("rbnGFchiudi")
+            premi("rbnGestioneFormule")
+            Assert.Equal(0, CType(s.ActiveMdiChild, GestioneFormule).GFCovo)
+        End Using
+        conferma.Stop()
+        Assert.Empty(Righe(291, 1))
+        Assert.DoesNotContain(messaggi, Function(m) m.Contains("aggiornaTestata"))
     End Sub
 
     <Fact>
