@@ -169,7 +169,8 @@ Public Class frmAddAttivitaSvolta
             If Me.Text = "AGGIUNGI ATTIVITÀ SVOLTA" Then
                 Select Case MsgBox("I dati sono stati salvati correttamente, vuoi inserire altre attività per lo stesso erogante?", MsgBoxStyle.Information + MsgBoxStyle.YesNo)
                     Case MsgBoxResult.Yes
-                        GFAttivitaSvolteBindingSource.AddNew()
+                        ' Mono's AddNew leaves Position on the saved row: moved to the new one.
+                        GFAttivitaSvolteBindingSource.Position = GFAttivitaSvolteBindingSource.IndexOf(GFAttivitaSvolteBindingSource.AddNew())
                         Resetta(False)
                         cmbUser.SelectedValue = G_ConstVar.Utente.IDutente
                         txtData.Text = Date.Now
@@ -298,6 +299,8 @@ Public Class frmAddAttivitaSvolta
             txtPeriodo.Text = Date.Today
             cmbPeriodo.SelectedIndex = 1
         Else
+            ' Mono fills the combos' lists after the bindings read the row: read it again.
+            GFAttivitaSvolteBindingSource.ResetCurrentItem()
             ' Edit mode copies the stored period into both the date picker and the month combo,
             ' whichever one is visible.
             dpData.Text = txtPeriodo.Text

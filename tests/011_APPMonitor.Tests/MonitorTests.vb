@@ -229,6 +229,52 @@ Public Class MonitorTests
         Assert.Equal({40.0, 50.0}, prezzi.Rows.Cast(Of DataRow).Select(Function(r) CDbl(r("Prezzo_Applicato"))).ToArray())
     End Sub
 
+    ' The employer ALFA (1) and the activity Consulenza, for the activities-done form; returns the activity's ID.
+    Private Function AttivitaPerAlfa() As Integer
+        Esegui(csEro, "DELETE FROM G_AnaErog WHERE CodErogante = 1", "INSERT INTO G_AnaErog (CodErogante, Debr, Rags) VALUES (1, 'ALFA', 'ALFA SRL')")
+        Esegui(csGen, "DELETE FROM GF_AttivitaSvolte", "DELETE FROM GF_Listino", "DELETE FROM GF_Attivita", "DELETE FROM A_UtentiEroganti WHERE IdUtente = 7",
+               "INSERT INTO GF_Attivita (Descrizione, Prezzo, isPeriodo, isPercentuale) VALUES ('Consulenza', 50, 0, 0)")
+        Return CInt(Leggi(csGen, "SELECT ID FROM GF_Attivita").Rows(0)(0))
+    End Function
+
+    ' "Sì, altre attività per lo stesso erogante" (answered Yes): the second save is a second row, the first stays.
+    <Fact>
+    Public Sub AttivitaSvolta_SiAltreAttivita_LaSecondaEUnaNuovaRiga()
+        Dim attivita = AttivitaPerAlfa()
+        Using f As New frmAddAttivitaSvolta
+            f.Show()
+            CType(Membro(f, "cmbErogante"), ComboBox).SelectedValue = 1
+            For Each quantita In {2, 3}
+                CType(Membro(f, "cmbAttivita"), ComboBox).SelectedValue = attivita
+                Membro(f, "numQuantita").Value = quantita
+                CType(Membro(f, "btnSalva"), Button).PerformClick()
+            Next
+        End Using
+
+        Dim righe = Leggi(csGen, "SELECT CodErogante, Quantita FROM GF_AttivitaSvolte ORDER BY Quantita")
+        Assert.Equal({"1:2", "1:3"}, righe.Rows.Cast(Of DataRow).Select(Function(r) r("CodErogante") & ":" & CInt(r("Quantita"))).ToArray())
+    End Sub
+
+    ' Change: the form shows the row's employer and activity, and saves the new quantity on the same row.
+    <Fact>
+    Public Sub AttivitaSvolta_Modifica_MostraEroganteEAttivitaESalva()
+        AttivitaPerAlfa()
+        Esegui(csGen, "INSERT INTO GF_AttivitaSvolte (CodErogante, DataInserimento, IdUtente, Attivita, Quantita, IsPeriodo, Periodo, Fatturato, Prezzo_Standard, Prezzo_Applicato) VALUES (1, '2026-03-02 10:30', 7, 'Consulenza', 2, 0, '01/03/2026', 0, 50, 50)")
+        Dim id = CInt(Leggi(csGen, "SELECT ID FROM GF_AttivitaSvolte").Rows(0)(0))
+
+        Using f As New frmAddAttivitaSvolta(id)
+            f.Show()
+            Assert.Equal("ALFA", CType(Membro(f, "cmbErogante"), ComboBox).Text)
+            Assert.Equal("Consulenza", CType(Membro(f, "cmbAttivita"), ComboBox).Text)
+            Membro(f, "numQuantita").Value = 5
+            CType(Membro(f, "btnSalva"), Button).PerformClick()
+        End Using
+
+        Assert.DoesNotContain(messaggi, Function(m) m.Contains("Inserire"))
+        Dim riga = Leggi(csGen, "SELECT ID, CodErogante, Attivita, Quantita FROM GF_AttivitaSvolte").Rows.Cast(Of DataRow).Single()
+        Assert.Equal({id.ToString(), "1", "Consulenza", "5"}, {riga("ID").ToString(), riga("CodErogante").ToString(), riga("Attivita").ToString(), CInt(riga("Quantita")).ToString()})
+    End Sub
+
     <Fact>
     Public Sub FattureInCloud_CaricaClienti_CreaEPoiAggiornaPerPartitaIva()
         Dim fic = FattureInCloud()
