@@ -6,7 +6,8 @@
 //   GET  /c/{c}/info/vat_types    GET /c/{c}/info/payment_methods    GET /c/{c}/settings/tax_profile
 //   POST /c/{c}/issued_documents (numbered per type and year: the next number)
 //   GET  /c/{c}/issued_documents?type=&fields=id,date&per_page=&page=
-// Answers wrap their content in {"data": ...}, lists also carry last_page. Any bearer token is accepted.
+// Answers wrap their content in {"data": ...}, lists also carry last_page. A request without the bearer token the
+// stand-in was started with (default "token") is refused (401), one for another company than 1 is not found (404).
 using System;
 using System.Collections.Generic;
 using System.IO;
@@ -21,6 +22,9 @@ namespace Stubs.Web
         private readonly List<JObject> clients = new List<JObject>();
         private readonly List<JObject> documents = new List<JObject>();
         private int nextId = 1;
+        private readonly string token;
+
+        public FattureInCloudService(string token = null) { this.token = token ?? "token"; }
 
         // The company's own settings: its VAT rates and payment methods.
         private static readonly JArray VatTypes = JArray.Parse(
@@ -34,6 +38,11 @@ namespace Stubs.Web
             {
                 string[] path = request.Url.AbsolutePath.Trim('/').Split('/');
                 string body = new StreamReader(request.InputStream).ReadToEnd();
+                if (request.Headers["Authorization"] != "Bearer " + token)
+                {
+                    Reply(response, 401, "application/json", "{\"error\":{\"code\":\"no_permission\",\"message\":\"Unauthorized\"}}");
+                    return;
+                }
                 JToken answer = Answer(request.HttpMethod, path, request.QueryString, body);
                 if (answer == null) Reply(response, 404, "application/json", "{\"error\":{\"message\":\"Not found\"}}");
                 else Reply(response, 200, "application/json", answer.ToString());
@@ -44,7 +53,7 @@ namespace Stubs.Web
         {
             if (method == "GET" && path.Length == 2 && path[0] == "user" && path[1] == "companies")
                 return Data(new JObject { ["companies"] = new JArray(new JObject { ["id"] = 1, ["name"] = "Studio" }) });
-            if (path.Length < 3 || path[0] != "c") return null;
+            if (path.Length < 3 || path[0] != "c" || path[1] != "1") return null;
             string area = path[2] + (path.Length > 3 ? "/" + path[3] : "");
             switch (method + " " + area)
             {

@@ -4,7 +4,8 @@
 //   token  the portal's token service and login page (004_RalroVex), TokenService.cs
 //   revisioni  the revisions/licence SOAP service (019, 027): always refuses, WSRevisioniService.cs;
 //              019's setting names http://127.0.0.1:8085/WSRevisioni/Service.asmx, so: revisioni=8085
-//   fic    the FattureInCloud REST API v2 (016, 011), FattureInCloudService.cs
+//   fic    the FattureInCloud REST API v2 (016, 011), FattureInCloudService.cs; fic=PORT:TOKEN takes the API token
+//          that it accepts (default "token")
 //   smtp   an SMTP sink: each message is kept in smtp/N.eml under the current folder (005), SmtpService.cs
 // It runs until it is stopped (Ctrl+C).
 using System;
@@ -18,14 +19,15 @@ namespace Stubs.Web
         {
             if (args.Length == 0)
             {
-                Console.Error.WriteLine("usage: Web.exe SERVICE=PORT [SERVICE=PORT ...]   services: token, smtp, revisioni, fic");
+                Console.Error.WriteLine("usage: Web.exe SERVICE=PORT [SERVICE=PORT ...]   services: token, smtp, revisioni, fic (fic=PORT:TOKEN)");
                 return 2;
             }
             foreach (string arg in args)
             {
                 string[] p = arg.Split('=');
+                string[] v = p.Length == 2 ? p[1].Split(new[] { ':' }, 2) : p;
                 int port;
-                if (p.Length != 2 || !int.TryParse(p[1], out port))
+                if (p.Length != 2 || !int.TryParse(v[0], out port))
                 {
                     Console.Error.WriteLine("bad argument: " + arg);
                     return 2;
@@ -35,7 +37,7 @@ namespace Stubs.Web
                     case "token": new TokenService().Start(port); break;
                     case "smtp": new SmtpService().Start(port); break;
                     case "revisioni": new WSRevisioniService().Start(port); break;
-                    case "fic": new FattureInCloudService().Start(port); break;
+                    case "fic": new FattureInCloudService(v.Length > 1 ? v[1] : null).Start(port); break;
                     default: Console.Error.WriteLine("unknown service: " + p[0]); return 2;
                 }
                 Console.WriteLine(p[0] + " service on 127.0.0.1:" + port);
