@@ -71,7 +71,8 @@ Module mdlUtilita
                 For i = 0 To dt.Rows.Count - 1
                     If Not IsDBNull(dt.Rows(i).Item("FileArch")) And Not IsNothing(dt.Rows(i).Item("FileArch")) Then
                         APPEstraiFile(connectionString, codS.ToString, DestinazioneFile, dt.Rows(i).Item("CodErogante") & dt.Rows(i).Item("CodDipendente") & estensione, dt.Rows(i).Item("FileArch"))
-                        Process.Start(DestinazioneFile & "\" & dt.Rows(i).Item("CodErogante") & dt.Rows(i).Item("CodDipendente") & estensione)
+                        ' Mono's Process.Start(file) throws here instead of handing the file on: xdg-open (Debian's xdg-utils) by name.
+                        If Environment.OSVersion.Platform = PlatformID.Unix Then Process.Start("xdg-open", """" & (DestinazioneFile & "\" & dt.Rows(i).Item("CodErogante") & dt.Rows(i).Item("CodDipendente") & estensione).Replace("\", "/") & """") Else Process.Start(DestinazioneFile & "\" & dt.Rows(i).Item("CodErogante") & dt.Rows(i).Item("CodDipendente") & estensione)
                     End If
 
                 Next
