@@ -3,7 +3,7 @@ Imports System.Reflection
 ' A host of the ElnoRen controls, doing what the host program does through COM: it creates the
 ' control named on the command line, sets its properties (the connection first), calls its methods
 ' (Init with the host's parameters, a load, a job) and shows it on a form. Events, results and the
-' properties named alone are written out.
+' properties named alone are written out, and again after each event of the control and when its window closes.
 '   ElnoRenHost.exe CONTROL [PROPERTY=VALUE ...] [METHOD:ARG,ARG,... ...] [PROPERTY ...]
 '   ElnoRenHost.exe IoSelezione "ParametriConnessione=Data Source=127.0.0.1;Initial Catalog=APWCORRENTE;User ID=sa;Password=x" Init:1,0,true
 Module Host
@@ -15,10 +15,14 @@ Module Host
         End If
         Application.EnableVisualStyles()
         Dim ctl As Control = DirectCast(Activator.CreateInstance(GetType(ElnoRen.cntComune).Assembly.GetType("ElnoRen." & args(0), True, True)), Control)
+        Dim nomi As String() = args.Skip(1).Where(Function(c) c.IndexOfAny({"="c, ":"c}) < 0 AndAlso Proprieta(ctl, c) IsNot Nothing).ToArray()
         For Each ev As EventInfo In ctl.GetType().GetEvents(BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.DeclaredOnly)
             Dim nome As String = ev.Name
             Dim p = ev.EventHandlerType.GetMethod("Invoke").GetParameters().Select(Function(x) Expressions.Expression.Parameter(x.ParameterType)).ToArray()
-            Dim scrivi As Action(Of Object()) = Sub(valori) Console.WriteLine("event " & nome & "(" & String.Join(", ", valori) & ")")
+            Dim scrivi As Action(Of Object()) = Sub(valori)
+                                                    Console.WriteLine("event " & nome & "(" & String.Join(", ", valori) & ")")
+                                                    ScriviProprieta(ctl, nomi)
+                                                End Sub
             Dim corpo = Expressions.Expression.Invoke(Expressions.Expression.Constant(scrivi),
                 Expressions.Expression.NewArrayInit(GetType(Object), p.Select(Function(x) Expressions.Expression.Convert(x, GetType(Object)))))
             ev.AddEventHandler(ctl, Expressions.Expression.Lambda(ev.EventHandlerType, corpo, p).Compile())
@@ -26,6 +30,7 @@ Module Host
         Dim f As New Form With {.Text = "ElnoRen - " & args(0), .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink}
         f.Controls.Add(ctl)
         AddHandler f.Shown, Sub() Esegui(ctl, args.Skip(1))
+        AddHandler f.FormClosed, Sub() ScriviProprieta(ctl, nomi)
         Application.Run(f)
     End Sub
 
@@ -34,11 +39,11 @@ Module Host
         For Each c As String In comandi
             Dim uguale As Integer = c.IndexOf("="c), duePunti As Integer = c.IndexOf(":"c)
             If uguale > 0 AndAlso (duePunti < 0 OrElse uguale < duePunti) Then
-                Dim p As PropertyInfo = ctl.GetType().GetProperty(c.Substring(0, uguale), BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase Or BindingFlags.DeclaredOnly)
+                Dim p As PropertyInfo = Proprieta(ctl, c.Substring(0, uguale))
                 If p Is Nothing Then Console.WriteLine(c.Substring(0, uguale) & ": no such property") : Continue For
                 p.SetValue(ctl, Converti(c.Substring(uguale + 1), p.PropertyType))
-            ElseIf duePunti < 0 AndAlso ctl.GetType().GetProperty(c, BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase Or BindingFlags.DeclaredOnly) IsNot Nothing Then
-                Console.WriteLine(c & " = " & CStr(ctl.GetType().GetProperty(c, BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase Or BindingFlags.DeclaredOnly).GetValue(ctl)))
+            ElseIf duePunti < 0 AndAlso Proprieta(ctl, c) IsNot Nothing Then
+                ScriviProprieta(ctl, {c})
             Else
                 Dim nome As String = If(duePunti < 0, c, c.Substring(0, duePunti))
                 Dim m As MethodInfo = ctl.GetType().GetMethods().Where(Function(x) String.Equals(x.Name, nome, StringComparison.OrdinalIgnoreCase)).OrderByDescending(Function(x) x.GetParameters().Length).First()
@@ -53,6 +58,18 @@ Module Host
                     Console.WriteLine(nome & ": " & ex.InnerException.Message)
                 End Try
             End If
+        Next
+    End Sub
+
+    Private Function Proprieta(ByVal ctl As Control, ByVal nome As String) As PropertyInfo
+        Return ctl.GetType().GetProperty(nome, BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase Or BindingFlags.DeclaredOnly)
+    End Function
+
+    ''' <summary>Writes the named properties, an array's items joined.</summary>
+    Private Sub ScriviProprieta(ByVal ctl As Control, ByVal nomi As IEnumerable(Of String))
+        For Each n As String In nomi
+            Dim v As Object = Proprieta(ctl, n).GetValue(ctl)
+            Console.WriteLine(n & " = " & String.Join(", ", If(TryCast(v, Array)?.Cast(Of Object)(), {v})))
         Next
     End Sub
 

@@ -43,6 +43,18 @@ Public Class ElnoRenTests
         Return DirectCast(ctl.Controls.Find(nome, True)(0), T)
     End Function
 
+    ''' <summary>Closes the message boxes that a failing job shows (they would wait for a user), keeping their captions.</summary>
+    Private Shared Function Messaggi(ByVal testi As List(Of String)) As Timer
+        Dim t As New Timer With {.Interval = 200, .Enabled = True}
+        AddHandler t.Tick, Sub()
+                               For Each m As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.GetType.Name = "MessageBoxForm").ToList
+                                   testi.Add(m.Text)
+                                   m.Close()
+                               Next
+                           End Sub
+        Return t
+    End Function
+
     <Fact>
     Public Sub cntComune_ElencaIComuni_ERestituisceCodiceProvinciaECap()
         Esegui(csGen, "INSERT INTO CO_Anagrafica (Codice, Comune, Provincia, CAP) VALUES ('Z801', 'BORGO PROVA', 'PV', '27100')")
@@ -216,6 +228,59 @@ Public Class ElnoRenTests
             Assert.Equal("P", v.Substring(796, 1))
         End Using
         Directory.Delete(cartella, True)
+    End Sub
+
+    <Fact>
+    Public Sub cntSincronizzazioni_SincronizzaAnagrafichePresenzeEBloccoSulPortale()
+        Dim testi As New List(Of String)
+        Dim ctl As New cntSincronizzazioni
+        Using f As Form = SuForm(ctl), t As Timer = Messaggi(testi)
+            ctl.ParametriConnessione = csLav
+
+            Assert.True(ctl.Sincronizza(1))
+            Assert.True(ctl.Sincronizza(2))
+            Assert.True(ctl.Sincronizza(3, 861, "2026-03"))
+            Assert.Empty(testi)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub cntXMLArchibox_ScriveLIndiceDelCedolinoEDellF24SullaCondivisione()
+        Dim radice As New DirectoryInfo(Path.GetDirectoryName(New Uri(GetType(ElnoRenTests).Assembly.CodeBase).LocalPath))
+        Do Until File.Exists(Path.Combine(radice.FullName, "Enterprise.sln")) : radice = radice.Parent : Loop
+        ' the share \\ServerArchDoc\raccoglitori-xml_wf\input: a local folder, its path without the leading "/"
+        Dim condivisione As String = Path.Combine(Path.GetTempPath(), "archibox-" & Guid.NewGuid().ToString("N"))
+        Dim ingresso As String = Path.Combine(condivisione, "raccoglitori-xml_wf", "input")
+        Directory.CreateDirectory(ingresso)
+        Esegui(csGen, "DELETE FROM A_TBConf WHERE Chiave = 'ServerArchDoc'")
+        Esegui(csGen, "INSERT INTO A_TBConf (Chiave, Valore) VALUES ('ServerArchDoc', '" & condivisione.TrimStart("/"c) & "')")
+        Esegui(csGen, "INSERT INTO W_TmpStampa (IDUtente, CodErogante, CodDipendente, Modello, TMP001, TMP002, TMP004, TMP008) VALUES (8711, 871, 4, 1, 'LU000123', 'ARCHI SRL', '01234567890', 'RSSMRA80A01H501U')")
+        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags, PiCf) VALUES (871, 'ARCHI SRL', '01234567890')")
+        Esegui(csLav, "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd) VALUES (871, 4, 1, 'ROSSI', 'MARIO')")
+        Dim testi As New List(Of String)
+        Dim ctl As New cntXMLArchibox
+        Using f As Form = SuForm(ctl), t As Timer = Messaggi(testi)
+            ctl.ImpostaConnectionString = csLav
+            ctl.ImpostaConnectionStringGEN = csGen
+            ctl.ALAPAGPLUSPath = Path.Combine(radice.FullName, "027_ElnoRen")
+            ctl.IDUtente = 8711 : ctl.CodErogante = 871 : ctl.CodDipendente = 4 : ctl.IDStudio = "S1" : ctl.Utente = "mario"
+            ctl.NomeArchivio = "Paghe" : ctl.TipoDocumento = "CE" : ctl.NomeFile = "CE871-4" : ctl.Periodo = "01/03/2026"
+
+            ctl.CreaXML()
+            ctl.Periodo = "202603" : ctl.NomeFile = "F24-871"
+            ctl.CreaXMLF24()
+
+            Assert.Empty(testi)
+            Dim cedolino = XDocument.Load(Path.Combine(ingresso, "CE871-4.xml"))
+            Dim campi = cedolino.Descendants("Field").ToDictionary(Function(c) c.Element("FieldId").Value, Function(c) c.Element("FieldValue").Value)
+            Assert.Equal("Paghe", cedolino.Descendants("Archive").Single().Value)
+            Assert.Equal({"871", "ROSSI", "MARIO", "RSSMRA80A01H501U", "3", "2026", "123"}, {campi("CODERG"), campi("COGNOMEPERC"), campi("NOMEPERC"), campi("CODFISPERC"), campi("MESE"), campi("ANNO"), campi("NRUFFICIALE")})
+            Assert.Equal({"CE871-4.pdf", "CEDOLINO"}, cedolino.Descendants("File").Elements().Select(Function(e) e.Value).ToArray())
+            Dim f24 = XDocument.Load(Path.Combine(ingresso, "F24-871.xml"))
+            Assert.Equal("F24", f24.Descendants("Field").Single(Function(c) c.Element("FieldId").Value = "TPDOC").Element("FieldValue").Value)
+            Assert.Equal("MODELLO F24", f24.Descendants("Description").Single().Value)
+        End Using
+        Directory.Delete(condivisione, True)
     End Sub
 
 End Class
