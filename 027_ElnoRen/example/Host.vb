@@ -4,6 +4,7 @@ Imports System.Reflection
 ' control named on the command line, sets its properties (the connection first), calls its methods
 ' (Init with the host's parameters, a load, a job) and shows it on a form. Events, results and the
 ' properties named alone are written out, and again after each event of the control and when its window closes.
+' Later commands (the host's own buttons: save, delete, ...) are read from standard input, one a line.
 '   ElnoRenHost.exe CONTROL [PROPERTY=VALUE ...] [METHOD:ARG,ARG,... ...] [PROPERTY ...]
 '   ElnoRenHost.exe IoSelezione "ParametriConnessione=Data Source=127.0.0.1;Initial Catalog=APWCORRENTE;User ID=sa;Password=x" Init:1,0,true
 Module Host
@@ -29,7 +30,18 @@ Module Host
         Next
         Dim f As New Form With {.Text = "ElnoRen - " & args(0), .AutoSize = True, .AutoSizeMode = AutoSizeMode.GrowAndShrink}
         f.Controls.Add(ctl)
-        AddHandler f.Shown, Sub() Esegui(ctl, args.Skip(1))
+        AddHandler f.Shown, Sub()
+                                Esegui(ctl, args.Skip(1))
+                                Dim leggi As New Threading.Thread(Sub()
+                                                                      Dim riga As String = Console.ReadLine()
+                                                                      Do Until riga Is Nothing
+                                                                          Dim c As String = riga
+                                                                          f.Invoke(Sub() Esegui(ctl, {c}))
+                                                                          riga = Console.ReadLine()
+                                                                      Loop
+                                                                  End Sub) With {.IsBackground = True}
+                                leggi.Start()
+                            End Sub
         AddHandler f.FormClosed, Sub() ScriviProprieta(ctl, nomi)
         Application.Run(f)
     End Sub

@@ -249,6 +249,8 @@ Partial Public Class cntDuplicheDett
             Dim SQL As String
             Dim oRow As DataGridViewRow
             oRow = DG1.CurrentRow()
+            ' Mono's grid selects a row by its header without making it current, as .NET does: the selected row then.
+            If DG1.SelectedRows.Count > 0 Then oRow = DG1.SelectedRows(0)
             If IsNumeric(oRow.Cells("Nuri").Value) Then
                 GlobERO = ImpostaConnOleDb("")
                 SQL = "DELETE FROM Z_TabDuplicheDett WHERE CodErogante = " & m_CodErogante & " AND ID = " & m_ID & " AND Nuri =" & oRow.Cells("Nuri").Value
