@@ -85,7 +85,15 @@ Module Host
         Next
     End Sub
 
+    ''' <summary>A value for a parameter or property; an array's items are separated by |.</summary>
     Private Function Converti(ByVal valore As String, ByVal tipo As Type) As Object
+        If tipo.IsByRef Then tipo = tipo.GetElementType()
+        If tipo.IsArray Then
+            Dim parti As String() = valore.Split("|"c)
+            Dim a As Array = Array.CreateInstance(tipo.GetElementType(), parti.Length)
+            For i As Integer = 0 To parti.Length - 1 : a.SetValue(Converti(parti(i), tipo.GetElementType()), i) : Next
+            Return a
+        End If
         Return Convert.ChangeType(valore, tipo, Globalization.CultureInfo.InvariantCulture)
     End Function
 

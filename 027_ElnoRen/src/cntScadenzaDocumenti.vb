@@ -230,6 +230,8 @@ Partial Public Class cntScadenzaDocumenti
         ' Tipo di dati
         ' Tutti (0), Scaduti (1), Non scaduti (2)
 
+        ' Mono's grid, bound while an empty list fills, adds its new row to the list and shows no other: filled unbound.
+        Me.DataGridView1.DataSource = Nothing
         Try
             ' TipoStampa is overwritten by every load, so it always reports the filter currently
             ' shown.
@@ -263,6 +265,7 @@ Partial Public Class cntScadenzaDocumenti
             ' an empty one.
             MsgBox(ex.Message & " in CaricaDati", MsgBoxStyle.Exclamation)
         End Try
+        Me.DataGridView1.DataSource = Me.GAnaErogDocumentiBindingSource
     End Sub
 
     '----------------------------------------------------------------------
