@@ -3,8 +3,18 @@
 ' to be had; these are the members they call.)
 Friend Module ActiveXControlHelpers
 
+    ''' <summary>The system colours by their OLE index (&amp;H800000nn), as .NET's ColorTranslator.FromOle reads them.</summary>
+    Private ReadOnly ColoriDiSistema As KnownColor() = {KnownColor.ScrollBar, KnownColor.Desktop, KnownColor.ActiveCaption,
+        KnownColor.InactiveCaption, KnownColor.Menu, KnownColor.Window, KnownColor.WindowFrame, KnownColor.MenuText,
+        KnownColor.WindowText, KnownColor.ActiveCaptionText, KnownColor.ActiveBorder, KnownColor.InactiveBorder,
+        KnownColor.AppWorkspace, KnownColor.Highlight, KnownColor.HighlightText, KnownColor.Control, KnownColor.ControlDark,
+        KnownColor.GrayText, KnownColor.ControlText, KnownColor.InactiveCaptionText, KnownColor.ControlLightLight,
+        KnownColor.ControlDarkDark, KnownColor.ControlLight, KnownColor.InfoText, KnownColor.Info}
+
     ''' <summary>An OLE colour (as a COM host passes it) as a Color.</summary>
     Friend Function GetColorFromOleColor(ByVal oleColor As Integer) As Color
+        ' Mono's FromOle reads a system colour as an RGB value (button face came out black).
+        If oleColor < 0 AndAlso (oleColor And &HFFFFFF) < ColoriDiSistema.Length Then Return Color.FromKnownColor(ColoriDiSistema(oleColor And &HFFFFFF))
         Return ColorTranslator.FromOle(oleColor)
     End Function
 
