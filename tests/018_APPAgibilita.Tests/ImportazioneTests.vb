@@ -9,12 +9,11 @@ Public Class ImportazioneTests
 
     <Fact>
     Public Sub Tipologia3_ImportaIlFoglioConLoSchemaSalvatoECreaIDipendenti()
-        Esegui(CsGen, "INSERT INTO T_CampiDP (IDDP, Deco, Campo, Tipo, Lung) VALUES (91, 'Cognome', 'Cogd', 'TX', 40)",
-               "INSERT INTO T_CampiDP (IDDP, Deco, Campo, Tipo, Lung) VALUES (93, 'Codice fiscale', 'Cofi', 'CF', 16)")
+        ' The registry columns' fields (T_CampiDP: 8 Cognome, 10 Codice fiscale) are db/'s.
         Esegui(CsLav, "INSERT INTO G_AnaErog (CodErogante, Rags) VALUES (183, 'DITTA IMPORT SRL')",
                "INSERT INTO Z_TabPersonaliEx (CodErogante, IDTab, Riga, Tito, Descri, DP) VALUES (183, 1, 1, 'SCHEMA PROVA', 'CODICE', -1)",
-               "INSERT INTO Z_TabPersonaliEx (CodErogante, IDTab, Riga, Tito, Descri, DP) VALUES (183, 1, 2, 'SCHEMA PROVA', 'COGNOME', 91)",
-               "INSERT INTO Z_TabPersonaliEx (CodErogante, IDTab, Riga, Tito, Descri, DP) VALUES (183, 1, 3, 'SCHEMA PROVA', 'CF', 93)",
+               "INSERT INTO Z_TabPersonaliEx (CodErogante, IDTab, Riga, Tito, Descri, DP) VALUES (183, 1, 2, 'SCHEMA PROVA', 'COGNOME', 8)",
+               "INSERT INTO Z_TabPersonaliEx (CodErogante, IDTab, Riga, Tito, Descri, DP) VALUES (183, 1, 3, 'SCHEMA PROVA', 'CF', 10)",
                "INSERT INTO Z_TabPersonaliEx (CodErogante, IDTab, Riga, Tito, Descri, DP) VALUES (183, 1, 4, 'SCHEMA PROVA', 'MANSIONE', 150)")
         CreaUtente(1803)
         Dim cartella As String = NuovaCartella()

@@ -102,7 +102,7 @@ INSERT INTO CO_Regioni (IDReg, DERE, CORE, ALAG) VALUES (1, 'LAZIO', 'LA', 1.73)
     End Sub
 
     <Fact>
-    Public Sub Attivita10_ScriveIlFileUniEMENS_ConLaDenunciaIndividualeDelDipendente()
+    Public Sub Attivita10_ScriveIlFileUniEMENS_ConMittenteAziendaEDenunciaIndividuale()
         Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags, PiCf, Stdm, s30) VALUES (31, 'DITTA UNIEMENS', '01234567890', 1, '2');
 INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi) VALUES (31, 1, 1, 'VERDI', 'ANNA', 'VRDNNA85M41H501Z');
 INSERT INTO Z_AusMeseTab (CodErogante, Desp, Dat1, Dat2) VALUES (31, 'MARZO 2024', '01/03/2024', '31/03/2024');
@@ -110,27 +110,18 @@ INSERT INTO P_TabCauPre (CodErogante, Codi, Caus, Tipo) VALUES (31, 1, 'ORDINARI
 INSERT INTO Z_TabOrdEla (CodErogante, Nuri, Liv1, Liv2, Liv3, Dett, Cres) VALUES (31, 16, 0, 0, 0, 'C', 'C');
 INSERT INTO Z_TabRisultati (CodErogante, CodDipendente, Voce, Tipo, [Desc], RV) VALUES (31, 1, 1, 'N', 'PAGA BASE', 2000);
 INSERT INTO Z_NumDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (31, 1, 1065, 1)")
-        ' The layout: root, the sender branch (level 1), one Azienda per employer (level 2) holding the
-        ' DenunciaIndividuale of each employee (level 5); leaves of Tipo 2 (text up to LunghMax).
-        Esegui(csGen, "INSERT INTO A_GlobSetup (ID, t1, t9, t10, t12, n3) VALUES (13, 'STUDIO PROVA', '01234567890', 'RSSMRA80A01H501U', '7000', 1);
-INSERT INTO M_UniEMENS (Livello, Ordinamento, Sottolivello, Chiave, Tipo, Obbligatorio, TipoXML) VALUES (0, 0, 0, 'DenunceMensili', 0, 1, 1);
-INSERT INTO M_UniEMENS (Livello, Ordinamento, Sottolivello, Tipo, Obbligatorio, TipoXML) VALUES (0, 1, 1, 0, 1, 1);
-INSERT INTO M_UniEMENS (Livello, Ordinamento, Sottolivello, Tipo, Obbligatorio, TipoXML) VALUES (0, 2, 2, 0, 1, 1);
-INSERT INTO M_UniEMENS (Livello, Ordinamento, Chiave, Tipo, Obbligatorio, TipoXML) VALUES (1, 0, 'DatiMittente', 0, 1, 1);
-INSERT INTO M_UniEMENS (Livello, Ordinamento, Chiave, Sottochiave, Tipo, Obbligatorio, DP, OrigineDP, LunghMax, TipoXML) VALUES (1, 1, 'CFPersonaMittente', 'CFPersonaMittente', 2, 1, '10', 0, 50, 1);
-INSERT INTO M_UniEMENS (Livello, Ordinamento, Chiave, Tipo, Obbligatorio, TipoXML) VALUES (2, 0, 'Azienda', 0, 1, 1);
-INSERT INTO M_UniEMENS (Livello, Ordinamento, Chiave, Sottochiave, Tipo, Obbligatorio, DP, OrigineDP, LunghMax, TipoXML) VALUES (2, 1, 'CFAzienda', 'CFAzienda', 2, 1, 'PiCf', 1, 50, 1);
-INSERT INTO M_UniEMENS (Livello, Ordinamento, Sottolivello, Tipo, Obbligatorio, TipoXML) VALUES (2, 2, 5, 0, 1, 1);
-INSERT INTO M_UniEMENS (Livello, Ordinamento, Chiave, Tipo, Obbligatorio, TipoXML) VALUES (5, 0, 'DenunciaIndividuale', 0, 1, 1);
-INSERT INTO M_UniEMENS (Livello, Ordinamento, Chiave, Sottochiave, Tipo, Obbligatorio, DP, OrigineDP, LunghMax, TipoXML) VALUES (5, 1, 'CFLavoratore', 'CFLavoratore', 2, 1, 'Cofi', 2, 50, 1)")
+        ' The layout (M_UniEMENS) and the sender (A_GlobSetup ID 0, the user has no row) are db/'s.
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "uniemens_" & Guid.NewGuid().ToString("N"), "uniemens.xml")
 
         Assert.Equal(2000, Elabora(13, 10, "031", "", "PERIODO=202403&TIPOXML=1&DESTINAZIONE=" & file))
 
         Dim xml As XDocument = XDocument.Load(file)
+        Dim mittente As XElement = xml.Root.Element("DatiMittente")
+        Assert.Equal("1", mittente.Attribute("Tipo").Value)
+        Assert.Equal({"RSSMRA80A01H501U", "STUDIO PROVA", "01234567890", "7000"}, mittente.Elements().Select(Function(e) e.Value))
         Dim azienda As XElement = xml.Root.Element("Azienda")
-        Assert.Equal("01234567890", azienda.Element("CFAzienda").Value)
-        Assert.Equal("VRDNNA85M41H501Z", azienda.Element("DenunciaIndividuale").Element("CFLavoratore").Value)
+        Assert.Equal({"2024-03", "01234567890", "DITTA UNIEMENS"}, azienda.Elements().Take(3).Select(Function(e) e.Value))
+        Assert.Equal({"VRDNNA85M41H501Z", "VERDI", "ANNA"}, azienda.Element("DenunciaIndividuale").Elements().Select(Function(e) e.Value))
         Assert.Equal(file, CStr(Leggi(csGen, "SELECT DescrizioneStato FROM Y_Monitor WHERE IDUtente = 13 AND Attivita = 10")))
     End Sub
 
