@@ -337,7 +337,11 @@ Public Class frmAnaBrani
     End Sub
 
     Friend Sub AggiungiStoricoB()
+        ' The track's twin of the album card's AggiungiRilevazione: the sale is the track's own, by its ISRC.
+        Dim f As New frmStoricoBrani(txtISRC.Text, CDate(DataRegistrazione.Text), "form_Brani")
+        f.ShowDialog()
 
+        ApplicaFiltro()
     End Sub
     Friend Sub RimuoviStoricoB()
         Try
@@ -373,7 +377,8 @@ Public Class frmAnaBrani
     Public Sub EliminaScheda()
 
         Try
-            Dim cantanti As Boolean = (GridCantanti.Rows.Count = 0 And GridLabelCopy.Rows.Count = 0)
+            ' Counts only the data rows below the fixed header, as the album card's delete does.
+            Dim cantanti As Boolean = (GridCantanti.Rows.Count - GridCantanti.Rows.Fixed = 0 And GridLabelCopy.Rows.Count - GridLabelCopy.Rows.Fixed = 0)
             Dim storicoB As Integer = GridStorico.Rows.Count
 
             If cantanti And storicoB Then

@@ -4,7 +4,8 @@ Public Class frmStoricoBrani
 
     Private dataReg As Date
 
-    Public Sub New(ByVal campo As String, ByVal dataR As Date)
+    ''' <param name="form">"form_Brani" from the track card: campo is then the track's ISRC, whose own sale is stored.</param>
+    Public Sub New(ByVal campo As String, ByVal dataR As Date, Optional ByVal form As String = "")
         Try
 
 
@@ -20,11 +21,12 @@ Public Class frmStoricoBrani
 
 
             ' txtLC sits at the same position as txtISRC, so the first row now shows the label
-            ' copy code.
+            ' copy code (from the track card, the track's ISRC).
             txtISRC.Visible = False
             txtLC.Visible = True
 
-            Label1.Text = "Cod. Label Copy"
+            Me.form = form
+            Label1.Text = If(form = "form_Brani", "ISRC", "Cod. Label Copy")
             txtLC.Text = campo
             txtLC.Enabled = False
 
@@ -51,7 +53,13 @@ Public Class frmStoricoBrani
                         ta.Connection.ConnectionString = GlobUtente.ConStr
                         ' The insertion date is today's date, the same value shown in
                         ' DataInserimento on load.
-                        ta.InsertRiv(txtLC.Text, Now.Date, CInt(txtQuantita.Text), CDate(PeriodoDAL.Text), CDate(PeriodoAL.Text))
+                        If form = "form_Brani" Then
+                            Dim taBrano As New Zalsanix.DataSet1TableAdapters.StoricoBraniTableAdapter
+                            taBrano.Connection.ConnectionString = GlobUtente.ConStr
+                            taBrano.Insert1(txtLC.Text, Now.Date, CInt(txtQuantita.Text), CDate(PeriodoDAL.Text), CDate(PeriodoAL.Text), Nothing)
+                        Else
+                            ta.InsertRiv(txtLC.Text, Now.Date, CInt(txtQuantita.Text), CDate(PeriodoDAL.Text), CDate(PeriodoAL.Text))
+                        End If
 
                         Esci()
 

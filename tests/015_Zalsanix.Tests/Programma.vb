@@ -135,7 +135,8 @@ Friend Module Dialoghi
             If f.Modal Then
                 Registra?.Invoke(TestoDi(f))
                 If Risposta IsNot Nothing AndAlso Risposta(f) Then Continue For
-                Dim si As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes)
+                ' (Mono's message box gives its Yes button no DialogResult: found by its text there)
+                Dim si As Button = f.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.DialogResult = DialogResult.Yes OrElse b.Text = "Yes")
                 If si IsNot Nothing Then si.PerformClick() Else f.Close()
             End If
         Next

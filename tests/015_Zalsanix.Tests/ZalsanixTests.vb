@@ -126,6 +126,31 @@ Public Class ZalsanixTests
         Assert.Equal(1, Leggi(Cs, "SELECT * FROM BraniCantanti WHERE CoFi = 'RSSMRA80A01H501U' AND ISRC = 'ITABC2400009'").Rows.Count)
     End Sub
 
+    ' The artists' card from the ribbon, a change: the artist chosen in the selector, a stage name typed in and
+    ' saved; the card's other fields are kept.
+    <Fact>
+    Public Sub SchedaArtista_SalvaLaModifica()
+        Esegui(Cs, "DELETE FROM CO_Anagrafica WHERE Codice = 'Z902'",
+               "INSERT INTO CO_Anagrafica (Codice, Comune, Provincia, CAP) VALUES ('Z902', 'BORGO PROVA', 'RM', '00199')",
+               "INSERT INTO Cantanti (CoFi, Cogd, Nomd, Cona, Sesso, dNascita) VALUES ('RSSMRA80A01H501U', 'ROSSI', 'MARIO', 'Z902', 'M', '1980-01-01')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaCantanti")
+                    Selettore(f).SetCFCantante("RSSMRA80A01H501U")
+                    Application.DoEvents()
+                    Campo(Of TextBox)(f.ActiveMdiChild, "txtNomedarte").Text = "MARIOLINO"
+                    Clic(f, "rb_AC_Salva")
+                End Sub)
+
+            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
+        End Using
+        Dim artista = Leggi(Cs, "SELECT Pseudonimo, Cogd, Nomd, Sesso, Cona, dNascita, Tipo_Acquisizione FROM Cantanti WHERE CoFi = 'RSSMRA80A01H501U'").Rows(0)
+        Assert.Equal({"MARIOLINO", "ROSSI", "MARIO", "M", "Z902", "1980-01-01", "Manuale"},
+                     {artista("Pseudonimo"), artista("Cogd"), artista("Nomd"), artista("Sesso"), artista("Cona"), CDate(artista("dNascita")).ToString("yyyy-MM-dd"), artista("Tipo_Acquisizione")})
+    End Sub
+
     ' The card's song picker lists the label copies' songs not yet linked to the artist (its SELECT nests its RIGHT JOINs).
     <Fact>
     Public Sub SchedaArtista_AggiungiBrano_ElencaIBraniNonCollegati()
@@ -332,6 +357,62 @@ Public Class ZalsanixTests
                      Select r("Titolo") & " " & CDate(r("Data")).ToString("yyyy-MM-dd") & " " & r("Tipo_Acquisizione"))
     End Sub
 
+    ' The track card from the ribbon, a delete: a track with no artist, album or sale, chosen in the selector, is
+    ' removed (confirmed) and, once the card is saved, is no longer on file.
+    <Fact>
+    Public Sub SchedaBrano_EliminaLaSchedaSenzaCollegamenti()
+        Esegui(Cs, "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400010', '2024-05-02', 'BRANO SOLO')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaBrani")
+                    Selettore(f).SetISRC("ITABC2400010")
+                    Application.DoEvents()
+                    Clic(f, "rb_AB_RimuoviScheda")
+                    Clic(f, "rb_AB_Salva")
+                End Sub)
+
+            Assert.Equal({"Sei sicuro di voler eliminare la scheda brano corrente?"}, aperti)
+        End Using
+        Assert.Equal(0, Leggi(Cs, "SELECT * FROM Brani WHERE ISRC = 'ITABC2400010'").Rows.Count)
+    End Sub
+
+    ' The track card from the ribbon, a sale entered by hand (Storico Brani, Manuale): frmStoricoBrani on the track's
+    ' code stores the track's own sale (by ISRC, no album) and the card's sales grid shows it with the total.
+    <Fact>
+    Public Sub SchedaBrano_RilevazioneManuale()
+        Dim inserita As Boolean
+        Esegui(Cs, "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400010', '2024-05-02', 'BRANO SOLO')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaBrani")
+                    Selettore(f).SetISRC("ITABC2400010")
+                    Application.DoEvents()
+                    Clic(f, "rb_AB_StoricoB_Manuale")
+                End Sub,
+                Function(d)
+                    If Not TypeOf d Is Zalsanix.frmStoricoBrani OrElse inserita Then Return False
+                    inserita = True
+                    Campo(Of TextBox)(d, "txtQuantita").Text = "250"
+                    Campo(Of C1.Win.C1Input.C1DateEdit)(d, "PeriodoDAL").Value = New Date(2024, 5, 1)
+                    Campo(Of C1.Win.C1Input.C1DateEdit)(d, "PeriodoAL").Value = New Date(2024, 6, 30)
+                    d.BeginInvoke(Sub() CType(d, Zalsanix.frmStoricoBrani).Pulsantiera_TastoPremuto(1))
+                    Return True
+                End Function)
+
+            Assert.StartsWith("AGGIUNTA RILEVAZIONE DI VENDITA ITABC2400010", aperti.Single())
+            Dim griglia = Campo(Of C1.Win.C1FlexGrid.C1FlexGrid)(f.ActiveMdiChild, "GridStorico")
+            Assert.Equal({"Totale 250"}, From r As Integer In Enumerable.Range(1, griglia.Rows.Count - 1)
+                                         Where Convert.ToString(griglia(r, 2)) = "Totale" Select "Totale " & griglia(r, 5))
+        End Using
+        Assert.Equal({"ITABC2400010  250 2024-05-01 2024-06-30"},
+                     From r As DataRow In Leggi(Cs, "SELECT ISRC, CodLabelCopy, Quantita, PeriodoDal, PeriodoAl FROM StoricoBrani").Rows
+                     Select r(0) & " " & r(1).ToString() & " " & r(2) & " " & CDate(r(3)).ToString("yyyy-MM-dd") & " " & CDate(r(4)).ToString("yyyy-MM-dd"))
+    End Sub
+
     ' The album card from the ribbon: the album chosen in the selector, a sale entered by hand (frmStoricoBrani, for
     ' a period that ends in a later month than it starts) is stored and the card's sales grid shows it with the total.
     <Fact>
@@ -383,6 +464,11 @@ Public Class ZalsanixTests
         f.GetType().GetProperty("CSelettore", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f).Init()
         Application.DoEvents()
         Return f
+    End Function
+
+    ' frmMain's selector (cnt_SelettoreAna) above the cards.
+    Private Shared Function Selettore(ByVal f As Zalsanix.frmMain) As Zalsanix.cnt_SelettoreAna
+        Return CType(f.GetType().GetProperty("CSelettore", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Zalsanix.cnt_SelettoreAna)
     End Function
 
     ' A click on a button of frmMain's ribbon.
