@@ -204,7 +204,6 @@ Partial Class frmXLSEsegui
         '
         'txtCodiceSchema
         '
-        Me.txtCodiceSchema.Enabled = False
         Me.txtCodiceSchema.Font = New System.Drawing.Font("Arial", 8.25!)
         Me.txtCodiceSchema.Location = New System.Drawing.Point(508, 27)
         Me.txtCodiceSchema.Multiline = True
@@ -214,7 +213,6 @@ Partial Class frmXLSEsegui
         '
         'txtNomeSchema
         '
-        Me.txtNomeSchema.Enabled = False
         Me.txtNomeSchema.Font = New System.Drawing.Font("Arial", 8.25!)
         Me.txtNomeSchema.Location = New System.Drawing.Point(605, 27)
         Me.txtNomeSchema.Multiline = True

@@ -151,7 +151,7 @@ Public Class frmXMLExport
                             nodoPadre.AppendChild(nodoFiglio)
 
                             nodoFiglio = xmlDoc.CreateElement("DataNascita")
-                            nodoFiglio.InnerText = Format(Campidb(266).valore, "yyyy-MM-dd")
+                            nodoFiglio.InnerText = Format(CDate(Campidb(266).valore), "yyyy-MM-dd")
                             nodoPadre.AppendChild(nodoFiglio)
 
                             nodoFiglio = xmlDoc.CreateElement("ComuneNascita")

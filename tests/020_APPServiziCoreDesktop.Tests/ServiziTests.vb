@@ -397,13 +397,14 @@ Public Class ServiziTests
         Assert.Equal("007", doc.SelectSingleNode("//Lavoratore/CodiceQualifica").InnerText)
     End Sub
 
-    ' FUNZ=9 writes the TPL Salute XML of the employees chosen (permanent archive): their data, the address and the
-    ' working time (DP 407: 100 % gives FT).
+    ' FUNZ=9 writes the TPL Salute XML of the employees chosen (permanent archive): their data (birth date, DP 266, as
+    ' yyyy-MM-dd), the address and the working time (DP 407: 100 % gives FT).
     <Fact>
     Public Sub Funz9_EsportaTPLSalute()
         Esegui("APWCORRENTE", "INSERT INTO G_AnaErog (CodErogante, Rags, Main) VALUES (91, 'SALUTE SRL', '1234567890')")
         Esegui("APWCORRENTE", "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Cogd, Nomd, Cofi) VALUES (91, 1, 'NERI', 'ANNA', 'NRENNA80A41H501X')")
         Esegui("APWCORRENTE", "INSERT INTO Z_NumDP_Per (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (91, 1, 407, 100)")
+        Esegui("APWCORRENTE", "INSERT INTO Z_TestiDP_Per (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (91, 1, 266, '15/04/1980')")
         Esegui("APWCORRENTE", "INSERT INTO Z_AnaIndirizzi (CodErogante, CodDipendente, DataInizio, Indd, Coco) VALUES (91, 1, '2020-01-01', 'VIA VERDI 2', 'H501')")
         Dim cartella As String = NuovaCartella("tpl020")
         Dim fatto As Boolean = False
@@ -426,6 +427,7 @@ Public Class ServiziTests
         Dim doc As New Xml.XmlDocument()
         doc.Load(Directory.GetFiles(cartella, "TPLSalute_091_*.xml").Single())
         Assert.Equal("NRENNA80A41H501X", doc.SelectSingleNode("//Dipendente/CodiceFiscale").InnerText)
+        Assert.Equal("1980-04-15", doc.SelectSingleNode("//Dipendente/DataNascita").InnerText)
         Assert.Equal("VIA VERDI 2", doc.SelectSingleNode("//Dipendente/ResidenzaIndirizzo").InnerText)
         Assert.Equal("FT", doc.SelectSingleNode("//Dipendente/RegimeOrario").InnerText)
     End Sub
@@ -489,6 +491,38 @@ Public Class ServiziTests
         Assert.Contains("CREAZIONE EROGANTE 93", log)
         Assert.Contains("UPDATE Z_AnaDP  SET Cofi = 'RSSMRA80A01H501U'  WHERE CodErogante = 93 AND CodDipendente = 1", log)
         Assert.Contains("EXEC UP_IndirizziMigraDipendente 93, 1, ", log)
+    End Sub
+
+    ' FUNZ=11: the schema's code and name are typed into their boxes and Salva schema saves the sheet's columns
+    ' mapped on the grid under them (Z_TabPersonaliEx).
+    <Fact>
+    Public Sub Funz11_SalvaLoSchemaConCodiceENomeScritti()
+        Esegui("APWGEN", "INSERT INTO T_CampiDP (IDDP, Deco, Campo, Tipo) VALUES (12, 'Sesso', 'Sess', 'C')")
+        Dim file As String = Foglio("salva11.xlsx", {New Object() {"Ditta", "Matricola"}, New Object() {94, 1}})
+        Dim fatto As Boolean = False
+
+        AvviaInterno("FUNZ=11 EROG=12", Sub(f)
+                                             If Not fatto AndAlso f.GetType.Name = "frmXLSEsegui" AndAlso f.Visible Then
+                                                 fatto = True
+                                                 CType(Controllo(f, "txtPercorso"), Windows.Forms.Control).Text = file
+                                                 f.GetType.GetMethod("CaricaStrutturaExcel").Invoke(f, Nothing)
+                                                 Dim griglia = CType(Controllo(f, "Grid1"), C1.Win.FlexGrid.C1FlexGrid)
+                                                 griglia(1, "DP") = -2
+                                                 griglia(2, "DP") = -1
+                                                 ' A user types only into a box that takes the cursor.
+                                                 For Each campo In {"txtCodiceSchema", "txtNomeSchema"}
+                                                     Dim casella = CType(Controllo(f, campo), Windows.Forms.Control)
+                                                     If casella.Focus() Then casella.Text = If(campo = "txtCodiceSchema", "8", "ANAGRAFICA")
+                                                 Next
+                                                 Premi(f, 3)
+                                                 Premi(f, 2)
+                                             ElseIf f.Modal AndAlso f.GetType.Name <> "frmXLSEsegui" Then
+                                                 f.Close()
+                                             End If
+                                         End Sub)
+
+        Assert.Equal(2, CInt(Leggi("APWCORRENTE", "SELECT COUNT(*) FROM Z_TabPersonaliEx WHERE CodErogante = 12 AND IDTab = 8 AND Tito = 'ANAGRAFICA'")))
+        Assert.Equal(-1, CInt(Leggi("APWCORRENTE", "SELECT DP FROM Z_TabPersonaliEx WHERE CodErogante = 12 AND IDTab = 8 AND Descri = 'Matricola'")))
     End Sub
 
     ' FUNZ=6 opens the event log of the program (application 100) for a user of level 1 or 2: its events are listed.
