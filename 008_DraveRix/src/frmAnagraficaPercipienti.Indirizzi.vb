@@ -1,8 +1,8 @@
 Imports FeniceUCCore
 
 ''' <summary>
-''' The three buttons of the address list (TabAnagrafica): a new address closes the open one the day before it
-''' starts, an address is edited or deleted on the selected row; the list is reloaded after each.
+''' The three buttons of the address list (TabAnagrafica): a new address, once saved, closes the open one the day
+''' before it starts, an address is edited or deleted on the selected row; the list is reloaded after each.
 ''' </summary>
 Partial Public Class frmAnagraficaPercipienti
 
@@ -19,15 +19,17 @@ Partial Public Class frmAnagraficaPercipienti
 
             Dim cIndiri As New AnaIndirizziClass
             Dim Aperto As AnaIndirizziGrid = cIndiri.CaricaTabella(Parametri.CodErogante, CodDip, Parametri.ConnStringLav).Cast(Of AnaIndirizziGrid).FirstOrDefault(Function(x) Not x.DataFine.HasValue)
-            If Not IsNothing(Aperto) Then
-                Aperto.DataFine = DateOnly.FromDateTime(Inizio.AddDays(-1))
-                cIndiri.SalvaIndirizzo(Aperto, Parametri.ConnStringLav)
-            End If
 
             Dim Nuovo As New AnaIndirizziGrid With {.CodErogante = Parametri.CodErogante, .CodDipendente = CodDip,
                                                    .DataInizio = DateOnly.FromDateTime(Inizio), .DaDB = False}
             Dim frmModifica As New frmIndirizzoModifica
             frmModifica.Init(Nuovo, Parametri.ConnStringLav, Parametri.ConnStringGen)
+
+            ' The open address is closed only once the new one is on file (the dialog closed without saving leaves it open).
+            If Not IsNothing(Aperto) AndAlso cIndiri.CaricaTabella(Parametri.CodErogante, CodDip, Parametri.ConnStringLav).Cast(Of AnaIndirizziGrid).Any(Function(x) x.DataInizio = Nuovo.DataInizio) Then
+                Aperto.DataFine = DateOnly.FromDateTime(Inizio.AddDays(-1))
+                cIndiri.SalvaIndirizzo(Aperto, Parametri.ConnStringLav)
+            End If
 
             CaricaDatiIndirizzi()
         Catch ex As Exception

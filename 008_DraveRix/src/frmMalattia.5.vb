@@ -212,6 +212,8 @@ Partial Public Class frmMalattia
 
         End Try
         m_DatiCaricati = True
+        ' The event type is chosen only on a loaded case (the designer keeps it disabled till then).
+        CBTipoEvento.Enabled = True
     End Sub
 
 End Class

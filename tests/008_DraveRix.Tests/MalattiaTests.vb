@@ -91,9 +91,7 @@ Public Class MalattiaTests
         ConForm(Sub(f)
                     Trova(Of ucSelPerc)(f, "SelDip").SetPercipienteSelezionato(3)
                     Application.DoEvents()
-                    ' Case 2 (the newest) is loaded; the user makes it a continuation of case 1. The designer keeps
-                    ' the combo disabled (no code enables it): it is enabled here so that a user can choose.
-                    Trova(Of ucComboBox)(f, "CBTipoEvento").Enabled = True
+                    ' Case 2 (the newest) is loaded; the user makes it a continuation of case 1.
                     Dim Tipo = Trova(Of Control)(Trova(Of ucComboBox)(f, "CBTipoEvento"), "cmbBox")
                     Tipo.Focus()
                     Application.DoEvents()
