@@ -32,7 +32,7 @@ Public Class ClsTabPersonaliEx
     Try
       Using ctx As New APWCORRENTEContext(GlobConnString)
         Dim schema As New ZTabPersonaliEx With {.CodErogante = CodErogante, .Idtab = CodiceSchema, .Riga = r("Numero"),
-          .Tito = MyInstr(NomeSchema), .Descri = MyInstr(r("ChiaveXLS")), .Dp = r("DP")}
+          .Tito = MyInstr(NomeSchema), .Descri = MyInstr(r("ChiaveXLS")), .Dp = CInt(r("DP"))}
         ctx.ZTabPersonaliExes.Add(schema)
         ctx.SaveChanges()
       End Using

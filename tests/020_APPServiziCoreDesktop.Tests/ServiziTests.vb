@@ -507,9 +507,9 @@ Public Class ServiziTests
                                                  CType(Controllo(f, "txtPercorso"), Windows.Forms.Control).Text = file
                                                  f.GetType.GetMethod("CaricaStrutturaExcel").Invoke(f, Nothing)
                                                  Dim griglia = CType(Controllo(f, "Grid1"), C1.Win.FlexGrid.C1FlexGrid)
-                                                 griglia(1, "DP") = -2
-                                                 griglia(2, "DP") = -1
-                                                 ' A user types only into a box that takes the cursor.
+                                                 ' Typed in the grid's DP cells (text), and into the boxes, which a user reaches only when they take the cursor.
+                                                 griglia(1, "DP") = "-2"
+                                                 griglia(2, "DP") = "-1"
                                                  For Each campo In {"txtCodiceSchema", "txtNomeSchema"}
                                                      Dim casella = CType(Controllo(f, campo), Windows.Forms.Control)
                                                      If casella.Focus() Then casella.Text = If(campo = "txtCodiceSchema", "8", "ANAGRAFICA")
