@@ -95,7 +95,8 @@ Public Class MalattiaTests
                     Dim Tipo = Trova(Of Control)(Trova(Of ucComboBox)(f, "CBTipoEvento"), "cmbBox")
                     Tipo.Focus()
                     Application.DoEvents()
-                    CallByName(Tipo, "SelectedValue", CallType.Let, "2")
+                    ' Down arrow, as a user picks the next item (CONTINUAZIONE).
+                    GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Tipo, {New KeyEventArgs(Keys.Down)})
                     Application.DoEvents()
                     Premi(Trova(Of Control)(Trova(Of Control)(f, "Pulsantiera"), "cmd_1"))
                 End Sub)

@@ -305,11 +305,13 @@ namespace C1.Win.Input
             base.OnEnter(e);
             if (base.DropDownStyle != ComboBoxStyle.DropDownList && (InitialSelection == InitialSelection.All || InitialSelection == InitialSelection.SelectAll)) BeginInvoke((Action)SelectAll);
         }
-        protected override void OnKeyDown(KeyEventArgs e) { if (ReadOnly && e.KeyCode != Keys.Tab) { e.Handled = true; e.SuppressKeyPress = true; return; } base.OnKeyDown(e); }
-        protected override void OnKeyPress(KeyPressEventArgs e) { if (ReadOnly) { e.Handled = true; return; } base.OnKeyPress(e); }
+        // ReadOnly locks the text; a DropDownList (the lookup combos, all ReadOnly) keeps its list to choose from.
+        bool Locked => ReadOnly && base.DropDownStyle != ComboBoxStyle.DropDownList;
+        protected override void OnKeyDown(KeyEventArgs e) { if (Locked && e.KeyCode != Keys.Tab) { e.Handled = true; e.SuppressKeyPress = true; return; } base.OnKeyDown(e); }
+        protected override void OnKeyPress(KeyPressEventArgs e) { if (Locked) { e.Handled = true; return; } base.OnKeyPress(e); }
         protected override void WndProc(ref Message m)
         {
-            if (ReadOnly && (m.Msg == 0x201 || m.Msg == 0x203)) { Focus(); return; } // mouse down/double click: no drop-down
+            if (Locked && (m.Msg == 0x201 || m.Msg == 0x203)) { Focus(); return; } // mouse down/double click: no drop-down
             base.WndProc(ref m);
         }
     }
