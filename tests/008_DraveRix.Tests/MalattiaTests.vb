@@ -91,13 +91,12 @@ Public Class MalattiaTests
         ConForm(Sub(f)
                     Trova(Of ucSelPerc)(f, "SelDip").SetPercipienteSelezionato(3)
                     Application.DoEvents()
-                    ' Case 2 (the newest) is loaded; the user makes it a continuation of case 1. The designer keeps
-                    ' the combo disabled (no code enables it): it is enabled here so that a user can choose.
-                    Trova(Of ucComboBox)(f, "CBTipoEvento").Enabled = True
+                    ' Case 2 (the newest) is loaded; the user makes it a continuation of case 1.
                     Dim Tipo = Trova(Of Control)(Trova(Of ucComboBox)(f, "CBTipoEvento"), "cmbBox")
                     Tipo.Focus()
                     Application.DoEvents()
-                    CallByName(Tipo, "SelectedValue", CallType.Let, "2")
+                    ' Down arrow, as a user picks the next item (CONTINUAZIONE).
+                    GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(Tipo, {New KeyEventArgs(Keys.Down)})
                     Application.DoEvents()
                     Premi(Trova(Of Control)(Trova(Of Control)(f, "Pulsantiera"), "cmd_1"))
                 End Sub)
