@@ -357,6 +357,29 @@ Public Class ZalsanixTests
                      Select r("Titolo") & " " & CDate(r("Data")).ToString("yyyy-MM-dd") & " " & r("Tipo_Acquisizione"))
     End Sub
 
+    ' The track card from the ribbon, a change: the track chosen in the selector, a new title typed in and saved;
+    ' its recording date is kept.
+    <Fact>
+    Public Sub SchedaBrano_SalvaLaModifica()
+        Esegui(Cs, "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400010', '2024-05-02', 'BRANO SOLO')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaBrani")
+                    Selettore(f).SetISRC("ITABC2400010")
+                    Application.DoEvents()
+                    Campo(Of TextBox)(f.ActiveMdiChild, "txtTitolo").Text = "TITOLO NUOVO"
+                    Clic(f, "rb_AB_Salva")
+                End Sub)
+
+            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
+        End Using
+        Assert.Equal({"TITOLO NUOVO 2024-05-02 Manuale"},
+                     From r As DataRow In Leggi(Cs, "SELECT Titolo, Data, Tipo_Acquisizione FROM Brani WHERE ISRC = 'ITABC2400010'").Rows
+                     Select r("Titolo") & " " & CDate(r("Data")).ToString("yyyy-MM-dd") & " " & r("Tipo_Acquisizione"))
+    End Sub
+
     ' The track card from the ribbon, a delete: a track with no artist, album or sale, chosen in the selector, is
     ' removed (confirmed) and, once the card is saved, is no longer on file.
     <Fact>
@@ -406,11 +429,66 @@ Public Class ZalsanixTests
             Assert.StartsWith("AGGIUNTA RILEVAZIONE DI VENDITA ITABC2400010", aperti.Single())
             Dim griglia = Campo(Of C1.Win.C1FlexGrid.C1FlexGrid)(f.ActiveMdiChild, "GridStorico")
             Assert.Equal({"Totale 250"}, From r As Integer In Enumerable.Range(1, griglia.Rows.Count - 1)
-                                         Where Convert.ToString(griglia(r, 2)) = "Totale" Select "Totale " & griglia(r, 5))
+                                         Where Convert.ToString(griglia(r, 1)) = "Totale" Select "Totale " & griglia(r, 5))
         End Using
         Assert.Equal({"ITABC2400010  250 2024-05-01 2024-06-30"},
                      From r As DataRow In Leggi(Cs, "SELECT ISRC, CodLabelCopy, Quantita, PeriodoDal, PeriodoAl FROM StoricoBrani").Rows
                      Select r(0) & " " & r(1).ToString() & " " & r(2) & " " & CDate(r(3)).ToString("yyyy-MM-dd") & " " & CDate(r(4)).ToString("yyyy-MM-dd"))
+    End Sub
+
+    ' The track card from the ribbon, a sale removed (Storico Brani, Rimuovi): the user clicks the sale's row in the
+    ' sales grid (its first cell as shown) and confirms; that sale goes, the other stays.
+    <Fact>
+    Public Sub SchedaBrano_RimuoviLaRilevazioneCliccata()
+        Esegui(Cs, "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400010', '2024-05-02', 'BRANO SOLO')",
+               "INSERT INTO StoricoBrani (ISRC, DataInserimento, Quantita, PeriodoDal, PeriodoAl) VALUES ('ITABC2400010', '2024-05-12', 100, '2024-05-01', '2024-05-31')",
+               "INSERT INTO StoricoBrani (ISRC, DataInserimento, Quantita, PeriodoDal, PeriodoAl) VALUES ('ITABC2400010', '2024-06-12', 250, '2024-06-01', '2024-06-30')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaBrani")
+                    Selettore(f).SetISRC("ITABC2400010")
+                    Application.DoEvents()
+                    Dim griglia = Campo(Of C1.Win.C1FlexGrid.C1FlexGrid)(f.ActiveMdiChild, "GridStorico")
+                    Dim vista = griglia.Controls.OfType(Of DataGridView).Single()
+                    Dim riga = vista.Rows.Cast(Of DataGridViewRow).First(Function(r) Convert.ToString(r.Cells("Quantita").Value) = "250")
+                    Dim prima = vista.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).First()
+                    Dim cella = vista.GetCellDisplayRectangle(prima.Index, riga.Index, False)
+                    For Each evento In {"OnMouseDown", "OnMouseUp"}
+                        GetType(DataGridView).GetMethod(evento, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(vista, {New MouseEventArgs(MouseButtons.Left, 1, cella.X + 5, cella.Y + 5, 0)})
+                    Next
+                    Clic(f, "rb_AB_StoricoB_Rimuovi")
+                End Sub)
+
+            Assert.Equal({"Si desidera veramente rimuovere le rilevazioni selezionate?"}, aperti)
+        End Using
+        Assert.Equal({"100"}, From r As DataRow In Leggi(Cs, "SELECT Quantita FROM StoricoBrani").Rows Select CStr(r(0)))
+    End Sub
+
+    ' The album card from the ribbon, a change: the album chosen in the selector, a new title typed in and saved;
+    ' its date and first sale are kept.
+    <Fact>
+    Public Sub SchedaAlbum_SalvaLaModifica()
+        Esegui(Cs, "INSERT INTO LabelCopy (CodLabelCopy, Titolo, Data) VALUES ('LC009', 'ALBUM PROVA', '2024-05-02')",
+               "INSERT INTO StoricoBrani (CodLabelCopy, DataInserimento, Quantita, PeriodoDal, PeriodoAl) VALUES ('LC009', '2024-05-12', 0, '2024-05-02', '2024-05-02')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaLabelCopy")
+                    Selettore(f).SetCodLC("LC009")
+                    Application.DoEvents()
+                    Campo(Of TextBox)(f.ActiveMdiChild, "txtTitolo").Text = "ALBUM NUOVO"
+                    Clic(f, "rb_ALC_Salva")
+                End Sub)
+
+            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
+        End Using
+        Assert.Equal({"ALBUM NUOVO 2024-05-02 Manuale"},
+                     From r As DataRow In Leggi(Cs, "SELECT Titolo, Data, Tipo_Acquisizione FROM LabelCopy WHERE CodLabelCopy = 'LC009'").Rows
+                     Select r("Titolo") & " " & CDate(r("Data")).ToString("yyyy-MM-dd") & " " & r("Tipo_Acquisizione"))
+        Assert.Equal(1, Leggi(Cs, "SELECT * FROM StoricoBrani").Rows.Count)
     End Sub
 
     ' The album card from the ribbon: the album chosen in the selector, a sale entered by hand (frmStoricoBrani, for
