@@ -326,6 +326,8 @@ Imports System.Security.Permissions
         ' select a row on its own.
         List1.SelectedIndex = -1
         txtPerc.SelectedIndex = -1
+        ' Mono drops the selection with the old rows, raising no event: the codes go with it.
+        ElencoPercipienti = ""
         lblQuantiP.Text = "Selezionati 0 di " & List1.Items.Count
         Me.Cursor = Cursors.Default
     End Sub
@@ -467,6 +469,8 @@ Imports System.Security.Permissions
             For i As Integer = 0 To List0.Items.Count - 1
                 List0.SetSelected(i, False)
             Next
+            ' Mono moves the position to row 0 at the last deselection, and List0 selects that row.
+            List0.SetSelected(0, False)
         End If
     End Sub
 
@@ -475,6 +479,7 @@ Imports System.Security.Permissions
             For i As Integer = 0 To List1.Items.Count - 1
                 List1.SetSelected(i, False)
             Next
+            List1.SetSelected(0, False)
         End If
     End Sub
 
@@ -586,10 +591,19 @@ Imports System.Security.Permissions
         If m_Carica Then CaricaPercipienti()
     End Sub
 
-    Private Sub txtErog_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtErog.SelectedIndexChanged
+    Private Sub txtErog_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtErog.SelectedValueChanged
         ' txtErog and List0 share GAnaErogBindingSource. Picking an entity here drops the earlier
-        ' List0 selections.
+        ' List0 selections. Mono moves the shared position before SelectedIndexChanged (List0 adds
+        ' the row), moves the combo with a click in List0, and a cleared List0 moves the position to
+        ' row 0 and selects it: the pick is taken first, only from the combo, and selected alone.
+        If Not txtErog.Focused OrElse Not AggiornaList OrElse txtErog.SelectedIndex < 0 Then Return
+        Dim scelto As Integer = txtErog.SelectedIndex
+        AggiornaList = False
         List0.SelectedItems.Clear()
+        List0.SelectedItems.Clear()
+        List0.SetSelected(scelto, True)
+        AggiornaList = True
+        List_Click(0)
     End Sub
     'Seleziona il percipiente desiderato
     Private Sub txtPerc_SelectedValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtPerc.SelectedValueChanged

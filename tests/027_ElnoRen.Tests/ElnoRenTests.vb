@@ -165,6 +165,45 @@ Public Class ElnoRenTests
         End Using
     End Sub
 
+    ''' <summary>What Mono's message loop calls on a user's action: a protected On... of the control.</summary>
+    Private Shared Sub Utente(ByVal ctl As Control, ByVal evento As String, ByVal e As EventArgs)
+        GetType(Control).GetMethod(evento, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(ctl, {e})
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub IoSelezione_ClicEScelta_SelezionanoLErogante()
+        Esegui(csGen, "INSERT INTO A_Utenti (IDUtente, UserName, ErogAbilitatiDal, ErogAbilitatiAl) VALUES (8421, 'clic', 842, 844)")
+        For Each c In {842, 843, 844}
+            Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags) VALUES (" & c & ", 'CLIC " & c & "')")
+        Next
+        Esegui(csLav, "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd) VALUES (843, 1, 1, 'ALFA', 'X')")
+        Esegui(csLav, "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd) VALUES (843, 2, 1, 'BETA', 'X')")
+        Dim ctl As New IoSelezione
+        Using f As Form = SuForm(ctl)
+            ctl.ParametriConnessione = csLav
+            ctl.Init(1, 0, True, False, False, 8421)
+            Dim eroganti As ListBox = Figlio(Of ListBox)(ctl, "List0")
+
+            ' a click on the second employer
+            Dim r As Rectangle = eroganti.GetItemRectangle(1)
+            Utente(eroganti, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 3, 0))
+            Utente(eroganti, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 3, 0))
+            Assert.Equal("843", ctl.ElencoErog)
+            Assert.Equal("", ctl.ElencoPerc)
+
+            ' the next one picked in the search combo with the arrow key
+            Dim cerca As ComboBox = Figlio(Of ComboBox)(ctl, "txtErog")
+            cerca.Focus()
+            Application.DoEvents()
+            Utente(cerca, "OnKeyDown", New KeyEventArgs(Keys.Down))
+            Assert.Equal("844", ctl.ElencoErog)
+
+            Figlio(Of Button)(ctl, "btnNessunoE").PerformClick()
+            Assert.Equal("", ctl.ElencoErog)
+        End Using
+    End Sub
+
     <Fact>
     Public Sub cntF24_ScriveIlFileCBIDeiFogliDelPeriodo()
         Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags, PiCf) VALUES (851, 'F24 SRL', '09876543210')")
