@@ -178,4 +178,172 @@ public class MellaRaTests
             Assert.True(left.GetBoundsInHost().Right <= right.GetBoundsInHost().Left);
         }
     }
+
+    // ---- the user's mouse and keyboard on the items of a shown ribbon ----
+
+    // A left click at the centre of an element as the X server hands it to the window: the pointer goes there, then
+    // motion, press and release events (Mono keeps the mouse buttons' state from these).
+    static void Click(XView view, Element e)
+    {
+        var r = e.GetBoundsInHost();
+        var at = new Point(r.X + r.Width / 2, r.Y + r.Height / 2);
+        Cursor.Position = view.PointToScreen(at);
+        foreach (int type in new[] { X.MotionNotify, X.ButtonPress, X.ButtonRelease })
+            X.Send(view, type, at, 1);
+    }
+
+    // Keys typed into the focused control, as the X server hands them to the window (keysyms: '0'..'9', 'a'..'z', 0xff0d Return).
+    static void Type(Control c, params int[] keysyms)
+    {
+        foreach (int k in keysyms)
+            foreach (int type in new[] { X.KeyPress, X.KeyRelease })
+                X.Send(c, type, Point.Empty, X.Keycode(k));
+    }
+
+    static class X
+    {
+        internal const int KeyPress = 2, KeyRelease = 3, ButtonPress = 4, ButtonRelease = 5, MotionNotify = 6;
+
+        [System.Runtime.InteropServices.StructLayout(System.Runtime.InteropServices.LayoutKind.Sequential, Size = 192)]
+        struct XInputEvent
+        {
+            public int type; public IntPtr serial; public int send_event; public IntPtr display;
+            public IntPtr window, root, subwindow, time; public int x, y, x_root, y_root; public uint state, detail; public int same_screen;
+        }
+        [System.Runtime.InteropServices.DllImport("libX11.so.6")] static extern IntPtr XOpenDisplay(IntPtr name);
+        [System.Runtime.InteropServices.DllImport("libX11.so.6")] static extern IntPtr XDefaultRootWindow(IntPtr display);
+        [System.Runtime.InteropServices.DllImport("libX11.so.6")] static extern byte XKeysymToKeycode(IntPtr display, IntPtr keysym);
+        [System.Runtime.InteropServices.DllImport("libX11.so.6")] static extern int XSendEvent(IntPtr display, IntPtr window, bool propagate, IntPtr mask, ref XInputEvent e);
+        [System.Runtime.InteropServices.DllImport("libX11.so.6")] static extern int XSync(IntPtr display, bool discard);
+        static readonly IntPtr display = XOpenDisplay(IntPtr.Zero);
+
+        internal static uint Keycode(int keysym) => XKeysymToKeycode(display, (IntPtr)keysym);
+
+        // An event of the pointer (detail: the button) or of the keyboard (detail: the keycode) sent to the control's window.
+        internal static void Send(Control c, int type, Point at, uint detail)
+        {
+            var screen = c.PointToScreen(at);
+            var e = new XInputEvent { type = type, send_event = 1, display = display, window = c.Handle, root = XDefaultRootWindow(display),
+                x = at.X, y = at.Y, x_root = screen.X, y_root = screen.Y, state = type == ButtonRelease ? 1u << 8 : 0, detail = type == MotionNotify ? 0 : detail, same_screen = 1 };
+            XSendEvent(display, c.Handle, false, (IntPtr)(1 << (type == MotionNotify ? 6 : type - 2)), ref e);
+            XSync(display, false);
+            for (int i = 0; i < 5; i++) { Application.DoEvents(); System.Threading.Thread.Sleep(10); }
+        }
+    }
+
+    static Element Part(XView view, string typeName, int index = 0) =>
+        All(view.Element).Where(e => e.GetType().Name == typeName && VisibleOnScreen(e)).ElementAt(index);
+
+    // As 015 and 028 show a contextual tab: its group is made visible with the card (an MDI child) open.
+    [Fact]
+    public void ClickingAContextualTabsButtonWithItsCardOpenRaisesClick()
+    {
+        var (ribbon, _, _) = Ribbon();
+        var cards = new RibbonContextualTabGroup { Text = "Cards" };
+        var card = new RibbonTab { Text = "Card" };
+        var save = new RibbonButton { Text = "Salva" };
+        card.Groups.Add(new RibbonGroup { Text = "Card" });
+        card.Groups[0].Items.Add(save);
+        cards.Tabs.Add(card);
+        ribbon.ContextualTabGroups.Add(cards);
+        cards.Visible = false;
+        int clicks = 0;
+        save.Click += (s, e) => clicks++;
+        using (var main = new Form { IsMdiContainer = true, Size = new Size(800, 600) })
+        {
+            main.Controls.Add(ribbon);
+            ribbon.Dock = DockStyle.Top;
+            main.Show();
+            new Form { MdiParent = main, WindowState = FormWindowState.Maximized }.Show();
+            cards.Visible = true;
+            ribbon.SelectedTab = card;
+            Application.DoEvents();
+
+            Click(ribbon, All(ribbon.Element).OfType<ButtonElement>().First(b => All(b).OfType<TextElement>().Any(t => t.Text == "Salva")));
+
+            Assert.Equal(1, clicks);
+        }
+    }
+
+    // As 028's GOTO distance: a number typed and confirmed, then the spin buttons.
+    [Fact]
+    public void TypingIntoANumericBoxAndItsSpinButtonsChangeTheValue()
+    {
+        var (ribbon, tab, _) = Ribbon();
+        var box = new RibbonNumericBox { Label = "Distanza GOTO", TextAreaWidth = 30 };
+        tab.Groups[0].Items.Add(box);
+        box.Value = 60;
+        var seen = new List<decimal>();
+        box.ValueChanged += (s, e) => seen.Add(box.Value);
+        using (Show(ribbon))
+        {
+            Assert.Equal("60", box.TextBox.Text);
+            box.TextBox.Focus();
+            Type(box.TextBox, '2', '5', 0xff0d);
+            Assert.Equal(25m, box.Value);
+
+            Click(ribbon, Part(ribbon, "RepeatPressButton", 0));
+            Click(ribbon, Part(ribbon, "RepeatPressButton", 1));
+            Click(ribbon, Part(ribbon, "RepeatPressButton", 1));
+
+            Assert.Equal(new[] { 25m, 26m, 25m, 24m }, seen);
+            Assert.Equal("24", box.TextBox.Text);
+        }
+    }
+
+    // As 028's zoom of the editor (70 to 250): a click on the track moves the value there.
+    [Fact]
+    public void ClickingTheTrackBarMovesItsValue()
+    {
+        var (ribbon, tab, _) = Ribbon();
+        var zoom = new RibbonTrackBar { Maximum = 250, Minimum = 70, StepFrequency = 10, Value = 100 };
+        tab.Groups[0].Items.Add(zoom);
+        var seen = new List<int>();
+        zoom.ValueChanged += (s, e) => seen.Add(zoom.Value);
+        using (var form = Show(ribbon))
+        {
+            form.Activate();
+            Application.DoEvents();
+            Click(ribbon, Part(ribbon, "SliderTrackPanel"));
+            Assert.Equal(new[] { 160 }, seen);
+        }
+    }
+
+    // As 028's combo boxes of the voce: an entry of the opened list picked with the mouse.
+    [Fact]
+    public void PickingAComboBoxEntryRaisesSelectedIndexChanged()
+    {
+        var (ribbon, tab, _) = Ribbon();
+        var combo = new RibbonComboBox();
+        combo.Items.Add(new RibbonButton("one"));
+        combo.Items.Add(new RibbonButton("two"));
+        tab.Groups[0].Items.Add(combo);
+        int changed = 0;
+        combo.SelectedIndexChanged += (s, e) => changed++;
+        using (Show(ribbon))
+        {
+            Click(ribbon, All(Part(ribbon, "RibbonComboBoxElement")).First(e => e.GetType().Name == "PopupButton"));
+            var list = Application.OpenForms.OfType<Form>().SelectMany(f => f.Controls.OfType<XView>()).First(v => v != ribbon && Shown(v, "two") != null);
+            Click(list, Shown(list, "two").Parent);
+
+            Assert.Equal(1, combo.SelectedIndex);
+            Assert.Equal(1, changed);
+        }
+    }
+
+    // Typing into a ribbon text box: its Text follows.
+    [Fact]
+    public void TypingIntoATextBoxChangesItsText()
+    {
+        var (ribbon, tab, _) = Ribbon();
+        var box = new RibbonTextBox();
+        tab.Groups[0].Items.Add(box);
+        using (Show(ribbon))
+        {
+            box.TextBox.Focus();
+            Type(box.TextBox, 'a', 'b');
+
+            Assert.Equal("ab", box.Text);
+        }
+    }
 }

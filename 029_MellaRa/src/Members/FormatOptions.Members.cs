@@ -10,7 +10,27 @@ namespace C1.Win.MellaRa
 	partial class FormatOptions
 	{
 		internal bool ak;
-		internal void a(System.Globalization.NumberFormatInfo numberFormat, string positiveSection, bool isStandard, bool a3) { }
+		/// <summary>
+		/// Compiles a format section into the template that UpdateText fills (\u0001 integer digits, \u0002 separator and
+		/// fraction, \u0003 exponent) and the limits that typing keeps. Written for the general format (empty, or G with a
+		/// precision), the one the hosts' boxes use: every section is compiled as general.
+		/// </summary>
+		internal void a(System.Globalization.NumberFormatInfo numberFormat, string positiveSection, bool isStandard, bool a3)
+		{
+			IsGeneral = UseExponent = al = am = true;
+			int precision;
+			Precision = positiveSection.Length > 1 && int.TryParse(positiveSection.Substring(1), out precision) && precision > 0 ? precision : 29;
+			MinIntegerDigits = 1;
+			ExponentDigits = 2;
+			ad = af = 29;
+			at = IsNegative;
+			ac = (IsNegative ? numberFormat.NegativeSign : string.Empty) + "\u0001\u0002\u0003";
+			@as = new int[0];
+			ar = numberFormat.NumberGroupSeparator;
+			aq = numberFormat.NumberDecimalSeparator;
+			ao = "E+";
+			ap = "E-";
+		}
 		internal bool IsBlank;
 		internal int ScaleExponent;
 		internal int MinFractionDigits;

@@ -36,9 +36,11 @@ namespace C1.Win.MellaRa
 			ShowAt(host != null ? host.RectangleToScreen(anchor.GetBoundsInHost()) : Rectangle.Empty);
 		}
 		internal bool IsEmbedded;
-		/// <summary>An entry of the popup was clicked: the popup closes, unless the entry opens a popup of its own.</summary>
+		/// <summary>An entry of the popup was clicked: its owner takes it (a combo box selects it), then the popup closes, unless the entry opens a popup of its own.</summary>
 		internal void ShowFrom(C1.Framework.Element a0)
 		{
+			if (Owner != null)
+				Owner.OnItemClicked(a0);
 			if (!(a0 is DropDownElementBase))
 				Dismiss();
 		}

@@ -9,17 +9,18 @@ namespace C1.Win.MellaRa
 {
 	partial class RibbonNumericBox
 	{
-		internal void n(C1.Win.MellaRa.SpinButtonClickEventArgs spinButtonClickEventArgs) { }
-		internal void b(bool a0, decimal a1) { }
-		internal void i() { }
-		internal void l() { }
-		internal void a(NumericBoxElement a0) { }
-		internal void e(System.Windows.Forms.KeyEventArgs args) { }
-		internal void j() { }
-		internal void f(System.Windows.Forms.KeyPressEventArgs args) { }
-		internal void g(System.Windows.Forms.KeyEventArgs args) { }
-		internal void c() { }
-		internal void d() { }
+		// What the element reports, as DatePickerItem reports it to RibbonDatePicker.
+		internal void n(C1.Win.MellaRa.SpinButtonClickEventArgs spinButtonClickEventArgs) { RaiseSpinButtonClick(spinButtonClickEventArgs); }
+		internal void b(bool a0, decimal a1) { SetValueInternal(a0, a1); }
+		internal void i() { ContainerRef(); }
+		internal void l() { RaisePrepareNumberFormat(); }
+		internal void a(NumericBoxElement a0) { AttachEditor((NumericTextEditor)a0); }
+		internal void e(System.Windows.Forms.KeyEventArgs args) { RaiseKeyDown(args); }
+		internal void j() { RaiseChangeCanceled(); }
+		internal void f(System.Windows.Forms.KeyPressEventArgs args) { RaiseKeyPress(args); }
+		internal void g(System.Windows.Forms.KeyEventArgs args) { RaiseKeyUp(args); }
+		internal void c() { RaiseGotFocus(); }
+		internal void d() { RaiseLostFocus(); }
 	}
 }
 

@@ -7,5 +7,5 @@ using C1.Win.MellaRa;
 
 partial class RibbonTextBox3
 {
-	internal void SetText(string text, RibbonTextBoxItem a1) { }
+	internal void SetText(string text, RibbonTextBoxItem a1) { PropagateText(text, a1); }
 }

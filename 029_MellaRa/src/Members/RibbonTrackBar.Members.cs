@@ -10,10 +10,11 @@ namespace C1.Win.MellaRa
 	partial class RibbonTrackBar
 	{
 		internal int TickFrequency;
-		internal void HandleMouseRelease(System.Windows.Forms.MouseEventArgs a) { }
-		internal bool CancelIncrement() { return default(bool); }
-		internal void RaiseScroll() { }
-		internal bool CancelDecrement() { return default(bool); }
+		// The slider's events as ScrollBarControl keeps them (a handler may cancel a step of the +/- buttons).
+		internal void HandleMouseRelease(System.Windows.Forms.MouseEventArgs a) { TrackState.GetMouseReleasedHandler()?.Invoke(this, a); }
+		internal bool CancelIncrement() { var e = new System.ComponentModel.CancelEventArgs(); TrackState.GetIncreaseClickedHandler()?.Invoke(this, e); return e.Cancel; }
+		internal void RaiseScroll() { TrackState.GetLeaveHandler()?.Invoke(this, EventArgs.Empty); }
+		internal bool CancelDecrement() { var e = new System.ComponentModel.CancelEventArgs(); TrackState.GetDecreaseClickedHandler()?.Invoke(this, e); return e.Cancel; }
 	}
 }
 

@@ -117,9 +117,21 @@ namespace C1.Framework
         private void SetHovered(Element e)
         {
             if (_hovered == e) return;
+            var old = _hovered;
             _hovered?.SetHot(false);
             _hovered = e;
             _hovered?.SetHot(true);
+            // The elements that hold the hovered one are hot too (a group while the pointer is on one of its items).
+            for (var p = old?.Parent; p != null; p = p.Parent)
+                if (!Holds(p, e)) p.IsHot = false;
+            for (var p = e?.Parent; p != null; p = p.Parent) p.IsHot = true;
+        }
+
+        private static bool Holds(Element p, Element e)
+        {
+            for (; e != null; e = e.Parent)
+                if (e == p) return true;
+            return false;
         }
 
         protected override void OnSizeChanged(EventArgs e)

@@ -76,9 +76,13 @@ namespace C1.Framework
 			return Form.ActiveForm != null;
 		}
 
+		/// <summary>True when a form of this application is active or holds the keyboard focus (Mono with no window manager activates none).</summary>
 		public static bool ApplicationHasFocus(bool checkThread)
 		{
-			return Form.ActiveForm != null;
+			if (Form.ActiveForm != null) return true;
+			foreach (Form f in Application.OpenForms)
+				if (f.ContainsFocus) return true;
+			return false;
 		}
 	}
 }

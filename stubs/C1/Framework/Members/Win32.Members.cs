@@ -62,11 +62,11 @@ namespace C1.Util.Win
 		public static System.IntPtr WindowFromPoint(C1.Util.Win.Win32.POINT point)
 		{
 			var p = new System.Drawing.Point(point.x, point.y);
-			// The forms opened last (popups, dialogs) lie over the earlier ones.
+			// The forms opened last (popups, dialogs) lie over the earlier ones; an MDI child is found inside its parent.
 			for (int i = Application.OpenForms.Count - 1; i >= 0; i--)
 			{
 				Form form = Application.OpenForms[i];
-				if (!form.Visible || !form.Bounds.Contains(p)) continue;
+				if (!form.Visible || !form.TopLevel || !form.Bounds.Contains(p)) continue;
 				Control c = form;
 				while (true)
 				{
