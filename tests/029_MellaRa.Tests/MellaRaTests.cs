@@ -346,4 +346,25 @@ public class MellaRaTests
             Assert.Equal("ab", box.Text);
         }
     }
+
+    // As 028's distance boxes: a box of one tab is not left over the next tab when the user turns to it.
+    [Fact]
+    public void TurningToAnotherTabHidesTheBoxesOfTheFirst()
+    {
+        var (ribbon, tab, _) = Ribbon();
+        var box = new RibbonNumericBox { Label = "Distanza GOTO" };
+        tab.Groups[0].Items.Add(box);
+        var other = new RibbonTab { Text = "Other" };
+        ribbon.Tabs.Add(other);
+        using (Show(ribbon))
+        {
+            Assert.True(box.TextBox.Visible);
+
+            Click(ribbon, Shown(ribbon, "Other"));
+            ribbon.Refresh();
+
+            Assert.Same(other, ribbon.SelectedTab);
+            Assert.False(box.TextBox.Visible);
+        }
+    }
 }

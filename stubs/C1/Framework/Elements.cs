@@ -241,6 +241,7 @@ namespace C1.Framework
             var b = host is XView v ? v.GetBounds(this, true, true) : GetBoundsInHost();
             if (panel.Bounds != b) panel.Bounds = b;
             if (!panel.Visible) panel.Visible = true;
+            (host as XView)?.HostedShown(panel);
         }
     }
 

@@ -1,6 +1,7 @@
 // Stand-in for the ComponentOne C1.Framework XView: the WinForms control that shows a tree of
 // elements, lays it out to its client area, paints it and passes mouse and keys to the elements.
 using System;
+using System.Collections.Generic;
 using System.Drawing;
 using System.Drawing.Text;
 using System.Windows.Forms;
@@ -141,6 +142,11 @@ namespace C1.Framework
             Invalidate();
         }
 
+        private readonly HashSet<Control> _hosted = new HashSet<Control>(), _hostedShown = new HashSet<Control>();
+
+        /// <summary>A control that a host element placed on the view at its bounds.</summary>
+        internal void HostedShown(Control c) { _hosted.Add(c); _hostedShown.Add(c); }
+
         /// <summary>True while the view lays out or paints: element changes then ask for no new paint.</summary>
         public bool InPaint { get; private set; }
 
@@ -161,7 +167,11 @@ namespace C1.Framework
                 // An opaque view erases nothing itself: its back colour is painted under the elements.
                 using (var back = new SolidBrush(BackColor))
                     e.Graphics.FillRectangle(back, ClientRectangle);
+                _hostedShown.Clear();
                 _element.Render(e.Graphics, _element.Bounds);
+                // A hosted control whose element was not painted (another tab, a hidden group) is hidden with it.
+                foreach (var c in _hosted)
+                    if (!_hostedShown.Contains(c) && c.Visible) c.Visible = false;
             }
             finally
             {
