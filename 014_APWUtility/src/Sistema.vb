@@ -31,7 +31,7 @@ Public Module Sistema
     ''' </summary>
     Private Function StessoProgramma(ByVal p As Process, ByVal NomeProcesso As String) As Boolean
         Dim Comando As String = "/proc/" & p.Id & "/cmdline"
-        If Not IO.File.Exists(Comando) Then Return True
+        If Not IO.File.Exists(Comando) Then Return Not IO.Directory.Exists("/proc") ' senza /proc l'elenco è già per nome; con /proc il processo è terminato nel frattempo
         Try
             Dim Argomenti As String() = IO.File.ReadAllText(Comando).Split(New Char() {ChrW(0)}, StringSplitOptions.RemoveEmptyEntries)
             If Argomenti.Length = 0 Then Return False
