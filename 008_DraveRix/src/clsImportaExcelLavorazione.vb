@@ -211,7 +211,7 @@ Public Class clsImportaExcelLavorazione
                 Else
                     Select Case Riga.TipologiaContrattuale
                         Case 1 'Permanente
-                            ' Loaded for this employee before GenDP(374) is read below.
+                            ' Loaded for this employee before DP 374 is read below.
                             DPVM.CaricaDPGen(Parametri.CodErogante, Riga.CodDipendente, ClsGenDPVM.TipoArch.Permanente)
                             lDip240.Add(New ClsGenDPVM.ClsDPVM With {.DP = 330, .Tipo = "VM", .TipoArchivio = ClsGenDPVM.TipoArch.VM, .Valore = Riga.TotGiorni})
                             lDip240.Add(New ClsGenDPVM.ClsDPVM With {.DP = 500, .Tipo = "VM", .TipoArchivio = ClsGenDPVM.TipoArch.VM, .Valore = Riga.ImportoGiornaliero})
@@ -220,7 +220,7 @@ Public Class clsImportaExcelLavorazione
                             ' Hours per day come from DP 374 when positive, otherwise from the
                             ' employer default. Example: 20 days at 8 hours stores 160 under DP
                             ' 8020.
-                            If DPVM.GenDP(374).Valore > 0 Then NOreGiorno = DPVM.GenDP(374).Valore
+                            If DPVM.GenDP.Find(Function(x) x.DP = 374).Valore > 0 Then NOreGiorno = DPVM.GenDP.Find(Function(x) x.DP = 374).Valore
                             lDip240.Add(New ClsGenDPVM.ClsDPVM With {.DP = 8020, .Tipo = "VM", .TipoArchivio = ClsGenDPVM.TipoArch.VM, .Valore = Riga.TotGiorni * NOreGiorno})
                         Case Else
                             lDip240.Add(New ClsGenDPVM.ClsDPVM With {.DP = 2160, .Tipo = "VM", .TipoArchivio = ClsGenDPVM.TipoArch.VM, .Valore = Riga.TotGiorni})

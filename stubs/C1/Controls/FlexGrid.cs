@@ -435,7 +435,7 @@ namespace C1.Win.FlexGrid
             get => view.Rows.Count + HeaderRows;
             set
             {
-                int want = Math.Max(0, value - HeaderRows);
+                int want = view.Columns.Count == 0 ? 0 : Math.Max(0, value - HeaderRows); // a DataGridView holds no rows without columns
                 loading = true;
                 try
                 {
@@ -454,10 +454,11 @@ namespace C1.Win.FlexGrid
             get => fixedRows;
             set
             {
-                int n = RowCount; bool hadHeader = fixedRows > 0;
+                int n = RowCount, old = fixedRows; bool hadHeader = fixedRows > 0;
                 fixedRows = Math.Max(0, value);
                 view.ColumnHeadersVisible = fixedRows > 0;
-                if (hadHeader != fixedRows > 0 || n < fixedRows) RowCount = Math.Max(n, fixedRows); else ApplyFixedRows();
+                if (boundList != null && old != fixedRows) LoadRows(); // bound: the data rows stay, below the fixed rows
+                else if (hadHeader != fixedRows > 0 || n < fixedRows) RowCount = Math.Max(n, fixedRows); else ApplyFixedRows();
             }
         }
 
@@ -560,7 +561,7 @@ namespace C1.Win.FlexGrid
                 try { value = Convert.ChangeType(value, Nullable.GetUnderlyingType(c.DataType) ?? c.DataType, CultureInfo.CurrentCulture); }
                 catch { if (!(value is string)) return false; }
             }
-            vr.Cells[c.dgv.Index].Value = value;
+            if (!Equals(vr.Cells[c.dgv.Index].Value, value)) vr.Cells[c.dgv.Index].Value = value; // an equal value changes nothing (no CellChanged)
             return true;
         }
         public bool SetData(int row, string colName, object value) => SetData(row, cols.IndexOf(colName), value);
@@ -571,6 +572,16 @@ namespace C1.Win.FlexGrid
             if (c.DataMap != null && v != null && c.DataMap.Contains(v)) return Convert.ToString(c.DataMap[v]);
             if (v is IFormattable f && !string.IsNullOrEmpty(c.Format)) return f.ToString(c.Format, CultureInfo.CurrentCulture);
             return Convert.ToString(v, CultureInfo.CurrentCulture) ?? "";
+        }
+
+        /// <summary>The selection's text: the cells' shown text, tabs between columns, carriage returns between rows.</summary>
+        public string Clip
+        {
+            get
+            {
+                var s = Selection; if (!s.IsValid) return "";
+                return string.Join("\r", Enumerable.Range(s.TopRow, s.BottomRow - s.TopRow + 1).Select(r => string.Join("\t", Enumerable.Range(s.LeftCol, s.RightCol - s.LeftCol + 1).Select(c => GetDataDisplay(r, c)))));
+            }
         }
 
         void WriteBack(int viewRow, int viewCol)
@@ -676,8 +687,8 @@ namespace C1.Win.FlexGrid
             {
                 view.CurrentCell = null;
                 int keepFixed = Math.Max(0, fixedRows - HeaderRows);
-                while (view.Rows.Count > keepFixed) view.Rows.RemoveAt(view.Rows.Count - 1);
-                for (int i = 0; i < keepFixed - view.Rows.Count; i++) view.Rows.Add(NewViewRow());
+                for (int i = view.Rows.Count - 1; i >= 0; i--) if (i >= keepFixed || (view.Rows[i].Tag as Row)?.item != null) view.Rows.RemoveAt(i);
+                while (view.Columns.Count > 0 && view.Rows.Count < keepFixed) view.Rows.Add(NewViewRow());
                 cellStyles.Clear();
                 var map = cols.list.Where(c => c.dgv != null).Select(c => (c, pd: c.Name == null ? null : boundProps?.Find(c.Name, true))).ToList();
                 var add = new List<DataGridViewRow>(boundList.Count);

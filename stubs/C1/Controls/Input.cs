@@ -305,13 +305,9 @@ namespace C1.Win.Input
             base.OnEnter(e);
             if (base.DropDownStyle != ComboBoxStyle.DropDownList && (InitialSelection == InitialSelection.All || InitialSelection == InitialSelection.SelectAll)) BeginInvoke((Action)SelectAll);
         }
-        protected override void OnKeyDown(KeyEventArgs e) { if (ReadOnly && e.KeyCode != Keys.Tab) { e.Handled = true; e.SuppressKeyPress = true; return; } base.OnKeyDown(e); }
-        protected override void OnKeyPress(KeyPressEventArgs e) { if (ReadOnly) { e.Handled = true; return; } base.OnKeyPress(e); }
-        protected override void WndProc(ref Message m)
-        {
-            if (ReadOnly && (m.Msg == 0x201 || m.Msg == 0x203)) { Focus(); return; } // mouse down/double click: no drop-down
-            base.WndProc(ref m);
-        }
+        // ReadOnly: no typing in the box; the list still opens (click, F4, Alt+Down) and is chosen from. F4 as on Windows (Mono's ComboBox ignores it).
+        protected override void OnKeyDown(KeyEventArgs e) { if (e.KeyCode == Keys.F4 && !e.Alt) { DroppedDown = !DroppedDown; e.Handled = true; return; } if (ReadOnly && !DroppedDown && e.KeyCode != Keys.Tab && !(e.Alt && e.KeyCode == Keys.Down)) { e.Handled = true; e.SuppressKeyPress = true; return; } base.OnKeyDown(e); }
+        protected override void OnKeyPress(KeyPressEventArgs e) { if (ReadOnly && !DroppedDown) { e.Handled = true; return; } base.OnKeyPress(e); }
     }
 }
 
