@@ -104,7 +104,7 @@ Module F24ImportTelematico
                                                 ' length of 1898 allows.
                                                 .DaVe = linea.Substring(1887, 2).Trim & "/" & linea.Substring(1889, 2).Trim & "/" & linea.Substring(1891, 4).Trim
                                             End If
-                                            .Sald = CType(linea.Substring(1872, 15).Trim, Double)
+                                            .Sald = CType(linea.Substring(1872, 15).Trim, Double) / 100
                                         End With
                                     Else
                                         ' A code mismatch only logs the error. Any V records that
