@@ -384,7 +384,7 @@ namespace C1.Win.FlexGrid
             view.KeyDown += (s, e) => OnKeyDown(e);
             view.KeyUp += (s, e) => OnKeyUp(e);
             view.KeyPress += (s, e) => OnKeyPress(e);
-            view.MouseDown += (s, e) => OnMouseDown(e);
+            view.MouseDown += (s, e) => { if (!view.Focused && !view.IsCurrentCellInEditMode) view.Focus(); OnMouseDown(e); }; // a click focuses the grid, as on Windows (under Mono a cancelled edit leaves it unfocused)
             view.MouseUp += (s, e) => OnMouseUp(e);
             view.MouseClick += (s, e) => OnMouseClick(e);
             view.MouseDoubleClick += (s, e) => OnMouseDoubleClick(e);

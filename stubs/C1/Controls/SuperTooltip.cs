@@ -64,6 +64,7 @@ namespace C1.Win.C1SuperTooltip
             if (string.IsNullOrEmpty(text)) { texts.Remove(control); tip.SetToolTip(control, null); return; }
             texts[control] = text;
             tip.SetToolTip(control, ToPlainText(text));
+            if (!control.Visible) tip.Hide(control); // Mono shows it at once when the mouse is where a hidden control would be
         }
         public void RemoveAll() { texts.Clear(); tip.RemoveAll(); }
         public void Show(string text, Control control) => tip.Show(ToPlainText(text), control);
