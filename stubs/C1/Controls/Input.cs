@@ -305,9 +305,9 @@ namespace C1.Win.Input
             base.OnEnter(e);
             if (base.DropDownStyle != ComboBoxStyle.DropDownList && (InitialSelection == InitialSelection.All || InitialSelection == InitialSelection.SelectAll)) BeginInvoke((Action)SelectAll);
         }
-        // ReadOnly locks the text; a DropDownList (the lookup combos, all ReadOnly) keeps its list to choose from.
+        // ReadOnly locks the text; a DropDownList (the lookup combos, all ReadOnly) keeps its list to choose from. F4 opens it as on Windows (Mono's ComboBox ignores F4).
         bool Locked => ReadOnly && base.DropDownStyle != ComboBoxStyle.DropDownList;
-        protected override void OnKeyDown(KeyEventArgs e) { if (Locked && e.KeyCode != Keys.Tab) { e.Handled = true; e.SuppressKeyPress = true; return; } base.OnKeyDown(e); }
+        protected override void OnKeyDown(KeyEventArgs e) { if (Locked && e.KeyCode != Keys.Tab) { e.Handled = true; e.SuppressKeyPress = true; return; } if (e.KeyCode == Keys.F4 && !e.Alt) { DroppedDown = !DroppedDown; e.Handled = true; return; } base.OnKeyDown(e); }
         protected override void OnKeyPress(KeyPressEventArgs e) { if (Locked) { e.Handled = true; return; } base.OnKeyPress(e); }
         protected override void WndProc(ref Message m)
         {
