@@ -316,8 +316,27 @@ Partial Public Class cntScadenzaDocumenti
     End Sub
 
     Private Sub DataGridView1_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles DataGridView1.DataError
+        ' Mono's combo cell parses the Tipo shown as the IDTipo itself: the type chosen is the combo's SelectedValue.
+        Dim cmbTipo As ComboBox = TryCast(Me.DataGridView1.EditingControl, ComboBox)
+        If e.ColumnIndex = E_Colonne.TipoDocumento AndAlso cmbTipo IsNot Nothing Then
+            Me.DataGridView1.CurrentCell.Value = cmbTipo.SelectedValue
+            Me.DataGridView1.CancelEdit()
+            Return
+        End If
         ' Without this handler the grid shows its own error dialog for values that do not convert.
         MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
+    End Sub
+
+    Private Sub DataGridView1_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView1.CellFormatting
+        ' Mono's combo cell shows its IDTipo (.NET's passes its Tipo here already, a String).
+        If e.ColumnIndex = E_Colonne.TipoDocumento AndAlso TypeOf e.Value Is Integer AndAlso Me.DataSet2.T_TipiDocumento.FindByIDTipo(e.Value) IsNot Nothing Then
+            e.Value = Me.DataSet2.T_TipiDocumento.FindByIDTipo(e.Value)("Tipo")
+        End If
+    End Sub
+
+    Private Sub DataGridView1_EditingControlShowing(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewEditingControlShowingEventArgs) Handles DataGridView1.EditingControlShowing
+        ' Mono's combo opens at the type list's current row, not at the cell's IDTipo.
+        If TypeOf e.Control Is ComboBox AndAlso TypeOf Me.DataGridView1.CurrentCell.Value Is Integer Then CType(e.Control, ComboBox).SelectedValue = Me.DataGridView1.CurrentCell.Value
     End Sub
 
     Private Sub DataGridView1_DefaultValuesNeeded(ByVal sender As Object, _

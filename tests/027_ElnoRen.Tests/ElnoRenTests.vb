@@ -205,6 +205,33 @@ Public Class ElnoRenTests
     End Sub
 
     <Fact>
+    Public Sub cntScadenzaDocumenti_MostraIlTipoEScelto_LoSalvaComeIDTipo()
+        Esegui(csGen, "INSERT INTO T_TipiDocumento (IDTipo, Tipo) VALUES (881, 'CARTA 881'), (882, 'PASSAPORTO 882')")
+        Esegui(csLav, "INSERT INTO G_AnaErogDocumenti (CodErogante, CognomeNome, DocTipo, DocNumero, DocScadenza) VALUES (881, 'ROSSI MARIO', 882, 'AA1', '01/01/2030')")
+        Dim testi As New List(Of String)
+        Dim ctl As New cntScadenzaDocumenti
+        Using f As Form = SuForm(ctl), t As Timer = Messaggi(testi)
+            ctl.ParametriConnessione = csLav
+            ctl.ParametriConnessioneGEN = csGen
+            ctl.CaricaDati(881)
+            Dim tipo As DataGridViewCell = Figlio(Of DataGridView)(ctl, "DataGridView1").Rows(0).Cells("DocTipoDataGridViewTextBoxColumn")
+            Assert.Equal("PASSAPORTO 882", tipo.FormattedValue)
+
+            ' the user opens the cell's combo, picks the other type and confirms
+            tipo.DataGridView.CurrentCell = tipo
+            tipo.DataGridView.BeginEdit(True)
+            Dim combo As ComboBox = DirectCast(tipo.DataGridView.EditingControl, ComboBox)
+            Assert.Equal("PASSAPORTO 882", combo.Text)
+            combo.SelectedIndex = combo.FindStringExact("CARTA 881")
+            Figlio(Of ToolStrip)(ctl, "ToolStrip1").Items("cmdConferma").PerformClick()
+
+            Assert.Empty(testi)
+            Assert.Equal(881, CInt(Leggi(csLav, "SELECT DocTipo FROM G_AnaErogDocumenti WHERE CodErogante = 881")))
+            Assert.Equal("CARTA 881", tipo.FormattedValue)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub cntF24_ScriveIlFileCBIDeiFogliDelPeriodo()
         Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags, PiCf) VALUES (851, 'F24 SRL', '09876543210')")
         Esegui(csLav, "INSERT INTO F_F24Gen (CodErogante, PERI, SIA, Veic, CoUf, CoAt, TotA, TotB, SalA, Sald, Azco, Azca, DaVe, Casf) VALUES (851, '20260301', 'AB123', 'CBI01', 'T9A', '12', 1250.4, 0, 1250.4, 1250.4, '03069', '01600', '16/03/2026', 0)")
