@@ -284,7 +284,16 @@ namespace FastColoredTextBoxNS
         }
 
         int zoom = 100;
-        public int Zoom { get => zoom; set { zoom = Math.Max(10, value); try { ZoomFactor = zoom / 100f; } catch (ArgumentException) { } } }
+        public int Zoom { get => zoom; set { int was = zoom; zoom = Math.Max(10, value); if (zoom != was) Rescale(zoom / (float)was); } }
+        // Mono's RichTextBox ignores ZoomFactor and a new Font drops every colour and style: the zoom scales the
+        // font and puts each character's colours and style back.
+        void Rescale(float k) => Styling(() =>
+        {
+            var marks = new List<(Color fore, Color back, FontStyle style)>();
+            for (int i = 0; i < TextLength; i++) { Select(i, 1); marks.Add((base.SelectionColor, SelectionBackColor, SelectionFont?.Style ?? Font.Style)); }
+            base.Font = new Font(Font.FontFamily, Font.Size * k, Font.Style);
+            for (int i = 0; i < marks.Count; i++) { Select(i, 1); base.SelectionColor = marks[i].fore; SelectionBackColor = marks[i].back; if (marks[i].style != Font.Style) SelectionFont = new Font(Font, marks[i].style); }
+        });
         public new Color SelectionColor { get => selColor; set => selColor = value; }
         Color selColor;
         internal new Color SelectionBackColor { get => base.SelectionBackColor; set => base.SelectionBackColor = value; }
