@@ -136,6 +136,23 @@ public class MellaRaTests
         }
     }
 
+    // As 011's and 015's designer code (Office 2010, quick access and top tool bars hidden): the ribbon is as high as its
+    // designer lays it out, so it covers nothing that the form places below it.
+    [Fact]
+    public void AnOffice2010RibbonIsAsHighAsItsDesignerLaysItOut()
+    {
+        var (ribbon, _, _) = Ribbon();
+        var qat = new RibbonQat();
+        ((System.ComponentModel.ISupportInitialize)ribbon).BeginInit();
+        ribbon.QatHolder = qat;
+        qat.Visible = false;
+        ribbon.TopToolBar.Visible = false;
+        ribbon.VisualStyle = VisualStyle.Office2010Blue;
+        ((System.ComponentModel.ISupportInitialize)ribbon).EndInit();
+        using (Show(ribbon))
+            Assert.InRange(ribbon.Height, 100, 130);
+    }
+
     [Fact]
     public void TheTopToolBarTakesASeparatorAndAButton()
     {

@@ -46,7 +46,15 @@ namespace C1.Win.MellaRa
 		
 		internal bool ChildCaptionInSquareBrackets;
 		internal bool IsLoadingXml;
-		internal void UpdateAppMenuVisibility() { }
+		/// <summary>Places the application button: in the tab row (the caption row when that is hidden) for the
+		/// Office 2010 and Windows 7 styles and Win7Look, else in its own panel left of the header.</summary>
+		internal void UpdateAppMenuVisibility()
+		{
+			if (RibbonUtilities.IsOffice2010Style(_visualStyle) || _visualStyle == VisualStyle.Windows7 || _applicationMenu.Win7Look)
+				RootElementLazy.SetAppMenuLocation(HideTabHeaderRow);
+			else
+				RootElementLazy.ResetAppMenuLocation();
+		}
 		internal void CloseKeyTips() { }
 		internal void Broadcast(bool a0, bool a1) { }
 		internal void ClearKeyTipOverlay() { }

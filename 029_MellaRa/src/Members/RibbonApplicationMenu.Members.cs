@@ -24,7 +24,8 @@ namespace C1.Win.MellaRa
 	partial class RibbonApplicationMenu
 	{
 		internal AppMenuButton ViewElement { get { return (AppMenuButton)element; } }
-		internal bool IsInCaption;
+		/// <summary>The button stands in the tab row (or the caption row) instead of its own panel.</summary>
+		internal bool IsInCaption { get { return e.IsInApplicationMenu; } }
 		internal AppMenuButton e { get { return (AppMenuButton)element; } }
 		internal AppMenuButton MenuButton { get { return e; } }
 	}

@@ -24,7 +24,8 @@ partial class RibbonLayout
 	internal RibbonThemeSet ThemeSet;
 	internal RibbonElement bj;
 	internal bool bk;
-	internal bool bg;
+	/// <summary>The quick access tool bar is shown (RibbonQat.Visible): its area takes no room when not.</summary>
+	internal bool bg { get { return IsContentVisible; } set { qat.Visible = value; IsContentVisible = value; } }
 	internal bool bh;
 }
 

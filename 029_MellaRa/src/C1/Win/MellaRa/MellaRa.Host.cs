@@ -158,6 +158,7 @@ namespace C1.Win.MellaRa
 				return;
 			_stylePending = false;
 			RootElementLazy.VisualStyle = _visualStyle;
+			UpdateAppMenuVisibility();
 			RootElementLazy.ApplyStyle();
 		}
 
