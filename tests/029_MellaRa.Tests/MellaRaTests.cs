@@ -217,6 +217,19 @@ public class MellaRaTests
                 X.Send(c, type, Point.Empty, X.Keycode(k));
     }
 
+    // An element pressed, dragged to a point with the button held, and released there.
+    static void Drag(XView view, Element e, Point to)
+    {
+        var r = e.GetBoundsInHost();
+        var at = new Point(r.X + r.Width / 2, r.Y + r.Height / 2);
+        Cursor.Position = view.PointToScreen(at);
+        X.Send(view, X.MotionNotify, at, 1);
+        X.Send(view, X.ButtonPress, at, 1);
+        Cursor.Position = view.PointToScreen(to);
+        X.Send(view, X.MotionNotify, to, 1);
+        X.Send(view, X.ButtonRelease, to, 1);
+    }
+
     static class X
     {
         internal const int KeyPress = 2, KeyRelease = 3, ButtonPress = 4, ButtonRelease = 5, MotionNotify = 6;
@@ -233,6 +246,7 @@ public class MellaRaTests
         [System.Runtime.InteropServices.DllImport("libX11.so.6")] static extern int XSendEvent(IntPtr display, IntPtr window, bool propagate, IntPtr mask, ref XInputEvent e);
         [System.Runtime.InteropServices.DllImport("libX11.so.6")] static extern int XSync(IntPtr display, bool discard);
         static readonly IntPtr display = XOpenDisplay(IntPtr.Zero);
+        static bool held;
 
         internal static uint Keycode(int keysym) => XKeysymToKeycode(display, (IntPtr)keysym);
 
@@ -241,7 +255,8 @@ public class MellaRaTests
         {
             var screen = c.PointToScreen(at);
             var e = new XInputEvent { type = type, send_event = 1, display = display, window = c.Handle, root = XDefaultRootWindow(display),
-                x = at.X, y = at.Y, x_root = screen.X, y_root = screen.Y, state = type == ButtonRelease ? 1u << 8 : 0, detail = type == MotionNotify ? 0 : detail, same_screen = 1 };
+                x = at.X, y = at.Y, x_root = screen.X, y_root = screen.Y, state = held ? 1u << 8 : 0, detail = type == MotionNotify ? 0 : detail, same_screen = 1 };
+            held = type == ButtonPress || held && type != ButtonRelease;
             XSendEvent(display, c.Handle, false, (IntPtr)(1 << (type == MotionNotify ? 6 : type - 2)), ref e);
             XSync(display, false);
             for (int i = 0; i < 5; i++) { Application.DoEvents(); System.Threading.Thread.Sleep(10); }
@@ -250,6 +265,11 @@ public class MellaRaTests
 
     static Element Part(XView view, string typeName, int index = 0) =>
         All(view.Element).Where(e => e.GetType().Name == typeName && VisibleOnScreen(e)).ElementAt(index);
+
+    // A part that the user can aim at: at least 8 px each way (sized from the theme's art).
+    static Element Seen(XView view, string typeName, int index = 0) =>
+        All(view.Element).Where(e => e.GetType().Name == typeName && VisibleOnScreen(e)
+            && e.GetBoundsInHost().Width >= 8 && e.GetBoundsInHost().Height >= 8).ElementAt(index);
 
     // As 015 and 028 show a contextual tab: its group is made visible with the card (an MDI child) open.
     [Fact]
@@ -299,16 +319,17 @@ public class MellaRaTests
             Type(box.TextBox, '2', '5', 0xff0d);
             Assert.Equal(25m, box.Value);
 
-            Click(ribbon, Part(ribbon, "RepeatPressButton", 0));
-            Click(ribbon, Part(ribbon, "RepeatPressButton", 1));
-            Click(ribbon, Part(ribbon, "RepeatPressButton", 1));
+            Click(ribbon, Seen(ribbon, "RepeatPressButton", 0));
+            Click(ribbon, Seen(ribbon, "RepeatPressButton", 1));
+            Click(ribbon, Seen(ribbon, "RepeatPressButton", 1));
 
             Assert.Equal(new[] { 25m, 26m, 25m, 24m }, seen);
             Assert.Equal("24", box.TextBox.Text);
         }
     }
 
-    // As 028's zoom of the editor (70 to 250): a click on the track moves the value there.
+    // As 028's zoom of the editor (70 to 250): a click on the track moves the value there, the +/- buttons step it, the
+    // thumb dragged to the track's start sets the minimum.
     [Fact]
     public void ClickingTheTrackBarMovesItsValue()
     {
@@ -321,8 +342,13 @@ public class MellaRaTests
         {
             form.Activate();
             Application.DoEvents();
-            Click(ribbon, Part(ribbon, "SliderTrackPanel"));
-            Assert.Equal(new[] { 160 }, seen);
+            var track = Seen(ribbon, "SliderTrackPanel");
+            Click(ribbon, track);
+            Click(ribbon, Seen(ribbon, "RepeatPressButton", 1));
+            Click(ribbon, Seen(ribbon, "RepeatPressButton", 0));
+            var r = track.GetBoundsInHost();
+            Drag(ribbon, Seen(ribbon, "ThumbElement"), new Point(r.X + 1, r.Y + r.Height / 2));
+            Assert.Equal(new[] { 160, 170, 160, 70 }, seen);
         }
     }
 

@@ -9,7 +9,9 @@ static partial class RibbonSizes
 {
 	internal static System.Drawing.Size DefaultDropDownItemSize;
 	internal static System.Drawing.Size DefaultDropDownItemSpacing;
-	internal static System.Drawing.Size TrackBarButton;
+	// As the custom styles lay out the track bar's -/+ buttons (RibbonStyler TrackBarButton: a 9 px glyph and 4 px padding
+	// each side), 16 high as a small image, so that the track bar fits a small item's row.
+	internal static System.Drawing.Size TrackBarButton = new System.Drawing.Size(17, 16);
 	internal static System.Drawing.Size CustomizeQatButton;
 	internal static System.Drawing.Size QatCellSize;
 	internal static System.Drawing.Size QatItemSize;

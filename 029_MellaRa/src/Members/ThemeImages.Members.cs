@@ -18,6 +18,28 @@ namespace C1.Win.MellaRa
 			return new System.Drawing.Bitmap(1, 1);
 		}
 
+		/// <summary>
+		/// A plain placeholder of a part that the layout sizes from its art (track bar, spin buttons), in the system colours:
+		/// its glyph's rectangles (gray when disabled), framed and filled when it is a thumb or is hot or pressed (lighter when
+		/// the mouse is on it than while only its box is hot).
+		/// </summary>
+		static System.Drawing.Image Plain(int width, int height, object state, bool framed, params System.Drawing.Rectangle[] glyph)
+		{
+			var bmp = new System.Drawing.Bitmap(width, height);
+			string s = state.ToString();
+			using (var g = System.Drawing.Graphics.FromImage(bmp))
+			{
+				if (framed || s.Contains("Hot") || s.Contains("Pressed"))
+				{
+					g.FillRectangle(s.Contains("Pressed") ? System.Drawing.SystemBrushes.ControlDark : s.Contains("Hot") && !s.Contains("EditorHot") ? System.Drawing.SystemBrushes.ControlLight : System.Drawing.SystemBrushes.Control, 0, 0, width, height);
+					g.DrawRectangle(System.Drawing.SystemPens.ControlDarkDark, 0, 0, width - 1, height - 1);
+				}
+				if (glyph.Length > 0)
+					g.FillRectangles(s.Contains("Disabled") ? System.Drawing.SystemBrushes.GrayText : System.Drawing.SystemBrushes.ControlText, glyph);
+			}
+			return bmp;
+		}
+
 		internal static System.Drawing.Color NeutralColor(C1.Win.MellaRa.ThemeBrushColor color)
 		{
 			switch (color)
@@ -91,7 +113,10 @@ namespace C1.Win.MellaRa
 		internal System.Drawing.Image af(object normal) { return Blank(); }
 		internal System.Drawing.Image ag(object normal) { return Blank(); }
 		internal System.Drawing.Image dh(object normal) { return Blank(); }
-		internal System.Drawing.Image cq(object upHot) { return Blank(); }
+		// A numeric box's spin button (shown hot, pressed, or while the box is hot or focused): 15 wide as the custom styles
+		// lay it out (RibbonStyler SpinUpButton: a 5 px arrow with 1 px and the button's 4 px padding on each side), 10 high:
+		// half of a small item's 22 px row less the box's 1 px border.
+		internal System.Drawing.Image cq(object upHot) { return Plain(15, 10, upHot, false); }
 		internal System.Drawing.Image bd(object normal) { return Blank(); }
 		internal System.Drawing.Image w(C1.Win.MellaRa.AppButtonState normal) { return Blank(); }
 		internal System.Drawing.Image bw(object normal) { return Blank(); }
@@ -102,7 +127,8 @@ namespace C1.Win.MellaRa
 		internal System.Drawing.Image dg(C1.Win.MellaRa.RibbonTabColor a0) { return Blank(); }
 		internal System.Drawing.Image de(C1.Win.MellaRa.RibbonTabColor a0) { return Blank(); }
 		internal System.Drawing.Image az() { return Blank(); }
-		internal System.Drawing.Image cp(object upNormal) { return Blank(); }
+		// A spin button's arrow, 5 px wide as the custom styles' small arrow.
+		internal System.Drawing.Image cp(object upNormal) { bool up = upNormal.ToString().StartsWith("Up"); return Plain(5, 3, upNormal, false, new System.Drawing.Rectangle(2, up ? 0 : 2, 1, 1), new System.Drawing.Rectangle(1, 1, 3, 1), new System.Drawing.Rectangle(0, up ? 2 : 0, 5, 1)); }
 		internal System.Drawing.Image am(C1.Win.MellaRa.RibbonTabColor a0, object hot) { return Blank(); }
 		internal System.Drawing.Image ax(C1.Win.MellaRa.RibbonTabColor a0, object hot) { return Blank(); }
 		internal System.Drawing.Image ak(object normal) { return Blank(); }
@@ -139,9 +165,13 @@ namespace C1.Win.MellaRa
 		internal static System.Drawing.Color d(C1.Win.MellaRa.ThemeBrushColor color) { return NeutralColor(color); }
 		internal System.Drawing.Image q(object normal) { return Blank(); }
 		internal System.Drawing.Image t() { return Blank(); }
-		internal System.Drawing.Image cg(object prevNormal) { return Blank(); }
-		internal System.Drawing.Image cj() { return Blank(); }
-		internal System.Drawing.Image ch(object bottomNormal) { return Blank(); }
+		// The track bar's -/+ buttons, as large as the layout makes them (RibbonSizes.TrackBarButton).
+		internal System.Drawing.Image cg(object prevNormal) { var r = new System.Drawing.Rectangle(4, 7, 10, 2); return Plain(RibbonSizes.TrackBarButton.Width, RibbonSizes.TrackBarButton.Height, prevNormal, false, prevNormal.ToString().StartsWith("Next") ? new[] { r, new System.Drawing.Rectangle(8, 3, 2, 10) } : new[] { r }); }
+		// The track: a line across the middle of the slider, which is as high as the -/+ buttons (wide, so that its ends
+		// stay sharp when it is stretched over the slider).
+		internal System.Drawing.Image cj() { return Plain(100, RibbonSizes.TrackBarButton.Height, "", false, new System.Drawing.Rectangle(0, RibbonSizes.TrackBarButton.Height / 2 - 1, 100, 2)); }
+		// The thumb, as large as the custom styles make it (StyleConst.TrackBarThumbWidth/Height).
+		internal System.Drawing.Image ch(object bottomNormal) { return Plain(StyleConstSet.DefaultValue(StyleConst.TrackBarThumbWidth), StyleConstSet.DefaultValue(StyleConst.TrackBarThumbHeight), bottomNormal, true); }
 		internal System.Drawing.Image bs() { return Blank(); }
 		internal System.Drawing.Image bt(object disabled) { return Blank(); }
 		internal System.Drawing.Image ao(object normal) { return Blank(); }

@@ -54,7 +54,10 @@ namespace C1.Framework
         public Brush BackBrush { get; set; }
         public IBrushProvider BackBrushProvider { get; set; }
         public Brush BorderBrush { get; set; }
-        public Image BackImage { get; set; }
+        // Falls back as the others do (a state variant keeps its style's background image), unless one is set here, even none.
+        private Image _backImage;
+        private bool _backImageSet;
+        public Image BackImage { get => _backImageSet ? _backImage : BaseStyle?.BackImage; set { _backImage = value; _backImageSet = true; } }
         public ImageAlignment BackImageAlignment { get; set; }
         public ImageScaling BackImageScaling { get; set; }
         public Image Image { get; set; }
