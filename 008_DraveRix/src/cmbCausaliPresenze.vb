@@ -17,7 +17,8 @@ Public Class cmbCausaliPresenze
             Using bo As New APWCORRENTEContext(ConnString)
                 ' Codes 100 and 101 never appear. Padding gives three digits, so 7 becomes "007";
                 ' a code above 999 gives a negative count and throws.
-                Dim Arr = (From a In bo.PTabCauPres
+                ' The employer's rows are read first and shaped in memory: EF Core 3.1 translates neither the array literal nor the padded text.
+                Dim Arr = (From a In bo.PTabCauPres.Where(Function(x) x.CodErogante = CodErogante).AsEnumerable
                           Where a.CodErogante = CodErogante AndAlso Not {100, 101}.Contains(a.Codi)
                           Select Codice = a.Codi, Descri = a.Caus, C = New String("0"c, 3 - a.Codi.ToString.Length) + a.Codi.ToString + " - " + a.Caus).ToList
 

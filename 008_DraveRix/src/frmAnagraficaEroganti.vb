@@ -126,11 +126,7 @@ Partial Public Class frmAnagraficaEroganti
     ''' </summary>
     Public Parametri As Variabili.SParametri
 
-    ''' <summary>
-    ''' This field is Nothing until assigned, like the other reference fields without an
-    ''' initializer.
-    ''' </summary>
-    Private cTD As QUARETROEntityExt.GAnaErogClass
+    Private cTD As New QUARETROEntityExt.GAnaErogClass
 
     ''' <summary>
     ''' This field is declared without New, so it holds no list until one is assigned. Calling Add
@@ -138,21 +134,14 @@ Partial Public Class frmAnagraficaEroganti
     ''' </summary>
     Private ListaDati As List(Of Object)
 
-    ''' <summary>
-    ''' Like GestInput, this field starts as Nothing and is independent of it.
-    ''' </summary>
-    Private cGestInput As GestioneInput
+    Private cGestInput As New GestioneInput
 
     ''' <summary>
     ''' This field is Nothing until a value is assigned. Code that reads it must handle Nothing.
     ''' </summary>
     Private mComune As EvmeLin.Models.RsComuniQ
 
-    ''' <summary>
-    ''' The array is declared without bounds, so the field is Nothing rather than an empty array.
-    ''' Indexing it or reading Length before it is assigned or ReDim'd throws.
-    ''' </summary>
-    Private visMsgBoxStop() As Object
+    Private visMsgBoxStop() As Object = {True}
 
     ''' <summary>
     ''' The event is Private, so only code inside this class can attach handlers to it. RaiseEvent

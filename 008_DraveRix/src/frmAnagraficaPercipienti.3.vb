@@ -48,12 +48,13 @@ Partial Public Class frmAnagraficaPercipienti
         Me.WindowState = FormWindowState.Maximized
         Me.ShowIcon = False
 
-        ' Conferma and Elimina start disabled and are enabled once a payee is selected.
+        ' Conferma and Elimina start disabled and are enabled once a payee is selected. The toolbar's buttons
+        ' start hidden: each is shown with its state (...Visibile), as the employer form does.
         Pulsantiera.Configura(New List(Of clsButtonProperty) From {
-            New clsButtonProperty(1, "Conferma", ucPulsantiera.StatoBottone.Disabilitato, Nothing, "Conferma", "Salva le modifiche effettuate"),
-            New clsButtonProperty(2, "Chiudi", ucPulsantiera.StatoBottone.Abilitato, Nothing, "Chiudi", "Chiude la finestra"),
-            New clsButtonProperty(3, "Nuovo", ucPulsantiera.StatoBottone.Abilitato, Nothing, "Nuovo", "Crea un nuovo percipiente"),
-            New clsButtonProperty(4, "Elimina", ucPulsantiera.StatoBottone.Disabilitato, Nothing, "Elimina", "Elimina il percipiente selezionato")
+            New clsButtonProperty(1, "Conferma", ucPulsantiera.StatoBottone.DisabilitatoVisibile, Nothing, "Conferma", "Salva le modifiche effettuate"),
+            New clsButtonProperty(2, "Chiudi", ucPulsantiera.StatoBottone.AbilitatoVisibile, Nothing, "Chiudi", "Chiude la finestra"),
+            New clsButtonProperty(3, "Nuovo", ucPulsantiera.StatoBottone.AbilitatoVisibile, Nothing, "Nuovo", "Crea un nuovo percipiente"),
+            New clsButtonProperty(4, "Elimina", ucPulsantiera.StatoBottone.DisabilitatoVisibile, Nothing, "Elimina", "Elimina il percipiente selezionato")
         }, 91, 0, 51)
 
         SelDip.CaricaDati(Parametri.ConnStringLav, Parametri.CodErogante)

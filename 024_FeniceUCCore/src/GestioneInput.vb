@@ -306,7 +306,7 @@ Public Class GestioneInput
 
     ''' <summary>
     ''' Each control whose name starts with its type's two-letter prefix is bound to the member
-    ''' named by the rest of the name, so TXImporto binds to "Importo".
+    ''' named by the rest of the name, so TXImporto binds to "Importo", of the item DataSource(DataSourceIndex).
     ''' </summary>
     Public Sub CaricaDatiControlli(ByRef DataSource As Object, ByVal FormChiamante As System.Windows.Forms.Control)
         Dim w_TN As List(Of ucTN)
@@ -320,7 +320,7 @@ Public Class GestioneInput
                     ' the loop then skips the remaining controls of that type. Other types still
                     ' bind.
                     If ctrl.Name.Substring(0, 2) = "TX" Then
-                        ctrl.DataSource = DataSource
+                        ctrl.DataSource = DataSource(ctrl.DataSourceIndex)
                         ctrl.DataMember = ctrl.Name.Substring(2)
                     End If
 
@@ -333,7 +333,7 @@ Public Class GestioneInput
 
                 For Each ctrl In controlList
                     If ctrl.Name.Substring(0, 2) = "CF" Then
-                        ctrl.DataSource = DataSource
+                        ctrl.DataSource = DataSource(ctrl.DataSourceIndex)
                         ctrl.DataMember = ctrl.Name.Substring(2)
                     End If
 
@@ -350,7 +350,7 @@ Public Class GestioneInput
                         ' Forms throws when the same property is bound twice. This also allows
                         ' repeated calls.
                         If ctrl.DataBindings("Testo") IsNot Nothing Then ctrl.DataBindings.Remove(ctrl.DataBindings("Testo"))
-                        If ctrl.DataBindings("Testo") Is Nothing Then ctrl.DataBindings.Add("Testo", DataSource, ctrl.Name.Substring(2), True)
+                        If ctrl.DataBindings("Testo") Is Nothing Then ctrl.DataBindings.Add("Testo", DataSource(ctrl.DataSourceIndex), ctrl.Name.Substring(2), True)
                     End If
                 Catch ex As Exception
 
@@ -361,7 +361,7 @@ Public Class GestioneInput
 
                 For Each ctrl In controlList
                     If ctrl.Name.Substring(0, 2) = "EM" Then
-                        ctrl.DataSource = DataSource
+                        ctrl.DataSource = DataSource(ctrl.DataSourceIndex)
                         ctrl.DataMember = ctrl.Name.Substring(2)
                     End If
 
@@ -374,7 +374,7 @@ Public Class GestioneInput
 
                 For Each ctrl In controlList
                     If ctrl.Name.Substring(0, 2) = "PI" Then
-                        ctrl.DataSource = DataSource
+                        ctrl.DataSource = DataSource(ctrl.DataSourceIndex)
                         ctrl.DataMember = ctrl.Name.Substring(2)
                     End If
 
@@ -387,7 +387,7 @@ Public Class GestioneInput
 
                 For Each ctrl In controlList
                     If ctrl.Name.Substring(0, 2) = "DT" Then
-                        ctrl.DataSource = DataSource
+                        ctrl.DataSource = DataSource(ctrl.DataSourceIndex)
                         ctrl.DataMember = ctrl.Name.Substring(2)
                     End If
 
@@ -399,7 +399,7 @@ Public Class GestioneInput
 
                 For Each ctrl In controlList
                     If ctrl.Name.Substring(0, 2) = "SX" Then
-                        ctrl.DataSource = DataSource
+                        ctrl.DataSource = DataSource(ctrl.DataSourceIndex)
                         ctrl.DataMember = ctrl.Name.Substring(2)
                     End If
 
@@ -413,7 +413,7 @@ Public Class GestioneInput
                 For Each ctrl In controlList
                     If ctrl.Name.Substring(0, 2) = "CH" Then
                         If ctrl.DataBindings("Checked") IsNot Nothing Then ctrl.DataBindings.Remove(ctrl.DataBindings("Checked"))
-                        If ctrl.DataBindings("Checked") Is Nothing Then ctrl.DataBindings.Add("Checked", DataSource, ctrl.Name.Substring(2), True)
+                        If ctrl.DataBindings("Checked") Is Nothing Then ctrl.DataBindings.Add("Checked", DataSource(ctrl.DataSourceIndex), ctrl.Name.Substring(2), True)
                     End If
                 Next
             Catch ex As Exception
@@ -425,7 +425,7 @@ Public Class GestioneInput
                 For Each ctrl In controlList
                     If ctrl.Name.Substring(0, 2) = "ND" Then
                         If ctrl.DataBindings("Testo") IsNot Nothing Then ctrl.DataBindings.Remove(ctrl.DataBindings("Testo"))
-                        If ctrl.DataBindings("Testo") Is Nothing Then ctrl.DataBindings.Add("Testo", DataSource, ctrl.Name.Substring(2), True)
+                        If ctrl.DataBindings("Testo") Is Nothing Then ctrl.DataBindings.Add("Testo", DataSource(ctrl.DataSourceIndex), ctrl.Name.Substring(2), True)
                     End If
                 Next
             Catch ex As Exception

@@ -150,6 +150,9 @@ namespace C1.Win.Input
         {
             foreach (Binding b in new ArrayList(DataBindings)) if (b.PropertyName == "Value") DataBindings.Remove(b);
             if (dataSource == null || string.IsNullOrEmpty(dataMember)) return;
+            // A member the source lacks is refused before binding, as .NET does: Mono's refused binding stays on the box and fails its validation.
+            if (dataMember.IndexOf('.') < 0 && ListBindingHelper.GetListItemProperties(dataSource).Find(dataMember, true) == null)
+                throw new ArgumentException("Cannot bind to the property or column " + dataMember + " on the DataSource.");
             var b2 = new Binding("Value", dataSource, dataMember, true, DataSourceUpdateMode.OnValidation);
             DataBindings.Add(b2);
             try
