@@ -96,11 +96,7 @@ Public Class frmAnaBrani
                     Else
                         'l'ISRC era gia presente quindi sto modificando qualcuno dei campi diversi dall'ISRC
                         'quindi lo modifico
-                        ' Mono's EndEdit does not pull the bound controls' values into the row as .NET's does: written here,
-                        ' but for a control still empty on an empty field (.NET pulls only the changed ones), and none once the card is deleted.
-                        For Each b As Binding In bsBrani1.CurrencyManager.Bindings
-                            If bsBrani1.Current IsNot Nothing AndAlso Not (IsDBNull(bsBrani1.Current(b.BindingMemberInfo.BindingField)) AndAlso "" & CallByName(b.Control, b.PropertyName, CallType.Get) = "") Then b.WriteValue()
-                        Next
+                        ScriviValoriLegati(bsBrani1)
                         bsBrani1.EndEdit()
                         Me.taBrani1.Update(Me.DataSet1.Brani1)
                     End If

@@ -86,11 +86,7 @@ Public Class frmAnaCantanti
                     If taCantanti1.Count(txtCodiceFiscale.Text) = 0 Then 'se l'artista non è registrato procede con l'inserimento.
                         taCantanti1.Insert1(txtCodiceFiscale.Text, txtNomedarte.Text, txtCognome.Text, txtNome.Text, UcComuneNasc.CodiceComune, txtSesso.Text, txtData.Text, Date.Now, "Manuale", txtUtente.Text)
                     Else
-                        ' Mono's EndEdit does not pull the bound controls' values into the row as .NET's does: written here,
-                        ' but for a control still empty on an empty field (.NET pulls only the changed ones).
-                        For Each b As Binding In bsCantanti1.CurrencyManager.Bindings
-                            If Not (IsDBNull(bsCantanti1.Current(b.BindingMemberInfo.BindingField)) AndAlso "" & CallByName(b.Control, b.PropertyName, CallType.Get) = "") Then b.WriteValue()
-                        Next
+                        ScriviValoriLegati(bsCantanti1)
                         bsCantanti1.EndEdit()
                         taCantanti1.Update(DataSet1.Cantanti1)
                     End If

@@ -66,11 +66,7 @@ Public Class frmAnaLabelCopy
                 txtUtente.Text = GlobUtente.IDUtente
                 txtDataMod.Text = Date.Now
                 txtTipo.Text = "Manuale"
-                ' Mono's EndEdit does not pull the bound controls' values into the row as .NET's does: written here,
-                ' but for a control still empty on an empty field (.NET pulls only the changed ones), and none once the card is deleted.
-                For Each b As Binding In bsLabelCopy1.CurrencyManager.Bindings
-                    If bsLabelCopy1.Current IsNot Nothing AndAlso Not (IsDBNull(bsLabelCopy1.Current(b.BindingMemberInfo.BindingField)) AndAlso "" & CallByName(b.Control, b.PropertyName, CallType.Get) = "") Then b.WriteValue()
-                Next
+                ScriviValoriLegati(bsLabelCopy1)
                 Me.bsLabelCopy1.EndEdit()
                 ' Each adapter is given GlobUtente.ConStr before use, because the designer does
                 ' not set it.

@@ -685,4 +685,16 @@ Module mdlUtility
         Return ok
     End Function
 
+    ''' <summary>
+    ''' Mono's EndEdit does not pull the bound controls' values into the row as .NET's does: the cards write them
+    ''' before it, but for a control still empty on an empty field (.NET pulls only the changed ones), and none once
+    ''' the card is deleted.
+    ''' </summary>
+    Friend Sub ScriviValoriLegati(ByVal bs As BindingSource)
+        If bs.Current Is Nothing Then Exit Sub
+        For Each b As Binding In bs.CurrencyManager.Bindings
+            If Not (IsDBNull(bs.Current(b.BindingMemberInfo.BindingField)) AndAlso "" & CallByName(b.Control, b.PropertyName, CallType.Get) = "") Then b.WriteValue()
+        Next
+    End Sub
+
 End Module
