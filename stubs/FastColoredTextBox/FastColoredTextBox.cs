@@ -191,10 +191,15 @@ namespace FastColoredTextBoxNS
         /// <summary>Runs a colouring step keeping the caret and raising no change events.</summary>
         internal void Styling(Action a)
         {
+            // Mono's RichTextBox colours no run before its handle exists (text set while hidden): it leaves empty runs,
+            // after which a click past a line's end gives the next line's start. Such a step runs once the box has it.
+            if (!IsHandleCreated) { unstyled += () => Styling(a); return; }
             int s = SelectionStart, l = SelectionLength; styling++;
             try { a(); }
             finally { Select(s, l); styling--; }
         }
+        Action unstyled;
+        protected override void OnHandleCreated(EventArgs e) { base.OnHandleCreated(e); var a = unstyled; unstyled = null; a?.Invoke(); }
 
         public new event EventHandler<TextChangedEventArgs> TextChanged;
         public event EventHandler<TextChangedEventArgs> TextChangedDelayed;

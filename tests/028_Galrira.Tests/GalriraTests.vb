@@ -173,6 +173,27 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
     End Sub
 
     <Fact>
+    Public Sub Editor_VoceCaricataColCodiceNascosto_ClicOltreLaFineDellaRigaEInvio_ScriveSottoDiEssa()
+        CreaErogante(292)
+        Dim messaggi = ChiudiMessaggi()
+        Using f As New GestioneFormule(0)
+            f.Show()
+            ' As the ribbon's voce selector loads it, with the header's tab page in front; then the code's page.
+            f.tabEditor.Visible = True
+            f.cambiamentoVoce(1)
+            f.tabEditor.SelectedIndex = 1
+            Application.DoEvents()
+            ' A click past the end of line 1, Enter and a line typed key by key.
+            Dim punto As New IntPtr(((f.fctbCodice.GetPositionFromCharIndex(0).Y + 3) << 16) Or 400)
+            For Each m As Message In {Message.Create(f.fctbCodice.Handle, &H201, New IntPtr(1), punto), Message.Create(f.fctbCodice.Handle, &H202, IntPtr.Zero, punto)}
+                f.fctbCodice.WindowTarget.OnMessage(m)
+            Next
+            Digita(f.fctbCodice, vbCr & "KA(2)=1")
+            Assert.Equal({"RV(1) = DP(301) X 2", "KA(2) = 1", "ST(0) = RV(1)", ""}, f.fctbCodice.Lines)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Editor_DueLettereDiUnaTabella_ApronoIlMenuEInvioNeScriveLaVoce()
         CreaErogante(290)
         Dim messaggi = ChiudiMessaggi()
