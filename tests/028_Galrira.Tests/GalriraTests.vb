@@ -300,6 +300,30 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
     End Sub
 
     <Fact>
+    Public Sub Ribbon_ChiusaUnaFinestra_MostraLeSchedeDiQuellaCheResta()
+        CreaErogante(293)
+        Dim messaggi = ChiudiMessaggi()
+        Dim continua As Threading.ThreadExceptionEventHandler = Sub(o, e) Return
+        Using s As New SistemaElaborazione
+            Dim membro = Function(nome As String) GetType(SistemaElaborazione).GetProperty(nome, Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(s)
+            AddHandler Application.ThreadException, continua
+            s.Show()
+            RemoveHandler Application.ThreadException, continua
+            membro("rbnGestioneFormule").PerformClick()
+            s.SelettoreCovDev1.Covo = 1
+            s.SelettoreCovDev1.Aggiorna()
+            ' Confronta over the editor, closed by its Chiudi: the editor's tabs are back, Confronta's gone.
+            membro("rbnGFconfronta").PerformClick()
+            membro("RibbonButton3").PerformClick()
+            Assert.True(membro("rbnGruppoGF").Visible)
+            Assert.False(membro("rbnGruppoConfronta").Visible)
+            ' The editor closed: no window is left, nor are its tabs.
+            membro("rbnGFchiudi").PerformClick()
+            Assert.False(membro("rbnGruppoGF").Visible)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub RicercaParametri_ElencaLeVociCheUsanoIlParametro()
         CreaErogante(285)
         Using f As New RicercaParametri
