@@ -118,6 +118,8 @@ Public Class frmF24Crediti
                                                    GridRecuperi.listaDatiGriglia,
                                                    GridRecuperi.listaDatiDaEliminare,
                                                    Parametri.ConnStringLav)
+                CaricaDati()
+                GridCrediti_GridSelChange(GridCrediti, EventArgs.Empty)
 
             Case E_Pulsanti.Chiudi
                 Me.Close()

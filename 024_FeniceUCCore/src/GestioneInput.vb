@@ -309,7 +309,7 @@ Public Class GestioneInput
     ''' named by the rest of the name, so TXImporto binds to "Importo", of the item DataSource(DataSourceIndex).
     ''' </summary>
     Public Sub CaricaDatiControlli(ByRef DataSource As Object, ByVal FormChiamante As System.Windows.Forms.Control)
-        Dim w_TN As List(Of ucTN)
+        Dim w_TN As List(Of ucTextBox)
 
         Try
             Try
@@ -341,7 +341,7 @@ Public Class GestioneInput
             Catch ex As Exception
             End Try
 
-            w_TN = GetAllControlsOfType(Of ucTN)(FormChiamante)
+            w_TN = GetAllControlsOfType(Of ucTextBox)(FormChiamante).Where(Function(c) TypeOf c Is ucTN OrElse TypeOf c Is ucNI).ToList
             For Each ctrl In w_TN
                 ' Here the Try is per control, so one failing control does not stop the others.
                 Try

@@ -47,8 +47,8 @@ Public Class F24CreditiTests
         Premi(Trova(Of Control)(Trova(Of Control)(f, "Pulsantiera"), Tasto))
     End Sub
 
-    ''' <summary>Opens the credits of the employer, adds each credit (section, amount, municipality code if any), saves, closes.</summary>
-    Private Sub AggiungiCrediti(ByVal CodErogante As Integer, ParamArray Crediti() As (Sezione As String, Importo As Double, Comune As String))
+    ''' <summary>Opens the credits of the employer, adds each credit (section, amount, municipality code if any), saves (Conferme times), closes.</summary>
+    Private Sub AggiungiCrediti(ByVal CodErogante As Integer, ByVal Conferme As Integer, ParamArray Crediti() As (Sezione As String, Importo As Double, Comune As String))
         Using f As New frmF24Crediti
             AddHandler f.Shown, Sub()
                                     Dim g = Griglia(f, "GridCrediti")
@@ -58,7 +58,9 @@ Public Class F24CreditiTests
                                         Scrivi(g, g.Rows.Count - 1, 9, c.Importo)
                                         If c.Comune IsNot Nothing Then Scrivi(g, g.Rows.Count - 1, 8, c.Comune)
                                     Next
-                                    Pulsantiera(f, "cmd_1")
+                                    For i = 1 To Conferme
+                                        Pulsantiera(f, "cmd_1")
+                                    Next
                                     Pulsantiera(f, "cmd_2")
                                 End Sub
             f.Init(CodErogante, csLav, csGen, True)
@@ -71,7 +73,7 @@ Public Class F24CreditiTests
     Public Sub Funz25_SenzaCrediti_AggiungeESalvaDueCrediti()
         Esegui(csGen, "INSERT INTO CO_Anagrafica (Codice, Comune) VALUES ('H501', 'ROMA')")
 
-        AggiungiCrediti(86, ("1 - Erario", 250.5, Nothing), ("3 - Enti Locali", 100, "h501"))
+        AggiungiCrediti(86, 1, ("1 - Erario", 250.5, Nothing), ("3 - Enti Locali", 100, "h501"))
 
         Assert.Equal(2, CInt(Leggi(csLav, "SELECT COUNT(*) FROM G_CreditiF24 WHERE CodErogante = 86")))
         Assert.Equal("1627", CStr(Leggi(csLav, "SELECT CodTributo FROM G_CreditiF24 WHERE CodErogante = 86 AND Sezione = '1 - Erario' AND Importo = 250.5")))
@@ -84,10 +86,21 @@ Public Class F24CreditiTests
         Esegui(csLav, "INSERT INTO G_CreditiF24 (CodErogante, ID, Sezione, CodTributo, CodRegCom, Importo, Periodo, Recupero, IDCredito) VALUES " &
                "(87, '11111111-1111-1111-1111-111111111111', '1 - Erario', '1627', '', 500, '202501', 0, '11111111-1111-1111-1111-111111111111')")
 
-        AggiungiCrediti(87, ("2 - Regione", 80, Nothing))
+        AggiungiCrediti(87, 1, ("2 - Regione", 80, Nothing))
 
         Assert.Equal(2, CInt(Leggi(csLav, "SELECT COUNT(*) FROM G_CreditiF24 WHERE CodErogante = 87")))
         Assert.Equal("1 - Erario 1627 202501", CStr(Leggi(csLav, "SELECT Sezione + ' ' + CodTributo + ' ' + Periodo FROM G_CreditiF24 WHERE CodErogante = 87 AND Importo = 500")))
+    End Sub
+
+    ' A second Conferma in the same window keeps the credits the first one stored.
+    <Fact>
+    Public Sub Funz25_DueConferme_TengonoOgniCredito()
+        Esegui(csLav, "INSERT INTO G_CreditiF24 (CodErogante, ID, Sezione, CodTributo, CodRegCom, Importo, Periodo, Recupero, IDCredito) VALUES " &
+               "(90, '22222222-2222-2222-2222-222222222222', '1 - Erario', '1627', '', 500, '202501', 0, '22222222-2222-2222-2222-222222222222')")
+
+        AggiungiCrediti(90, 2, ("2 - Regione", 80, Nothing))
+
+        Assert.Equal(2, CInt(Leggi(csLav, "SELECT COUNT(*) FROM G_CreditiF24 WHERE CodErogante = 90")))
     End Sub
 
     ' A value out of the table's range (Ausiliaria mese: 1 to 60) is refused on save; a right one is saved.
@@ -117,6 +130,28 @@ Public Class F24CreditiTests
 
         Assert.Equal({"10", "20"}, Salvati.ToArray)
         Assert.Contains(Messaggi, Function(m) m.StartsWith("Impossibile salvare"))
+    End Sub
+
+    ' A row inserted from the grid's menu, saved twice in the same window: the schema keeps both rows.
+    <Fact>
+    Public Sub Funz27_DueConferme_TengonoOgniRiga()
+        Esegui(csLav, "INSERT INTO Z_TabDupliche (CodErogante, ID, Versione, Descrizione) VALUES (91, 1, 'V1', 'MENSILE')")
+        Esegui(csLav, "INSERT INTO Z_TabDuplicheDett (CodErogante, ID, Nuri, Tabella, D1, A1, No, Protette) VALUES (91, 1, 1, 1, '1', '10', 0, 0)")
+
+        Using f As New frmDuplicheAutoEdita
+            AddHandler f.Shown, Sub()
+                                    Trova(Of ucComboBox)(f, "cmbVersioneSchema").Valore = "1"
+                                    Dim g = Griglia(f, "GridDuplicheDett")
+                                    g.ContextMenuStrip.Items("InserisciRigaToolStripMenuItem1").PerformClick()
+                                    Scrivi(g, g.Rows.Count - 1, 7, 2)
+                                    Pulsantiera(f, "cmd_1")
+                                    Pulsantiera(f, "cmd_1")
+                                    Pulsantiera(f, "cmd_2")
+                                End Sub
+            f.Init(91, csLav, csGen, True)
+        End Using
+
+        Assert.Equal(2, CInt(Leggi(csLav, "SELECT COUNT(*) FROM Z_TabDuplicheDett WHERE CodErogante = 91 AND Tabella IN (1, 2)")))
     End Sub
 
     ' Permanent contract: DP 8020 = days × the employee's hours a day (DP 374).

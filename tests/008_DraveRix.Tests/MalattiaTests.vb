@@ -86,6 +86,26 @@ Public Class MalattiaTests
         Assert.Equal(New Object() {2, 1}, Pratiche.ToArray)
     End Sub
 
+    ' The day boxes (ucNI, TN prefix) show the loaded case and what the user types reaches the saved case.
+    <Fact>
+    Public Sub CaselleGiorni_MostranoLaPraticaESalvanoIlCambio()
+        Dim Giorni As String = Nothing
+        ConForm(Sub(f)
+                    Trova(Of ucSelPerc)(f, "SelDip").SetPercipienteSelezionato(3)
+                    Application.DoEvents()
+                    Giorni = Trova(Of Control)(f, "TNTN01").Text
+                    Dim Casella = Trova(Of Control)(f, "TNTN29")
+                    Casella.Focus()
+                    Casella.Text = "4"
+                    Trova(Of Control)(f, "TNTN40").Focus()
+                    Application.DoEvents()
+                    Premi(Trova(Of Control)(Trova(Of Control)(f, "Pulsantiera"), "cmd_1"))
+                End Sub)
+
+        Assert.Equal("10", Giorni)
+        Assert.Equal(4, CInt(Leggi(csLav, "SELECT TN29 FROM Z_TabMalattia WHERE CodErogante = 86 AND IDPratica = 2")))
+    End Sub
+
     <Fact>
     Public Sub CambioTipoEvento_CollegaLaPraticaApertaERicalcolaIPeriodi()
         ConForm(Sub(f)
