@@ -118,8 +118,9 @@ Public Class frmF24Crediti
                                                    GridRecuperi.listaDatiGriglia,
                                                    GridRecuperi.listaDatiDaEliminare,
                                                    Parametri.ConnStringLav)
-                CaricaDati()
+                ' The selected credit's recoveries are reloaded first: reloading the credits clears the selection.
                 GridCrediti_GridSelChange(GridCrediti, EventArgs.Empty)
+                CaricaDati()
 
             Case E_Pulsanti.Chiudi
                 Me.Close()
