@@ -133,6 +133,7 @@ Public Class frmDuplicheAutoEdita
                 'Test grid (se piena di errori, non salvo)
                 If Not GridDuplicheDett.listaDatiGriglia.Where(Function(x) x.Errore).Any Then
                     cTD.SalvaDupliche(Parametri.CodErogante, GridDuplicheDett.listaDatiGriglia, GridDuplicheDett.listaDatiDaEliminare, Parametri.ConnStringLav)
+                    GridDuplicheDett.listaDatiDaEliminare.Clear()
                     CaricaTabella(cmbVersioneSchema.Valore)
                     ' After a successful save, the modified styles between Tabella and Opzioni are
                     ' reset so the grid no longer shows pending changes.

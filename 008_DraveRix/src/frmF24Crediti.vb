@@ -118,7 +118,8 @@ Public Class frmF24Crediti
                                                    GridRecuperi.listaDatiGriglia,
                                                    GridRecuperi.listaDatiDaEliminare,
                                                    Parametri.ConnStringLav)
-                ' The selected credit's recoveries are reloaded first: reloading the credits clears the selection.
+                ' What was deleted is stored now; the selected credit's recoveries are reloaded first: reloading the credits clears the selection.
+                GridCrediti.listaDatiDaEliminare.Clear() : GridRecuperi.listaDatiDaEliminare.Clear()
                 GridCrediti_GridSelChange(GridCrediti, EventArgs.Empty)
                 CaricaDati()
 
