@@ -4,8 +4,9 @@ Imports System.Reflection
 ''' Runs APPAgibilita in this process as its own start does: Main reads this process's command line and the
 ''' server from the setting ALAPAGPLUS\Settings\Server (written here from AGIB_SERVER when given). Every dialog
 ''' that opens (message boxes, the import log) is written to the output and closed, so a run needs no hand at
-''' the keyboard; AGIB_SCENA ("Class.Method") names a Shared Sub(Form) of this assembly that works the
-''' program's window once it shows, then the window is closed. The tests start this as a child process, since
+''' the keyboard (AGIB_SI: the question answered Si; AGIB_FILE: the file a file dialog opens); AGIB_SCENA
+''' ("Class.Method") names a Shared Sub(Form) of this assembly that works the program's window once it shows,
+''' then the window is closed. The tests start this as a child process, since
 ''' the program ends its process (End) and reads its files beside its exe (Modelli, logs).
 ''' </summary>
 Public Module Avvio
@@ -36,7 +37,8 @@ End Module
 
 ''' <summary>
 ''' Answers the program's modal dialogs: a timer on the UI thread closes each one (a message box answers
-''' Cancel, so "No" to its questions) and hands its text on.
+''' Cancel, so "No" to its questions, but Si to the one that holds AGIB_SI; a file dialog opens AGIB_FILE, typed
+''' in its name box) and hands its text on.
 ''' </summary>
 Friend Module Dialoghi
 
@@ -53,7 +55,15 @@ Friend Module Dialoghi
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If f.Modal Then
                 Registra?.Invoke(f.Text & " | " & TestoDi(f))
-                f.Close()
+                Dim si As String = Environment.GetEnvironmentVariable("AGIB_SI"), foglio As String = Environment.GetEnvironmentVariable("AGIB_FILE")
+                If TypeOf f.GetType().GetField("owner", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f) Is FileDialog AndAlso foglio <> "" Then
+                    f.Controls.OfType(Of ComboBox).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = foglio
+                    CType(f.AcceptButton, Button).PerformClick()
+                ElseIf si <> "" AndAlso TestoDi(f).Contains(si) Then
+                    f.DialogResult = DialogResult.Yes
+                Else
+                    f.Close()
+                End If
             End If
         Next
     End Sub

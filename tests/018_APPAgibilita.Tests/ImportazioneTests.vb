@@ -34,6 +34,30 @@ Public Class ImportazioneTests
         Assert.Equal("BALLERINA", Leggi(CsLav, "SELECT ValoreDP FROM Z_TestiDP_Per WHERE CodErogante = 183 AND CodDipendente = 2 AND CodDP = 150"))
     End Sub
 
+    <Fact>
+    Public Sub Tipologia3_LAnteprimaHaPerIntestazioneLeColonneDelFoglio()
+        CreaUtente(1803)
+        Dim cartella As String = NuovaCartella()
+        Using wb As New XLWorkbook()
+            wb.Worksheets.Add("Dipendenti").Cell(1, 1).InsertData({New Object() {"CODICE", "COGNOME", "CF"}, New Object() {1, "ROSSI", "RSSMRA80A01H501U"}})
+            wb.SaveAs(Path.Combine(cartella, "dipendenti.xlsx"))
+        End Using
+
+        Dim uscita As String = Lancia("3,ALAPAGPLUS,183,0,1803," & cartella & ",1.0", "ImportazioneTests.Anteprima", foglio:=Path.Combine(cartella, "dipendenti.xlsx"))
+
+        Assert.Contains("RIGA 0 (fisse 1): |CODICE|COGNOME", uscita)
+        Assert.Contains("RIGA 1 (fisse 1): 1|1|ROSSI", uscita)
+    End Sub
+
+    ' The user picks the sheet with "...": the preview shows its first rows.
+    Public Shared Sub Anteprima(ByVal f As Form)
+        f.Trova(Of Button)("btnSelezionePercorso").PerformClick()
+        Dim g As C1.Win.C1FlexGrid.C1FlexGrid = f.Trova(Of C1.Win.C1FlexGrid.C1FlexGrid)("Grid2")
+        For r As Integer = 0 To 1
+            Console.WriteLine("RIGA " & r & " (fisse " & g.Rows.Fixed & "): " & String.Join("|", From c As Integer In Enumerable.Range(0, g.Cols.Count) Select g(r, c)))
+        Next
+    End Sub
+
     ' The user picks the sheet, loads schema 1 and presses Importa.
     Public Shared Sub Importa(ByVal f As Form)
         f.Trova(Of TextBox)("txtPercorso").Text = Path.Combine(CStr(Globale("PercorsoEsportazione")), "dipendenti.xlsx")

@@ -56,9 +56,10 @@ Friend Module Programma
 
     ''' <summary>
     ''' Runs the program with the command line and, when given, the stand-in as its server and a scene; returns
-    ''' what the run wrote (the dialogs it answered) once the program has ended by itself.
+    ''' what the run wrote (the dialogs it answered) once the program has ended by itself. With si the question
+    ''' that holds it is answered Si and xdg-open writes "XDG-OPEN: its argument"; foglio is what a file dialog opens.
     ''' </summary>
-    Function Lancia(ByVal comando As String, Optional ByVal scena As String = "") As String
+    Function Lancia(ByVal comando As String, Optional ByVal scena As String = "", Optional ByVal si As String = "", Optional ByVal foglio As String = "") As String
         Dim exe As String = Path.Combine(CartellaProgramma(), "018_APPAgibilita.Tests.exe")
         Dim psi As New ProcessStartInfo("mono", """" & exe & """ """ & comando & """") With {
             .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True,
@@ -67,6 +68,13 @@ Friend Module Programma
         Dim casa As String = NuovaCartella()
         psi.EnvironmentVariables("HOME") = casa
         psi.EnvironmentVariables("MONO_IOMAP") = "all"
+        psi.EnvironmentVariables("AGIB_SI") = si
+        psi.EnvironmentVariables("AGIB_FILE") = foglio
+        If si <> "" Then
+            File.WriteAllText(Path.Combine(casa, "xdg-open"), "#!/bin/sh" & vbLf & "echo ""XDG-OPEN: $1""" & vbLf)
+            Process.Start("chmod", "+x """ & Path.Combine(casa, "xdg-open") & """").WaitForExit()
+            psi.EnvironmentVariables("PATH") = casa & ":" & Environment.GetEnvironmentVariable("PATH")
+        End If
         If scena <> "" Then
             psi.EnvironmentVariables("AGIB_SERVER") = SqlStandIn.Shared.Server
             psi.EnvironmentVariables("AGIB_SCENA") = scena

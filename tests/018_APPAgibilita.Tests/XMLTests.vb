@@ -54,9 +54,25 @@ Public Class XMLTests
         Assert.Equal("luca@prova.it", dipendente("Email").InnerText)
     End Sub
 
+    <Fact>
+    Public Sub Tipologia2_SiApreLaCartellaDelFile()
+        Esegui(CsLav, "INSERT INTO G_AnaErog (CodErogante, Debr, Rags) VALUES (185, 'DITTA CARTELLA', 'DITTA CARTELLA SRL')",
+               "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi) VALUES (185, 7, 1, 'VERDI', 'LUCA', 'VRDLCU70C03H501Z')")
+        CreaUtente(1805)
+        Dim cartella As String = NuovaCartella()
+
+        Dim uscita As String = Lancia("2,ALAPAGPLUS,185,0,1805," & cartella & ",1.0", "XMLTests.EsportaCartella", "aprire la cartella")
+
+        Assert.Contains("XDG-OPEN: " & cartella, uscita)
+    End Sub
+
     ' The user picks the employer and one of its employees, the folder, and presses Esporta (ticket is preset).
     Public Shared Sub EsportaTicket(ByVal f As Form)
         Esporta(f, "182", "VERDI")
+    End Sub
+
+    Public Shared Sub EsportaCartella(ByVal f As Form)
+        Esporta(f, "185", "VERDI")
     End Sub
 
     Public Shared Sub EsportaTPL(ByVal f As Form)

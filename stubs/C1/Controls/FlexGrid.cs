@@ -285,7 +285,7 @@ namespace C1.Win.FlexGrid
         readonly C1FlexGrid grid;
         readonly List<Row> snapshot; // set for Rows.Selected
         internal RowCollection(C1FlexGrid g, List<Row> rows = null) { grid = g; snapshot = rows; }
-        public int Count { get => snapshot?.Count ?? grid.RowCount; set { if (snapshot == null) grid.RowCount = value; } }
+        public int Count { get => snapshot?.Count ?? grid.RowCount; set { if (snapshot == null) { if (value < grid.FixedRows) grid.FixedRows = value; grid.RowCount = value; } } } // fewer rows than fixed: fewer fixed
         public int Fixed { get => grid.FixedRows; set => grid.FixedRows = value; }
         public int Frozen { get; set; }
         public int DefaultSize { get => grid.RowDefaultSize; set => grid.RowDefaultSize = value; }
@@ -455,9 +455,12 @@ namespace C1.Win.FlexGrid
             set
             {
                 int n = RowCount, old = fixedRows; bool hadHeader = fixedRows > 0;
+                // rows added while there were none fixed become the fixed rows: the first one the header
+                var first = !hadHeader && value > 0 && boundList == null && view.Rows.Count > 0 ? cols.list.Select((c, i) => GetData(0, i)).ToArray() : null;
                 fixedRows = Math.Max(0, value);
                 view.ColumnHeadersVisible = fixedRows > 0;
                 if (boundList != null && old != fixedRows) LoadRows(); // bound: the data rows stay, below the fixed rows
+                else if (first != null) { loading = true; try { view.Rows.RemoveAt(0); for (int i = 0; i < first.Length; i++) SetData(0, i, first[i]); } finally { loading = false; } if (n < fixedRows) RowCount = fixedRows; else ApplyFixedRows(); }
                 else if (hadHeader != fixedRows > 0 || n < fixedRows) RowCount = Math.Max(n, fixedRows); else ApplyFixedRows();
             }
         }
