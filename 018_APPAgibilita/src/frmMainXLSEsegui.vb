@@ -117,7 +117,7 @@ Public Class frmMainXLSEsegui
                     Conta = Conta + 1
                     s = s & vbTab & c.ColumnName
                 Next
-                .Cols.Count = Conta
+                .Cols.Count = Conta + 1
 
                 .AddItem(s)
                 .Rows.Fixed = 1

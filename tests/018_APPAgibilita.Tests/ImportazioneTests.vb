@@ -45,8 +45,8 @@ Public Class ImportazioneTests
 
         Dim uscita As String = Lancia("3,ALAPAGPLUS,183,0,1803," & cartella & ",1.0", "ImportazioneTests.Anteprima", foglio:=Path.Combine(cartella, "dipendenti.xlsx"))
 
-        Assert.Contains("RIGA 0 (fisse 1): |CODICE|COGNOME", uscita)
-        Assert.Contains("RIGA 1 (fisse 1): 1|1|ROSSI", uscita)
+        Assert.Contains("RIGA 0 (fisse 1): |CODICE|COGNOME|CF", uscita)
+        Assert.Contains("RIGA 1 (fisse 1): 1|1|ROSSI|RSSMRA80A01H501U", uscita)
     End Sub
 
     ' The user picks the sheet with "...": the preview shows its first rows.
