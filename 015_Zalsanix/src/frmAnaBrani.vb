@@ -198,7 +198,8 @@ Public Class frmAnaBrani
             VarGlob.fMain.CSelettore.CaricaDatiDefault()
             bnBrani.Visible = False
             Panel1.Visible = True
-            bsBrani1.AddNew()
+            ' Mono's AddNew leaves Position on the shown row: moved to the new one.
+            bsBrani1.Position = bsBrani1.IndexOf(bsBrani1.AddNew())
             ' Must be set before ApplicaFiltro so that it does not reload and discard the new row.
             nuovaScheda = True
             ApplicaFiltro()

@@ -127,7 +127,8 @@ Public Class frmAnaCantanti
             ' The new row must exist before nuovaScheda is set. With the flag set, ApplicaFiltro
             ' skips the reload, which would otherwise clear the table (ClearBeforeFill) and lose
             ' the new row.
-            bsCantanti1.AddNew()
+            ' Mono's AddNew leaves Position on the shown row: moved to the new one.
+            bsCantanti1.Position = bsCantanti1.IndexOf(bsCantanti1.AddNew())
             nuovaScheda = True
             ApplicaFiltro()
             PrimoFocus()

@@ -75,7 +75,7 @@ Public Class frmAnaLabelCopy
                 ' The code decides between Insert and Update. Insert takes its values from the
                 ' controls; Update writes the pending changes of the LabelCopy1 table.
                 If taLabelCopy1.Count(txtCodLCopy.Text) = 0 Then
-                    Me.taLabelCopy1.Insert(txtCodLCopy.Text, txtTitolo.Text, txtDataMod.Text, ComboBox1.Text, Date.Now, "Manuale", txtUtente.Text)
+                    Me.taLabelCopy1.Insert(txtCodLCopy.Text, txtTitolo.Text, C1DateEdit1.Value, ComboBox1.SelectedValue, Date.Now, "Manuale", txtUtente.Text)
                 Else
                     Me.taLabelCopy1.Update(Me.DataSet1.LabelCopy1)
                 End If
@@ -185,7 +185,8 @@ Public Class frmAnaLabelCopy
             VarGlob.fMain.CSelettore.CaricaDatiDefault()
             Me.bnLCopy.Visible = False
             Me.Panel1.Visible = True
-            Me.bsLabelCopy1.AddNew()
+            ' Mono's AddNew leaves Position on the shown row: moved to the new one.
+            Me.bsLabelCopy1.Position = Me.bsLabelCopy1.IndexOf(Me.bsLabelCopy1.AddNew())
             ' nuovaScheda must be set before ApplicaFiltro, which skips the reload while it is
             ' True; a refill with ClearBeforeFill would drop the row just added.
             nuovaScheda = True

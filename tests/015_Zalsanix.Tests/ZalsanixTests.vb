@@ -527,6 +527,119 @@ Public Class ZalsanixTests
                      Select If(CInt(r(0)) = 1500, "1500", r(0) & " " & CDate(r(1)).ToString("yyyy-MM-dd") & " " & CDate(r(2)).ToString("yyyy-MM-dd")))
     End Sub
 
+    ' The artists' card from the ribbon: Aggiungi Scheda while an artist is shown gives an empty card; the new artist
+    ' is saved as typed (no stage name) and the shown one is kept.
+    <Fact>
+    Public Sub SchedaArtista_AggiungiSchedaMentreUnAltraEMostrata()
+        Esegui(Cs, "DELETE FROM CO_Anagrafica WHERE Codice = 'Z902'",
+               "INSERT INTO CO_Anagrafica (Codice, Comune, Provincia, CAP) VALUES ('Z902', 'BORGO PROVA', 'RM', '00199')",
+               "INSERT INTO Cantanti (CoFi, Pseudonimo, Cogd, Nomd, Cona, Sesso, dNascita) VALUES ('RSSMRA80A01H501U', 'MARIOLINO', 'ROSSI', 'MARIO', 'Z902', 'M', '1980-01-01')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaCantanti")
+                    Selettore(f).SetCFCantante("RSSMRA80A01H501U")
+                    Application.DoEvents()
+                    Clic(f, "rb_AC_AggiungiScheda")
+                    Dim scheda As Form = f.ActiveMdiChild
+                    Campo(Of TextBox)(scheda, "txtCodiceFiscale").Text = "VRDNNA85B41Z902X"
+                    Campo(Of TextBox)(scheda, "txtCognome").Text = "VERDI"
+                    Campo(Of TextBox)(scheda, "txtNome").Text = "ANNA"
+                    Campo(Of TextBox)(scheda, "txtSesso").Text = "F"
+                    Campo(Of C1.Win.C1Input.C1DateEdit)(scheda, "txtData").Value = New Date(1985, 2, 1)
+                    Campo(Of FeniceUC.ucListaComuni)(scheda, "UcComuneNasc").ImpostaComune("Z902")
+                    Clic(f, "rb_AC_Salva")
+                End Sub)
+
+            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
+        End Using
+        Assert.Equal({"RSSMRA80A01H501U MARIOLINO ROSSI 1980-01-01", "VRDNNA85B41Z902X  VERDI 1985-02-01"},
+                     From r As DataRow In Leggi(Cs, "SELECT CoFi, Pseudonimo, Cogd, dNascita FROM Cantanti ORDER BY CoFi").Rows
+                     Select r(0) & " " & r(1).ToString() & " " & r(2) & " " & CDate(r(3)).ToString("yyyy-MM-dd"))
+    End Sub
+
+    ' The track card from the ribbon: Aggiungi Scheda while a track left out of the outputs is shown gives an empty
+    ' card; the new track is saved as typed (taken into the outputs) and the shown one is kept.
+    <Fact>
+    Public Sub SchedaBrano_AggiungiSchedaMentreUnAltraEMostrata()
+        Esegui(Cs, "INSERT INTO Brani (ISRC, Data, Titolo, IgnoraElaborazione) VALUES ('ITABC2400010', '2024-05-02', 'BRANO SOLO', 1)")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaBrani")
+                    Selettore(f).SetISRC("ITABC2400010")
+                    Application.DoEvents()
+                    Clic(f, "rb_AB_AggiungiScheda")
+                    Dim scheda As Form = f.ActiveMdiChild
+                    Campo(Of TextBox)(scheda, "txtISRC").Text = "ITABC2400011"
+                    Campo(Of TextBox)(scheda, "txtTitolo").Text = "SECONDO"
+                    Campo(Of C1.Win.C1Input.C1DateEdit)(scheda, "DataRegistrazione").Value = New Date(2024, 6, 3)
+                    Clic(f, "rb_AB_Salva")
+                End Sub)
+
+            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
+        End Using
+        Assert.Equal({"ITABC2400010 BRANO SOLO 2024-05-02 True", "ITABC2400011 SECONDO 2024-06-03 False"},
+                     From r As DataRow In Leggi(Cs, "SELECT ISRC, Titolo, Data, IgnoraElaborazione FROM Brani ORDER BY ISRC").Rows
+                     Select r(0) & " " & r(1) & " " & CDate(r(2)).ToString("yyyy-MM-dd") & " " & CBool(r(3)))
+    End Sub
+
+    ' The album card from the ribbon: Aggiungi Scheda while a vinyl album is shown gives an empty card; the new album
+    ' is saved as typed (no media type chosen) and the shown one is kept.
+    <Fact>
+    Public Sub SchedaAlbum_AggiungiSchedaMentreUnAltraEMostrata()
+        Esegui(Cs, "DELETE FROM Tipi_Supporto", "INSERT INTO Tipi_Supporto (Codice, Descrizione) VALUES ('VIN', 'Vinile')",
+               "INSERT INTO LabelCopy (CodLabelCopy, Titolo, Data, TipoSupporto) VALUES ('LC009', 'ALBUM PROVA', '2024-05-02', 'VIN')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaLabelCopy")
+                    Selettore(f).SetCodLC("LC009")
+                    Application.DoEvents()
+                    Clic(f, "rb_ALC_AggiungiScheda")
+                    Dim scheda As Form = f.ActiveMdiChild
+                    Campo(Of TextBox)(scheda, "txtCodLCopy").Text = "LC010"
+                    Campo(Of TextBox)(scheda, "txtTitolo").Text = "SECONDO ALBUM"
+                    Campo(Of C1.Win.C1Input.C1DateEdit)(scheda, "C1DateEdit1").Value = New Date(2024, 6, 3)
+                    Clic(f, "rb_ALC_Salva")
+                End Sub)
+
+            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
+        End Using
+        Assert.Equal({"LC009 ALBUM PROVA VIN", "LC010 SECONDO ALBUM "},
+                     From r As DataRow In Leggi(Cs, "SELECT CodLabelCopy, Titolo, TipoSupporto FROM LabelCopy ORDER BY CodLabelCopy").Rows
+                     Select r(0) & " " & r(1) & " " & r(2).ToString())
+    End Sub
+
+    ' The album card from the ribbon: a new album keeps its typed date and the media type chosen (its code).
+    <Fact>
+    Public Sub SchedaAlbum_NuovaSchedaConDataETipoSupporto()
+        Esegui(Cs, "DELETE FROM Tipi_Supporto", "INSERT INTO Tipi_Supporto (Codice, Descrizione) VALUES ('CD', 'Compact Disc')",
+               "INSERT INTO Tipi_Supporto (Codice, Descrizione) VALUES ('VIN', 'Vinile')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaLabelCopy")
+                    Clic(f, "rb_ALC_AggiungiScheda")
+                    Dim scheda As Form = f.ActiveMdiChild
+                    Campo(Of TextBox)(scheda, "txtCodLCopy").Text = "LC010"
+                    Campo(Of TextBox)(scheda, "txtTitolo").Text = "ALBUM NUOVO"
+                    Campo(Of C1.Win.C1Input.C1DateEdit)(scheda, "C1DateEdit1").Value = New Date(2024, 5, 2)
+                    Campo(Of ComboBox)(scheda, "ComboBox1").SelectedValue = "VIN"
+                    Clic(f, "rb_ALC_Salva")
+                End Sub)
+
+            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
+        End Using
+        Assert.Equal({"ALBUM NUOVO 2024-05-02 VIN"},
+                     From r As DataRow In Leggi(Cs, "SELECT Titolo, Data, TipoSupporto FROM LabelCopy WHERE CodLabelCopy = 'LC010'").Rows
+                     Select r(0) & " " & CDate(r(1)).ToString("yyyy-MM-dd") & " " & r(2).ToString())
+    End Sub
+
     ' frmMain as Main's Application.Run shows it, past its Load (single-instance check, splash, update check),
     ' with the general selector loaded as its Load does; its reports beside the program (the test host's
     ' start folder is another).
