@@ -212,6 +212,9 @@ Public Class frmAnaBrani
             txtISRC.Text = VarGlob.CodicePreferito
             ' Puts the caret after the prefix so the user can keep typing the code.
             txtISRC.SelectionStart = txtISRC.Text.Length
+            ' Mono leaves the focus in the selector just disabled, whose combo, once left, reports a choice
+            ' that disables Salva: the code box takes it, as the other cards' PrimoFocus does.
+            txtISRC.Focus()
 
         Catch ex As Exception
             MsgBox("AggiungiScheda - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)

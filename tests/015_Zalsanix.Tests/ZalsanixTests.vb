@@ -570,9 +570,12 @@ Public Class ZalsanixTests
                 Sub()
                     Clic(f, "rb_AdL_AnaBrani")
                     Selettore(f).SetISRC("ITABC2400010")
+                    Campo(Of ComboBox)(f, "cmbBrano").Focus()
                     Application.DoEvents()
                     Clic(f, "rb_AB_AggiungiScheda")
                     Dim scheda As Form = f.ActiveMdiChild
+                    Campo(Of TextBox)(scheda, "txtISRC").Focus()
+                    Application.DoEvents()
                     Campo(Of TextBox)(scheda, "txtISRC").Text = "ITABC2400011"
                     Campo(Of TextBox)(scheda, "txtTitolo").Text = "SECONDO"
                     Campo(Of C1.Win.C1Input.C1DateEdit)(scheda, "DataRegistrazione").Value = New Date(2024, 6, 3)
@@ -662,9 +665,10 @@ Public Class ZalsanixTests
         Return CType(f.GetType().GetProperty("CSelettore", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Zalsanix.cnt_SelettoreAna)
     End Function
 
-    ' A click on a button of frmMain's ribbon.
+    ' A click on a button of frmMain's ribbon (a disabled one takes none).
     Private Shared Sub Clic(ByVal f As Zalsanix.frmMain, ByVal pulsante As String)
-        CType(f.GetType().GetProperty(pulsante, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), C1.Win.MellaRa.RibbonButton).PerformClick()
+        Dim b = CType(f.GetType().GetProperty(pulsante, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), C1.Win.MellaRa.RibbonButton)
+        If b.Enabled Then b.PerformClick()
         Application.DoEvents()
     End Sub
 
