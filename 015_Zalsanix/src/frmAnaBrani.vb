@@ -198,7 +198,8 @@ Public Class frmAnaBrani
             VarGlob.fMain.CSelettore.CaricaDatiDefault()
             bnBrani.Visible = False
             Panel1.Visible = True
-            bsBrani1.AddNew()
+            ' Mono's AddNew leaves Position on the shown row: moved to the new one.
+            bsBrani1.Position = bsBrani1.IndexOf(bsBrani1.AddNew())
             ' Must be set before ApplicaFiltro so that it does not reload and discard the new row.
             nuovaScheda = True
             ApplicaFiltro()
@@ -211,6 +212,9 @@ Public Class frmAnaBrani
             txtISRC.Text = VarGlob.CodicePreferito
             ' Puts the caret after the prefix so the user can keep typing the code.
             txtISRC.SelectionStart = txtISRC.Text.Length
+            ' Mono leaves the focus in the selector just disabled, whose combo, once left, reports a choice
+            ' that disables Salva: the code box takes it, as the other cards' PrimoFocus does.
+            txtISRC.Focus()
 
         Catch ex As Exception
             MsgBox("AggiungiScheda - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
