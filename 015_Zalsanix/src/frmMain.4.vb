@@ -563,6 +563,8 @@ Partial Public Class frmMain
                 calledForm.Show()
             End If
 
+            ' Mono raises no MdiChildActivate when a child closes: the ribbon then follows the window that remains.
+            AddHandler calledForm.FormClosed, AddressOf frmMain_MdiChildActivate
             calledForm = Nothing
 
         Catch ex As Exception

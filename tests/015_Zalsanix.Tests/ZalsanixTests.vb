@@ -151,6 +151,19 @@ Public Class ZalsanixTests
                      {artista("Pseudonimo"), artista("Cogd"), artista("Nomd"), artista("Sesso"), artista("Cona"), CDate(artista("dNascita")).ToString("yyyy-MM-dd"), artista("Tipo_Acquisizione")})
     End Sub
 
+    ' Chiudi on a card: the ribbon drops the card's tab, whose buttons act on the active card.
+    <Fact>
+    Public Sub SchedaArtista_Chiudi_TogliLaSuaSchedaDalNastro()
+        Using f = Principale()
+            Dim aperti = Chiudendo(Sub()
+                                       Clic(f, "rb_AdL_AnaCantanti")
+                                       Clic(f, "rb_AC_Chiudi")
+                                   End Sub)
+            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
+            Assert.False(CType(f.GetType().GetProperty("rbn_AC", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), C1.Win.MellaRa.RibbonTab).Visible)
+        End Using
+    End Sub
+
     ' The card's song picker lists the label copies' songs not yet linked to the artist (its SELECT nests its RIGHT JOINs).
     <Fact>
     Public Sub SchedaArtista_AggiungiBrano_ElencaIBraniNonCollegati()
