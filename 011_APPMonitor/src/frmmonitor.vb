@@ -218,12 +218,13 @@ Public Class frmMonitor
     Private Sub C1TrueDBGridMaster_DoubleClick(sender As Object, e As EventArgs) Handles Grid_Mon_Master.DoubleClick
         Dim rigaX As Integer = sender.row
         Dim CodSess As Guid = Grid_Mon_Master.Item(rigaX, "CodiceSessione")
-        Dim frmDett As New frmLogDettaglio(CodSess)
-        ' TopMost is dropped while a modal dialog is open so the dialog is not hidden behind this
-        ' window, then restored. The same pattern wraps every dialog in this form.
-        SetTopMost(Me, False)
-        frmDett.ShowDialog()
-        SetTopMost(Me, True)
+        Using frmDett As New frmLogDettaglio(CodSess)
+            ' TopMost is dropped while a modal dialog is open so the dialog is not hidden behind this
+            ' window, then restored. The same pattern wraps every dialog in this form.
+            SetTopMost(Me, False)
+            frmDett.ShowDialog()
+            SetTopMost(Me, True)
+        End Using
     End Sub
 
     Private Sub C1TrueDBGridMaster_Click(sender As Object, e As EventArgs) Handles Grid_Mon_Master.Click
@@ -281,10 +282,11 @@ Public Class frmMonitor
 
 
     Private Sub rbn_GaF_AttivitaSvolta_Click(sender As Object, e As EventArgs) Handles rbn_GaF_AddAttivitaSvolta.Click
-        Dim frmAdd As New frmAddAttivitaSvolta
-        SetTopMost(Me, False)
-        frmAdd.ShowDialog()
-        SetTopMost(Me, True)
+        Using frmAdd As New frmAddAttivitaSvolta
+            SetTopMost(Me, False)
+            frmAdd.ShowDialog()
+            SetTopMost(Me, True)
+        End Using
         ' The list is reloaded whatever the dialog's result.
         AggiornaDati_GaF_AttivitaSvolte()
     End Sub
@@ -368,10 +370,11 @@ Public Class frmMonitor
     Private Sub gridFlex_GaF_AttivitaSvolte_DoubleClick(sender As Object, e As EventArgs) Handles gridFlex_GaF_AttivitaSvolte.DoubleClick
         Dim row As Integer = sender.row
         Dim attID As Integer = gridFlex_GaF_AttivitaSvolte.Item(row, "ID")
-        Dim frmAdd As New frmAddAttivitaSvolta(attID)
-        SetTopMost(Me, False)
-        frmAdd.ShowDialog()
-        SetTopMost(Me, True)
+        Using frmAdd As New frmAddAttivitaSvolta(attID)
+            SetTopMost(Me, False)
+            frmAdd.ShowDialog()
+            SetTopMost(Me, True)
+        End Using
         AggiornaDati_GaF_AttivitaSvolte()
 
     End Sub
@@ -420,28 +423,31 @@ Public Class frmMonitor
         ' are passed as "" and DBNull flags as False.
         If codEroganteSel > 0 Then 'LISTINO CLIENTE
             Dim prConc As String = IIf(IsDBNull(gridFlex_GaF_AttivitaListino.Item(row, "Prezzo Concordato")), "", gridFlex_GaF_AttivitaListino.Item(row, "Prezzo Concordato"))
-            Dim frmAdd As New frmEditListino(codEroganteSel, attID, prConc, attIsPercentuale)
-            SetTopMost(Me, False)
-            frmAdd.ShowDialog()
-            SetTopMost(Me, True)
+            Using frmAdd As New frmEditListino(codEroganteSel, attID, prConc, attIsPercentuale)
+                SetTopMost(Me, False)
+                frmAdd.ShowDialog()
+                SetTopMost(Me, True)
+            End Using
 
         ElseIf codEroganteSel = 0 Then ' LISTINO STANDARD
             Dim prcStandard As String = IIf(IsDBNull(gridFlex_GaF_AttivitaListino.Item(row, "Prezzo Standard")), "", gridFlex_GaF_AttivitaListino.Item(row, "Prezzo Standard"))
             Dim attIsPeriodo As Boolean = IIf(IsDBNull(gridFlex_GaF_AttivitaListino.Item(row, "isPeriodo")), False, gridFlex_GaF_AttivitaListino.Item(row, "isPeriodo"))
 
-            Dim frmAdd As New frmEditAttivita(attID, prcStandard, attIsPeriodo, attIsPercentuale)
-            SetTopMost(Me, False)
-            frmAdd.ShowDialog()
-            SetTopMost(Me, True)
+            Using frmAdd As New frmEditAttivita(attID, prcStandard, attIsPeriodo, attIsPercentuale)
+                SetTopMost(Me, False)
+                frmAdd.ShowDialog()
+                SetTopMost(Me, True)
+            End Using
         End If
         AggiornaDati_GaF_Listino()
     End Sub
 
     Private Sub rbn_GaF_AddAttivita_Click(sender As Object, e As EventArgs) Handles rbn_GaF_AddAttivita.Click
-        Dim frmAdd As New frmEditAttivita
-        SetTopMost(Me, False)
-        frmAdd.ShowDialog()
-        SetTopMost(Me, True)
+        Using frmAdd As New frmEditAttivita
+            SetTopMost(Me, False)
+            frmAdd.ShowDialog()
+            SetTopMost(Me, True)
+        End Using
         AggiornaDati_GaF_Listino()
     End Sub
 
@@ -499,6 +505,7 @@ Public Class frmMonitor
         Dim frmSelEroganti As New frmSelezionaEroganti
         SetTopMost(Me, False)
         frmSelEroganti.init(cdGaFErog, codErog, dtFatt, dtRepDate, visNota, prcExtra)
+        frmSelEroganti.Dispose()
         SetTopMost(Me, True)
 
         ' The report runs only if the selection dialog leaves cdGaFErog non-empty.
@@ -597,6 +604,7 @@ Public Class frmMonitor
 
         SetTopMost(Me, False)
         frmSelEroganti.init(cdGaFErog)
+        frmSelEroganti.Dispose()
         SetTopMost(Me, True)
 
         Try
@@ -698,10 +706,11 @@ Public Class frmMonitor
             ' is reloaded after it closes.
             SalvaDatiInTMP(CodErogante, AttivitaSelezionate)
 
-            Dim frmCarica As New frmFicFatture(AttivitaSelezionate, CodErogante)
-            SetTopMost(Me, False)
-            frmCarica.ShowDialog()
-            SetTopMost(Me, True)
+            Using frmCarica As New frmFicFatture(AttivitaSelezionate, CodErogante)
+                SetTopMost(Me, False)
+                frmCarica.ShowDialog()
+                SetTopMost(Me, True)
+            End Using
 
             AggiornaDati_GaF_AttivitaSvolte()
         Else
@@ -711,10 +720,11 @@ Public Class frmMonitor
     End Sub
 
     Private Sub rbn_GaF_ConnessioneFiC_Click(sender As Object, e As EventArgs) Handles rbn_GaF_ConnessioneFiC.Click
-        Dim frmCon As New frmFiCconnessione
-        SetTopMost(Me, False)
-        frmCon.ShowDialog()
-        SetTopMost(Me, True)
+        Using frmCon As New frmFiCconnessione
+            SetTopMost(Me, False)
+            frmCon.ShowDialog()
+            SetTopMost(Me, True)
+        End Using
     End Sub
 
 
@@ -869,8 +879,10 @@ Public Class frmMonitor
         If vbYes = MsgBox("Sei sicuro di voler chiudere il monitor?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Chiudi Monitor") Then
             chiudi = True
             ' Closing always cancels itself, so this Close only hides the window; the End
-            ' statement that follows is what actually terminates the process.
+            ' statement that follows is what actually terminates the process. The tray icon is
+            ' disposed first: left to End's finalizers, Mono's hid itself in X there and hung.
             Me.Close()
+            APP_Monitor.Dispose()
             End
         End If
         SetTopMost(Me, True)

@@ -328,4 +328,67 @@ Public Class MonitorTests
         Assert.Equal("2/" & Date.Today.Year, Leggi(csGen, "SELECT FatturaNumero FROM GF_AttivitaSvolte").Rows(0)(0))
     End Sub
 
+    ' The invoice form as the monitor opens it (Carica fattura on two activities chosen in its grid): the total row sums
+    ' Totale (2 x 40 + 1 x 50) and the net price starts at it.
+    <Fact>
+    Public Sub CaricaFattura_DalMonitor_PrezzoNettoETotaleDalleAttivita()
+        Dim fic = FattureInCloud()
+        Risultato(fic.ClienteInserisciV2(New FattureInCloud.ClienteV2Send With {.name = "GAMMA SRL", .vat_number = "01234567890", .tax_code = "01234567890"}))
+        Esegui(csEro, "DELETE FROM G_AnaErog", "INSERT INTO G_AnaErog (CodErogante, Debr, Rags, PiCf, Piva) VALUES (3, 'GAMMA', 'GAMMA SRL', '01234567890', '01234567890')")
+        Esegui(csGen, "DELETE FROM GF_AttivitaSvolte", "UPDATE A_Utenti SET Livello = 134217728 WHERE IDUtente = 7",
+               "INSERT INTO GF_AttivitaSvolte (CodErogante, DataInserimento, IdUtente, Attivita, Quantita, IsPeriodo, Periodo, Fatturato, Prezzo_Applicato) VALUES (3, GETDATE(), 7, 'Consulenza', 2, 0, '01/03/2026', 0, 40)",
+               "INSERT INTO GF_AttivitaSvolte (CodErogante, DataInserimento, IdUtente, Attivita, Quantita, IsPeriodo, Periodo, Fatturato, Prezzo_Applicato) VALUES (3, GETDATE(), 7, 'Elaborazione', 1, 0, '01/03/2026', 0, 50)")
+        Globale("abilitazioneGuidaAllaFattura", True)
+        Dim netto As Object = Nothing, totale As Object = Nothing
+        Dim fattura As New Timer With {.Interval = 200}, fine = Date.Now.AddSeconds(60)
+        AddHandler fattura.Tick, Sub()
+                                     Dim ff = Application.OpenForms.OfType(Of frmFicFatture).FirstOrDefault()
+                                     If ff IsNot Nothing AndAlso (CType(Membro(ff, "btnCaricaFattura"), Button).Visible OrElse Date.Now > fine) Then
+                                         Dim g = CType(Membro(ff, "gridFlex_AttivitaSvolte"), C1.Win.C1FlexGrid.C1FlexGrid)
+                                         netto = Membro(ff, "numPrezzo_Netto").Value
+                                         totale = g(g.Rows.Count - 1, 18)
+                                         ff.Close()
+                                     End If
+                                 End Sub
+        fattura.Start()
+        Try
+            Using f As New frmMonitor
+                f.Show()
+                Dim g = CType(Membro(f, "gridFlex_GaF_AttivitaSvolte"), C1.Win.C1FlexGrid.C1FlexGrid)
+                g.Select(1, 1, 2, 1)
+                Chiama(f, "rbn_GaF_CaricaFattureFiC_Click", Nothing, EventArgs.Empty)
+            End Using
+        Finally
+            fattura.Stop()
+            Esegui(csGen, "UPDATE A_Utenti SET Livello = 0 WHERE IDUtente = 7")
+            Globale("abilitazioneGuidaAllaFattura", False)
+        End Try
+        Assert.Equal(130.0, CDbl(totale))
+        Assert.Equal(130.0, CDbl(netto))
+    End Sub
+
+    ' Connessione FiC from the monitor, connected and closed: the dialog is disposed once it closes (left to the finalizer,
+    ' Mono's Form.Dispose ended the program).
+    <Fact>
+    Public Sub ConnessioneFiC_DalMonitor_IlDialogoChiusoESmaltito()
+        FattureInCloud()
+        Dim dialogo As frmFiCconnessione = Nothing
+        Dim connetti As New Timer With {.Interval = 200}
+        AddHandler connetti.Tick, Sub()
+                                      Dim d = Application.OpenForms.OfType(Of frmFiCconnessione).FirstOrDefault()
+                                      If d IsNot Nothing AndAlso d IsNot dialogo Then
+                                          dialogo = d
+                                          CType(Membro(d, "btnConnetti"), Button).PerformClick()
+                                      End If
+                                  End Sub
+        connetti.Start()
+        Using f As New frmMonitor
+            f.Show()
+            Chiama(f, "rbn_GaF_ConnessioneFiC_Click", Nothing, EventArgs.Empty)
+        End Using
+        connetti.Stop()
+        Assert.Contains(messaggi, Function(m) m.Contains("stabilita"))
+        Assert.True(dialogo.IsDisposed)
+    End Sub
+
 End Class
