@@ -244,7 +244,7 @@ Module mdlUtilita
             f1.ShowDialog()
             SetTopMost(F, True)
         End If
-        f1 = Nothing
+        f1.Dispose()
     End Sub
 
 End Module
