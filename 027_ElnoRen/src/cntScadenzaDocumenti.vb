@@ -10,6 +10,7 @@ Partial Public Class cntScadenzaDocumenti
 
     Dim m_CodErogante As Integer
     Dim m_TipoStampa As Integer
+    Dim m_Rifiuto As String
 
     Public Event TastoPremuto(ByVal Tasto As Integer)
     Private Enum E_Colonne
@@ -237,6 +238,9 @@ Partial Public Class cntScadenzaDocumenti
             ' shown.
             Me.m_TipoStampa = Tipo
             Me.m_CodErogante = CodErogante
+            Me.DataSet2.G_AnaErogDocumenti.CodEroganteColumn.DefaultValue = CodErogante
+            ' new rows are committed as they are added (see UserAddedRow)
+            Me.DataSet2.EnforceConstraints = False
             ' Carica tabella di appoggio elenco tipi documento,
             Me.T_TipiDocumentoTableAdapter.Connection.ConnectionString = Me.m_ConnStringGEN
             ' The type list is filled before the work list so the combo column can map each
@@ -278,6 +282,14 @@ Partial Public Class cntScadenzaDocumenti
             ' Commit modifica datagridview e datasource
             Me.DataGridView1.EndEdit()
             Me.GAnaErogDocumentiBindingSource.EndEdit()
+            ' a new row left empty is dropped, as the grid does on .NET; one without its required values (the expiry date,
+            ' ...) is not saved
+            Me.DataGridView1.CurrentCell = Nothing
+            For Each riga As DataRow In Me.DataSet2.G_AnaErogDocumenti.Select("CognomeNome IS NULL AND Cofi IS NULL AND DocTipo IS NULL AND DocNumero IS NULL AND DocRilascio IS NULL AND DocScadenza IS NULL")
+                riga.Delete()
+            Next
+            Me.DataSet2.EnforceConstraints = True
+            Me.DataSet2.EnforceConstraints = False
 
             ' Salva modifiche
             Me.G_AnaErogDocumentiTableAdapter.Update(Me.DataSet2.G_AnaErogDocumenti)
@@ -298,14 +310,14 @@ Partial Public Class cntScadenzaDocumenti
                 ' The release date may be left empty. Any non-empty text must parse as a date, or
                 ' the edit is cancelled and the cell keeps focus.
                 If e.FormattedValue <> "" And Not IsDate(e.FormattedValue) Then
-                    MsgBox("Data di rilascio non valida!", MsgBoxStyle.Exclamation)
+                    Rifiuta("Data di rilascio non valida!", e.FormattedValue)
                     e.Cancel = True
                 End If
 
             Case E_Colonne.DataScadenza
                 ' E'OBBLIGATORIO UNA DATA DI SCADENZA
                 If Not IsDate(e.FormattedValue) Then
-                    MsgBox("Data di scadenza non valida!", MsgBoxStyle.Exclamation)
+                    Rifiuta("Data di scadenza non valida!", e.FormattedValue)
                     e.Cancel = True
                 End If
 
@@ -324,7 +336,20 @@ Partial Public Class cntScadenzaDocumenti
             Return
         End If
         ' Without this handler the grid shows its own error dialog for values that do not convert.
-        MsgBox(e.Exception.Message, MsgBoxStyle.Exclamation)
+        Rifiuta(e.Exception.Message, Me.DataGridView1.EditingControl?.Text)
+    End Sub
+
+    ''' <summary>
+    ''' Shows why an edit is refused, once: Mono ends the grid's edit again (validating it again) as the form is
+    ''' reactivated when the box closes. A new edit shows it again.
+    ''' </summary>
+    Private Sub Rifiuta(ByVal testo As String, ByVal valore As Object)
+        If Me.m_Rifiuto <> testo & valore Then MsgBox(testo, MsgBoxStyle.Exclamation)
+        Me.m_Rifiuto = testo & valore
+    End Sub
+
+    Private Sub DataGridView1_CellBeginEdit(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellCancelEventArgs) Handles DataGridView1.CellBeginEdit
+        Me.m_Rifiuto = Nothing
     End Sub
 
     Private Sub DataGridView1_CellFormatting(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellFormattingEventArgs) Handles DataGridView1.CellFormatting
@@ -344,6 +369,28 @@ Partial Public Class cntScadenzaDocumenti
         ' New rows get the hidden CodErogante from the last CaricaDati call. Before any load it is
         ' 0, so the row belongs to no provider.
         e.Row.Cells("CodEroganteColumn").Value = Me.m_CodErogante
+    End Sub
+
+    Private Sub GAnaErogDocumentiBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles GAnaErogDocumentiBindingSource.PositionChanged
+        ' Mono's grid, adding its new row, drops its empty one and would take the row added (its last) for it and add
+        ' another: it gets an empty new row back first.
+        If Me.DataGridView1.Rows.Count = Me.GAnaErogDocumentiBindingSource.Count Then
+            Me.DataGridView1.AllowUserToAddRows = False
+            Me.DataGridView1.AllowUserToAddRows = True
+        End If
+    End Sub
+
+    Private Sub DataGridView1_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DataGridView1.UserAddedRow
+        ' Mono's grid never commits its new row (it cancels it when another is added): committed at once, unseen by the
+        ' grid (which would show it twice); its required values are checked by SalvaDati.
+        Me.GAnaErogDocumentiBindingSource.RaiseListChangedEvents = False
+        Me.GAnaErogDocumentiBindingSource.EndEdit()
+        Me.GAnaErogDocumentiBindingSource.RaiseListChangedEvents = True
+    End Sub
+
+    Private Sub DataGridView1_RowLeave(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.RowLeave
+        ' Mono's grid commits no row it leaves, and entering its new row cancels the edits of the row left.
+        If Me.DataGridView1.Rows(e.RowIndex).DataBoundItem Is Me.GAnaErogDocumentiBindingSource.Current Then Me.GAnaErogDocumentiBindingSource.EndEdit()
     End Sub
 
     Private Sub cmdConferma_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdConferma.Click
