@@ -231,6 +231,93 @@ Public Class ElnoRenTests
         End Using
     End Sub
 
+    ''' <summary>A click on a cell of the grid (Mono's grid moves to the cell in its OnMouseDown).</summary>
+    Private Shared Sub Clic(ByVal cella As DataGridViewCell)
+        Dim griglia As DataGridView = cella.DataGridView
+        Dim r As Drawing.Rectangle = griglia.GetCellDisplayRectangle(cella.ColumnIndex, cella.RowIndex, False)
+        Utente(griglia, "OnMouseDown", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0))
+        Utente(griglia, "OnMouseUp", New MouseEventArgs(MouseButtons.Left, 1, r.X + 5, r.Y + 5, 0))
+    End Sub
+
+    ''' <summary>Tab pressed in the grid.</summary>
+    Private Shared Sub Tab(ByVal griglia As DataGridView)
+        GetType(DataGridView).GetMethod("ProcessDialogKey", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(griglia, {Keys.Tab})
+    End Sub
+
+    ''' <summary>Text typed into the grid's current cell.</summary>
+    Private Shared Sub Scrivi(ByVal griglia As DataGridView, ByVal testo As String)
+        If Not griglia.IsCurrentCellInEditMode Then griglia.BeginEdit(True)
+        griglia.EditingControl.Text = testo
+        griglia.NotifyCurrentCellDirty(True)
+    End Sub
+
+    <Fact>
+    Public Sub cntScadenzaDocumenti_DueRigheAggiunteConClic_SalvateConLErogante()
+        Esegui(csGen, "INSERT INTO T_TipiDocumento (IDTipo, Tipo) VALUES (891, 'PATENTE 891')")
+        Dim testi As New List(Of String)
+        Dim ctl As New cntScadenzaDocumenti
+        Using f As Form = SuForm(ctl), t As Timer = Messaggi(testi)
+            ctl.ParametriConnessione = csLav
+            ctl.ParametriConnessioneGEN = csGen
+            ctl.CaricaDati(891)
+            Dim griglia As DataGridView = Figlio(Of DataGridView)(ctl, "DataGridView1")
+            ' two rows in one load, each from a click on the new row (*); the second has no expiry date yet
+            For Each nome In {"NERI ANNA", "BRUNO LUCA"}
+                Clic(griglia.Rows(griglia.NewRowIndex).Cells("CognomeNomeDataGridViewTextBoxColumn"))
+                Scrivi(griglia, nome)
+                Dim riga As DataGridViewRow = griglia.CurrentRow
+                Clic(riga.Cells("DocTipoDataGridViewTextBoxColumn"))
+                griglia.BeginEdit(True)
+                Dim combo As ComboBox = DirectCast(griglia.EditingControl, ComboBox)
+                combo.SelectedIndex = combo.FindStringExact("PATENTE 891")
+                Clic(riga.Cells("DocNumeroDataGridViewTextBoxColumn")) ' the first click ends the combo's edit
+                Clic(riga.Cells("DocNumeroDataGridViewTextBoxColumn"))
+                Scrivi(griglia, "P-" & nome)
+                Tab(griglia) : Tab(griglia)
+                If nome = "NERI ANNA" Then Scrivi(griglia, "30/09/2031")
+            Next
+            Dim conferma As ToolStripItem = Figlio(Of ToolStrip)(ctl, "ToolStrip1").Items("cmdConferma")
+            conferma.PerformClick()
+            Assert.Equal(0, CInt(Leggi(csLav, "SELECT COUNT(*) FROM G_AnaErogDocumenti WHERE CodErogante = 891")))
+            Assert.Single(testi)
+
+            Clic(griglia.Rows(1).Cells("DocScadenzaColumn"))
+            Scrivi(griglia, "31/10/2031")
+            conferma.PerformClick()
+
+            Assert.Single(testi)
+            Assert.Equal(2, CInt(Leggi(csLav, "SELECT COUNT(*) FROM G_AnaErogDocumenti WHERE CodErogante = 891 AND DocTipo = 891")))
+            Assert.Equal("30/09/2031", Leggi(csLav, "SELECT DocScadenza FROM G_AnaErogDocumenti WHERE CodErogante = 891 AND CognomeNome = 'NERI ANNA'"))
+            Assert.Equal("P-BRUNO LUCA 31/10/2031", Leggi(csLav, "SELECT DocNumero + ' ' + DocScadenza FROM G_AnaErogDocumenti WHERE CodErogante = 891 AND CognomeNome = 'BRUNO LUCA'"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub cntScadenzaDocumenti_DataDiScadenzaNonValida_AvvisaUnaVoltaEPoiSiCorregge()
+        Esegui(csLav, "INSERT INTO G_AnaErogDocumenti (CodErogante, CognomeNome, DocTipo, DocNumero, DocScadenza) VALUES (892, 'GRIGI PAOLO', 1, 'G1', '01/01/2030')")
+        Dim testi As New List(Of String)
+        Dim ctl As New cntScadenzaDocumenti
+        Using f As Form = SuForm(ctl), t As Timer = Messaggi(testi)
+            ctl.ParametriConnessione = csLav
+            ctl.ParametriConnessioneGEN = csGen
+            ctl.CaricaDati(892)
+            Dim griglia As DataGridView = Figlio(Of DataGridView)(ctl, "DataGridView1")
+            Clic(griglia.Rows(0).Cells("DocScadenzaColumn"))
+            Scrivi(griglia, "31/02/2026")
+            Clic(griglia.Rows(0).Cells("DocNumeroDataGridViewTextBoxColumn"))
+            ' as the box closes, Mono's form is reactivated and ends the grid's edit again
+            Utente(griglia, "OnLeave", EventArgs.Empty)
+            Assert.Single(testi)
+
+            Scrivi(griglia, "28/02/2026")
+            Clic(griglia.Rows(0).Cells("DocNumeroDataGridViewTextBoxColumn"))
+            Figlio(Of ToolStrip)(ctl, "ToolStrip1").Items("cmdConferma").PerformClick()
+
+            Assert.Single(testi)
+            Assert.Equal("28/02/2026", Leggi(csLav, "SELECT DocScadenza FROM G_AnaErogDocumenti WHERE CodErogante = 892"))
+        End Using
+    End Sub
+
     <Fact>
     Public Sub cntF24_ScriveIlFileCBIDeiFogliDelPeriodo()
         Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags, PiCf) VALUES (851, 'F24 SRL', '09876543210')")
