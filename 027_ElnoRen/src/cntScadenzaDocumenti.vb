@@ -238,8 +238,9 @@ Partial Public Class cntScadenzaDocumenti
             ' shown.
             Me.m_TipoStampa = Tipo
             Me.m_CodErogante = CodErogante
+            ' Mono's grid raises no DefaultValuesNeeded: new rows take the employer's code here, and are committed as
+            ' they are added (see UserAddedRow)
             Me.DataSet2.G_AnaErogDocumenti.CodEroganteColumn.DefaultValue = CodErogante
-            ' new rows are committed as they are added (see UserAddedRow)
             Me.DataSet2.EnforceConstraints = False
             ' Carica tabella di appoggio elenco tipi documento,
             Me.T_TipiDocumentoTableAdapter.Connection.ConnectionString = Me.m_ConnStringGEN
@@ -284,8 +285,8 @@ Partial Public Class cntScadenzaDocumenti
             Me.GAnaErogDocumentiBindingSource.EndEdit()
             ' a new row left empty is dropped, as the grid does on .NET; one without its required values (the expiry date,
             ' ...) is not saved
-            Me.DataGridView1.CurrentCell = Nothing
             For Each riga As DataRow In Me.DataSet2.G_AnaErogDocumenti.Select("CognomeNome IS NULL AND Cofi IS NULL AND DocTipo IS NULL AND DocNumero IS NULL AND DocRilascio IS NULL AND DocScadenza IS NULL")
+                Me.DataGridView1.CurrentCell = Nothing
                 riga.Delete()
             Next
             Me.DataSet2.EnforceConstraints = True
@@ -378,6 +379,12 @@ Partial Public Class cntScadenzaDocumenti
             Me.DataGridView1.AllowUserToAddRows = False
             Me.DataGridView1.AllowUserToAddRows = True
         End If
+    End Sub
+
+    Private Sub DataGridView1_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles DataGridView1.MouseDown
+        ' Mono's grid, entering its new row from above the last row, goes back to the last row first and then adds two
+        ' rows: the last row is made current before.
+        If Me.DataGridView1.HitTest(e.X, e.Y).RowIndex = Me.DataGridView1.NewRowIndex AndAlso Me.DataGridView1.EndEdit() Then Me.GAnaErogDocumentiBindingSource.MoveLast()
     End Sub
 
     Private Sub DataGridView1_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DataGridView1.UserAddedRow

@@ -254,6 +254,7 @@ Public Class ElnoRenTests
     <Fact>
     Public Sub cntScadenzaDocumenti_DueRigheAggiunteConClic_SalvateConLErogante()
         Esegui(csGen, "INSERT INTO T_TipiDocumento (IDTipo, Tipo) VALUES (891, 'PATENTE 891')")
+        Esegui(csLav, "INSERT INTO G_AnaErogDocumenti (CodErogante, CognomeNome, DocTipo, DocNumero, DocScadenza) VALUES (891, 'ALFA', 1, 'A', '01/01/2030'), (891, 'BETA', 1, 'B', '01/01/2030')")
         Dim testi As New List(Of String)
         Dim ctl As New cntScadenzaDocumenti
         Using f As Form = SuForm(ctl), t As Timer = Messaggi(testi)
@@ -261,7 +262,7 @@ Public Class ElnoRenTests
             ctl.ParametriConnessioneGEN = csGen
             ctl.CaricaDati(891)
             Dim griglia As DataGridView = Figlio(Of DataGridView)(ctl, "DataGridView1")
-            ' two rows in one load, each from a click on the new row (*); the second has no expiry date yet
+            ' two rows in one load, each from a click on the new row (*), the first from the first row; the second has no expiry date yet
             For Each nome In {"NERI ANNA", "BRUNO LUCA"}
                 Clic(griglia.Rows(griglia.NewRowIndex).Cells("CognomeNomeDataGridViewTextBoxColumn"))
                 Scrivi(griglia, nome)
@@ -276,12 +277,13 @@ Public Class ElnoRenTests
                 Tab(griglia) : Tab(griglia)
                 If nome = "NERI ANNA" Then Scrivi(griglia, "30/09/2031")
             Next
+            Assert.Equal(5, griglia.Rows.Count) ' and the new row (*)
             Dim conferma As ToolStripItem = Figlio(Of ToolStrip)(ctl, "ToolStrip1").Items("cmdConferma")
             conferma.PerformClick()
-            Assert.Equal(0, CInt(Leggi(csLav, "SELECT COUNT(*) FROM G_AnaErogDocumenti WHERE CodErogante = 891")))
+            Assert.Equal(2, CInt(Leggi(csLav, "SELECT COUNT(*) FROM G_AnaErogDocumenti WHERE CodErogante = 891")))
             Assert.Single(testi)
 
-            Clic(griglia.Rows(1).Cells("DocScadenzaColumn"))
+            Clic(griglia.Rows(3).Cells("DocScadenzaColumn"))
             Scrivi(griglia, "31/10/2031")
             conferma.PerformClick()
 
