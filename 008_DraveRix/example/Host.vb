@@ -23,7 +23,22 @@ Module Host
         Dim Abilitazioni As New clsAbilitazioni
         Abilitazioni.CaricaAbilitazioni("", "", "", Gen)
         If String.Equals(args(0), "frmAnagraficaEroganti", StringComparison.OrdinalIgnoreCase) Then
-            Call New frmAnagraficaEroganti().Init(CodErogante, Lav, Gen, Arch, IDUtente, Abilitazioni, NomeUtente, GetType(Host).Assembly.GetName().Version.ToString(), Dialog:=True, LivelloUtente:=Livello)
+            ' The main program's employer selector: Nuovo, Elimina and Duplica move it, and the form opens again on
+            ' the employer chosen there.
+            Dim SelErog As New ucSelErog With {.BindingContext = New BindingContext}, Scheda As frmAnagraficaEroganti = Nothing, Riapri As Boolean
+            SelErog.CaricaDati(Lav, Gen, IDUtente)
+            SelErog.EroganteSelezionato = CodErogante
+            AddHandler SelErog.SceltaEffettuata, Sub()
+                                                     Riapri = True
+                                                     Scheda?.Hide()
+                                                 End Sub
+            Do
+                Riapri = False
+                Scheda = New frmAnagraficaEroganti
+                Scheda.Init(CodErogante, Lav, Gen, Arch, IDUtente, Abilitazioni, NomeUtente, GetType(Host).Assembly.GetName().Version.ToString(), Dialog:=True, DescrErogante:=SelErog.Erogante?.DebrC, LivelloUtente:=Livello, SelErog:=SelErog)
+                Scheda.Dispose()
+                CodErogante = SelErog.EroganteSelezionato
+            Loop While Riapri
         Else
             Call New frmAnagraficaPercipienti().Init(CodErogante, Lav, Gen, Arch, IDUtente, Abilitazioni, NomeUtente, Dialog:=True, LivelloUtente:=Livello)
         End If

@@ -32,7 +32,9 @@ Public Class ucSelErog
 
     Public Sub CaricaDati(ConnString As String, ConnStringGen As String, IDUtente As Int32)
         Try
-            lErogSel.Clear()
+            ' A new list, not the old one cleared: Mono's combo rebinds at the position kept for the old list,
+            ' out of range once an employer is gone.
+            lErogSel = New List(Of GAnaErogSelettore)
             Using gt As APWGENContext = New APWGENContext(ConnStringGen)
                 Dim eros = gt.AUtentiErogantis.Where(Function(x) x.IdUtente = IDUtente)
                 Using ct As APWCORRENTEContext = New APWCORRENTEContext(ConnString)

@@ -93,11 +93,29 @@ CREATE TABLE Z_TabPersonaliEx (
     PRIMARY KEY (CodErogante, IDTab, Riga)
 )
 GO
+-- A new employer @Erog: empty (@EroP = 0) or a copy of employer @EroP's two records.
 CREATE PROCEDURE IN_Erogante @Erog int, @EroP int, @Versione nvarchar(50), @Utente nvarchar(50)
 AS
 BEGIN
     IF NOT EXISTS (SELECT 1 FROM G_AnaErog WHERE CodErogante = @Erog)
-        INSERT INTO G_AnaErog (CodErogante) VALUES (@Erog)
+    BEGIN
+        IF @EroP <> 0
+        BEGIN
+            SELECT * INTO #G_AnaErog FROM G_AnaErog WHERE CodErogante = @EroP
+            SELECT * INTO #G_AnaErog2 FROM G_AnaErog2 WHERE CodErogante = @EroP
+            UPDATE #G_AnaErog SET CodErogante = @Erog
+            UPDATE #G_AnaErog2 SET CodErogante = @Erog
+            INSERT INTO G_AnaErog SELECT * FROM #G_AnaErog
+            INSERT INTO G_AnaErog2 SELECT * FROM #G_AnaErog2
+            DROP TABLE #G_AnaErog
+            DROP TABLE #G_AnaErog2
+        END
+        ELSE
+        BEGIN
+            INSERT INTO G_AnaErog (CodErogante) VALUES (@Erog)
+            INSERT INTO G_AnaErog2 (CodErogante) VALUES (@Erog)
+        END
+    END
 END
 GO
 CREATE PROCEDURE IN_Percipiente @Erog int, @Perc int, @Utente nvarchar(50)

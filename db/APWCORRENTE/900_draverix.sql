@@ -79,3 +79,18 @@ BEGIN
         END
 END
 GO
+-- vw_ErogAusMese lists the employers for the employer selector (ucSelErog): code, short name, fiscal code and the
+-- month and year of the employer's month (Z_AusMeseTab.Dat1, dd/MM/yyyy), 'vuoto' when it has none.
+CREATE VIEW vw_ErogAusMese AS
+SELECT CAST(g.CodErogante AS int) AS CodErogante, g.Debr, SUBSTRING(a.Dat1, 4, 2) AS Mese,
+       ISNULL(SUBSTRING(a.Dat1, 7, 4), 'vuoto') AS Anno, ISNULL(g.PiCf, '') AS PiCf
+FROM G_AnaErog g LEFT JOIN Z_AusMeseTab a ON a.CodErogante = g.CodErogante
+GO
+-- DE_Erogante (008 clsAnagraficaErogante.EliminaErogante): DE_EroganteEF without its error message.
+CREATE PROCEDURE DE_Erogante @Erog int, @CancellaParcelle int, @NoRest int
+AS
+BEGIN
+    DECLARE @Errore nvarchar(255)
+    EXEC DE_EroganteEF @Erog, @CancellaParcelle, @NoRest, @Errore OUTPUT
+END
+GO
