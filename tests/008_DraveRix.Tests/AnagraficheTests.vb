@@ -26,6 +26,23 @@ Public Class AnagraficheTests
     ''' the form closed.
     ''' </summary>
     Private Function ConForm(ByVal f As Form, ByVal Apri As Action, ByVal Azione As Action) As Boolean
+        Dim Risposte = Risponditore()
+        Risposte.Start()
+        Try
+            Apri()
+            Application.DoEvents()
+            Azione()
+            Clicca(Pulsante(f, 2))
+            Application.DoEvents()
+            Return Not f.Visible
+        Finally
+            Risposte.Stop()
+            f.Dispose()
+        End Try
+    End Function
+
+    ''' <summary>A timer that answers message boxes with their first button and keeps their text in Messaggi.</summary>
+    Private Function Risponditore() As System.Windows.Forms.Timer
         Dim Risposte As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler Risposte.Tick, Sub()
                                       For Each m In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso x.Tag Is Nothing).ToList
@@ -41,18 +58,49 @@ Public Class AnagraficheTests
                                           End If
                                       Next
                                   End Sub
+        Return Risposte
+    End Function
+
+    ''' <summary>
+    ''' Runs the example host (its Main, as README starts it) on the employer form of Erog. The first form shown gets
+    ''' the toolbar's button Tasto, the code picker gets Codice ticked and Conferma, message boxes their first button,
+    ''' the next form Chiudi (an error thrown by the form closes it too); returns the forms' titles.
+    ''' </summary>
+    Private Function ConOspite(ByVal Erog As Integer, ByVal Tasto As Integer, Optional ByVal Codice As String = "") As List(Of String)
+        Dim Titoli As New List(Of String), Errori As New List(Of String)
+        Dim Passi As New System.Windows.Forms.Timer With {.Interval = 100}
+        AddHandler Passi.Tick, Sub()
+                                   For Each d In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso x.Tag Is Nothing).ToList
+                                       If TypeOf d Is frmNuovoErogPerc Then
+                                           d.Tag = "fatto"
+                                           Trova(Of DataGridView)(d, "DG1").Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = Codice).Cells(0).Value = True
+                                           d.BeginInvoke(Sub() Premi(Trova(Of Control)(d, "cmd_1")))
+                                       ElseIf TypeOf d Is frmAnagraficaEroganti Then
+                                           d.Tag = "fatto"
+                                           Titoli.Add(d.Text)
+                                           Dim N = If(Titoli.Count = 1, Tasto, 2)
+                                           d.BeginInvoke(Sub()
+                                                             Try
+                                                                 Premi(Pulsante(d, N))
+                                                             Catch ex As Exception
+                                                                 Errori.Add(ex.InnerException.ToString)
+                                                                 Premi(Pulsante(d, 2))
+                                                             End Try
+                                                         End Sub)
+                                       End If
+                                   Next
+                               End Sub
+        Dim Risposte = Risponditore()
+        Passi.Start()
         Risposte.Start()
         Try
-            Apri()
-            Application.DoEvents()
-            Azione()
-            Clicca(Pulsante(f, 2))
-            Application.DoEvents()
-            Return Not f.Visible
+            Reflection.Assembly.Load("DraveRixHost").EntryPoint.Invoke(Nothing, {New String() {"frmAnagraficaEroganti", "Data Source=" & SqlStandIn.Shared.Server & ";User ID=sa;Password=x", CStr(Erog), "1"}})
         Finally
+            Passi.Stop()
             Risposte.Stop()
-            f.Dispose()
         End Try
+        Assert.Empty(Errori)
+        Return Titoli
     End Function
 
     Private Shared Function Pulsante(ByVal f As Form, ByVal N As Integer) As Control
@@ -107,6 +155,42 @@ Public Class AnagraficheTests
 
         Assert.Equal("VERDINI", CStr(Leggi(csLav, "SELECT Cogd FROM Z_AnaDP WHERE CodErogante = 94 AND CodDipendente = 9")))
         Assert.True(Chiuso)
+    End Sub
+
+    <Fact>
+    Public Sub Eroganti_NuovoCreaLErogante_ELaSchedaSiRiapreSuDiEsso()
+        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Debr) VALUES (70, 'PRIMA')")
+        Esegui(csLav, "INSERT INTO G_AnaErog2 (CodErogante) VALUES (70)")
+
+        Dim Titoli = ConOspite(70, 3, "071")
+
+        Assert.Equal(1, CInt(Leggi(csLav, "SELECT COUNT(*) FROM G_AnaErog2 WHERE CodErogante = 71")))
+        Assert.Equal({"Dati generali - Erogante: 070 - PRIMA", "Dati generali - Erogante: 071 - "}, Titoli)
+    End Sub
+
+    <Fact>
+    Public Sub Eroganti_DuplicaCopiaLErogante_ELaSchedaSiRiapreSullaCopia()
+        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Debr, Rags) VALUES (72, 'SECONDA', 'SECONDA SRL')")
+        Esegui(csLav, "INSERT INTO G_AnaErog2 (CodErogante, SDI) VALUES (72, 'XYZ1234')")
+
+        Dim Titoli = ConOspite(72, 5, "073")
+
+        Assert.Equal("SECONDA SRL", CStr(Leggi(csLav, "SELECT Rags FROM G_AnaErog WHERE CodErogante = 73")))
+        Assert.Equal("XYZ1234", CStr(Leggi(csLav, "SELECT SDI FROM G_AnaErog2 WHERE CodErogante = 73")))
+        Assert.Equal("Dati generali - Erogante: 073 - SECONDA", Titoli.Last)
+    End Sub
+
+    <Fact>
+    Public Sub Eroganti_EliminaCancellaLErogante_ELaSchedaSiRiapreSullErogante1()
+        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Debr) VALUES (1, 'BASE')")
+        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Debr) VALUES (74, 'TERZA')")
+        Esegui(csLav, "INSERT INTO G_AnaErog2 (CodErogante) VALUES (74)")
+
+        Dim Titoli = ConOspite(74, 4)
+
+        Assert.Equal(0, CInt(Leggi(csLav, "SELECT COUNT(*) FROM G_AnaErog WHERE CodErogante = 74")))
+        Assert.Equal("Dati generali - Erogante: 001 - BASE", Titoli.Last)
+        Assert.Equal(2, Titoli.Count)
     End Sub
 
 End Class
