@@ -12,6 +12,11 @@ Public Class ElnoRenTests
     Private ReadOnly csGen As String = SqlStandIn.Shared.ConnectionString("APWGEN")
     Private ReadOnly csLav As String = SqlStandIn.Shared.ConnectionString("APWCORRENTE")
 
+    ' The users type Italian dates (dd/MM/yyyy), whatever the machine's locale.
+    Public Sub New()
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
+    End Sub
+
     Private Shared Sub Esegui(ByVal cs As String, ByVal sql As String)
         Using cn As New SqlConnection(cs)
             cn.Open()
