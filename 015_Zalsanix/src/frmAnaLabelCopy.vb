@@ -185,8 +185,10 @@ Public Class frmAnaLabelCopy
             VarGlob.fMain.CSelettore.CaricaDatiDefault()
             Me.bnLCopy.Visible = False
             Me.Panel1.Visible = True
-            ' Mono's AddNew leaves Position on the shown row: moved to the new one.
+            ' Mono's AddNew leaves Position on the shown row: moved to the new one. Mono reloads the grids (the
+            ' navigator's position box) before the boxes show the new row: reloaded once they do.
             Me.bsLabelCopy1.Position = Me.bsLabelCopy1.IndexOf(Me.bsLabelCopy1.AddNew())
+            CaricaDatiGriglie()
             ' nuovaScheda must be set before ApplicaFiltro, which skips the reload while it is
             ' True; a refill with ClearBeforeFill would drop the row just added.
             nuovaScheda = True

@@ -602,12 +602,13 @@ Public Class ZalsanixTests
                      Select r(0) & " " & r(1) & " " & CDate(r(2)).ToString("yyyy-MM-dd") & " " & CBool(r(3)))
     End Sub
 
-    ' The album card from the ribbon: Aggiungi Scheda while a vinyl album is shown gives an empty card; the new album
-    ' is saved as typed (no media type chosen) and the shown one is kept.
+    ' The album card from the ribbon: Aggiungi Scheda while a vinyl album is shown gives an empty card, its tracks grid
+    ' empty (not the shown album's); the new album is saved as typed (no media type chosen) and the shown one is kept.
     <Fact>
     Public Sub SchedaAlbum_AggiungiSchedaMentreUnAltraEMostrata()
         Esegui(Cs, "DELETE FROM Tipi_Supporto", "INSERT INTO Tipi_Supporto (Codice, Descrizione) VALUES ('VIN', 'Vinile')",
-               "INSERT INTO LabelCopy (CodLabelCopy, Titolo, Data, TipoSupporto) VALUES ('LC009', 'ALBUM PROVA', '2024-05-02', 'VIN')")
+               "INSERT INTO LabelCopy (CodLabelCopy, Titolo, Data, TipoSupporto) VALUES ('LC009', 'ALBUM PROVA', '2024-05-02', 'VIN')",
+               "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400010', '2024-05-02', 'BRANO')", "INSERT INTO LabelCopyBrani (CodLabelCopy, ISRC) VALUES ('LC009', 'ITABC2400010')")
 
         Using f = Principale()
             Dim aperti = Chiudendo(
@@ -617,6 +618,7 @@ Public Class ZalsanixTests
                     Application.DoEvents()
                     Clic(f, "rb_ALC_AggiungiScheda")
                     Dim scheda As Form = f.ActiveMdiChild
+                    Assert.Equal(1, Campo(Of C1.Win.C1FlexGrid.C1FlexGrid)(scheda, "GridBrani").Rows.Count) ' its header only
                     Campo(Of TextBox)(scheda, "txtCodLCopy").Text = "LC010"
                     Campo(Of TextBox)(scheda, "txtTitolo").Text = "SECONDO ALBUM"
                     Campo(Of C1.Win.C1Input.C1DateEdit)(scheda, "C1DateEdit1").Value = New Date(2024, 6, 3)
