@@ -154,6 +154,29 @@ Public Class F24CreditiTests
         Assert.Equal(2, CInt(Leggi(csLav, "SELECT COUNT(*) FROM Z_TabDuplicheDett WHERE CodErogante = 91 AND Tabella IN (1, 2)")))
     End Sub
 
+    ' The table is chosen by its name in the Tabella column's list: Conferma stores its code.
+    <Fact>
+    Public Sub Funz27_TabellaSceltaPerNome_SalvaIlCodice()
+        Esegui(csGen, "INSERT INTO T_VociComboBox (Oggetto, Valore, Descrizione) VALUES ('cmbTabellaDuplicazione', '1', 'AUSILIARIA MESE'), ('cmbTabellaDuplicazione', '2', 'IRE')")
+        Esegui(csLav, "INSERT INTO Z_TabDupliche (CodErogante, ID, Versione, Descrizione) VALUES (93, 1, 'V1', 'MENSILE')")
+        Esegui(csLav, "INSERT INTO Z_TabDuplicheDett (CodErogante, ID, Nuri, Tabella, D1, A1, No, Protette) VALUES (93, 1, 1, 1, '1', '10', 0, 0)")
+
+        Using f As New frmDuplicheAutoEdita
+            AddHandler f.Shown, Sub()
+                                    Trova(Of ucComboBox)(f, "cmbVersioneSchema").Valore = "1"
+                                    Dim g = Griglia(f, "GridDuplicheDett")
+                                    g.StartEditing(1, 7)
+                                    g.Editor.Text = "IRE"
+                                    g.FinishEditing()
+                                    Pulsantiera(f, "cmd_1")
+                                    Pulsantiera(f, "cmd_2")
+                                End Sub
+            f.Init(93, csLav, csGen, True)
+        End Using
+
+        Assert.Equal(2, CInt(Leggi(csLav, "SELECT Tabella FROM Z_TabDuplicheDett WHERE CodErogante = 93 AND ID = 1 AND Nuri = 1")))
+    End Sub
+
     ' Permanent contract: DP 8020 = days × the employee's hours a day (DP 374).
     <Fact>
     Public Sub Funz24_OreDelMeseDalleOreGiornaliereDelDipendente()

@@ -322,6 +322,26 @@ namespace C1.Win.FlexGrid
         IEnumerator IEnumerable.GetEnumerator() => GetEnumerator();
     }
 
+    /// <summary>A cell of a column with a DataMap or a ComboList ("|"-separated items) edits with a drop-down list of the
+    /// map's texts / the items; a text chosen in a DataMap column is stored as its key.</summary>
+    class ListCell : DataGridViewTextBoxCell
+    {
+        Column Col { get { var g = DataGridView?.Parent as C1FlexGrid; return g?.Cols[g.GridCol(ColumnIndex)]; } }
+        // a ComboList may come in BeforeEdit, after the grid asked for this type: where there is no list, Mono's text cell puts its text box back
+        public override Type EditType => Col?.DataMap != null || Col?.ComboList != null ? typeof(DataGridViewComboBoxEditingControl) : base.EditType;
+        public override void InitializeEditingControl(int rowIndex, object value, DataGridViewCellStyle style)
+        {
+            var c = Col; var items = c.DataMap?.Values.Cast<object>().Select(Convert.ToString).ToArray() ?? (string.IsNullOrEmpty(c.ComboList) ? null : c.ComboList.Split('|'));
+            if (items == null || !(DataGridView.EditingControl is ComboBox cb)) { base.InitializeEditingControl(rowIndex, value, style); return; }
+            cb.DropDownStyle = ComboBoxStyle.DropDownList; cb.Items.Clear(); cb.Items.AddRange(items); cb.SelectedItem = Convert.ToString(value);
+        }
+        public override object ParseFormattedValue(object text, DataGridViewCellStyle style, TypeConverter textConverter, TypeConverter valueConverter)
+        {
+            var map = Col?.DataMap; var key = map?.Keys.Cast<object>().FirstOrDefault(k => Equals(Convert.ToString(map[k]), text));
+            return key ?? base.ParseFormattedValue(text, style, textConverter, valueConverter);
+        }
+    }
+
     /// <summary>The grid: a UserControl hosting a DataGridView.</summary>
     [ToolboxItem(true)]
     public class C1FlexGrid : UserControl, ISupportInitialize
@@ -381,7 +401,7 @@ namespace C1.Win.FlexGrid
             view.ColumnHeaderMouseClick += (s, e) => SortByHeader(e.ColumnIndex);
             view.Click += (s, e) => OnClick(e);
             view.DoubleClick += (s, e) => OnDoubleClick(e);
-            view.KeyDown += (s, e) => OnKeyDown(e);
+            view.KeyDown += (s, e) => { if (e.KeyData == (Keys.Alt | Keys.Down) && view.EditingControl is ComboBox cb) cb.DroppedDown = true; OnKeyDown(e); }; // Mono hands the editor no Alt+Down
             view.KeyUp += (s, e) => OnKeyUp(e);
             view.KeyPress += (s, e) => OnKeyPress(e);
             view.MouseDown += (s, e) => { if (!view.Focused && !view.IsCurrentCellInEditMode) view.Focus(); OnMouseDown(e); }; // a click focuses the grid, as on Windows (under Mono a cancelled edit leaves it unfocused)
@@ -518,7 +538,7 @@ namespace C1.Win.FlexGrid
 
         DataGridViewColumn NewViewColumn()
         {
-            var dc = new DataGridViewTextBoxColumn { SortMode = DataGridViewColumnSortMode.Programmatic, Width = cols.DefaultSize, HeaderText = "" };
+            var dc = new DataGridViewTextBoxColumn { CellTemplate = new ListCell(), SortMode = DataGridViewColumnSortMode.Programmatic, Width = cols.DefaultSize, HeaderText = "" };
             return dc;
         }
 
