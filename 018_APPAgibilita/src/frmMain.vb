@@ -276,12 +276,12 @@ Public Class frmMain
                                              "FILE NON VALIDATI!" & vbCrLf & vbCrLf & _
                                              "Si desidera aprire il rapporto di esportazione?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question) Then
                     If System.IO.File.Exists(RisultatoValidazione) Then
-                        If Environment.OSVersion.Platform = PlatformID.Unix Then System.Diagnostics.Process.Start("xdg-open", """" & RisultatoValidazione.Replace("\", "/") & """") Else System.Diagnostics.Process.Start(RisultatoValidazione)
+                        ApriPercorso(RisultatoValidazione)
                     End If
                 End If
                 If MsgBoxResult.Yes = MsgBox("Si desidera aprire la cartella contenente i FILE NON VALIDATI?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question) Then
                     If System.IO.Directory.Exists(CartellaFile) Then
-                        If Environment.OSVersion.Platform = PlatformID.Unix Then System.Diagnostics.Process.Start("xdg-open", """" & CartellaFile & """") Else System.Diagnostics.Process.Start(CartellaFile)
+                        ApriPercorso(CartellaFile)
                     End If
                 End If
             Else
@@ -289,7 +289,7 @@ Public Class frmMain
                             "I file sono stati generati nella cartella " & CartellaFile & vbCrLf & _
                             "Si desidera aprire la cartella?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) Then
                     If System.IO.Directory.Exists(CartellaFile) Then
-                        If Environment.OSVersion.Platform = PlatformID.Unix Then System.Diagnostics.Process.Start("xdg-open", """" & CartellaFile & """") Else System.Diagnostics.Process.Start(CartellaFile)
+                        ApriPercorso(CartellaFile)
                     End If
                 End If
             End If

@@ -253,7 +253,7 @@ Public Class frmMainXML
                 ' message was shown.
                 If IO.Directory.Exists(Me.txtPercorso.Text) Then
                     ' Starting a folder path opens it in the Windows shell; elsewhere xdg-open opens it.
-                    If Environment.OSVersion.Platform = PlatformID.Unix Then System.Diagnostics.Process.Start("xdg-open", """" & Me.txtPercorso.Text & """") Else System.Diagnostics.Process.Start(Me.txtPercorso.Text)
+                    ApriPercorso(Me.txtPercorso.Text)
                 End If
             End If
         End If
@@ -329,7 +329,7 @@ Public Class frmMainXML
         Else
             If vbYes = MsgBox("Esportazione eseguita." & vbCrLf & "I file sono stati generati nella cartella " & Me.txtPercorso.Text & vbCrLf & "Si desidera aprire la cartella?", vbQuestion + vbYesNo) Then
                 If IO.Directory.Exists(Me.txtPercorso.Text) Then
-                    If Environment.OSVersion.Platform = PlatformID.Unix Then System.Diagnostics.Process.Start("xdg-open", """" & Me.txtPercorso.Text & """") Else System.Diagnostics.Process.Start(Me.txtPercorso.Text)
+                    ApriPercorso(Me.txtPercorso.Text)
                 End If
             End If
         End If
@@ -411,7 +411,7 @@ Public Class frmMainXML
         Else
             If vbYes = MsgBox("Esportazione eseguita." & vbCrLf & "I file sono stati generati nella cartella " & Me.txtPercorso.Text & vbCrLf & "Si desidera aprire la cartella?", vbQuestion + vbYesNo) Then
                 If IO.Directory.Exists(Me.txtPercorso.Text) Then
-                    If Environment.OSVersion.Platform = PlatformID.Unix Then System.Diagnostics.Process.Start("xdg-open", """" & Me.txtPercorso.Text & """") Else System.Diagnostics.Process.Start(Me.txtPercorso.Text)
+                    ApriPercorso(Me.txtPercorso.Text)
                 End If
             End If
         End If

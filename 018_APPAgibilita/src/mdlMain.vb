@@ -180,4 +180,10 @@ Module mdlMain
         Return "00/" & Format(Mese, "00") & "/" & Anno
     End Function
 
+    ''' <summary>Opens a file or folder: in the Windows shell, elsewhere with xdg-open (Mono's Process.Start can't), the
+    ''' code's \ as /.</summary>
+    Sub ApriPercorso(ByVal Percorso As String)
+        If Environment.OSVersion.Platform = PlatformID.Unix Then System.Diagnostics.Process.Start("xdg-open", """" & Percorso.Replace("\", "/") & """") Else System.Diagnostics.Process.Start(Percorso)
+    End Sub
+
 End Module
