@@ -328,7 +328,7 @@ namespace C1.Win.FlexGrid
     {
         Column Col { get { var g = DataGridView?.Parent as C1FlexGrid; return g?.Cols[g.GridCol(ColumnIndex)]; } }
         // a ComboList may come in BeforeEdit, after the grid asked for this type: where there is no list, Mono's text cell puts its text box back
-        public override Type EditType => Col?.DataMap != null || Col?.ComboList != null ? typeof(DataGridViewComboBoxEditingControl) : base.EditType;
+        public override Type EditType => Col is Column c && (c.DataMap != null || c.ComboList != null) ? typeof(DataGridViewComboBoxEditingControl) : base.EditType;
         public override void InitializeEditingControl(int rowIndex, object value, DataGridViewCellStyle style)
         {
             var c = Col; var items = c.DataMap?.Values.Cast<object>().Select(Convert.ToString).ToArray() ?? (string.IsNullOrEmpty(c.ComboList) ? null : c.ComboList.Split('|'));
