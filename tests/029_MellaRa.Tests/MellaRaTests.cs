@@ -251,15 +251,23 @@ public class MellaRaTests
         internal static uint Keycode(int keysym) => XKeysymToKeycode(display, (IntPtr)keysym);
 
         // An event of the pointer (detail: the button) or of the keyboard (detail: the keycode) sent to the control's window.
+        // A press goes with a motion to its point, nothing handled between: the real pointer's crossing events (another
+        // test's window shown over it) would otherwise leave the element under it unhot, and the press would miss it.
         internal static void Send(Control c, int type, Point at, uint detail)
+        {
+            if (type == ButtonPress) Post(c, MotionNotify, at, 0);
+            Post(c, type, at, detail);
+            XSync(display, false);
+            for (int i = 0; i < 5; i++) { Application.DoEvents(); System.Threading.Thread.Sleep(10); }
+        }
+
+        static void Post(Control c, int type, Point at, uint detail)
         {
             var screen = c.PointToScreen(at);
             var e = new XInputEvent { type = type, send_event = 1, display = display, window = c.Handle, root = XDefaultRootWindow(display),
                 x = at.X, y = at.Y, x_root = screen.X, y_root = screen.Y, state = held ? 1u << 8 : 0, detail = type == MotionNotify ? 0 : detail, same_screen = 1 };
             held = type == ButtonPress || held && type != ButtonRelease;
             XSendEvent(display, c.Handle, false, (IntPtr)(1 << (type == MotionNotify ? 6 : type - 2)), ref e);
-            XSync(display, false);
-            for (int i = 0; i < 5; i++) { Application.DoEvents(); System.Threading.Thread.Sleep(10); }
         }
     }
 
