@@ -621,9 +621,9 @@ Public Class cnt_Selezione
 
     Private Sub txtPerc_SelectedValueChanged(sender As Object, e As EventArgs) Handles txtPerc.SelectedValueChanged
 
-        ' Resetting SelectedIndex below raises this event again with empty text. This guard keeps
-        ' that second call from searching again.
-        If txtPerc.Text <> "" Then
+        ' Only a choice the user makes in the search box selects a payee: the box shares List2's binding,
+        ' so a click in List2 moves the box as well (and, under Mono, the reset below to the first payee).
+        If txtPerc.Text <> "" And txtPerc.Focused Then
             ' The match is exact against the upper-cased search text. SetSelected adds the match
             ' to the current selection without clearing other items.
             Dim iii As Integer = List2.FindStringExact(UCase(txtPerc.Text))

@@ -3,6 +3,7 @@ Imports System.Diagnostics
 Imports System.IO
 Imports System.Reflection
 Imports System.Runtime.CompilerServices
+Imports System.Runtime.InteropServices
 Imports TestSupport
 Imports Xunit
 
@@ -103,6 +104,47 @@ Friend Module Programma
     ''' <summary>Presses a toolbar button as the mouse does: the toolbar answers MouseUp.</summary>
     Sub Premi(ByVal tasto As Control)
         GetType(Control).GetMethod("OnMouseUp", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tasto, {New MouseEventArgs(MouseButtons.Left, 1, 5, 5, 0)})
+    End Sub
+
+    ''' <summary>
+    ''' A left click on a row of a list as the X server hands it to the window (the pointer there, motion, press,
+    ''' release), with the Ctrl key held down around it when asked.
+    ''' </summary>
+    Sub Clicca(ByVal lista As ListBox, ByVal riga As Integer, Optional ByVal ctrl As Boolean = False)
+        Dim r As Rectangle = lista.GetItemRectangle(riga), p As New Point(r.X + 10, r.Y + r.Height \ 2)
+        Cursor.Position = lista.PointToScreen(p)
+        Dim stato As UInteger = If(ctrl, 4UI, 0UI), tastoCtrl As UInteger = XKeysymToKeycode(Schermo, New IntPtr(&HFFE3))
+        If ctrl Then InviaX(lista, 2, p, tastoCtrl, 0)
+        InviaX(lista, 6, p, 0, stato)
+        InviaX(lista, 4, p, 1, stato)
+        InviaX(lista, 5, p, 1, stato Or 256UI)
+        If ctrl Then InviaX(lista, 3, p, tastoCtrl, 4)
+    End Sub
+
+    <StructLayout(LayoutKind.Sequential, Size:=192)>
+    Private Structure XEvento
+        Public type As Integer, serial As IntPtr, send_event As Integer, display As IntPtr, window As IntPtr, root As IntPtr, subwindow As IntPtr, time As IntPtr
+        Public x As Integer, y As Integer, x_root As Integer, y_root As Integer, state As UInteger, detail As UInteger, same_screen As Integer
+    End Structure
+    Private Declare Function XOpenDisplay Lib "libX11.so.6" (ByVal nome As IntPtr) As IntPtr
+    Private Declare Function XDefaultRootWindow Lib "libX11.so.6" (ByVal d As IntPtr) As IntPtr
+    Private Declare Function XKeysymToKeycode Lib "libX11.so.6" (ByVal d As IntPtr, ByVal keysym As IntPtr) As Byte
+    Private Declare Function XSendEvent Lib "libX11.so.6" (ByVal d As IntPtr, ByVal w As IntPtr, ByVal propaga As Boolean, ByVal maschera As IntPtr, ByRef e As XEvento) As Integer
+    Private Declare Function XSync Lib "libX11.so.6" (ByVal d As IntPtr, ByVal scarta As Boolean) As Integer
+    Private ReadOnly Schermo As IntPtr = XOpenDisplay(IntPtr.Zero)
+
+    ' An event (2 KeyPress, 3 KeyRelease, 4 ButtonPress, 5 ButtonRelease, 6 MotionNotify; detail: the keycode or
+    ' the button) sent to the control's window, then handled.
+    Private Sub InviaX(ByVal c As Control, ByVal tipo As Integer, ByVal p As Point, ByVal dettaglio As UInteger, ByVal stato As UInteger)
+        Dim s As Point = c.PointToScreen(p)
+        Dim e As New XEvento With {.type = tipo, .send_event = 1, .display = Schermo, .window = c.Handle, .root = XDefaultRootWindow(Schermo),
+            .x = p.X, .y = p.Y, .x_root = s.X, .y_root = s.Y, .state = stato, .detail = dettaglio, .same_screen = 1}
+        XSendEvent(Schermo, c.Handle, False, New IntPtr(If(tipo = 6, 64, 1 << (tipo - 2))), e)
+        XSync(Schermo, False)
+        For i As Integer = 1 To 5
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
     End Sub
 
 End Module

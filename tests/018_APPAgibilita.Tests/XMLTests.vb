@@ -66,6 +66,58 @@ Public Class XMLTests
         Assert.Contains("XDG-OPEN: " & cartella, uscita)
     End Sub
 
+    <Fact>
+    Public Sub Tipologia2_EsportaSoloIDipendentiCliccati()
+        Esegui(CsLav, "INSERT INTO G_AnaErog (CodErogante, Debr, Rags) VALUES (186, 'DITTA SCELTA', 'DITTA SCELTA SRL')",
+               "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi) VALUES (186, 1, 1, 'BARBIERI', 'ANNA', 'BRBNNA80A41H501X')",
+               "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi) VALUES (186, 2, 1, 'CANOVA', 'BRUNO', 'CNVBRN81B02H501Y')",
+               "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi) VALUES (186, 3, 1, 'DONA', 'CARLA', 'DNOCRL82C43H501Z')")
+        CreaUtente(1806)
+        Dim cartella As String = NuovaCartella()
+
+        Lancia("2,ALAPAGPLUS,186,0,1806," & cartella & ",1.0", "XMLTests.CliccaCanovaEDona")
+
+        Dim doc As New XmlDocument()
+        doc.Load(Directory.GetFiles(cartella, "TICKETLICENZIAMENTO_186_*.xml").Single())
+        Assert.Equal({"CNVBRN81B02H501Y", "DNOCRL82C43H501Z"}, From n As XmlNode In doc.SelectNodes("//Lavoratore/CodiceFiscale") Select n.InnerText)
+    End Sub
+
+    <Fact>
+    Public Sub Tipologia4_EsportaSoloIlDipendenteCliccato()
+        Esegui(CsLav, "INSERT INTO G_AnaErog (CodErogante, Debr, Rags, Main) VALUES (187, 'DITTA TOSI', 'DITTA TOSI SRL', '9876543210XY')",
+               "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi) VALUES (187, 1, 1, 'RIZZO', 'DARIO', 'RZZDRA70A01H501A')",
+               "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi) VALUES (187, 2, 1, 'TOSI', 'ELENA', 'TSOLNE75B42H501B')",
+               "INSERT INTO Z_TestiDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (187, 1, 266, '1970-01-01')",
+               "INSERT INTO Z_TestiDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (187, 2, 266, '1975-02-02')")
+        CreaUtente(1807)
+        Dim cartella As String = NuovaCartella()
+
+        Lancia("4,ALAPAGPLUS,187,0,1807," & cartella & ",1.0", "XMLTests.CliccaTosi")
+
+        Dim doc As New XmlDocument()
+        doc.Load(Directory.GetFiles(cartella, "TPLSalute_187_*.xml").Single())
+        Assert.Equal({"TSOLNE75B42H501B"}, From n As XmlNode In doc.SelectNodes("//Dipendente/CodiceFiscale") Select n.InnerText)
+    End Sub
+
+    ' With the mouse: the employer, then payees other than the list's first (the next with Ctrl held), Esporta.
+    Public Shared Sub CliccaCanovaEDona(ByVal f As Form)
+        Clicca(f, "186", "CANOVA", "DONA")
+    End Sub
+
+    Public Shared Sub CliccaTosi(ByVal f As Form)
+        Clicca(f, "187", "TOSI")
+    End Sub
+
+    Private Shared Sub Clicca(ByVal f As Form, ByVal erogante As String, ByVal ParamArray dipendenti() As String)
+        Dim eroganti As ListBox = f.Trova(Of ListBox)("List1"), percipienti As ListBox = f.Trova(Of ListBox)("List2")
+        Programma.Clicca(eroganti, Indice(eroganti, erogante))
+        For i As Integer = 0 To dipendenti.Length - 1
+            Programma.Clicca(percipienti, Indice(percipienti, dipendenti(i)), i > 0)
+        Next
+        f.Trova(Of TextBox)("txtPercorso").Text = CStr(Globale("PercorsoEsportazione"))
+        Premi(f.Trova(Of Control)("cmd_1"))
+    End Sub
+
     ' The user picks the employer and one of its employees, the folder, and presses Esporta (ticket is preset).
     Public Shared Sub EsportaTicket(ByVal f As Form)
         Esporta(f, "182", "VERDI")
