@@ -563,7 +563,8 @@ Partial Public Class frmMain
                 calledForm.Show()
             End If
 
-            ' Mono raises no MdiChildActivate when a child closes: the ribbon then follows the window that remains.
+            ' Mono raises no MdiChildActivate when a child is brought forward or closes: the ribbon follows the window in front.
+            frmMain_MdiChildActivate(Me, EventArgs.Empty)
             AddHandler calledForm.FormClosed, AddressOf frmMain_MdiChildActivate
             calledForm = Nothing
 

@@ -158,7 +158,8 @@ Partial Public Class SistemaElaborazione
         End If
         ' This runs after Show so that a child opened just now already counts in MdiChildren.
         SelettoreErogMain()
-        ' Mono raises no MdiChildActivate when a child closes: the ribbon then follows the window that remains.
+        ' Mono raises no MdiChildActivate when a child is brought forward or closes: the ribbon follows the window in front.
+        SistemaElaborazione_MdiChildActivate(Me, EventArgs.Empty)
         AddHandler calledForm.FormClosed, AddressOf SistemaElaborazione_MdiChildActivate
         calledForm = Nothing
     End Sub

@@ -164,6 +164,24 @@ Public Class ZalsanixTests
         End Using
     End Sub
 
+    ' Area di lavoro -> Artisti with the tracks' card over the artists' one: the artists' card comes in front with its
+    ' tab, whose Aggiungi Scheda acts on it.
+    <Fact>
+    Public Sub SchedaArtista_RichiamataSopraUnAltra_IlNastroMostraLaSuaScheda()
+        Using f = Principale()
+            Dim aperti = Chiudendo(Sub()
+                                       Clic(f, "rb_AdL_AnaCantanti")
+                                       Clic(f, "rb_AdL_AnaBrani")
+                                       Clic(f, "rb_AdL_AnaCantanti")
+                                       Clic(f, "rb_AC_AggiungiScheda")
+                                   End Sub)
+            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
+            Assert.Equal("Anagrafica Artisti", CType(f.GetType().GetProperty("MellaRa1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), C1.Win.MellaRa.MellaRa).SelectedTab.Text)
+            Assert.IsType(Of Zalsanix.frmAnaCantanti)(f.ActiveMdiChild)
+            Assert.False(Selettore(f).Enabled)
+        End Using
+    End Sub
+
     ' The card's song picker lists the label copies' songs not yet linked to the artist (its SELECT nests its RIGHT JOINs).
     <Fact>
     Public Sub SchedaArtista_AggiungiBrano_ElencaIBraniNonCollegati()

@@ -381,4 +381,28 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
         End Using
     End Sub
 
+    <Fact>
+    Public Sub Ribbon_GestioneFormuleRichiamataSottoConfronta_MostraLeSueSchede()
+        CreaErogante(296)
+        Dim messaggi = ChiudiMessaggi()
+        Dim continua As Threading.ThreadExceptionEventHandler = Sub(o, e) Return
+        Using s As New SistemaElaborazione
+            Dim membro = Function(nome As String) GetType(SistemaElaborazione).GetProperty(nome, Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(s)
+            AddHandler Application.ThreadException, continua
+            s.Show()
+            RemoveHandler Application.ThreadException, continua
+            membro("rbnGestioneFormule").PerformClick()
+            s.SelettoreCovDev1.Covo = 1
+            s.SelettoreCovDev1.Aggiorna()
+            ' Confronta over the editor, then Gestione Formule again: the editor comes in front with its tabs.
+            membro("rbnGFconfronta").PerformClick()
+            membro("rbnGestioneFormule").PerformClick()
+            Assert.True(membro("rbnGruppoGF").Visible)
+            Assert.False(membro("rbnGruppoConfronta").Visible)
+            ' Its Chiudi closes the editor, Confronta is left.
+            membro("rbnGFchiudi").PerformClick()
+            Assert.IsType(Of ConfrontoVoci)(s.MdiChildren.Single())
+        End Using
+    End Sub
+
 End Class
