@@ -365,6 +365,12 @@ Partial Public Class cntScadenzaDocumenti
         If TypeOf e.Control Is ComboBox AndAlso TypeOf Me.DataGridView1.CurrentCell.Value Is Integer Then CType(e.Control, ComboBox).SelectedValue = Me.DataGridView1.CurrentCell.Value
     End Sub
 
+    Private Sub DataGridView1_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridView1.CellValueChanged
+        ' Mono's grid raises no CellParsing and stores an emptied cell as "": it takes the column's null, as on .NET (a
+        ' required one is then refused by SalvaDati).
+        If "".Equals(Me.DataGridView1(e.ColumnIndex, e.RowIndex).Value) Then Me.DataGridView1(e.ColumnIndex, e.RowIndex).Value = DBNull.Value
+    End Sub
+
     Private Sub DataGridView1_DefaultValuesNeeded(ByVal sender As Object, _
             ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DataGridView1.DefaultValuesNeeded
         ' New rows get the hidden CodErogante from the last CaricaDati call. Before any load it is
@@ -385,6 +391,16 @@ Partial Public Class cntScadenzaDocumenti
         ' Mono's grid, entering its new row from above the last row, goes back to the last row first and then adds two
         ' rows: the last row is made current before.
         If Me.DataGridView1.HitTest(e.X, e.Y).RowIndex = Me.DataGridView1.NewRowIndex AndAlso Me.DataGridView1.EndEdit() Then Me.GAnaErogDocumentiBindingSource.MoveLast()
+    End Sub
+
+    Private Sub DataGridView1_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyDown
+        ' Mono's grid, deleting its last row, moves onto its new row and starts a row there (unseen, see UserAddedRow):
+        ' it has no new row while Delete is down.
+        Me.DataGridView1.AllowUserToAddRows = (e.KeyCode <> Keys.Delete)
+    End Sub
+
+    Private Sub DataGridView1_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles DataGridView1.KeyUp
+        Me.DataGridView1.AllowUserToAddRows = True
     End Sub
 
     Private Sub DataGridView1_UserAddedRow(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewRowEventArgs) Handles DataGridView1.UserAddedRow

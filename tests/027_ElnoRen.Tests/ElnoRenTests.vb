@@ -326,6 +326,53 @@ Public Class ElnoRenTests
     End Sub
 
     <Fact>
+    Public Sub cntScadenzaDocumenti_RigaAggiuntaEUnaCaricataCancellate_ConfermaLeToglie()
+        Esegui(csLav, "INSERT INTO G_AnaErogDocumenti (CodErogante, CognomeNome, DocTipo, DocNumero, DocScadenza) VALUES (893, 'ALFA', 1, 'A', '01/01/2030'), (893, 'BETA', 1, 'B', '01/01/2030')")
+        Dim testi As New List(Of String)
+        Dim ctl As New cntScadenzaDocumenti
+        Using f As Form = SuForm(ctl), t As Timer = Messaggi(testi)
+            ctl.ParametriConnessione = csLav
+            ctl.ParametriConnessioneGEN = csGen
+            ctl.CaricaDati(893)
+            Dim griglia As DataGridView = Figlio(Of DataGridView)(ctl, "DataGridView1")
+            Clic(griglia.Rows(griglia.NewRowIndex).Cells("CognomeNomeDataGridViewTextBoxColumn"))
+            Scrivi(griglia, "NERI ANNA")
+            ' the row added, then the last loaded one, each chosen by its header and deleted with the Delete key
+            For Each r In {2, 1}
+                Clic(griglia.Rows(r).HeaderCell)
+                Utente(griglia, "OnKeyDown", New KeyEventArgs(Keys.Delete))
+                Utente(griglia, "OnKeyUp", New KeyEventArgs(Keys.Delete))
+            Next
+            Figlio(Of ToolStrip)(ctl, "ToolStrip1").Items("cmdConferma").PerformClick()
+
+            Assert.Empty(testi)
+            Assert.Equal("ALFA", Leggi(csLav, "SELECT MAX(CognomeNome) FROM G_AnaErogDocumenti WHERE CodErogante = 893"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub cntScadenzaDocumenti_NumeroDocumentoSvuotato_RifiutatoEPoiCorretto()
+        Esegui(csLav, "INSERT INTO G_AnaErogDocumenti (CodErogante, CognomeNome, DocTipo, DocNumero, DocScadenza) VALUES (894, 'GIALLI RITA', 1, 'GR1', '01/01/2030')")
+        Dim testi As New List(Of String)
+        Dim ctl As New cntScadenzaDocumenti
+        Using f As Form = SuForm(ctl), t As Timer = Messaggi(testi)
+            ctl.ParametriConnessione = csLav
+            ctl.ParametriConnessioneGEN = csGen
+            ctl.CaricaDati(894)
+            Dim griglia As DataGridView = Figlio(Of DataGridView)(ctl, "DataGridView1")
+            Dim conferma As ToolStripItem = Figlio(Of ToolStrip)(ctl, "ToolStrip1").Items("cmdConferma")
+            For Each numero In {"", "GR2"}
+                Clic(griglia.Rows(0).Cells("DocNumeroDataGridViewTextBoxColumn"))
+                Scrivi(griglia, numero)
+                Clic(griglia.Rows(0).Cells("DocScadenzaColumn"))
+                conferma.PerformClick()
+                Assert.Single(testi)
+                Assert.Equal(If(numero = "", "GR1", numero), Leggi(csLav, "SELECT DocNumero FROM G_AnaErogDocumenti WHERE CodErogante = 894"))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub cntF24_ScriveIlFileCBIDeiFogliDelPeriodo()
         Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags, PiCf) VALUES (851, 'F24 SRL', '09876543210')")
         Esegui(csLav, "INSERT INTO F_F24Gen (CodErogante, PERI, SIA, Veic, CoUf, CoAt, TotA, TotB, SalA, Sald, Azco, Azca, DaVe, Casf) VALUES (851, '20260301', 'AB123', 'CBI01', 'T9A', '12', 1250.4, 0, 1250.4, 1250.4, '03069', '01600', '16/03/2026', 0)")
