@@ -24,20 +24,22 @@ Module Host
         Abilitazioni.CaricaAbilitazioni("", "", "", Gen)
         If String.Equals(args(0), "frmAnagraficaEroganti", StringComparison.OrdinalIgnoreCase) Then
             ' The main program's employer selector: Nuovo, Elimina and Duplica move it, and the form opens again on
-            ' the employer chosen there.
+            ' the employer it last reported (SceltaEffettuata).
             Dim SelErog As New ucSelErog With {.BindingContext = New BindingContext}, Scheda As frmAnagraficaEroganti = Nothing, Riapri As Boolean
             SelErog.CaricaDati(Lav, Gen, IDUtente)
             SelErog.EroganteSelezionato = CodErogante
-            AddHandler SelErog.SceltaEffettuata, Sub()
+            Dim Scelto = SelErog.Erogante
+            AddHandler SelErog.SceltaEffettuata, Sub(Scelta)
+                                                     Scelto = Scelta
+                                                     CodErogante = Scelta.CodErogante
                                                      Riapri = True
                                                      Scheda?.Hide()
                                                  End Sub
             Do
                 Riapri = False
                 Scheda = New frmAnagraficaEroganti
-                Scheda.Init(CodErogante, Lav, Gen, Arch, IDUtente, Abilitazioni, NomeUtente, GetType(Host).Assembly.GetName().Version.ToString(), Dialog:=True, DescrErogante:=SelErog.Erogante?.DebrC, LivelloUtente:=Livello, SelErog:=SelErog)
+                Scheda.Init(CodErogante, Lav, Gen, Arch, IDUtente, Abilitazioni, NomeUtente, GetType(Host).Assembly.GetName().Version.ToString(), Dialog:=True, DescrErogante:=Scelto?.DebrC, LivelloUtente:=Livello, SelErog:=SelErog)
                 Scheda.Dispose()
-                CodErogante = SelErog.EroganteSelezionato
             Loop While Riapri
         Else
             Call New frmAnagraficaPercipienti().Init(CodErogante, Lav, Gen, Arch, IDUtente, Abilitazioni, NomeUtente, Dialog:=True, LivelloUtente:=Livello)

@@ -63,18 +63,20 @@ Public Class AnagraficheTests
 
     ''' <summary>
     ''' Runs the example host (its Main, as README starts it) on the employer form of Erog. The first form shown gets
-    ''' the toolbar's button Tasto, the code picker gets Codice ticked and Conferma, message boxes their first button,
-    ''' the next form Chiudi (an error thrown by the form closes it too); returns the forms' titles.
+    ''' the toolbar's button Tasto, the code picker gets Codice ticked and Conferma (Annulla with no Codice), message
+    ''' boxes their first button, the next form Chiudi once no box is over it (an error thrown by the form closes it
+    ''' too); returns the forms' titles.
     ''' </summary>
     Private Function ConOspite(ByVal Erog As Integer, ByVal Tasto As Integer, Optional ByVal Codice As String = "") As List(Of String)
         Dim Titoli As New List(Of String), Errori As New List(Of String)
         Dim Passi As New System.Windows.Forms.Timer With {.Interval = 100}
         AddHandler Passi.Tick, Sub()
-                                   For Each d In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso x.Tag Is Nothing).ToList
+                                   For Each d In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso x.Enabled AndAlso x.Tag Is Nothing).ToList
                                        If TypeOf d Is frmNuovoErogPerc Then
                                            d.Tag = "fatto"
-                                           Trova(Of DataGridView)(d, "DG1").Rows.Cast(Of DataGridViewRow).First(Function(r) CStr(r.Cells(1).Value) = Codice).Cells(0).Value = True
-                                           d.BeginInvoke(Sub() Premi(Trova(Of Control)(d, "cmd_1")))
+                                           Dim Riga = Trova(Of DataGridView)(d, "DG1").Rows.Cast(Of DataGridViewRow).FirstOrDefault(Function(r) CStr(r.Cells(1).Value) = Codice)
+                                           If Riga IsNot Nothing Then Riga.Cells(0).Value = True
+                                           d.BeginInvoke(Sub() Premi(Trova(Of Control)(d, If(Riga Is Nothing, "cmd_2", "cmd_1"))))
                                        ElseIf TypeOf d Is frmAnagraficaEroganti Then
                                            d.Tag = "fatto"
                                            Titoli.Add(d.Text)
@@ -191,6 +193,27 @@ Public Class AnagraficheTests
         Assert.Equal(0, CInt(Leggi(csLav, "SELECT COUNT(*) FROM G_AnaErog WHERE CodErogante = 74")))
         Assert.Equal("Dati generali - Erogante: 001 - BASE", Titoli.Last)
         Assert.Equal(2, Titoli.Count)
+    End Sub
+
+    <Fact>
+    Public Sub Eroganti_NuovoAnnullato_LaSchedaSiRiapreSuUnErogante()
+        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Debr) VALUES (75, 'QUINTA')")
+        Esegui(csLav, "INSERT INTO G_AnaErog2 (CodErogante) VALUES (75)")
+
+        Dim Titoli = ConOspite(75, 3)
+
+        Assert.Matches("^Dati generali - Erogante: \d{3} - ", Titoli.Last)
+    End Sub
+
+    <Fact>
+    Public Sub Eroganti_EliminaDellErogante1_LaSchedaSiRiapreSuUnErogante()
+        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Debr) SELECT 1, 'BASE' WHERE NOT EXISTS (SELECT * FROM G_AnaErog WHERE CodErogante = 1)")
+        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Debr) VALUES (76, 'SESTA')")
+
+        Dim Titoli = ConOspite(1, 4)
+
+        Assert.Equal(0, CInt(Leggi(csLav, "SELECT COUNT(*) FROM G_AnaErog WHERE CodErogante = 1")))
+        Assert.Matches("^Dati generali - Erogante: \d{3} - ", Titoli.Last)
     End Sub
 
 End Class
