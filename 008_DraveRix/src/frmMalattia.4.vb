@@ -174,6 +174,8 @@ Partial Public Class frmMalattia
                     End If
 
                 Case 2
+                    ' Closing validates no box: Mono's Close validates every one, and their handlers recompute and save the case.
+                    For Each c As Control In cGestInput.GetAllControlsOfType(Of Control)(Me) : c.CausesValidation = False : Next
                     Me.Close()
                 Case 3
                     CreaNuovaPratica()

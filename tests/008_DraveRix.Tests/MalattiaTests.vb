@@ -32,7 +32,7 @@ Public Class MalattiaTests
     End Sub
 
     ''' <summary>
-    ''' Opens the form on employer 86 and runs Azione once it is shown; message boxes get their first button.
+    ''' Opens the form on employer 86 and runs Azione once it is shown and active (focus moves work); message boxes get their first button.
     ''' </summary>
     Private Sub ConForm(ByVal Azione As Action(Of frmMalattia))
         Dim Risposte As New System.Windows.Forms.Timer With {.Interval = 100}
@@ -53,13 +53,13 @@ Public Class MalattiaTests
         Risposte.Start()
         Try
             Using f As New frmMalattia
-                AddHandler f.Shown, Sub()
-                                        Try
-                                            Azione(f)
-                                        Finally
-                                            Premi(Trova(Of Control)(Trova(Of Control)(f, "Pulsantiera"), "cmd_2"))
-                                        End Try
-                                    End Sub
+                AddHandler f.Shown, Sub() f.BeginInvoke(Sub()
+                                                            Try
+                                                                Azione(f)
+                                                            Finally
+                                                                Premi(Trova(Of Control)(Trova(Of Control)(f, "Pulsantiera"), "cmd_2"))
+                                                            End Try
+                                                        End Sub)
                 f.Init(86, csLav, csGen, 1, False, True)
             End Using
         Finally
@@ -94,16 +94,33 @@ Public Class MalattiaTests
                     Trova(Of ucSelPerc)(f, "SelDip").SetPercipienteSelezionato(3)
                     Application.DoEvents()
                     Giorni = Trova(Of Control)(f, "TNTN01").Text
-                    Dim Casella = Trova(Of Control)(f, "TNTN29")
+                    Dim Casella = Trova(Of Control)(f, "TNTN30")
                     Casella.Focus()
                     Casella.Text = "4"
-                    Trova(Of Control)(f, "TNTN40").Focus()
+                    Trova(Of Control)(f, "TNTN32").Focus()
                     Application.DoEvents()
                     Premi(Trova(Of Control)(Trova(Of Control)(f, "Pulsantiera"), "cmd_1"))
                 End Sub)
 
         Assert.Equal("10", Giorni)
-        Assert.Equal(4, CInt(Leggi(csLav, "SELECT TN29 FROM Z_TabMalattia WHERE CodErogante = 86 AND IDPratica = 2")))
+        Assert.Equal(4, CInt(Leggi(csLav, "SELECT TN30 FROM Z_TabMalattia WHERE CodErogante = 86 AND IDPratica = 2")))
+    End Sub
+
+    ' Chiudi with nothing touched leaves the stored case as it was (days, daily pay, amounts).
+    <Fact>
+    Public Sub Chiudi_LasciaLaPraticaComeSalvata()
+        Esegui(csLav, "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi) VALUES (86, 4, 1, 'NERI', 'EVA', 'NREVEA80A41H501X')")
+        Esegui(csLav, "INSERT INTO Z_TabMalattia (CodErogante, IDPratica, CodDipendente, CFis, Mese, Anno, CodEvento, TipoEvento, FineEvento, DT01, DT02, TN01, TN04, TN28, ND18, ND20, ND32, Ricalcola, ScaricoDati) " &
+               "VALUES (86, 3, 4, 'NREVEA80A41H501X', '03', '2025', 1, 1, 0, '01/03/2025', '10/03/2025', 10, 7, 0, 80, 560, 240, 1, 0)")
+        Dim Riga As String = "SELECT CAST(TN04 AS varchar) + ' ' + CAST(ND18 AS varchar) + ' ' + CAST(ND20 AS varchar) + ' ' + CAST(ND32 AS varchar) FROM Z_TabMalattia WHERE CodErogante = 86 AND IDPratica = 3"
+        Dim Prima = CStr(Leggi(csLav, Riga))
+
+        ConForm(Sub(f)
+                    Trova(Of ucSelPerc)(f, "SelDip").SetPercipienteSelezionato(4)
+                    Application.DoEvents()
+                End Sub)
+
+        Assert.Equal(Prima, CStr(Leggi(csLav, Riga)))
     End Sub
 
     <Fact>
