@@ -342,6 +342,9 @@ namespace C1.Win.FlexGrid
         }
     }
 
+    /// <summary>The grid's DataGridView: a key taken as handled in KeyDown is not handled again as a grid key (Mono's grid handles every key after KeyDown).</summary>
+    class GridView : DataGridView { protected override bool ProcessDataGridViewKey(KeyEventArgs e) => e.Handled || base.ProcessDataGridViewKey(e); }
+
     /// <summary>The grid: a UserControl hosting a DataGridView.</summary>
     [ToolboxItem(true)]
     public class C1FlexGrid : UserControl, ISupportInitialize
@@ -366,7 +369,7 @@ namespace C1.Win.FlexGrid
             cols = new ColumnCollection(this);
             styles = new CellStyleCollection(this);
             headerRow = NewRow();
-            view = new DataGridView
+            view = new GridView
             {
                 Dock = DockStyle.Fill,
                 AllowUserToAddRows = false,
@@ -401,7 +404,7 @@ namespace C1.Win.FlexGrid
             view.ColumnHeaderMouseClick += (s, e) => SortByHeader(e.ColumnIndex);
             view.Click += (s, e) => OnClick(e);
             view.DoubleClick += (s, e) => OnDoubleClick(e);
-            view.KeyDown += (s, e) => { if (e.KeyData == (Keys.Alt | Keys.Down) && view.EditingControl is ComboBox cb) cb.DroppedDown = true; OnKeyDown(e); }; // Mono hands the editor no Alt+Down
+            view.KeyDown += (s, e) => { if (e.KeyData == (Keys.Alt | Keys.Down) && view.EditingControl is ComboBox cb) e.Handled = cb.DroppedDown = true; OnKeyDown(e); }; // Mono hands the editor no Alt+Down
             view.KeyUp += (s, e) => OnKeyUp(e);
             view.KeyPress += (s, e) => OnKeyPress(e);
             view.MouseDown += (s, e) => { if (!view.Focused && !view.IsCurrentCellInEditMode) view.Focus(); OnMouseDown(e); }; // a click focuses the grid, as on Windows (under Mono a cancelled edit leaves it unfocused)
