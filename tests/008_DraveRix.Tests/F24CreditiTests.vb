@@ -177,9 +177,10 @@ Public Class F24CreditiTests
         Assert.Equal(2, CInt(Leggi(csLav, "SELECT Tabella FROM Z_TabDuplicheDett WHERE CodErogante = 93 AND ID = 1 AND Nuri = 1")))
     End Sub
 
-    ' F2 then Alt+Down, as a user opens the Tabella list, on a row that is not the last: the list opens on that row.
+    ' F2, Alt+Down and Down, as a user opens the Tabella list and moves in it, on a row that is not the last (the keys as
+    ' the grid gets them): the list opens and stays open on that row.
     <Fact>
-    Public Sub Funz27_AltGiuSuUnaRigaNonUltima_ApreLaLista()
+    Public Sub Funz27_AltGiuSuUnaRigaNonUltima_ApreLaListaSuQuellaRiga()
         Esegui(csGen, "INSERT INTO T_VociComboBox (Oggetto, Valore, Descrizione) VALUES ('cmbTabellaDuplicazione', '1', 'AUSILIARIA MESE'), ('cmbTabellaDuplicazione', '2', 'IRE')")
         Esegui(csLav, "INSERT INTO Z_TabDupliche (CodErogante, ID, Versione, Descrizione) VALUES (94, 1, 'V1', 'MENSILE')")
         Esegui(csLav, "INSERT INTO Z_TabDuplicheDett (CodErogante, ID, Nuri, Tabella, D1, A1, No, Protette) VALUES (94, 1, 1, 1, '1', '10', 0, 0), (94, 1, 2, 1, '1', '10', 0, 0)")
@@ -191,7 +192,7 @@ Public Class F24CreditiTests
                                     Trova(Of ucComboBox)(f, "cmbVersioneSchema").Valore = "1"
                                     Dim g = Griglia(f, "GridDuplicheDett")
                                     g.Select(1, 7)
-                                    For Each k In {Keys.F2, Keys.Alt Or Keys.Down}
+                                    For Each k In {Keys.F2, Keys.Alt Or Keys.Down, Keys.Down}
                                         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g.Controls(0), {New KeyEventArgs(k)})
                                     Next
                                     Aperta = TypeOf g.Editor Is ComboBox AndAlso CType(g.Editor, ComboBox).DroppedDown

@@ -404,7 +404,7 @@ namespace C1.Win.FlexGrid
             view.ColumnHeaderMouseClick += (s, e) => SortByHeader(e.ColumnIndex);
             view.Click += (s, e) => OnClick(e);
             view.DoubleClick += (s, e) => OnDoubleClick(e);
-            view.KeyDown += (s, e) => { if (e.KeyData == (Keys.Alt | Keys.Down) && view.EditingControl is ComboBox cb) e.Handled = cb.DroppedDown = true; OnKeyDown(e); }; // Mono hands the editor no Alt+Down
+            view.KeyDown += (s, e) => { if (view.EditingControl is ComboBox cb && (cb.DroppedDown || e.KeyData == (Keys.Alt | Keys.Down))) e.Handled = cb.DroppedDown = true; OnKeyDown(e); }; // Mono hands the editor no Alt+Down, and a key while the list is open is the list's, not the grid's
             view.KeyUp += (s, e) => OnKeyUp(e);
             view.KeyPress += (s, e) => OnKeyPress(e);
             view.MouseDown += (s, e) => { if (!view.Focused && !view.IsCurrentCellInEditMode) view.Focus(); OnMouseDown(e); }; // a click focuses the grid, as on Windows (under Mono a cancelled edit leaves it unfocused)
