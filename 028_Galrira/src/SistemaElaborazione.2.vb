@@ -274,7 +274,9 @@ Partial Public Class SistemaElaborazione
 
         Dim form As GestioneFormule = ActiveMdiChild
         Dim nuovaVoce As New NuovaVoce
-        nuovaVoce.ShowDialog()
+        Using nuovaVoce
+            nuovaVoce.ShowDialog()
+        End Using
         If nuovaVoce.Nuova_Descr <> "" Then
             form.caricaDataset()
             form.p_NuovaVoceFlag = True

@@ -103,9 +103,10 @@ Partial Public Class SistemaElaborazione
     ''' The dialog receives the selector as well as the current item.
     ''' </summary>
     Private Sub rbnGFduplicaVoce_Click(sender As Object, e As EventArgs) Handles rbnGFduplicaVoce.Click
-        Dim sel As New SelezionaVoceLibera
-        sel.init(SelettoreCovDev1.Covo, SelettoreCovDev1)
-        sel.ShowDialog()
+        Using sel As New SelezionaVoceLibera
+            sel.init(SelettoreCovDev1.Covo, SelettoreCovDev1)
+            sel.ShowDialog()
+        End Using
     End Sub
 
     Private Sub SelettoreCovDev1_sceltaEffettuata() Handles SelettoreCovDev1.SceltaEffettuata

@@ -108,17 +108,16 @@ namespace FastColoredTextBoxNS
                 foreach (Match m in Regex.Matches(text, regexPattern, options))
                 {
                     if (m.Length == 0) continue;
-                    tb.Select(from + m.Index, m.Length);
-                    style.Apply(tb);
+                    tb.FormatLines(from + m.Index, m.Length, () => style.Apply(tb));
                 }
             });
         }
-        public void SetStyle(Style style) { int f = From, t = To; tb.Styling(() => { tb.Select(f, t - f); style.Apply(tb); }); }
+        public void SetStyle(Style style) { int f = From, t = To; tb.Styling(() => tb.FormatLines(f, t - f, () => style.Apply(tb))); }
         /// <summary>Puts the range back to the plain colours (whatever styles are named).</summary>
         public void ClearStyle(params Style[] styles)
         {
             int f = From, t = To;
-            tb.Styling(() => { tb.Select(f, t - f); tb.SelectionColor = tb.ForeColor; tb.SelectionBackColor = tb.BackColor; tb.SelectionFont = tb.Font; });
+            tb.Styling(() => tb.FormatLines(f, t - f, () => { tb.SelectionColor = tb.ForeColor; tb.SelectionBackColor = tb.BackColor; tb.SelectionFont = tb.Font; }));
         }
         public IEnumerable<Range> GetRanges(string regexPattern)
         {
@@ -199,7 +198,20 @@ namespace FastColoredTextBoxNS
             finally { Select(s, l); styling--; }
         }
         Action unstyled;
+        /// <summary>Selects each line's part of the stretch, without its line break, and formats it: Mono's RichTextBox,
+        /// formatting across a break, keeps empty runs after it, and a click past that line's end gives the next line's start.</summary>
+        internal void FormatLines(int from, int length, Action format)
+        {
+            var lines = Lines;
+            for (int i = GetLineFromCharIndex(from); i < lines.Length && GetFirstCharIndexFromLine(i) < from + length; i++)
+            {
+                int first = GetFirstCharIndexFromLine(i), s = Math.Max(from, first), e = Math.Min(from + length, first + lines[i].Length);
+                if (e > s) { Select(s, e - s); format(); }
+            }
+        }
         protected override void OnHandleCreated(EventArgs e) { base.OnHandleCreated(e); var a = unstyled; unstyled = null; a?.Invoke(); }
+        // Text replaced before the handle exists: the steps queued for the text it had go with it.
+        public override string Text { get => base.Text; set { if (!IsHandleCreated) unstyled = null; base.Text = value; } }
 
         public new event EventHandler<TextChangedEventArgs> TextChanged;
         public event EventHandler<TextChangedEventArgs> TextChangedDelayed;

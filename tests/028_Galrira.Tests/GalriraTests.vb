@@ -102,6 +102,15 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
         Next
     End Sub
 
+    ' A click (press and release of the left button) past the end of the line, as the mouse gives it.
+    Private Shared Sub ClicOltreLaFine(ByVal c As FastColoredTextBoxNS.FastColoredTextBox, ByVal riga As Integer)
+        Dim punto As New IntPtr(((c.GetPositionFromCharIndex(c.GetFirstCharIndexFromLine(riga)).Y + 3) << 16) Or 400)
+        For Each m As Message In {Message.Create(c.Handle, &H201, New IntPtr(1), punto), Message.Create(c.Handle, &H202, IntPtr.Zero, punto)}
+            c.WindowTarget.OnMessage(m)
+        Next
+        Application.DoEvents()
+    End Sub
+
     <Fact>
     Public Sub Checker_AccettaUnaFormulaBenFormata_ESegnalaRigaETipoDiUnErrore()
         Dim formula As String() = {
@@ -184,12 +193,54 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
             f.tabEditor.SelectedIndex = 1
             Application.DoEvents()
             ' A click past the end of line 1, Enter and a line typed key by key.
-            Dim punto As New IntPtr(((f.fctbCodice.GetPositionFromCharIndex(0).Y + 3) << 16) Or 400)
-            For Each m As Message In {Message.Create(f.fctbCodice.Handle, &H201, New IntPtr(1), punto), Message.Create(f.fctbCodice.Handle, &H202, IntPtr.Zero, punto)}
-                f.fctbCodice.WindowTarget.OnMessage(m)
-            Next
+            ClicOltreLaFine(f.fctbCodice, 0)
             Digita(f.fctbCodice, vbCr & "KA(2)=1")
             Assert.Equal({"RV(1) = DP(301) X 2", "KA(2) = 1", "ST(0) = RV(1)", ""}, f.fctbCodice.Lines)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Editor_VoceCaricata_RigheScritteUnaDopoLAltraOltreLaFineDelleRighe_VannoSottoOgnuna()
+        CreaErogante(294)
+        Dim messaggi = ChiudiMessaggi()
+        Using f As New GestioneFormule(0)
+            f.Show()
+            f.tabEditor.Visible = True
+            f.cambiamentoVoce(1)
+            f.tabEditor.SelectedIndex = 1
+            Application.DoEvents()
+            ' Past the end of line 1 a line, past the end of that new line another, past the end of line 1 again a third.
+            Dim n As Integer = 0
+            For Each riga As Integer In {0, 1, 0}
+                ClicOltreLaFine(f.fctbCodice, riga)
+                n += 1
+                Digita(f.fctbCodice, vbCr & "KA(" & n & ") = " & n)
+            Next
+            Assert.Equal({"RV(1) = DP(301) X 2", "KA(3) = 3", "KA(1) = 1", "KA(2) = 2", "ST(0) = RV(1)", ""}, f.fctbCodice.Lines)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Editor_DueVociScelteColCodiceNascosto_LaSecondaHaISuoiColoriEInvioScriveSottoLaRiga()
+        CreaErogante(295)
+        ' Voce 1 begins with a line of comment (green).
+        Esegui(csLav, "UPDATE Z_SCaRi SET DePa = '', Dein = '', OpP1 = '', OpI1 = '', Oper = '', OpP2 = '', OpI2 = '', Nota = 'NOTA' WHERE CodErogante = 295 AND CoVo = 1 AND NuRi = 1")
+        Dim messaggi = ChiudiMessaggi()
+        Using f As New GestioneFormule(0)
+            f.Show()
+            ' Voce 1, then voce 2, chosen with the header's tab page in front; then the code's page.
+            f.tabEditor.Visible = True
+            f.cambiamentoVoce(1)
+            f.cambiamentoVoce(2)
+            f.tabEditor.SelectedIndex = 1
+            Application.DoEvents()
+            ' The "(" of RV(2), where voce 1 had its comment, is plain.
+            Dim r As RichTextBox = f.fctbCodice
+            r.Select(2, 1)
+            Assert.Equal(r.ForeColor, r.SelectionColor)
+            ClicOltreLaFine(f.fctbCodice, 0)
+            Digita(f.fctbCodice, vbCr & "KK(8)=4")
+            Assert.Equal({"RV(2) = RV(1) + 100", "KK(8) = 4", "ST(0) = RV(2)", ""}, f.fctbCodice.Lines)
         End Using
     End Sub
 
@@ -321,6 +372,35 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
             membro("rbnGFchiudi").PerformClick()
             Assert.False(membro("rbnGruppoGF").Visible)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub NuovaVoce_OkSenzaDescrizioneEAnnulla_IlDialogoChiusoESmaltito()
+        CreaErogante(296)
+        Dim messaggi = ChiudiMessaggi()
+        ' In the Nuova Voce dialog the user presses Ok with no description (its message is closed), then Annulla: the dialog,
+        ' owner of Mono's message box, is disposed once closed (left to the finalizer with it, it ended the program).
+        Dim dialogo As NuovaVoce = Nothing
+        Dim premi As New Timer With {.Interval = 200}
+        AddHandler premi.Tick, Sub()
+                                   Dim d = Application.OpenForms.OfType(Of NuovaVoce)().FirstOrDefault()
+                                   If d Is Nothing Then Return
+                                   premi.Stop()
+                                   If dialogo Is Nothing Then dialogo = d : d.btmOk.PerformClick() Else d.btmAnnulla.PerformClick()
+                                   premi.Start()
+                               End Sub
+        premi.Start()
+        Dim continua As Threading.ThreadExceptionEventHandler = Sub(o, e) Return
+        Using s As New SistemaElaborazione
+            Dim premiNelRibbon = Sub(nome As String) GetType(SistemaElaborazione).GetProperty(nome, Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(s).PerformClick()
+            AddHandler Application.ThreadException, continua
+            s.Show()
+            RemoveHandler Application.ThreadException, continua
+            premiNelRibbon("rbnGestioneFormule")
+            premiNelRibbon("rbnGFnuovaVoce")
+        End Using
+        premi.Stop()
+        Assert.True(dialogo.IsDisposed)
     End Sub
 
     <Fact>
