@@ -117,7 +117,7 @@ namespace FastColoredTextBoxNS
         public void ClearStyle(params Style[] styles)
         {
             int f = From, t = To;
-            tb.Styling(() => tb.FormatLines(f, t - f, () => { tb.SelectionColor = tb.ForeColor; tb.SelectionBackColor = tb.BackColor; tb.SelectionFont = tb.Font; }));
+            tb.Styling(() => tb.FormatLines(f, t - f, () => { ((RichTextBox)tb).SelectionColor = tb.ForeColor; tb.SelectionBackColor = tb.BackColor; tb.SelectionFont = tb.Font; }));
         }
         public IEnumerable<Range> GetRanges(string regexPattern)
         {

@@ -194,8 +194,12 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
             Application.DoEvents()
             ' A click past the end of line 1, Enter and a line typed key by key.
             ClicOltreLaFine(f.fctbCodice, 0)
-            Digita(f.fctbCodice, vbCr & "KA(2)=1")
-            Assert.Equal({"RV(1) = DP(301) X 2", "KA(2) = 1", "ST(0) = RV(1)", ""}, f.fctbCodice.Lines)
+            Digita(f.fctbCodice, vbCr & "KA(2)=KK(1)")
+            Assert.Equal({"RV(1) = DP(301) X 2", "KA(2) = KK(1)", "ST(0) = RV(1)", ""}, f.fctbCodice.Lines)
+            ' The tables' names are coloured, what stands between them plain.
+            Dim r As RichTextBox = f.fctbCodice
+            r.Select(r.GetFirstCharIndexFromLine(1) + 6, 1)
+            Assert.Equal(r.ForeColor, r.SelectionColor)
         End Using
     End Sub
 
@@ -463,7 +467,7 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
 
     <Fact>
     Public Sub Ribbon_GestioneFormuleRichiamataSottoConfronta_MostraLeSueSchede()
-        CreaErogante(296)
+        CreaErogante(297)
         Dim messaggi = ChiudiMessaggi()
         Dim continua As Threading.ThreadExceptionEventHandler = Sub(o, e) Return
         Using s As New SistemaElaborazione
