@@ -115,8 +115,10 @@ Friend Module Programma
         Cursor.Position = lista.PointToScreen(p)
         Dim stato As UInteger = If(ctrl, 4UI, 0UI), tastoCtrl As UInteger = XKeysymToKeycode(Schermo, New IntPtr(&HFFE3))
         If ctrl Then InviaX(lista, 2, p, tastoCtrl, 0)
-        InviaX(lista, 6, p, 0, stato)
-        InviaX(lista, 4, p, 1, stato)
+        ' Motion, press and release go out together, nothing handled between (a crossing event from another window,
+        ' handled with the button down, would drag the selection).
+        InviaX(lista, 6, p, 0, stato, False)
+        InviaX(lista, 4, p, 1, stato, False)
         InviaX(lista, 5, p, 1, stato Or 256UI)
         If ctrl Then InviaX(lista, 3, p, tastoCtrl, 4)
     End Sub
@@ -134,13 +136,14 @@ Friend Module Programma
     Private ReadOnly Schermo As IntPtr = XOpenDisplay(IntPtr.Zero)
 
     ' An event (2 KeyPress, 3 KeyRelease, 4 ButtonPress, 5 ButtonRelease, 6 MotionNotify; detail: the keycode or
-    ' the button) sent to the control's window, then handled.
-    Private Sub InviaX(ByVal c As Control, ByVal tipo As Integer, ByVal p As Point, ByVal dettaglio As UInteger, ByVal stato As UInteger)
+    ' the button) sent to the control's window, then handled unless asked not to.
+    Private Sub InviaX(ByVal c As Control, ByVal tipo As Integer, ByVal p As Point, ByVal dettaglio As UInteger, ByVal stato As UInteger, Optional ByVal gestisci As Boolean = True)
         Dim s As Point = c.PointToScreen(p)
         Dim e As New XEvento With {.type = tipo, .send_event = 1, .display = Schermo, .window = c.Handle, .root = XDefaultRootWindow(Schermo),
             .x = p.X, .y = p.Y, .x_root = s.X, .y_root = s.Y, .state = stato, .detail = dettaglio, .same_screen = 1}
         XSendEvent(Schermo, c.Handle, False, New IntPtr(If(tipo = 6, 64, 1 << (tipo - 2))), e)
         XSync(Schermo, False)
+        If Not gestisci Then Return
         For i As Integer = 1 To 5
             Application.DoEvents()
             Threading.Thread.Sleep(10)
