@@ -111,6 +111,20 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
         Application.DoEvents()
     End Sub
 
+    ' The main window shown as the program shows it: its Load first reads its font beside the program (here the test
+    ' host's folder), an error let pass as Continue in the error dialog; the connections and employer are CreaErogante's.
+    Private Shared Sub Mostra(ByVal s As SistemaElaborazione)
+        Dim continua As Threading.ThreadExceptionEventHandler = Sub(o, e) Return
+        AddHandler Application.ThreadException, continua
+        s.Show()
+        RemoveHandler Application.ThreadException, continua
+    End Sub
+
+    ' A member of the main window (a ribbon button or group) by its name.
+    Private Shared Function Membro(ByVal s As SistemaElaborazione, ByVal nome As String) As Object
+        Return GetType(SistemaElaborazione).GetProperty(nome, Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(s)
+    End Function
+
     <Fact>
     Public Sub Checker_AccettaUnaFormulaBenFormata_ESegnalaRigaETipoDiUnErrore()
         Dim formula As String() = {
@@ -332,21 +346,15 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
                                       Next
                                   End Sub
         conferma.Start()
-        ' The main window's Load first reads its font beside the program (here the test host's folder): that error
-        ' is let pass, as Continue in the error dialog; the connections and employer are the ones set above.
-        Dim continua As Threading.ThreadExceptionEventHandler = Sub(o, e) Return
         Using s As New SistemaElaborazione
-            Dim premi = Sub(nome As String) GetType(SistemaElaborazione).GetProperty(nome, Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(s).PerformClick()
-            AddHandler Application.ThreadException, continua
-            s.Show()
-            RemoveHandler Application.ThreadException, continua
-            premi("rbnGestioneFormule")
+            Mostra(s)
+            Membro(s, "rbnGestioneFormule").PerformClick()
             s.SelettoreCovDev1.Covo = 1
             s.SelettoreCovDev1.Aggiorna()
-            premi("rbnGFeliminaV")
+            Membro(s, "rbnGFeliminaV").PerformClick()
             ' Closed with no changes, then opened again: it opens on no voce, not on the deleted one.
-            premi("rbnGFchiudi")
-            premi("rbnGestioneFormule")
+            Membro(s, "rbnGFchiudi").PerformClick()
+            Membro(s, "rbnGestioneFormule").PerformClick()
             Assert.Equal(0, CType(s.ActiveMdiChild, GestioneFormule).GFCovo)
         End Using
         conferma.Stop()
@@ -358,23 +366,19 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
     Public Sub Ribbon_ChiusaUnaFinestra_MostraLeSchedeDiQuellaCheResta()
         CreaErogante(293)
         Dim messaggi = ChiudiMessaggi()
-        Dim continua As Threading.ThreadExceptionEventHandler = Sub(o, e) Return
         Using s As New SistemaElaborazione
-            Dim membro = Function(nome As String) GetType(SistemaElaborazione).GetProperty(nome, Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(s)
-            AddHandler Application.ThreadException, continua
-            s.Show()
-            RemoveHandler Application.ThreadException, continua
-            membro("rbnGestioneFormule").PerformClick()
+            Mostra(s)
+            Membro(s, "rbnGestioneFormule").PerformClick()
             s.SelettoreCovDev1.Covo = 1
             s.SelettoreCovDev1.Aggiorna()
             ' Confronta over the editor, closed by its Chiudi: the editor's tabs are back, Confronta's gone.
-            membro("rbnGFconfronta").PerformClick()
-            membro("RibbonButton3").PerformClick()
-            Assert.True(membro("rbnGruppoGF").Visible)
-            Assert.False(membro("rbnGruppoConfronta").Visible)
+            Membro(s, "rbnGFconfronta").PerformClick()
+            Membro(s, "RibbonButton3").PerformClick()
+            Assert.True(Membro(s, "rbnGruppoGF").Visible)
+            Assert.False(Membro(s, "rbnGruppoConfronta").Visible)
             ' The editor closed: no window is left, nor are its tabs.
-            membro("rbnGFchiudi").PerformClick()
-            Assert.False(membro("rbnGruppoGF").Visible)
+            Membro(s, "rbnGFchiudi").PerformClick()
+            Assert.False(Membro(s, "rbnGruppoGF").Visible)
         End Using
     End Sub
 
@@ -394,14 +398,10 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
                                    premi.Start()
                                End Sub
         premi.Start()
-        Dim continua As Threading.ThreadExceptionEventHandler = Sub(o, e) Return
         Using s As New SistemaElaborazione
-            Dim premiNelRibbon = Sub(nome As String) GetType(SistemaElaborazione).GetProperty(nome, Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(s).PerformClick()
-            AddHandler Application.ThreadException, continua
-            s.Show()
-            RemoveHandler Application.ThreadException, continua
-            premiNelRibbon("rbnGestioneFormule")
-            premiNelRibbon("rbnGFnuovaVoce")
+            Mostra(s)
+            Membro(s, "rbnGestioneFormule").PerformClick()
+            Membro(s, "rbnGFnuovaVoce").PerformClick()
         End Using
         premi.Stop()
         Assert.True(dialogo.IsDisposed)
@@ -469,22 +469,18 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
     Public Sub Ribbon_GestioneFormuleRichiamataSottoConfronta_MostraLeSueSchede()
         CreaErogante(297)
         Dim messaggi = ChiudiMessaggi()
-        Dim continua As Threading.ThreadExceptionEventHandler = Sub(o, e) Return
         Using s As New SistemaElaborazione
-            Dim membro = Function(nome As String) GetType(SistemaElaborazione).GetProperty(nome, Reflection.BindingFlags.Public Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(s)
-            AddHandler Application.ThreadException, continua
-            s.Show()
-            RemoveHandler Application.ThreadException, continua
-            membro("rbnGestioneFormule").PerformClick()
+            Mostra(s)
+            Membro(s, "rbnGestioneFormule").PerformClick()
             s.SelettoreCovDev1.Covo = 1
             s.SelettoreCovDev1.Aggiorna()
             ' Confronta over the editor, then Gestione Formule again: the editor comes in front with its tabs.
-            membro("rbnGFconfronta").PerformClick()
-            membro("rbnGestioneFormule").PerformClick()
-            Assert.True(membro("rbnGruppoGF").Visible)
-            Assert.False(membro("rbnGruppoConfronta").Visible)
+            Membro(s, "rbnGFconfronta").PerformClick()
+            Membro(s, "rbnGestioneFormule").PerformClick()
+            Assert.True(Membro(s, "rbnGruppoGF").Visible)
+            Assert.False(Membro(s, "rbnGruppoConfronta").Visible)
             ' Its Chiudi closes the editor, Confronta is left.
-            membro("rbnGFchiudi").PerformClick()
+            Membro(s, "rbnGFchiudi").PerformClick()
             Assert.IsType(Of ConfrontoVoci)(s.MdiChildren.Single())
         End Using
     End Sub
