@@ -263,11 +263,11 @@ Partial Public Class frmMain
 
 
     ''' <summary>
-    ''' The button state is set before CallForm, because CallForm may focus an existing window
-    ''' instead of showing this new instance.
+    ''' The global stays on the card already open (the one CallForm brings forward); a new card is
+    ''' made only when none is. The button state is set before CallForm, on that card.
     ''' </summary>
     Sub CallAnaBrani()
-        fBrani = New frmAnaBrani
+        If fBrani Is Nothing OrElse fBrani.IsDisposed Then fBrani = New frmAnaBrani
         ' In VB And binds tighter than Or, so this reads (no track, performer or label copy
         ' selected) Or (no records). And and Or do not short-circuit, so getNumeroSchede is always
         ' called.
@@ -292,7 +292,7 @@ Partial Public Class frmMain
     End Sub
 
     Sub CallAnaCantanti()
-        fCantanti = New frmAnaCantanti
+        If fCantanti Is Nothing OrElse fCantanti.IsDisposed Then fCantanti = New frmAnaCantanti
 
         ' In this branch rb_AC_Importa and rb_AC_AggiungiScheda keep their previous state.
         If CSelettore.ISRC = "" And CSelettore.CFCantante = "" And CSelettore.CodLCopy = "" Or fCantanti.getNumeroSchede = 0 Then
@@ -314,7 +314,7 @@ Partial Public Class frmMain
     End Sub
     Sub CallAnaLabelCopy()
 
-        fLCopy = New frmAnaLabelCopy
+        If fLCopy Is Nothing OrElse fLCopy.IsDisposed Then fLCopy = New frmAnaLabelCopy
         If CSelettore.ISRC = "" And CSelettore.CFCantante = "" And CSelettore.CodLCopy = "" Or fLCopy.getNumeroSchede = 0 Then
             rb_ALC_ImportaBraniLC.Enabled = True
             rb_ALC_Brano.Enabled = False

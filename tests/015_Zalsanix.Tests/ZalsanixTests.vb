@@ -744,5 +744,42 @@ Public Class ZalsanixTests
         Return testi
     End Function
 
+    ' Area di lavoro -> Artisti called again over the tracks' card: the card in front follows the selector, and a new
+    ' artist added on it, saved, changed and saved again is one row.
+    <Fact>
+    Public Sub SchedaArtista_RichiamataSopraUnAltra_SegueIlSelettoreESalvaUnaRiga()
+        Esegui(Cs, "DELETE FROM CO_Anagrafica WHERE Codice = 'Z902'",
+               "INSERT INTO CO_Anagrafica (Codice, Comune, Provincia, CAP) VALUES ('Z902', 'BORGO PROVA', 'RM', '00199')",
+               "INSERT INTO Cantanti (CoFi, Cogd, Nomd, Cona, Sesso, dNascita) VALUES ('RSSMRA80A01H501U', 'ROSSI', 'MARIO', 'Z902', 'M', '1980-01-01')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaCantanti")
+                    Clic(f, "rb_AdL_AnaBrani")
+                    Clic(f, "rb_AdL_AnaCantanti")
+                    Selettore(f).SetCFCantante("RSSMRA80A01H501U")
+                    Application.DoEvents()
+                    Dim scheda As Form = f.ActiveMdiChild
+                    Assert.Equal("ROSSI", Campo(Of TextBox)(scheda, "txtCognome").Text)
+                    Clic(f, "rb_AC_AggiungiScheda")
+                    Campo(Of TextBox)(scheda, "txtCodiceFiscale").Text = "VRDNNA85B41Z902X"
+                    Campo(Of TextBox)(scheda, "txtCognome").Text = "VERDI"
+                    Campo(Of TextBox)(scheda, "txtNome").Text = "ANNA"
+                    Campo(Of TextBox)(scheda, "txtSesso").Text = "F"
+                    Campo(Of C1.Win.C1Input.C1DateEdit)(scheda, "txtData").Value = New Date(1985, 2, 1)
+                    Campo(Of FeniceUC.ucListaComuni)(scheda, "UcComuneNasc").ImpostaComune("Z902")
+                    Clic(f, "rb_AC_Salva")
+                    Campo(Of TextBox)(scheda, "txtNomedarte").Text = "ANNINA"
+                    Clic(f, "rb_AC_Salva")
+                End Sub)
+
+            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
+        End Using
+        Assert.Equal({"RSSMRA80A01H501U  ROSSI", "VRDNNA85B41Z902X ANNINA VERDI"},
+                     From r As DataRow In Leggi(Cs, "SELECT CoFi, Pseudonimo, Cogd FROM Cantanti ORDER BY CoFi").Rows
+                     Select r(0) & " " & r(1).ToString() & " " & r(2))
+    End Sub
+
 End Class
 
