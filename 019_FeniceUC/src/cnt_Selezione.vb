@@ -174,6 +174,8 @@ Public Class cnt_Selezione
         End Select
 
         List2.SelectedIndex = -1
+        ' The refill selected the first payee on the way (SelectedValueChanged): none is handed on until one is clicked.
+        ElencoPercipienti = ""
         txtPerc.SelectedIndex = -1
         Me.Cursor = Cursors.Default
     End Sub

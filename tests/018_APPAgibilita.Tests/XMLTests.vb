@@ -78,6 +78,8 @@ Public Class XMLTests
         Lancia("2,ALAPAGPLUS,186,0,1806," & cartella & ",1.0", "XMLTests.CliccaCanovaEDona")
 
         Dim doc As New XmlDocument()
+        doc.Load(Directory.GetFiles(Path.Combine(cartella, "Nessuno"), "TICKETLICENZIAMENTO_186_*.xml").Single())
+        Assert.Empty(doc.SelectNodes("//Lavoratore"))
         doc.Load(Directory.GetFiles(cartella, "TICKETLICENZIAMENTO_186_*.xml").Single())
         Assert.Equal({"CNVBRN81B02H501Y", "DNOCRL82C43H501Z"}, From n As XmlNode In doc.SelectNodes("//Lavoratore/CodiceFiscale") Select n.InnerText)
     End Sub
@@ -95,11 +97,13 @@ Public Class XMLTests
         Lancia("4,ALAPAGPLUS,187,0,1807," & cartella & ",1.0", "XMLTests.CliccaTosi")
 
         Dim doc As New XmlDocument()
+        doc.Load(Directory.GetFiles(Path.Combine(cartella, "Nessuno"), "TPLSalute_187_*.xml").Single())
+        Assert.Empty(doc.SelectNodes("//Dipendente"))
         doc.Load(Directory.GetFiles(cartella, "TPLSalute_187_*.xml").Single())
         Assert.Equal({"TSOLNE75B42H501B"}, From n As XmlNode In doc.SelectNodes("//Dipendente/CodiceFiscale") Select n.InnerText)
     End Sub
 
-    ' With the mouse: the employer, then payees other than the list's first (the next with Ctrl held), Esporta.
+    ' With the mouse: the employer, Esporta (no payee clicked), then payees other than the list's first (the next with Ctrl held), Esporta.
     Public Shared Sub CliccaCanovaEDona(ByVal f As Form)
         Clicca(f, "186", "CANOVA", "DONA")
     End Sub
@@ -111,6 +115,9 @@ Public Class XMLTests
     Private Shared Sub Clicca(ByVal f As Form, ByVal erogante As String, ByVal ParamArray dipendenti() As String)
         Dim eroganti As ListBox = f.Trova(Of ListBox)("List1"), percipienti As ListBox = f.Trova(Of ListBox)("List2")
         Programma.Clicca(eroganti, Indice(eroganti, erogante))
+        ' Esporta once with no payee clicked yet, into the folder's Nessuno
+        f.Trova(Of TextBox)("txtPercorso").Text = Directory.CreateDirectory(Path.Combine(CStr(Globale("PercorsoEsportazione")), "Nessuno")).FullName
+        Premi(f.Trova(Of Control)("cmd_1"))
         For i As Integer = 0 To dipendenti.Length - 1
             Programma.Clicca(percipienti, Indice(percipienti, dipendenti(i)), i > 0)
         Next
