@@ -508,9 +508,9 @@ Public Class frmAnaBrani
                 Exit Sub
             End If
 
-            Dim label As String = Utilità.Nz(VarGlob.fMain.CSelettore.CodLCopy, "")
-            Dim cantante As String = Utilità.Nz(VarGlob.fMain.CSelettore.CFCantante, "")
-            Dim isrc As String = Utilità.Nz(VarGlob.fMain.CSelettore.ISRC, "")
+            Dim label As String = Utilità.Nz(VarGlob.fMain.CSelettore.CodLCopy, "", False)
+            Dim cantante As String = Utilità.Nz(VarGlob.fMain.CSelettore.CFCantante, "", False)
+            Dim isrc As String = Utilità.Nz(VarGlob.fMain.CSelettore.ISRC, "", False)
 
             ' With no selector values, and no new record in progress, nothing is loaded and the
             ' panel is hidden.

@@ -781,5 +781,32 @@ Public Class ZalsanixTests
                      Select r(0) & " " & r(1).ToString() & " " & r(2))
     End Sub
 
-End Class
+    ' The track card from the ribbon: an artist with two tracks and one of them chosen in the selector, then "Tutti" in
+    ' the track list: the card shows the artist's tracks (no filter on that list), not the empty panel.
+    <Fact>
+    Public Sub SchedaBrano_TuttiNelSelettore_MostraIBraniDellArtista()
+        Esegui(Cs, "INSERT INTO Cantanti (CoFi, Cogd, Nomd, Sesso) VALUES ('RSSMRA80A01H501U', 'ROSSI', 'MARIO', 'M')",
+               "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400001', '2024-05-02', 'PRIMO')",
+               "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400002', '2024-05-02', 'SECONDO')",
+               "INSERT INTO BraniCantanti (ISRC, CoFi) VALUES ('ITABC2400001', 'RSSMRA80A01H501U')",
+               "INSERT INTO BraniCantanti (ISRC, CoFi) VALUES ('ITABC2400002', 'RSSMRA80A01H501U')")
 
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaBrani")
+                    Selettore(f).SetCFCantante("RSSMRA80A01H501U")
+                    Selettore(f).SetISRC("ITABC2400002")
+                    Application.DoEvents()
+                    Selettore(f).SetISRC("  Tutti")
+                    Application.DoEvents()
+                    Dim scheda As Form = f.ActiveMdiChild
+                    Assert.True(Campo(Of Panel)(scheda, "Panel1").Visible)
+                    Assert.Contains(Campo(Of TextBox)(scheda, "txtISRC").Text, {"ITABC2400001", "ITABC2400002"})
+                End Sub)
+
+            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
+        End Using
+    End Sub
+
+End Class
