@@ -119,7 +119,7 @@ Public Class cnt_SelettoreAna
 	Public Sub CaricaCantanti()
 		Dim valore As String
 		CantantiTA.Connection.ConnectionString = GlobUtente.ConStr
-		valore = Nz(cmbCantante.SelectedValue, "") ' blank where Mono has no selection yet (see ricaricaValori)
+		valore = Nz(cmbCantante.SelectedValue, "", False) ' blank where Mono has no selection yet (see ricaricaValori)
 		If btnCantante.Text = "NA" Then
 			CantantiTA.FillCD(DataSet1.Cantanti)
 		ElseIf btnCantante.Text = "CF" Then
@@ -134,7 +134,7 @@ Public Class cnt_SelettoreAna
 	Public Sub CaricaBrani()
 		Dim valore As String
 		BraniTA.Connection.ConnectionString = GlobUtente.ConStr
-		valore = Nz(cmbBrano.SelectedValue, "")
+		valore = Nz(cmbBrano.SelectedValue, "", False)
 		If btnBrano.Text = "A" Then
 			BraniTA.FillCD(DataSet1.Brani)
 		Else
@@ -146,7 +146,7 @@ Public Class cnt_SelettoreAna
 	Public Sub CaricaLCopy()
 		Dim valore As String
 		LabelCopyTA.Connection.ConnectionString = GlobUtente.ConStr
-		valore = Nz(cmbLCopy.SelectedValue, "")
+		valore = Nz(cmbLCopy.SelectedValue, "", False)
 		If btnLCopy.Text = "A" Then
 			LabelCopyTA.FillCD(DataSet1.LabelCopy)
 		Else
@@ -230,9 +230,9 @@ Public Class cnt_SelettoreAna
 		Dim valoreCantante As String
 		Dim valoreLC As String
 		' A list never shown yet has no selection under Mono (Windows selects its first, blank row): blank then.
-		valoreBrano = Nz(cmbBrano.SelectedValue, "")
-		valoreCantante = Nz(cmbCantante.SelectedValue, "")
-		valoreLC = Nz(cmbLCopy.SelectedValue, "")
+		valoreBrano = Nz(cmbBrano.SelectedValue, "", False)
+		valoreCantante = Nz(cmbCantante.SelectedValue, "", False)
+		valoreLC = Nz(cmbLCopy.SelectedValue, "", False)
 		CaricaDatiDefault()
 		cmbBrano.SelectedValue = valoreBrano
 		cmbCantante.SelectedValue = valoreCantante

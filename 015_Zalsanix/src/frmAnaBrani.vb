@@ -583,6 +583,8 @@ Public Class frmAnaBrani
         ' Moving to another record stops edits from being flagged until CaricaDati or
         ' AggiungiScheda sets BranoCaricato again.
         BranoCaricato = False
+        ' Under Mono the position box changes before the bound boxes: the code box takes the current record first.
+        txtISRC.DataBindings("Text").ReadValue()
         CaricaDatiGriglie()
     End Sub
 

@@ -457,6 +457,8 @@ Public Class frmAnaLabelCopy
         ' The position box text changes on every navigation. Clearing LabelCopyCaricato means
         ' edits are not flagged until CaricaDati loads rows again.
         LabelCopyCaricato = False
+        ' Under Mono the position box changes before the bound boxes: the code box takes the current record first.
+        txtCodLCopy.DataBindings("Text").ReadValue()
         CaricaDatiGriglie()
     End Sub
 

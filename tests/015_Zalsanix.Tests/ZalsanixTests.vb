@@ -809,4 +809,55 @@ Public Class ZalsanixTests
         End Using
     End Sub
 
+    ' The track card from the ribbon with "Tutti" in the track list, then another ribbon tab and back (the selector
+    ' reloads its lists on the tab change): the list still says "Tutti" and the card still shows the tracks.
+    <Fact>
+    Public Sub SchedaBrano_TuttiNelSelettore_RestaDopoIlCambioDiScheda()
+        Esegui(Cs, "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400001', '2024-05-02', 'PRIMO')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaBrani")
+                    Selettore(f).SetISRC("  Tutti")
+                    Application.DoEvents()
+                    Dim nastro = Campo(Of C1.Win.MellaRa.MellaRa)(f, "MellaRa1")
+                    Dim scheda = nastro.SelectedTab
+                    nastro.SelectedTab = CType(f.GetType().GetProperty("rb_AdL", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), C1.Win.MellaRa.RibbonTab)
+                    nastro.SelectedTab = scheda
+                    Application.DoEvents()
+                    Assert.Equal("  Tutti", Campo(Of ComboBox)(Selettore(f), "cmbBrano").SelectedValue)
+                    Assert.True(Campo(Of Panel)(f.ActiveMdiChild, "Panel1").Visible)
+                End Sub)
+
+            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
+        End Using
+    End Sub
+
+    ' The track card from the ribbon showing two tracks, one on an album and one on none, stepped with its navigator:
+    ' the albums grid belongs to the track shown.
+    <Fact>
+    Public Sub SchedaBrano_Navigatore_LeGriglieSeguonoIlBranoMostrato()
+        Esegui(Cs, "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400001', '2024-05-02', 'ALBA')",
+               "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400002', '2024-05-02', 'TRAMONTO')",
+               "INSERT INTO LabelCopy (CodLabelCopy, Titolo) VALUES ('LC001', 'ALBUM')",
+               "INSERT INTO LabelCopyBrani (CodLabelCopy, ISRC) VALUES ('LC001', 'ITABC2400001')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaBrani")
+                    Selettore(f).SetISRC("  Tutti")
+                    Application.DoEvents()
+                    Dim scheda As Form = f.ActiveMdiChild
+                    Campo(Of BindingNavigator)(scheda, "bnBrani").MoveNextItem.PerformClick()
+                    Application.DoEvents()
+                    Assert.Equal(If(Campo(Of TextBox)(scheda, "txtISRC").Text = "ITABC2400001", 1, 0),
+                                 CType(Campo(Of C1.Win.C1FlexGrid.C1FlexGrid)(scheda, "GridLabelCopy").DataSource, BindingSource).Count)
+                End Sub)
+
+            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
+        End Using
+    End Sub
+
 End Class
