@@ -190,10 +190,10 @@ internal partial class RibbonGallery2 : RibbonDropDownBase2 {
     /// </summary>
     private int _selectedIndex = -1;
     /// <summary>
-    /// LargeImage is the selected index. A new index is forwarded to SelectItem on every copy.
+    /// A new selected index is forwarded to SelectItem on every copy.
     /// Setting the same index again instead refreshes the expanded drop-downs.
     /// </summary>
-    internal int LargeImage {
+    internal int SelectedIndex {
         get { return _selectedIndex; }
         set {
             if (_selectedIndex != value) {

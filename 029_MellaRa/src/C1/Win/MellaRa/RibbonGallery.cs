@@ -108,7 +108,7 @@ namespace C1.Win.MellaRa
 
 			// After cloning items, the source's SelectedIndex is applied to the element so the
 			// highlighted item matches.
-			ItemHandler.SelectItem(GalleryView.LargeImage);
+			ItemHandler.SelectItem(GalleryView.SelectedIndex);
 		}
 		internal override ItemKind GetDisplayMode()
 		{
@@ -537,15 +537,15 @@ namespace C1.Win.MellaRa
 		{
 			get
 			{
-				return GalleryView.LargeImage;
+				return GalleryView.SelectedIndex;
 			}
 			// Setting the same index again raises nothing. A change raises SelectedIndexChanged
 			// and notifies the owner.
 			set
 			{
-				if (GalleryView.LargeImage != value)
+				if (GalleryView.SelectedIndex != value)
 				{
-					GalleryView.LargeImage = value;
+					GalleryView.SelectedIndex = value;
 					Detach();
 				}
 			}

@@ -98,7 +98,7 @@ namespace C1.Win.MellaRa
 			{
 				GalleryItemElement item = rg.ItemHandler.SelectedItem;
 				if (item != null)
-					gallery.LargeImage = rg.ItemHandler.ItemsPanel.Children.IndexOf(item);
+					gallery.SelectedIndex = rg.ItemHandler.ItemsPanel.Children.IndexOf(item);
 
 				foreach (RibbonGalleryElement elem in gallery.Items)
 				{
