@@ -95,9 +95,9 @@ internal partial class RibbonGallery2 : RibbonDropDownBase2 {
         base.ApplySettings(newControl);
     }
     /// <summary>
-    /// ShowBorder reads and writes the expand-button flag, which is applied as CanExpand.
+    /// Expanded reads and writes the expand-button flag, which is applied as CanExpand.
     /// </summary>
-    internal bool ShowBorder {
+    internal bool Expanded {
         get { return _showExpandButton; }
         set {
             // Equal values return early, so repeated assignments cause no per-copy writes.
@@ -121,10 +121,10 @@ internal partial class RibbonGallery2 : RibbonDropDownBase2 {
         }
     }
     /// <summary>
-    /// KeyTip4 is the drop-down item size. Each dimension must be within 1..1000 before anything is
+    /// Each dimension must be within 1..1000 before anything is
     /// stored. For example, 0x20 fails on width and 1001x20 fails on the upper limit.
     /// </summary>
-    internal Size KeyTip4 {
+    internal Size ItemSize {
         get { return _dropDownItemSize; }
         set {
             if (value.Width < 1) DpiHelper.ThrowMustBeGreaterOrEqual("RibbonGallery.ItemSize.Width", value.Width, 1);

@@ -407,11 +407,11 @@ namespace C1.Win.MellaRa
 		{
 			get
 			{
-				return GalleryView.ShowBorder;
+				return GalleryView.Expanded;
 			}
 			set
 			{
-				GalleryView.ShowBorder = value;
+				GalleryView.Expanded = value;
 			}
 		}
 
@@ -437,11 +437,11 @@ namespace C1.Win.MellaRa
 		{
 			get
 			{
-				return GalleryView.KeyTip4;
+				return GalleryView.ItemSize;
 			}
 			set
 			{
-				GalleryView.KeyTip4 = value;
+				GalleryView.ItemSize = value;
 			}
 		}
 		/// <summary>
