@@ -4,7 +4,7 @@ using Microsoft.EntityFrameworkCore;
 
 namespace EvmeLin.Models;
 
-[Keyless]
+[PrimaryKey(nameof(Anno), nameof(Quadro), nameof(Campo))]
 [Table("MOD_770_T", Schema = "dbo")]
 public partial class Mod770T
 {
