@@ -4,7 +4,6 @@ using Microsoft.EntityFrameworkCore;
 
 namespace EvmeLin.Models;
 
-[Keyless]
 [Table("MOD_TabellaFormato", Schema = "dbo")]
 public partial class ModTabellaFormato
 {
