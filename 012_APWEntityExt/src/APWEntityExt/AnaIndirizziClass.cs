@@ -59,7 +59,7 @@ namespace APWEntityExt
             return vret;
         }
         /// <summary>
-        /// Writes one address as a delete followed by an insert, each in its own context and save.
+        /// Writes one address as a delete followed by an insert, each in its own save, in one transaction.
         /// </summary>
         public Boolean SalvaIndirizzo(AnaIndirizziGrid indirizzo, String ConnString)
         {
@@ -85,11 +85,24 @@ namespace APWEntityExt
             // insert.
             if (indirizzo.DaDB)
                 lstDel.Add(indir);
-            // With an empty delete list this returns 0, so the insert still runs.
-            Int32 vret = Delete(lstDel, ConnString);
-            // The delete and insert are separate saves, so a failed insert leaves the old record
-            // already deleted.
-            if (vret > -1) { ok = (Insert(lstIns, ConnString) > -1); } else { ok = false; }
+            try
+            {
+                using (var db = new APWCORRENTEContext(ConnString))
+                using (var tr = db.Database.BeginTransaction())
+                {
+                    // The delete and insert are separate saves in one transaction, so a failed insert
+                    // leaves the old record in place.
+                    db.ZAnaIndirizzis.RemoveRange(lstDel);
+                    db.SaveChanges();
+                    db.ZAnaIndirizzis.AddRange(lstIns);
+                    db.SaveChanges();
+                    tr.Commit();
+                }
+            }
+            catch (Exception)
+            {
+                ok = false;
+            }
             return ok;
         }
         /// <summary>
