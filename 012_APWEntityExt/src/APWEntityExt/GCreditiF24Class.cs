@@ -140,13 +140,21 @@ namespace APWEntityExt
                     listaD.Add(creditoF24);
             }
 
-            // Inserts run only if the delete step did not fail; the two steps are separate
-            // transactions, so a failed insert leaves the deleted rows gone.
-            if (Delete(listaD, ConnString) > -1)
+            // Inserts run only if the delete step did not fail; both steps share one
+            // transaction, so a failed insert brings the deleted rows back.
+            try
             {
-                esito = Insert(listaM, ConnString) > -1;
+                using (var db = new APWCORRENTEContext(ConnString))
+                using (var tr = db.Database.BeginTransaction())
+                {
+                    db.GCreditiF24s.RemoveRange(listaD);
+                    db.SaveChanges();
+                    db.GCreditiF24s.AddRange(listaM);
+                    db.SaveChanges();
+                    tr.Commit();
+                }
             }
-            else
+            catch (Exception)
             {
                 esito = false;
             }
