@@ -23,7 +23,7 @@ namespace APWEntityExt {
             set {
                 // Case is ignored, so "i" is stored as "I"; any other value is dropped and the old
                 // value kept.
-                if (value == OperatoriDPVM.Sostituisci || value.ToUpper() == OperatoriDPVM.Incrementa || value.ToUpper() == OperatoriDPVM.Decrementa) {
+                if (value?.ToUpper() == OperatoriDPVM.Sostituisci || value?.ToUpper() == OperatoriDPVM.Incrementa || value?.ToUpper() == OperatoriDPVM.Decrementa) {
                     _operazione = value.ToUpper();
                 }
             }
