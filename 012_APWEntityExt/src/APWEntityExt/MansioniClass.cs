@@ -143,18 +143,26 @@ namespace APWEntityExt
                 if (item.DaDB == true)
                 {
                     // The same instance goes in both lists; the two operations use separate
-                    // contexts, so tracking does not clash.
+                    // saves, so tracking does not clash.
                     ListaDaEliminare.Add(itemDaElaborare);
                 }
             }
 
-            // Delete and insert run in separate contexts with no shared transaction: if the insert
-            // fails after a successful delete, the edited rows are gone and false is returned.
-            if (Delete(ListaDaEliminare, ConnString) > -1)
+            // Delete and insert run as separate saves inside one transaction: if the insert
+            // fails after a successful delete, both are rolled back and false is returned.
+            try
             {
-                dtReturn = Insert(ListaDaElaborare, ConnString) > -1 ? true : false;
+                using (APWCORRENTEContext dc = new APWCORRENTEContext(ConnString))
+                using (var tr = dc.Database.BeginTransaction())
+                {
+                    dc.ZTabMansionis.RemoveRange(ListaDaEliminare);
+                    dc.SaveChanges();
+                    dc.ZTabMansionis.AddRange(ListaDaElaborare);
+                    dc.SaveChanges();
+                    tr.Commit();
+                }
             }
-            else
+            catch (Exception)
             {
                 dtReturn = false;
             }
