@@ -345,10 +345,11 @@ namespace APWEntityExt
                 // Exceptions are only written to the console, so a failure is seen by the caller
                 // only through the returned text.
                 Console.Write(ex.Message);
+                return ex.Message;
             }
 
-            // When the procedure never ran, Value is unset; ToString on a null Value throws here
-            // instead of returning a message.
+            // Reached only after the procedure ran, so Value holds the text it returned in
+            // @Errore.
             return paramErrore.Value.ToString();
         }
 
@@ -377,6 +378,7 @@ namespace APWEntityExt
             catch (Exception ex)
             {
                 Console.Write(ex.Message);
+                return ex.Message;
             }
 
             return paramErrore.Value.ToString();            
