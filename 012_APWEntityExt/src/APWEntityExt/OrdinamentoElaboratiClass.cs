@@ -58,9 +58,9 @@ namespace APWEntityExt
                             newItem.Riga = Riga++;
                             newItem.DaDB = true;
                             newItem.Nuri = item.Nuri;
-                            // Find returns null when no group has this Nuri, and reading Descri
-                            // then throws; every sort row needs a matching group.
-                            newItem.Gruppo = listaOede.Find(y => y.Nuri.Equals(item.Nuri)).Descri;
+                            // Find returns null when no group has this Nuri; the group name
+                            // is then left null for that row.
+                            newItem.Gruppo = listaOede.Find(y => y.Nuri.Equals(item.Nuri))?.Descri;
                             newItem.Liv1 = item.Liv1;
                             newItem.Liv2 = item.Liv2;
                             newItem.Liv3 = item.Liv3;
