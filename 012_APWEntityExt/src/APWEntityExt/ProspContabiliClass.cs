@@ -140,13 +140,21 @@ namespace APWEntityExt
                 ListaDaEliminare.Add(itemDaElaborare);
             }
 
-            // Delete runs first so re-inserted keys do not collide; the two steps are not in one
-            // transaction, so a failed insert leaves the rows deleted.
-            if (Delete(ListaDaEliminare, ConnString) > -1)
+            // Delete runs first so re-inserted keys do not collide; the two steps share one
+            // transaction, so a failed insert rolls the delete back.
+            try
             {
-                dtReturn = Insert(ListaDaElaborare, ConnString) > -1 ? true : false;
+                using (APWCORRENTEContext dc = new APWCORRENTEContext(ConnString))
+                using (var tr = dc.Database.BeginTransaction())
+                {
+                    dc.ZTabProspContabilis.RemoveRange(ListaDaEliminare);
+                    dc.SaveChanges();
+                    dc.ZTabProspContabilis.AddRange(ListaDaElaborare);
+                    dc.SaveChanges();
+                    tr.Commit();
+                }
             }
-            else
+            catch (Exception)
             {
                 dtReturn = false;
             }
