@@ -19,7 +19,6 @@ namespace APWEntityExt
         [StringLength(26)]
         public String? Deco { get; set; }
 
-        [StringLength(1)]
         public Boolean? f1 { get; set; }
     }
 
