@@ -197,22 +197,28 @@ namespace APWEntityExt
                 if (x.DaDB)
                 {
                     // The same object goes into both lists. It is deleted and then reinserted in a
-                    // separate context, so it can be tracked twice without conflict.
+                    // separate save, so it can be tracked twice without conflict.
                     daCanc.Add(App);
                 }
             }
 
-            // cancello i record modificati già presenti sul DB
-            int esitoDel = Delete(daCanc, ConnString);
-            // Deleting and inserting happen in two separate transactions. If the insert fails
-            // after a successful delete, the old values are already gone.
-            if (esitoDel > -1)
+            try
             {
-                // An empty delete list returns 0, which still counts as success and lets the
-                // insert run.
-                esito = Insert(daAgg, ConnString) > -1;
+                using (APWCORRENTEContext ctx = new APWCORRENTEContext(ConnString))
+                using (var tr = ctx.Database.BeginTransaction())
+                {
+                    // cancello i record modificati già presenti sul DB
+                    ctx.ZVarDps.RemoveRange(daCanc);
+                    ctx.SaveChanges();
+                    // Deleting and inserting share one transaction. If the insert fails
+                    // after a successful delete, the delete is rolled back as well.
+                    // Rows with a value of 0 are not inserted, as in Insert.
+                    ctx.ZVarDps.AddRange(daAgg.Where(x => x.ValoreVm != 0));
+                    ctx.SaveChanges();
+                    tr.Commit();
+                }
             }
-            else
+            catch (Exception)
             {
                 esito = false;
             }
