@@ -115,12 +115,19 @@ namespace APWEntityExt {
 
             // Deletes run first so renumbered rows can take keys that old rows still hold; if the
             // delete fails, nothing is inserted.
-            if (Delete(listaDaEliminare, ConnString) > -1) {
-                // The delete and insert are separate saves, so an insert failure leaves the
-                // deleted rows gone.
-                retVal = (Insert(listaDaSalvare, ConnString) > -1);
+            try {
+                using (APWCORRENTEContext ctx = new APWCORRENTEContext(ConnString))
+                using (var tr = ctx.Database.BeginTransaction()) {
+                    ctx.ZTabDuplicheDetts.RemoveRange(listaDaEliminare);
+                    ctx.SaveChanges();
+                    // The delete and insert share one transaction, so an insert failure leaves the
+                    // deleted rows in place.
+                    ctx.ZTabDuplicheDetts.AddRange(listaDaSalvare);
+                    ctx.SaveChanges();
+                    tr.Commit();
+                }
             }
-            else {
+            catch (Exception) {
                 retVal = false;
             }
             return retVal;
