@@ -379,7 +379,7 @@ namespace APWEntityExt
                 using (APWCORRENTEContext db = new APWCORRENTEContext(ConnString))
                 {
                     // The highest case ID is taken as the latest; when none exists, null is
-                    // returned, and errors are only written to the console.
+                    // returned, and errors are written to the console and rethrown.
                     record = db.ZTabMalattia.OrderByDescending(x => x.Idpratica).FirstOrDefault(x => x.CodErogante.Equals(CodErogante) && x.CodDipendente.Equals(CodDipendente));
                     record = NzTabMalattia(record);
                 }
@@ -387,6 +387,7 @@ namespace APWEntityExt
             catch (Exception ex)
             {
                 Console.WriteLine(ex.Message);
+                throw;
             }
 
             return record;
