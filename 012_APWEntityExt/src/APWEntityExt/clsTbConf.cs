@@ -35,7 +35,7 @@ namespace APWEntityExt
 
         public int SetValore(ATbconf Valore)
         {
-            // Stays -1 even after a successful save, because nothing below assigns it.
+            // Stays -1 on failure; a successful save sets it to the number of rows written.
             int ret = -1;
             try
             {
@@ -66,7 +66,7 @@ namespace APWEntityExt
                         _context.ATbconfs.Add(t1);
                     }
 
-                    _context.SaveChanges();
+                    ret = _context.SaveChanges();
                 }
             }
             catch (Exception)
