@@ -57,10 +57,10 @@ public class UniversalLabelCopyParser : ILabelCopyParser
     {
         var tracks = new List<Track>();
 
-        // Singleline lets ".*?" cross line breaks, so the ISRC may sit on a later line than the
-        // duration; the lazy match stops at the nearest ISRC.
+        // Singleline lets the gap cross line breaks, so the ISRC may sit on a later line than the
+        // duration; the lazy match stops at the nearest ISRC and never crosses another track line.
         var pattern = new Regex(
-            @"(\d+)\.\s+(.*?)\s+(0:\d{2}:\d{2}).*?ISRC:\s*([A-Z0-9]+)",
+            @"(\d+)\.\s+((?:(?!0:\d{2}:\d{2}).)*?)\s+(0:\d{2}:\d{2})(?:(?!\d+\.\s+[^\r\n]*?\s0:\d{2}:\d{2}).)*?ISRC:\s*([A-Z0-9]+)",
             RegexOptions.Singleline);
 
         var matches = pattern.Matches(text);
