@@ -123,10 +123,10 @@ namespace C1.Win.Calendar.DateEdit
 
         internal bool ShouldSerializeWorkDays()
         {
-            // WorkDays is written only when at least one of Monday to Friday is not a work day.
-            // Saturday and Sunday are not checked, so changes limited to them are not serialized
-            // by this test.
-            return !WorkDays.Monday || !WorkDays.Tuesday || !WorkDays.Wednesday || !WorkDays.Thursday || !WorkDays.Friday;
+            // WorkDays is written when at least one of Monday to Friday is not a work day, or
+            // when Saturday or Sunday is a work day.
+            return !WorkDays.Monday || !WorkDays.Tuesday || !WorkDays.Wednesday || !WorkDays.Thursday || !WorkDays.Friday
+                || WorkDays.Saturday || WorkDays.Sunday;
         }
 
         internal void ResetWorkDays()
