@@ -165,9 +165,11 @@ internal class NumericSpinner : DockPanel, IAccessibleElement
 
     public void CommitEdit(bool cancel)
     {
+        // Text that does not parse as an int (too many digits) is out of range as well.
+        bool parses = string.IsNullOrEmpty(textElement.TextBox.Text) || int.TryParse(textElement.TextBox.Text, out _);
         int num = Value;
         // An out-of-range value always finishes as cancelled, whatever the caller passed.
-        if ((num < minimum) || (num > maximum))
+        if (!parses || (num < minimum) || (num > maximum))
         {
             OnEditFinished(new CancelEventArgs(true));
         }
@@ -187,9 +189,15 @@ internal class NumericSpinner : DockPanel, IAccessibleElement
             {
                 textElement.TextBox.Text = minimum.ToString();
             }
-            // The key filter only allows digits and Backspace, but text set from elsewhere is not
-            // checked here before parsing.
-            return int.Parse(textElement.TextBox.Text);
+            // The key filter only allows digits and Backspace; text that still does not parse as an
+            // int is replaced with the minimum as well.
+            int result;
+            if (!int.TryParse(textElement.TextBox.Text, out result))
+            {
+                textElement.TextBox.Text = minimum.ToString();
+                result = minimum;
+            }
+            return result;
         }
         set
         {
