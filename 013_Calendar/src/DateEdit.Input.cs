@@ -256,7 +256,7 @@ internal partial class DateTimeEditor : DateFieldController
             case Keys.Delete:
                 {
                     var textLen = _de.Text;
-                    if (textLen != null && _de.SelectionLength == 0 && textLen.Length == _de.SelectionLength)
+                    if (textLen != null && textLen.Length == _de.SelectionLength)
                     {
                         _selectedPart?.Exit();
                         _selectedPart = null;
@@ -3266,9 +3266,9 @@ internal partial class DateTimeEditor : DateFieldController
         }
         internal override void Increment()
         {
-            // In strict mode the hour cycles 0–23 without touching the sign. In lenient mode the
+            // In lenient mode the hour cycles 0–23 without touching the sign. In strict mode the
             // step is applied to the signed offset, so it moves across zero and flips the sign.
-            if (!State.WrapAround)
+            if (State.WrapAround)
             {
                 if (this.hour < 23) { this.hour++; }
                 else { this.hour = 0; }
