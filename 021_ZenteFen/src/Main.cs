@@ -112,11 +112,11 @@ namespace ZenteFen
                                 if (T1 > -1)
                                 {
                                     //Esiste l'azienda quindi carica i nodi posizioniContributive
-                                    nodiA_PosContributiva = nodiA_Azienda[T1].SelectNodes("//PosContributiva");
+                                    nodiA_PosContributiva = nodiA_Azienda[T1].SelectNodes("PosContributiva");
                                     // Positions are taken from the secondary company w and
                                     // compared by Matricola against those of the main company at
                                     // T1.
-                                    nodiB_PosContributiva = nodiB_Azienda[w].SelectNodes("//PosContributiva");
+                                    nodiB_PosContributiva = nodiB_Azienda[w].SelectNodes("PosContributiva");
 
                                     for (int k = 0; k <= (nodiB_PosContributiva.Count - 1); k++)
                                     {
@@ -124,13 +124,15 @@ namespace ZenteFen
 
                                         if (T2 > -1)
                                         {
-                                            nodiB_DenunciaIndividuale = nodiB_PosContributiva[k].SelectNodes("//DenunciaIndividuale");
+                                            nodiB_DenunciaIndividuale = nodiB_PosContributiva[k].SelectNodes("DenunciaIndividuale");
 
                                             for (int v = 0; v <= (nodiB_DenunciaIndividuale.Count - 1); v++)
                                             {
                                                 //Se la matricola esiste allora inserisce solo la denuncia individuale
                                                 xmlA = AggiungiDenunciaIndividuale(xmlA, T1, T2, nodiB_DenunciaIndividuale[v]);
                                             }
+
+                                            xmlA = AggiornaDenunciaAziendale(xmlA, xmlB, T1, T2);
 
                                         }
                                         else
@@ -148,7 +150,6 @@ namespace ZenteFen
 
                             }
 
-                            xmlA = AggiornaDenunciaAziendale(xmlA, xmlB, T1, T2);
                             xmlA.CreateXmlDeclaration("1.0", "UTF-8", "no");
                             // The output path is the destination folder joined with NomeFile,
                             // using a backslash.
@@ -234,7 +235,7 @@ namespace ZenteFen
             XmlNode root = fileA.DocumentElement;
             newNode = fileA.ImportNode(nodoB_DenunciaIndividuale, true);
 
-            root.SelectNodes("//Azienda")[t1].SelectNodes("//PosContributiva")[t2].AppendChild(newNode);
+            root.SelectNodes("//Azienda")[t1].SelectNodes("PosContributiva")[t2].AppendChild(newNode);
 
 
             XmlDocument fileA_aggiornato = new XmlDocument();
@@ -258,16 +259,16 @@ namespace ZenteFen
             XmlNode nodoFileA_DenAziendale = null;
             XmlNode nodoFileB_DenAziendale = null;
 
-            nodoFileA_DenAziendale = fileA.DocumentElement.SelectNodes("//Azienda")[t1].SelectNodes("//PosContributiva")[t2].SelectSingleNode("//DenunciaAziendale");
-            nodoFileB_DenAziendale = fileB.DocumentElement.SelectNodes("//Azienda")[t1].SelectNodes("//PosContributiva")[t2].SelectSingleNode("//DenunciaAziendale");
+            nodoFileA_DenAziendale = fileA.DocumentElement.SelectNodes("//Azienda")[t1].SelectNodes("PosContributiva")[t2].SelectSingleNode("DenunciaAziendale");
+            XmlNode nodoFileB_Azienda = fileB.DocumentElement.SelectNodes("//Azienda")[ConfrontoAzienda(fileA.DocumentElement.SelectNodes("//Azienda")[t1], fileB.DocumentElement.SelectNodes("//Azienda"))];
+            nodoFileB_DenAziendale = nodoFileB_Azienda.SelectNodes("PosContributiva")[ConfrontoMatricola(fileA.DocumentElement.SelectNodes("//Azienda")[t1].SelectNodes("PosContributiva")[t2], nodoFileB_Azienda.SelectNodes("PosContributiva"))].SelectSingleNode("DenunciaAziendale");
 
             // The company declaration is detached and later re-appended, so it ends up as the last
             // child of the position, after any declarations appended earlier.
-            root.SelectNodes("//Azienda")[t1].SelectNodes("//PosContributiva")[t2].RemoveChild(nodoFileA_DenAziendale);
+            root.SelectNodes("//Azienda")[t1].SelectNodes("PosContributiva")[t2].RemoveChild(nodoFileA_DenAziendale);
 
-            // Because the path starts with "//", this counts every DenunciaIndividuale in the
-            // whole document, not only those under one position.
-            nodoFileA_DenAziendale.SelectSingleNode("DatiQuadraturaRetrContr").SelectSingleNode("NumDenIndiv").InnerText = Convert.ToString(fileA.DocumentElement.SelectNodes("//Azienda")[t1].SelectNodes("//PosContributiva")[t2].SelectNodes("//DenunciaIndividuale").Count);
+            // This counts only the DenunciaIndividuale nodes under this position.
+            nodoFileA_DenAziendale.SelectSingleNode("DatiQuadraturaRetrContr").SelectSingleNode("NumDenIndiv").InnerText = Convert.ToString(fileA.DocumentElement.SelectNodes("//Azienda")[t1].SelectNodes("PosContributiva")[t2].SelectNodes("DenunciaIndividuale").Count);
             // The totals are summed as integers, for example 1500 in the main file plus 250 in the
             // secondary gives 1750. Text that is not an integer throws, and the message is
             // returned by IntegraFile.
@@ -277,7 +278,7 @@ namespace ZenteFen
             // The detached node is imported again before it is appended back under the same
             // position.
             newNode = fileA.ImportNode(nodoFileA_DenAziendale, true);
-            root.SelectNodes("//Azienda")[t1].SelectNodes("//PosContributiva")[t2].AppendChild(newNode);
+            root.SelectNodes("//Azienda")[t1].SelectNodes("PosContributiva")[t2].AppendChild(newNode);
 
 
             XmlDocument fileA_aggiornato = new XmlDocument();
