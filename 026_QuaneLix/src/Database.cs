@@ -71,7 +71,7 @@ namespace QuaneLix
                     }
                     else
                     {
-                        property.SetValue(obj, value); // Imposta la proprietà se l'input è una stringa
+                        property.SetValue(obj, value == null ? null : Convert.ChangeType(value, Nullable.GetUnderlyingType(property.PropertyType) ?? property.PropertyType)); // Converte la stringa nel tipo della proprietà
                     }
                 }
                 else
