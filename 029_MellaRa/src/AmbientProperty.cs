@@ -58,6 +58,7 @@ internal class AmbientProperty<T0> {
         // The explicit flag is cleared first; the cached inherited value is only a snapshot,
         // because GetValue searches the parents again while no value is set.
         this.value = FindAmbientValue(this.control, this.propertyName, this.defaultValue);
+        NotifyChildren(this.control, this.propertyName);
     }
 
     private void OnParentChanged(object sender, EventArgs e) {
