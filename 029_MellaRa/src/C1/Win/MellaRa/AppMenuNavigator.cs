@@ -170,8 +170,7 @@ namespace C1.Win.MellaRa
 		protected override void WndProc(ref Message a)
 		{
 			// Handles WM_NCHITTEST, message 132. A point over the caption panel returns
-			// HTTRANSPARENT (-1), and any other point returns without calling base, so the default
-			// hit-test handling is skipped.
+			// HTTRANSPARENT (-1), and any other point is passed to the default hit-test handling.
 			if (a.Msg == 132)
 			{
 				int x = C1.Util.Win.Win32.GET_X_LPARAM(a.LParam);
@@ -180,6 +179,7 @@ namespace C1.Win.MellaRa
 				Point p = point;
 				if (!(View.HitTest(p) is AppMenuPanel2.CaptionPanel2))
 				{
+					base.WndProc(ref a);
 					return;
 				}
 				a.Result = new IntPtr(-1);
