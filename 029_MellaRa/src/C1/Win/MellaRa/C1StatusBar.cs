@@ -1072,7 +1072,7 @@ namespace C1.Win.MellaRa
 
 			// Values equal to the given defaults are not written. Load applies the same defaults
 			// when an attribute is absent.
-			XmlUtil.Write(writer, "rightPaneWidth", this.RightPaneWidth, -1);
+			XmlUtil.Write(writer, "rightPaneWidth", this.rightPaneWidthSetting, -1);
 
 			XmlUtil.Write(writer, "showDropDownsOnTop", this.ShowDropDownsOnTop, true);
 			XmlUtil.Write(writer, "sizingGrip", this.SizingGrip, true);
