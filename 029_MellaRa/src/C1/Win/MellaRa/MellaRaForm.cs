@@ -4289,7 +4289,13 @@ namespace C1.Win.MellaRa
 		private void WmGetText(ref Message msg)
 		{
 			string formattedMdiText = _text.TitleText;
-			int lengthOfText = formattedMdiText.Length;
+			int bufferSize = msg.WParam.ToInt32();
+			if (bufferSize <= 0)
+			{
+				msg.Result = IntPtr.Zero;
+				return;
+			}
+			int lengthOfText = Math.Min(formattedMdiText.Length, bufferSize - 1);
 
 			// Translates the formatted title to a platform suitable one.
 			if (Marshal.SystemDefaultCharSize == 2)
@@ -4297,8 +4303,7 @@ namespace C1.Win.MellaRa
 				// Unicode environment.
 				for (int i = 0; i < lengthOfText; i++)
 				{
-					// Text is written without a length check, so the caller's buffer has to hold
-					// the title plus its terminator.
+					// Text is cut to the caller's buffer size, leaving room for the terminator.
 					Marshal.WriteInt16(msg.LParam, i * 2, formattedMdiText[i]);
 				}
 
