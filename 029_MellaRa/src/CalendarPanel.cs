@@ -392,6 +392,8 @@ internal partial class CalendarPanel : GridPanel
     e.Style = style;
     if (style1 == null)
       return style != null;
+    if (style == null)
+      return false;
     return !object.Equals((object) style1.Font, (object) style.Font) || !object.Equals((object) style1.Padding, (object) style.Padding);
   }
 
