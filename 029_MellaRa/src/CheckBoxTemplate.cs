@@ -36,13 +36,11 @@ internal class CheckBoxTemplate : ButtonTemplate
 	/// <param name="element">The element to apply the settings to.</param>
 	internal override void ApplySettings(RibbonElement/*!*/ element)
 	{
-		// Only a true value is pushed; when this template is unchecked, an attached element keeps
-		// whatever checked state it already had.
-		if (isChecked)
+		// The template's checked state is pushed to the element, whether it is true or false.
 		{
 			RibbonCheckBoxElement checkBox = (RibbonCheckBoxElement)element;
 
-			checkBox.CheckElement.Checked = true;
+			checkBox.CheckElement.Checked = isChecked;
 		}
 
 		// The check state is set before the base call, so the button settings are applied
