@@ -91,7 +91,7 @@ internal class ContextualGroupFloatieContent : FloatieForm
         if (_inChange)
             return;
         // _inChange stops RefreshCustomState from writing back the value it just read.
-        SetPropertyValue(C1_RibbonComponent? "VisualStyle" :"Color", (VisualStyle)_cbRibbonStyle.SelectedIndex);
+        SetPropertyValue(C1_RibbonComponent? "VisualStyle" :"Color", C1_RibbonComponent ? (object)(VisualStyle)_cbRibbonStyle.SelectedIndex : Enum.ToObject(GetPropertyValue("Color").GetType(), _cbRibbonStyle.SelectedIndex));
     }
     #endregion
 
