@@ -114,7 +114,7 @@ internal partial class CustomizeQatItem : DropDownElementBase
 					scolor = StyleColor.DropDownArrowPressed;
 				else if ( IsHot )
 					scolor = StyleColor.DropDownArrowHot;
-				else if ( ((MellaRa)this.Element2).RootElementLazy.OfficeStyle.IsBlack )
+				else if ( ((MellaRa)this.Element2.Renderer).RootElementLazy.OfficeStyle.IsBlack )
 					scolor = ( this.IsEnabled ? StyleColor.FormDropDownArrowBlack : StyleColor.FormDropDownArrowDisabledBlack );
 				else
 					scolor = ( this.IsEnabled ? StyleColor.FormDropDownArrow : StyleColor.FormDropDownArrowDisabled );
