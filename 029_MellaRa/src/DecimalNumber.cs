@@ -387,6 +387,7 @@ internal class DecimalNumber
 				// Rounds to the significant digit count before splitting into mantissa and
 				// fraction.
 				Round(significantDigits - _exponent, true);
+				integerDigits = _exponent + options.ScaleExponent;
 			}
 			for (; index < _digitCount && index < options.MinIntegerDigits; index++)
 			{
