@@ -485,8 +485,18 @@ internal class GripResizer : C1.Framework.RowPanel
     public override void OnMouseLostCapture(System.Windows.Forms.MouseEventArgs e)
     {
         // Losing capture is treated as releasing the button, so the drag ends and the region is
-        // restored. This only happens if the args report the left button.
+        // restored, even when the args report no pressed button.
         OnMouseUp(e);
+        if (resizing)
+        {
+            PopupWindow popup = owner.OwnerControl.Popup;
+            if (popup != null)
+            {
+                popup.LayingOut = false;
+                popup.UpdateRegion();
+            }
+            resizing = false;
+        }
     }
 
     public override void OnMouseMove(System.Windows.Forms.MouseEventArgs e)
