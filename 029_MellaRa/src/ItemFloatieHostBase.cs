@@ -346,7 +346,7 @@ internal class ItemFloatieHostBase : FloatieActions
       this.AddToHotButton.Visible = false;
       this.RemoveFromHotButton.Visible = false;
     }
-    else if (ribbon.Qat.MenuItems.Contains(this.Target))
+    else if (ribbon.Qat.MenuItems.Contains(this.ActiveItem))
     {
       this.AddToHotButton.Visible = false;
       this.RemoveFromHotButton.Visible = true;
