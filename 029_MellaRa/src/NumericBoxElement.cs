@@ -445,7 +445,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
         get => number.IsZero;
         set
         {
-            savedIsEmpty = true;
+            savedIsEmpty = value;
             if (value && !IsEmpty)
             {
                 SetValueInternal(decimal.Zero, true, false);
