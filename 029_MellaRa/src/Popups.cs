@@ -331,11 +331,14 @@ internal partial class GalleryPopup2 : PopupWindow
 		}
 		// Setting a new item marks it hot without raising events and scrolls it into view.
 		// Restoring is held true meanwhile so item_Layout ignores the hot changes this causes. The
-		// previous item is not cleared here; callers use Clear first.
+		// previous item is cleared first.
 		set
 		{
 			if (value != this._activeItem)
 			{
+				this.Restoring = true;
+				this.Clear();
+				this.Restoring = false;
 				this._activeItem = value;
 
 				if (this._activeItem != null)
