@@ -1248,7 +1248,8 @@ internal class RibbonDesignBehavior
         }
 
 		PropertyDescriptor descriptor = TypeDescriptor.GetProperties(group).Find("Items", false);
-		this.NotifyComponentChanging(group, descriptor);
+		if (!this.NotifyComponentChanging(group, descriptor))
+			return;
 
 		group.Items.j();
 
@@ -1267,7 +1268,8 @@ internal class RibbonDesignBehavior
 		}
 
 		PropertyDescriptor descriptor = TypeDescriptor.GetProperties(tab).Find("Groups", false);
-		this.NotifyComponentChanging(tab, descriptor);
+		if (!this.NotifyComponentChanging(tab, descriptor))
+			return;
 
 		tab.Groups.ClearAndDisposeGroups();
 		this.NotifyComponentChanged(tab, descriptor);
@@ -1285,7 +1287,8 @@ internal class RibbonDesignBehavior
         }
 
 		PropertyDescriptor descriptor = TypeDescriptor.GetProperties(tabGroup).Find("Tabs", false);
-		this.NotifyComponentChanging(tabGroup, descriptor);
+		if (!this.NotifyComponentChanging(tabGroup, descriptor))
+			return;
 
 		tabGroup.Tabs.ClearAndDisposeTabs();
 		this.NotifyComponentChanged(tabGroup, descriptor);
