@@ -1304,6 +1304,7 @@ internal abstract partial class RibbonElement : StackPanel, IRibbonElementHolder
 	internal Image LoadSmallImage(RibbonStyle style, SlotKind slot = SlotKind.Slot1)
 	{
 		Image image = null;
+		HasLargeImage = false;
 		if (!(owner is RibbonItem ribbonItem))
 		{
 			return null;
@@ -1372,6 +1373,7 @@ internal abstract partial class RibbonElement : StackPanel, IRibbonElementHolder
 		// Cleared first so a call that finds no image does not leave the flag from an earlier
 		// call.
 		HasSmallImage = false;
+		HasScaledImage = false;
 		if (!(owner is RibbonItem ribbonItem))
 		{
 			return null;
