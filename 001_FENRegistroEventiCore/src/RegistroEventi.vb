@@ -160,6 +160,8 @@ Public Class RegistroEventi
                     Comando = Comando & "'" & MyInstr(stringa) & "'"
                 Case 22, 23, 24, 25, 26, 27, 28, 35, 39, 40, 41, 301, 303, 304, 305, 400, 401
                     Comando = Comando & "'Erogante: " & Format(n1, "000") & " " & MyInstr(stringa) & "'"
+                Case Else
+                    Comando = Comando & "'" & MyInstr(Left(stringa, 200)) & "'"
             End Select
 
             If Dettaglio <> "" Then
