@@ -30,7 +30,7 @@ Public Class frmRegistroEventiDettaglio
         Select Case Tasto
 
             Case 1
-                rs.Close()
+                If rs IsNot Nothing Then rs.Close()
                 Me.Close()
 
             Case 2
@@ -70,14 +70,16 @@ Public Class frmRegistroEventiDettaglio
     Private Sub CaricaDati(ByVal ID As Integer)
         Dim DBConn As SqlConnection
         DBConn = New SqlConnection(GlobConnString)
-        DBConn.Open()
-        Call RenvoLin.UtilDatabase.EseguiSQLRS(m_stSQL & " AND IDRegistro = " & ID, rs, DBConn)
+        Try
+            DBConn.Open()
+            Call RenvoLin.UtilDatabase.EseguiSQLRS(m_stSQL & " AND IDRegistro = " & ID, rs, DBConn)
 
-        If rs.Read Then
-            VisualizzaDati(rs)
-        End If
-
-        DBConn.Close()
+            If rs.Read Then
+                VisualizzaDati(rs)
+            End If
+        Finally
+            DBConn.Close()
+        End Try
 
         ' Set after loading, so Find works from the entry now on screen.
         m_IDRegistro = ID
