@@ -136,7 +136,7 @@ Public Class clsArchiviazioneZalberixData
     Public Sub CreaXML(nomefile As String)
         ' Kill deletes the previous export file. It accepts wildcards and raises an error when no
         ' file matches.
-        Kill(nomefile)
+        If Dir(nomefile) <> "" Then Kill(nomefile)
         ' The output is UTF-8, and WriteStartDocument(True) below writes standalone="yes" in the
         ' XML declaration.
         Writer = New System.Xml.XmlTextWriter(nomefile, System.Text.Encoding.UTF8)
@@ -152,7 +152,6 @@ Public Class clsArchiviazioneZalberixData
 
         ' XML root
         Writer.WriteStartElement("ZalberixPagDataset")
-        Writer.WriteEndElement()
     End Sub
 
 
@@ -205,7 +204,7 @@ Public Class clsArchiviazioneZalberixData
             Writer.WriteStartElement("Tipo") : Writer.WriteString(Tipo) : Writer.WriteEndElement()
             ' Ufficiale is converted implicitly to text, e.g. 1 becomes "1".
             Writer.WriteStartElement("Ufficiale") : Writer.WriteString(Ufficiale) : Writer.WriteEndElement()
-            Writer.WriteStartElement("NomeFile") : Writer.WriteString(IO.Path.GetFileName(nomefile & ".pdf") & ".pdf") : Writer.WriteEndElement()
+            Writer.WriteStartElement("NomeFile") : Writer.WriteString(IO.Path.GetFileName(nomefile & ".pdf")) : Writer.WriteEndElement()
             Writer.WriteStartElement("LoginPerc") : Writer.WriteString("") : Writer.WriteEndElement()
             Writer.WriteStartElement("PasswordPerc") : Writer.WriteString("") : Writer.WriteEndElement()
 
