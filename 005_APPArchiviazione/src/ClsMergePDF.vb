@@ -46,7 +46,11 @@ Public Class clsMergePDF
             pdfFileList.Add(filerename)
             pdfFileList.Add(filein)
             Dim outputFileFullName As String = fileout
-            MergePdfFiles(pdfFileList, outputFileFullName)
+            If Not CBool(MergePdfFiles(pdfFileList, outputFileFullName)) Then
+                ' Puts the earlier pages back under the original name.
+                File.Delete(fileout)
+                File.Move(filerename, fileout)
+            End If
             Return
         End If
         File.Copy(filein, fileout)
