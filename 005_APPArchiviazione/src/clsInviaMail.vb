@@ -296,7 +296,14 @@ Public Class clsInviaMail
         End If
 
         'Invia
-        smtpClient.Send(mail)
+        Try
+            smtpClient.Send(mail)
+        Finally
+            ' Mono's MailMessage.Dispose leaves the attachments open: they are released here.
+            mail.Attachments.Dispose()
+            mail.Dispose()
+            smtpClient.Dispose()
+        End Try
 
 
     End Sub
@@ -308,7 +315,7 @@ Public Class clsInviaMail
             arrmailTo = Split(m_MailDestinatario, ";")
             Dim i As Integer
             For i = LBound(arrmailTo) To UBound(arrmailTo)
-                mail.To.Add(arrmailTo(i))
+                If arrmailTo(i) <> "" Then mail.To.Add(arrmailTo(i))
             Next
         End If
 
@@ -324,7 +331,7 @@ Public Class clsInviaMail
             arrmailToCC = Split(m_MailDestinatarioCC, ";")
             Dim i As Integer
             For i = LBound(arrmailToCC) To UBound(arrmailToCC)
-                mail.CC.Add(arrmailToCC(i))
+                If arrmailToCC(i) <> "" Then mail.CC.Add(arrmailToCC(i))
             Next
         End If
 
@@ -340,7 +347,7 @@ Public Class clsInviaMail
             arrmailToCCn = Split(m_MailDestinatarioCCn, ";")
             Dim i As Integer
             For i = LBound(arrmailToCCn) To UBound(arrmailToCCn)
-                mail.Bcc.Add(arrmailToCCn(i))
+                If arrmailToCCn(i) <> "" Then mail.Bcc.Add(arrmailToCCn(i))
             Next
         End If
 
