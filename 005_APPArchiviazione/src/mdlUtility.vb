@@ -80,6 +80,7 @@ Module mdlUtility
             ' An IDUtente of 0 or less reads the key without a user filter.
             If IDUtente > 0 Then stSql &= " AND IDUtente = " & IDUtente
             EseguiSQLRS(stSql, rs, cn)
+            If rs Is Nothing Then Return valore
             ' Only the first matching row is used.
             If rs.Read Then
                 valore = Nz(rs("valore"))
@@ -92,6 +93,9 @@ Module mdlUtility
         Catch ex As Exception
             ' After an error the function returns "", not _default.
             MsgBox("Error " & Err.Number & " (" & Err.Description & ")" & " in procedure Valore of " & "Modulo di classe clsConfigurazioni")
+        Finally
+            If rs IsNot Nothing Then rs.Close()
+            cn.Close()
         End Try
         GetValore = valore
 
