@@ -139,9 +139,9 @@ Public Class ClsStampeTemporanee
 			Next
 		End If
 
-		' The Boolean result is discarded, so callers of InserisciRecord cannot see whether the
+		' A failed save raises an exception, so callers of InserisciRecord can see whether the
 		' row was saved.
-		Addnew(Elemento)
+		If Not Addnew(Elemento) Then Throw New InvalidOperationException("WTmpStampa row not saved.")
 
 	End Sub
 
