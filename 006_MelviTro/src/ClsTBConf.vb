@@ -67,7 +67,7 @@ Public Class ClsTBConf
         Dim _ris As Boolean = False
         Try
             'sicuramente meglio cancellare
-            DeleteValore(Chiave, IDUtente)
+            If Not DeleteValore(Chiave, IDUtente) Then Return False
             Using db As APWGENContext = New APWGENContext(GlobConnStringGEN)
                 '-------------------------------------------------------------
                 'lo aggiungiamo comunque
