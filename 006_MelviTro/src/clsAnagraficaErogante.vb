@@ -65,6 +65,7 @@ Public Class clsAnagraficaErogante
             End Using
         Catch ex As Exception
             StampaErr(0, ex.Message & " in procedure CaricaErogante of clsAnagraficaErogante", "", "")
+            oErogante = Nothing
         End Try
         Return oErogante
     End Function
