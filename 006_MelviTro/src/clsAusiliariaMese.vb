@@ -32,11 +32,11 @@ Public Class clsAusiliariaMese
             Using dc = New SyriVio.APWCORRENTEContext(m_ConnString)
                 Dim AusMese = dc.ZAusMeseTabs.Find(CodErogante)
                 If Not IsNothing(AusMese) Then
-                    Anno = Nz(AusMese.Dat1.Trim(), "", True)
+                    Anno = Nz(AusMese.Dat1, "", True).Trim()
                 End If
             End Using
             If Anno.Length() = 10 Then
-                Anno = Anno.Substring(5, 4)
+                Anno = Anno.Substring(6, 4)
             End If
         Catch ex As Exception
             GestisciErrore(ex, "clsAusiliariaMese.AnnoAusMese")
