@@ -37,6 +37,7 @@ Public Class ClsCampiDP
 			' 250 to 299 and N from 300.
 			For DP As Integer = 101 To 4000
 				Dim ValDef As String
+				TDP = New TCampiDP With {.Deco = "", .Campo = ""}
 				TDP.IDDP = DP
 				Select Case TDP.IDDP
 					Case < 250
