@@ -425,7 +425,7 @@ Partial Public Class ClsF24Tributi
                 If Valore <> 0 Then
                     FD = New F24.F24Dati(Variabili.F24Sezione.Comuni, cc.CodComune, String.Empty, Mese, String.Empty, 0, 0, 0, Valore, 0, 0, False, False, True, "", "", "", "", "") With {.CentriDiCosto = tCC.CodiceCC}
                     F24.ListaTributi.Add(FD)
-                    If Check Then CancellaRestituzioniComuni(tCC, cc.CodComune)
+                    cc.Valore = 0
                 End If
             Next
 
