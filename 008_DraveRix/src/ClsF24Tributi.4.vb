@@ -118,7 +118,7 @@ Partial Public Class ClsF24Tributi
                     ' This row appears only while Imp885 is still nonzero, which means no
                     ' earlier row for this region has consumed and cleared it.
                     If R.Imp885 <> 0 Then
-                        Dim F As New F24.F24Dati(Variabili.F24Sezione.Regioni, R.Cod, tipoImposta, Mese, String.Empty, R.Imp1211, 0, 0, 0, 0, 0, False, False, True, "", "", "", "", "") With {.CentriDiCosto = Tot.CodiceCC}
+                        Dim F As New F24.F24Dati(Variabili.F24Sezione.Regioni, R.Cod, tipoImposta, Mese, String.Empty, R.Imp885, 0, 0, 0, 0, 0, False, False, True, "", "", "", "", "") With {.CentriDiCosto = Tot.CodiceCC}
                         F24.ListaTributi.Add(F)
                     End If
                 Next
