@@ -89,7 +89,7 @@ Partial Public Class ClsF24Tributi
                                 ' All header fields come from the first-page header, except the
                                 ' period key and CoEn, which is left empty.
                                 Dim GenApw As New SyriVio.Models.FF24gen With {
-                                    .CodErogante = Gen.CodErogante,
+                                    .CodErogante = Foglio.CodErogante,
                                     .Peri = Foglio.Peri & Format(Foglio.Foglio, "00"),
                                     .Cods = Gen.Cods,
                                     .Azcr = Gen.Azcr,
