@@ -15,9 +15,10 @@ Partial Public Class ClsF24Tributi
                     ' non-numeric entry makes Parse throw, so the function returns an empty
                     ' string.
                     Dim lCentriCosto As List(Of Integer) = Parametri.sCentriCosto.Split(","c).Select(Function(s) Int32.Parse(s.Trim())).ToList()
-                    ' Codes are joined with no separator between them.
-                    ret = String.Concat(db.ZTabCentriCostos.Where(Function(x) x.CodErogante = Parametri.CodErogante AndAlso lCentriCosto.Contains(x.Idcent)) _
-                                    .Select(Function(x) Nz(x.Cfcoobb, "", True)))
+                    ' The first non-empty code among the selected cost centres is returned.
+                    ret = If(db.ZTabCentriCostos.Where(Function(x) x.CodErogante = Parametri.CodErogante AndAlso lCentriCosto.Contains(x.Idcent)) _
+                                    .Select(Function(x) Nz(x.Cfcoobb, "", True)).AsEnumerable() _
+                                    .FirstOrDefault(Function(c) c <> String.Empty), String.Empty)
                 End Using
             End If
         Catch ex As Exception
