@@ -277,18 +277,20 @@ Partial Public Class ClsF24Tributi
     Sub Genera1627()
         For Each TotCC As F24.TotalizzatoreCentrodiCosto In llTotCC
             Dim nF24 As F24.F24Dati = Nothing
-            If Parametri.Periodo < "201507" Then
-                ' m1627 is read only for periods before 201507.
-                If m1627 > 0 Then
+            If Parametri.Periodo >= "201507" Then
+                ' m1627 is read only for periods from 201507, when the generators fill it.
+                If m1627 < 0 Then
                     ' The month is left empty. The IIf test on an absolute value is always true,
                     ' so the eighth argument is always the rounded absolute amount.
                     nF24 = New F24.F24Dati(Variabili.F24Sezione.Erario, "", "1627", "", Anno, m1627, 0, IIf((Math.Abs(Math.Round(m1627, 2)) >= 0), Math.Abs(Math.Round(m1627, 2)), 0), 0, 0, 0, False, False, True) With {
                         .CentriDiCosto = TotCC.CodiceCC
                     }
+                    m1627 = 0
                 End If
                 If Not IsNothing(nF24) Then F24.ListaTributi.Add(nF24)
             End If
 
+            nF24 = Nothing
             If Parametri.Periodo < "201706" Then
                 If TotCC.TNumDP(1105) < 0 Then
                     nF24 = New F24.F24Dati(Variabili.F24Sezione.Erario, "", "1627", "", Anno, TotCC.TNumDP(1105), 0, IIf((Math.Abs(Math.Round(TotCC.TNumDP(1105), 2)) >= 0), Math.Abs(Math.Round(TotCC.TNumDP(1105), 2)), 0), 0, 0, 0, False, False, True) With {
