@@ -395,10 +395,13 @@ Public Class ClsGenDPVM
     Public Sub CaricaDPGen(ByVal CodErogante As Integer, ByVal CodPercipiente As Integer, ByVal TipoArchivio As TipoArch)
         Try
             InizializzaGenDP()
-            ' Field types and descriptions come from the CodErogante property, not from the
-            ' parameter with the same name. The queries below use the parameters, which shadow the
+            ' Field types and descriptions are read for the employer passed in, and the instance
+            ' code is put back afterwards. The queries below use the parameters, which shadow the
             ' properties.
+            Dim CodEroganteIstanza As Integer = m_CodErogante
+            m_CodErogante = CodErogante
             InizializzaGenDPErogante()
+            m_CodErogante = CodEroganteIstanza
             GenDP.Clear()
             For Each elemento As ClsDPVM In GenDPInit
                 GenDP.Add(elemento.Clone())
@@ -637,6 +640,7 @@ Public Class ClsGenDPVM
                             AnaEla.CodVm = itm.DP
                             AnaEla.ValoreVm = 0
                             Ctx.ZVarDps.Add(AnaEla)
+                            elementoVar.Add(AnaEla)
                         End If
 
                         ' Operazione "" overwrites the value, and so does Nothing, which VB
@@ -668,7 +672,7 @@ Public Class ClsGenDPVM
                 ' Tipo must not be Nothing on Permanente or Elaborato items, because Equals on it
                 ' would throw and abort the whole save.
                 Dim QueryNumePer = From x In lDPVM
-                                   Where x.TipoArchivio.Equals(TipoArch.Permanente) And x.Tipo.Equals("N")
+                                   Where x.TipoArchivio.Equals(TipoArch.Permanente) AndAlso x.Tipo.Equals("N")
 
                 If QueryNumePer.Any Then
                     elementoNum = (From m In Ctx.ZNumDpPers
@@ -702,7 +706,7 @@ Public Class ClsGenDPVM
                 End If
 
                 Dim QueryNumEla = From x In lDPVM
-                                  Where x.TipoArchivio.Equals(TipoArch.Elaborato) And x.Tipo.Equals("N")
+                                  Where x.TipoArchivio.Equals(TipoArch.Elaborato) AndAlso x.Tipo.Equals("N")
 
                 If QueryNumEla.Any Then
                     elementoNumEla = (From m In Ctx.ZNumDpElas
@@ -737,7 +741,7 @@ Public Class ClsGenDPVM
 
 
                 Dim QueryStrPer = From x In lDPVM
-                                  Where x.TipoArchivio.Equals(TipoArch.Permanente) And Not x.Tipo.Equals("N")
+                                  Where x.TipoArchivio.Equals(TipoArch.Permanente) AndAlso Not x.Tipo.Equals("N")
 
                 If QueryStrPer.Any Then
                     elementoStr = (From m In Ctx.ZTestiDpPers
@@ -765,7 +769,7 @@ Public Class ClsGenDPVM
                 End If
 
                 Dim QueryStrEla = From x In lDPVM
-                                  Where x.TipoArchivio.Equals(TipoArch.Elaborato) And Not x.Tipo.Equals("N")
+                                  Where x.TipoArchivio.Equals(TipoArch.Elaborato) AndAlso Not x.Tipo.Equals("N")
 
                 If QueryStrEla.Any Then
                     elementoStrEla = (From m In Ctx.ZTestiDpElas
