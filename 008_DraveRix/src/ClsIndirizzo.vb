@@ -121,9 +121,8 @@ Public Class ClsIndirizzo
                     End Select
             End Select
 
-            ' ParseExact needs DD's text to be exactly dd/MM/yyyy. That depends on the current
-            ' culture and on DD having no time of day; otherwise the catch leaves Ris empty.
-            Dim dd2 As DateOnly = DateOnly.ParseExact(DD, "dd/MM/yyyy", CultureInfo.InvariantCulture)
+            ' Only the date part of DD is used; any time of day is dropped.
+            Dim dd2 As DateOnly = DateOnly.FromDateTime(DD)
 
             Using dbCorrente As New SyriVio.APWCORRENTEContext(ConnStringLav)
                 ' Both ends of the period are inclusive, and a missing DataFine means the address
