@@ -123,9 +123,11 @@ Public Class ClsStampeTemporanee
                 End Select
             Next
         End If
-        ' Addnew sets the user. Its Boolean is not passed on, so callers cannot tell whether the
-        ' row was saved.
-        Addnew(Wtmp)
+        ' Addnew sets the user. A False from it is raised as an exception, so callers learn that
+        ' the row was not saved.
+        If Not Addnew(Wtmp) Then
+            Throw New InvalidOperationException("Il record di stampa temporanea non è stato salvato.")
+        End If
     End Sub
     Public Function Delete(Optional modelli As List(Of Integer) = Nothing, Optional Pagina As Integer = 0) As Boolean
         Dim Elenco As IQueryable(Of EvmeLin.Models.WTmpStampa)
