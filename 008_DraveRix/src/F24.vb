@@ -153,7 +153,7 @@ Public Module F24
                 For Each cc In sOreCC
                     Dim CentroCosto As New CentriDiCosto With {
                         .CodiceCC = cc.Idcent,
-                        .PercCC = cc.Valore / OreLavorabili
+                        .PercCC = If(OreLavorabili <> 0, cc.Valore / OreLavorabili, 0)
                     }
                     percCCTot += CentroCosto.PercCC
                     CentriCosto.Add(CentroCosto)
@@ -366,6 +366,8 @@ Public Module F24
 
         Try
             ListaErrori.Clear()
+            ListaTributi.Clear()
+            ListaPercipienti.Clear()
             ' A non-zero result is the number of a saved sheet for the same period that already
             ' covers a selected cost centre. Nothing is written in that case.
             Dim esito As Integer = VerificaCentriCosto()
@@ -762,7 +764,7 @@ Public Module F24
     ''' </summary>
     Private Sub CancellaDatiEsistenti()
         Dim lZ As New List(Of CFoglio)
-        ' Any exception here ends the routine without an entry in ListaErrori.
+        ' Any exception here is passed on to the caller, which stops the import.
         Try
             Using dbP As New APWCORRENTEContext(Parametri.ConnStringLav)
 
@@ -866,13 +868,16 @@ Public Module F24
                                 dbt.SaveChanges()
                             End If
                         Next
-                        dbt.Add(rf24gen)
-                        dbt.Entry(rf24gen).State = EntityState.Added
-                        dbt.SaveChanges()
+                        If Not ExistFlagIniziale Then
+                            dbt.Add(rf24gen)
+                            dbt.Entry(rf24gen).State = EntityState.Added
+                            dbt.SaveChanges()
+                        End If
                     End Using
                 End If
             End Using
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -1144,7 +1149,7 @@ Public Module F24
     ''' </summary>
     Private Sub CalcolaRitenuteCompensi()
         Dim i As Integer = 0
-        Dim Foglio As Integer = 0
+        Dim Foglio As String = String.Empty
         Dim TotRite(2) As Double
         Try
             Using dbP As New APWCORRENTEContext(Parametri.ConnStringLav)
@@ -1158,7 +1163,7 @@ Public Module F24
 
                     For Each testata In testate
                         Dim pxTestata = testata
-                        ' Peri has eight digits, so it fits an Integer, and Mid(..., 7) below
+                        ' Peri has eight characters, and Mid(..., 7) below
                         ' shows just the sheet number.
                         Foglio = pxTestata.Peri
 
