@@ -8,6 +8,7 @@ Imports FeniceUCCore
 Partial Public Class ClsF24Tributi
 
 	Public Sub CalcolaCreditiErogante()
+		Dim tributiAggiunti As New List(Of F24.F24Dati)
 		Try
 			Using faDb As New SyriVio.APWCORRENTEContext(Parametri.ConnStringLav)
 				' Picks this employer's original credits (not recovery rows) whose period is empty
@@ -57,6 +58,7 @@ Partial Public Class ClsF24Tributi
 
 					If Not IsNothing(tributo) Then
 						F24.ListaTributi.Add(tributo)
+						tributiAggiunti.Add(tributo)
 						' Links to the original through Idcredito, so later runs subtract this
 						' amount from it.
 						Dim credRecuperato As New SyriVio.Models.GCreditiF24 With {.CodErogante = cred.CodErogante, .Id = Guid.NewGuid(), .Sezione = cred.Sezione, .CodTributo = cred.CodTributo, .CodRegCom = cred.CodRegCom, .Importo = creditoDaRecuperare, .Periodo = Parametri.Periodo, .Recupero = True, .Idcredito = cred.Id}
@@ -65,10 +67,13 @@ Partial Public Class ClsF24Tributi
 
 				Next
 				' One save for all recovery rows. If an exception occurs first, none are saved,
-				' but lines already added to ListaTributi stay.
+				' and the lines added to ListaTributi in this run are removed again.
 				faDb.SaveChanges()
 			End Using
 		Catch ex As Exception
+			For Each t As F24.F24Dati In tributiAggiunti
+				F24.ListaTributi.Remove(t)
+			Next
 			' The error is handled here and not rethrown, so the caller carries on.
 			GestioneMessaggi.GestisciErrore(ex, "CalcolaCreditiErogante")
 		End Try
