@@ -19,7 +19,7 @@ Module GestioneComboBox
             End If
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 End Module
