@@ -86,6 +86,9 @@ Public Module GestioneLogin
                     ' by the name.
                     Nome = Format(CodErog, "000") & " - " & Nz(Erogante.Rags, String.Empty, True)
                     PIVA = Nz(Erogante.PiCf, String.Empty, True)
+                Else
+                    Nome = Format(CodErog, "000") & " - "
+                    PIVA = String.Empty
                 End If
 
                 For Each CodPerc In ElencoPerc
@@ -153,7 +156,7 @@ Public Module GestioneLogin
                                                                                          .CoNo = MyInstr(NomePercipiente),
                                                                                          .CambioPwd = True,
                                                                                          .DaVerificare = True,
-                                                                                         .Rags = MyInstr(Nz(Erogante.Rags, String.Empty, True)),
+                                                                                         .Rags = MyInstr(Nz(Erogante?.Rags, String.Empty, True)),
                                                                                          .PiCf = PIVA
                                             }
                                     DB.DUtentis.Add(Utente)
@@ -452,7 +455,8 @@ Public Module GestioneLogin
                             MsgErrore = "Mail già associata al codice fiscale: " & Nz(ListaApwweb.Item(0).Cofi, "", True) & vbCrLf &
                                         "nell'erogante " & Nz(ListaApwweb.Item(0).Rags, "", True) & " - C.F. " & Nz(ListaApwweb.Item(0).PiCf, "", True)
                         End If
-                    Else
+                    End If
+                    If Risultato = 0 Or Risultato = 4 Then
                         Dim EmailValida = New GestioneInput().EmailValida(IndirEmailtext)
                         If Not EmailValida Then
                             If IndirEmailtext = String.Empty Then
@@ -464,6 +468,8 @@ Public Module GestioneLogin
                             End If
                         End If
                     End If
+                Else
+                    Risultato = -1
                 End If
 
                 ' When the user confirms, only logins of this tax code under CodErogante are
@@ -516,7 +522,7 @@ Public Module GestioneLogin
         Try
             If MsgBoxResult.Yes = GestioneMessaggi.FinestraMessaggio("Si desidera eliminare la login associata al percipiente?" & vbCrLf &
                                                   "Il percipiente non potrà più consultare documenti sul WEB.", MsgBoxStyle.YesNo Or MsgBoxStyle.Question, "", 0, 14.0F, True, False, "", "", "", "", "").TastoPremuto Then
-                ' If the payee is not found, COFI stays empty before the delete runs.
+                ' If the payee is not found, COFI stays empty and the delete removes nothing.
                 Dim Percipiente = MyClsAnaPerc.CaricaPercipiente(CodErogante, CodPercipiente)
                 If Not IsNothing(Percipiente) Then
                     COFI = Nz(Percipiente.Cofi, "", True)
@@ -524,7 +530,7 @@ Public Module GestioneLogin
 
                 Using DB As New APWARCH1Context(ConnStringARCH)
                     Dim ListaDaCanc = From x In DB.DUtentis
-                                      Where x.CodErogante.Equals(CodErogante) And x.Cofi.Equals(COFI)
+                                      Where COFI <> String.Empty And x.CodErogante.Equals(CodErogante) And x.Cofi.Equals(COFI)
                     DB.DUtentis.RemoveRange(ListaDaCanc)
                     DB.SaveChanges()
                 End Using
