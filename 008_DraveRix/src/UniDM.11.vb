@@ -115,6 +115,7 @@ Partial Public Module UniDM
                 End If
             End Using
         Catch ex As Exception
+            Throw
 
         End Try
     End Sub
