@@ -24,7 +24,7 @@ Partial Public Module UniDM
         Dim Arrotondamento As Double = 0
 
 
-        ' Any exception ends the section and is not passed on to the caller.
+        ' Any exception ends the section and is passed on to the caller.
         Try
 
             Dim DsFlussoTmp As List(Of WTmpStampa)
@@ -113,6 +113,7 @@ Partial Public Module UniDM
             End If
 
         Catch ex As Exception
+            Throw
         End Try
 
     End Sub
