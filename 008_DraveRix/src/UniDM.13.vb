@@ -44,7 +44,7 @@ Partial Public Module UniDM
                 End If
             End Using
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -70,7 +70,7 @@ Partial Public Module UniDM
                 ClsStTmp.InserisciRecord(CodErogante, 0, 99, 8, {String.Empty, Ordinamento}.ToList, {Causale, String.Empty, String.Empty, String.Empty, String.Empty, String.Empty, descr}.ToList, {0, 0, 0, 0, Arrotonda(valore, 2)}.ToList, Nothing)
             End If
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 #End Region
