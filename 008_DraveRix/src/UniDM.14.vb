@@ -13,7 +13,7 @@ Partial Public Module UniDM
 
     ''' <summary>
     ''' Rows are grouped by employer and then by branch, six amounts are summed and one entry per
-    ''' amount is recorded. Any exception ends the method with no message.
+    ''' amount is recorded. Any exception ends the method with an error message.
     ''' </summary>
     Private Sub StampaAltriVersamenti(ByVal CodErogante As Integer, ByVal Ordinamento As String)
         Dim clsTmp As New ClsStampeTemporanee(Parametri.ConnStringGen, Parametri.IDUtente)
@@ -43,16 +43,15 @@ Partial Public Module UniDM
                         For Each e In Gr
                             Dim Gr1 = e.GroupBy(Function(x) x.CodSede)
                             'inizializzo variabili di stampa
-                            'inizializzo totali
-                            For i As Integer = 0 To dTot.Length - 1
-                                ' Totals are reset per employer, not per branch, so each branch's
-                                ' entries carry the running sum of all branches processed before
-                                ' it.
-                                dTot(i) = 0
-                            Next i
                             For Each gr2 In Gr1
+                                'inizializzo totali
+                                For i As Integer = 0 To dTot.Length - 1
+                                    ' Totals are reset per branch.
+                                    dTot(i) = 0
+                                Next i
 
                                 sCA = String.Empty
+                                Array.Clear(sC, 0, sC.Length)
                                 ' Only the first row's N01 decides whether employer (0) or branch
                                 ' descriptions are used. The employer path needs AE to hold at
                                 ' least one item.
@@ -78,8 +77,7 @@ Partial Public Module UniDM
                                     Dim AF = (From x In dbLav.ZTabFilialis
                                               Where x.CodErogante = CodErogante And x.Codice = gr2(0).N01).ToList
 
-                                    ' When no branch matches, sC keeps the descriptions from the
-                                    ' previous group.
+                                    ' When no branch matches, sC stays empty for this group.
                                     If AF.Any Then
                                         'prendo le descrizioni dell'ente bilaterale
                                         sCA = Utilità.Nz(AF(0).Csap, "")
@@ -126,13 +124,12 @@ Partial Public Module UniDM
             End Using
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
     End Sub
     Private Function VerificaStatoPercipienteSpett(ByVal AP As QUARETROEntity.Models.ZAnaDp) As Boolean
         ' True is returned only for an entertainment worker with element 1022 set and at least one
-        ' of elements 573 or 576 to 579 non-zero. An exception raised before any reassignment
-        ' leaves True.
+        ' of elements 573 or 576 to 579 non-zero. An exception is passed on to the caller.
         VerificaStatoPercipienteSpett = True
         Try
 
@@ -158,7 +155,7 @@ Partial Public Module UniDM
             End If
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Function
 End Module
