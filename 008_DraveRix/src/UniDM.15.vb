@@ -166,7 +166,7 @@ Partial Public Module UniDM
             Next
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 #End Region
