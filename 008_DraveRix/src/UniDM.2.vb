@@ -198,7 +198,7 @@ Partial Public Module UniDM
             End Using
 
         Catch ex As Exception
-
+            StampaErr(0, ex.Message, "CreaUniDM", "")
         End Try
         ' Runs whether or not the loop threw.
         frmAvanz.Close()
