@@ -54,7 +54,7 @@ Partial Public Module UniDM
             End If
 
         Catch ex As Exception
-
+            Throw
         End Try
 
 
