@@ -21,12 +21,12 @@ Partial Public Module UniDM
 
         Dim lstErr As New List(Of Variabili.TInfoCausContrib)
 
-        ' Any exception ends the build with no report. The caller gets the entries added so far
-        ' and cannot tell that the list is partial.
+        ' Any exception ends the build and is passed on to the caller, so no partial list is
+        ' returned.
         Try
             ' mGenDP is only touched by the .CercaElemento calls. If it is not set, only the
             ' periods that reach those calls are affected: 202209, 202307-202310, 202506 and
-            ' 202607. Their list stops at the first such call.
+            ' 202607. Their build stops at the first such call.
             With mGenDP
                 ' A 0 fourth argument and an empty fifth argument mark an entry with no related
                 ' row and no label. These first entries are added in every period.
@@ -449,10 +449,9 @@ Partial Public Module UniDM
             End With
 
         Catch ex As Exception
-
+            Throw
         End Try
-        ' Returns the list, partial if an exception was swallowed. Empty only when the first call
-        ' fails.
+        ' Returns the complete list. Any exception raised while building it reaches the caller.
         Return lstErr
     End Function
 
