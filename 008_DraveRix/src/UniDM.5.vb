@@ -44,6 +44,7 @@ Partial Public Module UniDM
             End Using
 
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     Private Sub CalcolaANFArretrati(CodErogante As Integer, CodPercipiente As Integer)
@@ -96,6 +97,7 @@ Partial Public Module UniDM
             End Using
 
         Catch ex As Exception
+            Throw
         End Try
     End Sub
     Private Sub InserisciGestioneCADIPROF(CodErogante As Integer)
@@ -125,6 +127,7 @@ Partial Public Module UniDM
                 End If
             End With
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 End Module
