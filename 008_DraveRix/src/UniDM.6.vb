@@ -155,6 +155,7 @@ Partial Public Module UniDM
                 Next
             End Using
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
