@@ -17,8 +17,8 @@ Partial Public Module UniDM
 #Region "E39"
     Private Sub Trascodifica500600(r As EvmeLin.Models.MUniemen, CodErogante As Integer, CodPercipiente As Integer)
 
-        ' Any exception ends the routine silently, and rows inserted for earlier rules stay
-        ' written.
+        ' Any exception ends the routine and is passed to the caller, and rows inserted for
+        ' earlier rules stay written.
         Try
             Dim Inserire As Boolean
             Dim Codice As String
@@ -154,12 +154,13 @@ Partial Public Module UniDM
             End Using
 
         Catch ex As Exception
+            Throw
         End Try
 
     End Sub
     ''' <summary>
-    ''' Values are appended in a fixed order. If a lookup throws, the list keeps only what was added
-    ''' so far, and the caller still writes the row.
+    ''' Values are appended in a fixed order. If a lookup throws, the exception is passed to the
+    ''' caller, so the row is not written with a short list.
     ''' </summary>
     Private Sub InserisciDPRicorrenti(ByRef Numeri As List(Of Double))
 
@@ -176,6 +177,7 @@ Partial Public Module UniDM
             End With
 
         Catch ex As Exception
+            Throw
         End Try
 
     End Sub
