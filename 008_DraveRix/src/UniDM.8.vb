@@ -165,6 +165,8 @@ Partial Public Module UniDM
                         ' Elements with a zero amount produce no entry.
                         If mGenDP.CercaElemento(r.Dp).Valore <> 0 Then
                             With mGenDP
+                                CodDP = 0
+                                ImportoIRPEF = 0
                                 Select Case Nz(r.Codice, "")
                                     ' CGO/COR amounts fill the first amount slot. CGS/CSR/SOL/SLR
                                     ' fill the second.
