@@ -16,7 +16,7 @@ Partial Public Module UniDM
     ''' <summary>
     ''' Returns False only when Flst is explicitly false, since a null Flst counts as true.
     ''' Otherwise it also sets mGenDP, which TotalizzaPercipiente compares against. If building it
-    ''' throws, True is still returned and mGenDP keeps its previous value.
+    ''' throws, the exception is passed on to the caller.
     ''' </summary>
     Private Function VerificaStatoPercipiente(AP As QUARETROEntity.Models.ZAnaDp) As Boolean
         Dim aReturn As Boolean = True
@@ -27,6 +27,7 @@ Partial Public Module UniDM
                 aReturn = False
             End If
         Catch ex As Exception
+            Throw
         End Try
         Return aReturn
     End Function
@@ -69,6 +70,7 @@ Partial Public Module UniDM
                 Next
             End Using
         Catch ex As Exception
+            Throw
         End Try
         Return aReturn
     End Function
@@ -116,6 +118,7 @@ Partial Public Module UniDM
                 StampaSpettacolo(Erogante.CodErogante, Numeratori)
             End If
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 #End Region
