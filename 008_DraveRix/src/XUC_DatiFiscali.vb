@@ -8,7 +8,7 @@ Public Class cmbQualifiche
 
     Public Sub Init(CodErogante As Integer, ConnString As String, Optional Larghezza As Integer = 0)
         If Larghezza > 0 Then cmbBox.Width = Larghezza
-        ' On any failure the combo stays without items and nothing is reported.
+        ' On any failure the combo stays without items and the error message is shown.
         Try
             Using APWCORRENTE = New SyriVio.APWCORRENTEContext(ConnString)
                 ' The constant "0 - Non specificata" row is made in memory from one record (EF Core 3.1
@@ -26,6 +26,7 @@ Public Class cmbQualifiche
                 cmbBox.ItemsDataSource = QualificheTA
             End Using
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
     Private Sub cmbQualifiche_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbBox.SelectedIndexChanged
@@ -69,6 +70,7 @@ Public Class cmbQualificheProfessionali
                 cmbBox.ItemsDataSource = QualificheTA
             End Using
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class
