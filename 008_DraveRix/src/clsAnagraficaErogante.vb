@@ -102,6 +102,7 @@ Public Class clsAnagraficaErogante
         Dim New1 As GAnaErog
         ' The user name is cut to 20 characters before it is stored as the lock owner.
         Dim Util As String = Left(Utente, 20)
+        Dim OrigCod As Integer = OldCod
         Try
             Using dc As New APWCORRENTEContext(Parametri.ConnStringLav)
                 ' Both codes are loaded in one query, so moving a lock costs one round trip
@@ -131,6 +132,7 @@ Public Class clsAnagraficaErogante
             End Using
         Catch ex As Exception
             Utilità.StampaErr(0, ex.Message & " in procedure BloccaErogante of clsAnagraficaErogante")
+            OldCod = OrigCod
         End Try
         Return OldCod
     End Function
@@ -139,16 +141,17 @@ Public Class clsAnagraficaErogante
         NuovoErogante = 0
         Try
             frmNuovoEroganteP.Init(frmNuovoErogPerc.E_Tipo.ErogNuovo, Parametri.ConnStringLav, ConnStringGen, IDUtente)
-            ' One context per selected code. The returned value is the last code handled, or 0
-            ' when nothing was selected. An exception stops the loop, and codes already
+            ' One context per selected code. The returned value is the last code created, or 0
+            ' when nothing was created. An exception stops the loop, and codes already
             ' created stay created.
             For Each elemento As Integer In frmNuovoEroganteP.CodiciSelezionati
-                NuovoErogante = elemento
                 Using dc As New APWCORRENTEContext(Parametri.ConnStringLav)
-                    CreaErogante(elemento, 0, VersioneAPP, dc)
-                    ' CreaErogante handles its own errors, so this event is logged even when
-                    ' creation failed.
-                    FENRegistroEventiCore.RegistroEventi.RegistraEvento(4, IDUtente, 100, ConnStringGen, -1, elemento)
+                    ' CreaErogante handles its own errors and returns 0 on failure, so the
+                    ' event is logged only when creation succeeded.
+                    If CreaErogante(elemento, 0, VersioneAPP, dc) <> 0 Then
+                        NuovoErogante = elemento
+                        FENRegistroEventiCore.RegistroEventi.RegistraEvento(4, IDUtente, 100, ConnStringGen, -1, elemento)
+                    End If
                 End Using
             Next
         Catch ex As Exception
@@ -163,10 +166,11 @@ Public Class clsAnagraficaErogante
             ' Same flow as NuovoErogante, but every selected code is copied from
             ' CodEroganteOrig.
             For Each elemento As Integer In frmNuovoEroganteP.CodiciSelezionati
-                DuplicaErogante = elemento
                 Using dc As New APWCORRENTEContext(Parametri.ConnStringLav)
-                    CreaErogante(elemento, CodEroganteOrig, VersioneAPP, dc)
-                    FENRegistroEventiCore.RegistroEventi.RegistraEvento(4, IDUtente, 100, ConnStringGen, -1, elemento)
+                    If CreaErogante(elemento, CodEroganteOrig, VersioneAPP, dc) <> 0 Then
+                        DuplicaErogante = elemento
+                        FENRegistroEventiCore.RegistroEventi.RegistraEvento(4, IDUtente, 100, ConnStringGen, -1, elemento)
+                    End If
                 End Using
             Next
         Catch ex As Exception
