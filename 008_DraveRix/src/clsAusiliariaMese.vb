@@ -35,13 +35,13 @@ Public Class clsAusiliariaMese
 			Using dc As New SyriVio.APWCORRENTEContext(m_ConnString)
 				Dim resultAM = dc.ZAusMeseTabs.Find(CodErogante)
 				If Not IsNothing(resultAM) Then
-					Anno = Nz(resultAM.Dat1.Trim, "")
+					Anno = Nz(resultAM.Dat1, "").Trim
 				End If
 			End Using
 			' Only a 10-character value is cut. Any other length is returned trimmed, and a
 			' missing row gives an empty string.
 			If Anno.Length = 10 Then
-				Anno = Anno.Substring(5, 4)
+				Anno = Anno.Substring(6, 4)
 			End If
 		Catch ex As Exception
 			GestisciErrore(ex, "clsAusiliariaMese.AnnoAusMese")
