@@ -82,7 +82,7 @@ Public Class clsImportaExcelLavorazione
     Public Sub LeggiExcel()
         Dim lDatiImport As New List(Of DatiImport)
         Try
-            Dim wb As New XLWorkbook(Parametri.PercorsoFile)
+            Using wb As New XLWorkbook(Parametri.PercorsoFile)
 
             Dim ws As IXLWorksheet = wb.Worksheet(1)
 
@@ -165,6 +165,7 @@ Public Class clsImportaExcelLavorazione
                 wb.Save()
                 FinestraMessaggio("Importazione effettuata con successo", MsgBoxStyle.Information, "", 0, 14.0F, True, False, "", "", "", "", "")
             End If
+            End Using
         Catch ex As Exception
             FinestraMessaggio(ex.Message & " in LeggiExcel", MsgBoxStyle.Exclamation, "", 0, 14.0F, True, False, "", "", "", "", "")
         End Try
