@@ -39,7 +39,7 @@ Public Class cmbListaNazioni
 
             End Using
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
 
     End Sub
