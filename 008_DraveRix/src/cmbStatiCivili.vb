@@ -21,7 +21,7 @@ Public Class cmbStatiCivili
                 cmbBox.ItemsDataSource = StatiCiviliTA
             End Using
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
     End Sub
 End Class
