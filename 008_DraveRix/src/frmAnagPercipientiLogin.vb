@@ -113,11 +113,18 @@ Public Class frmAnagPercipientiLogin
                                 bottoniPult.Add(New clsButtonProperty(E_Pulsanti.Elimina, Nothing, ucPulsantiera.StatoBottone.Abilitato, Nothing, Nothing, Nothing))
                             End If
                         Next
+                        If bottoniPult.Count = 0 Then
+                            bottoniPult.Add(New clsButtonProperty(E_Pulsanti.Genera, Nothing, ucPulsantiera.StatoBottone.Abilitato, Nothing, Nothing, Nothing))
+                            bottoniPult.Add(New clsButtonProperty(E_Pulsanti.Elimina, Nothing, ucPulsantiera.StatoBottone.NonAbilitato, Nothing, Nothing, Nothing))
+                        End If
                     Case "P"
                         ' For a payee, any registered row counts as an existing login.
                         If listaDati.Count > 0 Then
                             bottoniPult.Add(New clsButtonProperty(E_Pulsanti.Genera, Nothing, ucPulsantiera.StatoBottone.NonAbilitato, Nothing, Nothing, Nothing))
                             bottoniPult.Add(New clsButtonProperty(E_Pulsanti.Elimina, Nothing, ucPulsantiera.StatoBottone.Abilitato, Nothing, Nothing, Nothing))
+                        Else
+                            bottoniPult.Add(New clsButtonProperty(E_Pulsanti.Genera, Nothing, ucPulsantiera.StatoBottone.Abilitato, Nothing, Nothing, Nothing))
+                            bottoniPult.Add(New clsButtonProperty(E_Pulsanti.Elimina, Nothing, ucPulsantiera.StatoBottone.NonAbilitato, Nothing, Nothing, Nothing))
                         End If
                 End Select
                 ' The flag is set if at least one row is not validated. With an empty list it
@@ -129,8 +136,8 @@ Public Class frmAnagPercipientiLogin
                     End If
                 Next
                 bottoniPult.Add(New clsButtonProperty(E_Pulsanti.MailValidazione, Nothing, IIf(NonValidata, ucPulsantiera.StatoBottone.Abilitato, ucPulsantiera.StatoBottone.NonAbilitato), Nothing, Nothing, Nothing))
-                ' Genera and Elimina are in this list only when a matching login was found.
-                ' Otherwise it holds only the MailValidazione entry.
+                ' For "E" and "P" Genera and Elimina are in this list, set by whether a matching
+                ' login was found. Otherwise it holds only the MailValidazione entry.
                 Pulsantiera.Configura(bottoniPult, 112, 0, 51)
             End If
         End With
