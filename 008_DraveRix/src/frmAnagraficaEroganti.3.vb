@@ -190,7 +190,9 @@ Partial Public Class frmAnagraficaEroganti
                 Using ms As New MemoryStream(CType(ListaDati(0).Logo, Byte()))
                     ' Bytes that are not a valid image throw here, and the Catch below reports the
                     ' error before CancColorErog runs.
-                    PictureBox1.Image = Image.FromStream(ms)
+                    Using img As Image = Image.FromStream(ms)
+                        PictureBox1.Image = New Bitmap(img)
+                    End Using
                 End Using
             End If
 
