@@ -684,7 +684,7 @@ Partial Class frmAnagraficaPercipienti
         TXs37.DataSourceIndex = 0
         TXs37.ImpostaFont = New Font("Segoe UI", 9.0!)
         TXs37.Location = New Point(128, 406)
-        TXs37.MaxLength = 4
+        TXs37.MaxLength = 20
         TXs37.Name = "TXs37"
         TXs37.Size = New Size(220, 23)
         TXs37.TabIndex = 181
