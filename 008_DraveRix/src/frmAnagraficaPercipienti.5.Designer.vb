@@ -595,7 +595,7 @@ Partial Class frmAnagraficaPercipienti
         Ucnd25.DataSource = Nothing
         Ucnd25.DataSourceIndex = 1
         Ucnd25.ImpostaFont = New System.Drawing.Font("Segoe UI", 9.0!)
-        Ucnd25.Location = New System.Drawing.Point(667, 390)
+        Ucnd25.Location = New System.Drawing.Point(499, 209)
         Ucnd25.MaxLength = 32767
         Ucnd25.Name = "Ucnd25"
         Ucnd25.NumDecimali = 2
