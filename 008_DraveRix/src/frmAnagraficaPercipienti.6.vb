@@ -103,7 +103,7 @@ Partial Public Class frmAnagraficaPercipienti
 
                         Case Else
 
-                            If Not .OutGrid(Riga, 6) And Not .OutGrid(Riga, 7) And (Not .OutGrid(Riga, 8) Or (.OutGrid(Riga, 6) And .OutGrid(Riga, 7) And .OutGrid(Riga, 8)) Or (.OutGrid(Riga, 6) And .OutGrid(Riga, 7)) Or (.OutGrid(Riga, 6) And .OutGrid(Riga, 8)) Or (.OutGrid(Riga, 6) And .OutGrid(Riga, 8))) Then
+                            If (Not .OutGrid(Riga, 6) And Not .OutGrid(Riga, 7) And Not .OutGrid(Riga, 8)) Or (.OutGrid(Riga, 6) And .OutGrid(Riga, 7) And .OutGrid(Riga, 8)) Or (.OutGrid(Riga, 6) And .OutGrid(Riga, 7)) Or (.OutGrid(Riga, 6) And .OutGrid(Riga, 8)) Or (.OutGrid(Riga, 7) And .OutGrid(Riga, 8)) Then
 
                                 .SetCellStyle(Riga, 6, GestGriglia.StiliCella.csWarning)
                                 .SetCellStyle(Riga, 7, GestGriglia.StiliCella.csWarning)
