@@ -25,7 +25,7 @@ Partial Public Class frmAnagraficaPercipienti
                 ' The entry with code 155 is changed in place inside listaDatiDP, so an accepted
                 ' answer alters the list itself.
                 DatoDP = listaDatiDP.FirstOrDefault(Function(x) x.coddp.Equals(155))
-                If Not IsNothing(listaDatiDP) Then
+                If Not IsNothing(DatoDP) Then
                     ValoreDP155 = DatoDP.ValoreDPPer
                 End If
 
