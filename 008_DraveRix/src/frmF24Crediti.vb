@@ -336,7 +336,7 @@ Public Class frmF24Crediti
             GridCrediti.Init(DatiCrediti, GestGriglieCrediti)
             GridCrediti.ToolTip = "Lista dei crediti da recuperare#"
         Catch ex As Exception
-
+            FinestraMessaggio(ex.Message & " in CaricaDati", MsgBoxStyle.Exclamation)
         End Try
 
     End Sub
@@ -400,7 +400,7 @@ Public Class frmF24Crediti
             GridRecuperi.ToolTip = "Lista dei crediti recuperati#"
             SplitContainer3.Visible = DatiRecuperi.Any
         Catch ex As Exception
-
+            FinestraMessaggio(ex.Message & " in CaricaRecuperi", MsgBoxStyle.Exclamation)
         End Try
 
     End Sub
