@@ -65,10 +65,16 @@ Public Class frmImportaLC
         Dim exporter As IJsonExporter = New JsonExporter()
 
         ' Extraction, parsing and export run outside the Try in ImportaDati, so their errors are
-        ' not shown by its message.
-        Dim content = pdfReader.Extract(nomeFilePDF)
-        Dim album = parser.Parse(content, Me.DTRegistrazione.Testo)
-        exporter.Export(album, output)
+        ' shown by the message here.
+        Dim album As Album
+        Try
+            Dim content = pdfReader.Extract(nomeFilePDF)
+            album = parser.Parse(content, Me.DTRegistrazione.Testo)
+            exporter.Export(album, output)
+        Catch ex As Exception
+            GestioneMessaggi.FinestraMessaggio($"{ex.Message} in ImportaLabelCopy", MsgBoxStyle.Exclamation, "")
+            Return
+        End Try
 
         Me.ImportaDati(album)
     End Sub
@@ -121,10 +127,10 @@ Public Class frmImportaLC
                 End If
 
                 For Each t In album.Tracks
-                    ' Or does not short-circuit, so Substring runs even when the checkbox is
-                    ' ticked. An ISRC shorter than five characters throws here, and the Catch
+                    ' The checkbox is tested first, so Substring runs only when it is not
+                    ' ticked. An ISRC shorter than five characters then throws here, and the Catch
                     ' reports it before SaveChanges, so nothing from this album is written.
-                    If listaEtichette.Contains(t.ISRC.Substring(0, 5)) Or Me.chkImportaTutti.Checked Then
+                    If Me.chkImportaTutti.Checked OrElse listaEtichette.Contains(t.ISRC.Substring(0, 5)) Then
                         Dim b = ctx.Branis.FirstOrDefault(Function(x) x.Isrc.Equals(t.ISRC))
                         If IsNothing(b) Then
                             Dim NuovoBrano As New BrisaLia.Models.Brani
