@@ -39,11 +39,11 @@ Public Class frmIndirizzoModifica
 
                 ListaComuni.ImpostaComune(.Coco)
 
-                If IsDate(.DataInizio) Then
+                If .DataInizio <> DateOnly.MinValue Then
                     DTInizio.Text = .DataInizio.ToString("dd/MM/yyyy")
                 End If
 
-                If IsDate(.DataFine) Then
+                If .DataFine.HasValue Then
                     DTFine.Text = .DataFine.Value.ToString("dd/MM/yyyy")
                 End If
             End With
