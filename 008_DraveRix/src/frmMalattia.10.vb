@@ -267,7 +267,7 @@ Partial Public Class frmMalattia
             End If
 
         Catch ex As Exception
-
+            m_SemaforoINPS = E_Semaforo.Verde
         End Try
     End Sub
 
