@@ -68,6 +68,7 @@ Partial Public Class frmMalattia
             CaricaDati()
             cGestInput.CaricaDatiControlli(ListaDati, Me)
         Catch ex As Exception
+            GestioneMessaggi.FinestraMessaggio(ex.Message, MsgBoxStyle.Critical, Me.Text, 0, 14.0F, True, False, "", "", "", "", "")
         End Try
     End Sub
     Private Sub ContaOreGiorni(Riga As Integer)
@@ -157,6 +158,7 @@ Partial Public Class frmMalattia
                 Utilità.SetProp(ListaDati(0), "Nd" & Format(47 + Riga, "00"), CDbl(NumGiorni))
             End With
         Catch ex As Exception
+            GestioneMessaggi.FinestraMessaggio(ex.Message, MsgBoxStyle.Critical, Me.Text, 0, 14.0F, True, False, "", "", "", "", "")
         End Try
 
     End Sub
@@ -175,6 +177,7 @@ Partial Public Class frmMalattia
             cTS = New clsTabSerDati(Parametri.ConnStringLav)
             TS = cTS.CaricaTabSerDati(Parametri.CodErogante)
         Catch ex As Exception
+            GestioneMessaggi.FinestraMessaggio(ex.Message, MsgBoxStyle.Critical, Me.Text, 0, 14.0F, True, False, "", "", "", "", "")
         End Try
     End Sub
     Private Sub CreaNuovaPratica()
@@ -235,6 +238,7 @@ Partial Public Class frmMalattia
             cTD.InserisciMalattia(cM, Parametri.ConnStringLav)
             CaricaComboPratiche()
         Catch ex As Exception
+            GestioneMessaggi.FinestraMessaggio(ex.Message, MsgBoxStyle.Critical, Me.Text, 0, 14.0F, True, False, "", "", "", "", "")
         End Try
     End Sub
     Private Sub CaricaAusiliariaMese()
@@ -272,6 +276,7 @@ Partial Public Class frmMalattia
                                                                   Me.Text, 0, 14.0F, True, False, "", "", "", "", "")
             End If
         Catch ex As Exception
+            GestioneMessaggi.FinestraMessaggio(ex.Message, MsgBoxStyle.Critical, Me.Text, 0, 14.0F, True, False, "", "", "", "", "")
         End Try
     End Sub
     Private Function TestInquadramentoPrevidenziale() As String
