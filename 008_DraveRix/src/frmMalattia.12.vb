@@ -66,8 +66,8 @@ Partial Public Class frmMalattia
                                     ElseIf i < 0 Then
                                         'CARICO DALLE VARIANTI MENSILI
 
-                                        Dim vmr As Double? = VariantiM.FirstOrDefault(Function(x) x.CodVm.Equals(Math.Abs(i))).ValoreVm
-                                        Dim valvm As Double = vmr
+                                        Dim vmr As Double? = VariantiM.FirstOrDefault(Function(x) x.CodVm.Equals(Math.Abs(i)))?.ValoreVm
+                                        Dim valvm As Double = vmr.GetValueOrDefault()
                                         ' CInt rounds half to even, so 2.5 becomes 2 and 3.5
                                         ' becomes 4.
                                         SetProp(ListaDati(0), "Tn" & _ui.Name.Substring(4), CInt(valvm))
@@ -99,7 +99,7 @@ Partial Public Class frmMalattia
                                 ElseIf i < 0 Then
                                     'CARICO DALLE VARIANTI MENSILI
 
-                                    Dim valImpo As Double = VariantiM.FirstOrDefault(Function(x) x.CodVm.Equals(Math.Abs(i))).ValoreVm
+                                    Dim valImpo As Double = If(VariantiM.FirstOrDefault(Function(x) x.CodVm.Equals(Math.Abs(i)))?.ValoreVm, 0)
                                     SetProp(ListaDati(0), "Nd" & _ui.Name.Substring(4), Math.Round(valImpo, _ui.NumDecimali))
 
 
@@ -135,6 +135,7 @@ Partial Public Class frmMalattia
 
 
         Catch ex As Exception
+            GestioneMessaggi.FinestraMessaggio("Errore durante il caricamento dei dati: " & ex.Message, MsgBoxStyle.Critical, "Carica Dati", 0, 14.0F, True, False, "", "", "", "", "")
 
         End Try
 
@@ -166,6 +167,7 @@ Partial Public Class frmMalattia
 
 
         Catch ex As Exception
+            GestioneMessaggi.FinestraMessaggio("Errore durante il salvataggio della malattia giornaliera: " & ex.Message, MsgBoxStyle.Critical, "Salva Malattia Giornaliera", 0, 14.0F, True, False, "", "", "", "", "")
 
 
         End Try
@@ -185,6 +187,7 @@ Partial Public Class frmMalattia
             CaricaTipoCoperturaGiorno()
 
         Catch ex As Exception
+            GestioneMessaggi.FinestraMessaggio("Errore durante il salvataggio del tipo copertura: " & ex.Message, MsgBoxStyle.Critical, "Salva Tipo Copertura", 0, 14.0F, True, False, "", "", "", "", "")
 
         End Try
     End Sub
@@ -235,6 +238,7 @@ Partial Public Class frmMalattia
             RegistroEventi.RegistraEvento(14, Parametri.IDUtente, 100, Parametri.ConnStringGen, -1, Parametri.CodErogante,
                                           SelDip.Percipiente.CodDipendente, "", "", "Dati Scaricati Tabella Malattia", "", "", False)
         Catch ex As Exception
+            GestioneMessaggi.FinestraMessaggio("Errore durante lo scarico dei dati: " & ex.Message, MsgBoxStyle.Critical, "Scarica Dati", 0, 14.0F, True, False, "", "", "", "", "")
 
         End Try
     End Sub
