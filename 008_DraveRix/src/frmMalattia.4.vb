@@ -73,7 +73,7 @@ Partial Public Class frmMalattia
         Try
             ' Tn28 = 0 means no previous case is linked. Only a case with TipoEvento 1 can be its
             ' own origin. Any other type reports an error, and the function returns Nothing.
-            If DatiMalattiaLoc.Tn28 = 0 Then
+            If Utilità.Nz(DatiMalattiaLoc.Tn28, 0) = 0 Then
                 'è una nuova pratica malattia, quindi non ha pratiche precedenti collegate
                 If DatiMalattiaLoc.TipoEvento = 1 Then
                     DatiMalattia = DatiMalattiaLoc
@@ -119,8 +119,9 @@ Partial Public Class frmMalattia
                 End Using
             End If
         Catch ex As Exception
+            Utilità.StampaErr(0, ex.Message, "RestituisciPraticaOrigine")
         End Try
-        ' This is Nothing when no origin is found or an exception is swallowed. SalvaMalattia then
+        ' This is Nothing when no origin is found or an exception is reported. SalvaMalattia then
         ' leaves Tn40 unchanged.
         Return DatiMalattia
     End Function
@@ -139,6 +140,7 @@ Partial Public Class frmMalattia
                     PanelScaricoDati.Visible = False
             End Select
         Catch ex As Exception
+            Utilità.StampaErr(0, ex.Message, "PulsantieraScarico_TastoPremuto")
         End Try
     End Sub
 
@@ -151,7 +153,7 @@ Partial Public Class frmMalattia
         ' This order matters. The case is saved, then its daily rows, then the event is logged.
         ' After that the export schema is rebuilt, so the export grid reflects the saved values.
         ' There is no local handler, so an exception skips the later steps and reaches the
-        ' caller's empty Catch.
+        ' caller's Catch, which reports it.
         cTD.SalvaMalattia(ListaDati(0), Parametri.ConnStringLav)
         SalvaMalattiaGiornaliera()
         FENRegistroEventiCore.RegistroEventi.RegistraEvento(14, Parametri.IDUtente, 100, Parametri.ConnStringGen, -1, Parametri.CodErogante, SelDip.Percipiente.CodDipendente, "", "", "Salvataggio Tabella Malattia", "", "", False)
@@ -218,6 +220,7 @@ Partial Public Class frmMalattia
                 Case 8
             End Select
         Catch ex As Exception
+            Utilità.StampaErr(0, ex.Message, "Pulsantiera_TastoPremuto")
         End Try
     End Sub
 
@@ -239,7 +242,7 @@ Partial Public Class frmMalattia
             End If
         Catch ex As Exception
             ' Write failures are rethrown with the original message. Case 5 then skips Me.Close,
-            ' and the exception is swallowed by the caller.
+            ' and the caller reports the exception.
             Throw New Exception("Errore nella creazione del file: " & ex.Message)
         End Try
     End Sub
@@ -289,6 +292,7 @@ Partial Public Class frmMalattia
             GridScaricoDati.ToolTip = "Legenda colonne#Valore: Valore che verrà esportato nel relativo campo§No Export: Se selezionato il valore non verrà esportato§Operazione: Se 'I' l'attuale valore del DP/VM verrà incrementato, se 'D' verrà decrementato, se vuoto verrà sostituito§"
 
         Catch ex As Exception
+            Utilità.StampaErr(0, ex.Message, "CaricaSchemaScaricoDati")
         End Try
     End Sub
 
