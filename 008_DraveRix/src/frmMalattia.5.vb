@@ -47,6 +47,7 @@ Partial Public Class frmMalattia
             ColoraTipoCoperturaDiversi()
 
         Catch ex As Exception
+            Throw
 
         End Try
     End Sub
@@ -54,7 +55,7 @@ Partial Public Class frmMalattia
     Private Sub CaricaComboCodiciEvento(InquadramentoPrevidenziale As String)
         Try
             Using db As New APWGENContext(Parametri.ConnStringGen)
-                If (InquadramentoPrevidenziale > 0) Then
+                If (Not String.IsNullOrEmpty(InquadramentoPrevidenziale) AndAlso InquadramentoPrevidenziale > 0) Then
                     ' When a classification is given, only codes with that value or with a value
                     ' from "4" up are offered.
                     CBCodEvento.Init(Parametri.ConnStringGen, "cmbMalattiaCodEvento", "Descrizione", Nothing, (From x In db.TVociComboBoxs Where x.Oggetto.Equals("cmbMalattiaCodEvento") And (x.Valore = InquadramentoPrevidenziale OrElse x.Valore >= "4")).ToList())
@@ -86,6 +87,8 @@ Partial Public Class frmMalattia
             End If
 
         Catch ex As Exception
+            UCGGTot.Testo = 0
+            Throw
 
         End Try
     End Sub
@@ -158,6 +161,8 @@ Partial Public Class frmMalattia
                 lblNoPratiche.Visible = lItems.Count = 0
             End Using
         Catch ex As Exception
+            Panel1.Visible = False
+            MsgBox(ex.Message)
 
         End Try
     End Sub
@@ -194,6 +199,7 @@ Partial Public Class frmMalattia
             End Using
 
         Catch ex As Exception
+            Throw
 
         End Try
     End Sub
