@@ -14,7 +14,7 @@ Partial Public Class frmMalattia
     Private Sub RicalcolaAzienda()
         Try
             ' Moving from Grigio to Rosso blocks re-entry while recalculating. An exception skips
-            ' the Verde step and leaves the state Rosso.
+            ' the Verde step and the Catch returns the state to Grigio.
             If (CHRicalcola.Checked Or m_Ricalcola) = True AndAlso m_SemaforoAzienda = E_Semaforo.Grigio Then
                 m_SemaforoAzienda = E_Semaforo.Rosso
                 If m_DatiCaricati Then
@@ -117,10 +117,12 @@ Partial Public Class frmMalattia
                 m_SemaforoAzienda = E_Semaforo.Verde
             End If
         Catch ex As Exception
+            If m_SemaforoAzienda = E_Semaforo.Rosso Then m_SemaforoAzienda = E_Semaforo.Grigio
 #If DEBUG Then
-            ' Release builds swallow the exception.
+            ' Debug builds stop here before the message is shown.
             Stop
 #End If
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
