@@ -41,7 +41,8 @@ Partial Public Class frmMalattia
             End If
 
         Catch ex As Exception
-
+            m_SemaforoINPS = E_Semaforo.Verde
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -82,7 +83,8 @@ Partial Public Class frmMalattia
 
 
         Catch ex As Exception
-
+            m_SemaforoAzienda = E_Semaforo.Verde
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
 
@@ -186,8 +188,8 @@ Partial Public Class frmMalattia
 
                         Riga += 1
 
-                        SetProp(ListaDati(0), "Dt" + Format(PrimoDTSezAzienda, "00"), .Dt01)
-                        SetProp(ListaDati(0), "Dt" + Format(SecondoDTSezAzienda, "00"), .Dt02)
+                        SetProp(ListaDati(0), "Dt" + Format(PrimoDTSezAzienda + (Riga * 2), "00"), .Dt01)
+                        SetProp(ListaDati(0), "Dt" + Format(SecondoDTSezAzienda + (Riga * 2), "00"), .Dt02)
 
                         ContaOreGiorni(Riga)
 
