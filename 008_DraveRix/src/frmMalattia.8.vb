@@ -68,14 +68,14 @@ Partial Public Class frmMalattia
                     Case 1
                         Select Case itot
                             Case 4 To 20
-                                SetProp(ListaDati.Item(0), "Dt" + Format((Dti + (iind * 2)), "00"), CStr(DateAdd(DateInterval.Day, 3 - Min(3, itot), CDate(.Dt01))))
+                                SetProp(ListaDati.Item(0), "Dt" + Format((Dti + (iind * 2)), "00"), CStr(DateAdd(DateInterval.Day, 3 - Min(3, ggtot), CDate(.Dt01))))
                                 SetProp(ListaDati.Item(0), "Dt" + Format(Dtf + (iind * 2), "00"), .Dt02)
                                 ContaOreGiorni(iind)
                                 iind = iind + 1
                             Case Is > 20
                                 If ggtot < 20 Then
-                                    SetProp(ListaDati.Item(0), "Dt" + Format((Dti + (iind * 2)), "00"), CStr(DateAdd(DateInterval.Day, 3 - Min(3, itot), CDate(.Dt01))))
-                                    SetProp(ListaDati.Item(0), "Dt" + Format(Dtf + (iind * 2), "00"), CStr(DateAdd(DateInterval.Day, 19 - Min(19, itot), CDate(.Dt01))))
+                                    SetProp(ListaDati.Item(0), "Dt" + Format((Dti + (iind * 2)), "00"), CStr(DateAdd(DateInterval.Day, 3 - Min(3, ggtot), CDate(.Dt01))))
+                                    SetProp(ListaDati.Item(0), "Dt" + Format(Dtf + (iind * 2), "00"), CStr(DateAdd(DateInterval.Day, 19 - Min(19, ggtot), CDate(.Dt01))))
                                     ContaOreGiorni(iind)
                                     iind = iind + 1
                                     SetProp(ListaDati.Item(0), "Dt" + Format((Dti + (iind * 2)), "00"), CStr(DateAdd(DateInterval.Day, 1, CDate(GetProp(ListaDati.Item(0), "Dt" + Format(19 + ((iind - 1) * 2), "00"))))))
