@@ -161,7 +161,7 @@ Partial Public Class frmMalattia
             End With
 
         Catch ex As Exception
-            'Resume O.k.
+            Throw
         End Try
 
     End Sub
