@@ -70,6 +70,10 @@ Public Class frmNuovoErogPerc
                 Me.Text = "Duplica Erogante"
                 Label1.Text = UCase("Codici disponibili")
                 Label2.Text = String.Empty
+            Case E_Tipo.PercNuovo
+                Me.Text = "Nuovo Percipiente"
+                Label1.Text = UCase("Codici disponibili")
+                Label2.Text = String.Empty
             Case E_Tipo.RipristinoJSON
                 Me.Text = "Ripristino archivi"
                 Label1.Text = UCase("Ripristini disponibili")
