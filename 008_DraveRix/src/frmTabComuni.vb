@@ -133,9 +133,9 @@ Public Class frmTabComuni
                         ' The code must match in full, not as a part of it.
                         filteredObjects = filteredObjects.Where(Function(x) (x.Codice IsNot Nothing AndAlso x.Codice.Equals(Parametri.CercaComune))).ToList()
                     Case ETipoRicerca.Provincia
-                        filteredObjects = filteredObjects.Where(Function(x) x.Provincia.Equals(Parametri.CercaComune)).ToList()
+                        filteredObjects = filteredObjects.Where(Function(x) (x.Provincia IsNot Nothing AndAlso x.Provincia.Equals(Parametri.CercaComune))).ToList()
                     Case ETipoRicerca.CAP
-                        filteredObjects = filteredObjects.Where(Function(x) x.CAP.Equals(Parametri.CercaComune)).ToList()
+                        filteredObjects = filteredObjects.Where(Function(x) (x.CAP IsNot Nothing AndAlso x.CAP.Equals(Parametri.CercaComune))).ToList()
                 End Select
             End If
 
