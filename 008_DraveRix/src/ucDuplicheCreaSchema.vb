@@ -51,6 +51,7 @@ Public Class ucDuplicheCreaSchema
                 End If
             End Using
         Catch ex As Exception
+            Utilità.StampaErr(0, ex.Message, "", "")
         End Try
     End Sub
 
@@ -84,7 +85,7 @@ Public Class ucDuplicheCreaSchema
                     db.ZTabDupliches.Add(schema_duplicip)
                 End If
 
-                If db.SaveChanges <= 0 Then
+                If db.ChangeTracker.HasChanges() AndAlso db.SaveChanges <= 0 Then
                     Utilità.StampaErr(0, "Errore durante la creazione dello schema!", "", "")
                 Else
                     FeniceUCCore.GestioneMessaggi.FinestraMessaggio("Creazione schema avvenuta con successo!", MsgBoxStyle.Information, "", 0, 14.0F, True, False, "", "", "", "", "")
@@ -95,6 +96,7 @@ Public Class ucDuplicheCreaSchema
                 RaiseEvent TastoPremuto(schema_duplicip.Id)
             End Using
         Catch ex As Exception
+            Utilità.StampaErr(0, ex.Message, "", "")
         End Try
     End Sub
 
