@@ -37,6 +37,7 @@ Public Class ucListaComuni
 
             End Using
         Catch ex As Exception
+            MsgBox(ex.Message)
         End Try
     End Sub
 
