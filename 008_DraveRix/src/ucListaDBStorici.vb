@@ -35,10 +35,11 @@ Public Class ucListaDBStorici
           cmbDB.Items.Add(db.DBName)
         Next
       End Using
-      ' This selection raises SceltaEffettuata.
-      cmbDB.SelectedIndex = 0
     Catch ex As Exception
+      System.Diagnostics.Trace.TraceError(ex.ToString())
     End Try
+    ' This selection raises SceltaEffettuata.
+    cmbDB.SelectedIndex = 0
   End Sub
   Public Property DBSelezionato()
     Get
