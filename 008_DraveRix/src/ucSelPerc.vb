@@ -69,6 +69,7 @@ Public Class ucSelPerc
         ' Clearing the source first forces a rebind, so the new DisplayMember is applied to the
         ' same list.
         cmbPerc.DataSource = Nothing
+        cmbPerc.Sorted = False
         If lPercSel.Any Then
             cmbPerc.DataSource = lPercSel
             ' The mode becomes part of the property name, so "CoNoA", "CoNoC" and "CoNoCF" must
