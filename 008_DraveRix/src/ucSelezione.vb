@@ -176,7 +176,7 @@ Public Class ucSelezione
 
         If Parametri.SingleErog Then
             ' In single mode an incoming list of several eroganti is cut down to its first item.
-            If Parametri.ErogSelezionati.Count > 1 Then
+            If Parametri.ErogSelezionati.Count > 0 Then
                 ErogantiSelezionati.Clear()
                 ErogantiSelezionati.Add(Parametri.ErogSelezionati(0))
             End If
@@ -394,10 +394,14 @@ Public Class ucSelezione
                 Dim CodDigitato As Integer
                 ' An empty buffer or a number beyond the Integer range fails TryParse, so Enter
                 ' only reapplies the current selection.
-                If Integer.TryParse(ig, CodDigitato) Then
+                If Integer.TryParse(ig, CodDigitato) AndAlso listaEroganti.Exists(Function(x) x.CodErogante = CodDigitato) _
+                    AndAlso Not ErogantiSelezionati.Exists(Function(x) x.CodErogante = CodDigitato) Then
+                    If Parametri.SingleErog Then ErogantiSelezionati.Clear()
                     AggiungiSelezionato(CodDigitato)
                 End If
                 SetErogantiSelezionati()
+                CaricaListaPercipienti()
+                ContaSelezionati()
                 ig = String.Empty
             Case 48 To 57
                 ig = ig & e.KeyChar
@@ -428,7 +432,9 @@ Public Class ucSelezione
                 End Using
             End If
         Catch ex As Exception
-
+            listaPercipienti = New List(Of VwSelezionePercipienti)
+            ImpostaDataSourcePercipienti()
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 #Region "Grid Percipienti"
