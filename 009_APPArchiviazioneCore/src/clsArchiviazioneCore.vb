@@ -64,6 +64,7 @@ Public Class ClsArchiviazione
             End Using
         Catch ex As Exception
             ' An error ends the loop; files already copied stay in the target folder.
+            NomeFile = String.Empty
             MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         End Try
 
@@ -157,6 +158,10 @@ Public Class ClsArchiviazione
 
                             Dim MergePDF As New clsMergePDF
                             MergePDF.MergePdf(nomef, PDFf)
+                            If Not File.Exists(nomef) Then
+                                If nomefold <> String.Empty AndAlso File.Exists(nomefold) Then File.Move(nomefold, nomef)
+                                nomeFile = String.Empty
+                            End If
                         Else
                             nomef = DestinazioneFile & "\" & nomeFile
                             File.Copy(destinazione, nomef, True)
