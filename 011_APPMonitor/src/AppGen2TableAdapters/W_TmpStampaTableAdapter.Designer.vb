@@ -306,7 +306,7 @@ Namespace AppGen2TableAdapters
             Me._commandCollection(5).Connection = Me.Connection
             Me._commandCollection(5).CommandText = "UPDATE [W_TmpStampa] SET [IDUtente] = @IDUtente, [CodErogante] = @CodErogante, [CodD"& _ 
                 "ipendente] = @CodDipendente, [Pagina] = @Pagina, [Modello] = @Modello, [Quadro] "& _ 
-                "= @Quadro"
+                "= @Quadro WHERE [IDUtente] = @IDUtente"
             Me._commandCollection(5).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@IDUtente", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "IDUtente", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
             Me._commandCollection(5).Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@CodErogante", Global.System.Data.SqlDbType.Int, 4, Global.System.Data.ParameterDirection.Input, 0, 0, "CodErogante", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
