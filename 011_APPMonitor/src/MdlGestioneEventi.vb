@@ -245,6 +245,9 @@ Module MdlGestioneEventi
           'erogante - descrizione
           '2 operazione, 3 erogante, 4 percipiente, 5 stringa
           sSQL = sSQL & "'" & "Erogante: " & sErogante & " " & MyInstr(stringa) & "'"
+        Case Else
+          '2 operazione, 3 erogante, 4 percipiente, 5 stringa
+          sSQL = sSQL & "'" & MyInstr(stringa) & "'"
       End Select
 
       Dettaglio = Dettaglio & vbCrLf & vbCrLf & "Versione APPMonitor: " & My.Application.Info.Version.ToString
