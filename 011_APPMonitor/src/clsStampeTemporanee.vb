@@ -31,7 +31,7 @@ Public Class clsStampeTemporanee
 
     Sub Addnew(Optional ByVal Erogante As Long = 0, Optional ByVal Percipiente As Long = 0, Optional ByVal modello As Integer = 0, Optional ByVal Quadro As Integer = 0, Optional ByVal Pagina As Integer = 0)
 
-        ' Errors are caught and ignored, so callers cannot tell whether the row was added.
+        ' Errors are passed on to the caller, so callers can tell whether the row was added.
         Try
 
             Dim TaT As New APP_Monitor.AppGen2TableAdapters.W_TmpStampaTableAdapter
@@ -74,7 +74,7 @@ Public Class clsStampeTemporanee
             dtTmpStampe.Rows.Add(drTempStampe)
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
@@ -123,7 +123,7 @@ Public Class clsStampeTemporanee
             End If
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
