@@ -251,12 +251,14 @@ Public Class frmAddAttivitaSvolta
                 GF_AttivitaSvolteTableAdapter.Update(Me.APWGEN_GF.GF_AttivitaSvolte)
             ElseIf t_missingInfo <> "" Then
                 MsgBox("Attenzione, non è stato possibile salvare le modifiche apportate, sono presenti errori di inserimento dei dati." & vbCrLf & vbCrLf & t_missingInfo, MsgBoxStyle.Critical)
-
+            Else
+                t_missingInfo = "- Prezzo applicato pari a 0 non confermato"
             End If
         Catch ex As Exception
             MsgBox(ex.Message)
+            If t_missingInfo = "" Then t_missingInfo = "- " & ex.Message
         End Try
-        ' An empty string tells the caller that no required data was missing.
+        ' An empty string tells the caller that the data was saved.
         Return t_missingInfo
     End Function
     Private Sub cmbAttivita_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbAttivita.SelectedIndexChanged
