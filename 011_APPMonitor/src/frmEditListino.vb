@@ -122,6 +122,9 @@ Public Class frmEditListino
 
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+            tbListino = Nothing
+            Return
         End Try
 
         tbListino = Nothing
