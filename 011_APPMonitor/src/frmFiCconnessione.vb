@@ -48,9 +48,10 @@ Public Class frmFiCconnessione
 
         G_ConstVar.ficParametri.CompanyID = txtCompanyID.Text
 
-        ' A zero ID means the token was not recognized; the saves below still run afterwards.
+        ' A zero ID means the token was not recognized; nothing is saved in that case.
         If CDbl(G_ConstVar.ficParametri.CompanyID) = 0 Then
             MsgBox("Il Token inserito non è stato riconosciuto.", vbExclamation, "Errore")
+            Exit Sub
         End If
 
         ' Only this handler writes the credentials to the configuration table.
