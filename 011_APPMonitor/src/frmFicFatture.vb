@@ -56,9 +56,9 @@ Public Class frmFicFatture
     End Sub
 
     ''' <summary>
-    ''' Rebuilds items_list from the chosen grouping and writes the net total back into
-    ''' numPrezzo_Netto. btnCaricaFattura_Click reads that control as amount_net, so this must run
-    ''' before amount_net is set.
+    ''' Rebuilds items_list from the chosen grouping and, except in single-line mode, writes the
+    ''' net total back into numPrezzo_Netto. btnCaricaFattura_Click reads that control (or the
+    ''' single line's net) as amount_net, so this must run before amount_net is set.
     ''' </summary>
     Private Sub istanziaArticoli()
 
@@ -194,7 +194,7 @@ Public Class frmFicFatture
 
         End If
 
-        numPrezzo_Netto.Text = sommafatture
+        If Not rdbSingola.Checked Then numPrezzo_Netto.Text = sommafatture
 
 
     End Sub
@@ -389,6 +389,7 @@ Public Class frmFicFatture
             Dim iVaList As List(Of AliquoteIvaV2) = Await fic.listaIvaV2API()
             If IsNothing(iVaList) Then
                 chiudiConErrore("Fallita connessione a fatture in cloud," & vbCrLf & "verificare la propria connessione internet o che i dati di autenticazione" & vbCrLf & "siano inseriti correttamente.")
+                Exit Sub
             End If
 
             Dim ctr As Integer = 0
@@ -413,6 +414,7 @@ Public Class frmFicFatture
 
             If IsNothing(metodiPagamento) Then
                 chiudiConErrore("Fallita connessione a fatture in cloud," & vbCrLf & "verificare la propria connessione internet o che i dati di autenticazione" & vbCrLf & "siano inseriti correttamente.")
+                Exit Sub
             End If
 
 
@@ -482,7 +484,7 @@ Public Class frmFicFatture
             ' The designer starts this button disabled and hidden. Any exception above leaves it
             ' that way.
             Me.btnCaricaFattura.Enabled = True
-            Me.btnCaricaFattura.Visible = True
+            Me.btnCaricaFattura.Visible = Not IsNothing(ClienteLimitatoV2)
 
 
         Catch ex As Exception
@@ -539,6 +541,7 @@ Public Class frmFicFatture
 
         Catch ex As Exception
             'AsyncDefaultException
+            MsgBox(ex.Message & " - impostaDate")
         End Try
 
 
@@ -582,7 +585,7 @@ Public Class frmFicFatture
                     .date = Format(dtDataDocumento.Value, "yyyy-MM-dd")
                     .next_due_date = Format(dtScadenzaPagamento.Value, "yyyy-MM-dd")
 
-                    ' Must run before amount_net is read, since it rewrites numPrezzo_Netto.
+                    ' Must run before amount_net is read, since it rewrites numPrezzo_Netto or the single line.
                     istanziaArticoli()
 
                     .payment_method.id = cmbModPagamento.SelectedItem.id
@@ -596,7 +599,11 @@ Public Class frmFicFatture
                         .rivalsa = fic.rivalsa
                     End If
 
-                    .amount_net = numPrezzo_Netto.Text
+                    If rdbSingola.Checked Then
+                        .amount_net = articoloV2.net_price
+                    Else
+                        .amount_net = numPrezzo_Netto.Text
+                    End If
 
                     Dim vTotale As Decimal : vTotale = 0
                     Dim vCassa As Decimal : vCassa = 0
@@ -616,6 +623,7 @@ Public Class frmFicFatture
                     .amount_due_discount = 0
 
                     ' Added last because istanziaPagamento copies amount_due.
+                    .payments_list.Clear()
                     .payments_list.Add(istanziaPagamento())
                 End With
 
