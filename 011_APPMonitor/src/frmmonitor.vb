@@ -361,7 +361,7 @@ Public Class frmMonitor
 
             ret = True
         Catch ex As Exception
-
+            MsgBox(ex.Message)
             ret = False
         End Try
         Return ret
@@ -625,6 +625,8 @@ Public Class frmMonitor
                                 cliente.type = "company"
                             Case 16
                                 cliente.type = "person"
+                            Case Else
+                                cliente.type = Nothing
                         End Select
                         cliente.country = "Italia"
                         cliente.default_payment_terms_type = "standard"
@@ -878,7 +880,7 @@ Public Class frmMonitor
         SetTopMost(Me, False)
         If vbYes = MsgBox("Sei sicuro di voler chiudere il monitor?", MsgBoxStyle.YesNo + MsgBoxStyle.Question, "Chiudi Monitor") Then
             chiudi = True
-            ' Closing always cancels itself, so this Close only hides the window; the End
+            ' Closing cancels a close requested here, so this Close only hides the window; the End
             ' statement that follows is what actually terminates the process. The tray icon is
             ' disposed first: left to End's finalizers, Mono's hid itself in X there and hung.
             Me.Close()
@@ -915,10 +917,12 @@ Public Class frmMonitor
     End Sub
 
     ''' <summary>
-    ''' Every close request is cancelled and turned into a hide to the tray. Only Esci ends the
-    ''' program, through End.
+    ''' Every close request, except a Windows logoff or shutdown, is cancelled and turned into a
+    ''' hide to the tray. Otherwise only Esci ends the program, through End.
     ''' </summary>
     Private Sub frmMonitor_Closing(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        Dim fce As FormClosingEventArgs = TryCast(e, FormClosingEventArgs)
+        If fce IsNot Nothing AndAlso fce.CloseReason = CloseReason.WindowsShutDown Then Exit Sub
         Minimizza()
         e.Cancel = True
     End Sub
@@ -949,10 +953,15 @@ Public Class frmMonitor
     End Sub
 
     ''' <summary>
-    ''' Checking the box starts TimerAvvisi; unchecking it stops no timer.
+    ''' Checking the box starts Timer1 when the window is shown, query notifications are off and
+    ''' the monitor is enabled; unchecking it stops Timer1.
     ''' </summary>
     Private Sub rbn_Mon_chk_AggiornaAut_CheckedChanged(sender As Object, e As EventArgs) Handles rbn_Mon_chk_AggiornaAut.CheckedChanged
-        AttivaTimer(TimerAvvisi)
+        If Me.rbn_Mon_chk_AggiornaAut.Checked Then
+            If Me.Visible AndAlso G_ConstVar.abilitazioneMonitor AndAlso Not queryNotification() Then AttivaTimer(Me.Timer1)
+        Else
+            DisattivaTimer(Me.Timer1)
+        End If
     End Sub
 
     ''' <summary>
