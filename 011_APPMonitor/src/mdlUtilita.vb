@@ -78,6 +78,7 @@ Module mdlUtilita
                 Next
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
 
         End Try
     End Sub
@@ -117,9 +118,10 @@ Module mdlUtilita
         If DestinazioneFile.Substring(DestinazioneFile.Length - 1, 1) = "\" Then
             DestinazioneFile = DestinazioneFile.Substring(0, DestinazioneFile.Length - 1)
         End If
+        Dim fs As FileStream = Nothing
         Try
 
-            Dim fs As FileStream = New FileStream(DestinazioneFile & "\" & NomeFile, FileMode.Create, FileAccess.ReadWrite)
+            fs = New FileStream(DestinazioneFile & "\" & NomeFile, FileMode.Create, FileAccess.ReadWrite)
             Dim binarywriter As BinaryWriter = New BinaryWriter(fs)
 
             binarywriter.Write(filearch)
@@ -128,6 +130,9 @@ Module mdlUtilita
 
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+        Finally
+            If fs IsNot Nothing Then fs.Close()
+            cn.Close()
         End Try
 
     End Sub
@@ -196,7 +201,7 @@ Module mdlUtilita
                 If percAggiuntiva <> 0 Then
                     Sql(1) = Sql(1) & " UNION ALL "
                     Sql(1) = Sql(1) & " SELECT dbo.PercentualeDescrizione() AS Attivita, '' AS Periodo, 1 AS Quantità, 0 as Fatturato, "
-                    Sql(1) = Sql(1) & String.Format(" SUM(Quantità * Prezzo_Applicato * {0}/100) AS Prezzo_Applicato, CodErogante, '' as F, '' as Nota, '' as sPeriodo, ", percAggiuntiva)
+                    Sql(1) = Sql(1) & String.Format(System.Globalization.CultureInfo.InvariantCulture, " SUM(Quantità * Prezzo_Applicato * {0}/100) AS Prezzo_Applicato, CodErogante, '' as F, '' as Nota, '' as sPeriodo, ", percAggiuntiva)
                     Sql(1) = Sql(1) & IVA & " as IVA FROM vw_GF_AttivitaSvolte "
                     Sql(1) = Sql(1) & SqlWhere
                     Sql(1) = Sql(1) & " GROUP BY vw_GF_AttivitaSvolte.CodErogante"
