@@ -121,11 +121,11 @@ Public Class cnt_SelettoreAna
 		CantantiTA.Connection.ConnectionString = GlobUtente.ConStr
 		valore = Nz(cmbCantante.SelectedValue, "", False) ' blank where Mono has no selection yet (see ricaricaValori)
 		If btnCantante.Text = "NA" Then
-			CantantiTA.FillCD(DataSet1.Cantanti)
-		ElseIf btnCantante.Text = "CF" Then
 			CantantiTA.FillCN(DataSet1.Cantanti)
-		ElseIf btnCantante.Text = "CN" Then
+		ElseIf btnCantante.Text = "CF" Then
 			CantantiTA.FillDC(DataSet1.Cantanti)
+		ElseIf btnCantante.Text = "CN" Then
+			CantantiTA.FillCD(DataSet1.Cantanti)
 		End If
 
 		cmbCantante.SelectedValue = valore
