@@ -59,7 +59,7 @@ Public Class frmAggiuntaRapida
                         Case "Red"
                             MsgBox("Attenzione! i dati inseriti contengono errori che ne impediscono la registrazione, correggere le caselle evidenziate in rosso o non completate e riprovare", MsgBoxStyle.Critical)
                         Case "Yellow"
-                            Select Case MsgBox("Alcuni ISRC inseriti non contengono il codice dell'erogante predefinito: " & VarGlob.CodicePreferito & vbCrLf & "Procedere comunque con l'inserimento dei dati?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question)
+                            Select Case MsgBox("Alcuni ISRC inseriti non contengono il codice dell'erogante predefinito: " & VarGlob.CodicePreferito & vbCrLf & "Procedere comunque con l'inserimento dei dati?", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
                                 Case MsgBoxResult.Yes
                                     ' Salva logs its own errors without rethrowing, so the log
                                     ' entry and Close still run.
@@ -70,7 +70,7 @@ Public Class frmAggiuntaRapida
                             End Select
 
                         Case "White"
-                            Select Case MsgBox("Procedere con l'inserimento dei dati?", MsgBoxStyle.Critical + MsgBoxStyle.YesNo + MsgBoxStyle.Question)
+                            Select Case MsgBox("Procedere con l'inserimento dei dati?", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
                                 Case MsgBoxResult.Yes
                                     Call Salva()
                                     Me.Close()
@@ -101,6 +101,8 @@ Public Class frmAggiuntaRapida
             Next
         Catch ex As Exception
             mdlEventi.RegistraEvento(2000, "", "", "", "Salva - frmAggiuntaRapida - ", ex.Message, True)
+        Finally
+            app.Dispose()
         End Try
     End Sub
 
@@ -113,9 +115,9 @@ Public Class frmAggiuntaRapida
             ' AllowAddNew is on, so only rows 1 to Count-2 are checked.
             For i As Integer = 1 To fgrid.Rows.Count - 2
                 ' Only code cells edited at least once carry one of these three styles. Unedited
-                ' rows leave the result unchanged, and with no edits the function returns "",
+                ' rows count as Red, and with no rows the function returns "",
                 ' which matches no case in TastoPremuto.
-                If fgrid.GetCellStyle(i, 1).Equals(Red) Then
+                If fgrid.GetCellStyle(i, 1) Is Nothing OrElse fgrid.GetCellStyle(i, 1).Equals(Red) Then
                     ' The result can only rise in severity: Red beats Yellow, and Yellow beats
                     ' White.
                     If valoreRitorno = "" Or valoreRitorno = "White" Or valoreRitorno = "Yellow" Then
@@ -159,7 +161,7 @@ Public Class frmAggiuntaRapida
     Private Sub fgrid_AfterAddRow(sender As Object, e As C1.Win.C1FlexGrid.RowColEventArgs) Handles fgrid.AfterAddRow
         Try
             ' The header is row 0, so the first added row is 1.
-            posizione += 1
+            posizione = e.Row
             ' A new row starts with the preferred issuer code and the date given to the
             ' constructor.
             fgrid.Rows(posizione).Item(1) = VarGlob.CodicePreferito
@@ -175,11 +177,10 @@ Public Class frmAggiuntaRapida
             If e.Col = 1 Then
                 ' The first pattern is White, the fixed prefix plus seven digits. Otherwise five
                 ' uppercase letters or digits plus seven digits is Yellow, and anything else,
-                ' lowercase included, is Red. An empty cell throws here and is only logged, so the
-                ' style stays as it was.
-                If System.Text.RegularExpressions.Regex.IsMatch(fgrid.Rows(e.Row).Item(1), "^ITUM7[0-9]{7}$") Then
+                ' lowercase included, is Red. An empty cell is Red as well.
+                If System.Text.RegularExpressions.Regex.IsMatch(Convert.ToString(fgrid.Rows(e.Row).Item(1)), "^ITUM7[0-9]{7}$") Then
                     fgrid.SetCellStyle(e.Row, 1, White)
-                ElseIf System.Text.RegularExpressions.Regex.IsMatch(fgrid.Rows(e.Row).Item(1), "^([A-Z]|[0-9]){5}[0-9]{7}$") Then
+                ElseIf System.Text.RegularExpressions.Regex.IsMatch(Convert.ToString(fgrid.Rows(e.Row).Item(1)), "^([A-Z]|[0-9]){5}[0-9]{7}$") Then
                     fgrid.SetCellStyle(e.Row, 1, Yellow)
                 Else
                     fgrid.SetCellStyle(e.Row, 1, Red)
