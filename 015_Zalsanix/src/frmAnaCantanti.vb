@@ -48,6 +48,8 @@ Public Class frmAnaCantanti
                         inChiusura = True
                         If Salva() Then
                             Me.Close()
+                        Else
+                            inChiusura = False
                         End If
                     Case MsgBoxResult.No 'Non salva e Chiude
                         Me.Close()
@@ -66,8 +68,8 @@ Public Class frmAnaCantanti
     'Metodo salvataggio scheda
     Public Function Salva() As Boolean
         Try
-            ' The background colour holds the result of the tax-code checks. LightCoral comes only
-            ' from Validating when the format fails and blocks the save. Yellow only means the
+            ' The background colour holds the result of the tax-code checks. LightCoral comes from
+            ' the format check (Validating, TestaCodiceFiscale) and blocks the save. Yellow only means the
             ' code does not match the personal data, and it does not block the save.
             If txtCodiceFiscale.BackColor <> Color.LightCoral Then
                 If txtCodiceFiscale.Text = "" Or txtCognome.Text = "" Or txtNome.Text = "" Or txtData.Text = "" Or txtSesso.Text = "" Or UcComuneNasc.CodiceComune = "" Then
@@ -85,6 +87,9 @@ Public Class frmAnaCantanti
                     ' artist is written straight to the table rather than through the DataSet row.
                     If taCantanti1.Count(txtCodiceFiscale.Text) = 0 Then 'se l'artista non è registrato procede con l'inserimento.
                         taCantanti1.Insert1(txtCodiceFiscale.Text, txtNomedarte.Text, txtCognome.Text, txtNome.Text, UcComuneNasc.CodiceComune, txtSesso.Text, txtData.Text, Date.Now, "Manuale", txtUtente.Text)
+                        ScriviValoriLegati(bsCantanti1)
+                        bsCantanti1.EndEdit()
+                        DirectCast(bsCantanti1.Current, System.Data.DataRowView).Row.AcceptChanges()
                     Else
                         ScriviValoriLegati(bsCantanti1)
                         bsCantanti1.EndEdit()
@@ -144,11 +149,13 @@ Public Class frmAnaCantanti
             'Rimozione scheda artista solo se non presenta brani in anagrafica
             If GridBrani.Rows.Count = 1 Then
                 If MsgBox("Sei sicuro di voler eliminare la scheda artista corrente?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                    Dim CoFiEliminato As String = txtCodiceFiscale.Text
                     bsCantanti1.EndEdit()
                     bsCantanti1.RemoveCurrent()
                     ' RemoveCurrent only marks the row as deleted; Update sends the DELETE to the
                     ' database.
                     taCantanti1.Update(DataSet1.Cantanti1)
+                    Call RegistraEvento(EventLogType.frmAnaCantanti_SchedaArtista_Eliminata, "", CoFiEliminato, "", "Rimosso Artista", "", False)
                 End If
             Else
                 MsgBox("Attenzione! non è possibile eliminare la scheda corrente fintanto che esistono brani legati ad essa." & vbCrLf & "Se sei sicuro di voler eliminare questa voce rimuovi i collegamenti.", MsgBoxStyle.Exclamation)
@@ -156,7 +163,6 @@ Public Class frmAnaCantanti
             ' Empty filters select Fill_0filtri, so every artist is reloaded after the delete.
             CaricaDati("", "", "")
             ApplicaFiltro()
-            Call RegistraEvento(EventLogType.frmAnaCantanti_SchedaArtista_Eliminata, "", txtCodiceFiscale.Text, "", "Rimosso Artista", "", False)
         Catch ex As Exception
             MsgBox("Operazione di eliminazione fallita!", MsgBoxStyle.Critical)
             Call RegistraEvento(EventLogType.Eccezione, "", "", "", "EliminaScheda - frmAnaCantanti", ex.Message, True)
@@ -316,8 +322,9 @@ Public Class frmAnaCantanti
                             scelta = MsgBox("Alcune modifiche non sono state salvate," & vbCrLf & "vuoi salvare le modifiche apportate all'anagrafica cantanti?", MsgBoxStyle.OkCancel Or MsgBoxStyle.AbortRetryIgnore Or MsgBoxStyle.Question, "Chiusura l'anagrafica Brani")
                             Select Case scelta
                                 Case MsgBoxResult.Yes 'Salva le modifiche
-                                    Call Salva() 'salvo
-                                    CaricaDati(CF, LC, [IS])
+                                    If Salva() Then 'salvo
+                                        CaricaDati(CF, LC, [IS])
+                                    End If
                                 Case MsgBoxResult.No 'non salvo
                                     ' CaricaDati refills with ClearBeforeFill, which discards the
                                     ' unsaved edits in the rows.
@@ -420,10 +427,12 @@ Public Class frmAnaCantanti
     '
     Private Sub TestaCodiceFiscale()
         Try
-            ' Starts from white so that Yellow reflects only the current check. A LightCoral set
-            ' by Validating is replaced here as soon as any watched field changes.
+            ' Starts from white so that Yellow reflects only the current check. The format is
+            ' rechecked here, so LightCoral stays while the code is malformed.
             txtCodiceFiscale.BackColor = Color.White
-            If QUARETROUtility.CodFisPIVA.TestCongruitaCF(False, txtCodiceFiscale.Text, _
+            If txtCodiceFiscale.Text <> "" AndAlso Not System.Text.RegularExpressions.Regex.IsMatch(txtCodiceFiscale.Text, "^[A-Z]{6}[0-9]{2}(A|B|C|D|E|H|L|M|P|R|S|T)[0-9]{2}[A-Z]{1}[0-9]{3}[A-Z]{1}") Then
+                txtCodiceFiscale.BackColor = Color.LightCoral
+            ElseIf QUARETROUtility.CodFisPIVA.TestCongruitaCF(False, txtCodiceFiscale.Text, _
                                                      txtCognome.Text, txtNome.Text, _
                                                      Utilità.Nz(txtData.Value, "", True), txtSesso.Text, _
                                                      Utilità.Nz(UcComuneNasc.CodiceComune, "", True), "") = False Then
