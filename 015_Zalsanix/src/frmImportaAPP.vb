@@ -20,16 +20,17 @@ Public Class frmImportaAPP
     End Sub
 
     Private Function ImportaPercipienti() As Boolean
+        Dim conTemp As SqlClient.SqlConnection = Nothing
+        Dim conProg As SqlClient.SqlConnection = Nothing
+        Dim conAux As SqlClient.SqlConnection = Nothing
+        Dim conAux1 As SqlClient.SqlConnection = Nothing
+        Dim Rs As SqlClient.SqlDataReader = Nothing
+        Dim Rs2 As SqlClient.SqlDataReader = Nothing
+        Dim Rs3 As SqlClient.SqlDataReader = Nothing
         Try
             Dim CodErog As Integer
             Dim CodPerc As Integer
             Dim Sql As String
-            Dim conTemp As SqlClient.SqlConnection
-            Dim conProg As SqlClient.SqlConnection
-            Dim conAux As SqlClient.SqlConnection
-            Dim Rs As SqlClient.SqlDataReader = Nothing
-            Dim Rs2 As SqlClient.SqlDataReader = Nothing
-            Dim Rs3 As SqlClient.SqlDataReader = Nothing
             Dim cmdTemp As SqlClient.SqlCommand
             Dim cmdProg As SqlClient.SqlCommand
             Dim cmdAux As SqlClient.SqlCommand
@@ -60,7 +61,7 @@ Public Class frmImportaAPP
 
             conAux.Open()
 
-            Dim conAux1 As New SqlClient.SqlConnection(GlobUtente.ConStr)
+            conAux1 = New SqlClient.SqlConnection(GlobUtente.ConStr)
 
             conAux1.Open()
 
@@ -123,6 +124,9 @@ Public Class frmImportaAPP
                                 If Cona = "" Then
                                     MsgErr &= " Codice Comune - "
                                 End If
+                                If Nz(Rs("Sesso"), "", True) = "" Then
+                                    MsgErr &= " Sesso - "
+                                End If
                                 If Not IsDate(Nz(Rs("dNas"), "", True)) Then
                                     MsgErr &= " Data Nascita - "
                                 End If
@@ -147,14 +151,14 @@ Public Class frmImportaAPP
                                 Sql &= "'" & Replace(Nz(Rs("Sesso"), "", True), "'", "''") & "',"
 
                                 If IsDate(Nz(Rs("dNas"), "", True)) Then
-                                    Sql &= "'" & Nz(Rs("dNas"), "", True) & "',"
+                                    Sql &= "'" & CDate(Nz(Rs("dNas"), "", True)).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "',"
                                 Else
                                     Sql &= "'NULL',"
                                 End If
 
                                 Sql &= GlobUtente.IDUtente & ","
 
-                                Sql &= "'" & Date.Now & "',"
+                                Sql &= "'" & Date.Now.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "',"
 
                                 Sql &= "'Importato'"
                                 Sql &= ")"
@@ -192,6 +196,13 @@ Public Class frmImportaAPP
         Catch ex As Exception
             MsgBox("CSelezione_SceltaEffettuata - frmImportaAPP - " & ex.Message)
             RegistraEvento(2000, "", "", "", "CSelezione_SceltaEffettuata - frmImportaAPP", ex.Message, True)
+            If Rs IsNot Nothing AndAlso Not Rs.IsClosed Then Rs.Close()
+            If Rs2 IsNot Nothing AndAlso Not Rs2.IsClosed Then Rs2.Close()
+            If Rs3 IsNot Nothing AndAlso Not Rs3.IsClosed Then Rs3.Close()
+            If conTemp IsNot Nothing Then conTemp.Close()
+            If conProg IsNot Nothing Then conProg.Close()
+            If conAux IsNot Nothing Then conAux.Close()
+            If conAux1 IsNot Nothing Then conAux1.Close()
             ImportaPercipienti = False
             Exit Function
         End Try
