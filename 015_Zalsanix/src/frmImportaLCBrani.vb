@@ -215,12 +215,18 @@ Public Class frmImportaLCBrani
 
             Catch ex As Exception
                 MsgBox(ex.Message & " - in CaricaDaTracciato", MsgBoxStyle.Exclamation)
+            Finally
+                Conn.Close()
+                Conn2.Close()
+                Conn3.Close()
             End Try
 
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception
             RegistraEvento(2000, "", "", "", "CaricaDaTracciato - frmImportaLCBrani", ex.Message, True)
+        Finally
+            streamReader.Close()
         End Try
 
         Return Trovato
@@ -264,6 +270,7 @@ Public Class frmImportaLCBrani
                     Conn2.Open()
                     Dim Cmd As SqlCommand = Conn.CreateCommand()
 
+                    Try
 
                     'Inserisco le Label Copy nella tabella di Database
                     Call EstraiSelezionati(TV1)
@@ -437,6 +444,11 @@ Public Class frmImportaLCBrani
                         RegistraEvento(2004, "", "", "", "Importazione da tracciato", "Tracciato importato da " & name_file, False)
                     End If
 
+                    Finally
+                        Conn.Close()
+                        Conn2.Close()
+                    End Try
+
                     Exit Select
 
                 Case 2
@@ -464,9 +476,10 @@ Public Class frmImportaLCBrani
 
         Dim Rec As SqlDataReader = Nothing
 
+        Dim Conn As SqlConnection = New SqlConnection(GlobUtente.ConStr)
+
         Try
 
-            Dim Conn As SqlConnection = New SqlConnection(GlobUtente.ConStr)
             Conn.Open()
             Dim Cmd As SqlCommand = Conn.CreateCommand()
 
@@ -485,6 +498,8 @@ Public Class frmImportaLCBrani
         Catch ex As Exception
             MsgBox("cercaCoFi - frmImportaLCBrani - " & ex.Message, MsgBoxStyle.Exclamation)
             RegistraEvento(2000, "", "", "", "cercaCoFi - frmImportaLCBrani", ex.Message, True)
+        Finally
+            Conn.Close()
         End Try
 
         Return co_fi
@@ -712,9 +727,10 @@ Public Class frmImportaLCBrani
             Rec2.Close()
 
             'costruisco stringa di connessione
-            Dim StrConn As New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & FileName & ";Persist Security Info=False;")
+            Dim IsExcel As Boolean = (IO.Path.GetExtension(FileName).ToLower = ".xlsx")
+            Dim StrConn As New OleDb.OleDbConnection("Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & FileName & ";Persist Security Info=False;" & If(IsExcel, "Extended Properties=""Excel 12.0 Xml;HDR=YES"";", ""))
 
-            SQLStr = "SELECT * FROM ANAGRAFICA_BRANI "
+            SQLStr = "SELECT * FROM " & If(IsExcel, "[ANAGRAFICA_BRANI$]", "ANAGRAFICA_BRANI") & " "
             SQLStr = SQLStr & " ORDER BY [" & Value_LabelCopy & "], [" & Value_NumeroSIAE & "]"
 
             Dim ds As New DataSet
@@ -759,7 +775,7 @@ Public Class frmImportaLCBrani
                     'Eliminazione Codice SIAE che non ci riguardano
                     If CodiceLabelCopy <> "" Then
 
-                        If InStr(Prima_Espressione_SIAE, NumeroSIAR.Substring(0, 5) & ";") > 0 Then
+                        If Len(NumeroSIAR) >= 5 AndAlso InStr(Prima_Espressione_SIAE, NumeroSIAR.Substring(0, 5) & ";") > 0 Then
 
                             Aggiungi = True
 
@@ -797,7 +813,7 @@ Public Class frmImportaLCBrani
                             Brano(UBound(Brano)).NumeroSIAE = CodiceLabelCopy
                             Brano(UBound(Brano)).Titolo = Titolo2
                             Brano(UBound(Brano)).ISRC = NumeroSIAR
-                            Brano(UBound(Brano)).Cantante = ISRC
+                            Brano(UBound(Brano)).Cantante = Cantante
                             Brano(UBound(Brano)).Data = Data
                             SQLStr = "SELECT * FROM Brani WHERE ISRC = '" & MyInstr(Brano(UBound(Brano)).ISRC) & "'"
                             Call EseguiSQLRS(SQLStr, Rec3, Cmd)
@@ -856,6 +872,10 @@ Public Class frmImportaLCBrani
         Catch ex As Exception
             MsgBox(ex.Message & " in CaricaDaExcel", MsgBoxStyle.Exclamation)
             RegistraEvento(2000, "", "", "", "CaricaDaExcel - frmImportaLCBrani", ex.Message, True)
+        Finally
+            Conn4.Close()
+            Conn3.Close()
+            Conn.Close()
         End Try
 
         Return Trovato
