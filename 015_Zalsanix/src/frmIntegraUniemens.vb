@@ -44,9 +44,11 @@ Public Class frmIntegraUniemens
     o.Multiselect = False
     o.Filter = "Xml Files (*.xml)|*.xml"
     If o.ShowDialog = DialogResult.OK Then
-      If Not o.OpenFile Is Nothing Then
-        txtbox.Text = o.FileName
-      End If
+      Using s As System.IO.Stream = o.OpenFile
+        If Not s Is Nothing Then
+          txtbox.Text = o.FileName
+        End If
+      End Using
     End If
   End Sub
 
