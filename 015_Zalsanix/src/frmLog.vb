@@ -77,6 +77,7 @@ Public Class frmLog
 
                 Dim F As New frmLogDettaglio(id)
                 F.ShowDialog()
+                F.Dispose()
 
             End If
 
@@ -135,6 +136,8 @@ Public Class frmLog
                 cf.Condition1.Operator = C1.Win.C1FlexGrid.ConditionOperator.EqualTo
                 Me.GridLog.Cols(7).Filter = cf
             End If
+
+            Me.GridLog.ApplyFilters()
 
         Catch ex As System.Exception
 
