@@ -12,8 +12,7 @@ Public Class frmLogDettaglio
 
             limit = ta.GetDataByIDreg(IDreg)
 
-            ' If no row matches IDreg, Rows(0) throws and the form still opens, showing the
-            ' designer defaults.
+            ' If no row matches IDreg, Rows(0) throws and the error is passed on to the caller.
             lblDescrizione.Text = Nz(limit.Rows(0)("Descrizione"), "", True)
             txtIDevento.Text = Nz(limit.Rows(0)("ID Evento"), "", True)
             txtData.Text = Nz(limit.Rows(0)("Data"), "", True)
@@ -25,8 +24,7 @@ Public Class frmLogDettaglio
             txtDettaglio.Text = Nz(limit.Rows(0)("Dettaglio"), "", True)
 
 
-            ' These locks run only after every field has loaded, so a load failure leaves the
-            ' fields editable.
+            ' These locks run only after every field has loaded.
             txtIDevento.ReadOnly = True
             txtData.ReadOnly = True
             chkErrore.Enabled = False
@@ -38,8 +36,9 @@ Public Class frmLogDettaglio
 
 
         Catch ex As Exception
-            ' The error is logged, not rethrown, so the caller always receives a form.
+            ' The error is logged and then rethrown, so the caller receives no half-loaded form.
             RegistraEvento(2000, "", "", "", "NEW - frmLogDettaglio - ", ex.Message, True)
+            Throw
         End Try
 
     End Sub
