@@ -93,6 +93,10 @@ Partial Public Class frmMain
             Me.Show()
 
         Catch ex As Exception
+            If fSplash IsNot Nothing Then
+                fSplash.Close()
+                fSplash = Nothing
+            End If
             MsgBox("Form1_Load - frmMain" & ControlChars.CrLf & ex.Message)
             RegistraEvento(2000, "", "", "", "Form1_Load - frmMain", ex.Message, True)
         End Try
