@@ -15,6 +15,7 @@ Public Class MonitorTests
     Private ReadOnly messaggi As New List(Of String)
     Private ReadOnly risposte As New Timer With {.Interval = 100}
     Private servizio As Stubs.Web.FattureInCloudService
+    Private porta As Integer
 
     Public Sub New()
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
@@ -109,7 +110,6 @@ Public Class MonitorTests
 
     Private Function FattureInCloud() As FattureInCloud.FattureInCloud
         servizio = New Stubs.Web.FattureInCloudService()
-        Dim porta As Integer
         Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
         l.Start() : porta = CType(l.LocalEndpoint, Net.IPEndPoint).Port : l.Stop()
         servizio.Start(porta)
@@ -389,6 +389,38 @@ Public Class MonitorTests
         connetti.Stop()
         Assert.Contains(messaggi, Function(m) m.Contains("stabilita"))
         Assert.True(dialogo.IsDisposed)
+    End Sub
+
+    ' Single line with a 10% surcharge, uploaded again after an attempt that found the service down: the document
+    ' carries the surcharged net once (100 -> 110) and one payment.
+    <Fact>
+    Public Sub CaricaFattura_RiprovataDopoUnErrore_MaggiorazioneEPagamentoUnaVolta()
+        Dim fic = FattureInCloud()
+        Risultato(fic.ClienteInserisciV2(New FattureInCloud.ClienteV2Send With {.name = "GAMMA SRL", .vat_number = "01234567890", .tax_code = "01234567890"}))
+        Esegui(csEro, "DELETE FROM G_AnaErog", "INSERT INTO G_AnaErog (CodErogante, Debr, Rags, PiCf, Piva) VALUES (3, 'GAMMA', 'GAMMA SRL', '01234567890', '01234567890')")
+        Esegui(csGen, "DELETE FROM GF_AttivitaSvolte", "DELETE FROM GF_Listino", "DELETE FROM GF_Attivita",
+               "INSERT INTO GF_Attivita (Descrizione, Prezzo, isPeriodo, isPercentuale) VALUES ('Spese generali', 10, 0, 1)",
+               "INSERT INTO GF_AttivitaSvolte (CodErogante, DataInserimento, IdUtente, Attivita, Quantita, IsPeriodo, Periodo, Fatturato, Prezzo_Applicato) VALUES (3, GETDATE(), 7, 'Consulenza', 1, 0, '01/03/2026', 0, 100)")
+        Dim id = Leggi(csGen, "SELECT ID FROM GF_AttivitaSvolte").Rows(0)(0).ToString()
+
+        Using f As New frmFicFatture(New List(Of String) From {id}, 3)
+            f.Show()
+            Dim carica = CType(Membro(f, "btnCaricaFattura"), Button)
+            Attendi(Function() carica.Visible AndAlso carica.Enabled)
+            CType(Membro(f, "rdbSingola"), RadioButton).Checked = True
+            CType(Membro(f, "cmbPerc"), ComboBox).SelectedIndex = 1
+            CType(Membro(f, "chkEsportaDettaglioPDF"), CheckBox).Checked = False
+            servizio.Dispose()
+            carica.PerformClick()
+            Attendi(Function() messaggi.Any(Function(m) m.Contains("Errore durante la creazione")))
+            servizio.Start(porta)
+            carica.PerformClick()
+            Attendi(Function() messaggi.Any(Function(m) m.Contains("successo")))
+        End Using
+
+        Dim documento = Newtonsoft.Json.Linq.JArray.Parse(Risultato(fic.FIC_GET("/c/1/issued_documents"))).Single()
+        Assert.Equal(110D, CDec(documento("amount_net")))
+        Assert.Single(documento("payments_list"))
     End Sub
 
 End Class
