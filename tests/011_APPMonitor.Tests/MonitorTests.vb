@@ -423,4 +423,22 @@ Public Class MonitorTests
         Assert.Single(documento("payments_list"))
     End Sub
 
+    ' Ottieni Company ID with a token that the service does not know: the stored credentials stay as they were.
+    <Fact>
+    Public Sub ConnessioneFiC_TokenNonRiconosciuto_LeCredenzialiSalvateRestano()
+        FattureInCloud()
+        Esegui(csGen, "DELETE FROM A_TBConf WHERE Chiave IN ('fic_Token', 'fic_CompanyID')",
+               "INSERT INTO A_TBConf (Chiave, IDUtente, Valore) VALUES ('fic_Token', 0, 'token')",
+               "INSERT INTO A_TBConf (Chiave, IDUtente, Valore) VALUES ('fic_CompanyID', 0, '1')")
+        Using d As New frmFiCconnessione
+            d.Show()
+            CType(Membro(d, "txtToken"), TextBox).Text = "sbagliato"
+            CType(Membro(d, "btnCompanyID"), Button).PerformClick()
+            Attendi(Function() messaggi.Any(Function(m) m.Contains("non è stato riconosciuto")))
+        End Using
+
+        Dim salvate = Leggi(csGen, "SELECT Chiave, Valore FROM A_TBConf WHERE Chiave IN ('fic_Token', 'fic_CompanyID') ORDER BY Chiave")
+        Assert.Equal({"fic_CompanyID=1", "fic_Token=token"}, salvate.Rows.Cast(Of DataRow).Select(Function(r) r("Chiave") & "=" & r("Valore")).ToArray())
+    End Sub
+
 End Class
