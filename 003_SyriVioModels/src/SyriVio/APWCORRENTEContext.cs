@@ -228,9 +228,9 @@ namespace SyriVio
                 entity.Property(e => e.CodErogante).ValueGeneratedNever();
 
                 // When a property has a store default, EF Core leaves the column out of the INSERT
-                // if the property holds the CLR default. For a bool that default is false, so an
-                // entity saved with Dmqi = false is stored as true. The same applies to Scoi and
-                // Stdm. To store false on insert, the row has to be updated after it is inserted.
+                // if the property holds the CLR default. Dmqi is a bool?, so that default is null: a
+                // new row saved with Dmqi = null takes the database default of true, while false is
+                // sent and stored as false. The same applies to Scoi and Stdm.
                 entity.Property(e => e.Dmqi).HasDefaultValue(true);
 
                 entity.Property(e => e.O11).HasDefaultValue(false);
@@ -247,7 +247,7 @@ namespace SyriVio
 
                 entity.Property(e => e.Scespanso).HasDefaultValue(false);
 
-                // Same as Dmqi: a new row saved with Scoi = false takes the database default of
+                // Same as Dmqi: a new row saved with Scoi = null takes the database default of
                 // true.
                 entity.Property(e => e.Scoi).HasDefaultValue(true);
 
@@ -257,7 +257,7 @@ namespace SyriVio
 
                 entity.Property(e => e.Sess).HasDefaultValue(" ");
 
-                // Same as Dmqi: a new row saved with Stdm = false takes the database default of
+                // Same as Dmqi: a new row saved with Stdm = null takes the database default of
                 // true.
                 entity.Property(e => e.Stdm).HasDefaultValue(true);
             });
