@@ -1,3 +1,4 @@
+using System.Collections.Generic;
 using System.Linq;
 using APWEntityExt;
 using EvmeLin;
@@ -44,6 +45,29 @@ namespace EFModels.Tests
 
             Assert.Equal("RSSMRA10A01H501X", righe[1].Cofi);
             Assert.Equal(0, righe[1].PercDetraz);
+        }
+
+        [Fact]
+        public void SalvaTabella_ANewRowWithAStoredCode_FailsAndKeepsTheStoredRows()
+        {
+            // ProspContabiliClass: the edited stored row is deleted, then the insert meets the stored code again.
+            string lav = SqlStandIn.Shared.ConnectionString("APWCORRENTE");
+            using (var db = new SyriVio.APWCORRENTEContext(lav))
+            {
+                db.ZTabProspContabilis.Add(new SyriVio.Models.ZTabProspContabili { CodErogante = 42, Idprospetto = 1, DescProspetto = "Vendite" });
+                db.ZTabProspContabilis.Add(new SyriVio.Models.ZTabProspContabili { CodErogante = 42, Idprospetto = 2, DescProspetto = "Acquisti" });
+                db.SaveChanges();
+            }
+            var cp = new ProspContabiliClass();
+            var righe = cp.CaricaTabella(42, lav).Cast<ProspContabiliGrid>().OrderBy(r => r.IDProspetto).ToList();
+            righe[0].DescProspetto = "Vendite Italia";
+            righe[0].Modificata = true;
+            righe.Add(new ProspContabiliGrid { IDProspetto = 2, DescProspetto = "Nuovo", Modificata = true });
+
+            Assert.False(cp.SalvaTabella(42, righe.Cast<object>().ToList(), new List<object>(), lav));
+
+            var salvate = cp.CaricaTabella(42, lav).Cast<ProspContabiliGrid>().OrderBy(r => r.IDProspetto);
+            Assert.Equal(new[] { "Vendite", "Acquisti" }, salvate.Select(r => r.DescProspetto));
         }
     }
 }
