@@ -69,5 +69,16 @@ namespace EFModels.Tests
             var salvate = cp.CaricaTabella(42, lav).Cast<ProspContabiliGrid>().OrderBy(r => r.IDProspetto);
             Assert.Equal(new[] { "Vendite", "Acquisti" }, salvate.Select(r => r.DescProspetto));
         }
+
+        [Fact]
+        public void LabelCopy_ATrackWithoutIsrc_IsSkippedAndTheNextKeepsItsOwn()
+        {
+            // 008 frmImportaLC: PdfPig gives a page as one line of text; the first track has no ISRC yet.
+            var album = new UniversalLabelCopyParser().Parse("Artist: I PROVATitle: ALBUMCatalog Number: LC0815UPC 8000000000001 -"
+                + "1. Prima Canzone 0:03:21 -2. Seconda Canzone 0:02:10 ISRC: GBAAA2400002 -", "01/03/2024");
+
+            var brano = Assert.Single(album.Tracks);
+            Assert.Equal((2, "Seconda Canzone", "GBAAA2400002"), (brano.Number, brano.Title, brano.ISRC));
+        }
     }
 }
