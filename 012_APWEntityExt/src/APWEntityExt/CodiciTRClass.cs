@@ -110,9 +110,9 @@ namespace APWEntityExt
         }
 
         /// <summary>
-        /// Replaces changed rows by deleting and then reinserting them, each step in its own
-        /// context and transaction. If the insert fails after the delete succeeds, the deleted rows
-        /// are gone. Unmodified rows are not touched.
+        /// Replaces changed rows by deleting and then reinserting them, each step in its own save,
+        /// both in one transaction. If the insert fails after the delete succeeds, the deleted rows
+        /// come back. Unmodified rows are not touched.
         /// </summary>
         public bool SalvaTabella(int codErogante, List<object> listaDati, string ConnString)
         {
@@ -134,18 +134,25 @@ namespace APWEntityExt
                 aggiungi.Add(D);
                 if (I.DaDB)
                 {
-                    // The same instance goes into both lists. It is deleted in one context and
+                    // The same instance goes into both lists. It is deleted in one save and
                     // added in another, so it is a new entity there.
                     elimina.Add(D);
                 }
             }
 
-            // An empty elimina list still returns 0 here, so the insert runs.
-            if (Delete(elimina, ConnString) > -1)
+            try
             {
-                retVal = Insert(aggiungi, ConnString) > -1;
+                using (APWCORRENTEContext ctx = new APWCORRENTEContext(ConnString))
+                using (var tr = ctx.Database.BeginTransaction())
+                {
+                    ctx.ZTabCodTrs.RemoveRange(elimina);
+                    ctx.SaveChanges();
+                    ctx.ZTabCodTrs.AddRange(aggiungi);
+                    ctx.SaveChanges();
+                    tr.Commit();
+                }
             }
-            else
+            catch (Exception)
             {
                 retVal = false;
             }
