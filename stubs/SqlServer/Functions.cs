@@ -157,7 +157,10 @@ static class Functions
         F(s, "tsql_add", a => Add(a[0], a[1]));
         F(s, "tsql_datelit", a => a[0] is string cv && a[1] is string lit && cv.Length == 23 && cv[4] == '-' && cv[10] == ' '
             && DateTime.TryParseExact(lit.Trim(), DateForms, Inv, DateTimeStyles.None, out var ld) ? ld : a[1]);
-        F(s, "tsql_dtnorm", a => a[0] is string ds ? (DateTime.TryParseExact(ds.Trim(), DateForms, Inv, DateTimeStyles.None, out var d) ? d : (object)ds) : a[0] is long or double ? Conv.ToDateTime(a[0]) : a[0]);
+        F(s, "tsql_dtnorm", a => a[0] is string ds ? (DateTime.TryParseExact(ds.Trim(), DateForms, Inv, DateTimeStyles.None, out var d) ? d : (object)ds)
+            // a 'yyyyMMdd' literal reaches the trigger as an integer (SQLite's numeric affinity): more days than a datetime holds
+            : a[0] is long l && l > 2958463 && DateTime.TryParseExact(l.ToString(Inv), "yyyyMMdd", Inv, DateTimeStyles.None, out var d8) ? d8
+            : a[0] is long or double ? Conv.ToDateTime(a[0]) : a[0]);
         F(s, "tsql_len", a => a[0] == null ? null : (long)Conv.ToStr(a[0]).TrimEnd(' ').Length);
         F(s, "tsql_charindex", a =>
         {
