@@ -1,4 +1,5 @@
 using System.IO;
+using System.Linq;
 using System.Xml;
 using Xunit;
 using ZenteFen;
@@ -47,6 +48,29 @@ public class IntegraFileTests
         Assert.Equal("1750", q["TotaleADebito"].InnerText);
         Assert.Equal("150", q["TotaleACredito"].InnerText);
         Assert.Equal(2, doc.SelectNodes("//Azienda").Count);
+    }
+
+    [Fact]
+    public void EachMatchingPositionGainsOnlyItsOwnDenunceAndANewCompanyIsAddedWhole()
+    {
+        var dir = NuovaCartella();
+        var main = Scrivi(dir, "main.xml", "MTT01", Azienda("11111111111", Posizione("M1", Denuncia("AAA"), 1, 1500, 100)) + Azienda("22222222222", Posizione("M2", Denuncia("CCC"), 1, 700, 0)));
+        var second = Scrivi(dir, "second.xml", "MTT01", Azienda("11111111111", Posizione("M1", Denuncia("BBB"), 1, 250, 50)) + Azienda("22222222222", Posizione("M2", Denuncia("DDD"), 1, 300, 0))
+            + Azienda("33333333333", Posizione("M3", Denuncia("EEE"), 1, 90, 0)));
+
+        Assert.Equal("", Main.IntegraFile(main, second, dir, "out.xml"));
+
+        var doc = new XmlDocument();
+        doc.Load(Path.Combine(dir, "out.xml"));
+        var aziende = doc.SelectNodes("//Azienda");
+        Assert.Equal(3, aziende.Count);
+        foreach (var (i, denunce, debito) in new[] { (0, "AAA BBB", "1750"), (1, "CCC DDD", "1000"), (2, "EEE", "90") })
+        {
+            var pos = aziende[i].SelectSingleNode("PosContributiva");
+            Assert.Equal(denunce, string.Join(" ", pos.SelectNodes("DenunciaIndividuale").Cast<XmlNode>().Select(n => n.InnerText)));
+            Assert.Equal(denunce.Split(' ').Length.ToString(), pos.SelectSingleNode("DenunciaAziendale/DatiQuadraturaRetrContr/NumDenIndiv").InnerText);
+            Assert.Equal(debito, pos.SelectSingleNode("DenunciaAziendale/DatiQuadraturaRetrContr/TotaleADebito").InnerText);
+        }
     }
 
     [Fact]
