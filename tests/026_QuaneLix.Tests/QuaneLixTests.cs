@@ -40,3 +40,19 @@ public class UtilitaClassTests
         Assert.Equal(315, UtilitaClass.OreToMinuti(new DateTime(2024, 1, 1, 5, 15, 0)));
     }
 }
+
+public class DatabaseTests
+{
+    class Percipiente { public string Cogd { get; set; } public double? N01 { get; set; } public short Livello { get; set; } }
+
+    [Fact]
+    public void ACellsTextIsStoredInAPropertyOfItsOwnType()
+    {
+        // 020's import of a vertical sheet maps each cell's text onto the payee's field named by its DP.
+        var p = new Percipiente();
+        Database.SetPropertyValue(p, "Cogd", "ROSSI");
+        Database.SetPropertyValue(p, "N01", "3");
+        Database.SetPropertyValue(p, "Livello", "2");
+        Assert.Equal(("ROSSI", (double?)3, (short)2), (p.Cogd, p.N01, p.Livello));
+    }
+}
