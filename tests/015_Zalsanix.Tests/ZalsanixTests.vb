@@ -151,6 +151,29 @@ Public Class ZalsanixTests
                      {artista("Pseudonimo"), artista("Cogd"), artista("Nomd"), artista("Sesso"), artista("Cona"), CDate(artista("dNascita")).ToString("yyyy-MM-dd"), artista("Tipo_Acquisizione")})
     End Sub
 
+    ' The artists' card from the ribbon: the artist chosen in the selector deleted (confirmed); the event log names
+    ' the deleted artist, not the one the card shows after its reload.
+    <Fact>
+    Public Sub SchedaArtista_Elimina_IlRegistroNomina_LArtistaEliminato()
+        Esegui(Cs, "DELETE FROM E_RegistroEventi WHERE IDEvento = 2201",
+               "INSERT INTO Cantanti (CoFi, Cogd, Nomd, Sesso) VALUES ('RSSMRA80A01H501U', 'ROSSI', 'MARIO', 'M')",
+               "INSERT INTO Cantanti (CoFi, Cogd, Nomd, Sesso) VALUES ('VRDNNA85B41Z902X', 'VERDI', 'ANNA', 'F')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaCantanti")
+                    Selettore(f).SetCFCantante("VRDNNA85B41Z902X")
+                    Application.DoEvents()
+                    Clic(f, "rb_AC_eliminaScheda")
+                End Sub)
+
+            Assert.Equal({"Sei sicuro di voler eliminare la scheda artista corrente?"}, aperti)
+        End Using
+        Assert.Equal({"RSSMRA80A01H501U"}, From r As DataRow In Leggi(Cs, "SELECT CoFi FROM Cantanti").Rows Select r(0))
+        Assert.Equal({"VRDNNA85B41Z902X"}, From r As DataRow In Leggi(Cs, "SELECT Cf FROM E_RegistroEventi WHERE IDEvento = 2201 AND Cf <> ''").Rows Select r(0))
+    End Sub
+
     ' Chiudi on a card: the ribbon drops the card's tab, whose buttons act on the active card.
     <Fact>
     Public Sub SchedaArtista_Chiudi_TogliLaSuaSchedaDalNastro()
