@@ -300,13 +300,13 @@ Public Class frmImportaLCBrani
                             Filtro = Filtro & "'" & MyInstr(CodLabelCopy) & "', "
                             Filtro = Filtro & "'" & Titolo & "', "
                             If IsDate(Data) Then
-                                Filtro = Filtro & "'" & Data & "',"
+                                Filtro = Filtro & "'" & CDate(Data).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "',"
                             Else
                                 Filtro = Filtro & "NULL,"
                             End If
                             Filtro = Filtro & "'" & MyInstr(TipoSupporto) & "',"
                             Filtro = Filtro & GlobUtente.IDUtente & ","
-                            Filtro = Filtro & "'" & Now() & "',"
+                            Filtro = Filtro & "'" & Now.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "',"
                             Filtro = Filtro & "'')"
                             Call EseguiSQL(Filtro, Conn2, True, "")
 
@@ -370,13 +370,13 @@ Public Class frmImportaLCBrani
                             Filtro = Filtro & "'" & MyInstr(ISRC) & "', "
                             Filtro = Filtro & "'" & TitoloBrano & "', "
                             If IsDate(DataBrano) Then
-                                Filtro = Filtro & "'" & DataBrano & "',"
+                                Filtro = Filtro & "'" & CDate(DataBrano).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "',"
                             Else
                                 Filtro = Filtro & "NULL,"
                             End If
                             Filtro = Filtro & "'" & MyInstr(Esecutore) & "',"
                             Filtro = Filtro & "'" & GlobUtente.IDUtente & "',"
-                            Filtro = Filtro & "'" & Now() & "',"
+                            Filtro = Filtro & "'" & Now.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "',"
                             Filtro = Filtro & "'Importato'"
                             Filtro = Filtro & ")"
                             Call EseguiSQL(Filtro, Conn2, True, "")

@@ -194,10 +194,10 @@ Module mdlMain
 
                   qry = "INSERT INTO StoricoBrani (CodLabelCopy, PeriodoDal, PeriodoAl, Quantita, DataInserimento, Importato) VALUES ("
                   qry &= "'" & CodLabelCopy & "',"
-                  qry &= "'" & Periodo_Dal & "',"
-                  qry &= "'" & Periodo_Al & "',"
+                  qry &= "'" & Periodo_Dal.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "',"
+                  qry &= "'" & Periodo_Al.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "',"
                   qry &= Rilevazioni & ","
-                  qry &= "'" & Now() & "',"
+                  qry &= "'" & Now.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "',"
                   qry &= "1"
                   qry &= ")"
                   EseguiSQL(qry, cnInsert, True)
