@@ -229,10 +229,10 @@ CREATE TABLE Z_TabCIG (
     [Codice] nvarchar(20) NULL,
     [Autorizzazione] nvarchar(50) NULL,
     [DataAutorizzazione] nvarchar(10) NULL,
-    [DP] int NULL,
+    [DP] real NULL,
     [NoTicket] int NULL,
-    [CIGCong] int NULL,
-    [CtrAdd] int NULL,
+    [CIGCong] real NULL,
+    [CtrAdd] real NULL,
     [PeriodoDal] nvarchar(10) NULL,
     [PeriodoAl] nvarchar(10) NULL,
     [CodCausUniEmens] nvarchar(10) NULL
