@@ -336,6 +336,18 @@ public class MellaRaTests
         }
     }
 
+    // A general format with a precision: a value rounded up to the next power of ten shows that power (9999 as G3).
+    [Fact]
+    public void ANumericBoxShowsARoundedUpValueWithItsExponent()
+    {
+        var (ribbon, tab, _) = Ribbon();
+        var box = new RibbonNumericBox { Format = "G3", Maximum = 100000 };
+        tab.Groups[0].Items.Add(box);
+        box.Value = 9999;
+        using (Show(ribbon))
+            Assert.Equal(9999m.ToString("G3"), box.TextBox.Text);
+    }
+
     // As 028's zoom of the editor (70 to 250): a click on the track moves the value there, the +/- buttons step it, the
     // thumb dragged to the track's start sets the minimum.
     [Fact]
