@@ -196,6 +196,32 @@ public class MellaRaTests
         }
     }
 
+    // A layout saved and loaded again: the right pane still takes the width of its items.
+    [Fact]
+    public void AReloadedStatusBarsRightPaneStillFitsItsItems()
+    {
+        var bar = new C1StatusBar();
+        bar.RightPaneItems.Add(new RibbonLabel("User: admin"));
+        var saved = new System.IO.MemoryStream();
+        using (Show(bar))
+        {
+            bar.Refresh();
+            bar.Save(saved);
+        }
+        var doc = new System.Xml.XmlDocument();
+        doc.Load(new System.IO.MemoryStream(saved.ToArray()));
+        var reloaded = new C1StatusBar();
+        using (Show(reloaded))
+        {
+            Assert.True(reloaded.Load(doc));
+            reloaded.Refresh();
+            int width = reloaded.RightPaneWidth;
+            ((RibbonLabel)reloaded.RightPaneItems[0]).Text = "User: administrator of the archive";
+            reloaded.Refresh();
+            Assert.True(reloaded.RightPaneWidth > width);
+        }
+    }
+
     // ---- the user's mouse and keyboard on the items of a shown ribbon ----
 
     // A left click at the centre of an element as the X server hands it to the window: the pointer goes there, then
