@@ -121,7 +121,7 @@ Partial Public Class frmMalattia
                 End If
             End If
         Catch ex As Exception
-
+            m_SemaforoRetribuzione = E_Semaforo.Verde
         End Try
     End Sub
 
