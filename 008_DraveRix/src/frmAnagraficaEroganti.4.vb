@@ -233,7 +233,9 @@ Partial Public Class frmAnagraficaEroganti
 
                 ' Visualizza nel PictureBox
                 Using ms As New MemoryStream(imgBytes)
-                    PictureBox1.Image = Image.FromStream(ms)
+                    Using img As Image = Image.FromStream(ms)
+                        PictureBox1.Image = New Bitmap(img)
+                    End Using
                 End Using
             End If
         End Using
