@@ -85,6 +85,7 @@ Public Class ucSelErog
         ' Unbinding first forces the same list to be bound again; an empty list leaves the combo
         ' unbound and raises nothing.
         cmbErog.DataSource = Nothing
+        cmbErog.Sorted = False
 
         If lErogSel.Any Then
             ' Held False while binding, so the SelectedIndexChanged raised by setting DataSource
