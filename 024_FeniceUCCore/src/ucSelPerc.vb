@@ -68,6 +68,7 @@ Public Class ucSelPerc
         ' Unbinding first forces the same list instance to be bound again with the new
         ' DisplayMember.
         cmbPerc.DataSource = Nothing
+        cmbPerc.Sorted = False
         If lPercSel.Any Then
             cmbPerc.DataSource = lPercSel
             cmbPerc.DisplayMember = "CoNo" & mModalita
