@@ -145,8 +145,9 @@ Public Class MalattiaTests
         ' INPS periods of a continuation (code 1, 10 days): 3 days to the 13th, then the 14th to the end.
         Assert.Equal({"11/03/2025", "13/03/2025", "14/03/2025", "20/03/2025"},
                      {CStr(Riga("DT18")), CStr(Riga("DT19")), CStr(Riga("DT20")), CStr(Riga("DT21"))})
-        ' Company periods: the first three days come first.
-        Assert.Equal({"11/03/2025", "13/03/2025"}, {CStr(Riga("DT46")), CStr(Riga("DT47"))})
+        ' Company periods: the first three days come first, then the rest from the 14th.
+        Assert.Equal({"11/03/2025", "13/03/2025", "14/03/2025", "20/03/2025"},
+                     {CStr(Riga("DT46")), CStr(Riga("DT47")), CStr(Riga("DT48")), CStr(Riga("DT49"))})
     End Sub
 
 End Class
