@@ -460,7 +460,14 @@ Public Class cntInviaEmailLogin
             Mail.Attachments.Add(mData)
         End If
 
-        Client.Send(Mail)
+        Try
+            Client.Send(Mail)
+        Finally
+            ' Mono's MailMessage.Dispose leaves the attachments open: they are released here.
+            Mail.Attachments.Dispose()
+            Mail.Dispose()
+            Client.Dispose()
+        End Try
 
 
     End Sub
