@@ -479,7 +479,7 @@ Public Class cntInviaEmailLogin
         If m_MailDestinatario <> "" Then
             Dim arAddr = Split(m_MailDestinatario, ";")
             For i = LBound(arAddr) To UBound(arAddr)
-                mail.To.Add(arAddr(i))
+                If arAddr(i) <> "" Then mail.To.Add(arAddr(i))
             Next i
         End If
     End Sub
@@ -490,7 +490,7 @@ Public Class cntInviaEmailLogin
         If m_MailDestinatarioCC <> "" Then
             Dim arAddr = Split(m_MailDestinatarioCC, ";")
             For i = LBound(arAddr) To UBound(arAddr)
-                mail.CC.Add(arAddr(i))
+                If arAddr(i) <> "" Then mail.CC.Add(arAddr(i))
             Next i
         End If
     End Sub
@@ -501,7 +501,7 @@ Public Class cntInviaEmailLogin
         If m_MailDestinatarioCCn <> "" Then
             Dim arAddr = Split(m_MailDestinatarioCCn, ";")
             For i = LBound(arAddr) To UBound(arAddr)
-                mail.Bcc.Add(arAddr(i))
+                If arAddr(i) <> "" Then mail.Bcc.Add(arAddr(i))
             Next i
         End If
     End Sub
