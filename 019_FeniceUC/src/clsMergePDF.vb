@@ -40,7 +40,11 @@ Public Class clsMergePDF
             Listfiles.Add(filein)
             outfileMerge = fileout
 
-            MergePdfFiles(Listfiles, outfileMerge)
+            If Not CBool(MergePdfFiles(Listfiles, outfileMerge)) Then
+                ' Puts the earlier pages back under the original name.
+                System.IO.File.Delete(fileout)
+                System.IO.File.Move(filerename, fileout)
+            End If
         Else
             System.IO.File.Copy(filein, fileout)
         End If
