@@ -130,4 +130,32 @@ Public Class APPArchiviazioneTests
         End Try
     End Sub
 
+    ' A recipient list ending in ';' (as users type it) is sent all the same, and the attachment is free
+    ' again once the mail has gone.
+    <Fact>
+    Public Sub InviaMail_ElencoChiusoDaPuntoEVirgola_InviaERilasciaLAllegato()
+        Dim l As New Net.Sockets.TcpListener(Net.IPAddress.Loopback, 0)
+        l.Start()
+        Dim porta As Integer = CType(l.LocalEndpoint, Net.IPEndPoint).Port
+        l.Stop()
+        Dim vecchia As String = Environment.CurrentDirectory
+        Dim cartella As String = NuovaCartella()
+        Environment.CurrentDirectory = cartella
+        Try
+            Dim allegato As String = Path.Combine(cartella, "cedolino.txt")
+            File.WriteAllText(allegato, "cedolino marzo")
+            Using smtp As New Stubs.Web.SmtpService()
+                smtp.Start(porta)
+                Dim m As New clsInviaMail With {.Smtp = "127.0.0.1", .NumPortaSMTP = CStr(porta), .MailMittente = "ufficio@studio.it",
+                    .MailDestinatario = "a@ditta.it;", .MailDestinatarioCC = "c@ditta.it;", .OggettoMail = "Cedolino",
+                    .TestoMail = "In allegato il cedolino", .NomeAllegato = allegato, .UserSMTPMittente = "", .PasswordMittente = ""}
+                m.InviaMail()
+            End Using
+            Assert.Contains("a@ditta.it", File.ReadAllText(Path.Combine(cartella, "smtp", "1.eml")))
+            File.WriteAllText(allegato, "cedolino aprile")
+        Finally
+            Environment.CurrentDirectory = vecchia
+        End Try
+    End Sub
+
 End Class
