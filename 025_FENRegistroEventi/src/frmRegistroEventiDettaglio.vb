@@ -27,9 +27,8 @@ Public Class frmRegistroEventiDettaglio
     Private Sub Pulsantiera_TastoPremuto(Tasto As Integer) Handles Pulsantiera.TastoPremuto
         Select Case Tasto
             Case 1
-                ' rs is assigned by CaricaDati, which runs on Load before any button can be
-                ' pressed.
-                rs.Close()
+                ' rs stays Nothing when CaricaDati failed on Load.
+                If rs IsNot Nothing Then rs.Close()
                 Me.Close()
             Case 2
                 find()
