@@ -57,13 +57,16 @@ Public Class frmRegistroEventiDettaglio
 
     Private Sub CaricaDati(ByVal ID As Integer)
         Dim Cn As New SqlConnection(GlobConnString)
-        Cn.Open()
-        ' m_stSQL must end in a WHERE clause, because the ID filter is appended with AND.
-        UtilDatabase.EseguiSQLRS(m_stSQL & " AND IDRegistro = " & ID, rs, Cn)
-        If rs.Read() Then
-            VisualizzaDati(rs)
-        End If
-        Cn.Close()
+        Try
+            Cn.Open()
+            ' m_stSQL must end in a WHERE clause, because the ID filter is appended with AND.
+            UtilDatabase.EseguiSQLRS(m_stSQL & " AND IDRegistro = " & ID, rs, Cn)
+            If rs.Read() Then
+                VisualizzaDati(rs)
+            End If
+        Finally
+            Cn.Close()
+        End Try
         ' The ID becomes current even when no row was read.
         m_IDRegistro = ID
     End Sub
