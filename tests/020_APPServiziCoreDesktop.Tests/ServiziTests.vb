@@ -179,6 +179,41 @@ Public Class ServiziTests
         Assert.Equal(2, PdfReader.Open(Path.Combine(uscita, "CU_BNCMRA70A01H501X_2023.pdf"), PdfDocumentOpenMode.Import).PageCount)
     End Sub
 
+    ' FUNZ=21 TIPO=3 with a CU already extracted under its name and an archived copy that cannot be read: the
+    ' merge fails (its message is closed) and the file already extracted stays where it was, with its page.
+    <Fact>
+    Public Sub Funz21_Tipo3_UnioneFallita_LasciaIlFileGiaEstratto()
+        ' The share of another test (rows are read with no order) is used when there is one; a new one is removed after.
+        Dim condivisione As String = TryCast(Leggi("APWGEN", "SELECT MIN(Valore) FROM A_TBConf WHERE Chiave = 'ArchPath'"), String)
+        Dim nuova As Boolean = condivisione Is Nothing
+        If nuova Then
+            condivisione = NuovaCartella("arch020")
+            Esegui("APWGEN", "INSERT INTO A_TBConf (Chiave, Valore, IDUtente) VALUES ('ArchPath', @p0, 0)", condivisione)
+        End If
+        Dim cartellaDoc As String = Path.Combine(condivisione, "01234567890", "VRDLCU80A01H501Z", "202312")
+        Directory.CreateDirectory(cartellaDoc)
+        Dim g As Guid = Guid.NewGuid()
+        File.WriteAllText(Path.Combine(cartellaDoc, g.ToString()), "non un pdf")
+        Esegui("APWARCH1", "INSERT INTO D_Archiviazione (CodErogante, PiCf, CodDipendente, Cofi, AnnoMese, TipoDoc, NomeFile, GuidFile) " &
+               "VALUES (8, '01234567890', 2, 'VRDLCU80A01H501Z', '202312', 'CUD', 'cu.pdf', @p0)", g)
+        Dim id As Integer = CInt(Leggi("APWARCH1", "SELECT MAX(ID) FROM D_Archiviazione"))
+        Dim uscita As String = NuovaCartella("cu020")
+        Dim estratto As String = Path.Combine(uscita, "CU_VRDLCU80A01H501Z_2023.pdf")
+        Dim doc As New PdfDocument()
+        doc.AddPage()
+        doc.Save(estratto)
+
+        Try
+            AvviaInterno("FUNZ=21 TIPO=3 IDS=" & id & " PERCORSO=" & uscita, Sub(f)
+                                                                                If f.Modal Then f.Close()
+                                                                            End Sub)
+        Finally
+            If nuova Then Esegui("APWGEN", "DELETE FROM A_TBConf WHERE Chiave = 'ArchPath' AND Valore = @p0", condivisione)
+        End Try
+
+        Assert.Equal(1, PdfReader.Open(estratto, PdfDocumentOpenMode.Import).PageCount)
+    End Sub
+
     ' FUNZ=12 opens the vertical Excel import: with a sheet of two employees of a new employer (code, employee,
     ' DP, value), Importa creates the employer (006 IN_Erogante) and the two employees with their values.
     ' The form is driven from inside the run: its file box is filled and its own buttons' handler is called.
