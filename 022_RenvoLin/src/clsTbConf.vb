@@ -24,7 +24,9 @@ Public Class clsTbConf
             If IDUtente > 0 Then
                 sSQL = sSQL & " AND IDUtente = " & IDUtente
             End If
+            rs = Nothing
             EseguiSQLRS(sSQL, rs, cn)
+            If rs Is Nothing Then Return Valore
             If rs.Read Then
                 Valore = Nz(rs("valore"), "")
             Else
