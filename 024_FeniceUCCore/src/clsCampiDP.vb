@@ -40,6 +40,7 @@ Public Class ClsCampiDP
       ' Type by number: 101–249 get "C", 250–299 get "D", and 300–4000 get "N". For example, 249
       ' gives "C" and 250 gives "D".
       For i As Integer = 101 To 4000 'valori standard
+        DatoDP = New TCampiDP With {.Deco = "", .Campo = ""}
         DatoDP.IDDP = i
         Select Case DatoDP.IDDP
           Case Is < 250
