@@ -10,6 +10,23 @@ Public Class F24Tests
     Private ReadOnly csGen As String = SqlStandIn.Shared.ConnectionString("APWGEN")
     Private ReadOnly csLav As String = SqlStandIn.Shared.ConnectionString("APWCORRENTE")
 
+    ' IRPEF refunded (1118) 150 above the 100 withheld (1101): the 50 left goes out as a 1627 credit, set against
+    ' the 200 of self-employed withholdings (1102).
+    <Fact>
+    Public Sub CreaF24_IlRimborsoEccedenteVaACreditoIn1627()
+        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags, Stdm) VALUES (183, 'VERDI SRL', 1)")
+        Esegui(csLav, "INSERT INTO F_F24Gen (CodErogante, PERI, Azcr) VALUES (183, '20250301', 'VERDI SRL')")
+        Esegui(csLav, "INSERT INTO Z_AusMeseTab (CodErogante, Dat2) VALUES (183, '01/03/2025')")
+        Esegui(csLav, "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd) VALUES (183, 1, 1, 'GAMMA', 'TRE')")
+        Esegui(csLav, "INSERT INTO Z_NumDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (183, 1, 1101, 100), (183, 1, 1118, 150), (183, 1, 1102, 200), (183, 1, 3035, 160)")
+
+        F24.CreaF24(183, csLav, csGen, "202503", "", F24.ListaCentriCosto(), False, 1)
+
+        Assert.Equal("", String.Join(vbLf, Variabili.ListaErrori))
+        Assert.Equal(50.0, CDbl(Leggi(csLav, "SELECT ImCr FROM F_F24Erario WHERE CodErogante = 183 AND CoTr = '1627'")))
+        Assert.Equal(150.0, CDbl(Leggi(csLav, "SELECT Sald FROM F_F24Gen WHERE CodErogante = 183 AND Peri LIKE '20250301'")))
+    End Sub
+
     <Fact>
     Public Sub CreaF24_RiportaLeRitenuteDelMeseInErarioETotali()
         Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags, Stdm) VALUES (88, 'ROSSI SRL', 1)")
