@@ -87,17 +87,10 @@ namespace APWEntityExt
                 lstDel.Add(indir);
             try
             {
+                // The delete and insert are separate saves in one transaction, so a failed insert
+                // leaves the old record in place.
                 using (var db = new APWCORRENTEContext(ConnString))
-                using (var tr = db.Database.BeginTransaction())
-                {
-                    // The delete and insert are separate saves in one transaction, so a failed insert
-                    // leaves the old record in place.
-                    db.ZAnaIndirizzis.RemoveRange(lstDel);
-                    db.SaveChanges();
-                    db.ZAnaIndirizzis.AddRange(lstIns);
-                    db.SaveChanges();
-                    tr.Commit();
-                }
+                    db.SostituisciRighe(lstDel, lstIns);
             }
             catch (Exception)
             {

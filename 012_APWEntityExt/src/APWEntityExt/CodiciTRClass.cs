@@ -143,14 +143,7 @@ namespace APWEntityExt
             try
             {
                 using (APWCORRENTEContext ctx = new APWCORRENTEContext(ConnString))
-                using (var tr = ctx.Database.BeginTransaction())
-                {
-                    ctx.ZTabCodTrs.RemoveRange(elimina);
-                    ctx.SaveChanges();
-                    ctx.ZTabCodTrs.AddRange(aggiungi);
-                    ctx.SaveChanges();
-                    tr.Commit();
-                }
+                    ctx.SostituisciRighe(elimina, aggiungi);
             }
             catch (Exception)
             {

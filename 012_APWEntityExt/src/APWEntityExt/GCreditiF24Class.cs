@@ -145,14 +145,7 @@ namespace APWEntityExt
             try
             {
                 using (var db = new APWCORRENTEContext(ConnString))
-                using (var tr = db.Database.BeginTransaction())
-                {
-                    db.GCreditiF24s.RemoveRange(listaD);
-                    db.SaveChanges();
-                    db.GCreditiF24s.AddRange(listaM);
-                    db.SaveChanges();
-                    tr.Commit();
-                }
+                    db.SostituisciRighe(listaD, listaM);
             }
             catch (Exception)
             {

@@ -153,14 +153,7 @@ namespace APWEntityExt
             try
             {
                 using (APWCORRENTEContext dc = new APWCORRENTEContext(ConnString))
-                using (var tr = dc.Database.BeginTransaction())
-                {
-                    dc.ZTabMansionis.RemoveRange(ListaDaEliminare);
-                    dc.SaveChanges();
-                    dc.ZTabMansionis.AddRange(ListaDaElaborare);
-                    dc.SaveChanges();
-                    tr.Commit();
-                }
+                    dc.SostituisciRighe(ListaDaEliminare, ListaDaElaborare);
             }
             catch (Exception)
             {

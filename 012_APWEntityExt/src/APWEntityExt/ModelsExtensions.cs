@@ -1,6 +1,7 @@
 using SyriVio.Models;
 using EvmeLin.Models;
 using System;
+using System.Collections.Generic;
 using System.Data;
 using Microsoft.Data.SqlClient;
 using SyriVio;
@@ -11,6 +12,22 @@ namespace APWEntityExt
 {
     public static class ModelsExtensions
     {
+        /// <summary>
+        /// Deletes then inserts the rows as two saves of one context inside one transaction, so a
+        /// failed insert brings the deleted rows back; the exception reaches the caller.
+        /// </summary>
+        public static void SostituisciRighe<T>(this APWCORRENTEContext db, IEnumerable<T> elimina, IEnumerable<T> aggiungi) where T : class
+        {
+            using (var tr = db.Database.BeginTransaction())
+            {
+                db.Set<T>().RemoveRange(elimina);
+                db.SaveChanges();
+                db.Set<T>().AddRange(aggiungi);
+                db.SaveChanges();
+                tr.Commit();
+            }
+        }
+
         /// <summary>
         /// Field-by-field copy into the transfer object; a field added to both types must be added
         /// here too or it stays at its default.

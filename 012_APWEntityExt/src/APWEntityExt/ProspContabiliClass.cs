@@ -145,14 +145,7 @@ namespace APWEntityExt
             try
             {
                 using (APWCORRENTEContext dc = new APWCORRENTEContext(ConnString))
-                using (var tr = dc.Database.BeginTransaction())
-                {
-                    dc.ZTabProspContabilis.RemoveRange(ListaDaEliminare);
-                    dc.SaveChanges();
-                    dc.ZTabProspContabilis.AddRange(ListaDaElaborare);
-                    dc.SaveChanges();
-                    tr.Commit();
-                }
+                    dc.SostituisciRighe(ListaDaEliminare, ListaDaElaborare);
             }
             catch (Exception)
             {

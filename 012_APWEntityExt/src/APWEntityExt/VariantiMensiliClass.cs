@@ -204,19 +204,12 @@ namespace APWEntityExt
 
             try
             {
+                // cancello i record modificati già presenti sul DB
+                // Deleting and inserting share one transaction. If the insert fails
+                // after a successful delete, the delete is rolled back as well.
+                // Rows with a value of 0 are not inserted, as in Insert.
                 using (APWCORRENTEContext ctx = new APWCORRENTEContext(ConnString))
-                using (var tr = ctx.Database.BeginTransaction())
-                {
-                    // cancello i record modificati già presenti sul DB
-                    ctx.ZVarDps.RemoveRange(daCanc);
-                    ctx.SaveChanges();
-                    // Deleting and inserting share one transaction. If the insert fails
-                    // after a successful delete, the delete is rolled back as well.
-                    // Rows with a value of 0 are not inserted, as in Insert.
-                    ctx.ZVarDps.AddRange(daAgg.Where(x => x.ValoreVm != 0));
-                    ctx.SaveChanges();
-                    tr.Commit();
-                }
+                    ctx.SostituisciRighe(daCanc, daAgg.Where(x => x.ValoreVm != 0));
             }
             catch (Exception)
             {

@@ -116,16 +116,10 @@ namespace APWEntityExt {
             // Deletes run first so renumbered rows can take keys that old rows still hold; if the
             // delete fails, nothing is inserted.
             try {
+                // The delete and insert share one transaction, so an insert failure leaves the
+                // deleted rows in place.
                 using (APWCORRENTEContext ctx = new APWCORRENTEContext(ConnString))
-                using (var tr = ctx.Database.BeginTransaction()) {
-                    ctx.ZTabDuplicheDetts.RemoveRange(listaDaEliminare);
-                    ctx.SaveChanges();
-                    // The delete and insert share one transaction, so an insert failure leaves the
-                    // deleted rows in place.
-                    ctx.ZTabDuplicheDetts.AddRange(listaDaSalvare);
-                    ctx.SaveChanges();
-                    tr.Commit();
-                }
+                    ctx.SostituisciRighe(listaDaEliminare, listaDaSalvare);
             }
             catch (Exception) {
                 retVal = false;
