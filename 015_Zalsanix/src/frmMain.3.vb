@@ -562,7 +562,7 @@ Partial Public Class frmMain
 
             frmAgg_sd = New frmAggiungi
             RegistraEvento(2303)
-            frmAgg_sd.initCantanti(uc.getChiave)
+            frmAgg_sd.initLabelCopy(uc.getChiave)
             frmAgg_sd.ShowDialog()
         Catch ex As Exception
             RegistraEvento(2000,,,, "rb_AB_LC_AggiungiLabelCopy_Click - frmMain", ex.Message, True)
