@@ -132,7 +132,7 @@ Public Class frmSelezioneArtisti
     End Sub
 
     Private Sub CaricaPeriodi()
-        Dim cn As SqlConnection
+        Dim cn As SqlConnection = Nothing
         Dim rs As SqlDataReader = Nothing
         Dim StrSql As String
 
@@ -165,10 +165,13 @@ Public Class frmSelezioneArtisti
                 cmbPeriodoDal.Items.Add(Format(PeriodoCorrente.Month, "00") + "/" & PeriodoCorrente.Year)
                 cmbPeriodoAl.Items.Add(Format(PeriodoCorrente.Month, "00") + "/" & PeriodoCorrente.Year)
                 PeriodoCorrente = DateAdd(DateInterval.Month, 1, PeriodoCorrente)
-            Loop While PeriodoCorrente <= UltimoPeriodo
+            Loop While New Date(PeriodoCorrente.Year, PeriodoCorrente.Month, 1) <= UltimoPeriodo
 
         Catch ex As Exception
             MsgBox("CaricaPeriodi - " + ex.Message, MsgBoxStyle.Exclamation)
+        Finally
+            If rs IsNot Nothing Then rs.Close()
+            If cn IsNot Nothing Then cn.Close()
         End Try
     End Sub
 End Class
