@@ -147,7 +147,7 @@ Public Class frmStoricoBrani
             DataInserimento.Value = Now.Date
 
             Me.LabelCopy1TableAdapter.Connection.ConnectionString = GlobUtente.ConStr
-            Me.LabelCopy1TableAdapter.Fill_1filtro_Brani(Me.DataSet1.LabelCopy1, txtISRC.Text)
+            Me.LabelCopy1TableAdapter.Fill_1filtro_Brani(Me.DataSet1.LabelCopy1, txtLC.Text)
 
         Catch ex As Exception
             RegistraEvento(2000, "", "", "", "frmStoricoBrani_Load - frmStoricoBrani", ex.Message, True)
