@@ -55,7 +55,7 @@ Module mdlEventi
 
     Try
 
-      Dim cnEventi As New SqlConnection(GlobUtente.ConStr)
+      Using cnEventi As New SqlConnection(GlobUtente.ConStr)
       cnEventi.Open()
 
       Dim taEventi As New DataSet1TableAdapters.E_EventiTableAdapter
@@ -92,6 +92,7 @@ Module mdlEventi
       s = s & CInt(errore)
 
       EseguiSQL(s, cnEventi, True)
+      End Using
 
     Catch ex As Exception
 
