@@ -106,6 +106,7 @@ Module mdlUtility
 
         Catch ex As Exception
             MsgBox(ex.Message & " in procedure InserisciPrimaRilevazione of Modulo mdl_Utility", vbExclamation)
+            If CnSave IsNot Nothing Then CnSave.Close()
         End Try
     End Sub
     Public Function AbilitazioniNomeUtente() As String
@@ -215,6 +216,8 @@ Module mdlUtility
             RsF.Close()
         Catch ex As Exception
             MsgBox(ex.Message & " in procedure SQL_TableExists of Modulo mdl_UtilDatabase", vbExclamation)
+        Finally
+            If cn IsNot Nothing Then cn.Close()
         End Try
         Return bRes
     End Function
@@ -225,7 +228,7 @@ Module mdlUtility
             Dim Query As String = "", NuovaRiga As String
             Dim Pos As Long
             If File.Exists(sPath) Then
-                Dim SR As StreamReader = New StreamReader(sPath)
+                Using SR As StreamReader = New StreamReader(sPath)
                 While SR.Peek >= 0
                     NuovaRiga = SR.ReadLine()
                     ' Every "<DATABASE>" placeholder on the line is replaced. The placeholder is
@@ -251,6 +254,7 @@ Module mdlUtility
                     End Select
 
                 End While
+                End Using
                 bRes = True
             End If
         Catch ex As Exception
@@ -263,7 +267,7 @@ Module mdlUtility
         Dim Rs As SqlDataReader = Nothing
         Dim bRes As Boolean = False
         Try
-            Dim Cn As New SqlConnection(GlobUtente.ConStr)
+            Using Cn As New SqlConnection(GlobUtente.ConStr)
             Cn.Open()
             Dim cmd As SqlCommand = Cn.CreateCommand
 
@@ -275,6 +279,7 @@ Module mdlUtility
                 bRes = CBool(Nz(Rs!Q, 0) > 0)
             End If
             Rs.Close()
+            End Using
         Catch ex As Exception
             MsgBox(ex.Message & " in PresenzaVersamenti", vbExclamation)
         End Try
@@ -302,7 +307,8 @@ Module mdlUtility
         Dim Sql As String
         Dim Rs, Rs2 As SqlDataReader
         Dim RsC As SqlDataReader = Nothing
-        Dim cn As SqlConnection
+        Dim cn As SqlConnection = Nothing
+        Dim cn2 As SqlConnection = Nothing, cn3 As SqlConnection = Nothing, cn4 As SqlConnection = Nothing
         Try
             Rs = Nothing : Rs2 = Nothing : RsC = Nothing
             If IsDate(Periodo) Then
@@ -316,7 +322,7 @@ Module mdlUtility
                 ' range, Data >= start and < DataFine, so the last day of the month is included
                 ' whatever its time.
                 Dim DataFine As String = DateAdd(DateInterval.Month, 1, CDate(DataInizio))
-                Dim cn2 As SqlConnection = New SqlConnection(GlobUtente.ConStr)
+                cn2 = New SqlConnection(GlobUtente.ConStr)
                 cn2.Open()
                 Dim cmd As SqlCommand = cn2.CreateCommand
                 Sql = "SELECT * FROM VW_BraniCantanti "
@@ -346,7 +352,7 @@ Module mdlUtility
                         Fascia = DeterminaFascia(Q)
                         Imponibile = DeterminaImponibile(Fascia)
                         Contributo = DeterminaContributo(Fascia)
-                        Dim cn3 As SqlConnection = New SqlConnection(GlobUtente.ConStr)
+                        cn3 = New SqlConnection(GlobUtente.ConStr)
                         cn3.Open()
                         Dim cmd4 As SqlCommand = cn3.CreateCommand
                         Sql = "SELECT SUM(ImponibileConvenzionale) as Imponibile, SUM(ContributoSalaIncisione) as Contributo, MAX(Fascia) as Fascia FROM OutputConsolidato"
@@ -389,7 +395,7 @@ Module mdlUtility
                             Sql = Sql & Now() & "', '"
                             Sql = Sql & Replace(DeterminaCFErogante(ISRC), "'", "''") & "', '"
                             Sql = Sql & Replace(Rs!CoFi & "", "'", "''") & "')"
-                            Dim cn4 As SqlConnection = New SqlConnection(GlobUtente.ConStr)
+                            cn4 = New SqlConnection(GlobUtente.ConStr)
                             cn4.Open()
                             EseguiSQL(Sql, cn4, True)
                             cn4.Close()
@@ -408,6 +414,11 @@ Module mdlUtility
             End If
         Catch ex As Exception
             MsgBox(ex.Message & " in GeneraOutput", vbExclamation)
+        Finally
+            If cn4 IsNot Nothing Then cn4.Close()
+            If cn3 IsNot Nothing Then cn3.Close()
+            If cn IsNot Nothing Then cn.Close()
+            If cn2 IsNot Nothing Then cn2.Close()
         End Try
     End Sub
     Public Sub GeneraOutputPeriodico(PeriodoDal As String, PeriodoAl As String, PeriodoDestinazione As String)
