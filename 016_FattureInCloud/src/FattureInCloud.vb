@@ -18,6 +18,7 @@ Public Class FattureInCloud
     Public Property api_Response As String = String.Empty
     Private Descrizione_Errore As String = ""
     Private idFattura As String = ""
+    Private Shared ReadOnly ClientHttp As New Net.Http.HttpClient()
 
     Public Function getDescrizioneErrore() As String
         Return Descrizione_Errore
@@ -101,7 +102,7 @@ Public Class FattureInCloud
         Dim data As JToken
         Try
             Dim request As Net.Http.HttpRequestMessage = New Net.Http.HttpRequestMessage()
-            Dim httpClient = New Net.Http.HttpClient()
+            Dim httpClient = ClientHttp
             request.Method = New Net.Http.HttpMethod("GET")
             request.RequestUri = endpoint
             ' Requests authenticate with the bearer token only.
@@ -143,7 +144,7 @@ Public Class FattureInCloud
 
         Try
             Dim request As Net.Http.HttpRequestMessage = New Net.Http.HttpRequestMessage()
-            Dim httpClient = New Net.Http.HttpClient()
+            Dim httpClient = ClientHttp
             request.Method = New Net.Http.HttpMethod("GET")
             request.RequestUri = endpoint
             request.Headers.TryAddWithoutValidation("Authorization", "Bearer " & Me.api_token)
@@ -184,7 +185,7 @@ Public Class FattureInCloud
         Dim response As HttpResponseMessage
         Try
             Dim request As Net.Http.HttpRequestMessage = New Net.Http.HttpRequestMessage()
-            Dim httpClient = New Net.Http.HttpClient()
+            Dim httpClient = ClientHttp
             request.Method = New Net.Http.HttpMethod("POST")
             request.RequestUri = endpoint
             request.Headers.TryAddWithoutValidation("Authorization", "Bearer " & Me.api_token)
@@ -195,6 +196,7 @@ Public Class FattureInCloud
         Catch exception As Exception
             MsgBox(exception.Message & " - FIC_POST", MsgBoxStyle.OkOnly)
         End Try
+        If IsNothing(response) Then Return Nothing
 
         Return response.StatusCode
 
@@ -209,7 +211,7 @@ Public Class FattureInCloud
 
         Try
             Dim request As Net.Http.HttpRequestMessage = New Net.Http.HttpRequestMessage()
-            Dim httpClient = New Net.Http.HttpClient()
+            Dim httpClient = ClientHttp
             request.Method = New Net.Http.HttpMethod("POST")
             request.RequestUri = endpoint
             request.Headers.TryAddWithoutValidation("Authorization", "Bearer " & Me.api_token)
@@ -240,7 +242,7 @@ Public Class FattureInCloud
         Dim response As HttpResponseMessage
         Try
             Dim request As Net.Http.HttpRequestMessage = New Net.Http.HttpRequestMessage()
-            Dim httpClient = New Net.Http.HttpClient()
+            Dim httpClient = ClientHttp
             request.Method = New Net.Http.HttpMethod("PUT")
             request.RequestUri = endpoint
             request.Headers.TryAddWithoutValidation("Authorization", "Bearer " & Me.api_token)
@@ -251,6 +253,7 @@ Public Class FattureInCloud
         Catch exception As Exception
             MsgBox(exception.Message & " - FIC_PUT", MsgBoxStyle.OkOnly)
         End Try
+        If IsNothing(response) Then Return Nothing
 
         Return response.StatusCode
 
@@ -275,9 +278,9 @@ Public Class FattureInCloud
                     ' The VAT number takes precedence. The fiscal code is searched only when piva
                     ' is empty, and both matches are exact, case-sensitive comparisons.
                     If (piva <> String.Empty) Then
-                        cliente = ListaClienti.Where(Function(x) x.vat_number.Equals(piva)).ElementAtOrDefault(0)
+                        cliente = ListaClienti.Where(Function(x) String.Equals(x.vat_number, piva)).ElementAtOrDefault(0)
                     ElseIf (cf <> String.Empty) Then
-                        cliente = ListaClienti.Where(Function(x) x.tax_code.Equals(cf)).ElementAtOrDefault(0)
+                        cliente = ListaClienti.Where(Function(x) String.Equals(x.tax_code, cf)).ElementAtOrDefault(0)
                     End If
                 End If
                 ' Paging stops at the first page holding a match or when the last page is reached.
@@ -487,9 +490,11 @@ Public Class FattureInCloud
         Dim page As Integer = 1
 
         Try
-            ' Converting an Italian name here makes it an API type. An API name passed in would be
-            ' turned back into the Italian one.
-            tipoDoc = TraduciTipoDoc(tipoDoc)
+            ' Converting an Italian name here makes it an API type. An API name passed in is used
+            ' as given.
+            If Not {"invoice", "proforma", "order", "quote", "credit_note", "recipt", "delivery_note", "work_report", "supplier_order"}.Contains(tipoDoc) Then
+                tipoDoc = TraduciTipoDoc(tipoDoc)
+            End If
             ' This first request only serves to learn last_page. The second request then fetches
             ' that last page, so only documents on the last page of 100 are ever compared.
             Dim CRLS As CompleteResponseClass = Await FIC_GET_PlusParameters(String.Format("/c/{0}/issued_documents?type={1}&fields=id,date&per_page={2}&page={3}", Me.api_companyID, tipoDoc, per_page, page), "NumerazioneFattura")
