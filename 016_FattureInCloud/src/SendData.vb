@@ -95,30 +95,33 @@ Module SendData
         req.ContentLength = jsonDataBytes.Length
 
         ' Get the request stream.
-        Dim dataStream As System.IO.Stream = req.GetRequestStream()
+        Using dataStream As System.IO.Stream = req.GetRequestStream()
 
-        ' Write the data to the request stream.
-        dataStream.Write(jsonDataBytes, 0, jsonDataBytes.Length)
+            ' Write the data to the request stream.
+            dataStream.Write(jsonDataBytes, 0, jsonDataBytes.Length)
 
-        ' Close the Stream object.
-        dataStream.Close()
+            ' Close the Stream object.
+        End Using
 
         ' Get the response.
-        Dim response As WebResponse = req.GetResponse()
+        Using response As WebResponse = req.GetResponse()
 
-        ' Get the stream containing content returned by the server.
-        dataStream = response.GetResponseStream()
+            ' Get the stream containing content returned by the server.
+            Using dataStream As System.IO.Stream = response.GetResponseStream()
 
-        ' Open the stream using a StreamReader for easy access.
-        Dim reader As StreamReader = New StreamReader(dataStream)
+                ' Open the stream using a StreamReader for easy access.
+                Using reader As StreamReader = New StreamReader(dataStream)
 
-        ' Read the content.
-        Dim responseFromServer As String = reader.ReadToEnd()
+                    ' Read the content.
+                    Dim responseFromServer As String = reader.ReadToEnd()
 
-        ' Clean up the streams.
-        reader.Close()
-        dataStream.Close()
-        Return responseFromServer
+                    ' Clean up the streams.
+                    reader.Close()
+                    dataStream.Close()
+                    Return responseFromServer
+                End Using
+            End Using
+        End Using
     End Function
 
     ''' <summary>
@@ -138,7 +141,7 @@ Module SendData
 
             length = arrayString(count).Split(":"c).Count
 
-            If length = 2 Then
+            If length = 2 AndAlso Not System.Text.RegularExpressions.Regex.IsMatch(arrayString(count).Split(":"c)(1), "([0-9]{4}\-[0-9]{2}\-[0-9]{2}).*") Then
 
                 titleString = arrayString(count).Split(":"c)(0)
                 valueString = arrayString(count).Split(":"c)(1)
@@ -151,7 +154,7 @@ Module SendData
                         newString += "}"
                     End If
                     If arrayString(count).IndexOf("{") <> -1 Then
-                        newString += ", {"
+                        newString += If(newString = "", "{", ", {")
                     End If
                 Else
                     If newString = "" Or newString.LastIndexOf("{") >= newString.Length - 1 Then
@@ -165,9 +168,9 @@ Module SendData
                     End If
                 End If
 
-            ElseIf length > 2 Then
+            ElseIf length >= 2 Then
 
-                ' A time part adds colons, so date fragments split into more than two pieces. The
+                ' A time part adds colons, so date fragments with a time split into more than two pieces. The
                 ' value starts with a quote, which puts the year at 1, the month at 6 and the day
                 ' at 9.
                 If System.Text.RegularExpressions.Regex.IsMatch(arrayString(count).Split(":"c)(1), "([0-9]{4}\-[0-9]{2}\-[0-9]{2}).*") Then
@@ -188,12 +191,7 @@ Module SendData
 
                     ' Only the key and value were rebuilt, so closing brackets from the fragment
                     ' are appended again.
-                    If arrayString(count).IndexOf("}") <> -1 Then
-                        newString += "}"
-                    End If
-                    If arrayString(count).IndexOf("]") <> -1 Then
-                        newString += "]"
-                    End If
+                    newString += arrayString(count).Substring(arrayString(count).LastIndexOf(""""c) + 1)
 
                 ElseIf System.Text.RegularExpressions.Regex.IsMatch(arrayString(count).Split(":"c)(2), "([0-9]{4}\-[0-9]{2}\-[0-9]{2}).*") Then
 
