@@ -3,6 +3,7 @@ Imports RenvoLin.UtilDatabase
 
 Public Class clsAnagraficaPercipiente
     Private WithEvents rs As SqlDataReader
+    Private cnRS As SqlConnection
     Public ReadOnly Property Recordset As SqlDataReader
         Get
             Return rs
@@ -19,7 +20,10 @@ Public Class clsAnagraficaPercipiente
                     Optional nrec As Integer = 0)
 
         Dim stSQL As String = ""
+        If rs IsNot Nothing AndAlso Not rs.IsClosed Then rs.Close()
+        If cnRS IsNot Nothing Then cnRS.Close()
         Dim cmd As SqlCommand = GetSQLcn(GlobConnString).CreateCommand
+        cnRS = cmd.Connection
         Try
             Select Case Percipiente
                 Case 0
