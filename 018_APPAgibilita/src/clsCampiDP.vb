@@ -10,7 +10,7 @@ Public Class clsCampiDP
         Dim Lung As Integer
     End Structure
     Public Sub New()
-        Dim rs As SqlDataReader
+        Dim rs As SqlDataReader = Nothing
         Dim row As T_CampiDP
         Try
             rs = CreaRecordset("Select * From APWGEN..T_CampiDP")
@@ -25,6 +25,7 @@ Public Class clsCampiDP
             rs.Close()
             rs = CreaRecordset("Select * From Z_CampiDP WHERE CodErogante=" & CodErogante)
             While rs.Read
+                row = New T_CampiDP
                 row.IDDP = rs!IDDP
                 row.Deco = APWUtility.Utilità.Nz(rs!Deco, "", True)
                 Select Case row.IDDP
@@ -41,6 +42,7 @@ Public Class clsCampiDP
             End While
             rs.Close()
         Catch ex As Exception
+            If rs IsNot Nothing Then rs.Close()
             MsgBox(ex.Message & vbCrLf & "in CaricaTCampiDP of clsCampiDP", vbExclamation)
         End Try
     End Sub
