@@ -14,6 +14,8 @@ Public Class clsMatricola
                     Dim row As cls_TabFiliali.T_TabFiliali = LDB.Find(Function(x) x.Codice.Equals(CodiceFilialeINPS))
                     If Not IsNothing(row.Main) Then
                         Matricola = Trim(row.Main)
+                    Else
+                        Matricola = APWUtility.Utilità.Nz(Main, "", True)
                     End If
                 Else
                     Matricola = APWUtility.Utilità.Nz(Main, "", True)
