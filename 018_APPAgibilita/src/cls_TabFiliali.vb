@@ -159,7 +159,10 @@ Public Class cls_TabFiliali
             Loop
 
         Catch ex As Exception
-
+            Throw
+        Finally
+            If rs IsNot Nothing Then rs.Close()
+            cn.Dispose()
         End Try
 
     End Sub
