@@ -226,10 +226,10 @@ Public Class frmMain
                     End If
                     XMLChild.AppendChild(XMLCurr)
                     XMLCurr = xDoc.CreateElement("Cognome")
-                    XMLCurr.InnerText = Pers(0).Cogd
+                    If Pers.Rows.Count > 0 Then XMLCurr.InnerText = Pers(0).Cogd
                     XMLChild.AppendChild(XMLCurr)
                     XMLCurr = xDoc.CreateElement("Nome")
-                    XMLCurr.InnerText = Pers(0).Nomd
+                    If Pers.Rows.Count > 0 Then XMLCurr.InnerText = Pers(0).Nomd
                     XMLChild.AppendChild(XMLCurr)
                     XMLCurr = xDoc.CreateElement("LegaleRappresentante")
                     XMLCurr.InnerText = "NO"
@@ -274,12 +274,12 @@ Public Class frmMain
             If Not (VerificaXML(RisultatoValidazione)) Then
                 If MsgBoxResult.Yes = MsgBox("Esportazione eseguita." & vbCrLf & vbCrLf & _
                                              "FILE NON VALIDATI!" & vbCrLf & vbCrLf & _
-                                             "Si desidera aprire il rapporto di esportazione?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question) Then
+                                             "Si desidera aprire il rapporto di esportazione?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical) Then
                     If System.IO.File.Exists(RisultatoValidazione) Then
                         ApriPercorso(RisultatoValidazione)
                     End If
                 End If
-                If MsgBoxResult.Yes = MsgBox("Si desidera aprire la cartella contenente i FILE NON VALIDATI?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical Or MsgBoxStyle.Question) Then
+                If MsgBoxResult.Yes = MsgBox("Si desidera aprire la cartella contenente i FILE NON VALIDATI?", MsgBoxStyle.YesNo Or MsgBoxStyle.Critical) Then
                     If System.IO.Directory.Exists(CartellaFile) Then
                         ApriPercorso(CartellaFile)
                     End If
