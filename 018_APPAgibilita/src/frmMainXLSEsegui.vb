@@ -229,7 +229,7 @@ Public Class frmMainXLSEsegui
                                     Exit For
                                 End If
                             Case Is <= 100
-                                s1 = r.Item(rG("ChiaveXLS"))
+                                s1 = Nz(r.Item(rG("ChiaveXLS")), "", True)
                                 If s1 <> "" Then
                                     Dim cAnagPerc As New clsAnagraficaPercipiente
                                     Dim dp2 As clsCampiDP.T_CampiDP
@@ -407,7 +407,7 @@ Public Class frmMainXLSEsegui
                 MsgBox("Inserire il codice dello schema da caricare!", vbExclamation)
             End If
         Catch ex As Exception
-
+            MsgBox(ex.Message + vbCrLf + "in CaricaSchema", vbExclamation)
         End Try
         frmMain.Cursor = Cursors.Default
         attivaControlloDP = True
