@@ -135,9 +135,11 @@ Module mdlMain
                         GlobUtente.IDUtente = IDUtente
                     Else
                         MsgBox("Utente temporaneamente inibito. Contattare l'amministratore!", MsgBoxStyle.Critical, NomeProgramma)
+                        End
                     End If
                 Else
                     MsgBox("Utente non valido!", MsgBoxStyle.Critical, NomeProgramma)
+                    End
                 End If
             End If
             GlobUtente.svr = server
@@ -145,6 +147,7 @@ Module mdlMain
         Catch ex As Exception
             MsgBox(ex.Message &
                    vbCrLf & "in procedure CaricaDatiUtente of Modulo ModuloMain", MsgBoxStyle.Exclamation)
+            Throw
         End Try
     End Sub
 
