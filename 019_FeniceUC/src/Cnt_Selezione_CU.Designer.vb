@@ -277,7 +277,7 @@ Partial Class cnt_Selezione_CU
         '
         Me.txtAutonomo.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.Suggest
         Me.txtAutonomo.AutoCompleteSource = System.Windows.Forms.AutoCompleteSource.ListItems
-        Me.txtAutonomo.DataSource = Me.MODCUBindingSource
+        Me.txtAutonomo.DataSource = Me.MODCUCertBindingSource
         Me.txtAutonomo.DisplayMember = "Valore"
         Me.txtAutonomo.Font = New System.Drawing.Font("Calibri", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtAutonomo.FormattingEnabled = True
