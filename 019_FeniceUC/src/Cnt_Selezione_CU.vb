@@ -63,7 +63,7 @@ Public Class cnt_Selezione_CU
                 If OrdinEA.Checked Then
                     ' In alphabetical order ErogDef is compared with the last three characters of
                     ' the item text. In code order it is compared with the first three.
-                    If Strings.Right(List1.Items(I).ToString, 3) = ErogDef Then
+                    If Strings.Right(List1.GetItemText(List1.Items(I)), 3) = ErogDef Then
                         List1.SetSelected(I, True)
                         List1.TopIndex = I
                         ElencoEroganti = ErogDef
@@ -74,7 +74,7 @@ Public Class cnt_Selezione_CU
                         Exit For
                     End If
                 Else
-                    If List1.Items(I).ToString.Substring(0, 3) = ErogDef Then
+                    If Strings.Left(List1.GetItemText(List1.Items(I)), 3) = ErogDef Then
                         List1.SetSelected(I, True)
                         List1.TopIndex = I
                         ElencoEroganti = ErogDef
@@ -133,28 +133,31 @@ Public Class cnt_Selezione_CU
         For I = 0 To (Len(Erog) / 3) - 1
             ElErog = Mid(Erog, 1 + (I * 3), 3)
             For K = 0 To List1.Items.Count - 1
-                If List1.Items(K).row.c.ToString.Substring(0, 3) = ElErog Then
+                If Format(CType(CType(List1.Items(K), System.Data.DataRowView).Row, DataSet1.G_AnaErogRow).CodErogante, "000") = ElErog Then
                     List1.SetSelected(K, True)
                     Exit For
                 End If
             Next
         Next
+        AggiornaList = True
+        List_Click(0)
+        AggiornaList = False
         ' Percipienti are loaded only when exactly one erogante was passed.
         If Len(Erog) = 3 Then CaricaPercipienti(Erog)
         Dim ElePerc As String
         For I = 0 To (Len(perc) / 5) - 1
             ElePerc = Mid(perc, 1 + (I * 5), 5)
             For K = 0 To List2.Items.Count - 1
-                If List2.Items(K).ToString.Substring(0, 5) = ElePerc Then
+                If Strings.Left(List2.GetItemText(List2.Items(K)), 5) = ElePerc Then
                     List2.SetSelected(K, True)
                     Exit For
                 End If
             Next
         Next
-        ' The flag is restored before List_Click, so the lists are rebuilt once from the final
-        ' selection.
+        ' The flag is restored before List_Click, so the percipienti list is rebuilt once from the
+        ' final selection.
         AggiornaList = True
-        List_Click(0)
+        List_Click(1)
     End Sub
 
     ' funzioni di llavoro con le liste
@@ -498,7 +501,7 @@ Public Class cnt_Selezione_CU
         Dim i As Integer
         ElencoEroganti = ""
         If List2.Visible Then
-            List2.Items.Clear()
+            CaricaPercipienti(-1)
             List2.Enabled = False
             cmdTuttiP.Enabled = False
         End If
@@ -569,14 +572,15 @@ Public Class cnt_Selezione_CU
 
 
     ''' <summary>
-    ''' Same split as ElencoPercV, but with no trailing comma. An empty list gives "".
+    ''' Same split as ElencoPercV, skipping the comma stored after each code, and with no trailing
+    ''' comma. An empty list gives "".
     ''' </summary>
     Public ReadOnly Property ElencoPercCertV() As String
         Get
             Dim i As Integer
             Dim ElencoTempC As String = ""
             CreaListeEroPerc(2)
-            For i = 1 To Len(ElencoPercipientiCert) Step 16
+            For i = 1 To Len(ElencoPercipientiCert) Step 17
                 If ElencoTempC <> "" Then ElencoTempC = ElencoTempC & ","
                 ElencoTempC = ElencoTempC & Mid(ElencoPercipientiCert, i, 16)
             Next
