@@ -159,7 +159,7 @@ Namespace DataSet1TableAdapters
             Me._commandCollection(1) = New Global.System.Data.SqlClient.SqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT '' as Cofi, 0 AS IDPercipiente, '' as CodDip, '' as Cono,'' as CogNom UNION "& _ 
-                "ALL"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT     LA2 as Cofi, IDPercipiente, REPLICATE('0', 5 - LEN(CAST(IDPercipien"& _ 
+                "ALL"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT     LA1 as Cofi, IDPercipiente, REPLICATE('0', 5 - LEN(CAST(IDPercipien"& _ 
                 "te AS Nvarchar))) + CAST(IDPercipiente AS Nvarchar) AS CodDip, ISNULL(LA1,'') + ' - ' +"& _ 
                 " REPLICATE('0', 5 - LEN(CAST(IDPercipiente AS Nvarchar))) + CAST(IDPercipiente AS"& _ 
                 " Nvarchar) AS cono,ISNULL(LA2, '')  + ' ' + ISNULL(LA3, '') as CogNom"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM         C_Anagr"& _ 
