@@ -132,7 +132,7 @@ Public Class FenTextBox
                 End If
             Case 11, 16
                 If CodFisPIVA.ZalberixTestCfPIVA(Me.Text) Then
-                    Me.BackColor = Color.White
+                    Me.BackColor = Control.DefaultBackColor
                 Else
                     Me.BackColor = ColorAvviso
                 End If
