@@ -70,7 +70,7 @@ Public Class clsAggiornamenti
                                                "Versione: " & Versione & vbCr &
                                                "File da scaricare: " & File & vbCr &
                                                "Si desidera scaricarlo ora?" & vbCr & vbCr &
-                                               "L'applicazione verrà terminata.", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
+                                               "L'applicazione verrà terminata.", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel)
                                 Case MsgBoxResult.Yes
                                     System.Diagnostics.Process.Start(PercorsoAggiornamento & LCase(File))
                                     ChiudiProgrammaPerAggiornare = True
@@ -153,7 +153,7 @@ Public Class clsAggiornamenti
                                                "Versione: " & Versione & vbCr &
                                                "File da scaricare: " & File & vbCr &
                                                "Si desidera scaricarlo ora?" & vbCr & vbCr &
-                                               "L'applicazione verrà terminata.", MsgBoxStyle.Question + MsgBoxStyle.YesNo)
+                                               "L'applicazione verrà terminata.", MsgBoxStyle.Question + MsgBoxStyle.YesNoCancel)
                                 Case MsgBoxResult.Yes
                                     System.Diagnostics.Process.Start(PercorsoAggiornamento & LCase(File))
                                     Dim fileNameOnly As String = System.IO.Path.GetFileNameWithoutExtension(File)
