@@ -12,6 +12,8 @@ Public Class clsToolTip
         Help = 3
     End Enum
 
+    Private Shared ReadOnly superTooltip As New C1.Win.C1SuperTooltip.C1SuperTooltip()
+
     Public Sub SetToolTip(oggetto As Control, testo As String)
         Dim Titolo As String = ""
         Dim testoDesc As String() = New String() {}
@@ -30,7 +32,6 @@ Public Class clsToolTip
                 Next
             End If
 
-            Dim superTooltip As New C1.Win.C1SuperTooltip.C1SuperTooltip()
             superTooltip.IsBalloon = True
             superTooltip.RoundedCorners = True
             superTooltip.SetToolTip(oggetto, sb.ToString())
@@ -79,7 +80,7 @@ Public Class clsToolTip
             End Select
 
             Dim sb As New StringBuilder()
-            sb.AppendFormat("<table><tr><td><parm><img src='" & immagine & "'></parm></td><td><b><parm>" & Titolo & "</parm></b></td></tr></table><parm><hr noshade size=1 style='margin:2' color=darker></parm><div style='margin:1 12'><parm>" & testoPrincipale & "</parm></div><parm></parm><table><tr><td><parm></parm></td><td><b><parm></parm></b></td></tr></table>")
+            sb.Append("<table><tr><td><parm><img src='" & immagine & "'></parm></td><td><b><parm>" & Titolo & "</parm></b></td></tr></table><parm><hr noshade size=1 style='margin:2' color=darker></parm><div style='margin:1 12'><parm>" & testoPrincipale & "</parm></div><parm></parm><table><tr><td><parm></parm></td><td><b><parm></parm></b></td></tr></table>")
 
             If Not String.IsNullOrEmpty(testoDesc(0)) Then
                 sb.Append("<hr noshade size=1 color=lightBlue>")
