@@ -203,13 +203,14 @@ Public Class cnt_Selezione
         ' Payees are loaded only when exactly one company code was given, so payee codes can match
         ' only in that case.
         If Len(Erog) = 3 Then
+            CodErogante = CInt(Erog)
             CaricaPercipienti(Erog)
         End If
 
         For i = 0 To Len(perc) / 5 - 1
             CodeProv = Mid(CStr(perc), 1 + i * 5, 5)
             For j As Integer = 0 To List2.Items.Count - 1
-                If Strings.Left(List2.Items(j).ToString, 5) = CodeProv Then
+                If CodicePerc(List2.Items(j)) = CodeProv Then
                     List2.SetSelected(j, True)
                     Exit For
                 End If
@@ -226,6 +227,7 @@ Public Class cnt_Selezione
 
     Private Sub ArchiE_Click(sender As Object, e As EventArgs) Handles ArchiE.Click
         TipoArchivio = 1
+        If List1.SelectedItem Is Nothing Then Exit Sub
         ' ErogNew only matters for the > 0 test, since the query uses the CodErogante field.
         Dim ErogNew As Integer = CType(CType(List1.SelectedItem, System.Data.DataRowView).Row, DataSet1.G_AnaErogRow).CodErogante
         ' Payees reload only when the payee panel is enabled (exactly one company selected) and
@@ -237,6 +239,7 @@ Public Class cnt_Selezione
 
     Private Sub ArchiP_Click(sender As Object, e As EventArgs) Handles ArchiP.Click
         TipoArchivio = 0
+        If List1.SelectedItem Is Nothing Then Exit Sub
         Dim ErogNew As Integer = CType(CType(List1.SelectedItem, System.Data.DataRowView).Row, DataSet1.G_AnaErogRow).CodErogante
         If Frame2.Enabled And CaricaPerc Then
             CaricaPercipienti(ErogNew)
@@ -253,7 +256,7 @@ Public Class cnt_Selezione
 
         ElencoEroganti = ""
         If List2.Visible Then
-            List2.Items.Clear()
+            CaricaPercipienti(-1)
             List2.Enabled = False
             cmdTuttiP.Enabled = False
             Frame2.Enabled = False
@@ -300,7 +303,7 @@ Public Class cnt_Selezione
                     List2.SetSelected(i, True)
                 Next i
                 For Each Item In List2.SelectedItems
-                    ElencoPercipienti = ElencoPercipienti & Format(CType(CType(Item, System.Data.DataRowView).Row, DataSet1.Z_AnaDPRow).CodDipendente, "00000")
+                    ElencoPercipienti = ElencoPercipienti & CodicePerc(Item)
                 Next
                 AggiornaList = True
             End If
@@ -370,9 +373,11 @@ Public Class cnt_Selezione
                     ' single code "00000".
                     If stTutti And List2.SelectedIndex = 0 Then
                         If List2.GetSelected(0) Then
+                            AggiornaList = False
                             For i = 1 To List2.Items.Count - 1
                                 List2.SetSelected(i, False)
                             Next i
+                            AggiornaList = True
                             ElencoPercipienti = "00000"
                         End If
                     Else
@@ -667,4 +672,12 @@ Public Class cnt_Selezione
     Private Sub List2_SelectedValueChanged(sender As Object, e As EventArgs) Handles List2.SelectedValueChanged
         List_Click(1)
     End Sub
+
+    Private Function CodicePerc(ByVal Item As Object) As String
+        Dim Riga As DataRow = CType(Item, System.Data.DataRowView).Row
+        If tipoSelezione = 1 Then
+            Return Format(CType(Riga, DataSet1.vw_C_Anagrafica_ParcelleRow).IDPercipiente, "00000")
+        End If
+        Return Format(CType(Riga, DataSet1.Z_AnaDPRow).CodDipendente, "00000")
+    End Function
 End Class
