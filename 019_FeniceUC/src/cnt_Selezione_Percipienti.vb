@@ -162,6 +162,7 @@ Public Class cnt_Selezione_Percipienti
         GlobConnString = ConnectionString
         testoricerca = ""
         m_Erogante = Erogante
+        stTutti = Tutti
 
         AggiornaList = True
         Select Case Tipo
