@@ -64,6 +64,9 @@ Public Class frmAvanzamento
                 PBPrima.Minimum = 0
                 PBPrima.Maximum = NPrima + 1
                 PBPrima.Value = 0
+                PBSeco.Minimum = 0
+                PBSeco.Maximum = NSeco + 1
+                PBSeco.Value = 0
             Case 1  'IMPORTAZIONE (VISIBILE SOLO LA SECONDA BARRA = AVANZAMENTO GENERALE)
                 PBSeco.Minimum = 0
                 PBSeco.Maximum = NSeco + 1
