@@ -43,7 +43,7 @@ Public Class frmMsgBox
             txtWidth(3) = 8
         End If
 
-        If mButton And MsgBoxStyle.YesNoCancel Then
+        If (mButton And MsgBoxStyle.YesNoCancel) = MsgBoxStyle.YesNoCancel Then
             Txt(1) = "SI"
             Txt(2) = "NO"
             Txt(3) = ""
