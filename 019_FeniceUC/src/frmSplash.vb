@@ -37,7 +37,7 @@ Public Class frmSplash
         pnlLogo_azienda.BackgroundImage = mImgAziendaCliente
         pnlLogo_sh.BackgroundImage = mImgAziendaSoftwareHouse
         lblTestoLibero.Text = mTestoLibero
-        If Not IsNothing(mColoreScritta) Then
+        If Not mColoreScritta.IsEmpty Then
             lblTestoLibero.ForeColor = mColoreScritta
         End If
     End Sub
