@@ -69,7 +69,7 @@ Public Class frmVisualizzaReport
 
             Me.C1FlexViewer1.DocumentSource = Rep
         Catch ex As Exception
-            Exit Sub
+            Throw
         End Try
 
     End Sub
