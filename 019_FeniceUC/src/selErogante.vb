@@ -74,6 +74,10 @@ Public Class selErogante
 
         Catch ex As Exception
 
+            Me.Cursor = Cursors.Default
+
+            MessageBox.Show(ex.Message)
+
         End Try
 
     End Sub
@@ -113,6 +117,8 @@ Public Class selErogante
             m_CodErogante = value
 
             CaricaDati()
+
+            cmbErog.SelectedValue = value
 
         End Set
 
