@@ -250,8 +250,8 @@ Public Class selPercipiente
 
     Public Property Valore As String
         Set(v As String)
-            m_Valore = v
             CaricaDati()
+            m_Valore = v
         End Set
         Get
             Return m_Valore
@@ -259,8 +259,8 @@ Public Class selPercipiente
     End Property
     Public Property CodPercipiente As Integer
         Set(v As Integer)
-            m_CodPercipiente = v
             CaricaDati()
+            m_CodPercipiente = v
         End Set
         Get
             Return m_CodPercipiente
@@ -268,8 +268,8 @@ Public Class selPercipiente
     End Property
     Public Property CoNo As String
         Set(v As String)
-            m_Cono = v
             CaricaDati()
+            m_Cono = v
         End Set
         Get
             Return m_Cono
@@ -277,8 +277,8 @@ Public Class selPercipiente
     End Property
     Public Property CF As String
         Set(v As String)
-            m_CF = v
             CaricaDati()
+            m_CF = v
         End Set
         Get
             Return m_CF
