@@ -70,7 +70,11 @@ Public Class ucListaServerSQL
             If UCase(TmpServer) = UCase(NomeServer) Then
                 'gia salvato, esco
                 Exit Sub
-            ElseIf TmpServer = "" Then
+            End If
+        Next I
+        For I = 1 To 10
+            TmpServer = INIRead(Application.ExecutablePath, "SERVERS", "SVR" & Format(I, "00"), "", "")
+            If TmpServer = "" Then
                 'libero
                 INIWrite(Application.ExecutablePath, "SERVERS", "SVR" & Format(I, "00"), NomeServer, "")
                 Exit For
