@@ -22,6 +22,7 @@ Public Class ucLogin
     Private AdminPwd As String
     Private np As String
     Private con As SqlConnection
+    Private erroreLogin As Boolean
 
     Const GlobLivello As Integer = 903
 
@@ -50,6 +51,7 @@ Public Class ucLogin
 
         Call Me.Pulsantiera.Init({}, {4, 4}, {My.Resources.OK24, My.Resources.Cancel24}, {"Effettua il login", "Annulla e chiude l'applicazione"}, {"LOGIN", "ANNULLA"}, 91, 0, 51)
 
+        If con IsNot Nothing Then con.Dispose()
         con = New System.Data.SqlClient.SqlConnection(connectionString)
         con.Open()
 
@@ -68,6 +70,10 @@ Public Class ucLogin
 
 #Region "procedure private"
 
+    Private Sub ucLogin_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        If con IsNot Nothing Then con.Dispose()
+    End Sub
+
     Private Sub MsgPWD()
         MsgBox("Password non valida. Riprovare", vbCritical, "LOGIN")
         Me.txtPassword.Focus()
@@ -79,12 +85,13 @@ Public Class ucLogin
         Dim rs As SqlDataReader = Nothing
         Dim pwd As String
         Dim iRet As Boolean = False
+        erroreLogin = False
 
         Try
             nomeUtente = Utilità.Nz(txtNomeUtente.Text, "", True)
             If LCase(nomeUtente) = "administrator" Then
 
-                If txtPassword.Text = AdminPwd Then
+                If AdminPwd <> "" AndAlso txtPassword.Text = AdminPwd Then
                     Utente.IDUtente = 0
                     Utente.name = "administrator"
                     Utente.svr = GetSetting(np, "Settings", "Server", "")
@@ -124,7 +131,10 @@ Public Class ucLogin
             Return iRet
 
         Catch ex As Exception
+            erroreLogin = True
             MsgBox(ex.Message & vbNewLine & "in procedure ControllaPWD")
+        Finally
+            If rs IsNot Nothing AndAlso Not rs.IsClosed Then rs.Close()
         End Try
 
     End Function
@@ -206,7 +216,7 @@ Public Class ucLogin
             Case 1
                 If ControllaPWD() Then
                     RaiseEvent e_logged()
-                Else
+                ElseIf Not erroreLogin Then
                     Call MsgPWD()
                 End If
 
