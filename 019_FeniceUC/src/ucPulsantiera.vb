@@ -30,9 +30,9 @@ Public Class ucPulsantiera
         cmd_10.MouseUp, cmd_9.MouseUp, cmd_8.MouseUp, cmd_7.MouseUp, cmd_6.MouseUp, _
         cmd_5.MouseUp, cmd_4.MouseUp, cmd_1.MouseUp
 
-        ' Raised on MouseUp, so it fires for any mouse button, and keyboard activation never
-        ' reaches it.
-        Call Comandi(sender.name)
+        ' Raised on MouseUp, only for the left button released over the button; keyboard
+        ' activation never reaches it.
+        If e.Button = MouseButtons.Left AndAlso sender.ClientRectangle.Contains(e.Location) Then Call Comandi(sender.name)
 
     End Sub
 
@@ -250,13 +250,13 @@ Public Class ucPulsantiera
         Dim TotPulsanti As Integer
         For Each bt1 As C1Button In Me.Controls
             If bt1.Visible Then
-                TotPulsanti += 1
+                TotPulsanti = Math.Max(TotPulsanti, CInt(bt1.Name.Substring(4)))
             End If
         Next
 
-        ' Counts visible buttons, using this button's width for all of them. With 3 visible, width
-        ' 112 and spacing 5: 112 * 3 + 5 * 3 = 351.
-        Me.Width = bt.Width * TotPulsanti + mDistanzaTasti * TotPulsanti
+        ' Reaches the highest-numbered visible button, using this button's width for all of them.
+        ' With button 3 as the highest, width 112 and spacing 5: 112 * 3 + 5 * 2 = 346.
+        Me.Width = bt.Width * TotPulsanti + mDistanzaTasti * Math.Max(TotPulsanti - 1, 0)
 
     End Sub
 
