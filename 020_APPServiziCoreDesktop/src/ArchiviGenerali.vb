@@ -54,7 +54,7 @@ Public Class ArchiviGenerali
 
     ''' <summary>
     ''' Builds the mask of table groups that the stored VersioneImp still needs, then imports them
-    ''' from ArchiviGen.jag. Any exception is caught without a message.
+    ''' from ArchiviGen.jag. Any exception is caught and shown in a message.
     ''' </summary>
     Sub TabelleDaImportare()
         Try
@@ -65,7 +65,7 @@ Public Class ArchiviGenerali
             End Using
 
             ' If WVersiones is empty, MyVersione is Nothing and reading VersioneImp throws. The
-            ' Catch below then ends the method without importing and without a message.
+            ' Catch below then ends the method without importing and shows the error.
             With MyVersione
                 ' Each threshold adds its tables when the stored VersioneImp is below it. The
                 ' checks add up, so an older database also collects the flags of every later
@@ -112,7 +112,8 @@ Public Class ArchiviGenerali
                 ImportaArchiviGenerali(IDTabelleDaImportare)
             End With
         Catch ex As Exception
-
+            Dim MyMsgBox As New frmMsgBox
+            MyMsgBox.Init(ex.Message, MsgBoxStyle.Exclamation, TitoloFMBR)
         End Try
     End Sub
 
@@ -368,7 +369,7 @@ Public Class ArchiviGenerali
                         ' Incrementi is the step count passed to MyForm.Init. The base of 3 stands
                         ' for the version, save and file-deletion steps, which run whatever the
                         ' mask is. Each set flag then adds its own weight; for the mask 4194693
-                        ' the total is 3 + 32 + 12 + 1 + 2 = 50.
+                        ' the total is 3 + 32 + 12 + 1 + 2 + 1 = 51.
                         Incrementi = 3
                         ' A nonzero result of And converts to True, so each test checks a single
                         ' bit of the mask.
@@ -432,6 +433,12 @@ Public Class ArchiviGenerali
                         If (IDTabelleDaImportare And EAggiornamenti.ZalberixF24Comuni) Then
                             Incrementi += 1
                         End If
+                        If (IDTabelleDaImportare And EAggiornamenti.ZalberixWEB) Then
+                            Incrementi += 1
+                        End If
+                        If (IDTabelleDaImportare And EAggiornamenti.ZalberixVociComboBox) Then
+                            Incrementi += 1
+                        End If
 
 
                         ' The form is initialised only after the file has been found and accepted,
@@ -487,14 +494,14 @@ Public Class ArchiviGenerali
 
                                 If (IDTabelleDaImportare And EAggiornamenti.ZalberixComuniAliq) Then
                                     MyForm.IncBar("P", 1, "Tabella: co_aliquote")
-                                    ' With a year set, only rows whose Versione equals CStr(Anno)
-                                    ' are deleted, and only file rows with that same Versione are
-                                    ' added. Rows for other versions stay as they are. When Anno
+                                    ' With a year set, only rows whose Versione is at or above Anno
+                                    ' followed by "000" are deleted, and only file rows in that same
+                                    ' range are added. Rows for older versions stay as they are. When Anno
                                     ' is 0 or below, the whole table is replaced by every row in
                                     ' the file.
                                     If mdlMain.GlobParametri.Anno > 0 Then
-                                        MyDbGen.CoAliquotes.RemoveRange((From x In MyDbGen.CoAliquotes Where x.Versione.Equals(CStr(mdlMain.GlobParametri.Anno)) Select x).ToList)
-                                        For Each Cur In .co_aliquote.Where(Function(x) x.Versione.Equals(CStr(mdlMain.GlobParametri.Anno)))
+                                        MyDbGen.CoAliquotes.RemoveRange((From x In MyDbGen.CoAliquotes Where x.Versione >= mdlMain.GlobParametri.Anno & "000" Select x).ToList)
+                                        For Each Cur In .co_aliquote.Where(Function(x) x.Versione >= mdlMain.GlobParametri.Anno & "000")
                                             MyDbGen.CoAliquotes.Add(Cur)
 
                                         Next
