@@ -18,6 +18,7 @@ Module F24ImportTelematico
     Private lFF24Inail As New List(Of FF24inail)
     Private lFF24Enti As New List(Of FF24enti)
     Private DatiF24Gen As New FF24gen
+    Private m_MValido As Boolean = True
     Private Sub CancellaListe()
         lFF24Gen.Clear()
         lFF24Erario.Clear()
@@ -66,6 +67,7 @@ Module F24ImportTelematico
         Try
             Dim linea As String
             CancellaListe()
+            m_MValido = True
             ' Each file starts from empty section lists, so a file that fails never leaves rows
             ' for the next one. An exception anywhere in this procedure skips SalvaDati, so
             ' nothing from that file is saved.
@@ -80,6 +82,7 @@ Module F24ImportTelematico
 
                                 Case "M"
                                     If linea.Substring(1, 16).Trim = m_PiCf Then
+                                        m_MValido = True
                                         With DatiF24Gen
                                             .CodErogante = GlobParametri.CodErogante
                                             ' A 16-character code holds surname and first name in
@@ -99,21 +102,25 @@ Module F24ImportTelematico
                                             If Val(linea.Substring(1887, 10).Trim) <> 0 Then
                                                 ' The ten characters at 1887 are day, month and
                                                 ' year, so "15032024" becomes "15/03/2024". A zero
-                                                ' field leaves DaVe unset. The end of this field,
+                                                ' field clears DaVe. The end of this field,
                                                 ' index 1896, is the last position the checked
                                                 ' length of 1898 allows.
                                                 .DaVe = linea.Substring(1887, 2).Trim & "/" & linea.Substring(1889, 2).Trim & "/" & linea.Substring(1891, 4).Trim
+                                            Else
+                                                .DaVe = Nothing
                                             End If
                                             .Sald = CType(linea.Substring(1872, 15).Trim, Double) / 100
                                         End With
                                     Else
-                                        ' A code mismatch only logs the error. Any V records that
-                                        ' follow are still read. CInt throws if the sheet field is
+                                        ' A code mismatch logs the error, and the V records that
+                                        ' follow are skipped until a matching M record. CInt throws if the sheet field is
                                         ' not numeric, and that ends the whole file through the
                                         ' outer Catch.
+                                        m_MValido = False
                                         Variabili.ListaErrori.Add("Codice fiscale non corrispondente all'erogante selezionato sul foglio origine " & CStr(CInt((linea.Substring(17, 8).Trim))) & vbCr & vbLf & NomeFile)
                                     End If
                                 Case "V"
+                                  If m_MValido Then
                                     'Versamento
                                     m_Foglio += 1
                                     ' Header fields come from the latest M record whose code
@@ -206,6 +213,7 @@ Module F24ImportTelematico
                                         End If
                                     End With
                                     lFF24Gen.Add(DatiF24)
+                                  End If
                                 Case "Z"
                                     'Record di coda
 
