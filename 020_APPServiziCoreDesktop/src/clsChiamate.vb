@@ -225,8 +225,8 @@ Public Class clsChiamate
             Dim param1 As String() = param.Split("&")
             For Each riga As String In param1
                 ' An entry with no "=" has no element (1), so the lookup below throws and the rest
-                ' of the entries are skipped. A value that itself contains "=" keeps only the text
-                ' before its first "=".
+                ' of the entries are skipped. Apart from FILTRO1, a value that itself contains "="
+                ' keeps only the text before its first "=".
                 Chiave = riga.Split("=")(0)
                 Select Case Chiave
                     Case "TIPODITTABASE"
@@ -288,7 +288,7 @@ Public Class clsChiamate
                             strParametri.PeriodoUniEMENS = "01/" + strParametri.Periodo.Substring(4, 2) + "/" + strParametri.Periodo.Substring(0, 4)
                         End If
                     Case "FILTRO1"
-                        strParametri.filtro1 = riga.Split("=")(1)
+                        strParametri.filtro1 = riga.Split(New Char() {"="c}, 2)(1)
                     Case "FILTRO2"
                         strParametri.filtro2 = riga.Split("=")(1)
                     Case "FILTRO3"
