@@ -20,11 +20,14 @@ Public Class clsCopiaST
 
             For Each myErogante In elencoErogList
                 'Storicizzazione dati
-                myErrore = Storicizza(myErogante, GlobParametri.F24.Periodo, GlobParametri.Azzera)
+                Dim myEsito As Integer = Storicizza(myErogante, GlobParametri.F24.Periodo, GlobParametri.Azzera)
+                If myErrore = 0 Then myErrore = myEsito
             Next
             ' A final 0 becomes 2000, so callers treat 2000 as success, not 0.
             If myErrore = 0 Then myErrore = 2000
         Catch ex As Exception
+            ListaErrori.Add(ex.Message)
+            myErrore = 400
         End Try
         Return myErrore
     End Function
