@@ -146,7 +146,7 @@ Public Class clsImportazioneAssenze
                 ' Every reason in the file must use the same hour format (sixtieths or decimals)
                 ' as the ordinary reason, so subtracting one from the other is meaningful.
                 For Each Causale In lCausaliFile
-                    Dim SessantesimiCausale As Boolean? = lCausali.FirstOrDefault(Function(x) x.Caus.ToLower.Equals(Causale.Key.ToLower)).Sessantesimi
+                    Dim SessantesimiCausale As Boolean? = lCausali.FirstOrDefault(Function(x) x.Caus.ToLower.Trim.Equals(Causale.Key.ToLower.Trim))?.Sessantesimi
                     ' Comparing nullable Booleans where either side is Nothing yields Nothing,
                     ' which If treats as False. A reason with no format set therefore never counts
                     ' as a mismatch.
@@ -158,6 +158,7 @@ Public Class clsImportazioneAssenze
 
             End If
         Catch ex As Exception
+            PartialRet = False
             Utilità.StampaErr(0, ex.Message & " in TestCongruitaCausali")
         End Try
 
@@ -227,7 +228,7 @@ Public Class clsImportazioneAssenze
                             bloccomese = CBool(Utilità.Nz(lPresenze(0).Blocco, False, True))
                         End If
 
-                        If Not bloccomese Then
+                        If Not bloccomese AndAlso CodDipe > 0 Then
                             ' --------------------------
                             ' Recupera le ore ordinarie
                             ' --------------------------
@@ -450,6 +451,7 @@ Public Class clsImportazioneAssenze
             For Each presenza In lPresenze
                 Dim TotDed As Double = 0
                 Dim TotAss As Double = 0
+                Dim TotGg As Double = 0
                 Dim campo As String
                 Dim bufCella As String
                 Dim intGiorno As Integer
@@ -465,7 +467,7 @@ Public Class clsImportazioneAssenze
                     ' overwritten with Cagg and counts as one day.
                     If bufCella <> String.Empty And causale.Ope = "X" Then
                         Utilità.SetProp(presenza, "G" & Format(intGiorno, "00"), Trim(causale.Cagg))
-                        TotAss += 1
+                        TotGg += 1
                     ElseIf (UtilitaClass.IsNumeric(bufCella) And causale.Ope <> "C") Then
                         adr = CDbl(bufCella)
                         If (causale.Sessantesimi) Then
@@ -487,11 +489,11 @@ Public Class clsImportazioneAssenze
                     ElseIf (UtilitaClass.IsNumeric(bufCella) And causale.Ope = "C") Then
                         ' Ope "C" counts only days whose value equals Cagg.
                         If Trim(causale.Cagg) = bufCella Then
-                            TotAss += 1
+                            TotGg += 1
                         End If
                     ElseIf bufCella <> String.Empty And causale.Ope = "Y" Then
 
-                        TotAss += 1
+                        TotGg += 1
                     ElseIf bufCella <> String.Empty Then
                         campo = causale.Cagg
                         ' Cagg is split on "#" into slots 1 onward; slot 0 stays as an unused
@@ -512,7 +514,7 @@ Public Class clsImportazioneAssenze
                         End If
                         For pos = 1 To UBound(Vettore)
                             If Vettore(pos) = bufCella Then
-                                TotAss += 1
+                                TotGg += 1
                             End If
                         Next
                     End If
@@ -524,7 +526,7 @@ Public Class clsImportazioneAssenze
                     TotAss = CLng(TotAss) \ 60 + (TotAss Mod 60) / 100
                 End If
                 presenza.TVmor = CSng(TotDed)
-                presenza.TVmgg = CSng(TotAss)
+                presenza.TVmgg = CSng(TotAss + TotGg)
             Next
             ' Records with both totals zero leave only the in-memory list, not the context.
             lPresenze.RemoveAll(Function(x) (x.TVmor.Equals(0.0F) And x.TVmgg.Equals(0.0F)))
