@@ -50,7 +50,7 @@ Public Class frmAgibilita
                 If PrimoDistacco.Any Then
                     ' Inizio and Fine can be null. Min and Max skip nulls, so .Value throws only
                     ' when every row lacks that date. The Catch below then ends the rest of the
-                    ' loading without a message, which leaves the branch list empty.
+                    ' loading and reports the error, which leaves the branch list empty.
                     DTInizio.Value = PrimoDistacco.Min(Function(r) r.Inizio).Value
                     DTFine.Value = PrimoDistacco.Max(Function(r) r.Fine).Value
                 End If
@@ -64,12 +64,13 @@ Public Class frmAgibilita
                 End If
                 ' Branches with a null or empty Main are left out, as are all branches when none
                 ' match this erogante.
-                Dim tab = From x In DBCorrente.ZTabFilialis Where x.CodErogante.Equals(GlobParametri.CodErogante) And Not x.Main.Equals(String.Empty) And Not APWUtilityCore.Utilità.Isnull(x.Main) Order By x.Main
+                Dim tab = From x In DBCorrente.ZTabFilialis Where x.CodErogante.Equals(GlobParametri.CodErogante) And Not String.IsNullOrEmpty(x.Main) Order By x.Main
                 For Each riga As ZTabFiliali In tab
                     cmbINPS.Items.Add(riga.Main & " - " & Format(riga.Codice, "000"))
                 Next riga
             End Using
         Catch ex As Exception
+            APWUtilityCore.Utilità.StampaErr(0, ex.Message, "FrmAgibilita_Load of frmAgibilita", "")
         End Try
     End Sub
 
@@ -166,7 +167,7 @@ Public Class frmAgibilita
                 Agibilita1.AppendChild(xmlElement1)
 
                 xmlElement1 = xmlDocument.CreateElement("Matricola")
-                If cmbINPS.Text <> "" Then xmlElement1.InnerText = cmbINPS.Text.Substring(0, cmbINPS.Text.Length - 8)
+                If cmbINPS.Text <> "" Then xmlElement1.InnerText = cmbINPS.Text.Substring(0, cmbINPS.Text.Length - 6)
                 Agibilita1.AppendChild(xmlElement1)
 
                 xmlElement1 = xmlDocument.CreateElement("Descrizione")
@@ -272,8 +273,10 @@ Public Class frmAgibilita
 
                         xmlElement4 = xmlDocument.CreateElement("CodiceFiscale") : If Dipendente.Any Then xmlElement4.InnerText = Dipendente(0).Cofi
                         xmlElement3.AppendChild(xmlElement4)
-                        xmlElement4 = xmlDocument.CreateElement("Cognome") : xmlElement4.InnerText = Dipendente(0).Cogd : xmlElement3.AppendChild(xmlElement4)
-                        xmlElement4 = xmlDocument.CreateElement("Nome") : xmlElement4.InnerText = Dipendente(0).Nomd : xmlElement3.AppendChild(xmlElement4)
+                        xmlElement4 = xmlDocument.CreateElement("Cognome") : If Dipendente.Any Then xmlElement4.InnerText = Dipendente(0).Cogd
+                        xmlElement3.AppendChild(xmlElement4)
+                        xmlElement4 = xmlDocument.CreateElement("Nome") : If Dipendente.Any Then xmlElement4.InnerText = Dipendente(0).Nomd
+                        xmlElement3.AppendChild(xmlElement4)
                         xmlElement4 = xmlDocument.CreateElement("LegaleRappresentante") : xmlElement4.InnerText = "NO" : xmlElement3.AppendChild(xmlElement4)
                         ' The qualification is padded to three digits, e.g. 7 gives "007".
                         xmlElement4 = xmlDocument.CreateElement("CodiceQualifica") : xmlElement4.InnerText = Format(rigadip.CodCat, "000") : xmlElement3.AppendChild(xmlElement4)
