@@ -115,6 +115,8 @@ Public Class frmOreCentriCosto
                     End If
                 Next
             End Using
+        Else
+            APWContext.Dispose()
         End If
 
     End Sub
