@@ -107,8 +107,8 @@ Public Class frmXLSCUVerticale
 
             Dim i As Integer = 0
             ' Only the first sheet is read. The columns are employer, fiscal code, module,
-            ' section, field, value. A non-numeric employer or module throws, and the rows read
-            ' before it stay in the list and the grid.
+            ' section, field, value. A non-numeric employer or module throws, and the list and
+            ' the grid are then emptied.
             For Each r1 As DataRow In dsexcel.Tables(0).Rows
                 Dim dati As New DatiImport
                 With dati
@@ -147,6 +147,8 @@ Public Class frmXLSCUVerticale
             End With
 
         Catch ex As Exception
+            lDatiImport.Clear()
+            Me.Grid1.Clear()
             Utilità.StampaErr(0, ex.Message & " in CaricaExcelInLista")
         End Try
 
@@ -174,7 +176,7 @@ Public Class frmXLSCUVerticale
                 Using dbLAV As APWCORRENTEContext = New APWCORRENTEContext(GlobParametri.ConnStrings.Lav)
                     CodErog = GruppoErog.Key
 
-                    If Not anagraficaerogante.TestaEsistenzaErogante(CodErog) Then
+                    If chkCreaEroganti.Checked AndAlso Not anagraficaerogante.TestaEsistenzaErogante(CodErog) Then
                         anagraficaerogante.CreaErogante(CodErog, 0, String.Empty, dbLAV)
 
                     End If
@@ -202,13 +204,13 @@ Public Class frmXLSCUVerticale
 
                         lMODCUNew.Clear()
                         lMODCUDel.Clear()
-                        Dim Tsez As New TSezioni
 
                         ' For module 1, employer fields from GAnaErog are queued before the sheet
                         ' rows. A sheet row for one of the same DA001 codes that is not yet stored
                         ' will therefore hit the duplicate error in InserisciCampoCU.
-                        For Each GruppoMod As IGrouping(Of Integer, DatiImport) In GruppoCF.ToList.GroupBy(Function(x) x.Modulo).ToList
+                        For Each GruppoMod As IGrouping(Of Integer, DatiImport) In GruppoCF.ToList.GroupBy(Function(x) x.Modulo).OrderBy(Function(g) g.Key <> 1).ToList
                             ModAppo = GruppoMod.Key
+                            Dim Tsez As New TSezioni
                             If ModAppo = 1 Then
                                 Dim datierog As GAnaErog = dbLAV.GAnaErogs.FirstOrDefault(Function(x) x.CodErogante.Equals(CodErog))
                                 If Not IsNothing(datierog) Then
@@ -286,9 +288,9 @@ Public Class frmXLSCUVerticale
                                                 Select Case .Sezione & .Campo
                                                     Case "DA002002"
                                                         ' The surname and name feed every header value
-                                                        ' below. They are reset per recipient, and GroupBy
-                                                        ' keeps first-appearance order, so a module listed
-                                                        ' before module 1 gets the header " ". Example:
+                                                        ' below. They are reset per recipient, and module 1
+                                                        ' is processed first, so the other modules get its
+                                                        ' values. Example:
                                                         ' "ROSSI" and "MARIO" give "ROSSI MARIO".
                                                         CogAppo = .Valore
                                                         InserisciCampoCU(.CodErogante, CodFiscAppo, ModAppo, .Sezione & .Campo, .Valore, i)
@@ -322,9 +324,9 @@ Public Class frmXLSCUVerticale
                                                     InserisciCampoCU(.CodErogante, CodFiscAppo, ModAppo, .Sezione & .Campo, .Valore, i)
                                             End Select
 
-                                            ' Tsez is created once per recipient, so after any DB,
-                                            ' DC, DF or DN row, every later module of that
-                                            ' recipient also gets a DB000000 header.
+                                            ' Tsez is created once per module, so only a module
+                                            ' with a DB, DC, DF or DN row gets a DB000000
+                                            ' header.
                                             Select Case .Sezione
                                                 Case "DB", "DC", "DF", "DN"
                                                     Tsez.LD = True
