@@ -354,10 +354,9 @@ Public Class frmXLSEsegui
 
                                     End If
 
-                                    ' Creation is queued only when the check found no percipiente,
-                                    ' so a percipiente that existed gets the delete statement but
-                                    ' no create statement.
-                                    If Not testaEsistenza Then
+                                    ' Creation is queued when the check found no percipiente, or
+                                    ' when an existing one was queued for deletion above.
+                                    If Not testaEsistenza OrElse chkInizializzaPercipienti.Checked Then
 
                                         With listaComandi
 
@@ -400,7 +399,7 @@ Public Class frmXLSEsegui
                             Case Is <= 100 'DP Stringa
                                 ' ChiaveXLS holds the column name, so a saved schema applies to
                                 ' another sheet only if the column names match.
-                                valoreXLS_String = dataRow.Item(rowGrid1("ChiaveXLS")) 'Legge valore per il DP specifico dal file excel
+                                valoreXLS_String = Nz(dataRow.Item(rowGrid1("ChiaveXLS")), "", True) 'Legge valore per il DP specifico dal file excel
 
                                 If valoreXLS_String <> "" Then
 
@@ -448,7 +447,7 @@ Public Class frmXLSEsegui
                                 End If
 
                             Case Is <= 250
-                                valoreXLS_String = dataRow.Item(rowGrid1("ChiaveXLS"))
+                                valoreXLS_String = Nz(dataRow.Item(rowGrid1("ChiaveXLS")), "", True)
 
                                 If valoreXLS_String <> "" Then
 
@@ -515,7 +514,7 @@ Public Class frmXLSEsegui
 
                                     Case "C", "D"
 
-                                        valoreXLS_String = dataRow.Item(rowGrid1("ChiaveXLS"))
+                                        valoreXLS_String = Nz(dataRow.Item(rowGrid1("ChiaveXLS")), "", True)
 
                                         If valoreXLS_String <> "" Then
 
