@@ -34,7 +34,7 @@ Public Class frmXLSVerticale
     ''' Accepts dd/mm/yyyy with two-digit day and month and a year up to 2100. It does not check the
     ''' calendar, so 31/02/2020 matches.
     ''' </summary>
-    Private Const RegExDate As String = "^(0[0-9]|[12][0-9]|3[01])/(0[0-9]|1[0-2])/([0-1][0-9]{3}|20[0-9]{2}|2100)$"
+    Private Const RegExDate As String = "^(0[1-9]|[12][0-9]|3[01])/(0[1-9]|1[0-2])/([0-1][0-9]{3}|20[0-9]{2}|2100)$"
     Private Enum EColonne
         NRecord = 0
         CodErogante = 1
@@ -109,8 +109,8 @@ Public Class frmXLSVerticale
             Dim n As Integer = 0
             For Each r As DataRow In ds.Tables(0).Rows
                 ' Cells are converted to Integer by position: employer, recipient, DP, value. A
-                ' non-numeric code throws, and rows read before it stay in lDatiImport and can
-                ' still be imported.
+                ' non-numeric code throws, and lDatiImport is emptied so that a partial file
+                ' cannot be imported.
                 Dim x As New DatiImport With {
                     .CodErogante = r.Item(0),
                     .CodDipendente = r.Item(1),
@@ -134,6 +134,7 @@ Public Class frmXLSVerticale
                 Next
             End With
         Catch ex As Exception
+            lDatiImport.Clear()
             APWUtilityCore.Utilità.StampaErr(0, ex.Message & " in CaricaExcelInLista")
         End Try
         Me.Cursor = Cursors.Default
@@ -165,10 +166,15 @@ Public Class frmXLSVerticale
                 ' the remaining employers, but employers already saved stay saved.
                 Using db As New APWCORRENTEContext(GlobParametri.ConnStrings.Lav)
                     CodErogante = gCodErogante.Key
-                    ' The employer is created before its tables are read, so the queries below run
-                    ' for a code that now exists.
+                    ' When automatic creation is selected, the employer is created before its
+                    ' tables are read; otherwise an unknown employer is logged and its rows skipped.
                     If Not dbAna.TestaEsistenzaErogante(CodErogante) Then
-                        dbAna.CreaErogante(CodErogante, 0, String.Empty, db)
+                        If chkCreaEroganti.Checked Then
+                            dbAna.CreaErogante(CodErogante, 0, String.Empty, db)
+                        Else
+                            Log.Error(String.Format("Erogante: {0} non presente in anagrafica - righe non importate", CodErogante))
+                            Continue For
+                        End If
                     End If
                     Log.Information("Inizio Importazione Erogante n." & CodErogante)
                     ' Declared as Object, so CercaDP is bound late. A renamed or changed member
@@ -231,9 +237,8 @@ Public Class frmXLSVerticale
                                     ' Code ranges: 1-100 and 10001-10200 go to the recipient
                                     ' record, 10201-10300 to the address, 101-250 to text values,
                                     ' 251-300 to dates, 301-2000 to numbers, 2001-4000 follow the
-                                    ' DP type, and 4001-10000 or 0 and below are logged. Codes of
-                                    ' 10301 and above match no case and are skipped without a log
-                                    ' entry.
+                                    ' DP type, and 4001-10000, 0 and below, and 10301 and above
+                                    ' are logged.
                                     Select Case .CodDp
                                         Case Is < 10301  '<---- ******       Fine Dati Percipienti
                                             If .CodDp >= 10201 Then '<---- Residenza *********************************************************************************************************
@@ -311,6 +316,8 @@ Public Class frmXLSVerticale
                                                 Log.Error(String.Format("Riga: {0} - Erogante: {1} - Percipiente {2} - DP({3}) non gestito", n, .CodErogante, .CodDipendente, .CodDp))
                                             End If
 
+                                        Case Else
+                                            Log.Error(String.Format("Riga: {0} - Erogante: {1} - Percipiente {2} - DP({3}) non gestito", n, .CodErogante, .CodDipendente, .CodDp))
                                     End Select
                                 End If
                             End With
