@@ -159,8 +159,9 @@ Public Class frmXMLExport
                                 ' The birthplace is matched by name and the first row's Codice is
                                 ' used. When nothing matches, ComuneNascita is still written,
                                 ' empty.
+                                Dim ComuneNascita = ElencoZAnaDp(0).Cmna
                                 Dim Comuni = (From x In DbGen.CoComunis
-                                              Where x.Comune = ElencoZAnaDp(0).Cmna).ToList
+                                              Where x.Comune = ComuneNascita).ToList
                                 If Comuni.Any Then
                                     nodoFiglio.InnerText = Comuni(0).Codice
                                 End If
