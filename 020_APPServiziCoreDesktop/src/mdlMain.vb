@@ -25,7 +25,7 @@ Module mdlMain
 
       For Each sPar As String In args
          Dim parP As New ClsParametri
-         Dim appPar() As String = sPar.Split("=")
+         Dim appPar() As String = sPar.Split(New Char() {"="c}, 2)
 
          parP.Nome = appPar(0)
          If appPar.Length > 1 Then
@@ -285,6 +285,9 @@ Module mdlMain
 
             Case "dbsto"
                GlobParametri.DBSTO = objParam.Valore
+
+            Case "dbarch"
+               GlobParametri.DBArch = objParam.Valore
 
             Case "uid"
                GlobParametri.UID = objParam.Valore
