@@ -60,7 +60,7 @@ Public Class clsCategoria
                 m_maxQual = Nz(rs("massimo"), 0, True)
             End If
             rs.Close()
-            sql = "SELECT min(codice) as minimo, max(codice) as massimo FROM z_TabQualifiche WHERE CodErogante = " & Erogante
+            sql = "SELECT * FROM z_TabQualifiche WHERE CodErogante = " & Erogante
             EseguiSQLRS(sql, rsTQualifiche, m_cn)
             m_cn.Close()
         Catch ex As Exception
@@ -98,7 +98,7 @@ Public Class clsCategoria
         Try
             m_cn.Open()
             sql = "SELECT * FROM z_TabTrascodifica WHERE CodErogante = " & Erogante
-            EseguiSQLRS(sql, rs, m_cn)
+            EseguiSQLRS(sql, rsTTrascodifica, m_cn)
             m_cn.Close()
         Catch ex As Exception
             MsgBox(ex.Message & vbCrLf & "CaricaCategorie - Erogante:" & Erogante & " of " & "clsCategoria")
