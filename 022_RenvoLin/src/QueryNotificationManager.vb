@@ -54,10 +54,10 @@ Public Class QueryNotificationManager
                 SqlDependency.Stop(cs)
                 SqlDependency.Start(cs)
 
-                Dim connection As New SqlConnection(cs)
+                Using connection As New SqlConnection(cs)
 
 
-                Dim cmd As SqlCommand = connection.CreateCommand()
+                Using cmd As SqlCommand = connection.CreateCommand()
                 cmd.CommandType = CommandType.Text
 
                 cmd.CommandText = stsql
@@ -71,7 +71,10 @@ Public Class QueryNotificationManager
 
                 connection.Open()
 
-                Dim reader As SqlDataReader = cmd.ExecuteReader()
+                Using reader As SqlDataReader = cmd.ExecuteReader()
+                End Using
+                End Using
+                End Using
 
 
             Else
