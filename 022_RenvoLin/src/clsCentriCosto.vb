@@ -8,6 +8,7 @@ Public Class clsCentriCosto
     Private rs As SqlDataReader
     Private m_min As Integer
     Private m_max As Integer
+    Private m_dt As DataTable
 
     Public Property CentriCosto() As SqlDataReader
         Get
@@ -37,7 +38,11 @@ Public Class clsCentriCosto
         Dim di As DataRow()
         TrovaCentro = ""
         Try
-            di = rs.GetSchemaTable.Select("IDCent = " & IDCentro)
+            If m_dt Is Nothing Then
+                m_dt = New DataTable
+                m_dt.Load(rs)
+            End If
+            di = m_dt.Select("IDCent = " & IDCentro)
             If di.Count > 0 Then
                 TrovaCentro = Nz(di(0).Item("Decc"), "", True)
             Else
@@ -72,6 +77,7 @@ Public Class clsCentriCosto
             EseguiSQLRS(sql, rs, m_cn)
             m_cn.Close()
         Catch Ex As Exception
+            m_cn.Close()
             MsgBox(Ex.Message & vbCrLf & "clsCentriCosto NEW - Erogante:" & Erogante & " - IDCentro:" & IDCentro & " - Parametri:" & Parametri & " of " & "clsCentriCosto")
         End Try
         m_cn = Nothing
