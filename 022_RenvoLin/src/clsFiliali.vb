@@ -74,6 +74,7 @@ Public Class clsFiliali
             Dim rsZ As SqlDataReader = Nothing
             m_cn = New SqlConnection(connectionString)
             m_cn.Open()
+            Try
             m_Erogante = Erogante
 
             sql = "SELECT min(codice) as minimo, max(codice) as massimo FROM z_TabFiliali WHERE CodErogante = " & Erogante
@@ -84,7 +85,9 @@ Public Class clsFiliali
             End If
             rsZ.Close()
             dtFiliali = m_ta.GetData(Erogante)
+            Finally
             m_cn.Close()
+            End Try
             m_cn = Nothing
         Catch ex As Exception
             MsgBox(ex.Message & vbCrLf & "clsFiliali - Erogante:" & Erogante & " - Ordinamento:" & Ordinamento)
