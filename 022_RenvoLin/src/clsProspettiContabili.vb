@@ -60,6 +60,8 @@ Public Class clsProspettiContabili
             EseguiSQLRS(sql, rs, m_cn)
             m_cn.Close()
         Catch Ex As Exception
+            If rsZ IsNot Nothing AndAlso Not rsZ.IsClosed Then rsZ.Close()
+            m_cn.Close()
             MsgBox(Ex.Message & vbCrLf & "clsProspettiContabili NEW - Erogante:" & Erogante & " - IDProspetto:" & IDProspetto & " - Parametri:" & Parametri & " of " & "clsProspettiContabili")
         End Try
         m_cn = Nothing
