@@ -20,6 +20,7 @@ Public Class clsRegioni
             dtRegione = m_ta.GetData
         Catch ex As Exception
             MsgBox(ex.Message & vbCrLf & "InitRegioni of " & "clsRegioni")
+            dtRegione = New DataSet1.CO_RegioniDataTable
         End Try
 
     End Sub
