@@ -36,6 +36,9 @@ Public Class clsTbConf
             cn.Close()
         Catch ex As Exception
             MsgBox("Error " & Err.Number & " (" & Err.Description & ") in procedure Valore of Modulo di classe clsConfigurazioni")
+        Finally
+            If rs IsNot Nothing AndAlso Not rs.IsClosed Then rs.Close()
+            If cn IsNot Nothing Then cn.Close()
         End Try
         Return Valore
     End Function
