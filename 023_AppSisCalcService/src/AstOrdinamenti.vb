@@ -17,7 +17,7 @@ Public Module astOrdinamenti
     ''' Clears levels 1 to 3. The arrays must already have an upper bound of at least 3, which
     ''' OrdinamentoElaborati ensures before calling.
     ''' </summary>
-    Public Sub AzzeraOrdinamenti(Ordi As T_Struct_Ord)
+    Public Sub AzzeraOrdinamenti(ByRef Ordi As T_Struct_Ord)
         Ordi.Livelli = 0
         Ordi.Stord = ""
         For A = 1 To 3
@@ -63,7 +63,7 @@ Public Module astOrdinamenti
     ''' key. It reads them back in the configured direction and returns the employee codes in that
     ''' order.
     ''' </summary>
-    Public Function OrdinamentoElaborati(Tipo As Integer, Erogante As Integer, PerEla As Integer, ByRef Ordi As T_Struct_Ord, Optional E_Perc As List(Of Integer) = Nothing, Optional NoMessaggi As Object = Nothing, Optional ErroreOrdinamento As Boolean = False) As List(Of Integer)
+    Public Function OrdinamentoElaborati(Tipo As Integer, Erogante As Integer, PerEla As Integer, ByRef Ordi As T_Struct_Ord, Optional E_Perc As List(Of Integer) = Nothing, Optional NoMessaggi As Object = Nothing, Optional ByRef ErroreOrdinamento As Boolean = False) As List(Of Integer)
         Dim nDir As Integer
         Dim ValChiaveDP As String
         Dim Risultato As New List(Of Integer)
@@ -143,15 +143,16 @@ Public Module astOrdinamenti
                         ValChiaveDP = ""
                         ' Only the first configuration row is read. An NDP of 0 means the level is
                         ' unused and gets no key. For example, levels 405, 0 and 133 give
-                        ' "405,133".
+                        ' "405,133". Used levels are stored in NDP and Cor from index 1.
                         For Y = 1 To 3
                             appCodice = Nz(rset.Rows(0).Item("NDP" & Y), 0, True)
-                            Ordi.NDP(Y) = appCodice
-                            Ordi.Cor(Y) = Nz(rset.Rows(0).Item("liv" & Y), 0, True)
                             Select Case appCodice
                                 Case 0
                                     'Niente
                                 Case Else
+                                    DPTrov = DPTrov + 1
+                                    Ordi.NDP(DPTrov) = appCodice
+                                    Ordi.Cor(DPTrov) = Nz(rset.Rows(0).Item("liv" & Y), 0, True)
                                     If ValChiaveDP <> "" Then ValChiaveDP &= ","
                                     ValChiaveDP &= appCodice
                             End Select
@@ -185,7 +186,7 @@ Public Module astOrdinamenti
                                 ' Each key is multiplied by 100 and padded to 16 digits, so it
                                 ' sorts as text. For example 12.5 becomes 1250, which is stored as
                                 ' "0000000000001250".
-                                ArrayString(indval) = Format(Nz(T_GenDP(CInt(ArrayString(indval))).valore, 0, True) * 100, creaStringa(16, "0"))
+                                ArrayString(indval) = ChiaveOrdinamento(CDec(Nz(T_GenDP(CInt(ArrayString(indval))).valore, 0, True) * 100))
 
                             End If
                         Next
@@ -252,6 +253,12 @@ Public Module astOrdinamenti
     End Function
 
 
+    Private Function ChiaveOrdinamento(Valore As Decimal) As String
+        Valore = Math.Round(Valore, MidpointRounding.AwayFromZero)
+        If Valore < 0 Then Return "-" & Format(9999999999999999D + Valore, creaStringa(16, "0"))
+        Return Format(Valore, creaStringa(16, "0"))
+    End Function
+
     Private Sub InserisciDescrizioni(ByRef Ordi As T_Struct_Ord, ByVal Erogante As Integer)
 
         Try
@@ -298,10 +305,13 @@ Public Module astOrdinamenti
                 ' example "A" goes to slot 65. Bound 255 covers single-byte codes.
                 DescrOrdinamenti(Livello).Descr(Asc(Nz(repCat.Item("IDli"), 0, True))) = Nz(repCat.Item("Deli"), "", True)
             Loop
+            repCat.Close()
             repCat = Nothing
             DC = Nothing
         Catch ex As Exception
             RegistraErrore("CaricaCategoria - Livello:" & Livello & " - Erogante:" & Erogante, "astOrdinamenti")
+        Finally
+            If repCat IsNot Nothing Then repCat.Close()
         End Try
     End Sub
 
@@ -317,10 +327,13 @@ Public Module astOrdinamenti
                 ' Qualifications use the same character-code indexing as categories.
                 DescrOrdinamenti(Livello).Descr(Asc(Nz(repCat.Item("Codice"), 0, True))) = Nz(repCat.Item("Descrizione"), "", True)
             Loop
+            repCat.Close()
             repCat = Nothing
             DC = Nothing
         Catch ex As Exception
             RegistraErrore("CaricaQualifiche - Livello:" & Livello & " - Erogante:" & Erogante, "astOrdinamenti")
+        Finally
+            If repCat IsNot Nothing Then repCat.Close()
         End Try
     End Sub
 
@@ -338,9 +351,12 @@ Public Module astOrdinamenti
             Do Until RSetCC.Read = False
                 DescrOrdinamenti(Livello).Descr(Nz(RSetCC.Item("IDCent"), 0, True)) = Nz(RSetCC.Item("decc"), "", True)
             Loop
+            RSetCC.Close()
             RSetCC = Nothing
         Catch ex As Exception
             RegistraErrore("CaricaCentroCosto - Livello:" & Livello & " - Erogante:" & Erogante, "astOrdinamenti")
+        Finally
+            If RSetCC IsNot Nothing Then RSetCC.Close()
         End Try
     End Sub
 
@@ -357,9 +373,12 @@ Public Module astOrdinamenti
             Do Until RSetProspettiContabili.Read = False
                 DescrOrdinamenti(Livello).Descr(Nz(RSetProspettiContabili.Item("IDProspetto"), 0, True)) = Nz(RSetProspettiContabili.Item("DescProspetto"), "", True)
             Loop
+            RSetProspettiContabili.Close()
             RSetProspettiContabili = Nothing
         Catch ex As Exception
             RegistraErrore("CaricaProspContabili - Livello:" & Livello & " - Erogante:" & Erogante, "astOrdinamenti")
+        Finally
+            If RSetProspettiContabili IsNot Nothing Then RSetProspettiContabili.Close()
         End Try
     End Sub
 
