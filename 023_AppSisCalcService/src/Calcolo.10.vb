@@ -204,7 +204,7 @@ Partial Module Calcolo
     ''' </summary>
     Private Function VerificaTestataChiu() As Integer
         Dim Errore As Integer
-        Dim RVIdx As Integer = 0
+        Dim RVIdx As Integer = -1
         Dim TestIdx As Integer = 0
         Dim i As Integer
 
@@ -218,7 +218,7 @@ Partial Module Calcolo
                     ' TestIdx stays 0 when no header row matches Covo.
                     If CSC.Testata.Rows(i).Item("Covo") = Covo Then
                         TestIdx = i
-                        i = CSC.Righe.Rows.Count ' break
+                        i = CSC.Testata.Rows.Count ' break
                     End If
                 Next
 
@@ -234,7 +234,7 @@ Partial Module Calcolo
                     ' A negative computed value is kept as its absolute value in RV(Covo), and the
                     ' result becomes that row's nuri. The applicability checks below then run only
                     ' if that nuri happens to be 1.
-                    If RVIdx > 0 Then
+                    If RVIdx >= 0 Then
                         RV(Covo) = Math.Abs(VM(Covo).valore)
                         Errore = CSC.Righe.Rows(RVIdx).Item("nuri")
                     End If
