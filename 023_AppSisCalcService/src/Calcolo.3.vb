@@ -43,7 +43,7 @@ Partial Module Calcolo
                SC(Riga).Oper <> "II" And SC(Riga).Oper <> "IC" And SC(Riga).Oper <> "IG" And _
                SC(Riga).Oper <> "CM" And SC(Riga).Oper <> "MC" Then
                 Cifra = Nandi(Cnt)
-            ElseIf (SC(Riga).Opp2 = "DA" Or SC(Riga).Opp2 = "KD" Or SC(Riga).Opp2 = "DP") And SC(Riga).Oper = "S" Then
+            ElseIf (SC(Riga).Opp2 = "DA" Or SC(Riga).Opp2 = "KD" Or SC(Riga).Opp2 = "DP" Or SC(Riga).Opp2 = "AM") And SC(Riga).Oper = "S" Then
                 Cifra = Nandi(Cnt)
             ElseIf SC(Riga).Oper = "$" Or SC(Riga).Oper = "!" Or SC(Riga).Oper = "&" Or SC(Riga).Oper = "£" Then
                 Operando = SC(Riga).Oper
