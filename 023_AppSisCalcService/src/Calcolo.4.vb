@@ -155,9 +155,9 @@ Partial Module Calcolo
                         ValoreArrot = Arro - Int(Arro)
                     Else
                         ' For steps other than 1, the fraction is first rounded to
-                        ' Abs(Log10(step)) decimals, which is 2 for a 0.01 step. Only a remainder
+                        ' 10 decimals so residues from the division do not count. Only a remainder
                         ' that survives this triggers the adjustment.
-                        ValoreArrot = Math.Round(Arro - Int(Arro), CInt(Math.Abs(Math.Log10(CDbl(Nandi(1))))), MidpointRounding.AwayFromZero)
+                        ValoreArrot = Math.Round(Arro - Int(Arro), 10, MidpointRounding.AwayFromZero)
                     End If
                     If ValoreArrot <> 0 Then
                         Arro += Corr
