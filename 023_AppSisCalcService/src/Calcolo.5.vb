@@ -28,12 +28,12 @@ Partial Module Calcolo
                 Case "DA"
                     Ritorno = valore
                 Case "TC"
-                    ' TC holds a month count. For example, 24301 gives month 24301 Mod 12 = 1 and
-                    ' year 24301 \ 12 = 2025, so the result is "00/01/2025". The day is always
+                    ' TC holds a month count. For example, 24301 gives month (24300 Mod 12) + 1 = 1 and
+                    ' year 24300 \ 12 = 2025, so the result is "00/01/2025". The day is always
                     ' "00".
                     meseAnno = TC(Val(valore))
-                    Ritorno = "00/" & Format(meseAnno Mod 12, "00") &
-                           "/" & Format(meseAnno \ 12, "0000")
+                    Ritorno = "00/" & Format(((meseAnno - 1) Mod 12) + 1, "00") &
+                           "/" & Format((meseAnno - 1) \ 12, "0000")
                 Case "AM"
                     Ritorno = sc_SisCalc.AM.GetVal(valore)
                 Case "TD"
@@ -450,6 +450,7 @@ Partial Module Calcolo
         Catch ex As Exception
 
             Utilità.RegistraErrore("ExtValStorico - Para:" & Para & " - valore:" & valore & " - periodo:" & Periodo, "Calcolo")
+            If rsTemp IsNot Nothing AndAlso Not rsTemp.IsClosed Then rsTemp.Close()
         End Try
 
         Return Ritorno
