@@ -361,6 +361,7 @@ Partial Module Calcolo
             ' ErroreVSP holds the code reached before the failure, which may be 0. In that case
             ' ErroreGlob is 200.
             ErroreGlob = 200 + ErroreVSP
+            RitornoVSP = False
             RegistraErrore("VerificaStatoPercipiente", "Calcolo")
         End Try
         Return RitornoVSP
