@@ -199,10 +199,10 @@ Partial Module Calcolo
                                         Call AggiornaMonitor(g_chiamata, Erogante, Percip, CInt(IIf(Errore = 0, 2000, Errore)), "", 0)
                                     Next I1
                                 Else
-                                    cElab.VerificaErrore(Erogante, 33, VisElab.Erogante, VisElab.Percipiente, Covo, Rivo, SCNota, Caption, SCRighe(Covo).DeVo)
+                                    cElab.VerificaErrore(Erogante, 33, VisElab.Erogante, VisElab.Percipiente, Covo, Rivo, SCNota, Caption, If(IsNothing(SCRighe), "", SCRighe(Covo).DeVo))
                                 End If
                             Else
-                                cElab.VerificaErrore(Erogante, 33, VisElab.Erogante, VisElab.Percipiente, Covo, Rivo, SCNota, Caption, SCRighe(Covo).DeVo)
+                                cElab.VerificaErrore(Erogante, 33, VisElab.Erogante, VisElab.Percipiente, Covo, Rivo, SCNota, Caption, If(IsNothing(SCRighe), "", SCRighe(Covo).DeVo))
 
                             End If
                             ' One event is logged per employer after all its employees, including
@@ -397,6 +397,7 @@ Partial Module Calcolo
                 Next
             End If
         Catch ex As Exception
+            posizAZ = 0
             Call RegistraErrore("VerificaTestataElab", "Calcolo")
         End Try
         Return posizAZ
