@@ -69,6 +69,7 @@ Partial Module Calcolo
 
                             EroganteCorrente = Format(Erogante, FormatErog) & " - " & AE.dataTable.Rows(0).Item("Rags")
                             If VerificaStatoErogante(Erogante) Then
+                                If CSC Is Nothing Then CSC = New clsSistemaCalcolo
                                 CSC.InitTestata_chiu(Erogante)
                                 If CSC.Testata.Rows.Count > 0 Then
                                     SezContTAN = Nz(CSC.Testata.Rows(0).Item("DeVo"), "")
@@ -77,6 +78,7 @@ Partial Module Calcolo
                                     ' as Erogante is set above, because CopiaNonElaborato and the
                                     ' monitor calls read those fields rather than taking
                                     ' arguments.
+                                    Dim ErrorePercip As Integer = 0
                                     For Each Percip In eroganteElab.ListaPercipienti
                                         ' 1000 marks the percipiente as in progress until the
                                         ' final status replaces it.
@@ -107,6 +109,7 @@ Partial Module Calcolo
                                             CopiaNonElaborato()
                                         End If
                                         If Elab.Errore <> 0 Then
+                                            ErrorePercip = Elab.Errore
                                             AggiornaMonitor(g_chiamata, Erogante, Percip, Elab.Errore, "", 0)
                                         Else
                                             ' When the elaboration itself reports no error, a
@@ -118,6 +121,7 @@ Partial Module Calcolo
                                             End If
                                         End If
                                     Next
+                                    If ErrorePercip <> 0 Then Elab.Errore = ErrorePercip
 
                                 Else
                                     Elab.Errore = 37
@@ -190,7 +194,7 @@ Partial Module Calcolo
                 For j = 0 To cP.AnagraficaDP.Rows.Count - 1
                     stampeTemporanee.Addnew(Erogante, cP.AnagraficaDP.Rows(j).Item("CodDipendente"), 29, 0, 0)
                     stampeTemporanee.AddField("TMP002", Nz(cP.AnagraficaDP.Rows(j).Item("Cogd"), "") & " " & Nz(cP.AnagraficaDP.Rows(j).Item("Nomd"), ""))
-                    stampeTemporanee.AddField("TMP003", IIf(Nz(cP.AnagraficaDP.Rows(j).Item("flst"), ""), "X", ""))
+                    stampeTemporanee.AddField("TMP003", IIf(Nz(cP.AnagraficaDP.Rows(j).Item("flst"), False), "X", ""))
                     ' n38 of 3 marks both TMP004 and TMP005, 1 marks only TMP004, and 2 marks only
                     ' TMP005.
                     If Nz(cP.AnagraficaDP.Rows(j).Item("n38"), 0) = 1 Or Nz(cP.AnagraficaDP.Rows(j).Item("n38"), 0) = 3 Then
@@ -248,6 +252,8 @@ Partial Module Calcolo
             End If
         Catch ex As Exception
             RegistraErrore("ChiusuraMensile", "Calcolo")
+        Finally
+            If RS IsNot Nothing Then RS.Close()
         End Try
 
         Return Risultato
@@ -276,6 +282,8 @@ Partial Module Calcolo
             ' A failed check counts as locked, so no closing runs.
             Risultato = False
             RegistraErrore("TestBloccoErogante", "Calcolo")
+        Finally
+            If RS IsNot Nothing Then RS.Close()
         End Try
 
         Return Risultato
