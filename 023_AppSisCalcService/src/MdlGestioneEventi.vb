@@ -99,7 +99,7 @@ Module MdlGestioneEventi
         Dim strSQL As String = ""
         Dim sErog As String = ""
         Dim sPerc As String = ""
-        Dim generic_command As SqlCommand = GlobGen.CreateCommand()
+        Dim generic_command As SqlCommand = If(cn, GlobGen).CreateCommand()
         Dim ragioneSociale As String
         Dim descrizione As String = Nothing
 
@@ -133,7 +133,7 @@ Module MdlGestioneEventi
                     descrizione = ""
 
                 ' The range covers every value from 229 to 236, including unnamed ones.
-                Case E_Eventi.Reg_CreaErogante, E_Eventi.Reg_ModErogante, E_Eventi.Reg_CancErogante, E_Eventi.Reg_DupErogante, E_Eventi.Reg_ModCollocamento, E_Eventi.Reg_STLibMatricola, E_Eventi.Reg_CopiaArchivi, E_Eventi.Reg_RipristinoArchivi, E_Eventi.Reg_AzzeraDatiAP To E_Eventi.Reg_ForzaAzzAP
+                Case E_Eventi.Reg_CreaErogante, E_Eventi.Reg_ModErogante, E_Eventi.Reg_CancErogante, E_Eventi.Reg_DupErogante, E_Eventi.Reg_ModCollocamento, E_Eventi.Reg_STLibMatricola, E_Eventi.Reg_CopiaArchivi, E_Eventi.Reg_AzzeraDatiAP To E_Eventi.Reg_ForzaAzzAP
                     descrizione = String.Format("Erogante: {0} {1}", sErog, ragioneSociale)
 
                 Case E_Eventi.Reg_CreaPercipiente, E_Eventi.Reg_CancPercipiente, E_Eventi.Reg_EliminaCertificazioni
