@@ -137,7 +137,7 @@ Partial Module Riepilogo
             For Pal = PaginaLoc To nPagine
                 StampaDT = New clsStampeTemporanee
                 StampaDT.Addnew(Erogante, 99999, 1, 0, Pal)
-                m_DataStampa = Format(Now, "dd/mm/yyyy hh.nn.ss")
+                m_DataStampa = Format(Now, "dd/MM/yyyy HH.mm.ss")
                 ' Types 118 and 120 use their own layout: the employer code is padded to four
                 ' digits, the name is cut to 41 characters and no address is shown. The other
                 ' layout cuts name and address to 45 characters and omits Picf when o3 is set.
@@ -671,6 +671,7 @@ Partial Module Riepilogo
         Dim Indice As Integer
         Dim Riga As Integer
         Dim Liv As Integer
+        Dim Primo As Boolean
 
         Try
             ' The arrays are sized from MaxVoceElaborazione before anything reads them. Results
@@ -710,6 +711,7 @@ Partial Module Riepilogo
                         For yy = 1 To 3
                             TestOrdi(yy) = 0
                         Next
+                        Primo = True
                         AP = New clsAnagraficaPercipienti
                         AP.Init(Erogante, 0, 0, "", 0)
                         For Riga = 0 To Ero.ListaPercipienti.Count - 1
@@ -725,9 +727,9 @@ Partial Module Riepilogo
                             If VerificaStatoPercipiente(Indice) Then
                                 ' The break test runs before GeneraTotali adds this employee, so
                                 ' the closed groups are printed without the employee who starts
-                                ' the new group. The first row of the list has nothing to compare
+                                ' the new group. The first printed employee has nothing to compare
                                 ' against.
-                                If Riga > 0 Then
+                                If Not Primo Then
                                     Liv = TestLivelli()
                                     If Liv > 0 Then
                                         ' Levels close from the innermost down to the changed one.
@@ -742,6 +744,7 @@ Partial Module Riepilogo
                                     End If
                                 End If
                                 GeneraTotali(Ordi.Livelli)
+                                Primo = False
                                 For yy = 1 To Ordi.Livelli
                                     Select Case Ordi.NDP(yy)
                                         Case Is = 0
