@@ -9,6 +9,7 @@ Imports RenvoLin
 Module Ripristino
 
     Private cElab As clsElaborazione
+    Private esitoRisultatiElab As Integer
 
     'Procedura di copia delle elaborazioni
     Public Function RipristinaStorico(ByVal chiamata As Chiamata) As Integer
@@ -32,9 +33,10 @@ Module Ripristino
             For i = 0 To tErog.Count - 1
                 ' Code 1000 marks the Erogante on the monitor before its restore starts.
                 AggiornaMonitor(g_chiamata, tErog(i), 0, 1000, "", 0)
-                ' The result is overwritten on each pass, so only the last Erogante decides the
-                ' return value. With an empty list it stays 0 and 2000 is returned.
-                RipristinaStorico = RipristinaStoricoErogante(tErog(i), g_chiamata.p_Parametri.Periodo, g_chiamata.p_Parametri.copiaElab, g_chiamata.p_Parametri.ErogD, g_chiamata.p_Parametri.ArchivioD, g_chiamata.p_Parametri.ArchivioO)
+                ' The first failing Erogante decides the return value. With an empty list it
+                ' stays 0 and 2000 is returned.
+                Dim esitoErog As Integer = RipristinaStoricoErogante(tErog(i), g_chiamata.p_Parametri.Periodo, g_chiamata.p_Parametri.copiaElab, g_chiamata.p_Parametri.ErogD, g_chiamata.p_Parametri.ArchivioD, g_chiamata.p_Parametri.ArchivioO)
+                If RipristinaStorico = 0 Then RipristinaStorico = esitoErog
             Next
             If RipristinaStorico = 0 Then
                 Return 2000
@@ -100,6 +102,7 @@ Module Ripristino
                 ' successful restore.
                 If copiaElab = False Then
                     RisultatiElab(erogD, archivioD)
+                    If esitoRisultatiElab <> 0 Then RipristinaStoricoErogante = esitoRisultatiElab
                 End If
 
             End If
@@ -122,6 +125,7 @@ Module Ripristino
             If Not IsNothing(Connessione) Then Connessione.Close()
 
         Catch ex As Exception
+            If Not IsNothing(Connessione) Then Connessione.Close()
             stat = Err.Number
             AggiornaMonitor(g_chiamata, erogO, 0, 410, ex.Message & vbCrLf & "RipristinaErogante", 0)
             ' An unexpected exception gives 410, while a procedure failure gives 411.
@@ -173,10 +177,12 @@ Module Ripristino
             If Not IsNothing(Connessione) Then Connessione.Close()
 
         Catch ex As Exception
+            If Not IsNothing(Connessione) Then Connessione.Close()
             ret = Err.Description
             AggiornaMonitor(g_chiamata, erogD, 0, 410, ex.Message & vbCrLf & "RisultatiElaborazione", 0)
             stat = 410
         End Try
+        esitoRisultatiElab = stat
     End Sub
 
 End Module
