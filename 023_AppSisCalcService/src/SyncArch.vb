@@ -47,6 +47,8 @@ Module SyncArch
         Catch ex As Exception
             stat = Err.Number
             SincronizzaArchi1 = 510
+            RegistraErrore("SincronizzaArchi1 - " & ex.Message, "SyncArch")
+            If Not IsNothing(Connessione) Then Connessione.Close()
         End Try
 
         ' A zero stat is turned into 2000 at the end, so the function never returns 0. 511 and 510
