@@ -159,6 +159,9 @@ Module TabPersonalizzati
 
         Try
 
+            ReDim m_Filtro(3)
+            compilazioneFiltri(g_chiamata)
+
             ' This clears earlier temporary rows of record type 6 for this report. Addnew below
             ' uses the same type, so the two values must stay equal.
             st.Delete(6, g_chiamata.p_Parametri.ElencoTab)
@@ -567,8 +570,8 @@ Module TabPersonalizzati
                     UO = InStr(Condizione, "A")
                     ' Every "A" is reduced before any "O", so AND binds tighter than OR. For
                     ' example, "1A0O1" becomes "0O1", then "1". When more than one digit remains
-                    ' but neither letter does, the string is emptied. An empty string counts as a
-                    ' pass.
+                    ' but neither letter does, the digits are joined with AND. An empty string
+                    ' counts as a pass.
                     Do While Len(Condizione) > 1
                         If UO > 0 Then
                             UC = CLng(Mid(Condizione, UO - 1, 1)) And CLng(Mid(Condizione, UO + 1, 1))
@@ -579,7 +582,7 @@ Module TabPersonalizzati
                                 UC = CLng(Mid(Condizione, UY - 1, 1)) Or CLng(Mid(Condizione, UY + 1, 1))
                                 Condizione = Left(Condizione, UY - 2) & UC & Mid(Condizione, UY + 2)
                             Else
-                                Condizione = ""
+                                Condizione = If(InStr(Condizione, "0") > 0, "0", "1")
                             End If
                         End If
                         UO = InStr(Condizione, "A")
@@ -626,8 +629,8 @@ Module TabPersonalizzati
     End Function
 
     ''' <summary>
-    ''' Returns True unless a comparison fails. A DP of -1, a field missing from the catalogue, or
-    ''' an error before any failing comparison all leave True.
+    ''' Returns True unless a comparison fails. A DP of -1 or a field missing from the catalogue
+    ''' leaves True, and an error returns False.
     ''' </summary>
     Private Function TestaFiltri(n As Integer) As Boolean
         Dim tmp As Decimal
@@ -817,6 +820,7 @@ Module TabPersonalizzati
                     End Select
             End Select
         Catch ex As Exception
+            quadra = False
         End Try
         TestaFiltri = quadra
     End Function
