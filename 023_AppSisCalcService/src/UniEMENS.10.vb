@@ -51,9 +51,9 @@ Partial Module UniEMENS
                                 Coau = Trim(mTabFil.Coau)
                             End If
                         Else
-                            Main = Trim(AE.dataTable.Rows(0).Item("Main"))
-                            CauA = Trim(AE.dataTable.Rows(0).Item("csc1"))
-                            Coau = Trim(AE.dataTable.Rows(0).Item("coau"))
+                            Main = Trim(Utilità.Nz(AE.dataTable.Rows(0).Item("Main"), ""))
+                            CauA = Trim(Utilità.Nz(AE.dataTable.Rows(0).Item("csc1"), ""))
+                            Coau = Trim(Utilità.Nz(AE.dataTable.Rows(0).Item("coau"), ""))
 
 
                         End If
@@ -105,7 +105,7 @@ Partial Module UniEMENS
             ' Codi also gives an empty string.
             Select Case GenDP(n1).valore
                 Case 1 To 60
-                    Dim TabCotr As cls_TabCodTR.T_TabCodTR = rCotr.Find(Function(x) x.IW6 = n1)
+                    Dim TabCotr As cls_TabCodTR.T_TabCodTR = rCotr.Find(Function(x) x.IW6 = GenDP(n1).valore)
 
                     If Not IsNothing(TabCotr.Codi) Then
                         s1 = TabCotr.Codi
@@ -117,7 +117,7 @@ Partial Module UniEMENS
             End Select
             Select Case GenDP(n2).valore
                 Case 1 To 60
-                    Dim TabCotr As cls_TabCodTR.T_TabCodTR = rCotr.Find(Function(x) x.IW6 = n2)
+                    Dim TabCotr As cls_TabCodTR.T_TabCodTR = rCotr.Find(Function(x) x.IW6 = GenDP(n2).valore)
 
                     If Not IsNothing(TabCotr.Codi) Then
                         s2 = TabCotr.Codi
@@ -323,8 +323,8 @@ Partial Module UniEMENS
                     '§§§INSERITO PER GESPRE
                     If m_Mittente.DuplicaPresenze Then
                         ' Attendance is copied only when "enda" holds a number.
-                        If IsNumeric(AP.AnagraficaDP.Rows(0).Item("enda").value) Then
-                            DuplicaPresenzePercipiente(m_Erog_perc.Erogante, AP.AnagraficaDP.Rows(0).Item("enda").value, Percip)
+                        If IsNumeric(AP.AnagraficaDP.Rows(0).Item("enda")) Then
+                            DuplicaPresenzePercipiente(m_Erog_perc.Erogante, AP.AnagraficaDP.Rows(0).Item("enda"), Percip)
                         End If
 
                     End If
