@@ -350,6 +350,8 @@ Partial Module UniEMENS
 
 		Catch ex As Exception
 			Costanti_VarGlob.ListaErrori.Add(ex.Message & " in CaricaGiornalieraMalattia")
+		Finally
+			If RSG IsNot Nothing AndAlso Not RSG.IsClosed Then RSG.Close()
 		End Try
 	End Sub
 
