@@ -81,11 +81,11 @@ Partial Module UniEMENS
         End If
 
         If lGenDP(768).valore <> 0 Then
-            s_Causali(0) = "S118"
+            s_Causali(173) = "S118"
         End If
 
         If lGenDP(2273).valore <> 0 Then '    Causale = "GI36"
-            s_Causali(11) = "GI36"
+            s_Causali(183) = "GI36"
         End If
 
         If lGenDP(2276).valore <> 0 Then '    Causale = "GI48"
