@@ -149,7 +149,7 @@ Partial Module UniEMENS
                     Case 181
                         sFoglia = Utilità.Arrotonda(CDbl(lGenDP(3551).valore), 00)
                     Case 182
-                        sFoglia = Utilità.Arrotonda(CDbl(lGenDP(3551).valore), 00)
+                        sFoglia = Utilità.Arrotonda(CDbl(lGenDP(3553).valore), 00)
                 End Select
             Case "L300"
                 ' L300 to L308 are filled only from reporting month 202609 onward, and earlier
