@@ -177,10 +177,10 @@ Partial Module UniEMENS
                     If Ricalcola Then
                         If Trim(GenDP(155).valore) <> "S" Then
                             licPeriod = GenDP(2229).valore
+                            If licPeriod = 0 Then licPeriod = 1
                             ' Ratio of useful days to calendar days, e.g. 26 / 30 ≈ 0.867.
                             NumGG = GenDP(2230).valore / licPeriod
                             TotalePeriodo = GenDP(2233).valore
-                            If licPeriod = 0 Then licPeriod = 1
                             ' Daily rate rounded to whole units. A zero day count was turned into
                             ' 1 above, so the rate then equals the whole total.
                             Aliquota = Arrotonda(TotalePeriodo / licPeriod, 0)
@@ -296,7 +296,7 @@ Partial Module UniEMENS
                             ' For each employee, the last container is dropped when it is empty
                             ' and optional, before the next employee is loaded.
                             If Not UnodeiSottoelementi And Obbligatorio = 0 Then
-                                Parent.RemoveChild(dNode)
+                                If Not IsNothing(dNode) Then Parent.RemoveChild(dNode)
                                 dNode = Nothing
                             Else
                                 AlmenoUnoScritto = True
@@ -351,7 +351,7 @@ Partial Module UniEMENS
                             Next
                         End If
                         If Not UnodeiSottoelementi And Obbligatorio = 0 Then
-                            Parent.RemoveChild(dNode)
+                            If Not IsNothing(dNode) Then Parent.RemoveChild(dNode)
                             dNode = Nothing
                         Else
                             AlmenoUnoScritto = True
@@ -444,6 +444,7 @@ Partial Module UniEMENS
                                     If Direttiva = "P" Then
                                         DPChiave = Mid(DPChiave, 2)
                                         ind = 0
+                                        ExitOrd = 0
                                         ' After "P", "#" separates values where one valid value is
                                         ' enough, and "$" separates values that must all be valid.
                                         ' When both appear, "$" wins because it is tested last.
@@ -484,9 +485,8 @@ Partial Module UniEMENS
                                                 End Select
                                                 If ValoreValido(i) Then
                                                     Subordinati(DPChiave, 1) = True
-                                                    ' ExitOrd belongs to the whole call and is not reset
-                                                    ' per element, so it counts valid values across
-                                                    ' every P element met so far.
+                                                    ' ExitOrd is reset for each P element, so it counts
+                                                    ' only the valid values of this element.
                                                     ExitOrd += 1
                                                 End If
                                             End If
