@@ -74,7 +74,7 @@ Partial Module UniEMENS
                 End If
                 'sistemo eventuale formattazione
                 FormattaValore(rq.TipoAttributo, rq, vRet)
-                If ValoreValido(vRet) Then
+                If ValoreValido(vRet) AndAlso Not SubordinatoNonAttivo(StrDPSubordinato) Then
                     Parent.SetAttribute(Trim(rq.Attributo), vRet)
                     Ass = True
                 Else
@@ -96,7 +96,7 @@ Partial Module UniEMENS
                 End If
             End If
             'reimposto variabili
-            StrDPAttributo = rq.DPAttributo2 : StrDPSubordinato = rq.DPSubordinato
+            StrDPAttributo = rq.DPAttributo2 : StrDPSubordinato = rq.DPSubordinato : vRet = Nothing
             ' The second attribute uses its own ID and type but the same DPSubordinato as the
             ' first.
             If rq.Attributo2 <> "" And StrDPAttributo <> "" Then
@@ -123,7 +123,7 @@ Partial Module UniEMENS
                 End If
                 'sistemo eventuale formattazione
                 FormattaValore(rq.TipoAttributo2, rq, vRet)
-                If ValoreValido(vRet) Then
+                If ValoreValido(vRet) AndAlso Not SubordinatoNonAttivo(StrDPSubordinato) Then
                     Parent.SetAttribute(Trim(rq.Attributo2), vRet)
                     Ass = True
                 Else
@@ -144,6 +144,11 @@ Partial Module UniEMENS
             ListaErrori.Add(ex.Message & " in TestAttributo")
         End Try
         Return Ass
+    End Function
+    Private Function SubordinatoNonAttivo(ByVal StrDPSubordinato As String) As Boolean
+        If UCase(Left(StrDPSubordinato, 1)) <> "G" Then Return False
+        Dim strNum As String = Mid(StrDPSubordinato, 2)
+        Return IsNumeric(strNum) AndAlso Subordinati(strNum, 1) = False
     End Function
 
 #End Region
