@@ -391,7 +391,7 @@ Partial Module UniEMENS
                         RetVal = "02"
                     End If
 
-                Case 592    'Giorni di fascia da contratto (eco)
+                Case "592"    'Giorni di fascia da contratto (eco)
                     RetVal = ""
                     ' With 146 set to F or G, 592 goes out only under GiorniFascia. With any other
                     ' value except Y3 it goes out only under RetribuzionePrecedente. With Y3 it is
@@ -404,47 +404,47 @@ Partial Module UniEMENS
 
                 ' Each code and description pair calls Decodifica with the same two keys. The code
                 ' selector returns the code and the description selector returns the description.
-                Case 573  ' e.coll.
+                Case "573"  ' e.coll.
                     Decodifica(836, 573, DescrCodPosIncCassa, CodPosIncCassa)
                     RetVal = CodPosIncCassa
 
-                Case 836
+                Case "836"
                     Decodifica(836, 573, DescrCodPosIncCassa, CodPosIncCassa)
                     RetVal = DescrCodPosIncCassa
 
-                Case 576   ' e.coll. inquadramento.
+                Case "576"   ' e.coll. inquadramento.
                     Decodifica(839, 576, DescrCodPosIncCassa, CodPosIncCassa)
                     RetVal = CodPosIncCassa
 
-                Case 839
+                Case "839"
                     Decodifica(839, 576, DescrCodPosIncCassa, CodPosIncCassa)
                     RetVal = DescrCodPosIncCassa
 
-                Case 577
+                Case "577"
                     Decodifica(840, 577, DescrCodPosIncCassa, CodPosIncCassa)
                     RetVal = CodPosIncCassa
 
-                Case 840
+                Case "840"
                     Decodifica(840, 577, DescrCodPosIncCassa, CodPosIncCassa)
                     RetVal = DescrCodPosIncCassa
 
-                Case 578
+                Case "578"
                     Decodifica(841, 578, DescrCodPosIncCassa, CodPosIncCassa)
                     RetVal = CodPosIncCassa
 
-                Case 841
+                Case "841"
                     Decodifica(841, 578, DescrCodPosIncCassa, CodPosIncCassa)
                     RetVal = DescrCodPosIncCassa
 
-                Case 579
+                Case "579"
                     Decodifica(842, 579, DescrCodPosIncCassa, CodPosIncCassa)
                     RetVal = CodPosIncCassa
 
-                Case 842
+                Case "842"
                     Decodifica(842, 579, DescrCodPosIncCassa, CodPosIncCassa)
                     RetVal = DescrCodPosIncCassa
 
-                Case 146
+                Case "146"
                     RetVal = ""
                     Select Case GenDP(146).valore
                         Case "C", "Q"
