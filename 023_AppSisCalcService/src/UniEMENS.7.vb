@@ -321,6 +321,8 @@ Partial Module UniEMENS
             End Select
         Catch ex As Exception
             ListaErrori.Add(ex.Message & " in PercipienteValido")
+        Finally
+            If Rs IsNot Nothing Then Rs.Close()
         End Try
     End Function
     ''' <summary>Carica in TS i dati generali dell'erogante dalla tabella P_TabSerDati
