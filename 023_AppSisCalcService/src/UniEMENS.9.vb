@@ -47,6 +47,8 @@ Partial Module UniEMENS
                         ' The attribute value is loaded once per entry. It is placed only on the
                         ' element whose position digit equals AttributoCampo.
                         AttributoValoreDP = CaricaDati(CMU_500.AttributoDP, CMU_500, Parent)
+                    Else
+                        aa = 0
                     End If
                     ' This decides whether the entry produces anything at all. Every position
                     ' below is skipped when myContributo is False.
@@ -465,9 +467,9 @@ Partial Module UniEMENS
             Else
                 Appoggio = GenDP(Val(DP)).valore
             End If
-            Gruppo = CLng(origine) \ 100 * 100
+            Gruppo = (CLng(origine) \ 100) * 100
             ' Only values greater than zero are looked up. Any other value returns Nothing.
-            If Appoggio > 0 Then
+            If IsNumeric(Appoggio) AndAlso Appoggio > 0 Then
                 ' The 1500 and 1600 groups share the 500 and 600 tables.
                 Select Case Gruppo
                     Case 100
