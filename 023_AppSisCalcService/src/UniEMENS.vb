@@ -206,11 +206,13 @@ Partial Module UniEMENS
 
                 ' The file is written once, after every branch is built. An exception before this
                 ' point leaves no file.
-                dom.Save(g_chiamata.p_Parametri.Destinazione)
-                dom = Nothing
+                If ListaErrori.Count = 0 Then
+                    dom.Save(g_chiamata.p_Parametri.Destinazione)
+                    dom = Nothing
 
-                'Applica a log_Esegui progressivo e data dello stesso
-                MemorizzaEsecuzioneUniEMENS(ElencoErog_perc)
+                    'Applica a log_Esegui progressivo e data dello stesso
+                    MemorizzaEsecuzioneUniEMENS(ElencoErog_perc)
+                End If
 
             End If
 
@@ -274,8 +276,7 @@ Partial Module UniEMENS
 
     ''' <summary>
     ''' AutCIG is indexed by IDCIG, not by position. Each record raises the upper bound to Length+1,
-    ''' so 3 records give length 7, indices 0 to 6. An IDCIG beyond the current size throws, which
-    ''' logs the error and stops the load.
+    ''' so 3 records give length 7, indices 0 to 6, or to IDCIG when that is larger.
     ''' </summary>
     Private Sub CaricaTabCIG(ByVal CodErogante As Integer)
         Dim cTabCIG As New cls_TabCIG
@@ -290,8 +291,8 @@ Partial Module UniEMENS
             ReDim TotCIG(0)
 
             For Each m_TabCIG As cls_TabCIG.T_TabCIG In m_lista
-                ReDim Preserve AutCIG(AutCIG.Length + 1)
-                ReDim Preserve TotCIG(TotCIG.Length + 1)
+                ReDim Preserve AutCIG(Math.Max(AutCIG.Length + 1, m_TabCIG.IDCIG))
+                ReDim Preserve TotCIG(Math.Max(TotCIG.Length + 1, m_TabCIG.IDCIG))
 
                 With AutCIG(m_TabCIG.IDCIG)
                     .Codice = Nz(m_TabCIG.Codice, "", True)
