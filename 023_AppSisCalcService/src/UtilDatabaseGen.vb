@@ -546,6 +546,7 @@ Public Module UtilDatabaseGen
             End If
         Catch ex As Exception
             Utilità.RegistraErrore("InsTestiDP - codErog:" & codErog & " - codPerc:" & codPerc, "UtilDatabaseGen")
+            bOK = False
         End Try
 
 
@@ -626,11 +627,13 @@ Public Module UtilDatabaseGen
                     mdlUtilDatabase.EseguiSQLRS("EXEC rs_CalcolaSFRS " & Erogante &
                                        ", '" & Format(CDate(Data1), "yyyyMM") & "', '" & Format(CDate(Data2), "yyyyMM") & "', " & nperiodo & _
                                        ", " & Tipo & ", " & sc_SisCalc.g_chiamata.p_IDUtente, rs, GlobEro.CreateCommand)
+                    bExec = Not rs Is Nothing
 
                     If bExec Then
                         If rs.Read Then
                             BaseOccMedia = APWUtility.Utilità.Nz(rs.Item("baseoccmedia"), 0, True)
                         End If
+                        rs.Close()
                         baseOcc = BaseOccMedia
                     Else
                         baseOcc = -3
