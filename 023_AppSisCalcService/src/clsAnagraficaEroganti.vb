@@ -69,9 +69,10 @@ Public Class clsAnagraficaEroganti
             Using qb As New SqlCommandBuilder()
                 sColonna = qb.QuoteIdentifier(campo)
             End Using
-            EseguiSQL("UPDATE G_AnaErog SET " & sColonna & " = '" & Replace(valore, "'", "''") & "' WHERE CodErogante = " & Erogante, GlobEro.CreateCommand, False)
+            If Not EseguiSQL("UPDATE G_AnaErog SET " & sColonna & " = '" & Replace(valore, "'", "''") & "' WHERE CodErogante = " & Erogante, GlobEro.CreateCommand, False) Then Throw New DataException("UPDATE G_AnaErog " & sColonna)
         Catch ex As Exception
             RegistraErrore("aggiorna - campo:" & campo & " - Erogante:" & Erogante & " - valore:" & valore, "clsAnagraficaEroganti")
+            Throw
         End Try
 
     End Sub
@@ -80,7 +81,8 @@ Public Class clsAnagraficaEroganti
         Dim rs As SqlDataReader
         Dim iFornite As Integer = 0
         Try
-            ritorno = Nz(dtAE.Rows.Find(Erogante)(campo), Nothing, True)
+            Dim riga As DataRow = dtAE.Rows.Find(Erogante)
+            ritorno = If(riga Is Nothing, Nothing, Nz(riga(campo), Nothing, True))
             ritorno = Trim(Nz(ritorno, def, True))
 
         Catch ex As Exception
