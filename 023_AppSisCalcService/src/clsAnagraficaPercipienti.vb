@@ -37,7 +37,12 @@ Public Class clsAnagraficaPercipienti
                     End Select
             End Select
             If Parametri <> "" Then
-                dtAna = dtAna.Select(Parametri).CopyToDataTable
+                Dim righe() As DataRow = dtAna.Select(Parametri)
+                If righe.Length > 0 Then
+                    dtAna = righe.CopyToDataTable
+                Else
+                    dtAna = dtAna.Clone
+                End If
             End If
 
         Catch ex As Exception
