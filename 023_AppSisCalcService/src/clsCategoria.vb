@@ -53,7 +53,7 @@ Public Class clsCategoria
             End If
             rs.Close()
 
-            EseguiSQLRS("SELECT min(codice) as minimo, max(codice) as massimo FROM z_TabQualifiche WHERE CodErogante = " & Erogante, rsTQualifiche, GlobEro.CreateCommand)
+            EseguiSQLRS("SELECT * FROM z_TabQualifiche WHERE CodErogante = " & Erogante, rsTQualifiche, GlobEro.CreateCommand)
         Catch ex As Exception
             RegistraErrore("CaricaQualifiche - Erogante:" & Erogante, "clsCategoria")
         End Try
@@ -76,7 +76,7 @@ Public Class clsCategoria
         Dim rs As SqlDataReader = Nothing
 
         Try
-            EseguiSQLRS("SELECT * FROM z_TabTrascodifica WHERE CodErogante = " & Erogante, rs, GlobEro.CreateCommand)
+            EseguiSQLRS("SELECT * FROM z_TabTrascodifica WHERE CodErogante = " & Erogante, rsTTrascodifica, New SqlConnection(scGlobEro).CreateCommand)
         Catch ex As Exception
             RegistraErrore("CaricaCategorie - Erogante:" & Erogante, "clsCategoria")
         End Try
