@@ -3,6 +3,7 @@ Imports QUARETROUtility.Utilità
 
 Public Class clsCentriCosto
     Dim rs As SqlDataReader
+    Dim dtCentri As New DataTable
     Dim m_min As Integer
     Dim m_max As Integer
     Property CentriCosto() As SqlDataReader
@@ -35,7 +36,7 @@ Public Class clsCentriCosto
 
         TrovaCentro = ""
         Try
-            rsCentri = rs.GetSchemaTable.Select("IDCent = " & IDCentro)
+            rsCentri = dtCentri.Select("IDCent = " & IDCentro)
             If rsCentri.Count > 0 Then
                 TrovaCentro = Nz(rsCentri(0).Item("Decc"), "", True)
             Else
@@ -67,6 +68,9 @@ Public Class clsCentriCosto
             If Parametri <> "" Then
                 Sql = Sql & " AND " & Parametri
             End If
+            EseguiSQLRS(Sql, rs, GlobEro.CreateCommand)
+            dtCentri.Load(rs)
+            rs.Close()
             EseguiSQLRS(Sql, rs, GlobEro.CreateCommand)
         Catch ex As Exception
             RegistraErrore("clsCentriCosto NEW - Erogante:" & Erogante & " - IDCentro:" & IDCentro & " - Parametri:" & Parametri, "clsCentriCosto")
