@@ -29,6 +29,10 @@ Public Class clsConfigurazioni
             End If
         Catch ex As Exception
             RegistraErrore("GetValore - Chiave:" & Chiave & " - IDUtente:" & IDUtente & " - predefinito:" & predefinito, "clsConfigurazioni")
+        Finally
+            If Not IsNothing(rs) Then
+                If Not rs.IsClosed Then rs.Close()
+            End If
         End Try
     End Function
 
