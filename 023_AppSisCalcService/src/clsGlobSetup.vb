@@ -74,7 +74,7 @@ Public Class clsGLobSetup
                 dtSetup = tAd.GetData()
             End If
         Catch ex As Exception
-
+            dtSetup = New AppGen.A_GlobSetupDataTable
         End Try
     End Sub
 
@@ -109,7 +109,7 @@ Public Class clsGLobSetup
             End If
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
