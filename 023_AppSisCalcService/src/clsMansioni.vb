@@ -59,7 +59,7 @@ Public Class clsMansioni
                 dtMansioni = tAd.GetData(Erogante)
             End If
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 
@@ -123,7 +123,7 @@ Public Class clsMansioni
                     lista &= CLng(parte)
                 End If
             Next
-            EseguiSQL("DELETE FROM z_TabMansioni WHERE CodErogante =" & Erogante & " AND IDMans IN(" & lista & ")", GlobEro.CreateCommand)
+            If lista <> "" Then EseguiSQL("DELETE FROM z_TabMansioni WHERE CodErogante =" & Erogante & " AND IDMans IN(" & lista & ")", GlobEro.CreateCommand)
         End If
     End Sub
 
