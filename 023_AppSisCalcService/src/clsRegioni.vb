@@ -47,6 +47,7 @@ Public Class clsRegioni
             dtRegione = taReg.GetData
         Catch ex As Exception
             RegistraErrore("InitRegioni - IDRegione:" & IDRegione & " - Parametri:" & Parametri, "clsRegioni")
+            Throw
         End Try
     End Sub
 
