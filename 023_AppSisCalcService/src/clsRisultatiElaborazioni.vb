@@ -28,9 +28,10 @@ Public Class clsRisultatiElaborazioni
             End Select
 
             If dtRis.Count > 0 Then
-                newdtRis = dtRis.Select(Parametri).CopyToDataTable
+                Dim righe As DataRow() = dtRis.Select(Parametri)
+                If righe.Length > 0 Then newdtRis = righe.CopyToDataTable Else newdtRis = Nothing
                 dtRis.Clear()
-                dtRis.Merge(newdtRis)
+                If newdtRis IsNot Nothing Then dtRis.Merge(newdtRis)
             End If
         Catch ex As Exception
             RegistraErrore("clsRisultatiElaborazioni NEW - Erogante:" & Erogante & " - Percipiente:" & Percipiente & " - Parametri:" & Parametri, "clsRisultatiElaborazioni")
