@@ -486,6 +486,7 @@ Public Class clsSistemaCalcolo
                 ValoreFine = 0
             End If
         Catch ex As Exception
+            If rs IsNot Nothing AndAlso Not rs.IsClosed Then rs.Close()
             RegistraErrore("CalcolaAddizionaleComunale - VersioneAliquote:" & VersioneAliquote & " - valore:" & valore & " - Para:" & Para, "clsSistemaCalcolo")
         End Try
         Return ValoreFine
