@@ -83,7 +83,7 @@ Public Class clsStampeTemporanee
             End With
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
@@ -130,7 +130,7 @@ Public Class clsStampeTemporanee
                 tAd.DeleteQuery(g_chiamata.p_IDUtente)
             End If
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
