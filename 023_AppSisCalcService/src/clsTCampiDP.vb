@@ -27,8 +27,8 @@ Public Class clsTCampiDP
         Dim CP As TCampiDP
         rs1 = Nothing
 
-        ' Any failure is swallowed. The list keeps the rows read before it, and the reader is left
-        ' open.
+        ' Any failure is swallowed. The list keeps the rows read before it, and the reader is
+        ' closed.
         Try
             EseguiSQLRS("SELECT * FROM T_CampiDP", rs1, GlobGen.CreateCommand())
 
@@ -51,6 +51,8 @@ Public Class clsTCampiDP
 
         Catch ex As Exception
 
+        Finally
+            If rs1 IsNot Nothing AndAlso Not rs1.IsClosed Then rs1.Close()
         End Try
     End Sub
 
