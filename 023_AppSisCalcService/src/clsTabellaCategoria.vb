@@ -78,8 +78,8 @@ Public Class clsTabellaCategoria
         ' Both adapters must point at scGlobEro before any query runs.
         z_tcdatiTA.Connection.ConnectionString = scGlobEro
         z_tcdescTA.Connection.ConnectionString = scGlobEro
-        ' Any failure is only logged. Values read before the failure stay set and the rest stay
-        ' Nothing.
+        ' Any failure is logged with its detail. Values read before the failure stay set and the
+        ' rest stay Nothing.
         Try
             m_min = z_tcdescTA.MinimoIDDeco(Erogante)
             m_max = z_tcdescTA.MassimoIDDeco(Erogante)
@@ -88,7 +88,7 @@ Public Class clsTabellaCategoria
 
             dtTCDesc = z_tcdescTA.GetDatabyErogante(Erogante)
         Catch ex As Exception
-            RegistraErrore("clsTabellaCategoria NEW - Erogante:" & Erogante, "clsTabellaCategoria")
+            RegistraErrore("clsTabellaCategoria NEW - Erogante:" & Erogante & " - " & ex.ToString(), "clsTabellaCategoria")
 
         End Try
 
