@@ -28,7 +28,7 @@ Public Class clsTabulatiPersonalizzati
     Public Property getMaxTRiga() As Integer
         Get
             m_maxRiga = dtE.Rows(dtE.Rows.Count - 1).Item(0)
-            getMaxTRiga = dtE.Rows(m_maxRiga).Item(0)
+            getMaxTRiga = m_maxRiga
         End Get
         Set(value As Integer)
 
