@@ -36,6 +36,8 @@ Public Class cls_CO_Nazioni
             Loop
         Catch ex As Exception
             Costanti_VarGlob.ListaErrori.Add(ex.Message & " in CaricaDati of cls_CO_Nazioni")
+        Finally
+            If rsTB1 IsNot Nothing Then rsTB1.Close()
         End Try
     End Sub
 End Class
