@@ -42,6 +42,8 @@ Public Class cls_CampiDP
             Loop
         Catch ex As Exception
             Costanti_VarGlob.ListaErrori.Add(ex.Message & " in CaricaDati of cls_CampiDP")
+        Finally
+            If rsTB1 IsNot Nothing Then rsTB1.Close()
         End Try
     End Sub
 End Class
