@@ -43,6 +43,8 @@ Public Class cls_CodContratti
             Loop
         Catch ex As Exception
             Costanti_VarGlob.ListaErrori.Add(ex.Message & " in CaricaDati of cls_CodContratti")
+        Finally
+            If rsTB1 IsNot Nothing Then rsTB1.Close()
         End Try
     End Sub
 
