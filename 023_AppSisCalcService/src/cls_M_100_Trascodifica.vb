@@ -58,6 +58,8 @@ Public Class cls_M_100_Trascodifica
             Loop
         Catch ex As Exception
             Costanti_VarGlob.ListaErrori.Add(ex.Message & " in CaricaDati of cls_M_100_Trascodifica")
+        Finally
+            If rsTB1 IsNot Nothing Then rsTB1.Close()
         End Try
     End Sub
 End Class
