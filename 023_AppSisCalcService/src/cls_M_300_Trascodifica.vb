@@ -63,6 +63,10 @@ Public Class cls_M_300_Trascodifica
 
 			ListaErrori.Add(ex.Message & " in CaricaDati of cls_M_300_Trascodifica")
 
+		Finally
+
+			If rsTmp IsNot Nothing Then rsTmp.Close()
+
 		End Try
 
 	End Sub
