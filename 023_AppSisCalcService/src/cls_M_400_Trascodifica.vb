@@ -69,6 +69,10 @@ Public Class cls_M_400_Trascodifica
 
 			ListaErrori.Add(ex.Message & " in CaricaDati of cls_M_400_Trascodifica")
 
+		Finally
+
+			If rsTmp IsNot Nothing Then rsTmp.Close()
+
 		End Try
 
 	End Sub
