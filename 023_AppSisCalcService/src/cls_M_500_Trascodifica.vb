@@ -95,6 +95,10 @@ Public Class cls_M_500_Trascodifica
 
 			ListaErrori.Add(ex.Message & " in CaricaDati of cls_M_500_Trascodifica")
 
+		Finally
+
+			If rsTmp IsNot Nothing AndAlso Not rsTmp.IsClosed Then rsTmp.Close()
+
 		End Try
 
 	End Sub
