@@ -87,6 +87,10 @@ Public Class cls_M_600_Trascodifica
 
 			ListaErrori.Add(ex.Message & " in CaricaDati of cls_M_600_Trascodifica")
 
+		Finally
+
+			If rsTmp IsNot Nothing Then rsTmp.Close()
+
 		End Try
 
 	End Sub
