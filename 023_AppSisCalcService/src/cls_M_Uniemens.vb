@@ -127,6 +127,10 @@ Public Class cls_M_Uniemens
 
 			ListaErrori.Add(ex.Message & " in CaricaDati of cls_M_Uniemens")
 
+		Finally
+
+			If rsTmp IsNot Nothing Then rsTmp.Close()
+
 		End Try
 
 	End Sub
