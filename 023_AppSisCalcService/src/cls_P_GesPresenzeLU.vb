@@ -92,7 +92,7 @@ Public Class cls_P_GesPresenzeLU
 
             ' Zero or a negative value adds no cause filter.
             If CodCausale > 0 Then
-                sSQL += " AND Codi = " & CodCausale
+                sSQL += " AND P_GesPresenzeLU.Codi = " & CodCausale
             End If
 
             ' Rows come back grouped by employee, then by cause, and the list keeps that order.
@@ -166,6 +166,8 @@ Public Class cls_P_GesPresenzeLU
             ' and the list may be empty or partial.
             ListaErrori.Add(ex.Message & " in CaricaGesPresenzeLU of cls_PesPresenzeLU")
 
+        Finally
+            If SqlRS IsNot Nothing Then SqlRS.Close()
         End Try
 
     End Sub
@@ -255,6 +257,8 @@ Public Class cls_P_GesPresenzeLU
         Catch ex As Exception
             ListaErrori.Add(ex.Message & " in CaricaGesPresenzeLU_2 of cls_PesPresenzeLU")
 
+        Finally
+            If SqlRS IsNot Nothing Then SqlRS.Close()
         End Try
 
     End Sub
@@ -339,6 +343,8 @@ Public Class cls_P_GesPresenzeLU
         Catch ex As Exception
             ListaErrori.Add(ex.Message & " in CaricaGesPresenzeLU_3 of cls_PesPresenzeLU")
 
+        Finally
+            If SqlRS IsNot Nothing Then SqlRS.Close()
         End Try
 
     End Sub
