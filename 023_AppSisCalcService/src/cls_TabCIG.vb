@@ -45,6 +45,8 @@ Public Class cls_TabCIG
 
         Catch ex As Exception
             ListaErrori.Add(ex.Message & " in CaricaDati of cls_TabCIG")
+        Finally
+            If LocDBRead IsNot Nothing Then LocDBRead.Close()
         End Try
     End Sub
 
