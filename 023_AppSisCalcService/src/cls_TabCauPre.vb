@@ -49,6 +49,8 @@ Public Class cls_TabCauPre
 
         Catch ex As Exception
             ListaErrori.Add(ex.Message & " in CaricaDati of cls_TabCauPre")
+        Finally
+            If LocDBRead IsNot Nothing Then LocDBRead.Close()
         End Try
     End Sub
 
