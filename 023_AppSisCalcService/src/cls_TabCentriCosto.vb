@@ -44,6 +44,8 @@ Public Class cls_TabCentriCosto
             ' Errors are added to ListaErrori instead of being thrown, so callers must check that
             ' list.
             ListaErrori.Add(ex.Message & " in CaricaDati of cls_TabCentriCosto")
+        Finally
+            If SqlDR IsNot Nothing Then SqlDR.Close()
         End Try
 
     End Sub
