@@ -28,6 +28,8 @@ Public Class cls_TabCodTR
 
         Catch ex As Exception
             ListaErrori.Add(ex.Message & " in CaricaDati of cls_TabCodTR")
+        Finally
+            If LocDBRead IsNot Nothing Then LocDBRead.Close()
         End Try
     End Sub
 
