@@ -183,6 +183,8 @@ Public Class cls_TabFiliali
             End While
         Catch ex As Exception
             ListaErrori.Add(ex.Message & " in CaricaDati of cls_TabFiliali")
+        Finally
+            If rsFil IsNot Nothing Then rsFil.Close()
         End Try
     End Sub
 
