@@ -51,6 +51,8 @@ Public Class cls_TabMansioni
             End While
         Catch ex As Exception
             ListaErrori.Add(ex.Message & " in CaricaDati of cls_TabMansioni")
+        Finally
+            If rsFil IsNot Nothing Then rsFil.Close()
         End Try
     End Sub
 
