@@ -39,6 +39,8 @@ Public Class cls_TabSerDati
             End While
         Catch ex As Exception
             ListaErrori.Add(ex.Message & " in CaricaDati of cls_TabSerDati")
+        Finally
+            If rsFil IsNot Nothing Then rsFil.Close()
         End Try
     End Sub
 
