@@ -62,6 +62,8 @@ Public Class cls_TabulatiPersonalizzati
         Catch ex As Exception
             ' Errors are added to ListaErrori and not thrown, so callers must check that list.
             ListaErrori.Add(ex.Message & " in CaricaDati of cls_TabulatiPersonalizzati")
+        Finally
+            If SqlDR IsNot Nothing Then SqlDR.Close()
         End Try
 
     End Sub
