@@ -62,8 +62,8 @@ Public Class cls_Z_AnaFami
                 Else
                     strCoFi = "20" & strCoFi
                 End If
-                strCoFi &= Asc(aFam.CoFi.Substring(8, 1))
-                strCoFi += aFam.CoFi.Substring(9, 2)
+                strCoFi &= Format("ABCDEHLMPRST".IndexOf(aFam.CoFi.Substring(8, 1).ToUpper()) + 1, "00")
+                strCoFi += Format(CInt(aFam.CoFi.Substring(9, 2)) Mod 40, "00")
                 aFam.DataNascita = strCoFi
 
                 L_AnaFami.Add(aFam)
