@@ -107,12 +107,12 @@ Public Class cls_ZalsaNix
 
         Try
             Dim StrSQL As String
-            StrSQL = "SELECT Distinct(convert(char(10), Data, 103)) as Data FROM APWZalsaNix..Output"
+            StrSQL = "SELECT Distinct(convert(char(10), Data, 103)) as Data, convert(char(8), Data, 112) as DataOrd FROM APWZalsaNix..Output"
             StrSQL = StrSQL & " WHERE PiCf = '" & Replace(CFErogante, "'", "''") & "'"
             StrSQL = StrSQL & " AND Cofi = '" & Replace(CFPercipiente, "'", "''") & "'"
             StrSQL = StrSQL & " AND (Data >= '" & Replace(DInizio, "'", "''") & "' AND Data < '" & Replace(DFine, "'", "''") & "')"
             StrSQL = StrSQL & " AND ISNULL(Periodico, 0) = " & Periodico
-            StrSQL = StrSQL & " ORDER BY Data"
+            StrSQL = StrSQL & " ORDER BY DataOrd"
             L_ZalsaNixDate.Clear()
             mdlUtilDatabase.EseguiSQLRS(StrSQL, rsTB1, GlobGen.CreateCommand())
 
