@@ -30,7 +30,7 @@ Module mdlMain
             ' A non-numeric first argument leaves macroUtente at 0, so only requests for user 0
             ' are processed.
             If IsNumeric(elencoParametri(0)) Then macroUtente = CInt(elencoParametri(0))
-            If elencoParametri(1) <> "" Then
+            If elencoParametri.Count > 1 AndAlso elencoParametri(1) <> "" Then
                 GlobSVR = elencoParametri(1)
                 If elencoParametri.Count > 2 Then
                     sc_SisCalc.DBGen = elencoParametri(2)
@@ -133,9 +133,8 @@ Module mdlMain
                                 stato = UniEMENS.CreaUniEMENS(chiamataObj)
                             Case 11
                                 stato = SyncArch.SincronizzaArchi1()
-                            Case 2
-                            Case 3
-                            Case 5
+                            Case 2, 3, 5
+                                stato = 2000
                             Case Else
                                 stato = 0
                         End Select
@@ -328,6 +327,7 @@ Module mdlMain
             End If
         Catch ex As Exception
             ' 500 signals a failed save.
+            ConnString.Close()
             NE = 500
             MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         End Try
@@ -388,6 +388,8 @@ Module IndiciStorico
             ' An exception returns -1 but records 420 in the monitor.
             result = -1
             mdlMain.AggiornaMonitor(sc_SisCalc.g_chiamata, 0, 0, 420, ex.Message & vbCrLf & "indiciStorico", 0)
+        Finally
+            If GlobSto IsNot Nothing Then GlobSto.Dispose()
         End Try
         Return result
     End Function
