@@ -50,9 +50,9 @@ Module mdlUtilDatabase
             command.CommandText = stsql
             Ris = command.ExecuteNonQuery()
         Catch ex As Exception
-            ' The error is added to ListaErrori only when Log is False. A failure returns 0, the
+            ' The error is added to ListaErrori only when Log is True. A failure returns 0, the
             ' same as a statement that touched no rows.
-            If Not Log Then ListaErrori.Add(ex.Message + " in EseguiSQLn")
+            If Log Then ListaErrori.Add(ex.Message + " in EseguiSQLn")
             Ris = 0
         End Try
 
@@ -78,13 +78,14 @@ Module mdlUtilDatabase
             If isConnectionOpen(command.Connection) = ConnectionState.Open Then
                 Try
                     command.CommandText = stSQL
-                    ' A failing statement only makes the result False. It is not added to
-                    ' ListaErrori; only errors from closing or opening are.
+                    ' A failing statement makes the result False. It is added to ListaErrori
+                    ' only when Log is True; errors from closing or opening always are.
                     command.ExecuteNonQuery()
 
                     EseguiSQL = True
                 Catch ex As Exception
                     ' gestire solo se deve scrivere LOG
+                    If Log Then ListaErrori.Add(ex.Message + " in EseguiSQL")
                     EseguiSQL = False
                 End Try
             End If
@@ -248,7 +249,7 @@ Module mdlUtilDatabase
         Try
             Select Case Tipo
                 Case 0
-                    If IsNothing(D) Then
+                    If D = #12:00:00 AM# Then
                         stDataRif = Now.Date.ToShortDateString()
                     Else
                         stDataRif = D.Date.ToShortDateString()
@@ -474,19 +475,19 @@ Module mdlUtilDatabase
         ' AnnoMese is compared as text, so PeriodoDal and PeriodoAl must have the same fixed-width
         ' format as the column for the order to hold.
         If Not PeriodoDal = "" Then
-            RowsT = dtTestiDP_Storico.Select("AnnoMese >= '" & PeriodoDal & "'")
+            RowsT = If(dtTestiDP_Storico.Columns.Contains("AnnoMese"), dtTestiDP_Storico.Select("AnnoMese >= '" & PeriodoDal & "'"), dtTestiDP_Storico.Select())
             RowsN = dtNumDP_Storico.Select("AnnoMese >= '" & PeriodoDal & "'")
-            ' CopyToDataTable throws when no row matches. There is no Try here, so an empty period
-            ' reaches the caller.
-            dtTestiDP_Storico = RowsT.CopyToDataTable()
-            dtNumDP_Storico = RowsN.CopyToDataTable()
+            ' CopyToDataTable throws when no row matches, so an empty selection keeps an empty
+            ' copy of the table's structure instead.
+            dtTestiDP_Storico = If(RowsT.Length > 0, RowsT.CopyToDataTable(), dtTestiDP_Storico.Clone())
+            dtNumDP_Storico = If(RowsN.Length > 0, RowsN.CopyToDataTable(), dtNumDP_Storico.Clone())
         End If
 
         If Not PeriodoAl = "" Then
-            RowsT = dtTestiDP_Storico.Select("AnnoMese <= '" & PeriodoAl & "'")
+            RowsT = If(dtTestiDP_Storico.Columns.Contains("AnnoMese"), dtTestiDP_Storico.Select("AnnoMese <= '" & PeriodoAl & "'"), dtTestiDP_Storico.Select())
             RowsN = dtNumDP_Storico.Select("AnnoMese <= '" & PeriodoAl & "'")
-            dtTestiDP_Storico = RowsT.CopyToDataTable()
-            dtNumDP_Storico = RowsN.CopyToDataTable()
+            dtTestiDP_Storico = If(RowsT.Length > 0, RowsT.CopyToDataTable(), dtTestiDP_Storico.Clone())
+            dtNumDP_Storico = If(RowsN.Length > 0, RowsN.CopyToDataTable(), dtNumDP_Storico.Clone())
         End If
 
         dtTestiDP = dtTestiDP_Storico
@@ -759,7 +760,7 @@ Module mdlUtilDatabase
             ' pile up rows. If the read or an insert then fails, PercD is left with no rows or
             ' only part of them. With PercO equal to PercD the sheets are deleted and nothing is
             ' copied back. CInt fails for a CodErogante above the Integer range.
-            EseguiSQL("DELETE FROM p_GesPresenzeLU WHERE CodErogante = " & CInt(CodErogante) & " AND CodDipendente =" & PercD, GlobEro.CreateCommand)
+            If Not EseguiSQL("DELETE FROM p_GesPresenzeLU WHERE CodErogante = " & CInt(CodErogante) & " AND CodDipendente =" & PercD, GlobEro.CreateCommand, True) Then Exit Sub
             EseguiSQLRS("SELECT * FROM p_GesPresenzeLU WHERE CodErogante = " & CInt(CodErogante) & " AND CodDipendente =" & PercO, rsT, GlobEro.CreateCommand)
 
             Do While rsT.Read()
