@@ -18,7 +18,8 @@ Public Class frmImpostaServer
 		Try
 			Me.UcImpostaServer1.Init(m_NomeProdotto, m_ExePath)
 		Catch ex As Exception
-
+			MessageBox.Show(ex.Message, Me.Text, MessageBoxButtons.OK, MessageBoxIcon.Error)
+			Me.Close()
 		End Try
 	End Sub
 
