@@ -167,7 +167,7 @@ Public Class GestioneGriglie
                     If col.AllowEditing = False Then
                         ' The grey background is the visual cue for a locked column, on top of
                         ' AllowEditing.
-                        .Cols(col.Colonna).Style.BackColor = Color.LightGray
+                        .Cols(col.Colonna).StyleNew.BackColor = Color.LightGray
                     End If
 
                     'Il Dictionary se presente

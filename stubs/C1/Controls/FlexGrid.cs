@@ -225,6 +225,7 @@ namespace C1.Win.FlexGrid
         public bool AllowMerging { get; set; }
         public bool AllowEditing { get; set; } = true;
         public CellStyle Style { get => style ?? (style = grid.Styles.Add(GetType().Name + "Style" + GetHashCode())); set { style = value; grid.Invalidate(true); } }
+        public CellStyle StyleNew => Style;
         internal CellStyle style;
         internal CellStyle StyleOrNull => style;
     }
