@@ -6,10 +6,10 @@ Public Class GestioneImmagini
 
         Dim returnImage As Image
 
-        Using ms As New MemoryStream(byteArray)
-            ' A null array makes the MemoryStream constructor throw.
-            returnImage = Image.FromStream(ms)
-        End Using
+        ' The stream stays open: the image reads from it for its whole life.
+        Dim ms As New MemoryStream(byteArray)
+        ' A null array makes the MemoryStream constructor throw.
+        returnImage = Image.FromStream(ms)
 
         Return returnImage
 
