@@ -85,10 +85,12 @@ Public Class Validazione
 
 
             ' Validation happens only while reading, so the document has to be read to the end.
-            While (xmlVal.Read())
-            End While
-
-            xmlVal.Close()
+            Try
+                While (xmlVal.Read())
+                End While
+            Finally
+                xmlVal.Close()
+            End Try
 
             StampaCoda()
 
@@ -125,6 +127,9 @@ Public Class Validazione
             ' totals exist yet, so zeros are written.
             RisValorizzato = Ini_Log_File.INIRead(NomeFileUtgPieg, "RISULTATI", "ERRORI", "", NomeFileValidazione)
             If RisValorizzato = "" Then
+                errorcount = 0
+                filecount = 0
+                nonvalidati = 0
                 Ini_Log_File.INIWrite(NomeFileUtgPieg, "RISULTATI", "ERRORI", "0", NomeFileValidazione)
                 Ini_Log_File.INIWrite(NomeFileUtgPieg, "RISULTATI", "CONTAFILE", "0", NomeFileValidazione)
                 Ini_Log_File.INIWrite(NomeFileUtgPieg, "RISULTATI", "NON VALIDATI", "0", NomeFileValidazione)
