@@ -3,6 +3,7 @@ Imports System.Net
 Imports C1.Win.SuperTooltip
 
 Public Class clsToolTip
+  Private _tooltip As C1SuperTooltip
   ''' <summary>
   ''' These values match the Tipo cases in CreateToolTip: 1 alert, 2 information, 3 help.
   ''' </summary>
@@ -44,8 +45,9 @@ Public Class clsToolTip
         "</table>", "res://helpToolStripButton.Image", buffer(iLine))
       Next
     End If
-    ' A new C1SuperTooltip is created on every call.
-    Dim tooltip As New C1SuperTooltip()
+    ' A single C1SuperTooltip is shared by all calls.
+    If _tooltip Is Nothing Then _tooltip = New C1SuperTooltip()
+    Dim tooltip As C1SuperTooltip = _tooltip
     tooltip.IsBalloon = True
     tooltip.RoundedCorners = True
     tooltip.SetToolTip(oggetto, text.ToString())
@@ -103,9 +105,9 @@ Public Class clsToolTip
 
     ' costruisce il testo da visualizzare nel tooltip
     Dim text As New StringBuilder
-    ' This is a format string with no arguments, so braces in Titolo or the secondary heading
-    ' raise FormatException.
-    text.AppendFormat("<table>" & _
+    ' This is appended as plain text, so braces in Titolo or the secondary heading are kept
+    ' as written.
+    text.Append("<table>" & _
     "<tr>" & _
     "<td><parm><img src='" & image & "'></parm></td>" & _
     "<td><b><parm>" & Titolo & "</parm></b></td>" & _
