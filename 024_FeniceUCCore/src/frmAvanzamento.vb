@@ -105,7 +105,7 @@ Public Class frmAvanzamento
 		End Select
 		SettaBarre()
 
-		If IsNothing(ColoreScritte) Then
+		If ColoreScritte.IsEmpty Then
 			ColoreScritte = Color.Black
 		End If
 		OpStatus.ForeColor = ColoreScritte
