@@ -34,13 +34,13 @@ Public Class frmMsgBox
     End If
 
     ' Buttons are fixed by position: 1 Yes, 2 No, 3 OK, 5 Cancel. Slot 4 maps to no result.
-    If (mButton And vbYesNo) <> 0 Then
+    If (mButton And (vbYesNoCancel Or vbYesNo)) = vbYesNo Then
       lButtonProperty.Add(New clsButtonProperty(1, CStr(IIf(mTestoBtn1 <> String.Empty, mTestoBtn1, "SI")), 5, Nothing, String.Empty, String.Empty))
       lButtonProperty.Add(New clsButtonProperty(2, CStr(IIf(mTestoBtn2 <> String.Empty, mTestoBtn2, "NO")), 5, Nothing, String.Empty, String.Empty))
       lButtonProperty.Add(New clsButtonProperty(3, mTestoBtn3, 8, Nothing, String.Empty, String.Empty))
       lButtonProperty.Add(New clsButtonProperty(4, mTestoBtn4, 8, Nothing, String.Empty, String.Empty))
       lButtonProperty.Add(New clsButtonProperty(5, mTestoBtn5, 8, Nothing, String.Empty, String.Empty))
-    ElseIf (mButton And vbYesNoCancel) <> 0 Then
+    ElseIf (mButton And (vbYesNoCancel Or vbYesNo)) = vbYesNoCancel Then
       lButtonProperty.Add(New clsButtonProperty(1, CStr(IIf(mTestoBtn1 <> String.Empty, mTestoBtn1, "SI")), 5, Nothing, String.Empty, String.Empty))
       lButtonProperty.Add(New clsButtonProperty(2, CStr(IIf(mTestoBtn2 <> String.Empty, mTestoBtn2, "NO")), 5, Nothing, String.Empty, String.Empty))
       lButtonProperty.Add(New clsButtonProperty(3, mTestoBtn3, 8, Nothing, String.Empty, String.Empty))
@@ -51,7 +51,7 @@ Public Class frmMsgBox
       lButtonProperty.Add(New clsButtonProperty(2, mTestoBtn2, 8, Nothing, String.Empty, String.Empty))
       lButtonProperty.Add(New clsButtonProperty(3, CStr(IIf(mTestoBtn3 <> String.Empty, mTestoBtn3, "OK")), 5, Nothing, String.Empty, String.Empty))
       lButtonProperty.Add(New clsButtonProperty(4, mTestoBtn4, 8, Nothing, String.Empty, String.Empty))
-      lButtonProperty.Add(New clsButtonProperty(5, mTestoBtn5, 8, Nothing, String.Empty, String.Empty))
+      lButtonProperty.Add(New clsButtonProperty(5, CStr(IIf(mTestoBtn5 <> String.Empty, mTestoBtn5, "ANNULLA")), IIf((mButton And vbOKCancel) <> 0, 5, 8), Nothing, String.Empty, String.Empty))
     End If
 
     Pulsantiera.Configura(lButtonProperty, 91, 0, 51)
