@@ -160,13 +160,24 @@ Public Class ucComboBox
 
 #End Region
 #Region "Proprieta ereditate"
+    Private m_croToolTip As C1.Win.SuperTooltip.C1SuperTooltip
+
+    Private Sub ucComboBox_Disposed(sender As Object, e As EventArgs) Handles MyBase.Disposed
+        If m_croToolTip IsNot Nothing Then
+            m_croToolTip.Dispose()
+            m_croToolTip = Nothing
+        End If
+    End Sub
+
     Public Property TXTooltip As String
         Set(ByVal Value As String)
             ' A null or empty value leaves the current tooltip in place.
             If Not String.IsNullOrEmpty(Value) Then
                 Dim sTT As New clsToolTip
-                Dim croToolTip As New C1.Win.SuperTooltip.C1SuperTooltip
-                croToolTip.SetToolTip(cmbBox, sTT.CreateToolTip(Value))
+                If m_croToolTip Is Nothing Then
+                    m_croToolTip = New C1.Win.SuperTooltip.C1SuperTooltip
+                End If
+                m_croToolTip.SetToolTip(cmbBox, sTT.CreateToolTip(Value))
             End If
         End Set
         Get
