@@ -82,11 +82,14 @@ Public Class ucDT
             End Try
         End Set
     End Property
+    Private croToolTip As C1.Win.SuperTooltip.C1SuperTooltip
     Public Property TXTooltip As String
         Set(ByVal Value As String)
             If Not String.IsNullOrEmpty(Value) Then
                 Dim sTT As New clsToolTip
-                Dim croToolTip As New C1.Win.SuperTooltip.C1SuperTooltip
+                If croToolTip Is Nothing Then
+                    croToolTip = New C1.Win.SuperTooltip.C1SuperTooltip
+                End If
                 croToolTip.SetToolTip(C1DT, sTT.CreateToolTip(Value))
             End If
         End Set
@@ -149,6 +152,12 @@ Public Class ucDT
 
                 Me.isValidating = False
             End Try
+        End If
+    End Sub
+    Private Sub ucDT_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If croToolTip IsNot Nothing Then
+            croToolTip.Dispose()
+            croToolTip = Nothing
         End If
     End Sub
 
