@@ -1,6 +1,7 @@
 Imports System.ComponentModel
 Public Class ucEM
     Dim cGestInput As New GestioneInput
+    Private sTT1 As C1.Win.SuperTooltip.C1SuperTooltip
 
     Public Delegate Sub txtValidatedEventHandler(sender As Object, e As EventArgs)
 
@@ -98,9 +99,13 @@ Public Class ucEM
             ' An empty or null value leaves any existing tooltip unchanged.
             If Not String.IsNullOrEmpty(value) Then
                 Dim cTT As New clsToolTip
-                Dim sTT1 As New C1.Win.SuperTooltip.C1SuperTooltip
+                If sTT1 Is Nothing Then sTT1 = New C1.Win.SuperTooltip.C1SuperTooltip
                 sTT1.SetToolTip(C1EM, cTT.CreateToolTip(value))
             End If
         End Set
     End Property
+
+    Private Sub ucEM_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If sTT1 IsNot Nothing Then sTT1.Dispose()
+    End Sub
 End Class
