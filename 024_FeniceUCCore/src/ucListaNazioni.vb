@@ -30,7 +30,7 @@ Public Class ucListaNazioni
             End Using
 
         Catch ex As Exception
-
+            Throw
         End Try
 
     End Sub
