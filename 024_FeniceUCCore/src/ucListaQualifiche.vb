@@ -39,6 +39,7 @@ Public Class ucListaQualifiche
                 cmbQualifiche.ItemsDataSource = QualificheTA
             End Using
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
@@ -63,7 +64,7 @@ Public Class ucListaQualifiche
             Return cmbQualifiche.Font
         End Get
         Set(ByVal value As Drawing.Font)
-            cmbQualifiche.Font = Me.Font
+            cmbQualifiche.Font = value
         End Set
     End Property
 
