@@ -1,4 +1,5 @@
 Imports EvmeLin
+Imports System.Windows.Forms
 
 ''' <summary>
 ''' Drop-down of professional qualifications, limited to rows matching the DataInizio filter.
@@ -30,6 +31,7 @@ Public Class ucListaQualificheProfessionali
                 cmbQualifiche.ItemsDataSource = QualificheTA
             End Using
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Qualifiche professionali", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Try
     End Sub
 
@@ -39,7 +41,7 @@ Public Class ucListaQualificheProfessionali
             Return cmbQualifiche.Font
         End Get
         Set(ByVal value As Drawing.Font)
-            cmbQualifiche.Font = Me.Font
+            cmbQualifiche.Font = value
         End Set
     End Property
 
