@@ -84,6 +84,7 @@ Public Class ucListaServerSQL
     Public Property NomeServer() As String
         Set(value As String)
             m_Server = value
+            cmbServer.Text = value
         End Set
         Get
             NomeServer = cmbServer.Text
