@@ -29,7 +29,7 @@ Public Class ucListaStatiCivili
                 cmbStatiCivili.ItemsDataSource = StatiCiviliTA
             End Using
         Catch ex As Exception
-
+            System.Windows.Forms.MessageBox.Show(ex.Message, "Stati Civili", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Error)
         End Try
 
     End Sub
