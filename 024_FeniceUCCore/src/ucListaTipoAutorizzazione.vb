@@ -31,7 +31,7 @@ Public Class ucListaTipoAutorizzazione
       Return Me.cmbAutorizzazioni.Font
     End Get
     Set(ByVal value As System.Drawing.Font)
-      Me.cmbAutorizzazioni.Font = Me.Font
+      Me.cmbAutorizzazioni.Font = value
     End Set
   End Property
   Public Property DataSource
