@@ -36,7 +36,7 @@ Public Class ucListaTipoRapporto
       Return Me.cmbTipoRapp.Font
     End Get
     Set(ByVal value As System.Drawing.Font)
-      Me.cmbTipoRapp.Font = Me.Font
+      Me.cmbTipoRapp.Font = value
     End Set
   End Property
   Public Property DataSource
