@@ -7,6 +7,7 @@ Imports System.ComponentModel
 Public Class ucND
     Dim NumDec As Integer = 5
     Dim isValidating As Boolean = False
+    Dim SuperTip As C1.Win.SuperTooltip.C1SuperTooltip
 
 #Region "Event Handlers"
     Public Event txtValidated(ByVal sender As Object, ByVal e As EventArgs)
@@ -43,6 +44,13 @@ Public Class ucND
     Private Sub C1ND_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles C1ND.Validated
         RaiseEvent txtValidated(sender, e)
 
+    End Sub
+
+    Private Sub ucND_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        If SuperTip IsNot Nothing Then
+            SuperTip.Dispose()
+            SuperTip = Nothing
+        End If
     End Sub
 
     Private Sub C1ND_Validating(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles C1ND.Validating
@@ -115,7 +123,7 @@ Public Class ucND
             Return C1ND.Font
         End Get
         Set(ByVal value As Drawing.Font)
-            C1ND.Font = MyBase.Font
+            C1ND.Font = value
         End Set
     End Property
 
@@ -127,8 +135,8 @@ Public Class ucND
             ' Null or empty leaves any tooltip already set.
             If Not String.IsNullOrEmpty(value) Then
                 Dim Tips As New clsToolTip
-                Dim tooltip As New C1.Win.SuperTooltip.C1SuperTooltip
-                tooltip.SetToolTip(Me.C1ND, Tips.CreateToolTip(value))
+                If SuperTip Is Nothing Then SuperTip = New C1.Win.SuperTooltip.C1SuperTooltip
+                SuperTip.SetToolTip(Me.C1ND, Tips.CreateToolTip(value))
             End If
         End Set
     End Property
