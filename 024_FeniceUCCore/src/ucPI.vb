@@ -56,7 +56,7 @@ Public Class ucPI
             Return C1CF.Font
         End Get
         Set(ByVal value As Drawing.Font)
-            C1CF.Font = MyBase.Font
+            C1CF.Font = value
         End Set
     End Property
 
