@@ -68,7 +68,6 @@ Public Class ucPulsantiera
                     End If
                 End If
                 If Not String.IsNullOrEmpty(dd.Tooltip) Then
-                    Dim ctooltip As New C1.Win.SuperTooltip.C1SuperTooltip
                     If dd.TitoloTooltip <> String.Empty Then
                         ctooltip.SetToolTip(mpb, Tips.CreateToolTip(dd.TitoloTooltip, dd.Tooltip, C1.Win.SuperTooltip.SuperTooltipIcon.Information))
                     Else
@@ -167,6 +166,7 @@ Public Class ucPulsantiera
         AD = 6
     End Enum
     Private Tips As New clsToolTip
+    Private ctooltip As New C1.Win.SuperTooltip.C1SuperTooltip
     Private mDistanzaTasti As Integer
     Private mLarghezzaTasto As Integer
 #End Region
