@@ -5,6 +5,7 @@ Imports C1.Win.Input
 ''' </summary>
 Public Class ucSX
     Public Event txtValidated(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private richtooltip1 As C1.Win.SuperTooltip.C1SuperTooltip
     ''' <summary>
     ''' Only typed characters are filtered here. Text assigned through Testo or data binding skips
     ''' this check.
@@ -74,7 +75,7 @@ Public Class ucSX
             Return C1SX.Font
         End Get
         Set(ByVal value As System.Drawing.Font)
-            C1SX.Font = Me.Font
+            C1SX.Font = value
         End Set
     End Property
     Public Property DataSource() As Object
@@ -102,8 +103,8 @@ Public Class ucSX
             If Not String.IsNullOrEmpty(value) Then
                 ' Utilizzare la classe clsToolTip per creare la stringa richmaned del tooltip
                 Dim toolTipHelper As New clsToolTip()
-                ' Creare una nuova istanza di C1SuperTooltip
-                Dim richtooltip1 As New C1.Win.SuperTooltip.C1SuperTooltip()
+                ' Creare l'istanza di C1SuperTooltip se non esiste ancora
+                If richtooltip1 Is Nothing Then richtooltip1 = New C1.Win.SuperTooltip.C1SuperTooltip()
                 ' Impostare il testo del tooltip con formattazione Html
                 richtooltip1.SetToolTip(C1SX, toolTipHelper.CreateToolTip(value))
             End If
