@@ -7,6 +7,13 @@ Public Class ucTN
     ''' Tick count, in milliseconds, of the previous mouse press in the box.
     ''' </summary>
     Private lastClickTime As Integer = 0
+    Private richTooltip As C1.Win.SuperTooltip.C1SuperTooltip
+    Private Sub ucTN_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        If richTooltip IsNot Nothing Then
+            richTooltip.Dispose()
+            richTooltip = Nothing
+        End If
+    End Sub
     Public Event txtValidated(ByVal sender As Object, ByVal e As System.EventArgs)
     Public Event txtDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
 
@@ -38,7 +45,7 @@ Public Class ucTN
         ' Two presses within the system double-click time raise the event. For example, presses at
         ' 1000 and 1400 ms with a 500 ms limit give 400, which counts. Any mouse button counts,
         ' and a third quick press raises it again.
-        If currentTime - lastClickTime <= SystemInformation.DoubleClickTime Then
+        If ((CLng(currentTime) - lastClickTime) And &HFFFFFFFFL) <= SystemInformation.DoubleClickTime Then
             RaiseEvent txtDoubleClick(sender, e)
         End If
         lastClickTime = currentTime
@@ -68,7 +75,7 @@ Public Class ucTN
             Return C1TN.Font
         End Get
         Set(ByVal value As System.Drawing.Font)
-            C1TN.Font = Me.Font
+            C1TN.Font = value
         End Set
     End Property
     Public Property MaxLength() As Integer
@@ -89,10 +96,10 @@ Public Class ucTN
             If Not String.IsNullOrEmpty(value) Then
                 ' Utilizzare la classe clsToolTip per creare la stringa richmaned del tooltip
                 Dim toolTipHelper As New clsToolTip()
-                ' Creare una nuova istanza di C1SuperTooltip
-                Dim richtooltip1 As New C1.Win.SuperTooltip.C1SuperTooltip()
+                ' Creare l'istanza di C1SuperTooltip una sola volta
+                If richTooltip Is Nothing Then richTooltip = New C1.Win.SuperTooltip.C1SuperTooltip()
                 ' Impostare il testo del tooltip con formattazione Html
-                richtooltip1.SetToolTip(C1TN, toolTipHelper.CreateToolTip(value))
+                richTooltip.SetToolTip(C1TN, toolTipHelper.CreateToolTip(value))
             End If
 
         End Set
