@@ -5,6 +5,7 @@ Imports C1.Win.Input
 ''' </summary>
 Public Class ucTX
     Private lastClickTime As Integer = 0
+    Private richtooltip1 As C1.Win.SuperTooltip.C1SuperTooltip
     Public Event txtValidated(ByVal sender As Object, ByVal e As System.EventArgs)
     Public Event txtDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
 
@@ -24,7 +25,7 @@ Public Class ucTX
         Dim currentTime As Integer = Environment.TickCount
         ' Same check as in ucTN: presses 400 ms apart with a 500 ms double-click time raise the
         ' event. Any mouse button counts, and every press resets the reference time.
-        If currentTime - lastClickTime <= SystemInformation.DoubleClickTime Then
+        If ((CLng(currentTime) - lastClickTime) And &HFFFFFFFFL) <= SystemInformation.DoubleClickTime Then
             RaiseEvent txtDoubleClick(sender, e)
         End If
         lastClickTime = currentTime
@@ -68,7 +69,7 @@ Public Class ucTX
             Return C1TX.Font
         End Get
         Set(ByVal value As System.Drawing.Font)
-            C1TX.Font = Me.Font
+            C1TX.Font = value
         End Set
     End Property
     Public Property DataSource() As Object
@@ -105,11 +106,19 @@ Public Class ucTX
                 ' Utilizzare la classe clsToolTip per creare la stringa richmaned del tooltip
                 Dim toolTipHelper As New clsToolTip()
                 ' Creare una nuova istanza di C1SuperTooltip
-                Dim richtooltip1 As New C1.Win.SuperTooltip.C1SuperTooltip()
+                If richtooltip1 Is Nothing Then
+                    richtooltip1 = New C1.Win.SuperTooltip.C1SuperTooltip()
+                End If
                 ' Impostare il testo del tooltip con formattazione Html
                 richtooltip1.SetToolTip(C1TX, toolTipHelper.CreateToolTip(value))
             End If
 
         End Set
     End Property
+    Private Sub ucTX_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Disposed
+        If richtooltip1 IsNot Nothing Then
+            richtooltip1.Dispose()
+            richtooltip1 = Nothing
+        End If
+    End Sub
 End Class
