@@ -145,8 +145,8 @@ Public Class ucTextBox
             Return C1TX.Font
         End Get
         Set(value As Font)
-            ' This applies the control's own Font. The assigned value is not used.
-            C1TX.Font = Me.Font
+            ' This applies the assigned font to the inner box.
+            C1TX.Font = value
         End Set
     End Property
 
@@ -388,8 +388,8 @@ Public Class ucTextBox
                         End If
                     End If
                     ' Example: existing 0 with attribute 50 gives 50. Existing 30 with attribute
-                    ' 50 gives 30. With no attribute the result is 0.
-                    Me.C1TX.MaxLength = If(Me.C1TX.MaxLength = 0, maxLength, Math.Min(maxLength, Me.C1TX.MaxLength))
+                    ' 50 gives 30. With no attribute the existing value is kept.
+                    Me.C1TX.MaxLength = If(maxLength = 0, Me.C1TX.MaxLength, If(Me.C1TX.MaxLength = 0, maxLength, Math.Min(maxLength, Me.C1TX.MaxLength)))
                 End If
             End If
         Catch ex As Exception
