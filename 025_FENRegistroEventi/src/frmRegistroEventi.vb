@@ -140,7 +140,9 @@ Public Class frmRegistroEventi
 
         Try
 
-            Grid.DataSource = PerformQuery(CreaStringaRicerca)
+            Dim SQLRicerca As String = CreaStringaRicerca()
+            If SQLRicerca = "" Then Exit Try
+            Grid.DataSource = PerformQuery(SQLRicerca)
 
             ' These columns belong to the freshly bound table, so they are hidden again after
             ' every bind.
@@ -185,7 +187,7 @@ Public Class frmRegistroEventi
             ' Filtro per data
             If DTPicker.Text <> "" Then
                 ' The bounds cover the whole chosen day. An empty picker means no date filter.
-                SQLText &= " AND Data BETWEEN '" & Format(DTPicker.Value, "dd/MM/yyyy") & " 00:00:00' AND '" & Format(DTPicker.Value, "dd/MM/yyyy") & " 23:59:59'"
+                SQLText &= " AND Data >= '" & Format(DTPicker.Value, "yyyyMMdd") & "' AND Data < '" & Format(CDate(DTPicker.Value).AddDays(1), "yyyyMMdd") & "'"
             End If
 
             ' Filtro per Utente
@@ -232,9 +234,10 @@ Public Class frmRegistroEventi
             With New frmMsgBox
                 .Init(ex.Message & " - in CreaStringaRicerca", MsgBoxStyle.Exclamation, "", False, 16, True)
             End With
+            SQLText = ""
         End Try
 
-        ' On an exception the partly built text is still returned and then executed by the caller.
+        ' On an exception an empty text is returned, so no partly built query is executed.
         Return SQLText
 
 
@@ -282,7 +285,7 @@ Public Class frmRegistroEventi
 
                         ' Today has no time part, so the cutoff is midnight 365 days ago; rows at
                         ' or after that instant are kept.
-                        SQLText = "DELETE FROM E_RegistroEventi WHERE Data < '" & Format(Today.AddDays(-365), "dd/MM/yyyy") & "'"
+                        SQLText = "DELETE FROM E_RegistroEventi WHERE Data < '" & Format(Today.AddDays(-365), "yyyyMMdd") & "'"
                         ' The delete runs before the event is written, so the entry recording this
                         ' trim is never removed by it.
                         UtilDatabase.EseguiSQL(SQLText, GlobConnString, "")
