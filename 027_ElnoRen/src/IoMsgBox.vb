@@ -263,7 +263,7 @@ Public Class IoMsgBox
         Tasto(3) = "OK"
         ColoreTasto(3) = 5
 
-        If (mButton And MsgBoxStyle.YesNo) <> 0 Then
+        If (mButton And &H7) = MsgBoxStyle.YesNo Then
             Tasto(1) = "SI"
             Tasto(2) = "NO"
             Tasto(3) = ""
@@ -273,9 +273,9 @@ Public Class IoMsgBox
         End If
 
 
-        ' YesNoCancel is 3, so this masks bits 1 and 2, while the YesNo test masks bit 4. When
-        ' both match, this block only adds the cancel slot to the same Yes/No layout.
-        If (mButton And MsgBoxStyle.YesNoCancel) <> 0 Then
+        ' Only the exact YesNoCancel button style (3) matches here. This block sets the Yes/No
+        ' layout and adds the cancel slot.
+        If (mButton And &H7) = MsgBoxStyle.YesNoCancel Then
             Tasto(1) = "SI"
             Tasto(2) = "NO"
             Tasto(3) = ""
@@ -283,6 +283,10 @@ Public Class IoMsgBox
             ColoreTasto(1) = 5
             ColoreTasto(2) = 5
             ColoreTasto(3) = 8
+            ColoreTasto(5) = 5
+        End If
+        If (mButton And &H7) = MsgBoxStyle.OkCancel Then
+            Tasto(5) = "ANNULLA"
             ColoreTasto(5) = 5
         End If
 
@@ -350,7 +354,8 @@ Public Class IoMsgBox
         txMex.Font = New System.Drawing.Font(fontTxMex.Name, FontSize)
 
         chkTutti.Visible = MostraApplicaTutti
-        ' Resets the stored flag for each new message.
+        ' Resets the box and the stored flag for each new message.
+        chkTutti.Checked = False
         mTutti = False
 
         mLarghezzaTasto = LarghezzaTasto
