@@ -326,7 +326,7 @@ Public Class IoSelErog
         Try
             ' This guard is cleared before touching the other list. The SelectedIndexChanged that
             ' the change raises then skips resyncing and SceltaEffettuata. It is set True again
-            ' only when a match is applied.
+            ' when the update ends, whether or not a match is found.
             VariaCerca = False
             Select Case Index
                 Case 0
@@ -350,6 +350,8 @@ Public Class IoSelErog
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            VariaCerca = True
         End Try
     End Sub
 
@@ -362,19 +364,18 @@ Public Class IoSelErog
             ' The item text must end in a six-character suffix whose last three characters are the
             ' code; everything before it is the name. For a 20-character text, the first 14
             ' characters are kept.
-            UCErog = Strings.Left(Cerca1.Text, Len(Cerca1.Text) - 6)
+            UCErog = Strings.Left(Cerca1.Text, Math.Max(0, Len(Cerca1.Text) - 6))
             RaiseEvent SceltaEffettuata()
         End If
 
     End Sub
     'cerca alfa
     Private Sub Cerca1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cerca1.SelectedIndexChanged
-        ' The string is implicitly converted to Integer. It throws if the last three characters
-        ' are not numeric, and nothing catches it in this handler.
-        UCCodErog = Strings.Right(Cerca1.Text, 3)
+        ' Val returns 0 for empty or non-numeric text in the last three characters.
+        UCCodErog = Val(Strings.Right(Cerca1.Text, 3))
         If VariaCerca Then
             Cerca_Aggiorna(1)
-            UCErog = Strings.Left(Cerca1.Text, Len(Cerca1.Text) - 6)
+            UCErog = Strings.Left(Cerca1.Text, Math.Max(0, Len(Cerca1.Text) - 6))
             RaiseEvent SceltaEffettuata()
         End If
 
