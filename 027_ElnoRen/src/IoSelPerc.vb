@@ -105,7 +105,7 @@ Public Class IoSelPerc
     End Property
     Public Property CoFi() As String
         Get
-            Return Me.m_Cofi
+            Return Me.txtCofi.Text
         End Get
         Set(ByVal Value As String)
             Me.txtCofi.Text = Value
@@ -330,7 +330,7 @@ Public Class IoSelPerc
                     Me.Z_AnaDPTableAdapter.FillCofi(Me.DataSet1.Z_AnaDP, m_CodErogante)
             End Select
         Catch ex As Exception
-
+            MsgBox(ex.Message & vbCrLf & "in CaricaDati of IoSelPerc", vbExclamation)
         End Try
         ' Outside the Try, so the cursor is reset whether or not the fill succeeded.
         Cursor = Cursors.Default
