@@ -364,7 +364,7 @@ Partial Class IoSelezione
         Me.txtErog.Name = "txtErog"
         Me.txtErog.Size = New System.Drawing.Size(331, 22)
         Me.txtErog.TabIndex = 0
-        Me.txtErog.ValueMember = "CodDipendente"
+        Me.txtErog.ValueMember = "CodErogante"
         '
         'IoSelezione
         '
