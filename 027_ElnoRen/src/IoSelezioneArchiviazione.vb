@@ -274,6 +274,7 @@ Partial Public Class IoSelezioneArchiviazione
         If List2.Visible Then
             Me.D_ArchiviazionePTableAdapter.Connection.ConnectionString = m_ConnString
             Me.D_ArchiviazionePTableAdapter.FillVoid(Me.DataSet2.D_ArchiviazioneP)
+            ElencoPercipienti = ""
 
             List2.Enabled = False
             cmdTuttiP.Enabled = False
@@ -376,12 +377,14 @@ Partial Public Class IoSelezioneArchiviazione
                 Case 1
                     ElencoPercipienti = ""
                     If stTutti And List2.SelectedIndex = 0 Then
-                        ' This SetSelected runs with AggiornaList still True, so it re-enters
-                        ' List_Click(1) for each row it clears.
+                        ' AggiornaList is set to False around this SetSelected so clearing the other
+                        ' rows does not re-enter List_Click(1).
                         If List2.GetSelected(0) Then
+                            AggiornaList = False
                             For j As Integer = 1 To List2.Items.Count() - 1
                                 List2.SetSelected(j, False)
                             Next
+                            AggiornaList = True
                             ElencoPercipienti = ""
                         End If
                     Else
