@@ -188,8 +188,8 @@ Public Class cntAvanzamento
                     s2 = "Istruzioni"
                 Case 2
                     s1 = "Files"
-                    ' The types that hide the second bar never set it visible again in this class.
-                    ' A later Init with a two-bar type therefore keeps it hidden.
+                    ' The types that hide the second bar leave it hidden; Init shows it again
+                    ' before calling SettaBarre, so a later two-bar type displays it.
                     OPPerc.Visible = False
                     PBPerc.Visible = False
                 Case 3
@@ -312,6 +312,8 @@ Public Class cntAvanzamento
         ' The second bar is scaled as a percentage, whatever the job type.
         Me.PBPerc.Maximum = 100
         Me.PBPerc.Value = 0
+        Me.OPPerc.Visible = True
+        Me.PBPerc.Visible = True
         SettaBarre(S1, s2)
         Me.lblErog.Text = S1
         Me.lblPerc.Text = s2
