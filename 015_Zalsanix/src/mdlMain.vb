@@ -51,7 +51,9 @@ Module mdlMain
     Else
 
       'Apre Tutto in automatico analogamente alla scheda POL .
-      IstanziaUtente(p)
+      If IstanziaUtente(p) = False Then
+        End
+      End If
 
     End If
 
@@ -103,6 +105,8 @@ Module mdlMain
 
       GlobUtente.Liv = Nz(RS("Livello"), 0)
 
+    Else
+      Ok = False
     End If
 
     RS.Close()
@@ -219,6 +223,11 @@ Module mdlMain
       Catch ex As Exception
 
         RegistraEvento(E_Eventi.Reg_ErrGenerico, , , , "ImportaRilevazioni - mdlMain", ex.Message, True)
+
+      Finally
+
+        cnInsert.Close()
+        cn.Close()
 
       End Try
 
