@@ -520,6 +520,35 @@ Public Class ZalsanixTests
         Assert.Equal({"100"}, From r As DataRow In Leggi(Cs, "SELECT Quantita FROM StoricoBrani").Rows Select CStr(r(0)))
     End Sub
 
+    ' The track card from the ribbon, Label Copy -> Aggiungi: the picker lists the albums; the one ticked is linked to
+    ' the track shown.
+    <Fact>
+    Public Sub SchedaBrano_AggiungiLabelCopy_CollegaLAlbumScelto()
+        Dim scelto As Boolean
+        Esegui(Cs, "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400010', '2024-05-02', 'BRANO SOLO')",
+               "INSERT INTO LabelCopy (CodLabelCopy, Titolo, Data) VALUES ('LC009', 'ALBUM PROVA', '2024-05-02')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaBrani")
+                    Selettore(f).SetISRC("ITABC2400010")
+                    Application.DoEvents()
+                    Clic(f, "rb_AB_LC_AggiungiLabelCopy")
+                End Sub,
+                Function(d)
+                    If Not TypeOf d Is Zalsanix.frmAggiungi OrElse scelto Then Return False
+                    scelto = True
+                    Campo(Of C1.Win.C1List.C1List)(d, "C1List1").SetSelected(0, True)
+                    d.BeginInvoke(Sub() CType(d, Zalsanix.frmAggiungi).Pulsantiera_TastoPremuto(1))
+                    Return True
+                End Function)
+
+            Assert.StartsWith("Aggiunta LabelCopy", aperti(0))
+        End Using
+        Assert.Equal({"LC009 ITABC2400010"}, From r As DataRow In Leggi(Cs, "SELECT CodLabelCopy, ISRC FROM LabelCopyBrani").Rows Select r(0) & " " & r(1))
+    End Sub
+
     ' The album card from the ribbon, a change: the album chosen in the selector, a new title typed in and saved;
     ' its date and first sale are kept.
     <Fact>
