@@ -192,6 +192,7 @@ Module mdlUtility
             Dim cnApp As SqlConnection = New SqlConnection(GlobUtente.ConStr)
             cnApp.Open()
             EseguiSQL(Sql, cnApp, True)
+            cnApp.Close()
         Catch ex As Exception
             MsgBox(ex.Message & " in procedure SQL_AggiungiCampo of Modulo mdl_UtilDatabase", vbExclamation)
         End Try
@@ -299,6 +300,7 @@ Module mdlUtility
             cn = New SqlConnection(GlobUtente.ConStr)
             cn.Open()
             EseguiSQL(Sql, cn, True)
+            cn.Close()
         Catch ex As Exception
             MsgBox(ex.Message & " in PulisciOutput", vbExclamation)
         End Try
