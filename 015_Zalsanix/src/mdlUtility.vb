@@ -96,7 +96,7 @@ Module mdlUtility
                 ' it.
                 If Not TrovatoPrimaRil Then
                     Sql = "INSERT INTO StoricoBrani (CodLabelCopy, DataInserimento, Quantita, PeriodoDal, PeriodoAl) VALUES ('"
-                    Sql = Sql & Replace(CodLabelCopy, "'", "''") & "', '" & System.DateTime.Now.Date & "', 0,'" & DataRegistrazione & "', '" & DataRegistrazione & "')"
+                    Sql = Sql & Replace(CodLabelCopy, "'", "''") & "', '" & Now.ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', 0,'" & CDate(DataRegistrazione).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', '" & CDate(DataRegistrazione).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "')"
                     EseguiSQL(Sql, CnSave, True)
                 End If
 
@@ -328,7 +328,7 @@ Module mdlUtility
                 cn2.Open()
                 Dim cmd As SqlCommand = cn2.CreateCommand
                 Sql = "SELECT * FROM VW_BraniCantanti "
-                Sql = Sql & " WHERE Data >= '" & DataInizio & "' AND Data < '" & DataFine & "'"
+                Sql = Sql & " WHERE Data >= '" & CDate(DataInizio).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "' AND Data < '" & CDate(DataFine).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "'"
                 EseguiSQLRS(Sql, Rs, cmd)
                 Dim ISRC As String
                 Dim Imponibile As Double, Contributo As Double, Fascia As Integer
@@ -391,10 +391,10 @@ Module mdlUtility
                             Sql = Sql & CodiceFascia & ", "
                             Sql = Sql & TrasDouble(Imponibile, True) & ", "
                             Sql = Sql & TrasDouble(Contributo, True) & ", '"
-                            Sql = Sql & Replace(Rs!Data & "", "'", "''") & "', "
+                            Sql = Sql & CDate(Rs!Data).ToString("yyyyMMdd", System.Globalization.CultureInfo.InvariantCulture) & "', "
                             Sql = Sql & Fascia & ", '"
                             Sql = Sql & "00/" & Mid(Periodo, 4) & "', '"
-                            Sql = Sql & Now() & "', '"
+                            Sql = Sql & Now.ToString("yyyyMMdd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "', '"
                             Sql = Sql & Replace(DeterminaCFErogante(ISRC), "'", "''") & "', '"
                             Sql = Sql & Replace(Rs!CoFi & "", "'", "''") & "')"
                             cn4 = New SqlConnection(GlobUtente.ConStr)
