@@ -253,7 +253,7 @@ Public Class frmMainXLSEsegui
                                     cAnagPerc = Nothing
                                 End If
                             Case Is <= 250
-                                s1 = r.Item(rG("ChiaveXLS"))
+                                s1 = Nz(r.Item(rG("ChiaveXLS")), "", True)
                                 If s1 <> "" Then
                                     t.istruzione = cCampiDP.InserisciDPStringa(idx1, idx2, rG("DP"), s1)
                                     t.errore = 0
@@ -280,7 +280,7 @@ Public Class frmMainXLSEsegui
                                 tipoDato = cCampiDP.CercaDP(rG("DP")).Tipo
                                 Select Case tipoDato
                                     Case "C", "D"
-                                        s1 = r.Item(rG("ChiaveXLS"))
+                                        s1 = Nz(r.Item(rG("ChiaveXLS")), "", True)
                                         If s1 <> "" Then
                                             t.istruzione = cCampiDP.InserisciDPStringa(idx1, idx2, rG("DP"), s1)
                                             t.errore = 0
