@@ -44,30 +44,33 @@ Module SendData
         req.ContentLength = jsonDataBytes.Length
 
         ' Get the request stream.
-        Dim dataStream As System.IO.Stream = req.GetRequestStream()
+        Using dataStream As System.IO.Stream = req.GetRequestStream()
 
-        ' Write the data to the request stream.
-        dataStream.Write(jsonDataBytes, 0, jsonDataBytes.Length)
+            ' Write the data to the request stream.
+            dataStream.Write(jsonDataBytes, 0, jsonDataBytes.Length)
 
-        ' Close the Stream object.
-        dataStream.Close()
+            ' Close the Stream object.
+        End Using
 
         ' Get the response.
-        Dim response As WebResponse = req.GetResponse()
+        Using response As WebResponse = req.GetResponse()
 
-        ' Get the stream containing content returned by the server.
-        dataStream = response.GetResponseStream()
+            ' Get the stream containing content returned by the server.
+            Using dataStream As System.IO.Stream = response.GetResponseStream()
 
-        ' Open the stream using a StreamReader for easy access.
-        Dim reader As StreamReader = New StreamReader(dataStream)
+                ' Open the stream using a StreamReader for easy access.
+                Using reader As StreamReader = New StreamReader(dataStream)
 
-        ' Read the content.
-        Dim responseFromServer As String = reader.ReadToEnd()
+                    ' Read the content.
+                    Dim responseFromServer As String = reader.ReadToEnd()
 
-        ' Clean up the streams.
-        reader.Close()
-        dataStream.Close()
-        Return responseFromServer
+                    ' Clean up the streams.
+                    reader.Close()
+                    dataStream.Close()
+                    Return responseFromServer
+                End Using
+            End Using
+        End Using
     End Function
 
     Public Function SendRequest(ByVal uri As System.Uri, ByVal jsonString As String,
