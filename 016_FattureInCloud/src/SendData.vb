@@ -210,12 +210,7 @@ Module SendData
                         End If
                     End If
 
-                    If arrayString(count).IndexOf("}") <> -1 Then
-                        newString += "}"
-                    End If
-                    If arrayString(count).IndexOf("]") <> -1 Then
-                        newString += "]"
-                    End If
+                    newString += arrayString(count).Substring(arrayString(count).LastIndexOf(""""c) + 1)
                 Else
                     If newString = "" Then
                         newString += arrayString(count)
