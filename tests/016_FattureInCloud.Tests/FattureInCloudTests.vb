@@ -35,6 +35,18 @@ Public Class FattureInCloudTests
         Assert.Equal("company", (Await fic.GetClienteV2(lista(0).id)).type)
     End Function
 
+    ' A client without VAT number (a person) comes first on the page: the company is still found by its VAT number
+    ' and updated, not created a second time.
+    <Fact>
+    Public Async Function ClienteInserisci_UnClienteSenzaPartitaIvaNonDuplicaLAzienda() As Task
+        Await fic.ClienteInserisciV2(New ClienteV2Send With {.name = "MARIO ROSSI", .vat_number = Nothing, .tax_code = "RSSMRA80A01H501U"})
+        Await fic.ClienteInserisciV2(New ClienteV2Send With {.name = "ALFA SRL", .vat_number = "01234567890", .tax_code = "01234567890"})
+        Await fic.ClienteInserisciV2(New ClienteV2Send With {.name = "ALFA SPA", .vat_number = "01234567890", .tax_code = "01234567890"})
+
+        Dim lista = CType((Await fic.ClienteListaV2()).data, IList(Of ClienteLimitatoV2))
+        Assert.Equal({"MARIO ROSSI", "ALFA SPA"}, lista.Select(Function(c) c.name))
+    End Function
+
     <Fact>
     Public Async Function UltimaData_LUltimoDocumentoDellAnnoRichiesto() As Task
         For Each data As String In {"2024-03-10", "2024-11-05", "2025-01-15"}
