@@ -54,6 +54,24 @@ Public Class XMLTests
         Assert.Equal("luca@prova.it", dipendente("Email").InnerText)
     End Sub
 
+    ' The employee's INPS branch (DP 1026) is not among the employer's branches: the INPS number is the employer's.
+    <Fact>
+    Public Sub Tipologia4_FilialeNonTrovata_MatricolaDellErogante()
+        Esegui(CsLav, "INSERT INTO G_AnaErog (CodErogante, Debr, Rags, Main) VALUES (188, 'DITTA FILIALI', 'DITTA FILIALI SRL', '9876543210XY')",
+               "INSERT INTO Z_TabFiliali (CodErogante, Codice, Main) VALUES (188, 1, '1111111111AB')",
+               "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi) VALUES (188, 7, 1, 'GIALLI', 'LUCA', 'GLLLCU70C03H501Z')",
+               "INSERT INTO Z_TestiDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (188, 7, 266, '1970-03-03')",
+               "INSERT INTO Z_NumDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (188, 7, 1026, 2)")
+        CreaUtente(1808)
+        Dim cartella As String = NuovaCartella()
+
+        Lancia("4,ALAPAGPLUS,188,0,1808," & cartella & ",1.0", "XMLTests.EsportaFiliali")
+
+        Dim doc As New XmlDocument()
+        doc.Load(Directory.GetFiles(cartella, "TPLSalute_188_*.xml").Single())
+        Assert.Equal("9876543210", doc.SelectSingleNode("/ImportAzienda/Dipendente/MatricolaINPS").InnerText)
+    End Sub
+
     <Fact>
     Public Sub Tipologia2_SiApreLaCartellaDelFile()
         Esegui(CsLav, "INSERT INTO G_AnaErog (CodErogante, Debr, Rags) VALUES (185, 'DITTA CARTELLA', 'DITTA CARTELLA SRL')",
@@ -136,6 +154,10 @@ Public Class XMLTests
 
     Public Shared Sub EsportaTPL(ByVal f As Form)
         Esporta(f, "184", "GIALLI")
+    End Sub
+
+    Public Shared Sub EsportaFiliali(ByVal f As Form)
+        Esporta(f, "188", "GIALLI")
     End Sub
 
     Private Shared Sub Esporta(ByVal f As Form, ByVal erogante As String, ByVal dipendente As String)
