@@ -34,6 +34,25 @@ Public Class ImportazioneTests
         Assert.Equal("BALLERINA", Leggi(CsLav, "SELECT ValoreDP FROM Z_TestiDP_Per WHERE CodErogante = 183 AND CodDipendente = 2 AND CodDP = 150"))
     End Sub
 
+    ' The first employee's surname cell is empty: that field is left out and the import goes on with the next row.
+    <Fact>
+    Public Sub Tipologia3_UnaCellaVuotaNonFermaLImportazione()
+        Esegui(CsLav, "INSERT INTO G_AnaErog (CodErogante, Rags) VALUES (189, 'DITTA CELLE SRL')",
+               "INSERT INTO Z_TabPersonaliEx (CodErogante, IDTab, Riga, Tito, Descri, DP) VALUES (189, 1, 1, 'SCHEMA PROVA', 'CODICE', -1)",
+               "INSERT INTO Z_TabPersonaliEx (CodErogante, IDTab, Riga, Tito, Descri, DP) VALUES (189, 1, 2, 'SCHEMA PROVA', 'COGNOME', 8)")
+        CreaUtente(1809)
+        Dim cartella As String = NuovaCartella()
+        Using wb As New XLWorkbook()
+            wb.Worksheets.Add("Dipendenti").Cell(1, 1).InsertData({New Object() {"CODICE", "COGNOME"}, New Object() {1, Nothing}, New Object() {2, "BIANCHI"}})
+            wb.SaveAs(Path.Combine(cartella, "dipendenti.xlsx"))
+        End Using
+
+        Dim uscita As String = Lancia("3,ALAPAGPLUS,189,0,1809," & cartella & ",1.0", "ImportazioneTests.Importa")
+
+        Assert.Contains("Importazione eseguita correttamente", uscita)
+        Assert.Equal("BIANCHI", Leggi(CsLav, "SELECT Cogd FROM Z_AnaDP WHERE CodErogante = 189 AND CodDipendente = 2"))
+    End Sub
+
     <Fact>
     Public Sub Tipologia3_LAnteprimaHaPerIntestazioneLeColonneDelFoglio()
         CreaUtente(1803)
