@@ -128,9 +128,11 @@ Public Class cnt_Selezione_Percipienti
             If stTutti = True And List2.SelectedIndex = 0 Then 'Gestione della prima riga della List (Tutti i percipienti)
                 If List2.GetSelected(0) = True Then
                     'In questa seleziono tutti gli elementi, al di fuori del primo. Se il primo elemento non è seelzionato, verrà restituito un elenco vuoto (ElencoPercipienti="")
+                    AggiornaList = False
                     For i As Integer = 1 To List2.Items.Count - 1
                         List2.SetSelected(i, False)
                     Next
+                    AggiornaList = True
                     ' "00000" stands for all payees when the first row is the "Tutti" entry.
                     ElencoPercipienti = "00000"
 
