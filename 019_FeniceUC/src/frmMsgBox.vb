@@ -33,8 +33,8 @@ Public Class frmMsgBox
         Txt(3) = "OK"
         txtWidth(3) = 5
 
-        ' Bit test on YesNo (4); YesNoCancel (3) shares no bit with it and is handled below.
-        If mButton And MsgBoxStyle.YesNo Then
+        ' The button bits must equal YesNo (4): RetryCancel (5) shares its bit. YesNoCancel is handled below.
+        If (mButton And (MsgBoxStyle.YesNo Or MsgBoxStyle.YesNoCancel)) = MsgBoxStyle.YesNo Then
             Txt(1) = "SI"
             Txt(2) = "NO"
             Txt(3) = ""
