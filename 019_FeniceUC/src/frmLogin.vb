@@ -4,7 +4,7 @@ Public Class frmLogin
     Private mForzaMemorizzazione As Boolean
 
     Public Sub Init(ByRef UID As String, ByRef PWD As String, ImmagineSfondo As Image, ImmagineLogo As Image, Caption As String, Optional ByVal TextColor As Color = Nothing, Optional ByRef ForzaMemorizzazione As Boolean = False)
-        If Not IsNothing(TextColor) Then
+        If Not TextColor.IsEmpty Then
             UsernameLabel.ForeColor = TextColor
             PasswordLabel.ForeColor = TextColor
         End If
