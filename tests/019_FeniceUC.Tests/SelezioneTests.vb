@@ -48,4 +48,28 @@ Public Class SelezioneTests
         End Using
     End Sub
 
+    ' A caller hands on the employer and payee chosen before (011 frmSelezionaEroganti passes its list): both come
+    ' back selected, the payees listed are that employer's.
+    <Fact>
+    Public Sub Init_RiproponeErogantiEPercipientiPassati()
+        Dim cs As String = SqlStandIn.Shared.ConnectionString("APWCORRENTE")
+        Esegui(cs, "DELETE FROM Z_AnaDP WHERE CodErogante = 821",
+                   "DELETE FROM G_AnaErog WHERE CodErogante = 821",
+                   "INSERT INTO G_AnaErog (CodErogante, Debr) VALUES (821, 'GAMMA')",
+                   "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd) VALUES (821, 12, 1, 'ROSSI', 'MARIO')",
+                   "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd) VALUES (821, 345, 1, 'BIANCHI', 'ANNA')")
+
+        Using f As New Form()
+            Dim sel As New cnt_Selezione()
+            f.Controls.Add(sel)
+            f.Show()
+            sel.Init(1, 0, True, cs, cs, cs, False, "821", "00345")
+
+            Dim percipienti As ListBox = CType(sel.Controls.Find("List2", True)(0), ListBox)
+            Assert.Equal(2, percipienti.Items.Count)
+            Assert.Equal("00345", sel.ElencoPerc)
+            Assert.Contains("BIANCHI", percipienti.GetItemText(percipienti.SelectedItem))
+        End Using
+    End Sub
+
 End Class
