@@ -72,4 +72,29 @@ Public Class SelezioneTests
         End Using
     End Sub
 
+    ' Certificates (cnt_Selezione_CU): the default employer is chosen and loaded at Init; two self-employed
+    ' payees chosen give their two tax codes.
+    <Fact>
+    Public Sub SelezioneCU_DueAutonomiDannoIDueCodiciFiscali()
+        Dim cs As String = SqlStandIn.Shared.ConnectionString("APWCORRENTE")
+        Esegui(cs, "DELETE FROM MOD_CU WHERE CodErogante = 831",
+                   "DELETE FROM G_AnaErog WHERE CodErogante = 831",
+                   "INSERT INTO G_AnaErog (CodErogante, Debr) VALUES (831, 'EPSILON')",
+                   "INSERT INTO MOD_CU (Anno, CodErogante, Modulo, Campo, Bis, Tipo, CodFisc, Valore, Importa) VALUES (2024, 831, 1, 'AU000000', 0, 'A', 'RSSMRA80A01H501U', 'ROSSI MARIO', 0)",
+                   "INSERT INTO MOD_CU (Anno, CodErogante, Modulo, Campo, Bis, Tipo, CodFisc, Valore, Importa) VALUES (2024, 831, 1, 'AU000000', 0, 'A', 'BNCNNA85B41F205X', 'BIANCHI ANNA', 0)")
+
+        Using f As New Form()
+            Dim sel As New cnt_Selezione_CU()
+            f.Controls.Add(sel)
+            f.Show()
+            sel.Init(831, False, True, cs, cs, cs, "2024", -1)
+
+            Dim autonomi As ListBox = CType(sel.Controls.Find("List3", True)(0), ListBox)
+            Assert.Equal(2, autonomi.Items.Count)
+            autonomi.SetSelected(0, True)
+            autonomi.SetSelected(1, True)
+            Assert.Equal("BNCNNA85B41F205X,RSSMRA80A01H501U", sel.ElencoPercCertV)
+        End Using
+    End Sub
+
 End Class
