@@ -102,4 +102,21 @@ Public Class RenvoLinTests
         Assert.Equal("", abil.Get_ZalsaNix())
     End Sub
 
+    <Fact>
+    Public Sub Categoria_Init_DaLeQualificheELeCategorieDellErogante()
+        Esegui(csLav, "INSERT INTO Z_TabQualifiche (CodErogante, Codice, Descrizione) VALUES (14, '1', 'OPERAIO'), (14, '2', 'IMPIEGATO')")
+        Esegui(csLav, "INSERT INTO Z_TabTrascodifica (CodErogante, IDli, Deli) VALUES (14, 'Q', 'QUADRO')")
+        Dim cat As New clsCategoria
+
+        cat.Init(csLav, 14)
+
+        Dim qualifiche As New List(Of String)
+        While cat.GetQualifiche.Read()
+            qualifiche.Add(CStr(cat.GetQualifiche("Codice")) & " " & CStr(cat.GetQualifiche("Descrizione")))
+        End While
+        Assert.Equal({"1 OPERAIO", "2 IMPIEGATO"}, qualifiche.OrderBy(Function(q) q).ToArray())
+        Assert.True(cat.GetTrascodifica.Read())
+        Assert.Equal("QUADRO", CStr(cat.GetTrascodifica("Deli")))
+    End Sub
+
 End Class
