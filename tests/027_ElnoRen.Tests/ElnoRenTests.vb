@@ -490,4 +490,78 @@ Public Class ElnoRenTests
         Directory.Delete(condivisione, True)
     End Sub
 
+    <Fact>
+    Public Sub IoSelPerc_SceltaDelDipendente_RestituisceIlSuoCodiceFiscale()
+        Esegui(csLav, "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi) VALUES (856, 1, 1, 'ALFA', 'ANNA', 'LFANNA80A41H501X'), (856, 2, 1, 'BETA', 'BRUNO', 'BTABRN75B02H501Y')")
+        Dim ctl As New IoSelPerc
+        Using f As Form = SuForm(ctl)
+            ctl.ParametriConnessione = csLav
+            ctl.CodErogante = 856
+
+            ctl.CodDipendente = 2
+
+            Assert.Equal(2, ctl.CodDipendente)
+            Assert.Equal("BTABRN75B02H501Y", ctl.CoFi)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IoMsgBox_OkAnnulla_MostraOKEAnnulla()
+        Dim ctl As New IoMsgBox
+        Using f As Form = SuForm(ctl)
+            ctl.Init("Confermi?", MsgBoxStyle.OkCancel Or MsgBoxStyle.Question)
+
+            Dim tasti = Figlio(Of Control)(ctl, "Pulsantiera").Controls.Cast(Of Control).Where(Function(b) b.Visible).OrderBy(Function(b) b.Left)
+            Assert.Equal({"OK", "ANNULLA"}, tasti.Select(Function(b) b.Text).ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub cntAvanzamento_InitADueBarreDopoUnaAUna_MostraLaSecondaBarra()
+        Dim ctl As New cntAvanzamento
+        Using f As Form = SuForm(ctl)
+            ctl.Init(3, 2)
+            Assert.False(Figlio(Of ProgressBar)(ctl, "PBPerc").Visible)
+
+            ctl.Init(3, 0)
+
+            Assert.True(Figlio(Of ProgressBar)(ctl, "PBPerc").Visible)
+            Assert.Equal("Percipienti", Figlio(Of Label)(ctl, "lblPerc").Text)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IoSelezioneArchiviazione_TuttiIProduttori_AzzeraIDestinatariScelti()
+        Dim csArch As String = SqlStandIn.Shared.ConnectionString("APWARCH1")
+        Esegui(csArch, "INSERT INTO D_Archiviazione (CodErogante, PiCf, Rags, Cogd, Nomd, Cofi) VALUES (857, '00000000857', 'ARCHIVIO 857', 'ROSSI', 'MARIO', 'RSSMRA80A01H501U'), (858, '00000000858', 'ARCHIVIO 858', 'VERDI', 'ANNA', 'VRDNNA85M41H501Z')")
+        Dim ctl As New IoSelezioneArchiviazione
+        Using f As Form = SuForm(ctl)
+            ctl.ParametriConnessione = csArch
+            ctl.Init()
+            Dim produttori As ListBox = Figlio(Of ListBox)(ctl, "List1")
+            produttori.SetSelected(produttori.FindStringExact("ARCHIVIO 857"), True)
+            Figlio(Of ListBox)(ctl, "List2").SetSelected(0, True)
+            Assert.Equal("'RSSMRA80A01H501U'", ctl.ElencoPercV)
+
+            Figlio(Of Button)(ctl, "cmdTuttiE").PerformClick()
+
+            Assert.Contains("'00000000857','00000000858'", ctl.ElencoErogV)
+            Assert.Equal("", ctl.ElencoPercV)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub IoSelErog_CodiceScelto_DaIlNomeDellErogante()
+        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags, Debr) VALUES (865, 'SCELTA ERO SRL', 'SCELTA ERO')")
+        Dim ctl As New IoSelErog
+        Using f As Form = SuForm(ctl)
+            ' the code list fills before the name list: its first row finds no name yet
+            ctl.ParametriConnessione = csLav
+
+            ctl.CodErogante = 865
+
+            Assert.Equal("SCELTA ERO", ctl.Erogante)
+        End Using
+    End Sub
+
 End Class
