@@ -64,6 +64,7 @@ Public Class clsCategoria
             EseguiSQLRS(sql, rsTQualifiche, m_cn)
             m_cn.Close()
         Catch ex As Exception
+            m_cn.Close()
             MsgBox(ex.Message & vbCrLf & "CaricaQualifiche - Erogante:" & Erogante & " of " & "clsCategoria")
         End Try
         m_cn = Nothing
@@ -85,6 +86,7 @@ Public Class clsCategoria
             rs.Close()
             m_cn.Close()
         Catch ex As Exception
+            m_cn.Close()
             MsgBox(ex.Message & vbCrLf & "CaricaQualifica - Erogante:" & Erogante & " - Codice:" & Codice & " of " & "clsCategoria")
         End Try
         m_cn = Nothing
@@ -101,6 +103,7 @@ Public Class clsCategoria
             EseguiSQLRS(sql, rsTTrascodifica, m_cn)
             m_cn.Close()
         Catch ex As Exception
+            m_cn.Close()
             MsgBox(ex.Message & vbCrLf & "CaricaCategorie - Erogante:" & Erogante & " of " & "clsCategoria")
         End Try
 
@@ -123,6 +126,7 @@ Public Class clsCategoria
             rs.Close()
             m_cn.Close()
         Catch ex As Exception
+            m_cn.Close()
             MsgBox(ex.Message & vbCrLf & "CaricaCategoria - Erogante:" & Erogante & " - Codice:" & Codice & " of " & "clsCategoria")
         End Try
         m_cn = Nothing
