@@ -389,6 +389,7 @@ Public Module UtilDatabaseGen
         Catch ex As Exception
             MsgBox(ex.Message & vbCrLf & "OrdinamentoElaborati - Tipo:" & Tipo & " - Erogante:" & Erogante & " - PerELa:" & PerEla & " in astOrdinamenti")
         End Try
+        lcnc.Close()
         Return LeggoNew
     End Function
 
