@@ -490,14 +490,14 @@ Partial Module UniEMENS
 
                     End If
 
-                Case 1022
+                Case "1022"
                     ' The value is zero-padded to three digits, so 7 becomes "007".
                     RetVal = Format(GenDP(1022).valore, "000")
 
-                Case 2238
+                Case "2238"
                     RetVal = Format(GenDP(2238).valore, "000")
 
-                Case 170, 239   '/* Data di cessazione */
+                Case "170", "239"   '/* Data di cessazione */
                     RetVal = GenDP(Val(Selettore)).valore
 
             End Select
