@@ -130,4 +130,37 @@ INSERT INTO D_Archiviazione (CodErogante, NomeFile, VisibilitaPortale, Stato) VA
         Assert.Equal(2, CInt(Leggi(csArch, "SELECT Stato FROM D_Archiviazione WHERE CodErogante = 44 AND NomeFile = 'interno.pdf'")))
     End Sub
 
+    <Fact>
+    Public Sub Attivita4_ChiusuraDiDueErogantiConTreVoci_LiChiudeEntrambiNellaStessaPassata()
+        ' Each employer has three closing items of one rule row each: every item is checked, and the
+        ' second employer is closed in the same pass as the first.
+        For Each erog In {45, 46}
+            Esegui(csLav, $"INSERT INTO G_AnaErog (CodErogante, Rags, s30, s57) VALUES ({erog}, 'DITTA CHIUSURA', '2', '2024');
+INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi) VALUES ({erog}, 1, 1, 'ROSSI', 'MARIO', 'RSSMRA80A01H501U');
+INSERT INTO Z_AnaIndirizzi (CodErogante, CodDipendente, DataInizio, Indd, Cmre, Pvre, Capd, Coco, Blocco) VALUES ({erog}, 1, '2000-01-01', 'VIA ROMA 1', 'ROMA', 'RM', '00100', 'H501', 0);
+INSERT INTO Z_AusMeseTab (CodErogante, Desp, Dat1, Dat2) VALUES ({erog}, 'MARZO 2024', '01/03/2024', '31/03/2024');
+INSERT INTO Z_ControlloStato (CodErogante, F1, F5, F8, F9, F10) VALUES ({erog}, 0, 1, 1, 0, 1);
+INSERT INTO Z_TabCatDes (CodErogante, IDDeco, Deco) VALUES ({erog}, 1, 'IMPIEGATI');
+INSERT INTO Z_TabCatDati (CodErogante, Qudi, Lidi, Deta, Aeta, Danz, Aanz) VALUES ({erog}, 1, 1, 0, 99, 0, 99);
+INSERT INTO Z_TabSerDati (CodErogante, IdRi, IDCo, Impo) VALUES ({erog}, 1, 1, 0);
+INSERT INTO Z_TabDate (CodErogante, Nuri, Data) VALUES ({erog}, 1, '01/01/2024');
+INSERT INTO Z_TabIRPEF (CodErogante, NuTa, Nuri, Scan, Scme, Iman, Imme, Perc) VALUES ({erog}, 1, 1, 15000, 1250, 23, 23, 0);
+INSERT INTO Z_NumDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES ({erog}, 1, 301, 1000);
+INSERT INTO Z_TestiDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES ({erog}, 1, 133, '1');
+INSERT INTO Z_TestiDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES ({erog}, 1, 134, '1');
+INSERT INTO Z_TestiDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES ({erog}, 1, 266, '01/01/2020');
+INSERT INTO Z_TestiDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES ({erog}, 1, 267, '01/01/2020')")
+            For voce As Integer = 8701 To 8703
+                Esegui(csLav, $"INSERT INTO Z_SCaTe (CodErogante, Covo, Devo, Tipo, INPS, IRPE, TFRA, D201, D202, D203, D204, D205, D206, D207, D208, D209, D210, Qual, Inib, STCe, STBo, Totalizzatori) VALUES ({erog}, {voce}, 'CHIUSURA', 'N', '', '', '', '', '', '', '', '', '', '', '', '', '', 1, 0, 0, 0, '0000000000');
+INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2, OpI2, Istr) VALUES ({erog}, {voce}, 1, 'RV', '{voce}', 'DP', '301', 'X', 'CN', '1', '')")
+            Next
+        Next
+        Esegui(csGen, "INSERT INTO CO_Regioni (IDReg, DERE, CORE, ALAG) VALUES (19, 'SICILIA', 'SI', 1.23)")
+
+        Assert.Equal(2000, Elabora(44, 4, "045046", ""))
+
+        Assert.Equal(2, CInt(Leggi(csGen, "SELECT COUNT(*) FROM Y_Monitor WHERE IDUtente = 44 AND Stato = 2000")))
+        Assert.Equal("01/04/2024", CStr(Leggi(csLav, "SELECT Dat1 FROM Z_AusMeseTab WHERE CodErogante = 46")))
+    End Sub
+
 End Class
