@@ -163,4 +163,10 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
         Assert.Equal("01/04/2024", CStr(Leggi(csLav, "SELECT Dat1 FROM Z_AusMeseTab WHERE CodErogante = 46")))
     End Sub
 
+    <Fact>
+    Public Sub Attivita2_StampaLULSenzaLavoroNelServizio_ChiudeLaRichiesta()
+        ' Activities 2, 3 and 5 have no job here: the request is closed, not queued again.
+        Assert.Equal(2000, Elabora(45, 2, "047", ""))
+    End Sub
+
 End Class
