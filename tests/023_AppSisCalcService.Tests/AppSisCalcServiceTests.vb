@@ -125,4 +125,15 @@ INSERT INTO Z_NumDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (31
         Assert.Equal(file, CStr(Leggi(csGen, "SELECT DescrizioneStato FROM Y_Monitor WHERE IDUtente = 13 AND Attivita = 10")))
     End Sub
 
+    <Fact>
+    Public Sub Attivita1_PrimoEroganteSenzaVoci_CalcolaComunqueIlSecondo()
+        CreaErogante(22)
+        Esegui(csLav, "DELETE FROM Z_SCaTe WHERE CodErogante = 22")
+        CreaErogante(23)
+
+        Assert.Equal(2000, Elabora(14, 1, "022023", "", ""))
+
+        Assert.Equal(2100D, CDec(Leggi(csLav, "SELECT RV FROM Z_TabRisultati WHERE CodErogante = 23 AND CodDipendente = 1 AND Voce = 2")))
+    End Sub
+
 End Class
