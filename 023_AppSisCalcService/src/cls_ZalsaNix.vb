@@ -63,6 +63,8 @@ Public Class cls_ZalsaNix
             Loop
         Catch ex As Exception
             Costanti_VarGlob.ListaErrori.Add(ex.Message & " in CaricaDati_1 of cls_ZalsaNix")
+        Finally
+            If rsTB1 IsNot Nothing Then rsTB1.Close()
         End Try
     End Sub
 
@@ -98,6 +100,8 @@ Public Class cls_ZalsaNix
             Loop
         Catch ex As Exception
             Costanti_VarGlob.ListaErrori.Add(ex.Message & " in CaricaDati_2 of cls_ZalsaNix")
+        Finally
+            If rsTB1 IsNot Nothing Then rsTB1.Close()
         End Try
     End Sub
 
@@ -123,6 +127,8 @@ Public Class cls_ZalsaNix
             Loop
         Catch ex As Exception
             Costanti_VarGlob.ListaErrori.Add(ex.Message & " in CaricaDate of cls_ZalsaNix")
+        Finally
+            If rsTB1 IsNot Nothing Then rsTB1.Close()
         End Try
     End Sub
 
