@@ -70,6 +70,8 @@ Public Class cls_Z_AnaFami
             End While
         Catch ex As Exception
             ListaErrori.Add(ex.Message & " in CaricaDati of cls_Z_AnaFami")
+        Finally
+            If rsFil IsNot Nothing Then rsFil.Close()
         End Try
 
         Return L_AnaFami
