@@ -32,7 +32,7 @@ Public Class ucTextBox
         Dim currentTime As Integer = Environment.TickCount
 
         ' Controlla se il tempo tra le due ultime chiamate è inferiore alla soglia del doppio click
-        If currentTime - lastClickTime <= SystemInformation.DoubleClickTime Then
+        If ((CLng(currentTime) - lastClickTime) And &HFFFFFFFFL) <= SystemInformation.DoubleClickTime Then
             RaiseEvent txtDoubleClick(sender, e)
         End If
 
