@@ -87,8 +87,7 @@ Public Class ucPI
         Set(ByVal value As String)
             If Not String.IsNullOrEmpty(value) Then
                 Dim Tips As New clsToolTip
-                Dim tooltip As New C1.Win.SuperTooltip.C1SuperTooltip
-                tooltip.SetToolTip(Me.C1CF, Tips.CreateToolTip(value))
+                C1SuperTooltip1.SetToolTip(Me.C1CF, Tips.CreateToolTip(value))
             End If
         End Set
     End Property
