@@ -30,4 +30,18 @@ Public Class ValidazioneTests
         Assert.Contains("Errore: ", File.ReadAllText(Path.Combine(cartella, "ko", "RisultatoValidazione.txt")))
     End Sub
 
+    <Fact>
+    Public Sub EseguiValidazione_InUnaNuovaCartellaITotaliPartonoDaZero()
+        Dim cartella As String = Path.Combine(Path.GetTempPath(), "val" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(cartella, "Modelli"))
+        File.WriteAllText(Path.Combine(cartella, "Modelli", "AnagraficaAziende.xsd"), Schema)
+        For Each sotto As String In {"ko", "ok"}
+            Directory.CreateDirectory(Path.Combine(cartella, sotto))
+            File.WriteAllText(Path.Combine(cartella, sotto, "aziende.xml"), If(sotto = "ok", "<Aziende><Azienda CF=""01234567890""/></Aziende>", "<Aziende><Azienda/></Aziende>"))
+            Validazione.EseguiValidazione(4, Path.Combine(cartella, sotto, "aziende.xml"), cartella)
+        Next
+
+        Assert.True(Validazione.VerificaXML(Path.Combine(cartella, "ok", "RisultatoValidazione.txt")))
+    End Sub
+
 End Class
