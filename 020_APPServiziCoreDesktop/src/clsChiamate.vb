@@ -225,7 +225,7 @@ Public Class clsChiamate
             Dim param1 As String() = param.Split("&")
             For Each riga As String In param1
                 ' An entry with no "=" has no element (1), so the lookup below throws and the rest
-                ' of the entries are skipped. Apart from FILTRO1, a value that itself contains "="
+                ' of the entries are skipped. Apart from FILTRO1-4, a value that itself contains "="
                 ' keeps only the text before its first "=".
                 Chiave = riga.Split("=")(0)
                 Select Case Chiave
@@ -290,11 +290,11 @@ Public Class clsChiamate
                     Case "FILTRO1"
                         strParametri.filtro1 = riga.Split(New Char() {"="c}, 2)(1)
                     Case "FILTRO2"
-                        strParametri.filtro2 = riga.Split("=")(1)
+                        strParametri.filtro2 = riga.Split(New Char() {"="c}, 2)(1)
                     Case "FILTRO3"
-                        strParametri.filtro3 = riga.Split("=")(1)
+                        strParametri.filtro3 = riga.Split(New Char() {"="c}, 2)(1)
                     Case "FILTRO4"
-                        strParametri.filtro4 = riga.Split("=")(1)
+                        strParametri.filtro4 = riga.Split(New Char() {"="c}, 2)(1)
                     Case "TIPOFILE"
                         ' The value passes through CInt before being stored as text, so "05" is
                         ' stored as "5", and non-numeric text throws.
