@@ -387,8 +387,8 @@ Public Class clsImportazioneAssenze
                         If ICol.Data > -1 Then .Data = _datarow(ICol.Data)
                         If ICol.DescCausale > -1 Then .DescCausale = CStr(Utilità.Nz(_datarow(ICol.DescCausale), "", True))
                         If ICol.PUC > -1 Then .PUC = CStr(Utilità.Nz(_datarow(ICol.PUC), "", True))
-                        ' An empty value cell makes CDbl throw. The loop ends and only the rows
-                        ' read so far stay in the list.
+                        ' An empty value cell makes CDbl throw. The loop ends and the list is
+                        ' emptied, so a partial file is not imported.
                         If ICol.Valore > -1 Then .Valore = CDbl(Utilità.Nz(_datarow(ICol.Valore), "", True))
                         ' The last column may be missing from short rows, so the index is checked
                         ' against the row length first.
@@ -402,6 +402,7 @@ Public Class clsImportazioneAssenze
             Next
             _DataSet = Nothing
         Catch ex As Exception
+            lDatiImport.Clear()
             Utilità.StampaErr(0, ex.Message & " in CaricaExcelInLista")
         End Try
     End Sub
