@@ -245,6 +245,8 @@ Public Class ServiziTests
                                                                If f.GetType.Name = "frmXLSVerticale" AndAlso f.Visible Then
                                                                    avvio.Stop()
                                                                    CType(f.GetType.GetProperty("txtPercorso", flags).GetValue(f), Windows.Forms.Control).Text = foglio
+                                                                   ' Employer 9 is new: it is created only with "Creazione automatica Eroganti" ticked.
+                                                                   CType(f.GetType.GetProperty("chkCreaEroganti", flags).GetValue(f), Windows.Forms.CheckBox).Checked = True
                                                                    f.GetType.GetMethod("CaricaExcelInLista", flags).Invoke(f, Nothing)
                                                                    f.GetType.GetMethod("Pulsantiera_TastoPremuto", flags).Invoke(f, New Object() {1})
                                                                    f.GetType.GetMethod("Pulsantiera_TastoPremuto", flags).Invoke(f, New Object() {2})
