@@ -379,6 +379,23 @@ Public Class ServiziTests
         Assert.Equal("5", CStr(Leggi("APWCORRENTE", "SELECT g04 FROM P_GesPresenzeLU WHERE CodErogante = 20 AND Codi = 1")))
     End Sub
 
+    ' FUNZ=20 with a reason in sixtieths that counts days (Ope X): its total (tVmgg) is the number of days, 3, not
+    ' 3 minutes (0.03).
+    <Fact>
+    Public Sub Funz20_CausaleAGiorniInSessantesimi()
+        Esegui("APWCORRENTE", "INSERT INTO G_AnaErog2 (CodErogante, AssenzeCol2, AssenzeCol3, AssenzeCol4, AssenzeCol6, AssenzeRigaIntestazione) VALUES (27, 'A', 'B', 'C', 'D', 1)")
+        Esegui("APWCORRENTE", "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Cogd, N37) VALUES (27, 1, 'BIANCHI', 1)")
+        Esegui("APWCORRENTE", "INSERT INTO P_TabCauPre (CodErogante, Codi, Caus, Vmgg, Ope, Cagg, Sessantesimi) VALUES (27, 1, 'Ordinarie', 0, '', '', 1), (27, 3, 'Malattia', 1, 'X', 'M', 1)")
+        Dim file As String = Foglio("giorni.xlsx", {New Object() {"Dip", "Data", "Causale", "Ore"},
+            New Object() {"1", "03/02/2025", "Malattia", "1"}, New Object() {"1", "04/02/2025", "Malattia", "1"}, New Object() {"1", "05/02/2025", "Malattia", "1"}})
+        Dim finito As Boolean
+
+        Avvia("IDU=20 FUNZ=20 EROG=27 PERIODO=202502 PERCORSO=" & file, finito, 60)
+
+        Assert.True(finito)
+        Assert.Equal(3.0, CDbl(Leggi("APWCORRENTE", "SELECT tVmgg FROM P_GesPresenzeLU WHERE CodErogante = 27 AND Codi = 3")))
+    End Sub
+
     ' FUNZ=5 restores the base company (employer 1) from 001ARC99.jdt when the user accepts the newer version it
     ' carries (G_AnaErog.Atfr) and then deletes the file.
     <Fact>
