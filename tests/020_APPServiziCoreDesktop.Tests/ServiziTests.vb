@@ -451,6 +451,40 @@ Public Class ServiziTests
         Assert.Equal("007", doc.SelectSingleNode("//Lavoratore/CodiceQualifica").InnerText)
     End Sub
 
+    ' FUNZ=8 with a branch chosen in the INPS list (entries "<Main> - <code>"; none for a branch without Main): the
+    ' XML's Matricola is the branch's whole Main.
+    <Fact>
+    Public Sub Funz8_MatricolaDellaFilialeScelta()
+        Esegui("APWGEN", "INSERT INTO CO_Anagrafica (Codice, Comune, Comune1, Comune2, Provincia, CAP) VALUES ('Z881', 'BORGO OTTANTUNO', '', '', 'RM', '00181')")
+        Esegui("APWCORRENTE", "INSERT INTO G_AnaErog (CodErogante, Rags, PiCf, Main) VALUES (81, 'TEATRO SRL', '01234567891', '1111111111')")
+        Esegui("APWCORRENTE", "INSERT INTO Z_TabFiliali (CodErogante, Codice, Main) VALUES (81, 2, '2222222222'), (81, 3, NULL)")
+        Esegui("APWCORRENTE", "INSERT INTO P_TabCollocTesta (CodErogante, CodProduzione, Produzione) VALUES (81, 4, 'PROSA')")
+        Esegui("APWCORRENTE", "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Cogd, Nomd, Cofi) VALUES (81, 1, 'GIALLI', 'ELSA', 'GLLLSE80A41H501Y')")
+        Esegui("APWCORRENTE", "INSERT INTO P_TabCollocamento (CodErogante, Matr, CodProduzione, CodDipendente, Utente, Inizio, Fine, CodCat, Importo) " &
+               "VALUES (81, 1, 4, 1, 20, '2025-07-01', '2025-07-31', 7, 1000)")
+        Dim cartella As String = NuovaCartella("agib81")
+        Dim voci As Integer = 0
+
+        AvviaInterno("FUNZ=8 EROG=81 PRODUZIONE=4 PERCORSO=" & cartella, Sub(f)
+                                                                             If voci = 0 AndAlso f.GetType.Name = "frmAgibilita" AndAlso f.Visible Then
+                                                                                 Dim inps = CType(Controllo(f, "cmbINPS"), Windows.Forms.ComboBox)
+                                                                                 voci = inps.Items.Count
+                                                                                 CType(Controllo(f, "txtIndirizzo"), Windows.Forms.Control).Text = "VIA VERDI 2"
+                                                                                 CType(Controllo(f, "ListaComuni"), DraveRix.ucListaComuni).ImpostaComune("Z881")
+                                                                                 inps.SelectedIndex = voci - 1
+                                                                                 Premi(f, 1)
+                                                                                 Premi(f, 2)
+                                                                             ElseIf f.Modal AndAlso f.GetType.Name <> "frmAgibilita" Then
+                                                                                 f.Close()
+                                                                             End If
+                                                                         End Sub)
+
+        Dim doc As New Xml.XmlDocument()
+        doc.Load(Directory.GetFiles(cartella, "AGIB0810004_*.xml").Single())
+        Assert.Equal(2, voci)
+        Assert.Equal("2222222222", doc.SelectSingleNode("//Agibilita/Matricola").InnerText)
+    End Sub
+
     ' FUNZ=9 writes the TPL Salute XML of the employees chosen (permanent archive): their data (birth date, DP 266, as
     ' yyyy-MM-dd), the address and the working time (DP 407: 100 % gives FT).
     <Fact>
