@@ -654,6 +654,25 @@ Public Class ServiziTests
         Assert.Equal(326200, versioneImp)
     End Sub
 
+    ' FUNZ=18 with ANNO puts back from ArchiviGen.jag the municipal rates of that year as FUNZ=15 with the same ANNO
+    ' writes them (Versione from <year>000 on).
+    <Fact>
+    Public Sub Funz15_Poi18_ReimportaLeAliquoteDellAnno()
+        Dim cartella As String = NuovaCartella("jag18")
+        Esegui("APWGEN", "DELETE FROM W_Versione")
+        Esegui("APWGEN", "INSERT INTO W_Versione (Versione, VersioneImp) VALUES (24.1, 326110)")
+        Esegui("APWGEN", "INSERT INTO CO_Aliquote (Codice, Versione) VALUES ('H501', '2024001')")
+        Dim finito As Boolean
+        Avvia("IDU=20 FUNZ=15 ANNO=2024 PERCORSO=" & cartella, finito)
+        Esegui("APWGEN", "DELETE FROM CO_Aliquote WHERE Codice = 'H501'")
+
+        Avvia("IDU=20 FUNZ=18 ANNO=2024 PERCORSO=" & cartella, finito)
+
+        Esegui("APWGEN", "DELETE FROM W_Versione")
+        Assert.True(finito)
+        Assert.Equal(1, CInt(Leggi("APWGEN", "SELECT COUNT(*) FROM CO_Aliquote WHERE Codice = 'H501' AND Versione = '2024001'")))
+    End Sub
+
     ' FUNZ=19 copies the employers of ELENCOEROG to the history catalog under PERIODO (UP_Storicizza) and, for the
     ' annual copy (YYYY20) with AZZERA, resets the previous year (UP_AzzeraAnnoPrecedente_2025); both are logged.
     <Fact>
