@@ -64,9 +64,6 @@ Module SendData
                     ' Read the content.
                     Dim responseFromServer As String = reader.ReadToEnd()
 
-                    ' Clean up the streams.
-                    reader.Close()
-                    dataStream.Close()
                     Return responseFromServer
                 End Using
             End Using
@@ -78,53 +75,13 @@ Module SendData
                                 Optional ByVal method As String = "POST") As String
 
         ' Nulls and zero decimals are dropped and dates rewritten before encoding, so the length
-        ' below matches the cleaned body.
+        ' sent matches the cleaned body.
         jsonString = RimuoviNull(jsonString)
         ' ContentLength must be the UTF-8 byte count, which differs from the character count for
         ' accented text.
         Dim jsonDataBytes As Byte() = System.Text.Encoding.UTF8.GetBytes(jsonString)
 
-
-        ' Create the request object.
-        Dim req As WebRequest = WebRequest.Create(uri)
-
-        ' Set the ContentType property of the WebRequest.
-        req.ContentType = contentType
-
-        ' Set the request's method.
-        req.Method = method
-
-        ' Set the ContentLength property of the WebRequest.
-        req.ContentLength = jsonDataBytes.Length
-
-        ' Get the request stream.
-        Using dataStream As System.IO.Stream = req.GetRequestStream()
-
-            ' Write the data to the request stream.
-            dataStream.Write(jsonDataBytes, 0, jsonDataBytes.Length)
-
-            ' Close the Stream object.
-        End Using
-
-        ' Get the response.
-        Using response As WebResponse = req.GetResponse()
-
-            ' Get the stream containing content returned by the server.
-            Using dataStream As System.IO.Stream = response.GetResponseStream()
-
-                ' Open the stream using a StreamReader for easy access.
-                Using reader As StreamReader = New StreamReader(dataStream)
-
-                    ' Read the content.
-                    Dim responseFromServer As String = reader.ReadToEnd()
-
-                    ' Clean up the streams.
-                    reader.Close()
-                    dataStream.Close()
-                    Return responseFromServer
-                End Using
-            End Using
-        End Using
+        Return SendRequest(uri, jsonDataBytes, contentType, method)
     End Function
 
     ''' <summary>
