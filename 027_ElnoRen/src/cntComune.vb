@@ -179,6 +179,7 @@ Public Class cntComune
 
             Cursor = Cursors.Default
         Catch ex As Exception
+            Cursor = Cursors.Default
             MsgBox(ex.Message & " - in CaricaDati of cntComune", MsgBoxStyle.Exclamation)
 
 
@@ -195,6 +196,7 @@ Public Class cntComune
         Dim rsComune As SqlClient.SqlDataReader = Nothing
         Try
 
+            If GlobERO IsNot Nothing Then GlobERO.Close()
             GlobERO = ImpostaConnOleDb()
             ' Fields are reset first, so if no row matches, Comune keeps the displayed text and
             ' the other fields stay empty.
