@@ -273,6 +273,7 @@ Partial Public Class cntCreaEroganti
             ' The connection is reopened on every load. If opening fails, a message is shown and
             ' Nothing comes back, so the readers fail and the list stays empty. File modes open it
             ' too, though they run no query.
+            If GlobERO IsNot Nothing Then GlobERO.Dispose()
             GlobERO = ImpostaConnOleDb("", "", 1)
             Label1.Text = ""
             Label2.Text = ""
@@ -393,6 +394,10 @@ Partial Public Class cntCreaEroganti
 
     Private Sub UserControl_LostFocus(sender As Object, e As EventArgs) Handles Me.LostFocus
         ActiveXControlHelpers.HandleFocus(Me)
+    End Sub
+
+    Private Sub cntCreaEroganti_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If GlobERO IsNot Nothing Then GlobERO.Dispose()
     End Sub
 
 End Class
