@@ -232,8 +232,7 @@ Public Class cntF24VerificaCC
 
     ''' <summary>
     ''' The result is the month read from Peri of the first matching row, and 0 when nothing matches
-    ''' or the selection is empty. Any exception is swallowed, so the method then returns whatever
-    ''' month was found before the error.
+    ''' or the selection is empty. Any exception is passed on to the caller.
     ''' </summary>
     Public Function VerificaCentriCosto(ByVal CodErogante As Integer, ByVal Periodo As String, ByVal CentriCostoSelezionati As String) As Integer
         ' The split does not trim, so "1, 2" yields " 2", which never equals "2".
@@ -285,14 +284,16 @@ Public Class cntF24VerificaCC
                             End If
                         Next
                     End If
-                    ' This Exit For leaves the outer For Each, so the first hit ends the whole
+                    ' The first hit leaves the row loop, and the check after Close ends the whole
                     ' search.
-                    If Mese <> 0 Then Exit For
+                    If Mese <> 0 Then Exit While
                 End While
                 rsA.Close()
+                If Mese <> 0 Then Exit For
             Next
-        Catch ex As Exception
-
+        Finally
+            If rsA IsNot Nothing AndAlso Not rsA.IsClosed Then rsA.Close()
+            If GlobERO IsNot Nothing Then GlobERO.Close()
         End Try
     OutOfHere:
         Return Mese
