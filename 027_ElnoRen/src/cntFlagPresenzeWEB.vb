@@ -235,6 +235,7 @@ Partial Public Class cntFlagPresenzeWEB
             Dim stSql As String
             ' A new connection is opened on every call. If it cannot be opened, the reader stays
             ' Nothing and the resulting exception is reported by the handler below.
+            If GlobERO IsNot Nothing Then GlobERO.Dispose()
             GlobERO = ImpostaConnOleDb()
 
             ' m_CodErogante is an Integer, so only digits are concatenated here; the period is
@@ -270,6 +271,9 @@ Partial Public Class cntFlagPresenzeWEB
             rs.Close()
         Catch err As Exception
             MsgBox(err.Message & " in procedure CambiaFlag", MsgBoxStyle.Exclamation)
+        Finally
+            If rs1 IsNot Nothing Then rs1.Close()
+            If rs IsNot Nothing Then rs.Close()
         End Try
     End Sub
 
