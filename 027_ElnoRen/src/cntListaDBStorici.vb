@@ -224,6 +224,7 @@ Public Class cntListaDBStorici
                 ' EseguiSQLRS runs its query on GlobERO, so this connection must be open before
                 ' the query. On failure it returns Nothing after its own message; rs then stays
                 ' Nothing, and Read throws into the Catch below.
+                If GlobERO IsNot Nothing Then GlobERO.Dispose()
                 GlobERO = ImpostaConnOleDb()
                 st = "SELECT name FROM sys.databases ORDER BY name"
                 EseguiSQLRS(st, rs)
@@ -279,5 +280,9 @@ Public Class cntListaDBStorici
 
     Private Sub cntListaDBStorici_Load(sender As Object, e As EventArgs) Handles Me.Load
 
+    End Sub
+
+    Private Sub cntListaDBStorici_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If GlobERO IsNot Nothing Then GlobERO.Dispose()
     End Sub
 End Class
