@@ -83,7 +83,7 @@ Public Class cntListaServerSQL
 
         Function GetBoolean(ByVal Section As String, ByVal Key As String, ByVal [Default] As Boolean) As Boolean
             Dim tmp As Integer = GetPrivateProfileInt(Section, Key, CInt([Default]), strFilename)
-            Return (tmp = 1)
+            Return (tmp <> 0)
         End Function
 
 
