@@ -226,7 +226,9 @@ Public Partial Class cntPulsantiera
                     cmd_4.MouseUp, cmd_5.MouseUp, cmd_6.MouseUp, _
                     cmd_7.MouseUp, cmd_8.MouseUp, cmd_9.MouseUp, _
                     cmd_10.MouseUp
-        Comandi(CStr(sender.name))
+        If DirectCast(sender, Control).ClientRectangle.Contains(e.Location) Then
+            Comandi(CStr(sender.name))
+        End If
     End Sub
 
     ''' <summary>
@@ -294,7 +296,7 @@ Public Partial Class cntPulsantiera
                 Else
                     btnControll.TextAlign = ContentAlignment.MiddleCenter
                 End If
-                If (IsNothing(Images(i)) = False) Then btnControll.Image = Images(i)
+                btnControll.Image = Images(i)
             Else
                 btnControll.Enabled = False
                 btnControll.Visible = False
@@ -332,6 +334,7 @@ Public Partial Class cntPulsantiera
 
         Dim i As Integer
         Dim btnControll As Button
+        Dim btnDefault As Button = Nothing
 
         '####### Test #######
         For Each btnControll In Me.Controls
@@ -347,8 +350,8 @@ Public Partial Class cntPulsantiera
             btnControll.Visible = False
             btnControll.Text = ""
 
-            If i = TastoDefault Then
-                btnControll.Focus()
+            If i + 1 = TastoDefault Then
+                btnDefault = btnControll
             End If
         Next
         '####################
@@ -406,6 +409,8 @@ Public Partial Class cntPulsantiera
             If Abilitazione5 And StatoBottone.Visibile Then cmd_5.Visible = True
             If Abilitazione5 And StatoBottone.NonVisibile Then cmd_5.Visible = False
         End If
+
+        If Not btnDefault Is Nothing Then btnDefault.Focus()
 
     End Sub
     Public Sub AbilitaDisabilitaPulsanti(ByRef Abilitazione() As Byte)
