@@ -271,7 +271,7 @@ Public Class cntRevisioni
             Me.SNotizie(i, 1) = ds.Tables("Notizie").Rows(i).Item("Data").ToString
             Me.SNotizie(i, 2) = ds.Tables("Notizie").Rows(i).Item("Titolo").ToString
             Me.SNotizie(i, 3) = ds.Tables("Notizie").Rows(i).Item("Link").ToString
-            Me.SNotizie(i, 9) = ds.Tables("Notizie").Rows(0).Item("Controllo").ToString
+            Me.SNotizie(i, 9) = ds.Tables("Notizie").Rows(i).Item("Controllo").ToString
             Me.SNotizie(i, 10) = ds.Tables("Notizie").Rows(i).Item("Valido").ToString
         Next
 
