@@ -281,6 +281,7 @@ Public Class cntSEPA
 
         Try
 
+            If GlobERO IsNot Nothing Then GlobERO.Close()
             GlobERO = ImpostaConnOleDb()
 
             ' EErog holds employer codes of exactly three characters each. For example "001002"
@@ -297,6 +298,7 @@ Public Class cntSEPA
                     stSQL = "SELECT * FROM G_AnaErog2 WHERE CodErogante = " & CodErogante
                     EseguiSQLRS(stSQL, rs)
 
+                    n22 = 0
                     If rs.Read Then
                         ' n22 is set only when an G_AnaErog2 row exists.
                         n22 = Nz(rs("n22"), 0)
@@ -369,7 +371,7 @@ Public Class cntSEPA
                     If Microsoft.VisualBasic.Right(destin, 1) = "\" Then destin = Microsoft.VisualBasic.Left(destin, Microsoft.VisualBasic.Len(destin) - 1)
                     ' The file is created in destin, and an existing file of the same name is
                     ' overwritten.
-                    Dim writer As New Xml.XmlTextWriter(destin & "\" & FileName, New System.Text.UTF8Encoding(NoBOM))
+                    Using writer As New Xml.XmlTextWriter(destin & "\" & FileName, New System.Text.UTF8Encoding(NoBOM))
 
                     ' True writes standalone="yes" in the XML declaration.
                     writer.WriteStartDocument(True)
@@ -667,6 +669,7 @@ Public Class cntSEPA
                                         writer.WriteEndElement()
 
                                     End If
+                                    rsA.Close()
 
                                 End If
 
@@ -711,9 +714,9 @@ Public Class cntSEPA
 
                             End If
 
-                            rsI.Close()
-
                         End If
+
+                        rsI.Close()
 
                     Next
 
@@ -722,6 +725,7 @@ Public Class cntSEPA
 
                     writer.WriteEndDocument()
                     writer.Close()
+                    End Using
 
                 End If
 
@@ -758,7 +762,7 @@ Public Class cntSEPA
         ' tables (TipoArch 0), everything else from the _Ela tables (TipoArch 1).
         If Acconto Or Nz(rs("flst"), False) Then
 
-            CaricaDPGen(Nz(rs("CodErogante"), 0), IIf(Acconto, 0, 1), Nz(rs("CodDipendente"), 0))
+            If Not CaricaDPGen(Nz(rs("CodErogante"), 0), IIf(Acconto, 0, 1), Nz(rs("CodDipendente"), 0)) Then Return False
 
             ' Slot 131 holds the employee's payment type. B and C are never paid. V and P must
             ' equal TipoPagamento. A is accepted for TipoPagamento A or "N".
@@ -855,6 +859,7 @@ Public Class cntSEPA
                 Peri = Nz(rs("Dat1"), "")
 
             End If
+            rs.Close()
 
         Catch ex As Exception
 
@@ -882,6 +887,7 @@ Public Class cntSEPA
                 ' A null Tipo is treated as numeric.
                 m_GenDP(rs("IDDP")).Tipo = Nz(rs("Tipo"), "N")
             End While
+            rs.Close()
 
             ' Every slot is reset to its default before reading values. A value left blank or zero
             ' for this employee then cannot inherit the previous employee's value.
@@ -970,6 +976,10 @@ Public Class cntSEPA
             CloseADOrsDP()
 
         Catch ex As Exception
+
+            If rs IsNot Nothing AndAlso Not rs.IsClosed Then rs.Close()
+            CloseADOrsDP()
+            rPresValore = False
 
         End Try
 
