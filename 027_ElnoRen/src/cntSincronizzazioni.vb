@@ -322,6 +322,8 @@ Partial Public Class cntSincronizzazioni
             rs.Close()
         Catch ex As Exception
             Errore = True
+        Finally
+            If GlobERO IsNot Nothing Then GlobERO.Close()
         End Try
         Return (Not Errore)
 
@@ -339,9 +341,11 @@ Partial Public Class cntSincronizzazioni
                 Case 3
                     Query = "EXEC WEB_BloccaPresenze " & CodErogante & ", '" & Replace(PeriodoDal, "'", "''") & "'"
             End Select
-            Call EseguiSQL(Query)
+            If Not EseguiSQL(Query) Then Errore = True
         Catch ex As Exception
             Errore = True
+        Finally
+            If GlobERO IsNot Nothing Then GlobERO.Close()
         End Try
         Return (Not Errore)
 
