@@ -385,9 +385,9 @@ Public Class cntSistCalcolo
     End Sub
 
     ''' <summary>
-    ''' Encodes the text as UTF-8 and deflates it with a zlib header. Closing s finishes the deflate
+    ''' Encodes the text (Nothing as empty) as UTF-8 and deflates it with a zlib header. Closing s finishes the deflate
     ''' stream; reading ms before that would give incomplete data. MemoryStream.ToArray still works
-    ''' once the stream is closed. On an exception, one zero byte is returned instead of throwing.
+    ''' once the stream is closed. An exception is passed on to the caller.
     ''' </summary>
     Function Compress(ByVal strInput As String) As Byte()
 
@@ -395,7 +395,7 @@ Public Class cntSistCalcolo
             ' Funzione per comprimere la stringa originale
 
             ' Comprime la stringa utilizzando la tecnica ZLib
-            Dim bytData() As Byte = System.Text.Encoding.UTF8.GetBytes(strInput)
+            Dim bytData() As Byte = System.Text.Encoding.UTF8.GetBytes(If(strInput, ""))
             Dim ms As New MemoryStream()
             Dim s As Stream = New DeflaterOutputStream(ms)
             s.Write(bytData, 0, bytData.Length)
@@ -403,8 +403,7 @@ Public Class cntSistCalcolo
             Dim compressedData As Byte() = CType(ms.ToArray(), Byte())
             Return compressedData
         Catch ex As Exception
-            Dim strErr As Byte() = New Byte() {0}
-            Return strErr
+            Throw
         End Try
     End Function
 
@@ -480,6 +479,8 @@ Public Class cntSistCalcolo
         Catch ex As Exception
             MessageBox.Show(ex.ToString + "Erogante: " & CStr(Erogante) & " - Voce: " & CoVo)
             Return False
+        Finally
+            SQLConnSalva.Close()
         End Try
     End Function
 
@@ -679,6 +680,8 @@ Public Class cntSistCalcolo
             SQLConnCarica.Close()
         Catch ex As Exception
             MsgBox(ex.Message & " - CaricaTestateSistCalc - CoVo = " & CoVo)
+        Finally
+            SQLConnCarica.Close()
         End Try
     End Sub
 
@@ -935,6 +938,8 @@ Public Class cntSistCalcolo
             End If
         Catch ex As Exception
             MsgBox(ex.Message & " - CaricaRigheSistCalc - CoVo = " & CoVo)
+        Finally
+            SQLConnCarica.Close()
         End Try
     End Sub
 
@@ -1177,7 +1182,7 @@ Public Class cntSistCalcolo
             End Select
             txtVoci.Items.Clear()
             txtVoci.Text = ""
-            For Il = 1 To Testate.Length
+            For Il = 0 To Testate.GetUpperBound(0)
                 ' An empty code marks an unused slot.
                 If Testate(Il, T_Testata.scCoVo) <> "" Then
                     Select Case m_Modalita
