@@ -246,6 +246,11 @@ Public Class cntTimerMonitor
         Dim rs As Data.SqlClient.SqlDataReader = Nothing
         Dim Y As Object
         Dim myException As Exception
+        ' Without an open connection polling is stopped; AggiungiAttivita reopens it and restarts the timer.
+        If GlobGEN Is Nothing Then
+            Timer1.Enabled = False
+            Exit Sub
+        End If
         Try
             For Each Y In ListaAttivita
                 K = CStr(Y)
@@ -264,6 +269,8 @@ Public Class cntTimerMonitor
                 Timer1.Enabled = False
             End If
         Catch myException
+        Finally
+            If rs IsNot Nothing AndAlso Not rs.IsClosed Then rs.Close()
         End Try
 
     End Sub
