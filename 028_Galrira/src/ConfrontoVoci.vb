@@ -94,6 +94,14 @@ Public Class ConfrontoVoci
         cond_2 = False
         fctbConfronto.Clear()
         fctbSelezionata.Clear()
+        If selezionata.Count = 0 Then
+            cond = False
+            For k = 0 To confrontata.Count - 1
+                fctbConfronto.AppendText(confrontata.Item(k), greenStyle)
+                fctbConfronto.AppendText(vbCrLf)
+                fctbSelezionata.AppendText(vbCrLf)
+            Next
+        End If
         Do While cond
             iTemp = 0
             cond_2 = False
