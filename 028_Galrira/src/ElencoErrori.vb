@@ -51,7 +51,7 @@ Public Class ElencoErrori
 
     Public Sub fgErroriMultiVoce_DoubleClick(sender As Object, e As EventArgs) Handles fgErroriMultiVoce.DoubleClick
         Dim r As Integer = fgErroriMultiVoce.MouseRow
-        If r <> -1 Then
+        If r > 0 Then
             Dim gf As New GestioneFormule(CInt(fgErroriMultiVoce.Item(r, 0)))
             gf.MdiParent = ActiveForm
             ' ActiveForm must be a SistemaElaborazione, or the cast throws.
@@ -82,7 +82,7 @@ Public Class ElencoErrori
         ' Columns are sized only after init, and Closing clears the flag, so no resize runs on an
         ' unset grid.
         If eeLoaded Then
-            fgErroriMultiVoce.Cols(3).Width = Width - 350
+            fgErroriMultiVoce.Cols(4).Width = Width - 420
         End If
     End Sub
 
