@@ -237,7 +237,7 @@ Partial Public Class GestioneFormule
                 End If
                 ' Text after the first apostrophe is the comment. snip(0) is the code part that
                 ' gets aligned.
-                snip = righe(i).split("'")
+                snip = righe(i).split(New Char() {"'"c}, 2)
 
                 'allineo i comandi GOTO
                 ris = snip(0)
@@ -247,17 +247,17 @@ Partial Public Class GestioneFormule
                 ' becomes 20 characters followed by "GOTO 10". Code already longer than that is
                 ' not cut.
                 If Regex.IsMatch(ris, "GOTO") Then
-                    campi = Regex.Split(ris, "GOTO")
+                    campi = New Regex("GOTO").Split(ris, 2)
                     campi(1) = "GOTO" + campi(1)
                     campi(0) = campi(0).PadRight(distanzaGOTO, " ")
                     ris = campi(0) + campi(1)
                 ElseIf Regex.IsMatch(ris, "OUT") Then
-                    campi = Regex.Split(ris, "OUT")
+                    campi = New Regex("OUT").Split(ris, 2)
                     campi(1) = "OUT" + campi(1)
                     campi(0) = campi(0).PadRight(distanzaGOTO, " ")
                     ris = campi(0) + campi(1)
                 ElseIf Regex.IsMatch(ris, "REP") Then
-                    campi = Regex.Split(ris, "REP")
+                    campi = New Regex("REP").Split(ris, 2)
                     campi(1) = "REP" + campi(1)
                     campi(0) = campi(0).PadRight(distanzaGOTO, " ")
                     ris = campi(0) + campi(1)
