@@ -16,7 +16,7 @@ Partial Public Class GestioneFormule
             e.ChangedRange.ClearStyle(descrStyleD)
             e.ChangedRange.ClearStyle(titleStyleD)
             e.ChangedRange.ClearStyle(commandStyleD)
-            e.ChangedRange.SetStyle(commentStyle, "\[(.)*\]")
+            e.ChangedRange.SetStyle(commentStyleD, "\[(.)*\]")
             e.ChangedRange.SetStyle(descrStyleD, "\-\s(.)*")
             e.ChangedRange.SetStyle(indexStyleD, "\((.){1,5}\)")
             e.ChangedRange.SetStyle(titleStyleD, "Confronto|Assegnamento|Azzera|Arrotonda|ArrotondaInf|ArrotondaSup|Riga vuota o Commento")
@@ -111,6 +111,13 @@ Partial Public Class GestioneFormule
             ' literally.
             For i As Integer = 0 To condition.Count - 1
                 If condition.Item(i) <> "" Then
+                    condition.Item(i) = condition.Item(i).replace("\", "\\")
+                    condition.Item(i) = condition.Item(i).replace("[", "\[")
+                    condition.Item(i) = condition.Item(i).replace("]", "\]")
+                    condition.Item(i) = condition.Item(i).replace("?", "\?")
+                    condition.Item(i) = condition.Item(i).replace("*", "\*")
+                    condition.Item(i) = condition.Item(i).replace("{", "\{")
+                    condition.Item(i) = condition.Item(i).replace("}", "\}")
                     condition.Item(i) = condition.Item(i).replace("(", "\(")
                     condition.Item(i) = condition.Item(i).replace(")", "\)")
                     condition.Item(i) = condition.Item(i).replace("+", "\+")
