@@ -127,8 +127,11 @@ Partial Public Class GestioneFormule
                 End Try
 
                 doc = New StreamWriter(fileNameLap, True)
-                doc.WriteLine(source)
-                doc.Close()
+                Try
+                    doc.WriteLine(source)
+                Finally
+                    doc.Close()
+                End Try
 
             End If
 
@@ -290,7 +293,7 @@ Partial Public Class GestioneFormule
                     numeroRighefctb = fctbCodice.Lines.Count
 
                     ' Moves the view back to the line before the edited one.
-                    fctbCodice.Navigate(indexNewLine - 1)
+                    fctbCodice.Navigate(Math.Max(indexNewLine - 1, 0))
                 End If
             End If
         Catch ex As Exception
