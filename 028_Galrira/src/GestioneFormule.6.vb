@@ -12,7 +12,7 @@ Partial Public Class GestioneFormule
     ''' <summary>
     ''' Ctrl+K opens the popup menu and marks the key as handled.
     ''' </summary>
-    Private Sub fctb_KeyDown(sender As Object, e As KeyEventArgs) Handles fctbCodice.KeyUp
+    Private Sub fctb_KeyDown(sender As Object, e As KeyEventArgs) Handles fctbCodice.KeyDown
         'risposta a crtl+K
         If e.KeyData = (Keys.Control Or Keys.K) Then
             'mostra menu
@@ -54,7 +54,7 @@ Partial Public Class GestioneFormule
     End Sub
 
     ''' <summary>
-    ''' Only aligns the lists and sets Covo; the header and code are not reloaded here.
+    ''' Aligns the lists, sets Covo and reloads the header and code.
     ''' </summary>
     Private Sub cbDescVoce_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cbDescVoce.SelectionChangeCommitted
         Try
@@ -66,6 +66,9 @@ Partial Public Class GestioneFormule
             End If
 
             textLoaded = False
+
+            aggiornaTestata()
+            caricaCodiceDS()
 
         Catch ex As Exception
             MsgBox(ex.Message + " GestioneFormule - cbDescVoce_SelectedIndexChanged", MsgBoxStyle.Exclamation)
@@ -136,12 +139,11 @@ Partial Public Class GestioneFormule
                     End If
                 Next
 
-                ' Totalizzatori needs at least 10 characters, one per box cmbTot01..cmbTot10. A
-                ' shorter or empty value throws at Substring, and the fields after this one are
-                ' not loaded.
-                testo = Nz(tmpTable(0).Totalizzatori, String.Empty)
+                ' Totalizzatori holds one character per box cmbTot01..cmbTot10. Boxes beyond a
+                ' shorter or empty value are left empty.
+                testo = Nz(tmpTable(0)("Totalizzatori"), String.Empty)
                 For i As Integer = 1 To 10
-                    DirectCast(GroupBox1.Controls("cmbTot" & Format(i, "00")), System.Windows.Forms.ComboBox).Text = testo.Substring(i - 1, 1)
+                    DirectCast(GroupBox1.Controls("cmbTot" & Format(i, "00")), System.Windows.Forms.ComboBox).Text = If(testo.Length >= i, testo.Substring(i - 1, 1), String.Empty)
                 Next
 
 
@@ -544,17 +546,18 @@ Partial Public Class GestioneFormule
             cmbDP1209.SelectedValue = xmlExtractorData(temp, "D209", False)
             cmbDP1210.SelectedValue = xmlExtractorData(temp, "D210", False)
 
-            ' Needs at least 10 characters, as in aggiornaTestata.
+            ' As in aggiornaTestata, boxes beyond a shorter value are left empty.
             testo = xmlExtractorData(temp, "Totalizzatori", True)
             For i As Integer = 1 To 10
-                DirectCast(GroupBox1.Controls("cmbTot" & Format(i, "00")), System.Windows.Forms.ComboBox).Text = testo.Substring(i - 1, 1)
+                DirectCast(GroupBox1.Controls("cmbTot" & Format(i, "00")), System.Windows.Forms.ComboBox).Text = If(testo.Length >= i, testo.Substring(i - 1, 1), String.Empty)
             Next
 
             txtDataUltimaMod.Text = xmlExtractorData(temp, "Modificata", False)
             txtUtenteUltimaMod.Text = xmlExtractorData(temp, "Utente", False)
 
 
-            txtTipoMod.Text = xmlExtractorData(temp, "T_Modifica", False)
+            tmpInt = Val(xmlExtractorData(temp, "T_Modifica", False))
+            txtTipoMod.Text = If(tmpInt = 0, "Manuale", If(tmpInt = 1, "Duplica", If(tmpInt = 2, "Sostituzione", "Replica")))
             txtEroganteOrigine.Text = xmlExtractorData(temp, "Origine", False)
             txtAnnotazioni.Text = xmlExtractorData(temp, "Annotazioni", False)
             txtProtezione.Text = xmlExtractorData(temp, "Protezione", False)
