@@ -143,13 +143,12 @@ Partial Public Class GestioneFormule
             If tmpRiga.Length > 0 Then
                 Do While spEsterno.IndexOf("""") <> -1
                     app = spEsterno.Substring(spEsterno.IndexOf("""") + 1)
-                    ' The scan stops at an unclosed quote, or when the closing quote is at index 0
-                    ' or 1 of app. A literal of zero or one character therefore ends the scan, and
-                    ' literals after it are not collected or protected.
-                    If app.IndexOf("""") - 1 <= 0 Then Exit Do
+                    ' The scan stops at an unclosed quote, and text after it is not collected or
+                    ' protected.
+                    If app.IndexOf("""") < 0 Then Exit Do
                     spEstromeF = app.Substring(0, app.IndexOf(""""))
                     InApice.Add(spEstromeF)
-                    spEsterno = spEsterno.Substring(spEsterno.IndexOf(spEstromeF) + spEstromeF.Length + 1)
+                    spEsterno = app.Substring(spEstromeF.Length + 1)
                 Loop
 
                 For Each ia In InApice
@@ -354,10 +353,10 @@ Partial Public Class GestioneFormule
             If tmpRiga.Length > 0 Then
                 Do While spEsterno.IndexOf("""") <> -1
                     app = spEsterno.Substring(spEsterno.IndexOf("""") + 1)
-                    If app.IndexOf("""") - 1 <= 0 Then Exit Do
+                    If app.IndexOf("""") < 0 Then Exit Do
                     spEstromeF = app.Substring(0, app.IndexOf(""""))
                     InApice.Add(spEstromeF)
-                    spEsterno = spEsterno.Substring(spEsterno.IndexOf(spEstromeF) + spEstromeF.Length + 1)
+                    spEsterno = app.Substring(spEstromeF.Length + 1)
                 Loop
 
                 For Each ia In InApice
