@@ -17,7 +17,7 @@ Public Class ImportaVoci
             Me.lstVoci.Items.Add(cosa(i) & " - " & descrizione(i))
         Next
 
-        lstVoci.SelectedIndex = 0
+        If lstVoci.Items.Count > 0 Then lstVoci.SelectedIndex = 0
     End Sub
 
     Private Sub btmImporta_Click(sender As Object, e As EventArgs) Handles btmImporta.Click
