@@ -157,8 +157,12 @@ Module Legenda
         Try
             Select Case operando
                 Case "DP"
-                    ' Here every DP index is described from dp column 2, with no split at 100.
-                    t = t & "DP(" & operandoi & ")" & " - " & Operation.trovaValore(CaricamentoTabelle.dp, CInt(operandoi), 2)
+                    ' Indices up to 100 are described from campidp column 1, higher ones from dp column 2.
+                    If CInt(operandoi) <= 100 Then
+                        t = t & "DP(" & operandoi & ")" & " - " & Operation.trovaValore(CaricamentoTabelle.campidp, CInt(operandoi), 1)
+                    Else
+                        t = t & "DP(" & operandoi & ")" & " - " & Operation.trovaValore(CaricamentoTabelle.dp, CInt(operandoi), 2)
+                    End If
                 Case "KD"
                     t = t & "VAR. INTERNA DATA (" & operandoi & ")"
                 Case "KK"
