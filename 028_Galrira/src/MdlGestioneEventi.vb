@@ -92,7 +92,7 @@ Module MdlGestioneEventi
     Public Sub RegistraEvento(ByVal operazione As Long, Optional ByVal Erogante As Long = -1, Optional ByVal Percipiente As Long = -1, Optional ByVal stringa As String = "", Optional ByVal Dettaglio As String = "", Optional ByVal errore As Boolean = False, Optional ByVal cn As SqlConnection = Nothing)
         Dim SQL As String
         Dim strEr, strPer As String
-        Dim cmd As SqlCommand = sc_SisCalc.GlobGen.CreateCommand
+        Dim cmd As SqlCommand = If(cn, sc_SisCalc.GlobGen).CreateCommand
         Try
             If cn Is Nothing Then
                 cn = sc_SisCalc.GlobGen
@@ -135,7 +135,7 @@ Module MdlGestioneEventi
                 Case 15 To 17, 29, 31 To 34, 36 To 37, 227, 237 To 238
                     SQL = SQL & "'" & MyInstr(stringa, "'") & "'"
 
-                Case 22 To 28, 35, 39 To 42, 301, 303, 400, 401
+                Case 22 To 28, 35, 39 To 42, 301, 303, 400 To 403
                     SQL = SQL & "'Erogante: " & strEr & " " & MyInstr(stringa, "'") & "'"
 
             End Select
