@@ -41,6 +41,7 @@ Module Operation
             GlobEro.Open()
         Catch ex As Exception
             MsgBox(ex.ToString + " - Impossibile stabilire una connessione")
+            Throw
         End Try
     End Sub
     ''' <summary>
@@ -57,8 +58,8 @@ Module Operation
         End Try
     End Sub
     Function compressioneIstruzioni() As Boolean
+        Dim rs As SqlDataReader = Nothing
         Try
-            Dim rs As SqlDataReader
             ' A NULL value reads as 0, and a missing row gives False. Otherwise the stored value
             ' is converted to Boolean.
             Call EseguiSQLRS("SELECT ISNULL(Valore, 0) as Ris FROM A_TBConf WHERE Chiave = 'compressioneIst' AND IDUtente = " & GlobU.IDUtente, rs, GlobGen)
@@ -70,6 +71,7 @@ Module Operation
             End If
             rs.Close()
         Catch ex As Exception
+            If rs IsNot Nothing AndAlso Not rs.IsClosed Then rs.Close()
             MsgBox("compressioneIstruzioni - Operation.vb - " & ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Function
