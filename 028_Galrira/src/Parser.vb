@@ -19,7 +19,7 @@ Module Parser
 
 
         'trovo eventuali commenti sul codice, e li salvo in commento
-        stringa_commento = riga.Split("'")
+        stringa_commento = riga.Split(New Char() {"'"c}, 2)
         stringa_commento(0) = stringa_commento(0).Trim
 
         Dim stringhe As String()
@@ -413,22 +413,22 @@ Module Parser
         ' The wrapper forms here also replace verbo, including one taken from the line itself.
         If System.Text.RegularExpressions.Regex.IsMatch(campo3, "AddComunaleA\([A-Z]{2}\([0-9]{1,4}\)\)") Then
             tcode2 = campo3.Substring(13, 2)
-            tvalore2 = campo3.Substring(13 + 4)
+            tvalore2 = campo3.Substring(13 + 3)
             tvalore2 = tvalore2.Replace(")", "")
             verbo = "&"
         ElseIf System.Text.RegularExpressions.Regex.IsMatch(campo3, "AddComunaleS\([A-Z]{2}\([0-9]{1,4}\)\)") Then
             tcode2 = campo3.Substring(13, 2)
-            tvalore2 = campo3.Substring(13 + 4)
+            tvalore2 = campo3.Substring(13 + 3)
             tvalore2 = tvalore2.Replace(")", "")
             verbo = "£"
         ElseIf System.Text.RegularExpressions.Regex.IsMatch(campo3, "ImpostaAnno\([A-Z]{2}\([0-9]{1,4}\)\)") Then
             tcode2 = campo3.Substring(12, 2)
-            tvalore2 = campo3.Substring(12 + 4)
+            tvalore2 = campo3.Substring(12 + 3)
             tvalore2 = tvalore2.Replace(")", "")
             verbo = "!"
         ElseIf System.Text.RegularExpressions.Regex.IsMatch(campo3, "ImpostaMese\([A-Z]{2}\([0-9]{1,4}\)\)") Then
             tcode2 = campo3.Substring(12, 2)
-            tvalore2 = campo3.Substring(12 + 4)
+            tvalore2 = campo3.Substring(12 + 3)
             tvalore2 = tvalore2.Replace(")", "")
             verbo = "$"
         ElseIf System.Text.RegularExpressions.Regex.IsMatch(campo3, "(AM|CE|DP|KD|KA|KK|RV|ST|TC|TD|TM|VM)\([0-9]{1,10}\)") Then
