@@ -76,7 +76,7 @@ Public Class RicercaSuTestate
             strData += " AND D210 = '-'"
         End If
 
-        If strData <> " AND " Then
+        If strData <> "" Then
             RaiseEvent E_Totalizzatori(strData)
         End If
 
