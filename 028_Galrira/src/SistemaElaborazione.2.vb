@@ -385,8 +385,10 @@ Partial Public Class SistemaElaborazione
             openFileDialog.Filter = "GALRIRA (*.lap)|*.lap"
             openFileDialog.Title = "Seleziona un file da importare"
             If (openFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK) Then
+                Dim fs As Stream = Nothing
                 Try
-                    If (openFileDialog.OpenFile() IsNot Nothing) Then
+                    fs = openFileDialog.OpenFile()
+                    If (fs IsNot Nothing) Then
                         Dim text As String = My.Computer.FileSystem.ReadAllText(openFileDialog.FileName)
 
                         If text.Substring(0, 6) = "<Voce>" Then
@@ -409,8 +411,8 @@ Partial Public Class SistemaElaborazione
                     MsgBox("Cannot read file from disk. Original error: " & Ex.Message, MsgBoxStyle.Exclamation)
                 Finally
                     ' Check this again, since we need to make sure we didn't throw an exception on open.
-                    If ((openFileDialog.OpenFile()) IsNot Nothing) Then
-                        openFileDialog.OpenFile().Close()
+                    If (fs IsNot Nothing) Then
+                        fs.Close()
                     End If
                 End Try
             End If
@@ -429,7 +431,9 @@ Partial Public Class SistemaElaborazione
         form.p_textReady = False
         If (openFileDialog.ShowDialog() = Windows.Forms.DialogResult.OK) Then
             Try
-                If (openFileDialog.OpenFile() IsNot Nothing) Then
+                Dim fs As Stream = openFileDialog.OpenFile()
+                If (fs IsNot Nothing) Then
+                    fs.Close()
                     Dim text As String = My.Computer.FileSystem.ReadAllText(openFileDialog.FileName)
                     If ((text.Substring(0, 6) = "<Voci>") Or (text.Substring(0, 6) = "<Voce>")) Then
                         Dim importaGruppoForm As New ImportaVoci
