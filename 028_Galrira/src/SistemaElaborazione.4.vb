@@ -141,12 +141,12 @@ Partial Public Class SistemaElaborazione
             End If
 
             'posizionamento su elenco errori
-            If nPosFormuleForm > 0 Then
-                If calledForm.GetType.ToString = "Galrira.ElencoErrori" Then
-                    calledForm.MdiParent = Me
-                    calledForm.WindowState = FormWindowState.Maximized
-                    calledForm.Show()
-                End If
+            ' The list is shown whatever else is open: the caller fills a new list, or reloads the
+            ' active one, before calling.
+            If calledForm.GetType.ToString = "Galrira.ElencoErrori" Then
+                calledForm.MdiParent = Me
+                calledForm.WindowState = FormWindowState.Maximized
+                calledForm.Show()
             End If
 
         Else
