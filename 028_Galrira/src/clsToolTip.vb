@@ -7,6 +7,7 @@ Imports System.Net
 ''' </summary>
 ''' <remarks></remarks>
 Public Class clsToolTip
+	Private m_toolTip As C1SuperTooltip
 	''' <summary>
 	''' costruttore della classe
 	''' </summary>
@@ -48,10 +49,12 @@ Public Class clsToolTip
 					html.AppendFormat("<table><tr><td><img src='{0}'><td>{1}</table>", "res://helpToolStripButton.Image", text(i))
 				Next
 			End If
-			Dim toolTip As New C1SuperTooltip()
-			toolTip.IsBalloon = True
-			toolTip.RoundedCorners = True
-			toolTip.SetToolTip(oggetto, html.ToString)
+			If m_toolTip Is Nothing Then
+				m_toolTip = New C1SuperTooltip()
+				m_toolTip.IsBalloon = True
+				m_toolTip.RoundedCorners = True
+			End If
+			m_toolTip.SetToolTip(oggetto, html.ToString)
 		End If
 	End Sub
 	''' <summary>
