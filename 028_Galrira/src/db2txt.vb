@@ -167,7 +167,7 @@ Module db2txt
     ''' <summary>
     ''' Unlike the DataRow overload, there is no all-empty check and no DBNull handling, so a jump
     ''' is appended for every row and cells must hold strings or Nothing. For "AZ" the second
-    ''' argument is added only when operando1i is "R".
+    ''' argument is added only when operando1i is "R" or "Z".
     ''' </summary>
     Public Function ConvertR(ByVal matrice As System.Object(,), ByVal i As Integer) As String
         Dim strRiga As String = ""
@@ -190,7 +190,7 @@ Module db2txt
                 strRiga = "Azzera(" & destIndice
                 If operando1i = "" Or IsNothing(operando1i) Then
                     strRiga = strRiga & "(" & operando1 & "))"
-                ElseIf operando1i = "R" Then
+                ElseIf operando1i = "R" Or operando1i = "Z" Then
                     strRiga = strRiga & "(" & operando1 & ", " & operando2 & "))"
                 End If
             ElseIf operando1i = "" Then
@@ -371,7 +371,7 @@ Module db2txt
                             If operando1i.Split(".")(1).Length < 4 Then
                                 '03042013: rifacevi
                                 Dim num As Integer = 4 - operando1i.Split(".")(1).Length
-                                operando1i = operando1i.Split(".")(0).Length & "." & CInt(operando1i.Split(".")(1)) * Math.Pow(10, num)
+                                operando1i = operando1i.Split(".")(0) & "." & operando1i.Split(".")(1).PadRight(operando1i.Split(".")(1).Length + num, "0"c)
                             End If
                         Case "ER"
                             ' The "ER" index is quoted, so Storico receives ER("x").
