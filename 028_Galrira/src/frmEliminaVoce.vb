@@ -78,6 +78,7 @@ Public Class frmEliminaVoce
     Private Sub fgRiferimenti_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles fgRiferimenti.DoubleClick
         Dim rw As Integer
         rw = fgRiferimenti.MouseRow
+        If rw < 1 Then Exit Sub
         ' The caller receives the padded code of that row instead of "Si" or "No".
         SistemaElaborazioneStart.ritornoEliminaDialog = fgRiferimenti(rw, 0)
         Me.Close()
