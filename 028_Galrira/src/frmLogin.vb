@@ -63,7 +63,7 @@ Public Class frmLogin
 
     End Sub
 
-    Private Sub frmLogin_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub frmLogin_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown, UsernameTextBox.KeyDown, PasswordTextBox.KeyDown
         If e.KeyCode = Keys.Enter Then
             Pulsantiera_TastoPremuto(1)
         End If
@@ -114,6 +114,9 @@ Public Class frmLogin
 
         Catch ex As Exception
             MsgBox(ex.Message)
+        Finally
+            If RSUser IsNot Nothing Then RSUser.Close()
+            Conn.Dispose()
         End Try
         d = Nothing
         Return risp
