@@ -4,11 +4,12 @@ Module mdlMain
         Dim i As SistemaElaborazione
 
         i = SistemaElaborazione
-        ' Any exception from init or the dialog is swallowed, and the program ends.
+        ' Any exception from init or the dialog is shown to the user, and the program ends.
         Try
             i.init()
             i.ShowDialog()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
         End Try
 
     End Sub
