@@ -782,6 +782,8 @@ Public Class cntSistCalcolo
             SQLConnCarica.Close()
         Catch ex As Exception
             MsgBox(ex.Message & " - CaricaTestateSistCalcSingolaVoce - CoVo = " & CoVo)
+        Finally
+            SQLConnCarica.Close()
         End Try
     End Sub
 
@@ -833,6 +835,8 @@ Public Class cntSistCalcolo
             SQLConnCarica.Close()
         Catch ex As Exception
             MsgBox(ex.Message & " - CaricaTestateSistCalcRidotta - CoVo = " & CoVo)
+        Finally
+            SQLConnCarica.Close()
         End Try
     End Sub
 
@@ -1019,6 +1023,8 @@ Public Class cntSistCalcolo
             End If
         Catch ex As Exception
             MsgBox(ex.Message & " - CaricaRigheSistCalcSingolaVoce - CoVo = " & CoVo)
+        Finally
+            SQLConnCarica.Close()
         End Try
     End Sub
 
@@ -1082,6 +1088,8 @@ Public Class cntSistCalcolo
             SQLConnCarica.Close()
         Catch ex As Exception
             MsgBox(ex.Message & " - CaricaNoteSistCalc - CoVo = " & CoVo)
+        Finally
+            SQLConnCarica.Close()
         End Try
     End Sub
 
@@ -1132,6 +1140,8 @@ Public Class cntSistCalcolo
             SQLConnCarica.Close()
         Catch ex As Exception
             MsgBox(ex.Message & " - CaricaNoteSistCalcSingolaVoce - CoVo = " & CoVo)
+        Finally
+            SQLConnCarica.Close()
         End Try
     End Sub
 
