@@ -235,6 +235,7 @@ Partial Public Class cntDuplicheDett
 
     Public Sub EliminaSchema()
         If MsgBoxResult.Yes = MsgBox("Si desidera veramente eliminare lo schema selezionato?", MsgBoxStyle.YesNo + MsgBoxStyle.Question) Then
+            If GlobERO IsNot Nothing Then GlobERO.Close()
             GlobERO = ImpostaConnOleDb("")
             Dim SQL As String = "DELETE FROM Z_TabDupliche WHERE CodErogante = " & m_CodErogante & " AND ID = " & m_ID
             EseguiSQL(SQL)
@@ -252,6 +253,7 @@ Partial Public Class cntDuplicheDett
             ' Mono's grid selects a row by its header without making it current, as .NET does: the selected row then.
             If DG1.SelectedRows.Count > 0 Then oRow = DG1.SelectedRows(0)
             If IsNumeric(oRow.Cells("Nuri").Value) Then
+                If GlobERO IsNot Nothing Then GlobERO.Close()
                 GlobERO = ImpostaConnOleDb("")
                 SQL = "DELETE FROM Z_TabDuplicheDett WHERE CodErogante = " & m_CodErogante & " AND ID = " & m_ID & " AND Nuri =" & oRow.Cells("Nuri").Value
                 EseguiSQL(SQL)
@@ -265,6 +267,7 @@ Partial Public Class cntDuplicheDett
         Dim Nuri As Integer = 0
         Dim RS As SqlDataReader = Nothing
         Dim SQL As String = ""
+        If GlobERO IsNot Nothing Then GlobERO.Close()
         GlobERO = ImpostaConnOleDb("")
         SQL = "SELECT MAX(Nuri) as M FROM Z_TabDuplicheDett WHERE CodErogante = " & m_CodErogante & " AND ID = " & m_ID
         EseguiSQLRS(SQL, RS)

@@ -373,7 +373,9 @@ Partial Public Class cntXMLArchibox
         strSQL &= " AND CodErogante = " & m_CodErogante
         strSQL &= " AND CodDipendente = " & m_CodDipendente
         Try
+            If GlobERO IsNot Nothing Then GlobERO.Close()
             GlobERO = ImpostaConnOleDb()
+            If GlobGEN IsNot Nothing Then GlobGEN.Close()
             GlobGEN = ImpostaConnOleDbGEN()
 
             Dim rsStampa As SqlDataReader
@@ -550,7 +552,9 @@ Partial Public Class cntXMLArchibox
 
 
         Try
+            If GlobERO IsNot Nothing Then GlobERO.Close()
             GlobERO = ImpostaConnOleDb()
+            If GlobGEN IsNot Nothing Then GlobGEN.Close()
             GlobGEN = ImpostaConnOleDbGEN()
 
             EseguiSQLRS(strSQL, rs)
@@ -637,7 +641,9 @@ Partial Public Class cntXMLArchibox
 
 
         Try
+            If GlobERO IsNot Nothing Then GlobERO.Close()
             GlobERO = ImpostaConnOleDb()
+            If GlobGEN IsNot Nothing Then GlobGEN.Close()
             GlobGEN = ImpostaConnOleDbGEN()
 
             EseguiSQLRS(strSQL, rs)
@@ -736,7 +742,9 @@ Partial Public Class cntXMLArchibox
 
 
         Try
+            If GlobERO IsNot Nothing Then GlobERO.Close()
             GlobERO = ImpostaConnOleDb()
+            If GlobGEN IsNot Nothing Then GlobGEN.Close()
             GlobGEN = ImpostaConnOleDbGEN()
 
             EseguiSQLRS(strSQL, rs)
