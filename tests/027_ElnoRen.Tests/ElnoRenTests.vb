@@ -506,6 +506,35 @@ Public Class ElnoRenTests
     End Sub
 
     <Fact>
+    Public Sub cntPulsantiera_PremutoETrascinatoFuori_NonDaIlComando()
+        Dim ctl As New cntPulsantiera
+        Using f As Form = SuForm(ctl)
+            ctl.Init({"Elimina"}, New Byte() {0}, New Drawing.Image() {Nothing}, {""})
+            Dim premuti As New List(Of Integer)
+            AddHandler ctl.TastoPremuto, Sub(n) premuti.Add(n)
+            Dim tasto As Button = Figlio(Of Button)(ctl, "cmd_1")
+            Dim rilascia = Sub(x As Integer) GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(tasto, {New MouseEventArgs(MouseButtons.Left, 1, x, 5, 0)})
+
+            rilascia(tasto.Width + 40)
+            rilascia(5)
+
+            Assert.Equal({1}, premuti.ToArray())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub cntPulsantiera_InitDiNuovoSenzaImmagine_TogliLaVecchia()
+        Dim ctl As New cntPulsantiera
+        Using f As Form = SuForm(ctl)
+            ctl.Init({"Salva"}, New Byte() {0}, New Drawing.Image() {New Drawing.Bitmap(16, 16)}, {""})
+
+            ctl.Init({"Stampa"}, New Byte() {0}, New Drawing.Image() {Nothing}, {""})
+
+            Assert.Null(Figlio(Of Button)(ctl, "cmd_1").Image)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub IoMsgBox_OkAnnulla_MostraOKEAnnulla()
         Dim ctl As New IoMsgBox
         Using f As Form = SuForm(ctl)
