@@ -117,10 +117,9 @@ Partial Public Class GestioneFormule
             'Controlla l'autocorrezione solo sulla riga corrente
             Dim rigaIniziale As Integer = fctbCodice.Selection.Start.iLine
             selStart = fctbCodice.Selection.Start.iChar
-            ' Code is the text before the first apostrophe, and only line(1) is kept as the
-            ' comment. Text after a second apostrophe is not written back when the line is
-            ' rebuilt.
-            line = fctbCodice.GetLine(rigaIniziale).Text.Split(New Char() {"'"c})
+            ' Code is the text before the first apostrophe, and line(1), the rest of the line, is
+            ' the comment.
+            line = fctbCodice.GetLine(rigaIniziale).Text.Split(New Char() {"'"c}, 2)
 
             tmpRiga = line(0)
             tipoAppoggio = ""
@@ -337,7 +336,7 @@ Partial Public Class GestioneFormule
             tmpRiga = line(0).Trim
             tipoAppoggio = ""
             If fctbCodice.GetLine(rigaIniziale).Text.Split(New Char() {"'"c}).Length > 1 Then
-                tipoAppoggio = "'" & fctbCodice.GetLine(rigaIniziale).Text.Split(New Char() {"'"c})(1).Trim
+                tipoAppoggio = "'" & fctbCodice.GetLine(rigaIniziale).Text.Split(New Char() {"'"c}, 2)(1).Trim
             End If
             If tipoAppoggio.Length > sc_SisCalc.lunghezzaCommenti Then
                 tipoAppoggio = tipoAppoggio.Substring(0, sc_SisCalc.lunghezzaCommenti)
