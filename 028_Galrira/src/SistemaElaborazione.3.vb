@@ -183,10 +183,10 @@ Partial Public Class SistemaElaborazione
         rptTe.Delete(53)
         Covo = SelettoreCovDev1.Covo
         For i = 0 To temp2.Length - 1
-            ' Only the code before the first apostrophe and the text up to the second one are
-            ' kept. For example, "X = 1 ' a ' b" gives "X = 1 " and " a ".
+            ' The code before the first apostrophe and the comment after it. For example,
+            ' "X = 1 ' a ' b" gives "X = 1 " and " a ' b".
             If temp2(i).IndexOf("'") <> -1 Then
-                temp = temp2(i).Split("'")
+                temp = temp2(i).Split(New Char() {"'"c}, 2)
             Else
                 temp(0) = temp2(i)
                 temp(1) = ""
