@@ -485,4 +485,33 @@ INSERT INTO Z_SCaRi (CodErogante, CoVo, NuRi, DePa, Dein, OpP1, OpI1, Oper, OpP2
         End Using
     End Sub
 
+    <Fact>
+    Public Sub VoceCaricata_CommentoConDueApostrofiETotalizzatoriCorti_SiCaricaIntera()
+        CreaErogante(298)
+        ' An Italian comment with two apostrophes; totals of two characters (boxes left empty when saved); inhibition 2.
+        Esegui(csLav, "UPDATE Z_SCaRi SET Nota = 'l''importo dell''anno' WHERE CodErogante = 298 AND CoVo = 1 AND NuRi = 1;
+UPDATE Z_SCaTe SET Totalizzatori = 'AB', Inib = 2 WHERE CodErogante = 298 AND Covo = 1")
+        Dim messaggi = ChiudiMessaggi()
+        Using f As New GestioneFormule(0)
+            f.Show()
+            f.tabEditor.Visible = True
+            f.cambiamentoVoce(1)
+            Assert.EndsWith("'l'importo dell'anno", f.fctbCodice.Lines(0))
+            Assert.True(f.clbInibizioni.GetItemChecked(1))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ElencoErrori_ConUnAltraFinestraAperta_SiMostra()
+        CreaErogante(299)
+        Dim messaggi = ChiudiMessaggi()
+        Using s As New SistemaElaborazione, f As New ElencoErrori
+            Mostra(s)
+            s.CallForm(New RicercaParametri)
+            f.init()
+            s.CallForm(f)
+            Assert.Contains(f, s.MdiChildren)
+        End Using
+    End Sub
+
 End Class
