@@ -328,15 +328,15 @@ Partial Public Class GestioneFormule
             'Controlla l'autocorrezione solo sulla riga corrente
             Dim rigaIniziale As Integer = fctbCodice.Selection.Start.iLine
             selStart = fctbCodice.Selection.Start.iChar
-            line = fctbCodice.GetLine(rigaIniziale).Text.Split(New Char() {"'"c})
+            line = fctbCodice.GetLine(rigaIniziale).Text.Split(New Char() {"'"c}, 2)
 
             ' Unlike autoCorrezione, both the code and the comment are trimmed here. The keyword,
             ' ")" and "," steps run before operator spacing, and there is no backslash or
             ' function-name step.
             tmpRiga = line(0).Trim
             tipoAppoggio = ""
-            If fctbCodice.GetLine(rigaIniziale).Text.Split(New Char() {"'"c}).Length > 1 Then
-                tipoAppoggio = "'" & fctbCodice.GetLine(rigaIniziale).Text.Split(New Char() {"'"c}, 2)(1).Trim
+            If line.Length > 1 Then
+                tipoAppoggio = "'" & line(1).Trim
             End If
             If tipoAppoggio.Length > sc_SisCalc.lunghezzaCommenti Then
                 tipoAppoggio = tipoAppoggio.Substring(0, sc_SisCalc.lunghezzaCommenti)
