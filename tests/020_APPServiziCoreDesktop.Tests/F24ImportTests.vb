@@ -71,6 +71,8 @@ Public Class F24ImportTests
                                 Loop
                                 Dim modulo = Reflection.Assembly.LoadFrom(Path.Combine(radice.FullName, "020_APPServiziCoreDesktop", "src", "bin", "Debug", "net48", "APPServiziCoreDesktop.exe")).GetType("APPServiziCoreDesktop.mdlMain")
                                 CType(modulo.GetField("Parametri").GetValue(Nothing), IList).Clear()
+                                ' A run of its own starts with no errors: those of an earlier run in this process are dropped.
+                                DraveRix.Variabili.ListaErrori.Clear()
                                 modulo.GetMethod("Main").Invoke(Nothing, New Object() {("SRV=" & sql.Server & " DBGEN=APWGEN DBLAV=APWCORRENTE DBSTO=APWSTORICO UID=sa PWD=x IDU=20 FUNZ=14 EROG=14 PERIODO=202503").Split(" "c)})
                                 timer.Stop()
                             End Sub)
@@ -123,6 +125,8 @@ Public Class F24ImportTests
                                 Loop
                                 Dim modulo = Reflection.Assembly.LoadFrom(Path.Combine(radice.FullName, "020_APPServiziCoreDesktop", "src", "bin", "Debug", "net48", "APPServiziCoreDesktop.exe")).GetType("APPServiziCoreDesktop.mdlMain")
                                 CType(modulo.GetField("Parametri").GetValue(Nothing), IList).Clear()
+                                ' A run of its own starts with no errors: those of an earlier run in this process are dropped.
+                                DraveRix.Variabili.ListaErrori.Clear()
                                 modulo.GetMethod("Main").Invoke(Nothing, New Object() {("SRV=" & sql.Server & " DBGEN=APWGEN DBLAV=APWCORRENTE DBSTO=APWSTORICO UID=sa PWD=x IDU=20 FUNZ=14 EROG=15 PERIODO=202504").Split(" "c)})
                                 timer.Stop()
                             End Sub)

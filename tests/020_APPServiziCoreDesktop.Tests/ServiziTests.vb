@@ -268,6 +268,8 @@ Public Class ServiziTests
                                 Dim modulo = Reflection.Assembly.LoadFrom(Exe()).GetType("APPServiziCoreDesktop.mdlMain")
                                 ' The module keeps the parameters of an earlier run in this process ("?"): they are dropped.
                                 CType(modulo.GetField("Parametri").GetValue(Nothing), IList).Clear()
+                                ' A run of its own starts with no errors: those of an earlier run in this process are dropped.
+                                DraveRix.Variabili.ListaErrori.Clear()
                                 modulo.GetMethod("Main").Invoke(Nothing, New Object() {("SRV=" & sql.Server & " DBGEN=APWGEN DBLAV=APWCORRENTE UID=sa PWD=x IDU=20 FUNZ=12").Split(" "c)})
                                 avvio.Stop()
                                 chiusura.Stop()
@@ -302,6 +304,8 @@ Public Class ServiziTests
                                 timer.Start()
                                 Dim modulo = Reflection.Assembly.LoadFrom(Exe()).GetType("APPServiziCoreDesktop.mdlMain")
                                 CType(modulo.GetField("Parametri").GetValue(Nothing), IList).Clear()
+                                ' A run of its own starts with no errors: those of an earlier run in this process are dropped.
+                                DraveRix.Variabili.ListaErrori.Clear()
                                 modulo.GetMethod("Main").Invoke(Nothing, New Object() {("SRV=" & sql.Server & " DBGEN=APWGEN DBLAV=APWCORRENTE DBSTO=APWSTORICO UID=sa PWD=x IDU=20 " & argomenti).Split(" "c)})
                                 timer.Stop()
                             End Sub)
