@@ -3,7 +3,7 @@ Imports QUARETROUtility.Utilità
 
 Public Class clsCentriCosto
     Dim rs As SqlDataReader
-    Dim dtCentri As New DataTable
+    Dim dtCentri As DataTable
     Dim m_min As Integer
     Dim m_max As Integer
     Property CentriCosto() As SqlDataReader
@@ -36,6 +36,11 @@ Public Class clsCentriCosto
 
         TrovaCentro = ""
         Try
+            ' The rows are read from the reader at the first lookup.
+            If dtCentri Is Nothing Then
+                dtCentri = New DataTable
+                dtCentri.Load(rs)
+            End If
             rsCentri = dtCentri.Select("IDCent = " & IDCentro)
             If rsCentri.Count > 0 Then
                 TrovaCentro = Nz(rsCentri(0).Item("Decc"), "", True)
@@ -68,9 +73,6 @@ Public Class clsCentriCosto
             If Parametri <> "" Then
                 Sql = Sql & " AND " & Parametri
             End If
-            EseguiSQLRS(Sql, rs, GlobEro.CreateCommand)
-            dtCentri.Load(rs)
-            rs.Close()
             EseguiSQLRS(Sql, rs, GlobEro.CreateCommand)
         Catch ex As Exception
             RegistraErrore("clsCentriCosto NEW - Erogante:" & Erogante & " - IDCentro:" & IDCentro & " - Parametri:" & Parametri, "clsCentriCosto")
