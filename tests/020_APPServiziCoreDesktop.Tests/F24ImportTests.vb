@@ -29,23 +29,10 @@ Public Class F24ImportTests
         Return New String(r)
     End Function
 
-    ' The sheet total (Sald, M record) and the tax row (V record) are amounts in cents.
-    <Fact>
-    Public Sub Funz14_ImportaIlFoglioConGliImportiInEuro()
-        Using cn As New SqlConnection(sql.ConnectionString("APWCORRENTE"))
-            cn.Open()
-            Call New SqlCommand("INSERT INTO G_AnaErog (CodErogante, Rags, PiCf) VALUES (14, 'ENTRATEL SRL', '01234567890')", cn).ExecuteNonQuery()
-        End Using
-        Dim Zeri As String = New String("0"c, 15)
-        Dim Versamento As New List(Of (Integer, String)) From {(0, "V"), (104, "1001"), (124, "0003"), (128, "2025"), (132, "000000000474500"), (147, Zeri),
-            (452, "000000000474500"), (467, Zeri), (483, "000000000474500"), (766, Zeri), (781, Zeri), (797, Zeri), (988, Zeri), (1003, Zeri), (1019, Zeri),
-            (1324, Zeri), (1339, Zeri), (1355, Zeri), (1526, Zeri), (1541, Zeri), (1557, Zeri), (1696, Zeri), (1711, Zeri), (1727, Zeri)}
-        For i As Integer = 0 To 3 : Versamento.Add((498 + i * 67, "0000")) : Next
-        For i As Integer = 0 To 2 : Versamento.Add((1370 + i * 52, "00000")) : Next
-        Dim File As String = Path.Combine(Path.GetTempPath(), "F24_" & Guid.NewGuid.ToString("N") & ".txt")
-        IO.File.WriteAllLines(File, {Record((0, "A"), (15, "F24A0")), Record((0, "M"), (1, "01234567890"), (1872, "000000000474500")), Record(Versamento.ToArray), Record((0, "Z"))})
+    ''' <summary>Runs FUNZ=14 inside the test with the arguments given; the file dialog is answered with File.
+    ''' Returns the texts of the message boxes, which are closed.</summary>
+    Private Shared Function Importa(ByVal File As String, ByVal argomenti As String) As List(Of String)
         Dim Messaggi As New List(Of String)
-
         Dim t As New Thread(Sub()
                                 Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
                                 Dim timer As New Windows.Forms.Timer With {.Interval = 300}
@@ -73,13 +60,33 @@ Public Class F24ImportTests
                                 CType(modulo.GetField("Parametri").GetValue(Nothing), IList).Clear()
                                 ' A run of its own starts with no errors: those of an earlier run in this process are dropped.
                                 DraveRix.Variabili.ListaErrori.Clear()
-                                modulo.GetMethod("Main").Invoke(Nothing, New Object() {("SRV=" & sql.Server & " DBGEN=APWGEN DBLAV=APWCORRENTE DBSTO=APWSTORICO UID=sa PWD=x IDU=20 FUNZ=14 EROG=14 PERIODO=202503").Split(" "c)})
+                                modulo.GetMethod("Main").Invoke(Nothing, New Object() {("SRV=" & sql.Server & " DBGEN=APWGEN DBLAV=APWCORRENTE DBSTO=APWSTORICO UID=sa PWD=x IDU=20 FUNZ=14 " & argomenti).Split(" "c)})
                                 timer.Stop()
                             End Sub)
         t.SetApartmentState(ApartmentState.STA)
         t.IsBackground = True
         t.Start()
         Assert.True(t.Join(TimeSpan.FromMinutes(2)))
+        Return Messaggi
+    End Function
+
+    ' The sheet total (Sald, M record) and the tax row (V record) are amounts in cents.
+    <Fact>
+    Public Sub Funz14_ImportaIlFoglioConGliImportiInEuro()
+        Using cn As New SqlConnection(sql.ConnectionString("APWCORRENTE"))
+            cn.Open()
+            Call New SqlCommand("INSERT INTO G_AnaErog (CodErogante, Rags, PiCf) VALUES (14, 'ENTRATEL SRL', '01234567890')", cn).ExecuteNonQuery()
+        End Using
+        Dim Zeri As String = New String("0"c, 15)
+        Dim Versamento As New List(Of (Integer, String)) From {(0, "V"), (104, "1001"), (124, "0003"), (128, "2025"), (132, "000000000474500"), (147, Zeri),
+            (452, "000000000474500"), (467, Zeri), (483, "000000000474500"), (766, Zeri), (781, Zeri), (797, Zeri), (988, Zeri), (1003, Zeri), (1019, Zeri),
+            (1324, Zeri), (1339, Zeri), (1355, Zeri), (1526, Zeri), (1541, Zeri), (1557, Zeri), (1696, Zeri), (1711, Zeri), (1727, Zeri)}
+        For i As Integer = 0 To 3 : Versamento.Add((498 + i * 67, "0000")) : Next
+        For i As Integer = 0 To 2 : Versamento.Add((1370 + i * 52, "00000")) : Next
+        Dim File As String = Path.Combine(Path.GetTempPath(), "F24_" & Guid.NewGuid.ToString("N") & ".txt")
+        IO.File.WriteAllLines(File, {Record((0, "A"), (15, "F24A0")), Record((0, "M"), (1, "01234567890"), (1872, "000000000474500")), Record(Versamento.ToArray), Record((0, "Z"))})
+
+        Dim Messaggi As List(Of String) = Importa(File, "EROG=14 PERIODO=202503")
 
         Assert.Empty(Messaggi)
         Assert.Equal(4745.0, CDbl(Leggi("SELECT Sald FROM F_F24Gen WHERE CodErogante = 14 AND Peri = '20250301'")))
@@ -102,38 +109,7 @@ Public Class F24ImportTests
         Dim File As String = Path.Combine(Path.GetTempPath(), "F24_" & Guid.NewGuid.ToString("N") & ".txt")
         IO.File.WriteAllLines(File, {Record((0, "A"), (15, "F24A0")), Record((0, "M"), (1, "09876543210"), (17, "00000002"), (1872, Zeri)), Record(Versamento.ToArray), Record((0, "Z"))})
 
-        Dim t As New Thread(Sub()
-                                Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("it-IT")
-                                Dim timer As New Windows.Forms.Timer With {.Interval = 300}
-                                AddHandler timer.Tick, Sub()
-                                                           For Each d As Form In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible AndAlso x.Tag Is Nothing).ToList
-                                                               Dim Apri = d.Controls.OfType(Of Button).FirstOrDefault(Function(b) b.Text.Replace("&", "") = "Open")
-                                                               If Apri IsNot Nothing Then
-                                                                   d.Tag = "risposto"
-                                                                   d.ActiveControl.Text = File
-                                                                   d.BeginInvoke(New Action(AddressOf Apri.PerformClick))
-                                                               ElseIf d.GetType.Name = "MessageBoxForm" Then
-                                                                   d.Tag = "risposto"
-                                                                   d.BeginInvoke(New Action(AddressOf d.Close))
-                                                               End If
-                                                           Next
-                                                       End Sub
-                                timer.Start()
-                                Dim radice As New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
-                                Do Until IO.File.Exists(Path.Combine(radice.FullName, "Enterprise.sln"))
-                                    radice = radice.Parent
-                                Loop
-                                Dim modulo = Reflection.Assembly.LoadFrom(Path.Combine(radice.FullName, "020_APPServiziCoreDesktop", "src", "bin", "Debug", "net48", "APPServiziCoreDesktop.exe")).GetType("APPServiziCoreDesktop.mdlMain")
-                                CType(modulo.GetField("Parametri").GetValue(Nothing), IList).Clear()
-                                ' A run of its own starts with no errors: those of an earlier run in this process are dropped.
-                                DraveRix.Variabili.ListaErrori.Clear()
-                                modulo.GetMethod("Main").Invoke(Nothing, New Object() {("SRV=" & sql.Server & " DBGEN=APWGEN DBLAV=APWCORRENTE DBSTO=APWSTORICO UID=sa PWD=x IDU=20 FUNZ=14 EROG=15 PERIODO=202504").Split(" "c)})
-                                timer.Stop()
-                            End Sub)
-        t.SetApartmentState(ApartmentState.STA)
-        t.IsBackground = True
-        t.Start()
-        Assert.True(t.Join(TimeSpan.FromMinutes(2)))
+        Importa(File, "EROG=15 PERIODO=202504")
 
         Assert.Equal(0, CInt(Leggi("SELECT COUNT(*) FROM F_F24Erario WHERE CodErogante = 15")))
         Assert.Equal(0, CInt(Leggi("SELECT COUNT(*) FROM F_F24Gen WHERE Peri LIKE '202504%'")))
