@@ -24,44 +24,44 @@ Partial Class frmMonitor
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmMonitor))
-        Me.MellaRa1 = New C1.Win.MellaRa.MellaRa()
-        Me.RibbonApplicationMenu1 = New C1.Win.MellaRa.RibbonApplicationMenu()
-        Me.RibbonBottomToolBar1 = New C1.Win.MellaRa.RibbonBottomToolBar()
-        Me.RibbonConfigToolBar1 = New C1.Win.MellaRa.RibbonConfigToolBar()
-        Me.RibbonQat1 = New C1.Win.MellaRa.RibbonQat()
-        Me.tabMonitor = New C1.Win.MellaRa.RibbonTab()
-        Me.RibbonGroup1 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbn_Mon_Riduci = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonGroup3 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbn_Mon_chk_giornaliere = New C1.Win.MellaRa.RibbonCheckBox()
-        Me.rbn_Mon_chk_utente = New C1.Win.MellaRa.RibbonCheckBox()
-        Me.rbn_Mon_ResetFiltri = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonGroup2 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbn_Mon_Aggiorna = New C1.Win.MellaRa.RibbonButton()
-        Me.rbn_Mon_Cancella = New C1.Win.MellaRa.RibbonButton()
-        Me.rbn_Mon_chk_AggiornaAut = New C1.Win.MellaRa.RibbonCheckBox()
-        Me.tabGuidaAllaFattura = New C1.Win.MellaRa.RibbonTab()
-        Me.RibbonGroup6 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbn_GaF_Riduci = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonGroup4 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbn_GaF_AddAttivitaSvolta = New C1.Win.MellaRa.RibbonButton()
-        Me.rbn_GaF_Aggiorna = New C1.Win.MellaRa.RibbonButton()
-        Me.rbn_GaF_CancellaAttSvolta = New C1.Win.MellaRa.RibbonButton()
-        Me.rbn_Gaf_groupStampe = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbn_GaF_StampeAttivitaDaFatturare = New C1.Win.MellaRa.RibbonButton()
-        Me.rbn_Gaf_FattureInCloud = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbn_GaF_ApriSito = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonSeparator2 = New C1.Win.MellaRa.RibbonSeparator()
-        Me.rbn_GaF_CaricaClientiFiC = New C1.Win.MellaRa.RibbonButton()
-        Me.rbn_GaF_CaricaFattureFiC = New C1.Win.MellaRa.RibbonButton()
-        Me.rbn_GaF_ConnessioneFiC = New C1.Win.MellaRa.RibbonButton()
-        Me.tabGuidaAllaFatturaL = New C1.Win.MellaRa.RibbonTab()
-        Me.RibbonGroup61 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbn_GaFL_Riduci = New C1.Win.MellaRa.RibbonButton()
-        Me.rbn_Gaf_groupAdmin = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbn_GaF_AddAttivita = New C1.Win.MellaRa.RibbonButton()
-        Me.rbn_GaF_RimuoviVoce = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonTopToolBar1 = New C1.Win.MellaRa.RibbonTopToolBar()
+        Me.C1Ribbon1 = New C1.Win.C1Ribbon.C1Ribbon()
+        Me.RibbonApplicationMenu1 = New C1.Win.C1Ribbon.RibbonApplicationMenu()
+        Me.RibbonBottomToolBar1 = New C1.Win.C1Ribbon.RibbonBottomToolBar()
+        Me.RibbonConfigToolBar1 = New C1.Win.C1Ribbon.RibbonConfigToolBar()
+        Me.RibbonQat1 = New C1.Win.C1Ribbon.RibbonQat()
+        Me.tabMonitor = New C1.Win.C1Ribbon.RibbonTab()
+        Me.RibbonGroup1 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbn_Mon_Riduci = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonGroup3 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbn_Mon_chk_giornaliere = New C1.Win.C1Ribbon.RibbonCheckBox()
+        Me.rbn_Mon_chk_utente = New C1.Win.C1Ribbon.RibbonCheckBox()
+        Me.rbn_Mon_ResetFiltri = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonGroup2 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbn_Mon_Aggiorna = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbn_Mon_Cancella = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbn_Mon_chk_AggiornaAut = New C1.Win.C1Ribbon.RibbonCheckBox()
+        Me.tabGuidaAllaFattura = New C1.Win.C1Ribbon.RibbonTab()
+        Me.RibbonGroup6 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbn_GaF_Riduci = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonGroup4 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbn_GaF_AddAttivitaSvolta = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbn_GaF_Aggiorna = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbn_GaF_CancellaAttSvolta = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbn_Gaf_groupStampe = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbn_GaF_StampeAttivitaDaFatturare = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbn_Gaf_FattureInCloud = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbn_GaF_ApriSito = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonSeparator2 = New C1.Win.C1Ribbon.RibbonSeparator()
+        Me.rbn_GaF_CaricaClientiFiC = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbn_GaF_CaricaFattureFiC = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbn_GaF_ConnessioneFiC = New C1.Win.C1Ribbon.RibbonButton()
+        Me.tabGuidaAllaFatturaL = New C1.Win.C1Ribbon.RibbonTab()
+        Me.RibbonGroup61 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbn_GaFL_Riduci = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbn_Gaf_groupAdmin = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbn_GaF_AddAttivita = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbn_GaF_RimuoviVoce = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonTopToolBar1 = New C1.Win.C1Ribbon.RibbonTopToolBar()
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.APP_Monitor = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.ContextMenuStrip1 = New System.Windows.Forms.ContextMenuStrip(Me.components)
@@ -70,10 +70,10 @@ Partial Class frmMonitor
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.tsmChiudi = New System.Windows.Forms.ToolStripMenuItem()
         Me.TimerAvvisi = New System.Windows.Forms.Timer(Me.components)
-        Me.C1StatusBar1 = New C1.Win.MellaRa.C1StatusBar()
-        Me.rbnUtente = New C1.Win.MellaRa.RibbonLabel()
-        Me.RibbonSeparator1 = New C1.Win.MellaRa.RibbonSeparator()
-        Me.rbnServer = New C1.Win.MellaRa.RibbonLabel()
+        Me.C1StatusBar1 = New C1.Win.C1Ribbon.C1StatusBar()
+        Me.rbnUtente = New C1.Win.C1Ribbon.RibbonLabel()
+        Me.RibbonSeparator1 = New C1.Win.C1Ribbon.RibbonSeparator()
+        Me.rbnServer = New C1.Win.C1Ribbon.RibbonLabel()
         Me.pnl_GaF_Amministratore = New System.Windows.Forms.Panel()
         Me.gridFlex_GaF_AttivitaListino = New C1.Win.C1FlexGrid.C1FlexGrid()
         Me.VwGFAttivitaListinoBindingSource = New System.Windows.Forms.BindingSource(Me.components)
@@ -100,7 +100,7 @@ Partial Class frmMonitor
         Me.Vw_GF_AttivitaListinoTableAdapter = New Global.APP_Monitor.APWGEN_GFTableAdapters.vw_GF_AttivitaListinoTableAdapter()
         Me.TimerRicontrolla = New System.Windows.Forms.Timer(Me.components)
         Me.TimerWakeup = New System.Windows.Forms.Timer(Me.components)
-        CType(Me.MellaRa1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.C1Ribbon1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.ContextMenuStrip1.SuspendLayout()
         CType(Me.C1StatusBar1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.pnl_GaF_Amministratore.SuspendLayout()
@@ -122,20 +122,20 @@ Partial Class frmMonitor
         CType(Me.VwYChiamateServerBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
         '
-        'MellaRa1
+        'C1Ribbon1
         '
-        Me.MellaRa1.ApplicationMenuHolder = Me.RibbonApplicationMenu1
-        Me.MellaRa1.BottomToolBarHolder = Me.RibbonBottomToolBar1
-        Me.MellaRa1.ConfigToolBarHolder = Me.RibbonConfigToolBar1
-        Me.MellaRa1.Location = New System.Drawing.Point(0, 0)
-        Me.MellaRa1.Name = "MellaRa1"
-        Me.MellaRa1.QatHolder = Me.RibbonQat1
-        Me.MellaRa1.Size = New System.Drawing.Size(1256, 130)
-        Me.MellaRa1.Tabs.Add(Me.tabMonitor)
-        Me.MellaRa1.Tabs.Add(Me.tabGuidaAllaFattura)
-        Me.MellaRa1.Tabs.Add(Me.tabGuidaAllaFatturaL)
-        Me.MellaRa1.TopToolBarHolder = Me.RibbonTopToolBar1
-        Me.MellaRa1.VisualStyle = C1.Win.MellaRa.VisualStyle.Office2010Blue
+        Me.C1Ribbon1.ApplicationMenuHolder = Me.RibbonApplicationMenu1
+        Me.C1Ribbon1.BottomToolBarHolder = Me.RibbonBottomToolBar1
+        Me.C1Ribbon1.ConfigToolBarHolder = Me.RibbonConfigToolBar1
+        Me.C1Ribbon1.Location = New System.Drawing.Point(0, 0)
+        Me.C1Ribbon1.Name = "C1Ribbon1"
+        Me.C1Ribbon1.QatHolder = Me.RibbonQat1
+        Me.C1Ribbon1.Size = New System.Drawing.Size(1256, 130)
+        Me.C1Ribbon1.Tabs.Add(Me.tabMonitor)
+        Me.C1Ribbon1.Tabs.Add(Me.tabGuidaAllaFattura)
+        Me.C1Ribbon1.Tabs.Add(Me.tabGuidaAllaFatturaL)
+        Me.C1Ribbon1.TopToolBarHolder = Me.RibbonTopToolBar1
+        Me.C1Ribbon1.VisualStyle = C1.Win.C1Ribbon.VisualStyle.Office2010Blue
         '
         'RibbonApplicationMenu1
         '
@@ -436,7 +436,7 @@ Partial Class frmMonitor
         Me.C1StatusBar1.RightPaneItems.Add(Me.RibbonSeparator1)
         Me.C1StatusBar1.RightPaneItems.Add(Me.rbnServer)
         Me.C1StatusBar1.Size = New System.Drawing.Size(1256, 22)
-        Me.C1StatusBar1.VisualStyle = C1.Win.MellaRa.VisualStyle.Office2010Blue
+        Me.C1StatusBar1.VisualStyle = C1.Win.C1Ribbon.VisualStyle.Office2010Blue
         '
         'rbnUtente
         '
@@ -681,7 +681,7 @@ Partial Class frmMonitor
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1256, 483)
         Me.ControlBox = False
-        Me.Controls.Add(Me.MellaRa1)
+        Me.Controls.Add(Me.C1Ribbon1)
         Me.Controls.Add(Me.C1StatusBar1)
         Me.Controls.Add(Me.TabControl1)
         Me.Font = New System.Drawing.Font("Calibri", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -691,7 +691,7 @@ Partial Class frmMonitor
         Me.ShowInTaskbar = False
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "ALAPAGPLUS MONITOR"
-        CType(Me.MellaRa1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.C1Ribbon1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ContextMenuStrip1.ResumeLayout(False)
         CType(Me.C1StatusBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.pnl_GaF_Amministratore.ResumeLayout(False)
@@ -722,47 +722,47 @@ Partial Class frmMonitor
     Friend WithEvents Vw_Y_ChiamateServerTableAdapter As Global.APP_Monitor.APWGENDataSetTableAdapters.vw_Y_ChiamateServerTableAdapter
     Friend WithEvents VwYChiamateServervwYMonitorAllBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents Vw_Y_MonitorAllTableAdapter As Global.APP_Monitor.APWGENDataSetTableAdapters.vw_Y_MonitorAllTableAdapter
-    Friend WithEvents MellaRa1 As C1.Win.MellaRa.MellaRa
-    Friend WithEvents RibbonApplicationMenu1 As C1.Win.MellaRa.RibbonApplicationMenu
-    Friend WithEvents RibbonBottomToolBar1 As C1.Win.MellaRa.RibbonBottomToolBar
-    Friend WithEvents RibbonConfigToolBar1 As C1.Win.MellaRa.RibbonConfigToolBar
-    Friend WithEvents RibbonQat1 As C1.Win.MellaRa.RibbonQat
-    Friend WithEvents tabMonitor As C1.Win.MellaRa.RibbonTab
-    Friend WithEvents RibbonGroup1 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rbn_Mon_Riduci As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents RibbonGroup2 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rbn_Mon_Aggiorna As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents RibbonTopToolBar1 As C1.Win.MellaRa.RibbonTopToolBar
+    Friend WithEvents C1Ribbon1 As C1.Win.C1Ribbon.C1Ribbon
+    Friend WithEvents RibbonApplicationMenu1 As C1.Win.C1Ribbon.RibbonApplicationMenu
+    Friend WithEvents RibbonBottomToolBar1 As C1.Win.C1Ribbon.RibbonBottomToolBar
+    Friend WithEvents RibbonConfigToolBar1 As C1.Win.C1Ribbon.RibbonConfigToolBar
+    Friend WithEvents RibbonQat1 As C1.Win.C1Ribbon.RibbonQat
+    Friend WithEvents tabMonitor As C1.Win.C1Ribbon.RibbonTab
+    Friend WithEvents RibbonGroup1 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rbn_Mon_Riduci As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents RibbonGroup2 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rbn_Mon_Aggiorna As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents RibbonTopToolBar1 As C1.Win.C1Ribbon.RibbonTopToolBar
     Friend WithEvents Timer1 As System.Windows.Forms.Timer
-    Friend WithEvents RibbonGroup3 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rbn_Mon_chk_giornaliere As C1.Win.MellaRa.RibbonCheckBox
-    Friend WithEvents rbn_Mon_ResetFiltri As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rbn_Mon_chk_utente As C1.Win.MellaRa.RibbonCheckBox
+    Friend WithEvents RibbonGroup3 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rbn_Mon_chk_giornaliere As C1.Win.C1Ribbon.RibbonCheckBox
+    Friend WithEvents rbn_Mon_ResetFiltri As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbn_Mon_chk_utente As C1.Win.C1Ribbon.RibbonCheckBox
     Friend WithEvents ContextMenuStrip1 As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents tsmApriMonitor As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents tsmChiudi As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents APP_Monitor As System.Windows.Forms.NotifyIcon
     Friend WithEvents TimerAvvisi As System.Windows.Forms.Timer
-    Friend WithEvents C1StatusBar1 As C1.Win.MellaRa.C1StatusBar
-    Friend WithEvents rbnUtente As C1.Win.MellaRa.RibbonLabel
-    Friend WithEvents RibbonSeparator1 As C1.Win.MellaRa.RibbonSeparator
-    Friend WithEvents rbnServer As C1.Win.MellaRa.RibbonLabel
-    Friend WithEvents tabGuidaAllaFattura As C1.Win.MellaRa.RibbonTab
-    Friend WithEvents RibbonGroup6 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rbn_GaF_Riduci As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents RibbonGroup4 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rbn_GaF_AddAttivitaSvolta As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rbn_GaF_Aggiorna As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rbn_Gaf_groupAdmin As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rbn_GaF_AddAttivita As C1.Win.MellaRa.RibbonButton
+    Friend WithEvents C1StatusBar1 As C1.Win.C1Ribbon.C1StatusBar
+    Friend WithEvents rbnUtente As C1.Win.C1Ribbon.RibbonLabel
+    Friend WithEvents RibbonSeparator1 As C1.Win.C1Ribbon.RibbonSeparator
+    Friend WithEvents rbnServer As C1.Win.C1Ribbon.RibbonLabel
+    Friend WithEvents tabGuidaAllaFattura As C1.Win.C1Ribbon.RibbonTab
+    Friend WithEvents RibbonGroup6 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rbn_GaF_Riduci As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents RibbonGroup4 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rbn_GaF_AddAttivitaSvolta As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbn_GaF_Aggiorna As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbn_Gaf_groupAdmin As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rbn_GaF_AddAttivita As C1.Win.C1Ribbon.RibbonButton
     Friend WithEvents pnl_GaF_Amministratore As System.Windows.Forms.Panel
     Friend WithEvents Label6 As System.Windows.Forms.Label
     Friend WithEvents APWGEN_GF As Global.APP_Monitor.APWGEN_GF
     Friend WithEvents VwGFAttivitaSvolteBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents Vw_GF_AttivitaSvolteTableAdapter As Global.APP_Monitor.APWGEN_GFTableAdapters.vw_GF_AttivitaSvolteTableAdapter
-    Friend WithEvents rbn_Gaf_groupStampe As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rbn_GaF_StampeAttivitaDaFatturare As C1.Win.MellaRa.RibbonButton
+    Friend WithEvents rbn_Gaf_groupStampe As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rbn_GaF_StampeAttivitaDaFatturare As C1.Win.C1Ribbon.RibbonButton
     Friend WithEvents gridFlex_GaF_AttivitaSvolte As C1.Win.C1FlexGrid.C1FlexGrid
     Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents tabC_AttivitaSvolte As System.Windows.Forms.TabPage
@@ -776,20 +776,20 @@ Partial Class frmMonitor
     Friend WithEvents VwGFAttivitaListinoBindingSource As System.Windows.Forms.BindingSource
     Friend WithEvents APWGEN_GF2 As Global.APP_Monitor.APWGEN_GF
     Friend WithEvents Vw_GF_AttivitaListinoTableAdapter As Global.APP_Monitor.APWGEN_GFTableAdapters.vw_GF_AttivitaListinoTableAdapter
-    Friend WithEvents rbn_Gaf_FattureInCloud As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rbn_GaF_CaricaClientiFiC As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rbn_GaF_CaricaFattureFiC As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rbn_GaF_ConnessioneFiC As C1.Win.MellaRa.RibbonButton
+    Friend WithEvents rbn_Gaf_FattureInCloud As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rbn_GaF_CaricaClientiFiC As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbn_GaF_CaricaFattureFiC As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbn_GaF_ConnessioneFiC As C1.Win.C1Ribbon.RibbonButton
     Friend WithEvents tsmApriGuidaAllaFattura As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents rbn_GaF_CancellaAttSvolta As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents tabGuidaAllaFatturaL As C1.Win.MellaRa.RibbonTab
-    Friend WithEvents RibbonGroup61 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rbn_GaFL_Riduci As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rbn_GaF_RimuoviVoce As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rbn_GaF_ApriSito As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents RibbonSeparator2 As C1.Win.MellaRa.RibbonSeparator
-    Friend WithEvents rbn_Mon_Cancella As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rbn_Mon_chk_AggiornaAut As C1.Win.MellaRa.RibbonCheckBox
+    Friend WithEvents rbn_GaF_CancellaAttSvolta As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents tabGuidaAllaFatturaL As C1.Win.C1Ribbon.RibbonTab
+    Friend WithEvents RibbonGroup61 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rbn_GaFL_Riduci As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbn_GaF_RimuoviVoce As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbn_GaF_ApriSito As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents RibbonSeparator2 As C1.Win.C1Ribbon.RibbonSeparator
+    Friend WithEvents rbn_Mon_Cancella As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbn_Mon_chk_AggiornaAut As C1.Win.C1Ribbon.RibbonCheckBox
     Friend WithEvents TimerRicontrolla As System.Windows.Forms.Timer
     Friend WithEvents TimerWakeup As System.Windows.Forms.Timer
 

@@ -2,7 +2,7 @@ Imports System.Net
 Imports RenvoLin.UtilDatabase
 Imports FattureInCloud
 Imports System.Data.SqlClient
-Imports C1.Win.MellaRa
+Imports C1.Win.C1Ribbon
 Public Class frmMonitor
     Dim chiudi As Boolean = False
 
@@ -254,7 +254,7 @@ Public Class frmMonitor
 
     Private Sub tsmApriConsole_Click(sender As Object, e As EventArgs) Handles tsmApriMonitor.Click
         Massimizza()
-        Me.MellaRa1.SelectedTabIndex = 0
+        Me.C1Ribbon1.SelectedTabIndex = 0
     End Sub
 
     ''' <summary>
@@ -781,11 +781,11 @@ Public Class frmMonitor
 
     End Sub
 
-    Private Sub MellaRa1_TabIndexChanged(sender As Object, e As EventArgs) Handles MellaRa1.SelectedTabChanged
+    Private Sub C1Ribbon1_TabIndexChanged(sender As Object, e As EventArgs) Handles C1Ribbon1.SelectedTabChanged
 
         ' Cases are ribbon tab indexes: 1 is Guida alla Fattura and 2 is Listini. Ribbon tab 0
         ' (Monitor) is handled by tabMonitor_Select.
-        Select Case Me.MellaRa1.SelectedTabIndex
+        Select Case Me.C1Ribbon1.SelectedTabIndex
             Case 1
                 Me.TabControl1.SelectedIndex = tabOrder.tAttivitaSvolte
             Case tabOrder.tListino
@@ -929,7 +929,7 @@ Public Class frmMonitor
 
     Private Sub tsmApriGuidaAllaFattura_Click(sender As Object, e As EventArgs) Handles tsmApriGuidaAllaFattura.Click
         Massimizza()
-        Me.MellaRa1.SelectedTabIndex = 1
+        Me.C1Ribbon1.SelectedTabIndex = 1
     End Sub
 
     ''' <summary>
@@ -974,7 +974,7 @@ Public Class frmMonitor
 
             If Me.WindowState = FormWindowState.Minimized Then
                 If GetSetting("ALAPAGPLUS", "Monitor", "Wakeup", "0") = "1" Then
-                    Me.MellaRa1.SelectedTabIndex = 1
+                    Me.C1Ribbon1.SelectedTabIndex = 1
                     Massimizza()
                     ' The flag is reset after Massimizza. If Massimizza throws, the Catch swallows
                     ' it, the flag stays "1", and the next tick tries again.

@@ -1,55 +1,55 @@
 Partial Class frmMain
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents MellaRa1 As C1.Win.MellaRa.MellaRa
-    Friend WithEvents RibbonBottomToolBar1 As C1.Win.MellaRa.RibbonBottomToolBar
-    Friend WithEvents RibbonConfigToolBar1 As C1.Win.MellaRa.RibbonConfigToolBar
-    Friend WithEvents RibbonQat1 As C1.Win.MellaRa.RibbonQat
-    Friend WithEvents rb_AdL As C1.Win.MellaRa.RibbonTab
-    Friend WithEvents RibbonGroup1 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents RibbonTopToolBar1 As C1.Win.MellaRa.RibbonTopToolBar
-    Friend WithEvents rb_AdL_AnaCantanti As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rb_AdL_AnaBrani As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rb_AdL_AnaLabelCopy As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents C1StatusBar1 As C1.Win.MellaRa.C1StatusBar
+    Friend WithEvents C1Ribbon1 As C1.Win.C1Ribbon.C1Ribbon
+    Friend WithEvents RibbonBottomToolBar1 As C1.Win.C1Ribbon.RibbonBottomToolBar
+    Friend WithEvents RibbonConfigToolBar1 As C1.Win.C1Ribbon.RibbonConfigToolBar
+    Friend WithEvents RibbonQat1 As C1.Win.C1Ribbon.RibbonQat
+    Friend WithEvents rb_AdL As C1.Win.C1Ribbon.RibbonTab
+    Friend WithEvents RibbonGroup1 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents RibbonTopToolBar1 As C1.Win.C1Ribbon.RibbonTopToolBar
+    Friend WithEvents rb_AdL_AnaCantanti As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rb_AdL_AnaBrani As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rb_AdL_AnaLabelCopy As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents C1StatusBar1 As C1.Win.C1Ribbon.C1StatusBar
     Friend WithEvents P_Intro As System.Windows.Forms.Panel
-    Friend WithEvents RibbonGroup2 As C1.Win.MellaRa.RibbonGroup
+    Friend WithEvents RibbonGroup2 As C1.Win.C1Ribbon.RibbonGroup
     Friend WithEvents Button2 As System.Windows.Forms.Button
     Friend WithEvents Button1 As System.Windows.Forms.Button
     Friend WithEvents Button5 As System.Windows.Forms.Button
-    Friend WithEvents rbn_tabGA As C1.Win.MellaRa.RibbonContextualTabGroup
-    Friend WithEvents rbn_AC As C1.Win.MellaRa.RibbonTab
-    Friend WithEvents RibbonGroup3 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rb_AC_Chiudi As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rb_AC_Salva As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rb_AC_AggiungiScheda As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rbn_ALC As C1.Win.MellaRa.RibbonTab
-    Friend WithEvents RibbonGroup4 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rbn_AB As C1.Win.MellaRa.RibbonTab
-    Friend WithEvents RibbonGroup5 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents RibbonGroup6 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rb_ALC_Chiudi As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents RibbonGroup7 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rb_ALC_Salva As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rb_ALC_AggiungiScheda As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rb_ALC_RimuoviScheda As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rbn_AB_Chiudi As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents RibbonGroup8 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rb_AB_Salva As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rb_AB_AggiungiScheda As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rb_AB_RimuoviScheda As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents RibbonGroup9 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rb_AdL_Esci As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents RibbonTab1 As C1.Win.MellaRa.RibbonTab
-    Friend WithEvents RibbonGroup10 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rb_V_Sovrapponi As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rb_V_Verticale As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rb_V_Orizzontale As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rb_AC_eliminaScheda As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rb_AC_Importa As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents RibbonSeparator1 As C1.Win.MellaRa.RibbonSeparator
-    Friend WithEvents RibbonGroup11 As C1.Win.MellaRa.RibbonGroup
+    Friend WithEvents rbn_tabGA As C1.Win.C1Ribbon.RibbonContextualTabGroup
+    Friend WithEvents rbn_AC As C1.Win.C1Ribbon.RibbonTab
+    Friend WithEvents RibbonGroup3 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rb_AC_Chiudi As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rb_AC_Salva As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rb_AC_AggiungiScheda As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbn_ALC As C1.Win.C1Ribbon.RibbonTab
+    Friend WithEvents RibbonGroup4 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rbn_AB As C1.Win.C1Ribbon.RibbonTab
+    Friend WithEvents RibbonGroup5 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents RibbonGroup6 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rb_ALC_Chiudi As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents RibbonGroup7 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rb_ALC_Salva As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rb_ALC_AggiungiScheda As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rb_ALC_RimuoviScheda As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbn_AB_Chiudi As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents RibbonGroup8 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rb_AB_Salva As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rb_AB_AggiungiScheda As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rb_AB_RimuoviScheda As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents RibbonGroup9 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rb_AdL_Esci As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents RibbonTab1 As C1.Win.C1Ribbon.RibbonTab
+    Friend WithEvents RibbonGroup10 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rb_V_Sovrapponi As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rb_V_Verticale As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rb_V_Orizzontale As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rb_AC_eliminaScheda As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rb_AC_Importa As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents RibbonSeparator1 As C1.Win.C1Ribbon.RibbonSeparator
+    Friend WithEvents RibbonGroup11 As C1.Win.C1Ribbon.RibbonGroup
     Friend WithEvents RalvilorLogo As System.Windows.Forms.Panel
     Friend WithEvents companyLogoPanel As System.Windows.Forms.Panel
-    Friend WithEvents rb_AdL_ReportELC As C1.Win.MellaRa.RibbonButton
+    Friend WithEvents rb_AdL_ReportELC As C1.Win.C1Ribbon.RibbonButton
 End Class

@@ -1,4 +1,4 @@
-Imports C1.Win.MellaRa
+Imports C1.Win.C1Ribbon
 Imports FeniceUC
 Imports APWUtility
 
@@ -124,11 +124,11 @@ Partial Public Class frmMain
         P_Intro.Visible = True
     End Sub
 
-    Private Sub MellaRa1_TabIndexChanged(sender As Object, e As EventArgs) Handles MellaRa1.SelectedTabChanged
+    Private Sub C1Ribbon1_TabIndexChanged(sender As Object, e As EventArgs) Handles C1Ribbon1.SelectedTabChanged
         ' Tab indexes are positional, so reordering the ribbon tabs changes which ones show the
         ' selector. Tabs 3 to 5 show CSelettore and reload its values each time they are selected;
         ' every other tab hides it.
-        Select Case MellaRa1.SelectedTabIndex
+        Select Case C1Ribbon1.SelectedTabIndex
             Case 3  ' Anagrafica
                 CSelettore.Visible = True
                 CSelettore.ricaricaValori()

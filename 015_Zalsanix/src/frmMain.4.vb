@@ -5,7 +5,7 @@ Imports Zalsanix.MdlUtility
 Imports Zalsanix.mdlEventi
 Imports System.Windows.Forms.VisualStyles.VisualStyleElement.Window
 Imports System.Data.OleDb
-Imports C1.Win.MellaRa
+Imports C1.Win.C1Ribbon
 Imports FeniceUC
 Imports RenvoLin
 Partial Public Class frmMain
@@ -381,7 +381,7 @@ Partial Public Class frmMain
                     Dim br As frmAnaBrani = CType(ActiveMdiChild, frmAnaBrani)
 
 
-                    MellaRa1.SelectedTab = rbn_AB
+                    C1Ribbon1.SelectedTab = rbn_AB
 
                     hideIntro()
                 ElseIf aForm.ToString.IndexOf("frmAnaCantanti") <> -1 Then
@@ -395,7 +395,7 @@ Partial Public Class frmMain
                     rbn_LE.Visible = False
                     rbn_tabI.Visible = False
 
-                    MellaRa1.SelectedTab = rbn_AC
+                    C1Ribbon1.SelectedTab = rbn_AC
                     hideIntro()
                 ElseIf aForm.ToString.IndexOf("frmAnaLabelCopy") <> -1 Then
                     rbn_AB.Visible = False
@@ -406,7 +406,7 @@ Partial Public Class frmMain
                     rbn_tabR.Visible = False
                     rbn_LE.Visible = False
                     rbn_tabI.Visible = False
-                    MellaRa1.SelectedTab = rbn_ALC
+                    C1Ribbon1.SelectedTab = rbn_ALC
                     hideIntro()
                 ElseIf aForm.ToString.IndexOf("FeniceUC.frmVisualizzaReport") <> -1 Then
                     rbn_AB.Visible = False
@@ -417,7 +417,7 @@ Partial Public Class frmMain
                     rbn_tabR.Visible = True
                     rbn_LE.Visible = False
                     rbn_tabI.Visible = False
-                    MellaRa1.SelectedTab = rbn_GR
+                    C1Ribbon1.SelectedTab = rbn_GR
                     hideIntro()
                 ElseIf aForm.ToString.IndexOf("frmLog") <> -1 Then
                     rbn_AB.Visible = False
@@ -428,7 +428,7 @@ Partial Public Class frmMain
                     rbn_tabR.Visible = False
                     rbn_LE.Visible = True
                     rbn_tabI.Visible = True
-                    MellaRa1.SelectedTab = rbn_LE
+                    C1Ribbon1.SelectedTab = rbn_LE
                     hideIntro()
                 Else
                     hideIntro()

@@ -36,8 +36,8 @@ Partial Class frmMain
         Me.cmbTipoRetribuzione = New System.Windows.Forms.ComboBox()
         Me.txtNote = New System.Windows.Forms.TextBox()
         Me.Label7 = New System.Windows.Forms.Label()
-        Me.C1StatusBar1 = New C1.Win.MellaRa.C1StatusBar()
-        Me.RibbonLabel1 = New C1.Win.MellaRa.RibbonLabel()
+        Me.C1StatusBar1 = New C1.Win.C1Ribbon.C1StatusBar()
+        Me.RibbonLabel1 = New C1.Win.C1Ribbon.RibbonLabel()
         Me.Pulsantiera = New FeniceUC.ucPulsantiera()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label8 = New System.Windows.Forms.Label()
@@ -188,7 +188,7 @@ Partial Class frmMain
         Me.C1StatusBar1.Location = New System.Drawing.Point(0, 507)
         Me.C1StatusBar1.Name = "C1StatusBar1"
         Me.C1StatusBar1.Size = New System.Drawing.Size(451, 22)
-        Me.C1StatusBar1.VisualStyle = C1.Win.MellaRa.VisualStyle.Office2010Blue
+        Me.C1StatusBar1.VisualStyle = C1.Win.C1Ribbon.VisualStyle.Office2010Blue
         '
         'RibbonLabel1
         '
@@ -397,8 +397,8 @@ Partial Class frmMain
     Friend WithEvents cmbTipoRetribuzione As System.Windows.Forms.ComboBox
     Friend WithEvents txtNote As System.Windows.Forms.TextBox
     Friend WithEvents Label7 As System.Windows.Forms.Label
-    Friend WithEvents C1StatusBar1 As C1.Win.MellaRa.C1StatusBar
-    Friend WithEvents RibbonLabel1 As C1.Win.MellaRa.RibbonLabel
+    Friend WithEvents C1StatusBar1 As C1.Win.C1Ribbon.C1StatusBar
+    Friend WithEvents RibbonLabel1 As C1.Win.C1Ribbon.RibbonLabel
     Friend WithEvents Pulsantiera As FeniceUC.ucPulsantiera
     Friend WithEvents Label1 As System.Windows.Forms.Label
     Friend WithEvents Label8 As System.Windows.Forms.Label

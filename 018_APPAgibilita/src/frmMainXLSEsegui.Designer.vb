@@ -26,8 +26,8 @@ Partial Class frmMainXLSEsegui
         Me.txtPercorso = New System.Windows.Forms.TextBox()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Pulsantiera = New FeniceUC.ucPulsantiera()
-        Me.C1StatusBar1 = New C1.Win.MellaRa.C1StatusBar()
-        Me.RibbonLabel1 = New C1.Win.MellaRa.RibbonLabel()
+        Me.C1StatusBar1 = New C1.Win.C1Ribbon.C1StatusBar()
+        Me.RibbonLabel1 = New C1.Win.C1Ribbon.RibbonLabel()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         Me.Grid1 = New C1.Win.C1FlexGrid.C1FlexGrid()
         Me.txtNomeSchema = New System.Windows.Forms.TextBox()
@@ -93,7 +93,7 @@ Partial Class frmMainXLSEsegui
         Me.C1StatusBar1.Location = New System.Drawing.Point(0, 592)
         Me.C1StatusBar1.Name = "C1StatusBar1"
         Me.C1StatusBar1.Size = New System.Drawing.Size(1128, 22)
-        Me.C1StatusBar1.VisualStyle = C1.Win.MellaRa.VisualStyle.Office2010Blue
+        Me.C1StatusBar1.VisualStyle = C1.Win.C1Ribbon.VisualStyle.Office2010Blue
         '
         'RibbonLabel1
         '
@@ -253,8 +253,8 @@ Partial Class frmMainXLSEsegui
     Friend WithEvents txtPercorso As System.Windows.Forms.TextBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Pulsantiera As FeniceUC.ucPulsantiera
-    Friend WithEvents C1StatusBar1 As C1.Win.MellaRa.C1StatusBar
-    Friend WithEvents RibbonLabel1 As C1.Win.MellaRa.RibbonLabel
+    Friend WithEvents C1StatusBar1 As C1.Win.C1Ribbon.C1StatusBar
+    Friend WithEvents RibbonLabel1 As C1.Win.C1Ribbon.RibbonLabel
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents Grid1 As C1.Win.C1FlexGrid.C1FlexGrid
     Friend WithEvents ListaDP1 As DraveRix.ucListaDP

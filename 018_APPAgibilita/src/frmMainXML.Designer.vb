@@ -26,8 +26,8 @@ Partial Class frmMainXML
         Me.Pulsantiera = New FeniceUC.ucPulsantiera()
         Me.txtPercorso = New System.Windows.Forms.TextBox()
         Me.Label4 = New System.Windows.Forms.Label()
-        Me.C1StatusBar1 = New C1.Win.MellaRa.C1StatusBar()
-        Me.RibbonLabel1 = New C1.Win.MellaRa.RibbonLabel()
+        Me.C1StatusBar1 = New C1.Win.C1Ribbon.C1StatusBar()
+        Me.RibbonLabel1 = New C1.Win.C1Ribbon.RibbonLabel()
         Me.FrameTipoFile = New System.Windows.Forms.GroupBox()
         Me.RadioButton2 = New System.Windows.Forms.RadioButton()
         Me.RadioButton1 = New System.Windows.Forms.RadioButton()
@@ -87,7 +87,7 @@ Partial Class frmMainXML
         Me.C1StatusBar1.Location = New System.Drawing.Point(0, 628)
         Me.C1StatusBar1.Name = "C1StatusBar1"
         Me.C1StatusBar1.Size = New System.Drawing.Size(715, 22)
-        Me.C1StatusBar1.VisualStyle = CType(4, C1.Win.MellaRa.VisualStyle)
+        Me.C1StatusBar1.VisualStyle = CType(4, C1.Win.C1Ribbon.VisualStyle)
         '
         'RibbonLabel1
         '
@@ -164,8 +164,8 @@ Partial Class frmMainXML
     Friend WithEvents Pulsantiera As FeniceUC.ucPulsantiera
     Friend WithEvents txtPercorso As System.Windows.Forms.TextBox
     Friend WithEvents Label4 As System.Windows.Forms.Label
-    Friend WithEvents C1StatusBar1 As C1.Win.MellaRa.C1StatusBar
-    Friend WithEvents RibbonLabel1 As C1.Win.MellaRa.RibbonLabel
+    Friend WithEvents C1StatusBar1 As C1.Win.C1Ribbon.C1StatusBar
+    Friend WithEvents RibbonLabel1 As C1.Win.C1Ribbon.RibbonLabel
     Friend WithEvents FrameTipoFile As System.Windows.Forms.GroupBox
     Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
     Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton

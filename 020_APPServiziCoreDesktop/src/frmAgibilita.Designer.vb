@@ -23,8 +23,8 @@ Partial Class frmAgibilita
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Pulsantiera = New FeniceUCCore.ucPulsantiera()
-        Me.C1StatusBar1 = New C1.Win.MellaRa.C1StatusBar()
-        Me.RibbonLabel1 = New C1.Win.MellaRa.RibbonLabel()
+        Me.C1StatusBar1 = New C1.Win.C1Ribbon.C1StatusBar()
+        Me.RibbonLabel1 = New C1.Win.C1Ribbon.RibbonLabel()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.lblErogante = New System.Windows.Forms.Label()
@@ -357,7 +357,7 @@ Partial Class frmAgibilita
 
 End Sub
     Friend WithEvents Pulsantiera As FeniceUCCore.ucPulsantiera
-    Friend WithEvents C1StatusBar1 As C1.Win.MellaRa.C1StatusBar
+    Friend WithEvents C1StatusBar1 As C1.Win.C1Ribbon.C1StatusBar
     Friend WithEvents Label1 As Label
     Friend WithEvents Label2 As Label
     Friend WithEvents lblErogante As Label
@@ -380,7 +380,7 @@ End Sub
     Friend WithEvents txtIndirizzo As TextBox
     Friend WithEvents txtNote As TextBox
     Friend WithEvents txtPercorso As TextBox
-    Friend WithEvents RibbonLabel1 As C1.Win.MellaRa.RibbonLabel
+    Friend WithEvents RibbonLabel1 As C1.Win.C1Ribbon.RibbonLabel
     Friend WithEvents DTFine As DateTimePicker
     Friend WithEvents DTInizio As DateTimePicker
     Friend WithEvents ListaComuni As DraveRix.ucListaComuni

@@ -30,8 +30,8 @@ Partial Class frmXLSCUVerticale
         Me.txtPercorso = New System.Windows.Forms.TextBox()
         Me.Label4 = New System.Windows.Forms.Label()
         Me.Pulsantiera = New FeniceUCCore.ucPulsantiera()
-        Me.C1StatusBar1 = New C1.Win.MellaRa.C1StatusBar()
-        Me.RibbonLabel1 = New C1.Win.MellaRa.RibbonLabel()
+        Me.C1StatusBar1 = New C1.Win.C1Ribbon.C1StatusBar()
+        Me.RibbonLabel1 = New C1.Win.C1Ribbon.RibbonLabel()
         Me.OpenFileDialog1 = New System.Windows.Forms.OpenFileDialog()
         CType(Me.Grid1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.C1StatusBar1, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -147,7 +147,7 @@ Partial Class frmXLSCUVerticale
     Friend WithEvents txtPercorso As Windows.Forms.TextBox
     Friend WithEvents Label4 As Windows.Forms.Label
     Friend WithEvents Pulsantiera As FeniceUCCore.ucPulsantiera
-    Friend WithEvents C1StatusBar1 As C1.Win.MellaRa.C1StatusBar
-    Friend WithEvents RibbonLabel1 As C1.Win.MellaRa.RibbonLabel
+    Friend WithEvents C1StatusBar1 As C1.Win.C1Ribbon.C1StatusBar
+    Friend WithEvents RibbonLabel1 As C1.Win.C1Ribbon.RibbonLabel
     Friend WithEvents OpenFileDialog1 As Windows.Forms.OpenFileDialog
 End Class

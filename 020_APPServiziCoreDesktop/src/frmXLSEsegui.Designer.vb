@@ -29,8 +29,8 @@ Partial Class frmXLSEsegui
         Me.btnAddRow = New System.Windows.Forms.Button()
         Me.Grid1 = New C1.Win.FlexGrid.C1FlexGrid()
         Me.Grid2 = New C1.Win.FlexGrid.C1FlexGrid()
-        Me.C1StatusBar1 = New C1.Win.MellaRa.C1StatusBar()
-        Me.RibbonLabel1 = New C1.Win.MellaRa.RibbonLabel()
+        Me.C1StatusBar1 = New C1.Win.C1Ribbon.C1StatusBar()
+        Me.RibbonLabel1 = New C1.Win.C1Ribbon.RibbonLabel()
         Me.Pulsantiera = New FeniceUCCore.ucPulsantiera()
         Me.chkLogEsteso = New System.Windows.Forms.CheckBox()
         Me.Label4 = New System.Windows.Forms.Label()
@@ -265,8 +265,8 @@ Partial Class frmXLSEsegui
     End Sub
     Friend WithEvents Panel1 As Panel
     Friend WithEvents Grid2 As C1.Win.FlexGrid.C1FlexGrid
-    Friend WithEvents C1StatusBar1 As C1.Win.MellaRa.C1StatusBar
-    Friend WithEvents RibbonLabel1 As C1.Win.MellaRa.RibbonLabel
+    Friend WithEvents C1StatusBar1 As C1.Win.C1Ribbon.C1StatusBar
+    Friend WithEvents RibbonLabel1 As C1.Win.C1Ribbon.RibbonLabel
     Friend WithEvents Pulsantiera As FeniceUCCore.ucPulsantiera
     Friend WithEvents Grid1 As C1.Win.FlexGrid.C1FlexGrid
     Friend WithEvents lblContaRighe As Label

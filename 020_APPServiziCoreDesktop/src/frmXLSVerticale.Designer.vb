@@ -22,8 +22,8 @@ Partial Class frmXLSVerticale
     'Non modificarla con l'editor del codice.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        C1StatusBar1 = New C1.Win.MellaRa.C1StatusBar()
-        RibbonLabel1 = New C1.Win.MellaRa.RibbonLabel()
+        C1StatusBar1 = New C1.Win.C1Ribbon.C1StatusBar()
+        RibbonLabel1 = New C1.Win.C1Ribbon.RibbonLabel()
         Pulsantiera = New FeniceUCCore.ucPulsantiera()
         btnSelezionePercorso = New Button()
         txtPercorso = New TextBox()
@@ -139,8 +139,8 @@ Partial Class frmXLSVerticale
         PerformLayout()
     End Sub
 
-    Friend WithEvents C1StatusBar1 As C1.Win.MellaRa.C1StatusBar
-    Friend WithEvents RibbonLabel1 As C1.Win.MellaRa.RibbonLabel
+    Friend WithEvents C1StatusBar1 As C1.Win.C1Ribbon.C1StatusBar
+    Friend WithEvents RibbonLabel1 As C1.Win.C1Ribbon.RibbonLabel
     Friend WithEvents Pulsantiera As FeniceUCCore.ucPulsantiera
     Friend WithEvents btnSelezionePercorso As Button
     Friend WithEvents txtPercorso As TextBox

@@ -23,8 +23,8 @@ Partial Class frmXMLExport
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.Pulsantiera = New FeniceUCCore.ucPulsantiera()
-        Me.C1StatusBar1 = New C1.Win.MellaRa.C1StatusBar()
-        Me.RibbonLabel1 = New C1.Win.MellaRa.RibbonLabel()
+        Me.C1StatusBar1 = New C1.Win.C1Ribbon.C1StatusBar()
+        Me.RibbonLabel1 = New C1.Win.C1Ribbon.RibbonLabel()
         Me.txtPercorso = New System.Windows.Forms.TextBox()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.btnSelezionePercorso = New System.Windows.Forms.Button()
@@ -142,8 +142,8 @@ Partial Class frmXMLExport
     End Sub
 
     Friend WithEvents Pulsantiera As FeniceUCCore.ucPulsantiera
-    Friend WithEvents C1StatusBar1 As C1.Win.MellaRa.C1StatusBar
-    Friend WithEvents RibbonLabel1 As C1.Win.MellaRa.RibbonLabel
+    Friend WithEvents C1StatusBar1 As C1.Win.C1Ribbon.C1StatusBar
+    Friend WithEvents RibbonLabel1 As C1.Win.C1Ribbon.RibbonLabel
     Friend WithEvents txtPercorso As TextBox
     Friend WithEvents Label1 As Label
     Friend WithEvents btnSelezionePercorso As Button

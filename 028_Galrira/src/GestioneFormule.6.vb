@@ -2,7 +2,7 @@ Imports System.Text.RegularExpressions
 Imports System.Xml.Serialization
 Imports C1.Win.C1FlexGrid
 Imports C1.Win.C1Input
-Imports C1.Win.MellaRa
+Imports C1.Win.C1Ribbon
 Imports C1.Win.C1SuperTooltip
 Imports FastColoredTextBoxNS
 
@@ -22,7 +22,7 @@ Partial Public Class GestioneFormule
         End If
     End Sub
 
-    Public Sub changeCombo(cbcombo As C1.Win.MellaRa.RibbonComboBox)
+    Public Sub changeCombo(cbcombo As C1.Win.C1Ribbon.RibbonComboBox)
         ' Only the ribbon number combo is mirrored; other combos are ignored.
         If cbcombo.Name = "rbnGFcmbNumero" Then
             cbNumVoce.SelectedIndex = cbcombo.SelectedIndex

@@ -108,9 +108,9 @@ Partial Public Class SistemaElaborazione
         Panel4_CodDev.Location = pnt
 
         If GetSetting("ALAPAGPLUS", "Galrira", "StileRibbon", "") = "" Then
-            MellaRa1.VisualStyle = C1.Win.MellaRa.VisualStyle.Windows7
+            C1Ribbon1.VisualStyle = C1.Win.C1Ribbon.VisualStyle.Windows7
         Else
-            MellaRa1.VisualStyle = CInt(GetSetting("ALAPAGPLUS", "Galrira", "StileRibbon", ""))
+            C1Ribbon1.VisualStyle = CInt(GetSetting("ALAPAGPLUS", "Galrira", "StileRibbon", ""))
         End If
         startConnection()
 
@@ -193,7 +193,7 @@ Partial Public Class SistemaElaborazione
         If Me.MdiChildren.Length = 0 Then
             ConnectionCloseDB()
             Me.Close()
-            SaveSetting("ALAPAGPLUS", "Galrira", "StileRibbon", Me.MellaRa1.VisualStyle)
+            SaveSetting("ALAPAGPLUS", "Galrira", "StileRibbon", Me.C1Ribbon1.VisualStyle)
         Else
             Dim response As MsgBoxResult = MsgBox("Si desidera veramente uscire dall'applicazione?" & vbNewLine _
                                                   & "I dati non salvati andranno persi.",
@@ -201,7 +201,7 @@ Partial Public Class SistemaElaborazione
             If response = MsgBoxResult.Yes Then
                 ConnectionCloseDB()
                 Me.Close()
-                SaveSetting("ALAPAGPLUS", "Galrira", "StileRibbon", Me.MellaRa1.VisualStyle)
+                SaveSetting("ALAPAGPLUS", "Galrira", "StileRibbon", Me.C1Ribbon1.VisualStyle)
             End If
         End If
     End Sub

@@ -207,7 +207,7 @@ Partial Public Class SistemaElaborazione
                     Panel4_CodDev.Visible = True
                     Dim frmx As GestioneFormule
                     frmx = Me.ActiveMdiChild
-                    Me.MellaRa1.SelectedTabIndex = 2
+                    Me.C1Ribbon1.SelectedTabIndex = 2
                     hidePanel()
                 ElseIf frmFiglio.ToString.IndexOf("ElencoErrori") <> -1 Then
                     rbnGruppoRP.Visible = False
@@ -219,7 +219,7 @@ Partial Public Class SistemaElaborazione
                     Panel4_CodDev.Visible = False
                     pnl_ErogD_Selected.Visible = False
                     pnl_ErogD_Conf.Visible = False
-                    Me.MellaRa1.SelectedTabIndex = 8
+                    Me.C1Ribbon1.SelectedTabIndex = 8
                     hidePanel()
                 ElseIf frmFiglio.ToString.IndexOf("RicercaParametri") <> -1 Then
                     rbnGruppoRP.Visible = True
@@ -231,7 +231,7 @@ Partial Public Class SistemaElaborazione
                     Panel4_CodDev.Visible = False
                     pnl_ErogD_Selected.Visible = False
                     pnl_ErogD_Conf.Visible = False
-                    Me.MellaRa1.SelectedTabIndex = 4
+                    Me.C1Ribbon1.SelectedTabIndex = 4
                     hidePanel()
                     'gestione Ribbon gruppo 3 Visualizza REport
                 ElseIf frmFiglio.ToString.IndexOf("VisualizzaReport") <> -1 Then
@@ -242,11 +242,11 @@ Partial Public Class SistemaElaborazione
                         Case "rptSCTestate"
                             rbnGruppoET.Visible = True
                             rbnGruppoDV.Visible = False
-                            Me.MellaRa1.SelectedTabIndex = 5
+                            Me.C1Ribbon1.SelectedTabIndex = 5
                         Case "rptSCDettaglioVoci"
                             rbnGruppoET.Visible = False
                             rbnGruppoDV.Visible = True
-                            Me.MellaRa1.SelectedTabIndex = 6
+                            Me.C1Ribbon1.SelectedTabIndex = 6
                     End Select
                     rbnGruppoRP.Visible = False
                     rbnGruppoEE.Visible = False
@@ -268,7 +268,7 @@ Partial Public Class SistemaElaborazione
                     pnl_ErogD_Selected.Visible = True
                     pnl_ErogD_Conf.Visible = True
                     hidePanel()
-                    Me.MellaRa1.SelectedTabIndex = 7
+                    Me.C1Ribbon1.SelectedTabIndex = 7
                 Else
                     ' For an unrecognised child, the groups and panels keep whatever state they
                     ' had before; only hidePanel runs.
@@ -323,23 +323,23 @@ Partial Public Class SistemaElaborazione
     Private Sub rbnSMSw10_Click(sender As Object, e As EventArgs) Handles rbnSMSw10.Click
         ' The ribbon and the status bar are always set to the same style, so the two never
         ' mismatch.
-        Me.MellaRa1.VisualStyle = C1.Win.MellaRa.VisualStyle.Custom
-        Me.C1StatusBar1.VisualStyle = C1.Win.MellaRa.VisualStyle.Custom
+        Me.C1Ribbon1.VisualStyle = C1.Win.C1Ribbon.VisualStyle.Custom
+        Me.C1StatusBar1.VisualStyle = C1.Win.C1Ribbon.VisualStyle.Custom
     End Sub
 
     Private Sub rbnSMSoffice2010s_Click(sender As Object, e As EventArgs) Handles rbnSMSoffice2010s.Click
-        Me.MellaRa1.VisualStyle = C1.Win.MellaRa.VisualStyle.Office2010Silver  'stile "silver" office 2010
-        Me.C1StatusBar1.VisualStyle = C1.Win.MellaRa.VisualStyle.Office2010Silver  'stile "silver" office 2010
+        Me.C1Ribbon1.VisualStyle = C1.Win.C1Ribbon.VisualStyle.Office2010Silver  'stile "silver" office 2010
+        Me.C1StatusBar1.VisualStyle = C1.Win.C1Ribbon.VisualStyle.Office2010Silver  'stile "silver" office 2010
     End Sub
 
     Private Sub rbnSMSoffice2010_Click(sender As Object, e As EventArgs) Handles rbnSMSoffice2010.Click
-        Me.MellaRa1.VisualStyle = C1.Win.MellaRa.VisualStyle.Office2010Black  'stile "black" office 2010
-        Me.C1StatusBar1.VisualStyle = C1.Win.MellaRa.VisualStyle.Office2010Black
+        Me.C1Ribbon1.VisualStyle = C1.Win.C1Ribbon.VisualStyle.Office2010Black  'stile "black" office 2010
+        Me.C1StatusBar1.VisualStyle = C1.Win.C1Ribbon.VisualStyle.Office2010Black
     End Sub
 
     Private Sub rbnSMSoffice2010b_Click(sender As Object, e As EventArgs) Handles rbnSMSoffice2010b.Click
-        Me.MellaRa1.VisualStyle = C1.Win.MellaRa.VisualStyle.Office2010Blue    'stile "blue" office 2010
-        Me.C1StatusBar1.VisualStyle = C1.Win.MellaRa.VisualStyle.Office2010Blue    'stile "blue" office 2010
+        Me.C1Ribbon1.VisualStyle = C1.Win.C1Ribbon.VisualStyle.Office2010Blue    'stile "blue" office 2010
+        Me.C1StatusBar1.VisualStyle = C1.Win.C1Ribbon.VisualStyle.Office2010Blue    'stile "blue" office 2010
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked

@@ -22,122 +22,122 @@ Partial Class SistemaElaborazione
         Me.AffiancaVerticalmenteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Panel2 = New System.Windows.Forms.Panel()
         Me.Button6 = New System.Windows.Forms.Button()
-        Me.MellaRa1 = New C1.Win.MellaRa.MellaRa()
-        Me.RibbonApplicationMenu1 = New C1.Win.MellaRa.RibbonApplicationMenu()
-        Me.rbnStartMenuGF = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnStartMenuRP = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnStartMenuET = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnStartMenuDV = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnStartMenuS = New C1.Win.MellaRa.RibbonMenu()
-        Me.rbnSMSoffice2010s = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnSMSoffice2010 = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnSMSoffice2010b = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnSMSw10 = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnStartMenuChiudi = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonBottomToolBar1 = New C1.Win.MellaRa.RibbonBottomToolBar()
-        Me.RibbonConfigToolBar1 = New C1.Win.MellaRa.RibbonConfigToolBar()
-        Me.rbnGruppoGF = New C1.Win.MellaRa.RibbonContextualTabGroup()
-        Me.RibbonTab4 = New C1.Win.MellaRa.RibbonTab()
-        Me.RibbonGroup5 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnGFchiudi = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonGroup7 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnGFsalva = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnGFnuovaVoce = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnGFStampe = New C1.Win.MellaRa.RibbonMenu()
-        Me.rbnGFdettTab = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnGFdettLis = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonGroup23 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnGFDettaglio = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnGFDettaglioL = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonGroup6 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnGFesportaV = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnGFesportaG = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnGFimportaV = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnGFimportaG = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonGroup11 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnGFtxtErogante = New C1.Win.MellaRa.RibbonTextBox()
-        Me.RibbonGroup12 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnGFcmbNumero = New C1.Win.MellaRa.RibbonComboBox()
-        Me.RibbonSeparator1 = New C1.Win.MellaRa.RibbonSeparator()
-        Me.rbnGFcmbDesc = New C1.Win.MellaRa.RibbonComboBox()
-        Me.RibbonGroup17 = New C1.Win.MellaRa.RibbonGroup()
-        Me.RibbonButton2 = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnCmbCovDev = New C1.Win.MellaRa.RibbonComboBox()
-        Me.RibbonGroup8 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnGFduplicaVoce = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnGFeliminaV = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonTab5 = New C1.Win.MellaRa.RibbonTab()
-        Me.RibbonGroup9 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnGFsalvaFile = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnGFapriFile = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonGroup13 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnGFcercaCodice = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnGFcambiaCodice = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonGroup22 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnGFdimensioniCodice = New C1.Win.MellaRa.RibbonTrackBar()
-        Me.RibbonGroup27 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnGFnbGOTO = New C1.Win.MellaRa.RibbonNumericBox()
-        Me.rbnGFnbNote = New C1.Win.MellaRa.RibbonNumericBox()
-        Me.RibbonGroup14 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnGFconfronta = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnGruppoRP = New C1.Win.MellaRa.RibbonContextualTabGroup()
-        Me.RibbonTab6 = New C1.Win.MellaRa.RibbonTab()
-        Me.RibbonGroup10 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnRPchiudi = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonGroup24 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnRPlistaTestate = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnRPdettaglioVoci = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnGruppoET = New C1.Win.MellaRa.RibbonContextualTabGroup()
-        Me.RibbonTab3 = New C1.Win.MellaRa.RibbonTab()
-        Me.RibbonGroup3 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnETchiudi = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnGruppoDV = New C1.Win.MellaRa.RibbonContextualTabGroup()
-        Me.RibbonTab7 = New C1.Win.MellaRa.RibbonTab()
-        Me.RibbonGroup16 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnDVchiudi = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnGruppoConfronta = New C1.Win.MellaRa.RibbonContextualTabGroup()
-        Me.RibbonTab8 = New C1.Win.MellaRa.RibbonTab()
-        Me.RibbonGroup18 = New C1.Win.MellaRa.RibbonGroup()
-        Me.RibbonButton3 = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonGroup19 = New C1.Win.MellaRa.RibbonGroup()
-        Me.RibbonTextBox1 = New C1.Win.MellaRa.RibbonTextBox()
-        Me.RibbonGroup21 = New C1.Win.MellaRa.RibbonGroup()
-        Me.RibbonTextBox2 = New C1.Win.MellaRa.RibbonTextBox()
-        Me.RibbonGroup20 = New C1.Win.MellaRa.RibbonGroup()
-        Me.RibbonButton4 = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnGruppoEE = New C1.Win.MellaRa.RibbonContextualTabGroup()
-        Me.RibbonTab9 = New C1.Win.MellaRa.RibbonTab()
-        Me.RibbonGroup25 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnEEchiudi = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonGroup26 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnEEaggiorna = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonQat1 = New C1.Win.MellaRa.RibbonQat()
-        Me.RibbonTab1 = New C1.Win.MellaRa.RibbonTab()
-        Me.RibbonGroup15 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnEsci = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonGroup1 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnGestioneFormule = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnRicercaParametri = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonSeparator5 = New C1.Win.MellaRa.RibbonSeparator()
-        Me.rbnElencoErrori = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonGroup4 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnElencoTestate = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnDettaglioVoci = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonTab2 = New C1.Win.MellaRa.RibbonTab()
-        Me.RibbonGroup2 = New C1.Win.MellaRa.RibbonGroup()
-        Me.rbnSovrapponi = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnAffiancaOriz = New C1.Win.MellaRa.RibbonButton()
-        Me.rbnAffiancaVert = New C1.Win.MellaRa.RibbonButton()
-        Me.RibbonTopToolBar1 = New C1.Win.MellaRa.RibbonTopToolBar()
-        Me.RibbonSeparator2 = New C1.Win.MellaRa.RibbonSeparator()
-        Me.helpButton = New C1.Win.MellaRa.RibbonButton()
+        Me.C1Ribbon1 = New C1.Win.C1Ribbon.C1Ribbon()
+        Me.RibbonApplicationMenu1 = New C1.Win.C1Ribbon.RibbonApplicationMenu()
+        Me.rbnStartMenuGF = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnStartMenuRP = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnStartMenuET = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnStartMenuDV = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnStartMenuS = New C1.Win.C1Ribbon.RibbonMenu()
+        Me.rbnSMSoffice2010s = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnSMSoffice2010 = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnSMSoffice2010b = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnSMSw10 = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnStartMenuChiudi = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonBottomToolBar1 = New C1.Win.C1Ribbon.RibbonBottomToolBar()
+        Me.RibbonConfigToolBar1 = New C1.Win.C1Ribbon.RibbonConfigToolBar()
+        Me.rbnGruppoGF = New C1.Win.C1Ribbon.RibbonContextualTabGroup()
+        Me.RibbonTab4 = New C1.Win.C1Ribbon.RibbonTab()
+        Me.RibbonGroup5 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnGFchiudi = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonGroup7 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnGFsalva = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnGFnuovaVoce = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnGFStampe = New C1.Win.C1Ribbon.RibbonMenu()
+        Me.rbnGFdettTab = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnGFdettLis = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonGroup23 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnGFDettaglio = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnGFDettaglioL = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonGroup6 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnGFesportaV = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnGFesportaG = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnGFimportaV = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnGFimportaG = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonGroup11 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnGFtxtErogante = New C1.Win.C1Ribbon.RibbonTextBox()
+        Me.RibbonGroup12 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnGFcmbNumero = New C1.Win.C1Ribbon.RibbonComboBox()
+        Me.RibbonSeparator1 = New C1.Win.C1Ribbon.RibbonSeparator()
+        Me.rbnGFcmbDesc = New C1.Win.C1Ribbon.RibbonComboBox()
+        Me.RibbonGroup17 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.RibbonButton2 = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnCmbCovDev = New C1.Win.C1Ribbon.RibbonComboBox()
+        Me.RibbonGroup8 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnGFduplicaVoce = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnGFeliminaV = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonTab5 = New C1.Win.C1Ribbon.RibbonTab()
+        Me.RibbonGroup9 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnGFsalvaFile = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnGFapriFile = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonGroup13 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnGFcercaCodice = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnGFcambiaCodice = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonGroup22 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnGFdimensioniCodice = New C1.Win.C1Ribbon.RibbonTrackBar()
+        Me.RibbonGroup27 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnGFnbGOTO = New C1.Win.C1Ribbon.RibbonNumericBox()
+        Me.rbnGFnbNote = New C1.Win.C1Ribbon.RibbonNumericBox()
+        Me.RibbonGroup14 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnGFconfronta = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnGruppoRP = New C1.Win.C1Ribbon.RibbonContextualTabGroup()
+        Me.RibbonTab6 = New C1.Win.C1Ribbon.RibbonTab()
+        Me.RibbonGroup10 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnRPchiudi = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonGroup24 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnRPlistaTestate = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnRPdettaglioVoci = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnGruppoET = New C1.Win.C1Ribbon.RibbonContextualTabGroup()
+        Me.RibbonTab3 = New C1.Win.C1Ribbon.RibbonTab()
+        Me.RibbonGroup3 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnETchiudi = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnGruppoDV = New C1.Win.C1Ribbon.RibbonContextualTabGroup()
+        Me.RibbonTab7 = New C1.Win.C1Ribbon.RibbonTab()
+        Me.RibbonGroup16 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnDVchiudi = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnGruppoConfronta = New C1.Win.C1Ribbon.RibbonContextualTabGroup()
+        Me.RibbonTab8 = New C1.Win.C1Ribbon.RibbonTab()
+        Me.RibbonGroup18 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.RibbonButton3 = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonGroup19 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.RibbonTextBox1 = New C1.Win.C1Ribbon.RibbonTextBox()
+        Me.RibbonGroup21 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.RibbonTextBox2 = New C1.Win.C1Ribbon.RibbonTextBox()
+        Me.RibbonGroup20 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.RibbonButton4 = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnGruppoEE = New C1.Win.C1Ribbon.RibbonContextualTabGroup()
+        Me.RibbonTab9 = New C1.Win.C1Ribbon.RibbonTab()
+        Me.RibbonGroup25 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnEEchiudi = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonGroup26 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnEEaggiorna = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonQat1 = New C1.Win.C1Ribbon.RibbonQat()
+        Me.RibbonTab1 = New C1.Win.C1Ribbon.RibbonTab()
+        Me.RibbonGroup15 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnEsci = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonGroup1 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnGestioneFormule = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnRicercaParametri = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonSeparator5 = New C1.Win.C1Ribbon.RibbonSeparator()
+        Me.rbnElencoErrori = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonGroup4 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnElencoTestate = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnDettaglioVoci = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonTab2 = New C1.Win.C1Ribbon.RibbonTab()
+        Me.RibbonGroup2 = New C1.Win.C1Ribbon.RibbonGroup()
+        Me.rbnSovrapponi = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnAffiancaOriz = New C1.Win.C1Ribbon.RibbonButton()
+        Me.rbnAffiancaVert = New C1.Win.C1Ribbon.RibbonButton()
+        Me.RibbonTopToolBar1 = New C1.Win.C1Ribbon.RibbonTopToolBar()
+        Me.RibbonSeparator2 = New C1.Win.C1Ribbon.RibbonSeparator()
+        Me.helpButton = New C1.Win.C1Ribbon.RibbonButton()
         Me.txtEroganteMain = New System.Windows.Forms.TextBox()
-        Me.C1StatusBar1 = New C1.Win.MellaRa.C1StatusBar()
-        Me.rbnlblUtente = New C1.Win.MellaRa.RibbonLabel()
-        Me.RibbonSeparator3 = New C1.Win.MellaRa.RibbonSeparator()
-        Me.rbnlblArchivio = New C1.Win.MellaRa.RibbonLabel()
-        Me.RibbonSeparator4 = New C1.Win.MellaRa.RibbonSeparator()
-        Me.rbnlblServer = New C1.Win.MellaRa.RibbonLabel()
+        Me.C1StatusBar1 = New C1.Win.C1Ribbon.C1StatusBar()
+        Me.rbnlblUtente = New C1.Win.C1Ribbon.RibbonLabel()
+        Me.RibbonSeparator3 = New C1.Win.C1Ribbon.RibbonSeparator()
+        Me.rbnlblArchivio = New C1.Win.C1Ribbon.RibbonLabel()
+        Me.RibbonSeparator4 = New C1.Win.C1Ribbon.RibbonSeparator()
+        Me.rbnlblServer = New C1.Win.C1Ribbon.RibbonLabel()
         Me.Label1 = New System.Windows.Forms.Label()
         Me.Panel4_CodDev = New System.Windows.Forms.Panel()
         Me.SelettoreCovDev1 = New Galrira.selettoreCovDev()
@@ -164,7 +164,7 @@ Partial Class SistemaElaborazione
         Me.SelErog_Main = New Galrira.selettoreErog()
         Me.MenuStrip1.SuspendLayout()
         Me.Panel2.SuspendLayout()
-        CType(Me.MellaRa1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.C1Ribbon1, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.C1StatusBar1, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.Panel4_CodDev.SuspendLayout()
         CType(Me.txtNuovaVoce, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -281,27 +281,27 @@ Partial Class SistemaElaborazione
         Me.Button6.UseVisualStyleBackColor = True
         Me.Button6.Visible = False
         '
-        'MellaRa1
+        'C1Ribbon1
         '
-        Me.MellaRa1.ApplicationMenuHolder = Me.RibbonApplicationMenu1
-        Me.MellaRa1.AutoSizeElement = C1.Framework.AutoSizeElement.Width
-        Me.MellaRa1.BottomToolBarHolder = Me.RibbonBottomToolBar1
-        Me.MellaRa1.ConfigToolBarHolder = Me.RibbonConfigToolBar1
-        Me.MellaRa1.ContextualTabGroups.Add(Me.rbnGruppoGF)
-        Me.MellaRa1.ContextualTabGroups.Add(Me.rbnGruppoRP)
-        Me.MellaRa1.ContextualTabGroups.Add(Me.rbnGruppoET)
-        Me.MellaRa1.ContextualTabGroups.Add(Me.rbnGruppoDV)
-        Me.MellaRa1.ContextualTabGroups.Add(Me.rbnGruppoConfronta)
-        Me.MellaRa1.ContextualTabGroups.Add(Me.rbnGruppoEE)
-        Me.MellaRa1.Location = New System.Drawing.Point(0, 0)
-        Me.MellaRa1.Name = "MellaRa1"
-        Me.MellaRa1.QatHolder = Me.RibbonQat1
-        Me.MellaRa1.Size = New System.Drawing.Size(1186, 153)
-        Me.MellaRa1.Tabs.Add(Me.RibbonTab1)
-        Me.MellaRa1.Tabs.Add(Me.RibbonTab2)
-        Me.MellaRa1.ToolTipSettings.IsBalloon = True
-        Me.MellaRa1.TopToolBarHolder = Me.RibbonTopToolBar1
-        Me.MellaRa1.VisualStyle = C1.Win.MellaRa.VisualStyle.Windows7
+        Me.C1Ribbon1.ApplicationMenuHolder = Me.RibbonApplicationMenu1
+        Me.C1Ribbon1.AutoSizeElement = C1.Framework.AutoSizeElement.Width
+        Me.C1Ribbon1.BottomToolBarHolder = Me.RibbonBottomToolBar1
+        Me.C1Ribbon1.ConfigToolBarHolder = Me.RibbonConfigToolBar1
+        Me.C1Ribbon1.ContextualTabGroups.Add(Me.rbnGruppoGF)
+        Me.C1Ribbon1.ContextualTabGroups.Add(Me.rbnGruppoRP)
+        Me.C1Ribbon1.ContextualTabGroups.Add(Me.rbnGruppoET)
+        Me.C1Ribbon1.ContextualTabGroups.Add(Me.rbnGruppoDV)
+        Me.C1Ribbon1.ContextualTabGroups.Add(Me.rbnGruppoConfronta)
+        Me.C1Ribbon1.ContextualTabGroups.Add(Me.rbnGruppoEE)
+        Me.C1Ribbon1.Location = New System.Drawing.Point(0, 0)
+        Me.C1Ribbon1.Name = "C1Ribbon1"
+        Me.C1Ribbon1.QatHolder = Me.RibbonQat1
+        Me.C1Ribbon1.Size = New System.Drawing.Size(1186, 153)
+        Me.C1Ribbon1.Tabs.Add(Me.RibbonTab1)
+        Me.C1Ribbon1.Tabs.Add(Me.RibbonTab2)
+        Me.C1Ribbon1.ToolTipSettings.IsBalloon = True
+        Me.C1Ribbon1.TopToolBarHolder = Me.RibbonTopToolBar1
+        Me.C1Ribbon1.VisualStyle = C1.Win.C1Ribbon.VisualStyle.Windows7
         '
         'RibbonApplicationMenu1
         '
@@ -392,7 +392,7 @@ Partial Class SistemaElaborazione
         '
         'rbnGruppoGF
         '
-        Me.rbnGruppoGF.Color = C1.Win.MellaRa.ContextualTabColor.Green
+        Me.rbnGruppoGF.Color = C1.Win.C1Ribbon.ContextualTabColor.Green
         Me.rbnGruppoGF.Name = "rbnGruppoGF"
         Me.rbnGruppoGF.Tabs.Add(Me.RibbonTab4)
         Me.rbnGruppoGF.Tabs.Add(Me.RibbonTab5)
@@ -715,7 +715,7 @@ Partial Class SistemaElaborazione
         '
         'rbnGruppoRP
         '
-        Me.rbnGruppoRP.Color = C1.Win.MellaRa.ContextualTabColor.Blue
+        Me.rbnGruppoRP.Color = C1.Win.C1Ribbon.ContextualTabColor.Blue
         Me.rbnGruppoRP.Name = "rbnGruppoRP"
         Me.rbnGruppoRP.Tabs.Add(Me.RibbonTab6)
         Me.rbnGruppoRP.Text = "Ricerca Parametri"
@@ -767,7 +767,7 @@ Partial Class SistemaElaborazione
         '
         'rbnGruppoET
         '
-        Me.rbnGruppoET.Color = C1.Win.MellaRa.ContextualTabColor.Purple
+        Me.rbnGruppoET.Color = C1.Win.C1Ribbon.ContextualTabColor.Purple
         Me.rbnGruppoET.Name = "rbnGruppoET"
         Me.rbnGruppoET.Tabs.Add(Me.RibbonTab3)
         Me.rbnGruppoET.Text = "Elengo Testate"
@@ -794,7 +794,7 @@ Partial Class SistemaElaborazione
         '
         'rbnGruppoDV
         '
-        Me.rbnGruppoDV.Color = C1.Win.MellaRa.ContextualTabColor.Purple
+        Me.rbnGruppoDV.Color = C1.Win.C1Ribbon.ContextualTabColor.Purple
         Me.rbnGruppoDV.Name = "rbnGruppoDV"
         Me.rbnGruppoDV.Tabs.Add(Me.RibbonTab7)
         Me.rbnGruppoDV.Text = "Dettaglio Voci"
@@ -884,7 +884,7 @@ Partial Class SistemaElaborazione
         '
         'rbnGruppoEE
         '
-        Me.rbnGruppoEE.Color = C1.Win.MellaRa.ContextualTabColor.Red
+        Me.rbnGruppoEE.Color = C1.Win.C1Ribbon.ContextualTabColor.Red
         Me.rbnGruppoEE.Name = "rbnGruppoEE"
         Me.rbnGruppoEE.Tabs.Add(Me.RibbonTab9)
         Me.rbnGruppoEE.Text = "Elenco Errori"
@@ -1082,7 +1082,7 @@ Partial Class SistemaElaborazione
         Me.C1StatusBar1.RightPaneItems.Add(Me.rbnlblServer)
         Me.C1StatusBar1.Size = New System.Drawing.Size(1186, 22)
         Me.C1StatusBar1.ToolTipSettings.IsBalloon = True
-        Me.C1StatusBar1.VisualStyle = C1.Win.MellaRa.VisualStyle.Windows7
+        Me.C1StatusBar1.VisualStyle = C1.Win.C1Ribbon.VisualStyle.Windows7
         '
         'rbnlblUtente
         '
@@ -1420,7 +1420,7 @@ Partial Class SistemaElaborazione
         Me.Controls.Add(Me.Panel1)
         Me.Controls.Add(Me.MenuStrip1)
         Me.Controls.Add(Me.Panel3)
-        Me.Controls.Add(Me.MellaRa1)
+        Me.Controls.Add(Me.C1Ribbon1)
         Me.DoubleBuffered = True
         Me.Font = New System.Drawing.Font("Calibri", 10.0!)
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -1433,7 +1433,7 @@ Partial Class SistemaElaborazione
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()
         Me.Panel2.ResumeLayout(False)
-        CType(Me.MellaRa1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.C1Ribbon1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.C1StatusBar1, System.ComponentModel.ISupportInitialize).EndInit()
         Me.Panel4_CodDev.ResumeLayout(False)
         Me.Panel4_CodDev.PerformLayout()

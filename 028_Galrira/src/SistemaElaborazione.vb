@@ -1,5 +1,5 @@
 Imports C1.Win.C1FlexGrid
-Imports C1.Win.MellaRa
+Imports C1.Win.C1Ribbon
 Imports C1.Win.C1Input
 
 

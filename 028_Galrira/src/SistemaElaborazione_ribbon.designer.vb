@@ -1,53 +1,53 @@
 Partial Class SistemaElaborazione
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents rbnSMSw10 As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rbnGruppoConfronta As C1.Win.MellaRa.RibbonContextualTabGroup
-    Friend WithEvents RibbonTab8 As C1.Win.MellaRa.RibbonTab
-    Friend WithEvents RibbonGroup18 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents RibbonButton3 As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents RibbonGroup19 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents RibbonGroup20 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents RibbonButton4 As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents RibbonTextBox1 As C1.Win.MellaRa.RibbonTextBox
-    Friend WithEvents RibbonGroup21 As C1.Win.MellaRa.RibbonGroup
+    Friend WithEvents rbnSMSw10 As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbnGruppoConfronta As C1.Win.C1Ribbon.RibbonContextualTabGroup
+    Friend WithEvents RibbonTab8 As C1.Win.C1Ribbon.RibbonTab
+    Friend WithEvents RibbonGroup18 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents RibbonButton3 As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents RibbonGroup19 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents RibbonGroup20 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents RibbonButton4 As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents RibbonTextBox1 As C1.Win.C1Ribbon.RibbonTextBox
+    Friend WithEvents RibbonGroup21 As C1.Win.C1Ribbon.RibbonGroup
     Friend WithEvents pnl_ErogD_Selected As System.Windows.Forms.Panel
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents Label2 As System.Windows.Forms.Label
     Friend WithEvents SelettoreVoce_select As selettoreCovDev
     Friend WithEvents SelettoreErog_select As selettoreErog
-    Friend WithEvents RibbonTextBox2 As C1.Win.MellaRa.RibbonTextBox
+    Friend WithEvents RibbonTextBox2 As C1.Win.C1Ribbon.RibbonTextBox
     Friend WithEvents pnl_ErogD_Conf As System.Windows.Forms.Panel
     Friend WithEvents SelettoreErog_Conf As selettoreErog
     Friend WithEvents Label4 As System.Windows.Forms.Label
     Friend WithEvents Label5 As System.Windows.Forms.Label
     Friend WithEvents SelettoreVoce_conf As selettoreCovDev
-    Friend WithEvents RibbonGroup22 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rbnGFdimensioniCodice As C1.Win.MellaRa.RibbonTrackBar
-    Public WithEvents rbnGFnuovaVoce As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents RibbonGroup23 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rbnGFDettaglioL As C1.Win.MellaRa.RibbonButton
-    Public WithEvents rbnGFsalva As C1.Win.MellaRa.RibbonButton
-    Public WithEvents rbnGFeliminaV As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents helpButton As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents RibbonGroup24 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rbnRPdettaglioVoci As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rbnRPlistaTestate As C1.Win.MellaRa.RibbonButton
+    Friend WithEvents RibbonGroup22 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rbnGFdimensioniCodice As C1.Win.C1Ribbon.RibbonTrackBar
+    Public WithEvents rbnGFnuovaVoce As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents RibbonGroup23 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rbnGFDettaglioL As C1.Win.C1Ribbon.RibbonButton
+    Public WithEvents rbnGFsalva As C1.Win.C1Ribbon.RibbonButton
+    Public WithEvents rbnGFeliminaV As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents helpButton As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents RibbonGroup24 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rbnRPdettaglioVoci As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbnRPlistaTestate As C1.Win.C1Ribbon.RibbonButton
     Friend WithEvents Button5 As System.Windows.Forms.Button
-    Friend WithEvents rbnGruppoEE As C1.Win.MellaRa.RibbonContextualTabGroup
-    Friend WithEvents RibbonTab9 As C1.Win.MellaRa.RibbonTab
-    Friend WithEvents RibbonGroup25 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rbnEEchiudi As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rbnElencoErrori As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents RibbonSeparator5 As C1.Win.MellaRa.RibbonSeparator
-    Friend WithEvents RibbonGroup26 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rbnEEaggiorna As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rbnGFStampe As C1.Win.MellaRa.RibbonMenu
-    Friend WithEvents rbnGFdettTab As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rbnGFdettLis As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents rbnGFduplicaVoce As C1.Win.MellaRa.RibbonButton
-    Friend WithEvents RibbonGroup27 As C1.Win.MellaRa.RibbonGroup
-    Friend WithEvents rbnGFnbGOTO As C1.Win.MellaRa.RibbonNumericBox
-    Friend WithEvents rbnGFnbNote As C1.Win.MellaRa.RibbonNumericBox
+    Friend WithEvents rbnGruppoEE As C1.Win.C1Ribbon.RibbonContextualTabGroup
+    Friend WithEvents RibbonTab9 As C1.Win.C1Ribbon.RibbonTab
+    Friend WithEvents RibbonGroup25 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rbnEEchiudi As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbnElencoErrori As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents RibbonSeparator5 As C1.Win.C1Ribbon.RibbonSeparator
+    Friend WithEvents RibbonGroup26 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rbnEEaggiorna As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbnGFStampe As C1.Win.C1Ribbon.RibbonMenu
+    Friend WithEvents rbnGFdettTab As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbnGFdettLis As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents rbnGFduplicaVoce As C1.Win.C1Ribbon.RibbonButton
+    Friend WithEvents RibbonGroup27 As C1.Win.C1Ribbon.RibbonGroup
+    Friend WithEvents rbnGFnbGOTO As C1.Win.C1Ribbon.RibbonNumericBox
+    Friend WithEvents rbnGFnbNote As C1.Win.C1Ribbon.RibbonNumericBox
     Friend WithEvents SelErog_Main As selettoreErog
 End Class

@@ -147,7 +147,7 @@ Public Class MonitorTests
         Globale("abilitazioneMonitor", True)
         Using f As New frmMonitor
             f.Show()
-            Assert.Equal(0, CType(Membro(f, "MellaRa1"), C1.Win.MellaRa.MellaRa).SelectedTabIndex)
+            Assert.Equal(0, CType(Membro(f, "C1Ribbon1"), C1.Win.C1Ribbon.C1Ribbon).SelectedTabIndex)
             Assert.Same(Membro(f, "tabC_Monitor"), CType(Membro(f, "TabControl1"), TabControl).SelectedTab)
         End Using
     End Sub
@@ -161,7 +161,7 @@ Public Class MonitorTests
         Try
             Using f As New frmMonitor
                 f.Show()
-                CType(Membro(f, "MellaRa1"), C1.Win.MellaRa.MellaRa).SelectedTab = CType(Membro(f, "tabGuidaAllaFatturaL"), C1.Win.MellaRa.RibbonTab)
+                CType(Membro(f, "C1Ribbon1"), C1.Win.C1Ribbon.C1Ribbon).SelectedTab = CType(Membro(f, "tabGuidaAllaFatturaL"), C1.Win.C1Ribbon.RibbonTab)
                 Assert.Empty(messaggi)
                 Assert.Same(Membro(f, "tabC_Listini"), CType(Membro(f, "TabControl1"), TabControl).SelectedTab)
                 Dim listino = CType(Membro(Membro(f, "APWGEN_GF2"), "vw_GF_AttivitaListino"), DataTable)

@@ -183,7 +183,7 @@ Public Class ZalsanixTests
                                        Clic(f, "rb_AC_Chiudi")
                                    End Sub)
             Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
-            Assert.False(CType(f.GetType().GetProperty("rbn_AC", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), C1.Win.MellaRa.RibbonTab).Visible)
+            Assert.False(CType(f.GetType().GetProperty("rbn_AC", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), C1.Win.C1Ribbon.RibbonTab).Visible)
         End Using
     End Sub
 
@@ -199,7 +199,7 @@ Public Class ZalsanixTests
                                        Clic(f, "rb_AC_AggiungiScheda")
                                    End Sub)
             Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
-            Assert.Equal("Anagrafica Artisti", CType(f.GetType().GetProperty("MellaRa1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), C1.Win.MellaRa.MellaRa).SelectedTab.Text)
+            Assert.Equal("Anagrafica Artisti", CType(f.GetType().GetProperty("C1Ribbon1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), C1.Win.C1Ribbon.C1Ribbon).SelectedTab.Text)
             Assert.IsType(Of Zalsanix.frmAnaCantanti)(f.ActiveMdiChild)
             Assert.False(Selettore(f).Enabled)
         End Using
@@ -752,7 +752,7 @@ Public Class ZalsanixTests
 
     ' A click on a button of frmMain's ribbon (a disabled one takes none).
     Private Shared Sub Clic(ByVal f As Zalsanix.frmMain, ByVal pulsante As String)
-        Dim b = CType(f.GetType().GetProperty(pulsante, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), C1.Win.MellaRa.RibbonButton)
+        Dim b = CType(f.GetType().GetProperty(pulsante, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), C1.Win.C1Ribbon.RibbonButton)
         If b.Enabled Then b.PerformClick()
         Application.DoEvents()
     End Sub
@@ -873,9 +873,9 @@ Public Class ZalsanixTests
                     Clic(f, "rb_AdL_AnaBrani")
                     Selettore(f).SetISRC("  Tutti")
                     Application.DoEvents()
-                    Dim nastro = Campo(Of C1.Win.MellaRa.MellaRa)(f, "MellaRa1")
+                    Dim nastro = Campo(Of C1.Win.C1Ribbon.C1Ribbon)(f, "C1Ribbon1")
                     Dim scheda = nastro.SelectedTab
-                    nastro.SelectedTab = CType(f.GetType().GetProperty("rb_AdL", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), C1.Win.MellaRa.RibbonTab)
+                    nastro.SelectedTab = CType(f.GetType().GetProperty("rb_AdL", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), C1.Win.C1Ribbon.RibbonTab)
                     nastro.SelectedTab = scheda
                     Application.DoEvents()
                     Assert.Equal("  Tutti", Campo(Of ComboBox)(Selettore(f), "cmbBrano").SelectedValue)

@@ -1,5 +1,5 @@
 // Stand-in for the ComponentOne C1.Framework value types (Thickness, Corners, alignments),
-// written from how 013_Calendar and 029_MellaRa use them.
+// written from how 013_Calendar and 029_C1Ribbon use them.
 using System;
 using System.ComponentModel;
 using System.Drawing;

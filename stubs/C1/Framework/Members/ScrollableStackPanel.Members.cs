@@ -1,4 +1,4 @@
-// Members of the framework stand-in that 029_MellaRa calls: declared from its uses.
+// Members of the framework stand-in that 029_C1Ribbon calls: declared from its uses.
 using System;
 using System.Drawing;
 using System.Windows.Forms;

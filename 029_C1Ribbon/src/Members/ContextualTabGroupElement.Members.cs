@@ -1,0 +1,15 @@
+// Members of the part's own classes that its files use but that are defined nowhere: declared from their uses.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+using C1.Framework;
+using C1.Win.C1Ribbon;
+
+partial class ContextualTabGroupElement
+{
+	/// <summary>The tab colour of the group (same as TabColor).</summary>
+	internal RibbonTabColor Color { get { return TabColor; } }
+	internal System.Drawing.Rectangle GetBounds(object a0) { return default(System.Drawing.Rectangle); }
+	internal C1.Win.C1Ribbon.RibbonTabColor m;
+	
+}

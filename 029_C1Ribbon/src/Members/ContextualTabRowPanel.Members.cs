@@ -1,0 +1,11 @@
+// Members of the part's own classes that its files use but that are defined nowhere: declared from their uses.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+using C1.Framework;
+using C1.Win.C1Ribbon;
+
+partial class ContextualTabRowPanel
+{
+	internal System.Drawing.Rectangle GetBounds(object a0) { return default(System.Drawing.Rectangle); }
+}

@@ -1,0 +1,34 @@
+// Members of the part's own classes that its files use but that are defined nowhere: declared from their uses.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+using C1.Framework;
+using C1.Win.C1Ribbon;
+
+partial class DropDownElementBase
+{
+	internal bool fj_;
+	internal bool ff_;
+	internal bool fl_;
+	internal bool fe_;
+	internal bool fb_;
+	internal bool fa_;
+	internal bool ResizeGrip;
+	internal bool IsClassicMenu;
+	internal bool fm_;
+}
+
+partial class DropDownElementBase
+{
+}
+
+partial class DropDownElementBase
+{
+	System.Drawing.Point AccessibleChild.GetCenteredLocation(System.Drawing.Size size, System.Drawing.Rectangle targetBounds) { return default(System.Drawing.Point); }
+}
+
+partial class DropDownElementBase
+{
+	internal bool IsResizable;
+	internal bool IsResizeLocked;
+}

@@ -1,0 +1,19 @@
+// Members of the part's own classes that its files use but that are defined nowhere: declared from their uses.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+using C1.Framework;
+using C1.Win.C1Ribbon;
+
+partial class MenuListItem
+{
+}
+
+partial class MenuListItem
+{
+}
+
+partial class MenuListItem
+{
+	System.Drawing.Point AccessibleChild.GetCenteredLocation(System.Drawing.Size size, System.Drawing.Rectangle targetBounds) { return default(System.Drawing.Point); }
+}

@@ -1,0 +1,33 @@
+// Members of the part's own classes that its files use but that are defined nowhere: declared from their uses.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+using C1.Framework;
+using C1.Win.C1Ribbon;
+
+namespace C1.Win.C1Ribbon
+{
+	partial class RibbonButton3
+	{
+		internal bool IsKeyboardSelected;
+		internal C1.Framework.Element ImageCellPanel;
+		internal int LargeImageFlags;
+		internal int SmallImageFlags;
+		internal bool ArrowVisible;
+		internal bool IsSplit;
+	}
+}
+
+namespace C1.Win.C1Ribbon
+{
+	partial class RibbonButton3
+	{
+	}
+}
+
+namespace C1.Win.C1Ribbon
+{
+	partial class RibbonButton3
+	{
+	}
+}

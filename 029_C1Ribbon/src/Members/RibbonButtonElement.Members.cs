@@ -1,0 +1,32 @@
+// Members of the part's own classes that its files use but that are defined nowhere: declared from their uses.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+using C1.Framework;
+using C1.Win.C1Ribbon;
+
+partial class RibbonButtonElement
+{
+	internal bool IsKeyboardSelected;
+	internal bool fo_;
+	internal bool fp_;
+	internal bool fs_;
+	internal bool fg_;
+	internal bool fh_;
+	internal bool fj_;
+	internal bool fn_;
+	internal bool fk_;
+	internal bool fi_;
+	internal bool IsSplit;
+	internal void a(bool a0) { }
+	internal System.Drawing.Rectangle GetBounds(C1.Framework.ScrollablePanel scrollablePanel) { return default(System.Drawing.Rectangle); }
+}
+
+partial class RibbonButtonElement
+{
+}
+
+partial class RibbonButtonElement
+{
+	System.Drawing.Point AccessibleChild.GetCenteredLocation(System.Drawing.Size size, System.Drawing.Rectangle targetBounds) { return default(System.Drawing.Point); }
+}

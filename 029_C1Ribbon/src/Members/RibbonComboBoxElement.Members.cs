@@ -1,0 +1,35 @@
+// Members of the part's own classes that its files use but that are defined nowhere: declared from their uses.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+using C1.Framework;
+using C1.Win.C1Ribbon;
+
+partial class RibbonComboBoxElement
+{
+	internal bool IsPopupResizable;
+	internal bool IsListDroppedDown;
+	internal bool IsKeyboardSelected;
+	internal bool IsEditing;
+	internal bool IsSplit;
+	internal bool fu_;
+	internal bool ft_;
+	internal bool fn_;
+	internal bool ey_;
+	internal bool fd_;
+	internal bool ga_;
+	internal bool gb_;
+	internal bool fz_;
+	internal void SetGapFromPreviousCombobox(int gap) { }
+	internal void SetTextAreaMaxLength(int length) { }
+	internal bool AllowDropDownResize;
+	internal bool ShowItemImages;
+}
+
+partial class RibbonComboBoxElement
+{
+}
+
+partial class RibbonComboBoxElement
+{
+}

@@ -1,0 +1,30 @@
+// Members of the part's own classes that its files use but that are defined nowhere: declared from their uses.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+using C1.Framework;
+using C1.Win.C1Ribbon;
+
+namespace C1.Win.C1Ribbon
+{
+	partial class RibbonQatGroupButton
+	{
+		internal C1.Framework.Element ButtonElement;
+		internal C1.Win.C1Ribbon.RibbonGroup InnerGroup;
+		internal GroupButtonElement GroupButton;
+	}
+}
+
+namespace C1.Win.C1Ribbon
+{
+	partial class RibbonQatGroupButton
+	{
+	}
+}
+
+namespace C1.Win.C1Ribbon
+{
+	partial class RibbonQatGroupButton
+	{
+	}
+}

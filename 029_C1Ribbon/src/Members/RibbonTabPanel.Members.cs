@@ -1,0 +1,14 @@
+// Members of the part's own classes that its files use but that are defined nowhere: declared from their uses.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+using C1.Framework;
+using C1.Win.C1Ribbon;
+
+partial class RibbonTabPanel
+{
+}
+
+partial class RibbonTabPanel
+{
+}

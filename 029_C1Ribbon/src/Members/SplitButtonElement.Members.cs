@@ -1,0 +1,26 @@
+// Members of the part's own classes that its files use but that are defined nowhere: declared from their uses.
+using System;
+using System.Drawing;
+using System.Windows.Forms;
+using C1.Framework;
+using C1.Win.C1Ribbon;
+
+partial class SplitButtonElement
+{
+	internal bool IsKeyboardSelected;
+	internal bool IsSplit;
+	internal bool fg_;
+	internal bool fh_;
+	internal bool fs_;
+	internal bool fo_;
+	internal bool fn_;
+	internal bool fk_;
+}
+
+partial class SplitButtonElement
+{
+}
+
+partial class SplitButtonElement
+{
+}

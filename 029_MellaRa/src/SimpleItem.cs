@@ -1,9 +1,0 @@
-using System.Windows.Forms;
-using C1.Win.MellaRa;
-
-/// <summary>
-/// Text-only state, with a header element as its owner.
-/// </summary>
-internal class SimpleItem : TextItem {
-    internal SimpleItem(GalleryHeaderElement owner) : base(owner) {}
-}
