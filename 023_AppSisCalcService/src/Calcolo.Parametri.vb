@@ -46,25 +46,25 @@ Partial Module Calcolo
                         appAnno = 0
                     End If
                 Case "=", "#", "<", ">", "<=", ">="
-                    Dim a As String = ""
-                    Dim B As String = ""
+                    Dim Data1 As String = ""
+                    Dim Data2 As String = ""
                     ' Only date parts that are nonzero in Nands(2) take part, joined as year,
                     ' month, day into one number. Against 00/03/2024 both sides compare as yyyymm,
                     ' e.g. 202403. Nandi(1) and Nandi(2) are overwritten.
                     If Val(Right(Nands(2), 4)) <> 0 Then
-                        a = Right(Nands(1), 4)
-                        B = Right(Nands(2), 4)
+                        Data1 = Right(Nands(1), 4)
+                        Data2 = Right(Nands(2), 4)
                     End If
                     If Val(Mid(Nands(2), 4, 2)) <> 0 Then
-                        a += Mid(Nands(1), 4, 2)
-                        B += Mid(Nands(2), 4, 2)
+                        Data1 += Mid(Nands(1), 4, 2)
+                        Data2 += Mid(Nands(2), 4, 2)
                     End If
                     If Val(Left(Nands(2), 2)) <> 0 Then
-                        a += Left(Nands(1), 2)
-                        B += Left(Nands(2), 2)
+                        Data1 += Left(Nands(1), 2)
+                        Data2 += Left(Nands(2), 2)
                     End If
-                    Nandi(1) = Val(a)
-                    Nandi(2) = Val(B)
+                    Nandi(1) = Val(Data1)
+                    Nandi(2) = Val(Data2)
             End Select
 
             Select Case Para

@@ -97,17 +97,17 @@ Partial Module Riepilogo
                 Next
                 rRis = Z_TabRisultatiTableAdapter.GetDataBy2(Erogante, Percip)
                 For xx = 0 To rRis.Rows.Count - 1
-                    Dim tmp As Object = rRis.Rows(xx).Item("Tipo")
+                    Dim TipoRisultato As Object = rRis.Rows(xx).Item("Tipo")
                     ' Type N fills column 0. Types C and T share column 1 and write st3 into
                     ' column 2 or 3 respectively, keeping the two apart in the totals. Other types
                     ' are ignored. A Voce above MaxVoceElaborazione raises, and the catch then
                     ' reports the employee as not printable.
-                    If tmp = "N" Then
+                    If TipoRisultato = "N" Then
                         SC(rRis.Rows(xx).Item("Voce"), 0) = rRis.Rows(xx).Item("st0")
-                    ElseIf tmp = "C" Then
+                    ElseIf TipoRisultato = "C" Then
                         SC(rRis.Rows(xx).Item("Voce"), 1) = rRis.Rows(xx).Item("st1")
                         SC(rRis.Rows(xx).Item("Voce"), 2) = rRis.Rows(xx).Item("st3")
-                    ElseIf tmp = "T" Then
+                    ElseIf TipoRisultato = "T" Then
                         SC(rRis.Rows(xx).Item("Voce"), 1) = rRis.Rows(xx).Item("st1")
                         SC(rRis.Rows(xx).Item("Voce"), 3) = rRis.Rows(xx).Item("st3")
                     End If
@@ -129,7 +129,7 @@ Partial Module Riepilogo
     End Function
     Private Sub PrintBollatoTesta(ByVal n1 As Integer, ByVal PaginaLoc As Integer)
         Dim StampaDT As clsStampeTemporanee
-        Dim tmp As String
+        Dim TotaleFormattato As String
         Dim NDP As Integer
         Dim Valore As String
         Try
@@ -359,53 +359,53 @@ Partial Module Riepilogo
                                 Else
                                     Valore = ""
                                 End If
-                                tmp = ""
+                                TotaleFormattato = ""
                                 If NDP > 300 AndAlso TNumDP(NDP, n1) <> 0 Then
-                                    tmp = Format(TNumDP(NDP, n1), sForm)
+                                    TotaleFormattato = Format(TNumDP(NDP, n1), sForm)
                                 End If
                                 Select Case xx
                                     Case Is = 1
                                         StampaDT.AddField("TMP125", Valore)
-                                        StampaDT.AddField("TMP126", tmp)
+                                        StampaDT.AddField("TMP126", TotaleFormattato)
                                     Case Is = 2
                                         StampaDT.AddField("TMP127", Valore)
-                                        StampaDT.AddField("TMP128", tmp)
+                                        StampaDT.AddField("TMP128", TotaleFormattato)
                                     Case Is = 3
                                         StampaDT.AddField("TMP129", Valore)
-                                        StampaDT.AddField("TMP130", tmp)
+                                        StampaDT.AddField("TMP130", TotaleFormattato)
                                     Case Is = 4
                                         StampaDT.AddField("tmp131", Valore)
-                                        StampaDT.AddField("TMP132", tmp)
+                                        StampaDT.AddField("TMP132", TotaleFormattato)
                                     Case Is = 5
                                         StampaDT.AddField("TMP133", Valore)
-                                        StampaDT.AddField("TMP134", tmp)
+                                        StampaDT.AddField("TMP134", TotaleFormattato)
                                     Case Is = 6
                                         StampaDT.AddField("TMP135", Valore)
-                                        StampaDT.AddField("TMP136", tmp)
+                                        StampaDT.AddField("TMP136", TotaleFormattato)
                                     Case Is = 7
                                         StampaDT.AddField("TMP137", Valore)
-                                        StampaDT.AddField("TMP138", tmp)
+                                        StampaDT.AddField("TMP138", TotaleFormattato)
                                     Case Is = 8
                                         StampaDT.AddField("TMP087", Valore)
-                                        StampaDT.AddField("TMP088", tmp)
+                                        StampaDT.AddField("TMP088", TotaleFormattato)
                                     Case Is = 9
                                         StampaDT.AddField("TMP083", Valore)
-                                        StampaDT.AddField("TMP084", tmp)
+                                        StampaDT.AddField("TMP084", TotaleFormattato)
                                     Case Is = 10
                                         StampaDT.AddField("TMP085", Valore)
-                                        StampaDT.AddField("TMP086", tmp)
+                                        StampaDT.AddField("TMP086", TotaleFormattato)
                                     Case Is = 11
                                         StampaDT.AddField("TMP093", Valore)
-                                        StampaDT.AddField("TMP094", tmp)
+                                        StampaDT.AddField("TMP094", TotaleFormattato)
                                     Case Is = 12
                                         StampaDT.AddField("TMP095", Valore)
-                                        StampaDT.AddField("TMP096", tmp)
+                                        StampaDT.AddField("TMP096", TotaleFormattato)
                                     Case Is = 13
                                         StampaDT.AddField("TMP114", Valore)
-                                        StampaDT.AddField("TMP115", tmp)
+                                        StampaDT.AddField("TMP115", TotaleFormattato)
                                     Case Is = 14
                                         StampaDT.AddField("TMP116", Valore)
-                                        StampaDT.AddField("TMP117", tmp)
+                                        StampaDT.AddField("TMP117", TotaleFormattato)
                                 End Select
                             End If
                         Next

@@ -633,7 +633,7 @@ Module TabPersonalizzati
     ''' leaves True, and an error returns False.
     ''' </summary>
     Private Function TestaFiltri(n As Integer) As Boolean
-        Dim tmp As Decimal
+        Dim ValoreFiltro As Decimal
         Dim quadra As Boolean
         quadra = True
         Try
@@ -760,23 +760,23 @@ Module TabPersonalizzati
                     Select Case m_Filtro(n).Tipo
                         Case 0
                             If m_Filtro(n).valore <> "" Then
-                                tmp = CDbl(m_Filtro(n).valore)
+                                ValoreFiltro = CDbl(m_Filtro(n).valore)
                             Else
-                                tmp = 0
+                                ValoreFiltro = 0
                             End If
                             Select Case VB.Asc(m_Filtro(n).Operatore)
                                 Case Operatori.Maggiore
-                                    If Not (GenDP(m_Filtro(n).DP).valore > tmp) Then quadra = False
+                                    If Not (GenDP(m_Filtro(n).DP).valore > ValoreFiltro) Then quadra = False
                                 Case Operatori.Minore
-                                    If Not (GenDP(m_Filtro(n).DP).valore < tmp) Then quadra = False
+                                    If Not (GenDP(m_Filtro(n).DP).valore < ValoreFiltro) Then quadra = False
                                 Case Operatori.Uguale
-                                    If Not (GenDP(m_Filtro(n).DP).valore = tmp) Then quadra = False
+                                    If Not (GenDP(m_Filtro(n).DP).valore = ValoreFiltro) Then quadra = False
                                 Case Operatori.Diverso
-                                    If Not (GenDP(m_Filtro(n).DP).valore <> tmp) Then quadra = False
+                                    If Not (GenDP(m_Filtro(n).DP).valore <> ValoreFiltro) Then quadra = False
                                 Case Operatori.MaggioreUguale
-                                    If Not (GenDP(m_Filtro(n).DP).valore >= tmp) Then quadra = False
+                                    If Not (GenDP(m_Filtro(n).DP).valore >= ValoreFiltro) Then quadra = False
                                 Case Operatori.MinoreUguale
-                                    If Not (GenDP(m_Filtro(n).DP).valore <= tmp) Then quadra = False
+                                    If Not (GenDP(m_Filtro(n).DP).valore <= ValoreFiltro) Then quadra = False
                             End Select
                         Case 1
                             Select Case VB.Asc(m_Filtro(n).Operatore)

@@ -13,9 +13,9 @@ Partial Module UniEMENS
         Dim i As Integer
         Dim valore As String
         Dim NODO_2 As XmlElement
-        Dim aa As Integer = 0
+        Dim AttributoCampo As Integer = 0
         Dim AttributoValoreDP As String = ""
-        Dim AttributoCampo As String = ""
+        Dim Attributo As String = ""
         Dim Contributo As Double
         Dim Imponibile As String
         Dim PeriodoRiferimento As XmlElement = Nothing
@@ -42,13 +42,13 @@ Partial Module UniEMENS
                     ' child ends up in it (see Scrivi).
                     PeriodoRiferimento = dom.CreateElement("PeriodoRiferimento")
                     If CMU_500.AttributoCampo <> 0 Then
-                        aa = CMU_500.AttributoCampo
-                        AttributoCampo = CMU_500.Attributo
+                        AttributoCampo = CMU_500.AttributoCampo
+                        Attributo = CMU_500.Attributo
                         ' The attribute value is loaded once per entry. It is placed only on the
                         ' element whose position digit equals AttributoCampo.
                         AttributoValoreDP = CaricaDati(CMU_500.AttributoDP, CMU_500, Parent)
                     Else
-                        aa = 0
+                        AttributoCampo = 0
                     End If
                     ' This decides whether the entry produces anything at all. Every position
                     ' below is skipped when myContributo is False.
@@ -101,8 +101,8 @@ Partial Module UniEMENS
                                     If myContributo Then
                                         NODO_2 = dom.CreateElement(CMU_500.SDPCodice)
                                         NODO_2.InnerText = CMU_500.Codice
-                                        If aa = Mid(valore, i, 1) Then
-                                            NODO_2.SetAttribute(AttributoCampo, AttributoValoreDP)
+                                        If AttributoCampo = Mid(valore, i, 1) Then
+                                            NODO_2.SetAttribute(Attributo, AttributoValoreDP)
                                         End If
                                         NodoPadre.AppendChild(NODO_2)
                                         NODO_2 = Nothing
@@ -138,8 +138,8 @@ Partial Module UniEMENS
                                                         ' and days/hours below carry 0.
                                                         NODO_2.InnerText = Arrotonda(Contributo, 2)
                                                 End Select
-                                                If aa = Mid(valore, i, 1) Then
-                                                    NODO_2.SetAttribute(AttributoCampo, AttributoValoreDP)
+                                                If AttributoCampo = Mid(valore, i, 1) Then
+                                                    NODO_2.SetAttribute(Attributo, AttributoValoreDP)
                                                 End If
 
                                                 NodoPadre.AppendChild(NODO_2)
@@ -184,8 +184,8 @@ Partial Module UniEMENS
                                                         NODO_2 = dom.CreateElement(CMU_500.SDPImponibile)
                                                         NODO_2.InnerText = Arrotonda(Contributo, 0)
 
-                                                        If aa = Mid(valore, i, 1) Then
-                                                            NODO_2.SetAttribute(AttributoCampo, AttributoValoreDP)
+                                                        If AttributoCampo = Mid(valore, i, 1) Then
+                                                            NODO_2.SetAttribute(Attributo, AttributoValoreDP)
                                                         End If
                                                         NodoPadre.AppendChild(NODO_2)
                                                         NODO_2 = Nothing
@@ -239,8 +239,8 @@ Partial Module UniEMENS
                                                                 Contributo = GenDP(CMU_500.NumGGOre).valore
                                                         End Select
                                                         NODO_2.InnerText = Arrotonda(Contributo, 0)
-                                                        If aa = Mid(valore, i, 1) Then
-                                                            NODO_2.SetAttribute(AttributoCampo, AttributoValoreDP)
+                                                        If AttributoCampo = Mid(valore, i, 1) Then
+                                                            NODO_2.SetAttribute(Attributo, AttributoValoreDP)
                                                         End If
 
 
