@@ -406,8 +406,8 @@ Partial Module Calcolo
     Private Sub numeroMaxVoci(ByVal DataBase As String)
         Try
             ' The limits are fixed; DataBase appears only in the error message.
-            MaxVoci = 9999
-            MaxVoceElaborazione = 8700
+            MaxVoci = MaxVociSCNew
+            MaxVoceElaborazione = MaxVoceElabNew
         Catch ex As Exception
             Call RegistraErrore("numeroMaxVoci" & " - DataBase:" & DataBase, "Calcolo")
         End Try

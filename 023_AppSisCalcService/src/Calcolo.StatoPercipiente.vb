@@ -303,7 +303,7 @@ Partial Module Calcolo
                                     KA(c) = ""
                                 Next c
                             Else 'Ripeti esecuzione senza azzerare KK che contiene gli input utente e tratta anche le sommatorie triennali
-                                For c = LBound(KK) To 900
+                                For c = LBound(KK) To scKKDAripeti
                                     KD(c) = "00/00/0000"
                                     KK(c) = 0
                                     KA(c) = ""

@@ -676,7 +676,7 @@ Partial Module Riepilogo
         Try
             ' The arrays are sized from MaxVoceElaborazione before anything reads them. Results
             ' with a higher Voce cannot be stored.
-            MaxVoceElaborazione = 8700
+            MaxVoceElaborazione = MaxVoceElabNew
             ElencoErog = EErog
             ReDim NumElab(0)
             ReDim TSC(CInt(MaxVoceElaborazione), 3, 3)
