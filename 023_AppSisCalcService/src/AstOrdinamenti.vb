@@ -176,7 +176,7 @@ Public Module astOrdinamenti
                             ' names differing only after that compare equal.
                             SDP = MyInstr(Left(Nz(qdati.Rows(nDir).Item("CoNo"), "", True), 20), "'")
                         End If
-                        ArrayString = CStr(ValChiaveDP).Split(",")
+                        ArrayString = ValChiaveDP.Split(",")
                         DPTrov = 0
 
                         For indval = 0 To ArrayString.Count - 1

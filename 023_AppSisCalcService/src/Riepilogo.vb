@@ -679,9 +679,9 @@ Partial Module Riepilogo
             MaxVoceElaborazione = MaxVoceElabNew
             ElencoErog = EErog
             ReDim NumElab(0)
-            ReDim TSC(CInt(MaxVoceElaborazione), 3, 3)
-            ReDim SC(CInt(MaxVoceElaborazione), 3)
-            ReDim DescSC(CInt(MaxVoceElaborazione))
+            ReDim TSC(MaxVoceElaborazione, 3, 3)
+            ReDim SC(MaxVoceElaborazione, 3)
+            ReDim DescSC(MaxVoceElaborazione)
             ' 1, 400 and 401 are the record kinds written below for header, title and body.
             StampaDT.Delete(1, 0)
             StampaDT.Delete(400, 0)

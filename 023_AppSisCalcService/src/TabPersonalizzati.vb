@@ -646,17 +646,17 @@ Module TabPersonalizzati
 
                     Select Case VB.Asc(m_Filtro(n).Operatore)
                         Case Operatori.Maggiore
-                            If Not (AP.AnagraficaDP(0).Item(CStr(campoDP.Campo)) > m_Filtro(n).valore) Then quadra = False
+                            If Not (AP.AnagraficaDP(0).Item(campoDP.Campo) > m_Filtro(n).valore) Then quadra = False
                         Case Operatori.Minore
-                            If Not (AP.AnagraficaDP(0).Item(CStr(campoDP.Campo)) < m_Filtro(n).valore) Then quadra = False
+                            If Not (AP.AnagraficaDP(0).Item(campoDP.Campo) < m_Filtro(n).valore) Then quadra = False
                         Case Operatori.Uguale
-                            If Not (AP.AnagraficaDP(0).Item(CStr(campoDP.Campo)) = m_Filtro(n).valore) Then quadra = False
+                            If Not (AP.AnagraficaDP(0).Item(campoDP.Campo) = m_Filtro(n).valore) Then quadra = False
                         Case Operatori.Diverso
-                            If Not (AP.AnagraficaDP(0).Item(CStr(campoDP.Campo)) <> m_Filtro(n).valore) Then quadra = False
+                            If Not (AP.AnagraficaDP(0).Item(campoDP.Campo) <> m_Filtro(n).valore) Then quadra = False
                         Case Operatori.MaggioreUguale
-                            If Not (AP.AnagraficaDP(0).Item(CStr(campoDP.Campo)) >= m_Filtro(n).valore) Then quadra = False
+                            If Not (AP.AnagraficaDP(0).Item(campoDP.Campo) >= m_Filtro(n).valore) Then quadra = False
                         Case Operatori.MinoreUguale
-                            If Not (AP.AnagraficaDP(0).Item(CStr(campoDP.Campo)) <= m_Filtro(n).valore) Then quadra = False
+                            If Not (AP.AnagraficaDP(0).Item(campoDP.Campo) <= m_Filtro(n).valore) Then quadra = False
                     End Select
                 Case Is <= 250 'Campi Testo
                     Select Case VB.Asc(m_Filtro(n).Operatore)
