@@ -1,5 +1,5 @@
-// Missing half of 013_Calendar's C1DateEditorHost: the DateTextBox and ICalendarCultureProvider
-// members that C1DateEdit and DateTimeEditor call, answered through the host's own members.
+// Missing half of 013_Calendar's C1DateEditorHost: the DateTextBox members that C1DateEdit and
+// DateTimeEditor call, answered through the host's own members.
 using System;
 using System.Globalization;
 using System.Windows.Forms;
@@ -9,45 +9,21 @@ using C1.Win.Input.Base.Editors;
 
 internal partial class C1DateEditorHost
 {
-    void DateTextBox.bs(DateEditOwner owner)
-    {
-        AttachOwner(owner);
-    }
-
     /// <summary>Two-digit year cutoff (C1DateEdit.MinShortYear).</summary>
-    int DateTextBox.jc
+    int DateTextBox.MinShortYear
     {
         get { return _calendarEditor.Cutoff; }
         set { _calendarEditor.Cutoff = value; }
     }
 
     /// <summary>Values wrap when spun past their range (C1DateEdit.WrapDateTimeFields).</summary>
-    bool DateTextBox.kc
+    bool DateTextBox.WrapDateTimeFields
     {
         get { return _calendarEditor.IsLenient; }
         set { _calendarEditor.IsLenient = value; }
     }
 
-    /// <summary>A filled field moves to the next (C1DateEdit.AutoChangePosition).</summary>
-    bool DateTextBox.lc
-    {
-        get { return _calendarEditor.AutoAdvance; }
-        set { _calendarEditor.AutoAdvance = value; }
-    }
-
-    /// <summary>Filling the last field moves back to the first (C1DateEdit.LoopPosition).</summary>
-    bool DateTextBox.bv
-    {
-        get { return _calendarEditor.WrapFields; }
-        set { _calendarEditor.WrapFields = value; }
-    }
-
-    object DateTextBox.fb
-    {
-        set { ApplyValue(value); }
-    }
-
-    void DateTextBox.br(bool edit)
+    void DateTextBox.SetEditMode(bool edit)
     {
         ((IEditModeHost)this).SetEditMode(edit);
     }
@@ -95,15 +71,5 @@ internal partial class C1DateEditorHost
         {
             form.SelectNextControl(owner, forward, true, nested, true);
         }
-    }
-
-    CultureInfo ICalendarCultureProvider.aq()
-    {
-        return ((ICalendarCultureProvider)this).GetCultureInfo();
-    }
-
-    System.Globalization.Calendar ICalendarCultureProvider.ar()
-    {
-        return ((ICalendarCultureProvider)this).GetCalendar();
     }
 }

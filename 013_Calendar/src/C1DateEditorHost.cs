@@ -453,7 +453,7 @@ internal partial class C1DateEditorHost : InputTextEditor,
 		}
 	}
 
-	bool DateTextBox.IsMoveLeft
+	bool DateTextBox.AutoChangePosition
 	{
 		get
 		{
@@ -465,7 +465,7 @@ internal partial class C1DateEditorHost : InputTextEditor,
 		}
 	}
 
-	bool DateTextBox.ByUpdateWithCurrentText
+	bool DateTextBox.LoopPosition
 	{
 		get
 		{

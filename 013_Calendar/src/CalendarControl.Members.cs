@@ -1,8 +1,6 @@
 // Missing half of 013_Calendar's CalendarControl: the settings, date info, day styles and title
-// format it hands to its month views, navigation, and the members the navigation arrows and the
-// spinner call under short names.
+// format it hands to its month views, navigation, and whether the navigation arrows can move.
 using System;
-using System.Drawing;
 using C1.Win.Calendar;
 
 internal partial class CalendarControl
@@ -36,31 +34,9 @@ internal partial class CalendarControl
         DateHelper(date);
     }
 
-    /// <summary>The calendar theme.</summary>
-    internal C1.Win.Calendar.UI.CalendarTheme ae
-    {
-        get { return Theme; }
-    }
-
-    /// <summary>A named glyph in a colour.</summary>
-    internal Image i(string name, Color color)
-    {
-        return CreateImage(name, color);
-    }
-
     /// <summary>True when the view can move a month forward (<paramref name="next"/>) or back.</summary>
-    internal bool bb(bool next)
+    internal bool CanNavigate(bool next)
     {
         return _calendarInfo.CanNavigate(next);
-    }
-
-    internal void bc()
-    {
-        ShowPreviousMonth();
-    }
-
-    internal void bd()
-    {
-        ShowNextMonth();
     }
 }

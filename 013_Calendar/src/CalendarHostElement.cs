@@ -10,7 +10,7 @@ using C1.Win.Calendar;
 /// selection into the editor when the drop-down closes or, in sync mode, whenever the selection
 /// changes.
 /// </summary>
-internal partial class CalendarHostElement : DockPanel, ICalendarHost, IAccessibleElementsHolder
+internal class CalendarHostElement : DockPanel, ICalendarHost, IAccessibleElementsHolder
 {
 
 	#region Private members

@@ -1,7 +1,5 @@
 // Missing part of 013_Calendar: the internal contracts between C1DateEdit, its date text box
 // (C1DateEditorHost), the field-by-field editor (DateTimeEditor) and the drop-down calendar.
-// Where the part calls a member by a short generated name and elsewhere by a plain name, the
-// contract carries both, and the implementing class answers both (see the *.Members.cs halves).
 using System;
 using System.Globalization;
 using System.Windows.Forms;
@@ -16,8 +14,6 @@ internal interface ICalendarCultureProvider
     DateTimeField InitialField { get; }
     CultureInfo GetCultureInfo();
     System.Globalization.Calendar GetCalendar();
-    CultureInfo aq();
-    System.Globalization.Calendar ar();
 }
 
 /// <summary>The date edit control as its text box sees it.</summary>
@@ -45,13 +41,13 @@ internal interface DateTextBox
     void TabToNextControl(bool forward, bool nested);
 
     // used by C1DateEdit
-    void bs(DateEditOwner owner);
-    int jc { get; set; }
-    bool kc { get; set; }
-    bool lc { get; set; }
-    bool bv { get; set; }
-    object fb { set; }
-    void br(bool edit);
+    void AttachOwner(DateEditOwner owner);
+    int MinShortYear { get; set; }
+    bool WrapDateTimeFields { get; set; }
+    bool AutoChangePosition { get; set; }
+    bool LoopPosition { get; set; }
+    void ApplyValue(object value);
+    void SetEditMode(bool edit);
     void UpdateSelection();
     void SpinUp(DateTimeField field);
     void SpinDown(DateTimeField field);
@@ -59,8 +55,6 @@ internal interface DateTextBox
     // the host's own members
     int CurrentFieldIndex { get; set; }
     bool IsMoveRight { get; set; }
-    bool IsMoveLeft { get; set; }
-    bool ByUpdateWithCurrentText { get; set; }
     bool ReadOnly { get; set; }
 }
 
@@ -107,10 +101,8 @@ internal interface DateFieldController
 internal interface ICalendarHost
 {
     C1CalendarView CalendarView { get; }
-    C1CalendarView bp { get; }
     bool ShowHotkeyPrefix { get; set; }
     event EventHandler ClearButtonClick;
-    event EventHandler i;
     event EventHandler Dismissed;
     bool ProcessMnemonicKey(char charCode);
     void ApplySettings(CalendarSettings settings, C1.Win.Themes.BaseStyle style, bool updateSize);
@@ -123,7 +115,6 @@ internal interface CalendarPanelHost
     ICalendarHost CalendarHost { get; }
     void ResetState();
     void ApplySettings(CalendarSettings settings, C1.Win.Themes.BaseStyle style, bool updateSize);
-    void bq(CalendarSettings settings, C1.Win.Themes.BaseStyle style, bool updateSize);
     void OnDropDownClosed();
 }
 

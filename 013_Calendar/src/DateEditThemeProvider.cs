@@ -6,7 +6,7 @@ using C1.Win.Themes;
 using C1.Win.Calendar.DateEdit;
 
 /// <summary>Theme provider that creates the default appearance of the date edit control.</summary>
-internal partial class DateEditThemeProvider : BaseThemeProvider, ICalendarThemeHost
+internal class DateEditThemeProvider : BaseThemeProvider, ICalendarThemeHost
 {
     private ThemeController _themeController;
 

@@ -17,10 +17,4 @@ internal static partial class ElementListExtensions
     {
         return GetVisibleAccessibleElements(elements);
     }
-
-    /// <summary>The visible accessible elements of the list.</summary>
-    internal static List<IAccessibleElement> a(ElementList elements)
-    {
-        return GetVisibleAccessibleElements(elements);
-    }
 }

@@ -203,21 +203,18 @@ namespace C1.Win.Calendar
             dayStyle.ApplyToStyle(style);
         }
 
-        /// <summary>The culture the calendar shows.</summary>
-        internal CultureInfo x() => CurrentCulture;
-
         /// <summary>True when the calendar already shows <paramref name="date"/> as its selection (or nothing for null).</summary>
-        internal bool y(DateTime? date)
+        internal bool ShowsAsSelection(DateTime? date)
         {
             if (!date.HasValue) return SelectedDates.Length == 0;
             return _context.InRange(date.Value) && SelectedDates.Length == 1 && SelectedDates[0] == date.Value.Date;
         }
 
-        // A title picker list is about to show (k), has shown (l), is about to hide (m), has hidden (n).
-        internal void k() { _popupLevel++; }
-        internal void l() { _view.Invalidate(); }
-        internal void m() { }
-        internal void n() { if (_popupLevel > 0) _popupLevel--; _view.Invalidate(); }
+        // A title picker list is about to show, has shown, is about to hide, has hidden.
+        internal void OnPopupShowing() { _popupLevel++; }
+        internal void OnPopupShown() { _view.Invalidate(); }
+        internal void OnPopupHiding() { }
+        internal void OnPopupHidden() { if (_popupLevel > 0) _popupLevel--; _view.Invalidate(); }
 
         internal CalendarControl CalendarControl => _control;
 

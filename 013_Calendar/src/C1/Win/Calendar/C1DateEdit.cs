@@ -24,7 +24,7 @@ namespace C1.Win.Calendar
 	[C1Description("C1DateEdit", "Represents an editor with a drop-down that displays and edits date and/or time values.")]
 	[DefaultEvent("ValueChanged")]
 	[Designer("C1.Win.Design.C1ControlDesigner")]
-	public partial class C1DateEdit : C1DropDownEditorBase, DateEditOwner, ICalendarCultureProvider, IInputEditor, IEmbeddedEditor, IC1ThemeControl
+	public class C1DateEdit : C1DropDownEditorBase, DateEditOwner, ICalendarCultureProvider, IInputEditor, IEmbeddedEditor, IC1ThemeControl
 	{
 		/// <summary>
 		/// Returns this control itself, so the calendar culture and calendar are always read
@@ -62,7 +62,7 @@ namespace C1.Win.Calendar
 		{
 			C1.Util.Licensing.ProviderInfo.b(typeof(C1DateEdit), this);
 			DateEditThemeProvider themeProvider = (DateEditThemeProvider)base.ThemeProvider;
-			themeProvider.bo.Control = this;
+			themeProvider.ThemeSettings.Control = this;
 			// Assigned before the view and text box exist so that the Calendar setter subscribes
 			// HandleCalendarPropertyChanged from the start; the setter never leaves the field
 			// null.
@@ -73,11 +73,11 @@ namespace C1.Win.Calendar
 			this.InitilizeView(this.dropDownView = new DateEditDropDownView());
 			this.ApplyStyle();
 			this.textBox = this.dropDownView.GetTextBox() as DateTextBox;
-			this.textBox.bs(this);
+			this.textBox.AttachOwner(this);
 			base.DataType = typeof(DateTime);
 			// Restates the property initializer's default of true.
 			RetainTimeOnDateChange = true;
-			themeProvider.b += new PropertyChangedEventHandler(HandleThemePropertyChanged);
+			themeProvider.StyleChanged += new PropertyChangedEventHandler(HandleThemePropertyChanged);
 			// -1 is the default width; ShouldSerializeDropDownWidth and ResetDropDownWidth treat
 			// this same value as "not set".
 			this.DropDownWidth = -1;
@@ -234,11 +234,11 @@ namespace C1.Win.Calendar
 		{
 			get
 			{
-				return this.textBox.jc;
+				return this.textBox.MinShortYear;
 			}
 			set
 			{
-				this.textBox.jc = value;
+				this.textBox.MinShortYear = value;
 			}
 		}
 
@@ -252,11 +252,11 @@ namespace C1.Win.Calendar
 		{
 			get
 			{
-				return this.textBox.kc;
+				return this.textBox.WrapDateTimeFields;
 			}
 			set
 			{
-				this.textBox.kc = value;
+				this.textBox.WrapDateTimeFields = value;
 			}
 		}
 
@@ -270,11 +270,11 @@ namespace C1.Win.Calendar
 		{
 			get
 			{
-				return this.textBox.lc;
+				return this.textBox.AutoChangePosition;
 			}
 			set
 			{
-				this.textBox.lc = value;
+				this.textBox.AutoChangePosition = value;
 			}
 		}
 
@@ -288,11 +288,11 @@ namespace C1.Win.Calendar
 		{
 			get
 			{
-				return this.textBox.bv;
+				return this.textBox.LoopPosition;
 			}
 			set
 			{
-				this.textBox.bv = value;
+				this.textBox.LoopPosition = value;
 			}
 		}
 
@@ -555,9 +555,9 @@ namespace C1.Win.Calendar
 			}
 		}
 
-		internal void ApplyTextBoxValue(object A_0)
+		internal void ApplyTextBoxValue(object value)
 		{
-			this.textBox.fb = A_0;
+			this.textBox.ApplyValue(value);
 		}
 
 		/// <summary>
@@ -571,8 +571,8 @@ namespace C1.Win.Calendar
 				if (this.calendarPanel == null)
 				{
 					this.calendarPanel = new CalendarPanelBuilder(this);
-					this.calendarPanel.CalendarHost.i += new EventHandler(HandleClearButtonClick);
-					this.calendarView = this.calendarPanel.CalendarHost.bp;
+					this.calendarPanel.CalendarHost.ClearButtonClick += new EventHandler(HandleClearButtonClick);
+					this.calendarView = this.calendarPanel.CalendarHost.CalendarView;
 					this.calendarView.BeforeDayTooltipShow += new EventHandler<BeforeDayTooltipShowEventArgs>(HandleBeforeDayTooltipShow);
 					this.calendarView.DisplayRangeChanged += new DateRangeEventHandler(HandleDisplayRangeChanged);
 					this.calendarView.DayFormatting += new EventHandler<DayFormattingEventArgs>(HandleDayFormatting);
@@ -589,21 +589,21 @@ namespace C1.Win.Calendar
 			// read, so readers never see stale values.
 			if (this.settingsChanged)
 			{
-				this.CalendarPanel.bq(this.Calendar, null, false);
+				this.CalendarPanel.ApplySettings(this.Calendar, null, false);
 				this.settingsChanged = false;
 			}
 		}
 
-		CultureInfo ICalendarCultureProvider.aq()
+		CultureInfo ICalendarCultureProvider.GetCultureInfo()
 		{
 			this.ApplyPendingCalendarSettings();
-			return this.CalendarPanel.CalendarHost.bp.x();
+			return this.CalendarPanel.CalendarHost.CalendarView.CurrentCulture;
 		}
 
-		System.Globalization.Calendar ICalendarCultureProvider.ar()
+		System.Globalization.Calendar ICalendarCultureProvider.GetCalendar()
 		{
 			this.ApplyPendingCalendarSettings();
-			return this.CalendarPanel.CalendarHost.bp.Calendar;
+			return this.CalendarPanel.CalendarHost.CalendarView.Calendar;
 		}
 
 		/// <summary>
@@ -652,7 +652,7 @@ namespace C1.Win.Calendar
 		{
 			get
 			{
-				return ((DateEditThemeProvider)base.ThemeProvider).bo;
+				return ((DateEditThemeProvider)base.ThemeProvider).ThemeSettings;
 			}
 		}
 
@@ -696,10 +696,10 @@ namespace C1.Win.Calendar
 			// The settings are forced to the panel when no default selected date is shown and the
 			// calendar view rejects the editor's current date, so the calendar can be re-aligned
 			// to it.
-			bool flag = !(this.Calendar.ShowDefaultDate && this.Calendar.DefaultSelectedDate.HasValue) && !this.calendarView.y(GetEditorDate());
+			bool flag = !(this.Calendar.ShowDefaultDate && this.Calendar.DefaultSelectedDate.HasValue) && !this.calendarView.ShowsAsSelection(GetEditorDate());
 			CalendarSettings value = ((this.settingsChanged | flag) ? this.Calendar : null);
 			DropDownCalendarStyle value2 = (this.stylesChanged ? this.Styles.Calendar : null);
-			this.CalendarPanel.bq(value, value2, true);
+			this.CalendarPanel.ApplySettings(value, value2, true);
 			// Both flags are cleared only after the panel has been updated; clearing them earlier
 			// would drop changes that have not yet been applied.
 			this.stylesChanged = false;
@@ -759,7 +759,7 @@ namespace C1.Win.Calendar
 						num++;
 					}
 				}
-				this.textBox.br(false);
+				this.textBox.SetEditMode(false);
 			}
 			else if (base.Value is DateTime dateTime)
 			{
@@ -839,7 +839,7 @@ namespace C1.Win.Calendar
 				}
 				if (this.calendarPanel?.CalendarHost != null)
 				{
-					this.calendarPanel.CalendarHost.i -= new EventHandler(HandleClearButtonClick);
+					this.calendarPanel.CalendarHost.ClearButtonClick -= new EventHandler(HandleClearButtonClick);
 				}
 				if (this.calendarView != null)
 				{
@@ -851,7 +851,7 @@ namespace C1.Win.Calendar
 				}
 				if (base.ThemeProvider != null)
 				{
-					((DateEditThemeProvider)base.ThemeProvider).b -= new PropertyChangedEventHandler(HandleThemePropertyChanged);
+					((DateEditThemeProvider)base.ThemeProvider).StyleChanged -= new PropertyChangedEventHandler(HandleThemePropertyChanged);
 				}
 			}
 			base.Dispose(disposing);
@@ -861,7 +861,7 @@ namespace C1.Win.Calendar
 		{
 			get
 			{
-				return this.CalendarPanel.CalendarHost.bp;
+				return this.CalendarPanel.CalendarHost.CalendarView;
 			}
 		}
 
@@ -935,7 +935,7 @@ namespace C1.Win.Calendar
 		[EditorBrowsable(EditorBrowsableState.Never)]
 		public override void ThemeChanged(object newTheme)
 		{
-			((DateEditThemeProvider)base.ThemeProvider).bk(newTheme);
+			((DateEditThemeProvider)base.ThemeProvider).ApplyThemeToSettings(newTheme);
 			base.ThemeChanged(newTheme);
 		}
 	}

@@ -330,16 +330,16 @@ internal class DropDownForm : Form, IMessageFilter
         C1.Win.Calendar.C1CalendarView calendarView = this.CalendarView;
         if (calendarView != null)
         {
-            // The calendar's k/l calls bracket making the list visible, and m/n bracket hiding it
-            // in HideCore.
-            calendarView.k();
+            // The calendar's OnPopupShowing/OnPopupShown calls bracket making the list visible, and
+            // OnPopupHiding/OnPopupHidden bracket hiding it in HideCore.
+            calendarView.OnPopupShowing();
         }
         Visible = true;
         ActivateDropDown();
         TopMost = true;
         if (calendarView != null)
         {
-            calendarView.l();
+            calendarView.OnPopupShown();
         }
     }
 
@@ -389,7 +389,7 @@ internal class DropDownForm : Form, IMessageFilter
         C1.Win.Calendar.C1CalendarView calendarView = this.CalendarView;
         if (calendarView != null)
         {
-            calendarView.m();
+            calendarView.OnPopupHiding();
         }
         Visible = false;
         if (savedTopMostForm != null && savedTopMostForm.IsHandleCreated)
@@ -399,7 +399,7 @@ internal class DropDownForm : Form, IMessageFilter
         savedTopMostForm = null;
         if (calendarView != null)
         {
-            calendarView.n();
+            calendarView.OnPopupHidden();
         }
     }
 

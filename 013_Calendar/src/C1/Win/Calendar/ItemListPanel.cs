@@ -212,7 +212,7 @@ namespace C1.Win.Calendar
             if (this.ScrollUpButton.Visible)
                 accessible.Add(this.ScrollUpButton as IAccessibleElement);
 
-            accessible.AddRange(ElementListExtensions.a(this.ItemElements));
+            accessible.AddRange(ElementListExtensions.GetVisibleAccessibleElements(this.ItemElements));
 
             if (this.ScrollDownButton.Visible)
                 accessible.Add(this.ScrollDownButton as IAccessibleElement);

@@ -45,9 +45,9 @@ namespace C1.Win.Calendar
 			if (e.Button == MouseButtons.Left)
 			{
 				if (this.IsNext)
-					this.panel.Calendar.bd();
+					this.panel.Calendar.ShowNextMonth();
 				else
-					this.panel.Calendar.bc();
+					this.panel.Calendar.ShowPreviousMonth();
 			}
 		}
 
@@ -86,12 +86,12 @@ namespace C1.Win.Calendar
 		// Updates style from arrow style.
 		public void ApplyStyle()
 		{
-			Style d = this.panel.Calendar.ae.NavigationButtons.ArrowNext.GetStyle();
+			Style arrowStyle = this.panel.Calendar.Theme.NavigationButtons.ArrowNext.GetStyle();
 			if (!this.IsNext)
-				d = this.panel.Calendar.ae.NavigationButtons.ArrowPrevious.GetStyle();
+				arrowStyle = this.panel.Calendar.Theme.NavigationButtons.ArrowPrevious.GetStyle();
 
-			CopyStyle(this.Style, d);
-			CopyStyle(this.Style.Hot, d.Hot);
+			CopyStyle(this.Style, arrowStyle);
+			CopyStyle(this.Style.Hot, arrowStyle.Hot);
 
 			this.UpdateImage();
 		}
@@ -110,9 +110,9 @@ namespace C1.Win.Calendar
 		// Updates the image.
 		public void UpdateImage()
 		{
-			Image im = this.panel.Calendar.ae.NavigationButtons.ImageArrowNext;
+			Image im = this.panel.Calendar.Theme.NavigationButtons.ImageArrowNext;
 			if (!this.IsNext)
-				im = this.panel.Calendar.ae.NavigationButtons.ImageArrowPrevious;
+				im = this.panel.Calendar.Theme.NavigationButtons.ImageArrowPrevious;
 
 			// A custom image replaces the drawn arrow entirely, so hover colour and enabled state
 			// are not updated for it.
@@ -130,14 +130,14 @@ namespace C1.Win.Calendar
 				clr = this.Style.Hot.ForeColor;
 			else
 				clr = this.Style.ForeColor;
-			this.Image = this.panel.Calendar.i(GetImageKey(), clr);
+			this.Image = this.panel.Calendar.CreateImage(GetImageKey(), clr);
 		}
 
 		private bool CanNavigate
 		{
 			get
 			{
-				return panel.Calendar.bb(this.IsNext);
+				return panel.Calendar.CanNavigate(this.IsNext);
 			}
 		}
 		// Summary:

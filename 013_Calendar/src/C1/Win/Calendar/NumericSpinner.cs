@@ -222,9 +222,9 @@ internal class NumericSpinner : DockPanel, IAccessibleElement
 
     protected override bool UpdateStyle(DynamicStyle style, Element element)
     {
-        CalendarTheme ae = owner.ae;
-        Style button = ae.Button.GetStyle();
-        Style textBoxStyle = ae.TextBox.GetStyle();
+        CalendarTheme theme = owner.Theme;
+        Style button = theme.Button.GetStyle();
+        Style textBoxStyle = theme.TextBox.GetStyle();
 
         if (style.Name == "SpinPanel")
         {
@@ -247,7 +247,7 @@ internal class NumericSpinner : DockPanel, IAccessibleElement
             NumericArrowElement arrow = (NumericArrowElement)element;
             // Arrow images are drawn in the theme's button colors; hot, then pressed, override the
             // normal image in that order.
-            style.BackImage = owner.i(arrow.ArrowName, button.ForeColor);
+            style.BackImage = owner.CreateImage(arrow.ArrowName, button.ForeColor);
 
             if (arrow.ArrowName == "NumericArrowDown")
             {
@@ -270,14 +270,14 @@ internal class NumericSpinner : DockPanel, IAccessibleElement
             if (arrow.IsHot)
             {
                 style.BackBrushProvider = button.BackBrushProvider;
-                style.BackImage = owner.i(arrow.ArrowName, button.Hot.ForeColor);
+                style.BackImage = owner.CreateImage(arrow.ArrowName, button.Hot.ForeColor);
             }
 
             // Pressed state for the current arrow button
             if (arrow.IsPressed)
             {
                 style.BackBrushProvider = button.HotPressed.BackBrushProvider;
-                style.BackImage = owner.i(arrow.ArrowName, button.HotPressed.ForeColor);
+                style.BackImage = owner.CreateImage(arrow.ArrowName, button.HotPressed.ForeColor);
             }
             return true;
         }
