@@ -98,9 +98,9 @@ namespace C1.Win.Calendar
 			this.ClearButtonClick?.Invoke(this, e);
 		}
 
-		internal void HandleClearButtonClick(object A_0, EventArgs A_1)
+		internal void HandleClearButtonClick(object sender, EventArgs e)
 		{
-			OnClearButtonClick(A_1);
+			OnClearButtonClick(e);
 		}
 
 		/// <summary>
@@ -118,9 +118,9 @@ namespace C1.Win.Calendar
 			this.BeforeDayTooltipShow?.Invoke(this, e);
 		}
 
-		internal void HandleBeforeDayTooltipShow(object A_0, BeforeDayTooltipShowEventArgs A_1)
+		internal void HandleBeforeDayTooltipShow(object sender, BeforeDayTooltipShowEventArgs e)
 		{
-			OnBeforeDayTooltipShow(A_1);
+			OnBeforeDayTooltipShow(e);
 		}
 
 		/// <summary>
@@ -138,9 +138,9 @@ namespace C1.Win.Calendar
 			this.DisplayRangeChanged?.Invoke(this, e);
 		}
 
-		internal void HandleDisplayRangeChanged(object A_0, DateRangeEventArgs A_1)
+		internal void HandleDisplayRangeChanged(object sender, DateRangeEventArgs e)
 		{
-			OnDisplayRangeChanged(A_1);
+			OnDisplayRangeChanged(e);
 		}
 
 		/// <summary>
@@ -158,9 +158,9 @@ namespace C1.Win.Calendar
 			this.DayFormatting?.Invoke(this, e);
 		}
 
-		internal void HandleDayFormatting(object A_0, DayFormattingEventArgs A_1)
+		internal void HandleDayFormatting(object sender, DayFormattingEventArgs e)
 		{
-			OnDayFormatting(A_1);
+			OnDayFormatting(e);
 		}
 
 		/// <summary>
@@ -178,7 +178,7 @@ namespace C1.Win.Calendar
 			this.DateValueSelected?.Invoke(this, e);
 		}
 
-		internal void HandleSelectionChanged(object A_0, EventArgs A_1)
+		internal void HandleSelectionChanged(object sender, EventArgs e)
 		{
 			// The first selected date is reported. An empty or null selection is reported with
 			// DateIsNull set to true and DateTime.Now only as a placeholder, so handlers must
@@ -211,9 +211,9 @@ namespace C1.Win.Calendar
 			this.HandleSelectionChanging(this, e);
 		}
 
-		private void HandleSelectionChanging(object a, DateChangingEventArgs b)
+		private void HandleSelectionChanging(object sender, DateChangingEventArgs e)
 		{
-			this.DateValueSelecting?.Invoke(this, b);
+			this.DateValueSelecting?.Invoke(this, e);
 		}
 
 		internal DateEditDropDownView DropDownView
@@ -474,10 +474,10 @@ namespace C1.Win.Calendar
 				{
 					// The default step is one day. A null result means that Value is not a
 					// DateTime, and in that case Value is left unchanged.
-					object obj = this.ShiftDate(base.Value, increment: true, new TimeSpan(1, 0, 0, 0));
-					if (obj != null)
+					object shiftedValue = this.ShiftDate(base.Value, increment: true, new TimeSpan(1, 0, 0, 0));
+					if (shiftedValue != null)
 					{
-						base.Value = obj;
+						base.Value = shiftedValue;
 					}
 				}
 			}
@@ -498,10 +498,10 @@ namespace C1.Win.Calendar
 				base.OnUpDownButtonClick(upDownButtonClickEventArgs);
 				if (!upDownButtonClickEventArgs.Handled)
 				{
-					object obj = this.ShiftDate(base.Value, increment: true, increment);
-					if (obj != null)
+					object shiftedValue = this.ShiftDate(base.Value, increment: true, increment);
+					if (shiftedValue != null)
 					{
-						base.Value = obj;
+						base.Value = shiftedValue;
 					}
 				}
 			}
@@ -522,10 +522,10 @@ namespace C1.Win.Calendar
 				base.OnUpDownButtonClick(upDownButtonClickEventArgs);
 				if (!upDownButtonClickEventArgs.Handled)
 				{
-					object obj = this.ShiftDate(base.Value, increment: false, new TimeSpan(1, 0, 0, 0));
-					if (obj != null)
+					object shiftedValue = this.ShiftDate(base.Value, increment: false, new TimeSpan(1, 0, 0, 0));
+					if (shiftedValue != null)
 					{
-						base.Value = obj;
+						base.Value = shiftedValue;
 					}
 				}
 			}
@@ -546,10 +546,10 @@ namespace C1.Win.Calendar
 				base.OnUpDownButtonClick(upDownButtonClickEventArgs);
 				if (!upDownButtonClickEventArgs.Handled)
 				{
-					object obj = this.ShiftDate(base.Value, increment: false, decrement);
-					if (obj != null)
+					object shiftedValue = this.ShiftDate(base.Value, increment: false, decrement);
+					if (shiftedValue != null)
 					{
-						base.Value = obj;
+						base.Value = shiftedValue;
 					}
 				}
 			}
@@ -607,28 +607,28 @@ namespace C1.Win.Calendar
 		}
 
 		/// <summary>
-		/// Returns null when A_0 is not a DateTime. Both directions move by the whole TimeSpan. For
+		/// Returns null when value is not a DateTime. Both directions move by the whole TimeSpan. For
 		/// a decrement, the span is taken apart field by field. For example, a span of 1 day 2
 		/// hours moves 25 Jan 10:00 to 24 Jan 08:00. The shift is not clamped to MinDate or MaxDate
 		/// unless AllowSpinLoop is set.
 		/// </summary>
-		private object ShiftDate(object A_0, bool increment, TimeSpan A_2)
+		private object ShiftDate(object value, bool increment, TimeSpan span)
 		{
-			DateTime? obj = A_0 as DateTime?;
-			if (obj != null)
+			DateTime? date = value as DateTime?;
+			if (date != null)
 			{
-				DateTime dateTime = obj.GetValueOrDefault();
+				DateTime dateTime = date.GetValueOrDefault();
 				if (increment)
 				{
-					dateTime = dateTime.Add(A_2);
+					dateTime = dateTime.Add(span);
 				}
 				else
 				{
-					dateTime = dateTime.AddDays(-1.0 * (double)A_2.Days);
-					dateTime = dateTime.AddHours(-1.0 * (double)A_2.Hours);
-					dateTime = dateTime.AddMinutes(-1.0 * (double)A_2.Minutes);
-					dateTime = dateTime.AddSeconds(-1.0 * (double)A_2.Seconds);
-					dateTime = dateTime.AddMilliseconds(-1.0 * (double)A_2.Milliseconds);
+					dateTime = dateTime.AddDays(-1.0 * (double)span.Days);
+					dateTime = dateTime.AddHours(-1.0 * (double)span.Hours);
+					dateTime = dateTime.AddMinutes(-1.0 * (double)span.Minutes);
+					dateTime = dateTime.AddSeconds(-1.0 * (double)span.Seconds);
+					dateTime = dateTime.AddMilliseconds(-1.0 * (double)span.Milliseconds);
 				}
 				// With looping on, going past MaxDate jumps to MinDate and going below MinDate
 				// jumps to MaxDate. Any time of day from the shift is discarded.
@@ -656,12 +656,12 @@ namespace C1.Win.Calendar
 			}
 		}
 
-		private void HandleCalendarPropertyChanged(object A_0, PropertyChangedEventArgs A_1)
+		private void HandleCalendarPropertyChanged(object sender, PropertyChangedEventArgs e)
 		{
 			this.settingsChanged = true;
 		}
 
-		private void HandleThemePropertyChanged(object A_0, PropertyChangedEventArgs A_1)
+		private void HandleThemePropertyChanged(object sender, PropertyChangedEventArgs e)
 		{
 			this.stylesChanged = true;
 		}
@@ -677,9 +677,9 @@ namespace C1.Win.Calendar
 			// displayed text exactly. Otherwise the normal validity check decides.
 			if (base.FormatType == FormatType.CustomFormat)
 			{
-				DateTime? obj = base.Value as DateTime?;
+				DateTime? date = base.Value as DateTime?;
 				DateTime dateTime;
-				if (obj != null && (dateTime = obj.GetValueOrDefault()).ToString(base.CustomFormat, this.CultureInfo) == base.Text)
+				if (date != null && (dateTime = date.GetValueOrDefault()).ToString(base.CustomFormat, this.CultureInfo) == base.Text)
 				{
 					return dateTime;
 				}
@@ -696,10 +696,10 @@ namespace C1.Win.Calendar
 			// The settings are forced to the panel when no default selected date is shown and the
 			// calendar view rejects the editor's current date, so the calendar can be re-aligned
 			// to it.
-			bool flag = !(this.Calendar.ShowDefaultDate && this.Calendar.DefaultSelectedDate.HasValue) && !this.calendarView.ShowsAsSelection(GetEditorDate());
-			CalendarSettings value = ((this.settingsChanged | flag) ? this.Calendar : null);
-			DropDownCalendarStyle value2 = (this.stylesChanged ? this.Styles.Calendar : null);
-			this.CalendarPanel.ApplySettings(value, value2, true);
+			bool realign = !(this.Calendar.ShowDefaultDate && this.Calendar.DefaultSelectedDate.HasValue) && !this.calendarView.ShowsAsSelection(GetEditorDate());
+			CalendarSettings settings = ((this.settingsChanged | realign) ? this.Calendar : null);
+			DropDownCalendarStyle calendarStyle = (this.stylesChanged ? this.Styles.Calendar : null);
+			this.CalendarPanel.ApplySettings(settings, calendarStyle, true);
 			// Both flags are cleared only after the panel has been updated; clearing them earlier
 			// would drop changes that have not yet been applied.
 			this.stylesChanged = false;
@@ -951,9 +951,9 @@ namespace C1.Win.Calendar
 		/// Text defaults to empty. Setting Cancel from CancelEventArgs is how a handler can
 		/// suppress the tooltip.
 		/// </summary>
-		internal BeforeDayTooltipShowEventArgs(DateTime A_0)
+		internal BeforeDayTooltipShowEventArgs(DateTime day)
 		{
-			this.Day = A_0;
+			this.Day = day;
 		}
 
 		/// <summary>
