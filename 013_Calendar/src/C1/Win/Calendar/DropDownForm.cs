@@ -352,19 +352,19 @@ internal class DropDownForm : Form, IMessageFilter
         {
             form.Focus();
         }
-        bool flag = SuppressDeactivate;
+        bool wasSuppressed = SuppressDeactivate;
         SuppressDeactivate = true;
         HideCore();
-        SuppressDeactivate = flag;
+        SuppressDeactivate = wasSuppressed;
         ActivateHostForm(true);
     }
 
     internal void HideQuietly()
     {
-        bool flag = SuppressDeactivate;
+        bool wasSuppressed = SuppressDeactivate;
         SuppressDeactivate = true;
         HideCore();
-        SuppressDeactivate = flag;
+        SuppressDeactivate = wasSuppressed;
     }
 
     private C1.Win.Calendar.C1CalendarView CalendarView
@@ -430,10 +430,10 @@ internal class DropDownForm : Form, IMessageFilter
 
     internal void HideDropDown()
     {
-        bool flag = SuppressDeactivate;
+        bool wasSuppressed = SuppressDeactivate;
         SuppressDeactivate = true;
         HideCore();
-        SuppressDeactivate = flag;
+        SuppressDeactivate = wasSuppressed;
     }
 
     private void CloseFor(Form targetForm)
@@ -443,10 +443,10 @@ internal class DropDownForm : Form, IMessageFilter
         {
             form.Focus();
         }
-        bool flag = SuppressDeactivate;
+        bool wasSuppressed = SuppressDeactivate;
         SuppressDeactivate = true;
         HideCore();
-        SuppressDeactivate = flag;
+        SuppressDeactivate = wasSuppressed;
         // Only a drop-down target brings this one back as active; for any other target, this one
         // just closes.
         if (targetForm != null && targetForm is DropDownForm)
@@ -515,7 +515,7 @@ internal class DropDownForm : Form, IMessageFilter
     /// </summary>
     public bool PreFilterMessage(ref System.Windows.Forms.Message m)
     {
-        bool flag = false;
+        bool handled = false;
         if (m.Msg == 0xf)
         {
             IntPtr focus = Win32.GetFocus();
@@ -528,8 +528,8 @@ internal class DropDownForm : Form, IMessageFilter
         }
         else if (m.Msg == 0x201 || m.Msg == 0x203 || m.Msg == 0x204 || m.Msg == 0xa1 || m.Msg == 0xa3)
         {
-            flag = CheckFocusTarget(m.HWnd);
-            if (!flag)
+            handled = CheckFocusTarget(m.HWnd);
+            if (!handled)
             {
                 // A click on a window whose top-level ancestor lacks either extended style bit 8
                 // or 128 closes the list; the check reads GWL_EXSTYLE (-20) of the root ancestor.
@@ -537,23 +537,23 @@ internal class DropDownForm : Form, IMessageFilter
                 if ((exStyle & 8) != 8 || (exStyle & 128) != 128)
                 {
                     HideDropDown();
-                    flag = true;
+                    handled = true;
                 }
             }
         }
         // When a DialogResult has been set, the list hides and then re-activates, which reinstalls
         // the filter.
-        if (!flag && base.DialogResult != DialogResult.None)
+        if (!handled && base.DialogResult != DialogResult.None)
         {
             Form form = GetHostForm();
             if (form != null && form.CanFocus)
             {
                 form.Focus();
             }
-            bool flag1 = SuppressDeactivate;
+            bool wasSuppressed = SuppressDeactivate;
             SuppressDeactivate = true;
             HideCore();
-            SuppressDeactivate = flag1;
+            SuppressDeactivate = wasSuppressed;
             ActivateDropDown();
         }
         return false;
@@ -565,7 +565,7 @@ internal class DropDownForm : Form, IMessageFilter
     /// </summary>
     private bool CheckFocusTarget(IntPtr handle)
     {
-        bool flag = false;
+        bool belongs = false;
         if (handle != IntPtr.Zero)
         {
             Form form = null;
@@ -575,7 +575,7 @@ internal class DropDownForm : Form, IMessageFilter
                 form = control.FindForm();
                 if (form == this)
                 {
-                    flag = true;
+                    belongs = true;
                 }
                 else if (form is DropDownForm || form == GetHostForm())
                 {
@@ -583,11 +583,11 @@ internal class DropDownForm : Form, IMessageFilter
                     {
                         CloseFor(form);
                     }
-                    flag = true;
+                    belongs = true;
                 }
             }
         }
-        return flag;
+        return belongs;
     }
 
     internal class DropDownView : XView

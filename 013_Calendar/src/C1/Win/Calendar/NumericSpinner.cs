@@ -73,29 +73,29 @@ internal class NumericSpinner : DockPanel, IAccessibleElement
     {
         add
         {
-            CancelEventHandler handler2;
+            CancelEventHandler previous;
             // Lock-free subscribe: the delegate is swapped with CompareExchange and retried if
             // another thread changed it in between.
             CancelEventHandler current = FinishedEdit;
             do
             {
-                handler2 = current;
-                CancelEventHandler value2 = (CancelEventHandler)System.Delegate.Combine(handler2, value);
-                current = System.Threading.Interlocked.CompareExchange<CancelEventHandler>(ref FinishedEdit, value2, handler2);
+                previous = current;
+                CancelEventHandler combined = (CancelEventHandler)System.Delegate.Combine(previous, value);
+                current = System.Threading.Interlocked.CompareExchange<CancelEventHandler>(ref FinishedEdit, combined, previous);
             }
-            while (current != handler2);
+            while (current != previous);
         }
         remove
         {
-            CancelEventHandler handler2;
+            CancelEventHandler previous;
             CancelEventHandler current = FinishedEdit;
             do
             {
-                handler2 = current;
-                CancelEventHandler value2 = (CancelEventHandler)System.Delegate.Remove(handler2, value);
-                current = System.Threading.Interlocked.CompareExchange<CancelEventHandler>(ref FinishedEdit, value2, handler2);
+                previous = current;
+                CancelEventHandler remaining = (CancelEventHandler)System.Delegate.Remove(previous, value);
+                current = System.Threading.Interlocked.CompareExchange<CancelEventHandler>(ref FinishedEdit, remaining, previous);
             }
-            while (current != handler2);
+            while (current != previous);
         }
     }
 
@@ -167,9 +167,9 @@ internal class NumericSpinner : DockPanel, IAccessibleElement
     {
         // Text that does not parse as an int (too many digits) is out of range as well.
         bool parses = string.IsNullOrEmpty(textElement.TextBox.Text) || int.TryParse(textElement.TextBox.Text, out _);
-        int num = Value;
+        int value = Value;
         // An out-of-range value always finishes as cancelled, whatever the caller passed.
-        if (!parses || (num < minimum) || (num > maximum))
+        if (!parses || (value < minimum) || (value > maximum))
         {
             OnEditFinished(new CancelEventArgs(true));
         }

@@ -26,9 +26,9 @@ internal class NumericTextElement : TextBoxElement
     public override void UpdateControlBounds()
     {
         // Focus is taken only the first time the text box gets a parent, not on every layout.
-        bool flag = Control.Parent != null;
+        bool hadParent = Control.Parent != null;
         base.UpdateControlBounds();
-        if (!flag && Control.Parent != null)
+        if (!hadParent && Control.Parent != null)
         {
             Control.Focus();
         }
