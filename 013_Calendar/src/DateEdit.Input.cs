@@ -2992,7 +2992,7 @@ internal partial class DateTimeEditor : DateFieldController
         {
             SetSecond();
             State.FractionTicks -= multiplier;
-            if (State.FractionTicks < (long)0)
+            if (State.FractionTicks < 0)
             {
                 State.FractionTicks += roll;
                 if (!State.WrapAround)

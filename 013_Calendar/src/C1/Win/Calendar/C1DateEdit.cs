@@ -624,11 +624,11 @@ namespace C1.Win.Calendar
 				}
 				else
 				{
-					dateTime = dateTime.AddDays(-1.0 * (double)span.Days);
-					dateTime = dateTime.AddHours(-1.0 * (double)span.Hours);
-					dateTime = dateTime.AddMinutes(-1.0 * (double)span.Minutes);
-					dateTime = dateTime.AddSeconds(-1.0 * (double)span.Seconds);
-					dateTime = dateTime.AddMilliseconds(-1.0 * (double)span.Milliseconds);
+					dateTime = dateTime.AddDays(-1.0 * span.Days);
+					dateTime = dateTime.AddHours(-1.0 * span.Hours);
+					dateTime = dateTime.AddMinutes(-1.0 * span.Minutes);
+					dateTime = dateTime.AddSeconds(-1.0 * span.Seconds);
+					dateTime = dateTime.AddMilliseconds(-1.0 * span.Milliseconds);
 				}
 				// With looping on, going past MaxDate jumps to MinDate and going below MinDate
 				// jumps to MaxDate. Any time of day from the shift is discarded.

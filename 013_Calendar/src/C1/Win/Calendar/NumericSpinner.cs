@@ -125,7 +125,7 @@ internal class NumericSpinner : DockPanel, IAccessibleElement
             default:
                 // Only top-row digits (48 to 57), keypad digits (96 to 105) and Backspace get
                 // through; all other keys are dropped at KeyPress.
-                if ((((int)e.KeyCode < 48) || ((int)e.KeyCode > 57)) && (((int)e.KeyCode < 96) || ((int)e.KeyCode > 105)) && (e.KeyCode != Keys.Back))
+                if (((e.KeyCode < Keys.D0) || (e.KeyCode > Keys.D9)) && ((e.KeyCode < Keys.NumPad0) || (e.KeyCode > Keys.NumPad9)) && (e.KeyCode != Keys.Back))
                 {
                     suppressKeyPress = true;
                 }
