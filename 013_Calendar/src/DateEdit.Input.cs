@@ -1483,7 +1483,7 @@ internal partial class DateTimeEditor : DateFieldController
             if (State.ActiveCalendar is JapaneseCalendarEx)
             {
                 JapaneseCalendarEx cal = State.ActiveCalendar as JapaneseCalendarEx;
-                EraInfo ei = cal.f(this.era);
+                EraInfo ei = cal.GetEraInfo(this.era);
                 int st_y = cal.GetYear(ei.StartTime);
                 int ed_y = cal.GetYear(ei.EndTime);
                 int st_m = cal.GetMonth(ei.StartTime);
@@ -1565,7 +1565,7 @@ internal partial class DateTimeEditor : DateFieldController
                     if (State.ActiveCalendar is JapaneseCalendarEx)
                     {
                         JapaneseCalendarEx cal = State.ActiveCalendar as JapaneseCalendarEx;
-                        EraInfo ei = cal.f(era);
+                        EraInfo ei = cal.GetEraInfo(era);
                         // A date on or after the era's last day is set to that last day at
                         // midnight.
                         if (State.Year > cal.GetYear(ei.EndTime) ||
@@ -1599,14 +1599,14 @@ internal partial class DateTimeEditor : DateFieldController
             if (State.ActiveCalendar is JapaneseCalendarEx)
             {
                 JapaneseCalendarEx cal = (JapaneseCalendarEx)State.ActiveCalendar;
-                EraName = cal.f(_era).EraName;
+                EraName = cal.GetEraInfo(_era).EraName;
                 if (isSymbol)
                 {
-                    EraName = cal.f(_era).SymbolEraName;
+                    EraName = cal.GetEraInfo(_era).SymbolEraName;
                 }
                 else if (!isFullName)
                 {
-                    EraName = cal.f(_era).AbbreviatedEraName;
+                    EraName = cal.GetEraInfo(_era).AbbreviatedEraName;
                 }
             }
             else
@@ -2374,9 +2374,9 @@ internal partial class DateTimeEditor : DateFieldController
                 // changes.
                 if (!State.WrapAround && State.Year == cal.GetMaxEraYear(State.Era))
                 {
-                    if (cal.f(State.Era + 1) == null) { return; }
+                    if (cal.GetEraInfo(State.Era + 1) == null) { return; }
                     State.Era++;
-                    DateTime tmpTime = cal.f(State.Era).StartTime.AddDays(1);
+                    DateTime tmpTime = cal.GetEraInfo(State.Era).StartTime.AddDays(1);
                     State.Year = cal.GetYear(tmpTime);
                     State.Month = cal.GetMonth(tmpTime);
                     State.Day = cal.GetDayOfMonth(tmpTime);

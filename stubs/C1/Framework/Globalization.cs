@@ -59,7 +59,7 @@ namespace C1.Globalization
         }
 
         /// <summary>The era with number <paramref name="era"/>, or null when there is none.</summary>
-        public EraInfo f(int era)
+        public EraInfo GetEraInfo(int era)
         {
             foreach (var e in ErasInfo) if (e.Era == era) return e;
             return null;
@@ -68,7 +68,7 @@ namespace C1.Globalization
         /// <summary>The last year number of an era.</summary>
         public int GetMaxEraYear(int era)
         {
-            var e = f(era);
+            var e = GetEraInfo(era);
             return e == null ? 0 : GetYear(e.EndTime);
         }
     }
