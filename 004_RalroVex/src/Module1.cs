@@ -87,7 +87,7 @@ namespace RalroVex
 
                 HttpWebResponse myHttpWebResponse = (HttpWebResponse)myHttpWebRequest.GetResponse();
                 Encoding enc = Encoding.GetEncoding(myHttpWebResponse.CharacterSet);
-                fTokenVal = Conversions.ToString(NewLateBinding.LateGet(RuntimeHelpers.GetObjectValue((object)JsonConvert.DeserializeObject(new StreamReader(myHttpWebResponse.GetResponseStream(), enc).ReadToEnd())), (Type)null, "SelectToken", new object[1] { (object)"access_token" }, (string[])null, (Type[])null, (bool[])null));
+                fTokenVal = Conversions.ToString(NewLateBinding.LateGet(RuntimeHelpers.GetObjectValue(JsonConvert.DeserializeObject(new StreamReader(myHttpWebResponse.GetResponseStream(), enc).ReadToEnd())), null, "SelectToken", new object[1] { "access_token" }, null, null, null));
 
 
             }
