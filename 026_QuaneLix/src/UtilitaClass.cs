@@ -57,36 +57,36 @@ namespace QuaneLix
         /// <summary>
         /// Comparatore Null o Dato in Sql (non funziona con all'interno IIF: NZ([PERIODO]) ... ritorna NaN perchè IIF ritorna un double e non un boolean)
         /// </summary>
-        /// <param name="a">? = Valore</param>
-        /// <param name="b">0 = Valore per imporre un valore graziato</param>
+        /// <param name="value">? = Valore</param>
+        /// <param name="defaultValue">0 = Valore per imporre un valore graziato</param>
         /// <returns></returns>
-        public static object Nz(object a, object b, bool trim = true)
+        public static object Nz(object value, object defaultValue, bool trim = true)
         {
             object rVal = null;
 
             try
             {
-                if (a != null && a is not DBNull)
-                    rVal = a;
-                else if (a is DateTime)
+                if (value != null && value is not DBNull)
+                    rVal = value;
+                else if (value is DateTime)
                 {
-                    if (b is DateTime)
-                        rVal = b;
+                    if (defaultValue is DateTime)
+                        rVal = defaultValue;
                     else
                         rVal = new DateTime(1900, 1, 1);
                 }
-                else if (a is int || a is double)
-                    if (double.TryParse(b.ToString(), out double d))
+                else if (value is int || value is double)
+                    if (double.TryParse(defaultValue.ToString(), out double d))
                         rVal = d;
                     else
                         rVal = 0;
-                else if (a is bool)
-                    if (bool.TryParse(b.ToString(), out bool bo))
+                else if (value is bool)
+                    if (bool.TryParse(defaultValue.ToString(), out bool bo))
                         rVal = bo;
                     else
                         rVal = false;
                 else
-                    rVal = b;
+                    rVal = defaultValue;
 
                 if (trim)
                 {
@@ -148,22 +148,22 @@ namespace QuaneLix
         /// <summary>
         /// Emulazione check UtilitaClass.IfNZ
         /// </summary>
-        /// <param name="A"></param>
+        /// <param name="value"></param>
         /// <returns></returns>
-        public bool NonZero(object A)
+        public bool NonZero(object value)
         {
             try
             {
                 // Gestione valore nullo
-                if (A is null)
+                if (value is null)
                     return false;
 
                 // Gestisce valore DBNull e stringhe vuote
-                if (A is DBNull || (string.IsNullOrWhiteSpace(A.ToString())))
+                if (value is DBNull || (string.IsNullOrWhiteSpace(value.ToString())))
                     return false;
 
                 // Prova a convertire il valore in double (funziona con int, long, float, decimal, string numeriche, ecc.)
-                if (double.TryParse(A.ToString(), out double valore))
+                if (double.TryParse(value.ToString(), out double valore))
                 {
                     return valore != 0;
                 }
