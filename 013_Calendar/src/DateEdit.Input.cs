@@ -134,7 +134,7 @@ internal partial class DateTimeEditor : DateFieldController
     }
 
     // Implements interface member
-    void DateFieldController.IsTextChanging(DateTime dateTime, bool formatChanged)
+    void DateFieldController.UpdateValue(DateTime dateTime, bool formatChanged)
     {
         if (_dtc == null)
         {
@@ -345,7 +345,7 @@ internal partial class DateTimeEditor : DateFieldController
     // Implements interface member
     void DateFieldController.SetFormat(FormatType dtfType, string customFormat)
     {
-        // Editing stops until IsTextChanging initialises the state again.
+        // Editing stops until UpdateValue initialises the state again.
         _editing = false;
         // Reparses only when the format type changes, or when the custom string changes under
         // Custom, so the current parts and state survive repeated calls.

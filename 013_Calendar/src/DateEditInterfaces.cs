@@ -72,7 +72,6 @@ internal interface DateFieldController
     bool IsMoveRight { get; set; }
 
     bool IsFormatChanging();
-    void IsTextChanging(DateTime dateTime, bool formatChanged);
     DateTime GetDateTime();
     bool CanSelectNextPart();
     bool CanSelectPreviousPart();

@@ -46,12 +46,6 @@ internal partial class DateTimeEditor
         ((DateFieldController)this).SetFormat(dtfType, customFormat);
     }
 
-    /// <summary>Loads a date into the fields; <paramref name="syncValue"/> (no valid value) shows an empty text.</summary>
-    public void UpdateValue(DateTime dateTime, bool syncValue)
-    {
-        ((DateFieldController)this).IsTextChanging(dateTime, syncValue);
-    }
-
     /// <summary>Cut: the whole text goes to the clipboard and is cleared; a field alone is reset.</summary>
     public bool ProcessCut()
     {
