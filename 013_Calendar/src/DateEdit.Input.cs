@@ -115,7 +115,7 @@ internal partial class DateTimeEditor : DateFieldController
         }
     }
 
-    bool DateFieldController.IsFormatChanging()
+    bool DateFieldController.CanPostponeChangeNotification()
     {
         // Returns true when there is nothing to redraw: editing is off, a text update is already
         // running, or the box is empty.

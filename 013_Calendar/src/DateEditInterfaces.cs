@@ -71,7 +71,6 @@ internal interface DateFieldController
     int InnerCurPos { get; set; }
     bool IsMoveRight { get; set; }
 
-    bool IsFormatChanging();
     DateTime GetDateTime();
     bool CanSelectNextPart();
     bool CanSelectPreviousPart();

@@ -28,12 +28,6 @@ internal partial class DateTimeEditor
         set { _isMoveRight = value; }
     }
 
-    /// <summary>True when a text change may be announced now (no field redraw is under way).</summary>
-    public bool CanPostponeChangeNotification()
-    {
-        return ((DateFieldController)this).IsFormatChanging();
-    }
-
     /// <summary>Selects the field at a caret position.</summary>
     public void InitializeCurrentPosition(int pos)
     {
