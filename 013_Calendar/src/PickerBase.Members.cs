@@ -24,13 +24,6 @@ internal abstract partial class PickerBase
         SetActive(open);
     }
 
-    /// <summary>A value picked from the list ends the edit.</summary>
-    event EventHandler NavigatorBase.EditEnded
-    {
-        add { SelectedIndex += value; }
-        remove { SelectedIndex -= value; }
-    }
-
     void IDisposable.Dispose()
     {
         Dispose();

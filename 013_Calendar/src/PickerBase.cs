@@ -27,13 +27,13 @@ internal abstract partial class PickerBase : DropDownListPanel, NavigatorBase, I
     }
 
     /// <summary>
-    /// Hides the base member. It is raised by SuspendUpdates after every SetSelectedIndex.
+    /// Raised by OnEditEnded after every SetSelectedIndex: a value picked from the list ends the edit.
     /// </summary>
-    public new event EventHandler SelectedIndex;
+    public event EventHandler EditEnded;
 
-    protected void SuspendUpdates()
+    protected void OnEditEnded()
     {
-        SelectedIndex?.Invoke(this, EventArgs.Empty);
+        EditEnded?.Invoke(this, EventArgs.Empty);
     }
 
     protected DateTime BaseDate
@@ -109,7 +109,7 @@ internal abstract partial class PickerBase : DropDownListPanel, NavigatorBase, I
     internal override void SetSelectedIndex(int index)
     {
         base.SetSelectedIndex(index);
-        SuspendUpdates();
+        OnEditEnded();
     }
 
     internal override void TogglePopup()
