@@ -22,7 +22,7 @@ internal class MonthDropDownPicker : PickerBase
     {
         // Example: with 12 captions the middle is 6, so selecting position 8 adds 2 months to
         // BaseDate.
-        return Owner.Context.AddMonths(BaseDate, ((DropDownListPanel)this).SelectedIndex - this._middle);
+        return Owner.Context.AddMonths(BaseDate, this.SelectedIndex - this._middle);
     }
 
     public override void SetSelectionFromDate(DateTime date)

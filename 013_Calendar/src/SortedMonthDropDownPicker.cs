@@ -21,7 +21,7 @@ internal class SortedMonthDropDownPicker : PickerBase
         DateTime refDate = BaseDate;
         // Jumps to the selected month within BaseDate's year. Example: a base in month 5 with
         // position 8 selected adds 8 + 1 - 5 = 4 months.
-        return this.Owner.Context.AddMonths(refDate, ((DropDownListPanel)this).SelectedIndex + 1 - refDate.Month);
+        return this.Owner.Context.AddMonths(refDate, this.SelectedIndex + 1 - refDate.Month);
     }
 
     public override void SetSelectionFromDate(DateTime date)
