@@ -75,13 +75,6 @@ namespace C1.Win.Calendar
         {
             HitTestable = true;
         }
-
-        /// <summary>The accessible name of the button.</summary>
-        public string b
-        {
-            get { return Name; }
-            set { Name = value; }
-        }
     }
 
     internal partial class ItemListPanel

@@ -36,12 +36,12 @@ namespace C1.Win.Calendar
             // style does not affect others.
             base.Style = ItemListPanel.defaultStyle.Clone();
             this.owner = owner;
-            this.downButton = new CalendarClearButton() { b = "Button Down" };
+            this.downButton = new CalendarClearButton() { Name = "Button Down" };
             ScrollDownButton.Style = new Style();
             ScrollDownButton.Style.HorizontalAlignment = Alignment.Center;
             ScrollDownButton.Style.VerticalAlignment = Alignment.Center;
             ScrollDownButton.Click += new EventHandler(this.OnDownButtonClick);
-            this.upButton = new CalendarClearButton() { b = "Button Up" };
+            this.upButton = new CalendarClearButton() { Name = "Button Up" };
             ScrollUpButton.Style = new Style();
             ScrollUpButton.Style.HorizontalAlignment = Alignment.Center;
             ScrollUpButton.Style.VerticalAlignment = Alignment.Center;
