@@ -1,6 +1,5 @@
 // Missing half of 013_Calendar's CalendarControl: the settings, date info, day styles and title
-// format it hands to its month views, navigation, and whether the navigation arrows can move.
-using System;
+// format it hands to its month views, and whether the navigation arrows can move.
 using C1.Win.Calendar;
 
 internal partial class CalendarControl
@@ -26,12 +25,6 @@ internal partial class CalendarControl
     public CaptionFormatter TitleFormat
     {
         get { return _captionFormatter; }
-    }
-
-    /// <summary>Shows the month of <paramref name="date"/>.</summary>
-    public void NavigateTo(DateTime date)
-    {
-        DateHelper(date);
     }
 
     /// <summary>True when the view can move a month forward (<paramref name="next"/>) or back.</summary>

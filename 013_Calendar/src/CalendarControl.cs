@@ -998,7 +998,7 @@ internal partial class CalendarControl : C1.Framework.BasePanel, IHostedControl,
         _calendarInfo.ShowNextMonth();
         EndUpdate();
     }
-    public void DateHelper(DateTime date)
+    public void NavigateTo(DateTime date)
     {
         BeginUpdate();
         _calendarInfo.ShowMonth(date);
