@@ -59,7 +59,7 @@ Namespace AppGen2TableAdapters
             Return dataTable
         End Function
 
-        ' The full update that the short Update overload (piece .4) hands on to, which no piece holds: the new values
+        ' The full update that the short Update overload (UpdateAndDeleteQueries file) hands on to, which no piece holds: the new values
         ' of every column but the identity IDRiga, in table order, then the original values, of which the key
         ' (IDUtente, IDRiga) picks the row.
         Public Overridable Overloads Function Update(ByVal ParamArray values() As Object) As Integer
