@@ -1,6 +1,6 @@
 ' The parts of DataSet1's table adapters that were not in the project, written as plain code:
 ' - InitAdapter of G_AnaErogTableAdapter and Z_AnaDPTableAdapter, and the full Update of
-'   G_AnaErogTableAdapter that its .5 file calls;
+'   G_AnaErogTableAdapter that its short Update (G_AnaErogTableAdapter.Update.Designer.vb) calls;
 ' - the read-only adapters Z_CampiDP, Z_TabFiliali, CO_Regioni, Z_TestiDP_Ela and Z_VarDP.
 Imports System.Data.SqlClient
 
@@ -110,7 +110,7 @@ Namespace DataSet1TableAdapters
         End Sub
 
         ''' <summary>
-        ''' The full Update that the .5 file calls: CodErogante, the other columns in the order of
+        ''' The full Update that the short one calls: CodErogante, the other columns in the order of
         ''' Insert, then the original values in the order of Delete.
         ''' </summary>
         Public Overloads Overridable Function Update(ByVal CodErogante As Short, ByVal ParamArray valori() As Object) As Integer
