@@ -66,8 +66,8 @@ Public Class frmFicFatture
         fatturaV2.items_list.Clear()
         Dim Condizione As String = ""
 
-        Dim Daset As New APWGEN_GFTableAdapters.vw_GF_AttivitaSvolte1TableAdapter
-        Daset.Connection.ConnectionString = connectionString
+        Dim taAttivitaSvolte As New APWGEN_GFTableAdapters.vw_GF_AttivitaSvolte1TableAdapter
+        taAttivitaSvolte.Connection.ConnectionString = connectionString
         Dim dt1 As New APWGEN_GF.vw_GF_AttivitaSvolte1DataTable
         Dim sommafatture As Decimal = 0
 
@@ -112,7 +112,7 @@ Public Class frmFicFatture
 
             Condizione = Condizione & ","
 
-            dt1 = Daset.GetDataGrouppedProdottoNota(Me.CodE, Condizione)
+            dt1 = taAttivitaSvolte.GetDataGrouppedProdottoNota(Me.CodE, Condizione)
 
             For i As Integer = 0 To dt1.Count - 1
 
@@ -147,7 +147,7 @@ Public Class frmFicFatture
             Condizione = Condizione & ","
 
 
-            dt1 = Daset.GetDataGrouppedProdotto(Me.CodE, Condizione)
+            dt1 = taAttivitaSvolte.GetDataGrouppedProdotto(Me.CodE, Condizione)
 
             For i As Integer = 0 To dt1.Count - 1
 
