@@ -99,8 +99,8 @@ Public Class frmLogDettaglio
 
             ' Codes are read in fixed 3-character blocks, so "001002" shows as "001 - 002". A
             ' trailing piece shorter than 3 characters is not shown.
-            For i = 1 To Len(elencoErog) / 3 Step 1
-                elemento = Mid(elencoErog, (i - 1) * 3 + 1, 3)
+            For i = 1 To Len(elencoErog) / dimensioneErog Step 1
+                elemento = Mid(elencoErog, (i - 1) * dimensioneErog + 1, dimensioneErog)
                 If i = 1 Then
                     RET = RET & vbTab & elemento
                 Else
@@ -114,8 +114,8 @@ Public Class frmLogDettaglio
             RET = RET & "Percipienti: " & vbCrLf
 
             ' Same as above but in 5-character blocks: "0000100002" shows as "00001 - 00002".
-            For i = 1 To Len(elencoPerc) / 5 Step 1
-                elemento = Mid(elencoPerc, (i - 1) * 5 + 1, 5)
+            For i = 1 To Len(elencoPerc) / dimensionePerc Step 1
+                elemento = Mid(elencoPerc, (i - 1) * dimensionePerc + 1, dimensionePerc)
                 If i = 1 Then
                     RET = RET & vbTab & elemento
                 Else
