@@ -150,7 +150,7 @@ Public Class frmLogDettaglio
     End Sub
 
     Private Sub btnRimuoviAttività_Click(sender As Object, e As EventArgs) Handles btnRimuoviAttività.Click
-        Dim DBTemporaneo = Me.txtDB.Text
+        Dim dbAttivita = Me.txtDB.Text
 
         ' The permission is checked again here, not only through the button's visibility.
         If idUtenteChiamata = G_ConstVar.Utente.IDutente Or G_ConstVar.Utente.IDutente = 0 Then
@@ -163,14 +163,14 @@ Public Class frmLogDettaglio
                 msg = "Si conferma l'eliminazione dell'attività?"
             End If
 
-            If DBTemporaneo = "CORRENTE" Then
-                DBTemporaneo = "APWCORRENTE"
-            ElseIf DBTemporaneo = "CU/770" Then
-                DBTemporaneo = "APWCUD"
-            ElseIf DBTemporaneo = "TEMPORANEO" Then
-                DBTemporaneo = "APWTMP"
-            ElseIf DBTemporaneo = "STORICO" Then
-                DBTemporaneo = "APWSTORICO"
+            If dbAttivita = "CORRENTE" Then
+                dbAttivita = "APWCORRENTE"
+            ElseIf dbAttivita = "CU/770" Then
+                dbAttivita = "APWCUD"
+            ElseIf dbAttivita = "TEMPORANEO" Then
+                dbAttivita = "APWTMP"
+            ElseIf dbAttivita = "STORICO" Then
+                dbAttivita = "APWSTORICO"
             End If
 
             If MsgBoxResult.Yes = MsgBox(msg, MsgBoxStyle.Information + MsgBoxStyle.YesNo, "Eliminazione attività corrente") Then
@@ -189,14 +189,14 @@ Public Class frmLogDettaglio
                     ' passed through unchanged.
                     RegistraEvento(550, -1, -1, "Eliminazione dell'attività: " & lblAttivita.Text, "CodiceSessione: " & txtCodiceSessione.Text & vbCrLf &
                                    "Inserita il: " & txtDataIn.Text & vbCrLf &
-                                   "Stato Pre-Eliminazione: " & txtStato.Text, False, Nothing, DBTemporaneo)
+                                   "Stato Pre-Eliminazione: " & txtStato.Text, False, Nothing, dbAttivita)
 
                     Close()
                 ElseIf txtcodStato.Text = "1000" Then
                     EseguiSQL("UPDATE Y_ChiamateServer SET Stato = 1, DataStato = GETDATE() WHERE CodiceSessione = '" & cs.ToString & "'", G_ConstVar.connectionString, "")
                     RegistraEvento(550, -1, -1, "Annullamento attività: " & lblAttivita.Text, "CodiceSessione: " & txtCodiceSessione.Text & vbCrLf &
                                    "Inserita il: " & txtDataIn.Text & vbCrLf &
-                                   "Stato Pre-Eliminazione: " & txtStato.Text, False, Nothing, DBTemporaneo)
+                                   "Stato Pre-Eliminazione: " & txtStato.Text, False, Nothing, dbAttivita)
 
                 End If
 
