@@ -526,16 +526,16 @@ Public Class frmXLSCUVerticale
                 ' next run.
                 .Anno = GlobParametri.Anno
 
-                .CodErogante = CInt(CodErogante)
-                .Modulo = CInt(Modulo)
-                .Campo = CStr(Campo)
-                .Bis = CInt(0)
-                .Tipo = CStr("C")
+                .CodErogante = CodErogante
+                .Modulo = Modulo
+                .Campo = Campo
+                .Bis = 0
+                .Tipo = "C"
                 .CodFisc = CodFisc
-                .Valore = CStr(Valore)
+                .Valore = Valore
                 ' Note is set only when given, leaving the default otherwise.
-                If Note <> String.Empty Then .Note = CStr(Note)
-                .Importa = CBool(True)
+                If Note <> String.Empty Then .Note = Note
+                .Importa = True
 
             End With
 
