@@ -82,7 +82,7 @@ Partial Public Class GestioneFormule
     ''' Runs however the form closes. It re-enables the button that opens this screen and closes the
     ''' database connection.
     ''' </summary>
-    Private Sub PowerfulSample_Closed(sender As Object, e As System.EventArgs) Handles Me.Closed
+    Private Sub GestioneFormule_Closed(sender As Object, e As System.EventArgs) Handles Me.Closed
         SistemaElaborazione.btnGF.Enabled = True
         'Connessione al DB
         Operation.ConnectionCloseDB()

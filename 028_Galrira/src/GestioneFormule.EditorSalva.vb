@@ -169,7 +169,7 @@ Partial Public Class GestioneFormule
     ''' <summary>
     ''' Wired to KeyUp, so the caret has already moved when the current line is read.
     ''' </summary>
-    Private Sub fctbCodice_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles fctbCodice.KeyUp
+    Private Sub fctbCodice_KeyUp(ByVal sender As Object, ByVal e As KeyEventArgs) Handles fctbCodice.KeyUp
         Try
 
             Dim iStart As Integer

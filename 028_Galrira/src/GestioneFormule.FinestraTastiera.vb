@@ -154,7 +154,7 @@ Partial Public Class GestioneFormule
     ''' This handles both KeyDown and KeyUp, so one arrow press runs the autocorrection and
     ''' highlighting twice.
     ''' </summary>
-    Private Sub fctbCodice_KeyPre2ss(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles fctbCodice.KeyUp, fctbCodice.KeyDown
+    Private Sub fctbCodice_KeyUpDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles fctbCodice.KeyUp, fctbCodice.KeyDown
         Try
             numRighe = fctbCodice.Lines.Count
             If e.KeyCode = Keys.F1 Then

@@ -534,7 +534,7 @@ Partial Public Class SistemaElaborazione
 
     End Sub
 
-    Private Sub rbnEEaggiorna_Click_1(sender As Object, e As EventArgs) Handles rbnEEaggiorna.Click
+    Private Sub rbnEEaggiorna_Click(sender As Object, e As EventArgs) Handles rbnEEaggiorna.Click
         ' caricaElencoErrori adds rows without clearing them, so the list is cleared before the
         ' check runs again.
         DirectCast(ActiveMdiChild, ElencoErrori).clear()
