@@ -82,7 +82,7 @@ Partial Public Class GestioneFormule
 
             Covo = CodiceVoce
 
-            ts_sourceDB.Text = "Database: " + CType(GlobU.svr, String)
+            ts_sourceDB.Text = "Database: " + GlobU.svr
             'Carica le tabelle visualizzate nell'object browser
 
             dp = CaricaDP(CodE)

@@ -23,7 +23,7 @@ Partial Public Class GestioneFormule
             ' SE and = are coloured only when a line break follows them.
             e.ChangedRange.SetStyle(commandStyleD, "(SE\r\n|VA ALLA RIGA|\=\r\n|DIVERSO DA|MAGGIORE DI|MINORE DI|MAGGIORE O UGUALE DI|MINORE O UGUALE DI|IMPOSTA \(MESE\)|IMPOSTA \(ANNO\)|IMPOSTA ADD. COMUNALE|IMPOSTA ADD. COMUNALE (CUD)|PRELEVA VALORE DA STORICO _ PERIODO:|CODICE CATEGORIA|CODICE PERCIPIENTE|COEFFICIENTE T.F.R.|RIDUZIONE T.F.R.|CODICE COMUNE DI RESIDENZA AL|CODICE REGIONE DI RESIDENZA AL|SIGLA REGIONE DI RESIDENZA AL|DIFFERENZA TRA LE DUE DATE|NUMERO DELLA SETTIMANA|CALCOLO IMPONIBILE SALA INCISIONE|CALCOLO CONTRIBUTI SALA INCISIONE|NUMERO DI GIORNI PER CALCOLO CONTRIBUTI|CAUSALI MOVIMENTATE NEL MESE|NUMERO DI MOVIMENTI DELLA CAUSALE NEL MESE|RESIDENZA PERCIPIENTE)")
         Catch ex As Exception
-            MsgBox(ex.Message & " GestioneFormule - SyntaxHighlightDesc", 48 + 0)
+            MsgBox(ex.Message & " GestioneFormule - SyntaxHighlightDesc", MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
@@ -51,7 +51,7 @@ Partial Public Class GestioneFormule
             End If
 
         Catch ex As Exception
-            MsgBox(ex.Message & " GestioneFormule - fctbCodice_TextChanged", 48 + 0)
+            MsgBox(ex.Message & " GestioneFormule - fctbCodice_TextChanged", MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
@@ -140,7 +140,7 @@ Partial Public Class GestioneFormule
             Next
 
         Catch ex As Exception
-            MsgBox(ex.Message & " GestioneFormule - SyntaxHighlight", 48 + 0)
+            MsgBox(ex.Message & " GestioneFormule - SyntaxHighlight", MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
@@ -161,7 +161,7 @@ Partial Public Class GestioneFormule
                 fctbCodice.Navigate(posizione - 1)
             End If
         Catch ex As Exception
-            MsgBox(ex.Message & " GestioneFormule - fgErrori_DoubleClick", 48 + 0)
+            MsgBox(ex.Message & " GestioneFormule - fgErrori_DoubleClick", MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
@@ -184,7 +184,7 @@ Partial Public Class GestioneFormule
             parsato = Parser.parsa_riga(lineText, syntaxe)
             fctbDescrizione.Text = Legenda.traduci(parsato, lineText)
         Catch ex As Exception
-            MsgBox(ex.Message, 48 + 0)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
@@ -205,7 +205,7 @@ Partial Public Class GestioneFormule
             parsato = Parser.parsa_riga(lineText, syntaxe)
             fctbDescrizione.Text = Legenda.traduci(parsato, lineText)
         Catch ex As Exception
-            MsgBox(ex.Message, 48 + 0)
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
@@ -426,7 +426,7 @@ Partial Public Class GestioneFormule
             Me.valutazioneModifiche()
             saving = False
         Catch ex As Exception
-            MsgBox(ex.Message & " GestioneFormule - Salva_Click", 48 + 0)
+            MsgBox(ex.Message & " GestioneFormule - Salva_Click", MsgBoxStyle.Exclamation)
         End Try
         Return salvato
     End Function

@@ -176,7 +176,7 @@ Module MdlGestioneEventi
             Do While S3 <> 0
                 S1 = Left(S1, S3 - 1) & Carattere & Mid(S1, CInt(S3))
                 S3 = S3 - 1
-                S3 = InStrRev(CStr(Left(S1, S3)), Carattere)
+                S3 = InStrRev(Left(S1, S3), Carattere)
             Loop
         Else
             S1 = ""

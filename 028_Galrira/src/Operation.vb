@@ -97,7 +97,7 @@ Module Operation
                 For z = 0 To ncol
                     ' Every cell becomes a string. Single quotes are doubled and commas become
                     ' dots, so "1,5" is stored as "1.5".
-                    risultati(rec, z) = CStr(reader1.GetValue(z).ToString)
+                    risultati(rec, z) = reader1.GetValue(z).ToString
                     If risultati(rec, z).IndexOf("'") > -1 Then risultati(rec, z) = Replace(risultati(rec, z), "'", "''")
                     If risultati(rec, z).IndexOf(",") > -1 Then risultati(rec, z) = Replace(risultati(rec, z), ",", ".")
                 Next
@@ -130,7 +130,7 @@ Module Operation
             Dim rec As Long = 0
             While reader1.Read
                 For z = 0 To ncol
-                    risultati(rec, z) = CStr(reader1.GetValue(z).ToString)
+                    risultati(rec, z) = reader1.GetValue(z).ToString
                     If risultati(rec, z).IndexOf("'") > -1 Then risultati(rec, z) = Replace(risultati(rec, z), "'", "''")
                     If risultati(rec, z).IndexOf(",") > -1 Then risultati(rec, z) = Replace(risultati(rec, z), ",", ".")
                 Next
