@@ -138,27 +138,27 @@ Public Class RegistroEventi
             Comando = Comando & IDEvento & ", "
 
             Select Case IDEvento
-                Case 0, 241, 306, 307, 506
+                Case E_Eventi.Reg_ErrGenerico, E_Eventi.Reg_SincronizzaArch, E_Eventi.Reg_SincronizzaAnagraficheWEB, E_Eventi.Reg_SincronizzaPresenzeDaWEB, E_Eventi.Reg_GF_Elimina_VoceListinoStand
                     Comando = Comando & "'" & MyInstr(Left(stringa, 200)) & " '"
                     Dettaglio = stringa
-                Case 1, 2, 3, 34, 502, 504
+                Case E_Eventi.Reg_Avvio, E_Eventi.Reg_Chiudi, E_Eventi.Reg_ModOpzioni, E_Eventi.Reg_ModOpzioniU, E_Eventi.Reg_GF_Attivita, E_Eventi.Reg_GF_RegistratoCliente
                     Comando = Comando & "''"
 
-                Case 4, 5, 6, 11, 18, 20, 225, 229, 231, 232, 233, 234, 235, 236, 239, 245
+                Case E_Eventi.Reg_CreaErogante, E_Eventi.Reg_ModErogante, E_Eventi.Reg_CancErogante, E_Eventi.Reg_DupErogante, E_Eventi.Reg_ModCollocamento, E_Eventi.Reg_STLibMatricola, E_Eventi.Reg_CopiaArchivi, E_Eventi.Reg_AzzeraDatiAP, E_Eventi.Reg_EliminaRisultati, E_Eventi.Reg_SbloccaChiusura, E_Eventi.Reg_SbloccoLU, E_Eventi.Reg_Forza_ST_Uff, E_Eventi.Reg_ForzaStoricoMens, E_Eventi.Reg_ForzaAzzAP, E_Eventi.Reg_ForzaImpSost, E_Eventi.Reg_SbloccaLibroMatricola
                     Comando = Comando & "'Erogante: " & Format(n1, "000") & "'"
-                Case 7, 9, 38, 47
+                Case E_Eventi.Reg_CreaPercipiente, E_Eventi.Reg_CancPercipiente, E_Eventi.Reg_EliminaCertificazioni, E_Eventi.Reg_Elimina730
                     Comando = Comando & "'Erogante: " & Format(n1, "000") & " - Percipiente: " & Format(n2, "00000") & "'"
-                Case 8, 19, 21, 30, 43, 228, 300, 302
+                Case E_Eventi.Reg_ModPercipiente, E_Eventi.Reg_ModLibMatricola, E_Eventi.Reg_CreaProduzione, E_Eventi.Reg_InsPersonalizzato, E_Eventi.Reg_InserisciParcella, E_Eventi.Reg_DuplicaArchiviPerc, E_Eventi.Reg_ModificaPresenze, E_Eventi.Reg_ImportaPresenze
                     Comando = Comando & "'Erogante: " & Format(n1, "000") & " - Percipiente: " & Format(n2, "00000") & " " & MyInstr(stringa) & "'"
-                Case 14, 242, 243, 246, 247, 248, 249, 250, 500, 501, 503, 505, 507
+                Case E_Eventi.Reg_ModTabella, E_Eventi.Reg_InviaMailValidazione, E_Eventi.Reg_InviaMailEmissDoc, E_Eventi.Reg_CreaLoginE, E_Eventi.Reg_EliminaLoginE, E_Eventi.Reg_CreaLoginP, E_Eventi.Reg_EliminaLoginP, E_Eventi.Reg_ForzaSincronizzazione, E_Eventi.Reg_GF_Errore, E_Eventi.Reg_GF_AttivitaSvolta, E_Eventi.Reg_GF_CreataFattura, E_Eventi.Reg_GF_Elimina_AttivitaSvolta, E_Eventi.Reg_GF_Elimina_VoceListinoPers
                     Comando = Comando & "'"
                     If stringa <> String.Empty Then
                         Comando = Comando & MyInstr(stringa) & " - "
                     End If
                     Comando = Comando & "Erogante: " & Format(n1, "000") & "'"
-                Case 15, 16, 17, 29, 31, 32, 33, 36, 37, 44, 48, 226, 227, 237, 238, 240
+                Case E_Eventi.Reg_CreaUtente, E_Eventi.Reg_ModUtente, E_Eventi.Reg_CancUtente, E_Eventi.Reg_InsSelettivo, E_Eventi.Reg_StampaLU, E_Eventi.Reg_ModUNIEMENS, E_Eventi.Reg_ArchiviaLU, E_Eventi.Reg_ModificaAliquota, E_Eventi.Reg_ArchiviaModifiche, E_Eventi.Reg_RichiestaServizio, E_Eventi.Reg_ArchiviaTabPer, E_Eventi.Reg_RipristinoArchivi, E_Eventi.Reg_BackupDBSQL, E_Eventi.Reg_CambioDBLavoro, E_Eventi.Reg_AggiornaDB, E_Eventi.Reg_IndiciDB
                     Comando = Comando & "'" & MyInstr(stringa) & "'"
-                Case 22, 23, 24, 25, 26, 27, 28, 35, 39, 40, 41, 301, 303, 304, 305, 400, 401
+                Case E_Eventi.Reg_DuplicaArchivi, E_Eventi.Reg_Storicizza, E_Eventi.Reg_Elaborazione, E_Eventi.Reg_SalvaF24, E_Eventi.Reg_EliminaF24, E_Eventi.Reg_CreaF24, E_Eventi.Reg_Inizializza, E_Eventi.Reg_ForzaDuplicheAuto, E_Eventi.Reg_ModificaSC, E_Eventi.Reg_CreaSC, E_Eventi.Reg_EliminaSC, E_Eventi.Reg_ModificaPresenzeENPALS, E_Eventi.Reg_GenerazioneFileZip, E_Eventi.Reg_SbloccaPresenzeWEB, E_Eventi.Reg_BloccaPresenzeWEB, E_Eventi.Reg_CancellaIndirizziCessati, E_Eventi.Reg_ImportaDati770
                     Comando = Comando & "'Erogante: " & Format(n1, "000") & " " & MyInstr(stringa) & "'"
                 Case Else
                     Comando = Comando & "'" & MyInstr(Left(stringa, 200)) & "'"

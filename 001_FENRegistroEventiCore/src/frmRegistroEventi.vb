@@ -284,7 +284,7 @@ Public Class frmRegistroEventi
                     EseguiSQL("DELETE FROM E_RegistroEventi WHERE Data < '" & Format(Today.AddDays(-365), "dd/MM/yyyy") & "'", GlobConnString, "")
                     ' Logged after the delete so the record of the reduction is not removed with
                     ' the rest.
-                    RegistraEvento(60, GlobConnString, m_IDUtente, m_IDProdotto, "", "", False, "", 0, 0, "")
+                    RegistraEvento(E_Eventi.Reg_RiduciRegEve, GlobConnString, m_IDUtente, m_IDProdotto, "", "", False, "", 0, 0, "")
                     CaricaDati()
 
                 Else
@@ -297,7 +297,7 @@ Public Class frmRegistroEventi
                                                     Microsoft.VisualBasic.MsgBoxStyle.YesNo Or Microsoft.VisualBasic.MsgBoxStyle.Question Or Microsoft.VisualBasic.MsgBoxStyle.DefaultButton2, "", 0, 14, True, False, "", "", "", "", "") Then
                     EseguiSQL("DELETE FROM E_RegistroEventi", GlobConnString, "")
                     ' Logged after the delete so the cleared log still records who cleared it.
-                    RegistraEvento(61, GlobConnString, m_IDUtente, m_IDProdotto, "", "", False, "", 0, 0, "")
+                    RegistraEvento(E_Eventi.Reg_PulisciRegEve, GlobConnString, m_IDUtente, m_IDProdotto, "", "", False, "", 0, 0, "")
                     CaricaDati()
                 End If
             Case ucPulsantiera.Tasti.AnnullaFiltri

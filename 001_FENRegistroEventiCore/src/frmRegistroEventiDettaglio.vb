@@ -54,9 +54,9 @@ Public Class frmRegistroEventiDettaglio
     Private Sub FrmRegistroEventiDettaglio_Load(sender As Object, e As EventArgs) Handles Me.Load
         Try
             Pulsantiera.Configura(New List(Of clsButtonProperty) From {
-                                  New clsButtonProperty(1, String.Empty, 5, My.Resources.Cancel24, String.Empty, "Chiude il dettaglio evento"),
-                                  New clsButtonProperty(2, String.Empty, 5, My.Resources.down_arrow, String.Empty, "Evento Precedente"),
-                                  New clsButtonProperty(3, String.Empty, 5, My.Resources.up_arrow, String.Empty, "Evento Successivo")
+                                  New clsButtonProperty(1, String.Empty, ucPulsantiera.StatoBottone.Attivo, My.Resources.Cancel24, String.Empty, "Chiude il dettaglio evento"),
+                                  New clsButtonProperty(2, String.Empty, ucPulsantiera.StatoBottone.Attivo, My.Resources.down_arrow, String.Empty, "Evento Precedente"),
+                                  New clsButtonProperty(3, String.Empty, ucPulsantiera.StatoBottone.Attivo, My.Resources.up_arrow, String.Empty, "Evento Successivo")
                                   }, 91, 0, 51)
 
             CaricaDati(m_IDRegistro)
