@@ -111,7 +111,7 @@ Public Class frmRegistroEventi
     Private Sub ApriDettaglio()
 
         Dim IDRegistro As String = ""
-        Dim Listcridregistro As New List(Of Integer)
+        Dim ListaIDRegistro As New List(Of Integer)
 
         ' Row 0 is the header. With no selection the detail window gets an empty ID.
         If Grid.RowSel > 0 Then
@@ -123,13 +123,13 @@ Public Class frmRegistroEventi
             ' detail window moves within what the user sees.
             For i = 1 To Grid.Rows.Count - 1
                 If Grid.Rows(i).Visible = True Then
-                    Listcridregistro.Add(Grid.GetData(i, "IDRegistro"))
+                    ListaIDRegistro.Add(Grid.GetData(i, "IDRegistro"))
                 End If
             Next
         End If
 
         With New frmRegistroEventiDettaglio
-            .Init(IDRegistro, CreaStringaRicerca, Listcridregistro)
+            .Init(IDRegistro, CreaStringaRicerca, ListaIDRegistro)
         End With
 
     End Sub
@@ -246,13 +246,13 @@ Public Class frmRegistroEventi
     Public Function PerformQuery(ByVal SQLText As String) As DataTable
 
         ' GlobConnString carries no provider: the SQL goes through SqlClient.
-        Dim OleDbConnection As New SqlClient.SqlConnection(GlobConnString)
-        Dim OleDbDataAdapter As New SqlClient.SqlDataAdapter(SQLText, OleDbConnection)
+        Dim connection As New SqlClient.SqlConnection(GlobConnString)
+        Dim adapter As New SqlClient.SqlDataAdapter(SQLText, connection)
         Dim dt As New DataTable
 
-        Using OleDbConnection
-            Using OleDbDataAdapter
-                OleDbDataAdapter.Fill(dt)
+        Using connection
+            Using adapter
+                adapter.Fill(dt)
             End Using
         End Using
 
