@@ -208,15 +208,12 @@ Public Class RegistroEventi
     ''' </summary>
     Public Shared Sub RegistraEvento(ByVal Operazione As Integer, ByVal Connectionstring As String, ByVal IDUtente As Integer, ByVal IDProdotto As Integer, Optional ByVal stringa As String = "", Optional Dettaglio As String = "", Optional errore As Boolean = False, Optional VersioneProgramma As String = "", Optional DB As Integer = 0, Optional C1 As Integer = 0, Optional C2 As String = "")
         Try
-            Dim StConnection As String
-            StConnection = Connectionstring
-
             If Dettaglio <> "" Then Dettaglio = Dettaglio & vbCrLf
             Dettaglio = Dettaglio & "Versione programma: " & VersioneProgramma
 
             ' Ten values are passed here (@p0 to @p9), two more than the other overload. Text is
             ' always cut to 200 characters, and the "Guida alla Fattura" prefix is never added.
-            EseguiRegistrazione(StConnection, IDUtente, Operazione, Left(stringa, 200), IDProdotto, Dettaglio, errore, DB, C1, C2)
+            EseguiRegistrazione(Connectionstring, IDUtente, Operazione, Left(stringa, 200), IDProdotto, Dettaglio, errore, DB, C1, C2)
 
         Catch ex As Exception
             Dim frmMsg As New frmMsgBox

@@ -291,7 +291,7 @@ Public Class frmRegistroEventi
                         UtilDatabase.EseguiSQL(SQLText, GlobConnString, "")
 
                         ' scrivo su registro eventi (evento 52 = eliminazione storico log)
-                        Call RegistroEventi.RegistraEvento(52, GlobConnString, m_IDUtente, m_IDProdotto, "", "", False, "", 0, 0, "")
+                        Call RegistroEventi.RegistraEvento(RegistroEventi.E_Eventi.Reg_RiduciRegEve, GlobConnString, m_IDUtente, m_IDProdotto, "", "", False, "", 0, 0, "")
 
                         ' The reload comes after logging so the new entry shows at once.
                         CaricaDati()
@@ -309,7 +309,7 @@ Public Class frmRegistroEventi
                         UtilDatabase.EseguiSQL(SQLText, GlobConnString, "")
 
                         ' scrivo su registro eventi (evento 51 = eliminazione log)
-                        Call RegistroEventi.RegistraEvento(51, GlobConnString, m_IDUtente, m_IDProdotto, "", "", False, "", 0, 0, "")
+                        Call RegistroEventi.RegistraEvento(RegistroEventi.E_Eventi.Reg_PulisciRegEve, GlobConnString, m_IDUtente, m_IDProdotto, "", "", False, "", 0, 0, "")
 
                         CaricaDati()
 

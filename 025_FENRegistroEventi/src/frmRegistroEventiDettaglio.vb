@@ -44,7 +44,7 @@ Public Class frmRegistroEventiDettaglio
     Private Sub frmRegistroEventiDettaglio_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Try
             With Pulsantiera
-                .Init(New String() {""}, New Byte() {4, 4, 4}, New Image() {My.Resources.Cancel24, My.Resources.down_arrow, My.Resources.up_arrow}, New String() {"Chiude il dettaglio evento", "Evento Precedente", "Evento Successivo"}, New String() {"Chiudi", "Precedente", "Successivo"}, 91, 0, 51)
+                .Init(New String() {""}, New Byte() {ucPulsantiera.StatoBottone.Visibile, ucPulsantiera.StatoBottone.Visibile, ucPulsantiera.StatoBottone.Visibile}, New Image() {My.Resources.Cancel24, My.Resources.down_arrow, My.Resources.up_arrow}, New String() {"Chiude il dettaglio evento", "Evento Precedente", "Evento Successivo"}, New String() {"Chiudi", "Precedente", "Successivo"}, 91, 0, 51)
             End With
             CaricaDati(m_IDRegistro)
         Catch ex As Exception
