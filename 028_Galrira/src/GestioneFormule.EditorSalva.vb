@@ -313,8 +313,8 @@ Partial Public Class GestioneFormule
                     End If
 
 
-                    Dim Tipo As String = txtDescrizione.Text
-                    Dim Tipo2 As String = cmbTipo.SelectedValue
+                    Dim Descrizione As String = txtDescrizione.Text
+                    Dim Tipo As String = cmbTipo.SelectedValue
                     Dim Previdenza As String = cmbINPS.SelectedValue
                     Dim Irpef As String = cmbIRPEF.SelectedValue
                     Dim TFR As String = cmbTFR.SelectedValue
@@ -383,15 +383,15 @@ Partial Public Class GestioneFormule
                     Z_SCaTeTableAdapter.Connection = cnSalva : Z_SCaTeTableAdapter.Transaction = ts
 
                     If nuovaVoceFlag = True Then
-                        Z_SCaTeTableAdapter.InsertQuery(CodE, CShort(Covo), Tipo, Tipo2, Previdenza, Irpef, TFR, Dp1201, Dp1202, Dp1203, Dp1204, Dp1205, Dp1206, Dp1207, Dp1208, DP1209, Dp1210, qualifiche, inibizioni, ArrotondaEcc, QtaValuta, PTI, Anomali, dataOggi, GlobU.name, idUtente, stato, protezione, Annotazioni, FondoPensione, TotDpn)
+                        Z_SCaTeTableAdapter.InsertQuery(CodE, CShort(Covo), Descrizione, Tipo, Previdenza, Irpef, TFR, Dp1201, Dp1202, Dp1203, Dp1204, Dp1205, Dp1206, Dp1207, Dp1208, DP1209, Dp1210, qualifiche, inibizioni, ArrotondaEcc, QtaValuta, PTI, Anomali, dataOggi, GlobU.name, idUtente, stato, protezione, Annotazioni, FondoPensione, TotDpn)
                     Else
 
                         ' An existing formula with no stored header row gets one inserted instead
                         ' of updated.
                         If Z_SCaTeTableAdapter.Esiste(CodE, Covo) = 1 Then
-                            Z_SCaTeTableAdapter.UpdateQuery(CodE, CShort(Covo), Tipo, Tipo2, Previdenza, Irpef, TFR, Dp1201, Dp1202, Dp1203, Dp1204, Dp1205, Dp1206, Dp1207, Dp1208, DP1209, Dp1210, qualifiche, inibizioni, ArrotondaEcc, QtaValuta, PTI, Anomali, dataOggi, GlobU.name, idUtente, stato, protezione, Annotazioni, FondoPensione, TotDpn)
+                            Z_SCaTeTableAdapter.UpdateQuery(CodE, CShort(Covo), Descrizione, Tipo, Previdenza, Irpef, TFR, Dp1201, Dp1202, Dp1203, Dp1204, Dp1205, Dp1206, Dp1207, Dp1208, DP1209, Dp1210, qualifiche, inibizioni, ArrotondaEcc, QtaValuta, PTI, Anomali, dataOggi, GlobU.name, idUtente, stato, protezione, Annotazioni, FondoPensione, TotDpn)
                         Else
-                            Z_SCaTeTableAdapter.InsertQuery(CodE, CShort(Covo), Tipo, Tipo2, Previdenza, Irpef, TFR, Dp1201, Dp1202, Dp1203, Dp1204, Dp1205, Dp1206, Dp1207, Dp1208, DP1209, Dp1210, qualifiche, inibizioni, ArrotondaEcc, QtaValuta, PTI, Anomali, dataOggi, GlobU.name, idUtente, stato, protezione, Annotazioni, FondoPensione, TotDpn)
+                            Z_SCaTeTableAdapter.InsertQuery(CodE, CShort(Covo), Descrizione, Tipo, Previdenza, Irpef, TFR, Dp1201, Dp1202, Dp1203, Dp1204, Dp1205, Dp1206, Dp1207, Dp1208, DP1209, Dp1210, qualifiche, inibizioni, ArrotondaEcc, QtaValuta, PTI, Anomali, dataOggi, GlobU.name, idUtente, stato, protezione, Annotazioni, FondoPensione, TotDpn)
                         End If
                     End If
 

@@ -101,7 +101,7 @@ Partial Public Class GestioneFormule
 
 #Region "Gestione active menu contestuale"
 
-    Public Sub EsportaVoceDaFile_Click(sender As Object, e As EventArgs) Handles tsi_esportaInFile.Click
+    Public Sub EsportaVoceInFile_Click(sender As Object, e As EventArgs) Handles tsi_esportaInFile.Click
 
         Dim source As String
         Dim doc As StreamWriter

@@ -322,7 +322,7 @@ Partial Public Class SistemaElaborazione
     End Sub
 
     Private Sub rbnGFesportaV_Click(sender As System.Object, e As System.EventArgs) Handles rbnGFesportaV.Click
-        CType(ActiveMdiChild, GestioneFormule).EsportaVoceDaFile_Click(sender, e)
+        CType(ActiveMdiChild, GestioneFormule).EsportaVoceInFile_Click(sender, e)
     End Sub
 
     Private Sub rbnGFesportaG_Click(sender As System.Object, e As System.EventArgs) Handles rbnGFesportaG.Click
