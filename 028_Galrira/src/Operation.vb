@@ -1,11 +1,11 @@
 Imports System.Data.SqlClient
 Module Operation
-    Function Nz(ByVal a As Object, Optional b As Object = "") As Object
-        ' Both Nothing and DBNull fall back to b, which defaults to "".
-        If Not IsNothing(a) And a IsNot DBNull.Value Then
-            Return a
+    Function Nz(ByVal valore As Object, Optional predefinito As Object = "") As Object
+        ' Both Nothing and DBNull fall back to predefinito, which defaults to "".
+        If Not IsNothing(valore) And valore IsNot DBNull.Value Then
+            Return valore
         Else
-            Return b
+            Return predefinito
         End If
     End Function
     Public Sub startConnection()

@@ -93,22 +93,22 @@ Public Class clsToolTip
 	End Function
 	''' <summary>
 	''' separa il testo scritto con la # per separare titolo e testo e lo scrive nelle variabili
-	''' di input s1 e s2
+	''' di input heading e text
 	''' </summary>
 	''' <param name="Testo">testo da analizzare</param>
-	''' <param name="s1">intestzione prima della #</param>
-	''' <param name="s2">testo dopo la #</param>
+	''' <param name="heading">intestzione prima della #</param>
+	''' <param name="text">testo dopo la #</param>
 	''' <remarks></remarks>
-	Private Sub ParseText(ByVal Testo As String, ByRef s1 As String, ByRef s2 As String())
+	Private Sub ParseText(ByVal Testo As String, ByRef heading As String, ByRef text As String())
 		Dim appo() As String
 		' Only the first two parts are used: with "A#b#c", the text "c" is dropped.
 		appo = Testo.Split(New Char() {"#"})
-		s1 = appo(0)
+		heading = appo(0)
 		If appo.Length > 1 Then
-			s2 = appo(1).Split(New Char() {"§"})
+			text = appo(1).Split(New Char() {"§"})
 		Else
 			' This leaves a single Nothing element, which callers read as "no body".
-			ReDim s2(0)
+			ReDim text(0)
 		End If
 	End Sub
 End Class
