@@ -919,7 +919,7 @@ Public Class frmImportaLCBrani
 
         Select Case KeyCode
 
-            Case 13
+            Case Keys.Enter
 
                 Call CercaNodi(TV1, txtCercaLC.Text)
                 txtCercaLC.Text = ""
@@ -934,7 +934,7 @@ Public Class frmImportaLCBrani
 
         Select Case KeyCode
 
-            Case 13
+            Case Keys.Enter
 
                 Call CercaNodi(TV1, txtCercaBrano.Text)
                 txtCercaBrano.Text = ""
