@@ -18,7 +18,7 @@ Public Class frmAggiungi
     ''' only for "Brani".
     ''' </summary>
     Dim fonte As String 'Indica la form chiamata
-    Dim c As String
+    Dim chiaveScheda As String
 
 
     Public Sub initBrani(ByVal f As String, ByVal campo As String)
@@ -30,7 +30,7 @@ Public Class frmAggiungi
 
             ' Must be set before caricaTabella, because the unfiltered branch queries by this
             ' code.
-            c = campo
+            chiaveScheda = campo
             Brani1TableAdapter.Connection.ConnectionString = GlobUtente.ConStr
             Brani_conLCTableAdapter1.Connection.ConnectionString = GlobUtente.ConStr
             caricaTabella(f, "Brani", False)
@@ -74,7 +74,7 @@ Public Class frmAggiungi
             C1List1.Splits(0).DisplayColumns(6).Visible = False
 
 
-            c = campo
+            chiaveScheda = campo
             anagrafica = "Artisti"
             Label1.Text = "Seleziona l'artista o gli artisti che vuoi importare nella scheda anagrafica corrente"
             Text = "Aggiunta " & anagrafica
@@ -101,7 +101,7 @@ Public Class frmAggiungi
                 C1List1.Splits(0).DisplayColumns(j).AutoSize()
             Next
             C1List1.Splits(0).DisplayColumns(2).Visible = False
-            c = campo
+            chiaveScheda = campo
             anagrafica = "LabelCopy"
             Label1.Text = "Seleziona la label copy o le label copy che vuoi importare nella scheda anagrafica corrente"
             Text = "Aggiunta " & anagrafica
@@ -189,11 +189,11 @@ Public Class frmAggiungi
         End Try
     End Sub
 
-    Public Sub caricaTabella(ByVal form As String, ByVal tabella As String, ByVal associati As Boolean)
+    Public Sub caricaTabella(ByVal form As String, ByVal tabella As String, ByVal soloNonAssociati As Boolean)
         Try
             ' Checked fills the unlinked entries without a code filter. Unchecked fills the
-            ' entries filtered by c.
-            If associati Then
+            ' entries filtered by chiaveScheda.
+            If soloNonAssociati Then
 
                 Select Case tabella
                     Case "Brani"
@@ -221,15 +221,15 @@ Public Class frmAggiungi
                             Case "form_Cantanti"
 
 
-                                Brani_conLCTableAdapter1.FillBrani_conLC_byCofi(DataSet2.Brani_conLC, c)
+                                Brani_conLCTableAdapter1.FillBrani_conLC_byCofi(DataSet2.Brani_conLC, chiaveScheda)
                                 C1List1.DataSource = Brani_conLC_BindingSource1
                             Case "form_LC"
-                                Brani1TableAdapter.Fill_1filtro_LC_Diverso(DataSet1.Brani1, c)
+                                Brani1TableAdapter.Fill_1filtro_LC_Diverso(DataSet1.Brani1, chiaveScheda)
                         End Select
                     Case "Artisti"
-                        Cantanti1TableAdapter.Fill_1filtro_Brani_Diverso(DataSet1.Cantanti1, c)
+                        Cantanti1TableAdapter.Fill_1filtro_Brani_Diverso(DataSet1.Cantanti1, chiaveScheda)
                     Case "LabelCopy"
-                        LabelCopy1TableAdapter.Fill_1filtro_Brani_Diverso(DataSet1.LabelCopy1, c)
+                        LabelCopy1TableAdapter.Fill_1filtro_Brani_Diverso(DataSet1.LabelCopy1, chiaveScheda)
                 End Select
             End If
 

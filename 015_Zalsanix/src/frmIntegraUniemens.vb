@@ -6,8 +6,8 @@ Public Class frmIntegraUniemens
     ' IntegraFile returns an empty string on success; any other text is the error shown to the
     ' user.
     If output = "" Then
-      Dim i As MsgBoxResult = MsgBox("L'integrazione ha avuto successo, vuoi aprire la cartella in cui è stato creato il file?", MsgBoxStyle.Information + MsgBoxStyle.YesNo)
-      If i = MsgBoxResult.Yes Then
+      Dim risposta As MsgBoxResult = MsgBox("L'integrazione ha avuto successo, vuoi aprire la cartella in cui è stato creato il file?", MsgBoxStyle.Information + MsgBoxStyle.YesNo)
+      If risposta = MsgBoxResult.Yes Then
         ' With no destination chosen, the folder of the main file is opened instead.
         If txtDestinazione.Text = "" Then
           path = txtFilePrincipale.Text

@@ -489,7 +489,7 @@ Partial Public Class frmMain
     Private Sub rbn_AB_Chiudi_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rbn_AB_Chiudi.Click
         ' This assumes the active MDI child is a frmAnaBrani. It enables the same set of buttons
         ' as a successful Salva.
-        Dim CF_uc As frmAnaBrani = ActiveMdiChild
+        Dim uc As frmAnaBrani = ActiveMdiChild
 
         rb_AB_Cantante.Enabled = True
         rb_AB_LC.Enabled = True
@@ -498,21 +498,21 @@ Partial Public Class frmMain
         rb_AB_GeneraReport.Enabled = True
         rb_AB_ImportaBraniLC.Enabled = True
         CSelettore.Enabled = True
-        CF_uc.Chiudi()
+        uc.Chiudi()
     End Sub
 
     Private Sub rb_AB_Salva_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rb_AB_Salva.Click
         Try
-            Dim CF_uc As frmAnaBrani = ActiveMdiChild
+            Dim uc As frmAnaBrani = ActiveMdiChild
             Dim Chiave As String
 
             ' The key is read before saving so the same ISRC can be reselected after CaricaBrani.
             ' Event 2102 is logged before Salva, whether or not the save succeeds.
-            Chiave = CF_uc.getChiave
+            Chiave = uc.getChiave
 
             RegistraEvento(2102, Chiave)
 
-            If CF_uc.Salva = True Then
+            If uc.Salva = True Then
                 rb_AB_Cantante.Enabled = True
                 rb_AB_LC.Enabled = True
                 rb_AB_StoricoBrani.Enabled = True

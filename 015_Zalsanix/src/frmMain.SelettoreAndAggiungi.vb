@@ -114,7 +114,7 @@ Partial Public Class frmMain
         ' When the active child is neither a label copy window nor a singers window, the event
         ' does nothing.
         If frm.ToString.IndexOf("frmAnaLabelCopy") <> -1 Then
-            Dim foo As frmAnaLabelCopy = CType(Me.ActiveMdiChild, frmAnaLabelCopy)
+            Dim scheda As frmAnaLabelCopy = CType(Me.ActiveMdiChild, frmAnaLabelCopy)
             Dim tb As New DataSet1.Brani1DataTable
             Dim ta As New DataSet1TableAdapters.Brani1TableAdapter
             ta.Connection.ConnectionString = GlobUtente.ConStr
@@ -122,21 +122,21 @@ Partial Public Class frmMain
                 tb = ta.GetDataByISRC(daAggiungere(i))
                 ' Each code in daAggiungere must return at least one row, because Rows(0) is read
                 ' without a check. Only the first row's ISRC is added.
-                foo.AggiungiBrano(CStr(tb.Rows(0).Item("ISRC")))
+                scheda.AggiungiBrano(CStr(tb.Rows(0).Item("ISRC")))
             Next
             ' The filter is reapplied once, after all additions, so the window shows the new
             ' songs.
-            foo.ApplicaFiltro()
+            scheda.ApplicaFiltro()
         ElseIf frm.ToString.IndexOf("frmAnaCantanti") <> -1 Then
-            Dim foo As frmAnaCantanti = CType(Me.ActiveMdiChild, frmAnaCantanti)
+            Dim scheda As frmAnaCantanti = CType(Me.ActiveMdiChild, frmAnaCantanti)
             Dim tb As New DataSet1.Brani1DataTable
             Dim ta As New DataSet1TableAdapters.Brani1TableAdapter
             ta.Connection.ConnectionString = GlobUtente.ConStr
             For i = 0 To daAggiungere.Count - 1
                 tb = ta.GetDataByISRC(daAggiungere(i))
-                foo.AggiungiBrano(CStr(tb.Rows(0).Item("ISRC")))
+                scheda.AggiungiBrano(CStr(tb.Rows(0).Item("ISRC")))
             Next
-            foo.ApplicaFiltro()
+            scheda.ApplicaFiltro()
         End If
     End Sub
 
@@ -144,23 +144,23 @@ Partial Public Class frmMain
         Dim frm As Object = Me.ActiveMdiChild
         ' This handler only works when a songs window is active. Any other active child makes the
         ' CType fail.
-        Dim foo As frmAnaBrani = CType(Me.ActiveMdiChild, frmAnaBrani)
+        Dim scheda As frmAnaBrani = CType(Me.ActiveMdiChild, frmAnaBrani)
         Dim tb As New DataSet1.Cantanti1DataTable
         Dim ta As New DataSet1TableAdapters.Cantanti1TableAdapter
         ta.Connection.ConnectionString = GlobUtente.ConStr
         For i = 0 To daAggiungere.Count - 1
             tb = ta.GetDataByCoFi(daAggiungere(i))
             ' The lookup by CoFi must find the singer, because Rows(0) is read without a check.
-            foo.AggiungiCantanti(CStr(tb.Rows(0).Item("CoFi")))
+            scheda.AggiungiCantanti(CStr(tb.Rows(0).Item("CoFi")))
         Next
-        foo.ApplicaFiltro()
+        scheda.ApplicaFiltro()
     End Sub
 
     Private Sub aggiungiLabelCopy() Handles frmAgg_sd.e_aggiungiLabelCopy
         ' For a singers window every song of each chosen label copy is added. Any other active
         ' child is treated as a songs window.
         If Me.ActiveMdiChild.ToString.IndexOf("frmAnaCantanti") <> -1 Then
-            Dim foo As frmAnaCantanti = CType(Me.ActiveMdiChild, frmAnaCantanti)
+            Dim scheda As frmAnaCantanti = CType(Me.ActiveMdiChild, frmAnaCantanti)
             Dim tb As New DataSet1.Brani1DataTable
             Dim ta As New DataSet1TableAdapters.Brani1TableAdapter
             ta.Connection.ConnectionString = GlobUtente.ConStr
@@ -169,21 +169,21 @@ Partial Public Class frmMain
                 ' A label copy with no songs adds nothing, and one with several songs adds them
                 ' all.
                 For j = 0 To tb.Rows.Count - 1
-                    foo.AggiungiBrano(CStr(tb.Rows(j).Item("ISRC")))
+                    scheda.AggiungiBrano(CStr(tb.Rows(j).Item("ISRC")))
                 Next
             Next
-            foo.ApplicaFiltro()
+            scheda.ApplicaFiltro()
         Else
-            Dim foo As frmAnaBrani = CType(Me.ActiveMdiChild, frmAnaBrani)
+            Dim scheda As frmAnaBrani = CType(Me.ActiveMdiChild, frmAnaBrani)
             Dim tb As New DataSet1.LabelCopy1DataTable
             Dim ta As New DataSet1TableAdapters.LabelCopy1TableAdapter
             ta.Connection.ConnectionString = GlobUtente.ConStr
             For i = 0 To daAggiungere.Count - 1
                 tb = ta.GetDataByCodLabelCopy(daAggiungere(i))
                 ' Each chosen code must exist, because Rows(0) is read without a check.
-                foo.AggiungiLC(CStr(tb.Rows(0).Item("CodLabelCopy")))
+                scheda.AggiungiLC(CStr(tb.Rows(0).Item("CodLabelCopy")))
             Next
-            foo.ApplicaFiltro()
+            scheda.ApplicaFiltro()
         End If
     End Sub
 

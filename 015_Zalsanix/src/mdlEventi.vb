@@ -43,15 +43,15 @@ Module mdlEventi
 
   '########################################################################
   Public Sub RegistraEvento(ByVal IDEvento As Integer, Optional ByVal ISRC As String = "", _
-                            Optional ByVal CF As String = "", Optional ByVal codLC As String = "", Optional ByVal Descrizione As String = "", Optional ByVal D As String = "", Optional ByVal errore As Boolean = False)
+                            Optional ByVal CF As String = "", Optional ByVal codLC As String = "", Optional ByVal Descrizione As String = "", Optional ByVal Dettaglio As String = "", Optional ByVal errore As Boolean = False)
 
-    Dim s As String
+    Dim sQuery As String
     Dim sDesc As String
 
-    s = ""
+    sQuery = ""
     sDesc = ""
 
-    D = MyInstr(D)
+    Dettaglio = MyInstr(Dettaglio)
 
     Try
 
@@ -65,7 +65,7 @@ Module mdlEventi
       Descrizione = "'" & Replace(Descrizione, "'", "''") & "'"
 
       sDesc = "'"
-      If D <> "" Then sDesc = sDesc & D & vbCrLf
+      If Dettaglio <> "" Then sDesc = sDesc & Dettaglio & vbCrLf
       If CF <> "" Then sDesc = sDesc & "Codice Fiscale Cantante = " & Replace(CF, "'", "''") & vbCrLf
       If ISRC <> "" Then sDesc = sDesc & "ISRC Brano = " & Replace(ISRC, "'", "''") & vbCrLf
       If codLC <> "" Then sDesc = sDesc & "Codice LabelCopy = " & Replace(codLC, "'", "''") & vbCrLf
@@ -74,24 +74,24 @@ Module mdlEventi
       sDesc = sDesc & "'"
 
       'TO SCRIPT e meglio ( inutile copia i dati in tabella )
-      s = "EXEC IN_RegistroEventi "
-      s = s & GlobUtente.IDUtente & ", "
-      s = s & "'', "
+      sQuery = "EXEC IN_RegistroEventi "
+      sQuery = sQuery & GlobUtente.IDUtente & ", "
+      sQuery = sQuery & "'', "
       If CF <> "" Then
-        s = s & "'" & Replace(CF, "'", "''") & "', "
+        sQuery = sQuery & "'" & Replace(CF, "'", "''") & "', "
       Else
-        s = s & "'', "
+        sQuery = sQuery & "'', "
       End If
-      s = s & IDEvento & ", "
-      s = s & Descrizione & ", "
+      sQuery = sQuery & IDEvento & ", "
+      sQuery = sQuery & Descrizione & ", "
       If sDesc <> "''" Then
-        s = s & sDesc & ","
+        sQuery = sQuery & sDesc & ","
       Else
-        s = s & "'',"
+        sQuery = sQuery & "'',"
       End If
-      s = s & CInt(errore)
+      sQuery = sQuery & CInt(errore)
 
-      EseguiSQL(s, cnEventi, True)
+      EseguiSQL(sQuery, cnEventi, True)
       End Using
 
     Catch ex As Exception

@@ -541,55 +541,55 @@ Module mdlUtility
     ''' this triangle gives 0.
     ''' </summary>
     Public Function DeterminaCodiceFascia(Fascia1 As Integer, Fascia2 As Integer) As Integer
-        Dim smt As Integer = 0
+        Dim codiceFascia As Integer = 0
         Select Case Fascia1
             Case 1
                 Select Case Fascia2
                     Case 1
-                        smt = 1
+                        codiceFascia = 1
                     Case 2
-                        smt = 2
+                        codiceFascia = 2
                     Case 3
-                        smt = 3
+                        codiceFascia = 3
                     Case 4
-                        smt = 4
+                        codiceFascia = 4
                     Case 5
-                        smt = 5
+                        codiceFascia = 5
                 End Select
             Case 2
                 Select Case Fascia2
                     Case 2
-                        smt = 6
+                        codiceFascia = 6
                     Case 3
-                        smt = 7
+                        codiceFascia = 7
                     Case 4
-                        smt = 8
+                        codiceFascia = 8
                     Case 5
-                        smt = 9
+                        codiceFascia = 9
                 End Select
             Case 3
                 Select Case Fascia2
                     Case 3
-                        smt = 10
+                        codiceFascia = 10
                     Case 4
-                        smt = 11
+                        codiceFascia = 11
                     Case 5
-                        smt = 12
+                        codiceFascia = 12
                 End Select
             Case 4
                 Select Case Fascia2
                     Case 4
-                        smt = 13
+                        codiceFascia = 13
                     Case 5
-                        smt = 14
+                        codiceFascia = 14
                 End Select
             Case 5
                 Select Case Fascia2
                     Case 5
-                        smt = 15
+                        codiceFascia = 15
                 End Select
         End Select
-        Return smt
+        Return codiceFascia
     End Function
     Public Function DeterminaCFErogante(ISRC As String) As String
         Dim tvE As Zalsanix.DataSet1TableAdapters.ErogantiTableAdapter = New Zalsanix.DataSet1TableAdapters.ErogantiTableAdapter
