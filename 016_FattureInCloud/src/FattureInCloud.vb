@@ -102,13 +102,12 @@ Public Class FattureInCloud
         Dim data As JToken
         Try
             Dim request As Net.Http.HttpRequestMessage = New Net.Http.HttpRequestMessage()
-            Dim httpClient = ClientHttp
             request.Method = New Net.Http.HttpMethod("GET")
             request.RequestUri = endpoint
             ' Requests authenticate with the bearer token only.
             request.Headers.TryAddWithoutValidation("Authorization", "Bearer " & Me.api_token)
 
-            Dim responsemessage = Await httpClient.SendAsync(request)
+            Dim responsemessage = Await ClientHttp.SendAsync(request)
             Dim body = Await responsemessage.Content.ReadAsStringAsync()
 
             Dim o As JObject = JObject.Parse(body)
@@ -144,12 +143,11 @@ Public Class FattureInCloud
 
         Try
             Dim request As Net.Http.HttpRequestMessage = New Net.Http.HttpRequestMessage()
-            Dim httpClient = ClientHttp
             request.Method = New Net.Http.HttpMethod("GET")
             request.RequestUri = endpoint
             request.Headers.TryAddWithoutValidation("Authorization", "Bearer " & Me.api_token)
 
-            Dim responsemessage = Await httpClient.SendAsync(request)
+            Dim responsemessage = Await ClientHttp.SendAsync(request)
             Dim body = Await responsemessage.Content.ReadAsStringAsync()
 
             Dim o As JObject = JObject.Parse(body)
@@ -185,13 +183,12 @@ Public Class FattureInCloud
         Dim response As HttpResponseMessage
         Try
             Dim request As Net.Http.HttpRequestMessage = New Net.Http.HttpRequestMessage()
-            Dim httpClient = ClientHttp
             request.Method = New Net.Http.HttpMethod("POST")
             request.RequestUri = endpoint
             request.Headers.TryAddWithoutValidation("Authorization", "Bearer " & Me.api_token)
             request.Content = body
 
-            response = Await httpClient.SendAsync(request)
+            response = Await ClientHttp.SendAsync(request)
 
         Catch exception As Exception
             MsgBox(exception.Message & " - FIC_POST", MsgBoxStyle.OkOnly)
@@ -211,13 +208,12 @@ Public Class FattureInCloud
 
         Try
             Dim request As Net.Http.HttpRequestMessage = New Net.Http.HttpRequestMessage()
-            Dim httpClient = ClientHttp
             request.Method = New Net.Http.HttpMethod("POST")
             request.RequestUri = endpoint
             request.Headers.TryAddWithoutValidation("Authorization", "Bearer " & Me.api_token)
             request.Content = body
 
-            response = Await httpClient.SendAsync(request)
+            response = Await ClientHttp.SendAsync(request)
             Dim responseBody = Await response.Content.ReadAsStringAsync()
 
             data = JObject.Parse(responseBody)("data")
@@ -242,13 +238,12 @@ Public Class FattureInCloud
         Dim response As HttpResponseMessage
         Try
             Dim request As Net.Http.HttpRequestMessage = New Net.Http.HttpRequestMessage()
-            Dim httpClient = ClientHttp
             request.Method = New Net.Http.HttpMethod("PUT")
             request.RequestUri = endpoint
             request.Headers.TryAddWithoutValidation("Authorization", "Bearer " & Me.api_token)
             request.Content = body
 
-            response = Await httpClient.SendAsync(request)
+            response = Await ClientHttp.SendAsync(request)
 
         Catch exception As Exception
             MsgBox(exception.Message & " - FIC_PUT", MsgBoxStyle.OkOnly)

@@ -62,9 +62,7 @@ Module SendData
                 Using reader As StreamReader = New StreamReader(dataStream)
 
                     ' Read the content.
-                    Dim responseFromServer As String = reader.ReadToEnd()
-
-                    Return responseFromServer
+                    Return reader.ReadToEnd()
                 End Using
             End Using
         End Using
