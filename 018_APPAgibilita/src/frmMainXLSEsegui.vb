@@ -99,7 +99,7 @@ Public Class frmMainXLSEsegui
     Sub CaricaDatiExcel()
         Dim DS As DataSet
         Dim r As DataRow
-        Dim s As String
+        Dim riga As String
         Dim Conta As Integer = 0
 
         frmMain.Cursor = Cursors.WaitCursor
@@ -111,26 +111,26 @@ Public Class frmMainXLSEsegui
 
                 .Rows.Count = 0
 
-                s = ""
+                riga = ""
                 Conta = 0
                 For Each c In DS.Tables(0).Columns
                     Conta = Conta + 1
-                    s = s & vbTab & c.ColumnName
+                    riga = riga & vbTab & c.ColumnName
                 Next
                 .Cols.Count = Conta + 1
 
-                .AddItem(s)
+                .AddItem(riga)
                 .Rows.Fixed = 1
 
                 Conta = 0
                 For Each r In DS.Tables(0).Rows
                     Conta = Conta + 1
                     If Conta <= 20 Then
-                        s = Conta
+                        riga = Conta
                         For Each ris In r.ItemArray
-                            s = s & vbTab & ris
+                            riga = riga & vbTab & ris
                         Next
-                        .AddItem(s)
+                        .AddItem(riga)
                     End If
                 Next
 
@@ -155,8 +155,8 @@ Public Class frmMainXLSEsegui
         Dim rG As Row
         Dim s1 As String = ""       'stringa di tipo char
         Dim n1 As Double            'stringa di tipo numerico
-        Dim idx1 As Integer
-        Dim idx2 As Integer
+        Dim codErog As Integer
+        Dim codPerc As Integer
         Dim codErrore As Integer
         Dim t As T_Comandi
         Dim tutteIstruzioni As New List(Of T_Comandi)
@@ -183,19 +183,19 @@ Public Class frmMainXLSEsegui
             For Each r In DS.Tables(0).Rows
                 conta = conta + 1
                 f.IncBar("P", 1, "Riga " & conta, "")
-                idx1 = mdlMain.CodErogante
-                idx2 = 0
+                codErog = mdlMain.CodErogante
+                codPerc = 0
                 codErrore = 0
                 For Each rG In Grid1.Rows
                     If IsNumeric(rG("DP")) Then
                         Select Case rG("DP")
                             Case -2     'codice erogante
                                 If IsNumeric(r.Item(rG("ChiaveXLS"))) Then
-                                    idx1 = r.Item(rG("ChiaveXLS"))
+                                    codErog = r.Item(rG("ChiaveXLS"))
                                     Dim cEr As New clsAnagraficaEroganti
-                                    If Not cEr.TestaEsistenzaErogante(idx1) Then
-                                        t.CodErogante = idx1
-                                        t.istruzione = cEr.CreaEroganteStringa(idx1)
+                                    If Not cEr.TestaEsistenzaErogante(codErog) Then
+                                        t.CodErogante = codErog
+                                        t.istruzione = cEr.CreaEroganteStringa(codErog)
                                         t.errore = -3    'inserimento erogante
                                         tutteIstruzioni.Add(t)
                                     End If
@@ -209,15 +209,15 @@ Public Class frmMainXLSEsegui
                                 End If
                             Case -1     'codice percipiente
                                 If IsNumeric(r.Item(rG("ChiaveXLS"))) Then
-                                    idx2 = r.Item(rG("ChiaveXLS"))
+                                    codPerc = r.Item(rG("ChiaveXLS"))
                                     Dim cAnagPerc As New clsAnagraficaPercipiente
-                                    t.istruzione = cAnagPerc.EliminaPercipienteStringa(idx1, idx2)
+                                    t.istruzione = cAnagPerc.EliminaPercipienteStringa(codErog, codPerc)
                                     t.errore = 0
                                     tutteIstruzioni.Add(t)
 
-                                    t.CodErogante = idx1
-                                    t.CodPercipiente = idx2
-                                    t.istruzione = cAnagPerc.CreaPercipienteStringa(idx1, idx2)
+                                    t.CodErogante = codErog
+                                    t.CodPercipiente = codPerc
+                                    t.istruzione = cAnagPerc.CreaPercipienteStringa(codErog, codPerc)
                                     t.errore = -4    'inserimento percipiente
                                     tutteIstruzioni.Add(t)
                                     cAnagPerc = Nothing
@@ -236,7 +236,7 @@ Public Class frmMainXLSEsegui
                                     dp2 = New clsCampiDP.T_CampiDP
                                     dp2 = cCampiDP.CercaDP(rG("DP"))
                                     If dp2.IDDP <> 0 Then
-                                        Dim sql As String = cAnagPerc.UpdateDPAnagraficaStringa(idx1, idx2, dp2, s1)
+                                        Dim sql As String = cAnagPerc.UpdateDPAnagraficaStringa(codErog, codPerc, dp2, s1)
                                         If sql <> "" Then
                                             t.istruzione = sql
                                             t.errore = 0
@@ -255,14 +255,14 @@ Public Class frmMainXLSEsegui
                             Case Is <= 250
                                 s1 = Nz(r.Item(rG("ChiaveXLS")), "", True)
                                 If s1 <> "" Then
-                                    t.istruzione = cCampiDP.InserisciDPStringa(idx1, idx2, rG("DP"), s1)
+                                    t.istruzione = cCampiDP.InserisciDPStringa(codErog, codPerc, rG("DP"), s1)
                                     t.errore = 0
                                     tutteIstruzioni.Add(t)
                                 End If
                             Case Is <= 300   'numerici
                                 s1 = Nz(r.Item(rG("ChiaveXLS")), "", True)
                                 If s1 <> "" Then
-                                    t.istruzione = cCampiDP.InserisciDPStringa(idx1, idx2, rG("DP"), s1)
+                                    t.istruzione = cCampiDP.InserisciDPStringa(codErog, codPerc, rG("DP"), s1)
                                     t.errore = 0
                                     tutteIstruzioni.Add(t)
                                 End If
@@ -270,7 +270,7 @@ Public Class frmMainXLSEsegui
                                 If IsNumeric(r.Item(rG("ChiaveXLS"))) Then
                                     n1 = r.Item(rG("ChiaveXLS"))
                                     If n1 <> 0 Then
-                                        t.istruzione = cCampiDP.InserisciDPStringa(idx1, idx2, rG("DP"), n1)
+                                        t.istruzione = cCampiDP.InserisciDPStringa(codErog, codPerc, rG("DP"), n1)
                                         t.errore = 0
                                         tutteIstruzioni.Add(t)
                                     End If
@@ -282,7 +282,7 @@ Public Class frmMainXLSEsegui
                                     Case "C", "D"
                                         s1 = Nz(r.Item(rG("ChiaveXLS")), "", True)
                                         If s1 <> "" Then
-                                            t.istruzione = cCampiDP.InserisciDPStringa(idx1, idx2, rG("DP"), s1)
+                                            t.istruzione = cCampiDP.InserisciDPStringa(codErog, codPerc, rG("DP"), s1)
                                             t.errore = 0
                                             tutteIstruzioni.Add(t)
                                         End If
@@ -290,7 +290,7 @@ Public Class frmMainXLSEsegui
                                         If IsNumeric(r.Item(rG("ChiaveXLS"))) Then
                                             n1 = r.Item(rG("ChiaveXLS"))
                                             If n1 <> 0 Then
-                                                t.istruzione = cCampiDP.InserisciDPStringa(idx1, idx2, rG("DP"), n1)
+                                                t.istruzione = cCampiDP.InserisciDPStringa(codErog, codPerc, rG("DP"), n1)
                                                 t.errore = 0
                                                 tutteIstruzioni.Add(t)
                                             End If
@@ -312,7 +312,7 @@ Public Class frmMainXLSEsegui
                         End If
                     Next
                 Else
-                    t.istruzione = "EXEC UP_IndirizziMigraDipendente " & idx1 & ", " & idx2 & ", " & Year(Today)
+                    t.istruzione = "EXEC UP_IndirizziMigraDipendente " & codErog & ", " & codPerc & ", " & Year(Today)
                     t.errore = codErrore
                     tutteIstruzioni.Add(t)
                     Dim contaEseguite As Integer = 0
