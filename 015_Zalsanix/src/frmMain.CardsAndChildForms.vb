@@ -457,7 +457,7 @@ Partial Public Class frmMain
     ''' </summary>
     Sub CallForm(ByVal calledForm As Form)
         Dim frms As Form() = Me.MdiChildren
-        Dim frm As Integer
+        Dim indice As Integer
         Dim numForm As Integer = frms.Length
         Dim frmAnaBraniON As Integer = 0
         Dim frmAnaCantantiON As Integer = 0
@@ -469,15 +469,15 @@ Partial Public Class frmMain
             If numForm > 0 Then
                 ' Positions are stored as index + 1, so 0 means none found. For example, a match
                 ' at index 0 is stored as 1 and read back as frms(1 - 1).
-                For frm = 0 To frms.Length - 1
-                    If frms(frm).ToString.IndexOf("frmAnaBrani") <> -1 Then
-                        frmAnaBraniON = frm + 1
-                    ElseIf frms(frm).ToString.IndexOf("frmAnaCantanti") <> -1 Then
-                        frmAnaCantantiON = frm + 1
-                    ElseIf frms(frm).ToString.IndexOf("frmAnaLabelCopy") <> -1 Then
-                        frmAnaLCON = frm + 1
-                    ElseIf frms(frm).ToString.IndexOf("frmLog") <> -1 Then
-                        frmLogON = frm + 1
+                For indice = 0 To frms.Length - 1
+                    If frms(indice).ToString.IndexOf("frmAnaBrani") <> -1 Then
+                        frmAnaBraniON = indice + 1
+                    ElseIf frms(indice).ToString.IndexOf("frmAnaCantanti") <> -1 Then
+                        frmAnaCantantiON = indice + 1
+                    ElseIf frms(indice).ToString.IndexOf("frmAnaLabelCopy") <> -1 Then
+                        frmAnaLCON = indice + 1
+                    ElseIf frms(indice).ToString.IndexOf("frmLog") <> -1 Then
+                        frmLogON = indice + 1
                     End If
                 Next
                 If frmAnaBraniON > 0 Then

@@ -66,13 +66,13 @@ Partial Public Class frmMain
 
             P_Intro.Location = New Point(x, y + 25)
 
-            Dim tmpAdp As New DataSet1TableAdapters.ErogantiTableAdapter
-            tmpAdp.Connection.ConnectionString = GlobUtente.ConStr
+            Dim taEroganti As New DataSet1TableAdapters.ErogantiTableAdapter
+            taEroganti.Connection.ConnectionString = GlobUtente.ConStr
             ' Rows(0) needs at least one row from GetDataPreferito. With none, the exception goes
             ' to the Catch below and the rest of the setup is skipped, Show included. The query
             ' runs once for each of the two values.
-            CodicePreferito = tmpAdp.GetDataPreferito.Rows(0).Item("CodiceAzienda")
-            PiCfPreferito = tmpAdp.GetDataPreferito.Rows(0).Item("PiCf")
+            CodicePreferito = taEroganti.GetDataPreferito.Rows(0).Item("CodiceAzienda")
+            PiCfPreferito = taEroganti.GetDataPreferito.Rows(0).Item("PiCf")
 
             Me.Text &= " - " & Application.ProductVersion
 
