@@ -99,7 +99,7 @@ Public Class frmMainXML
                         If dt.Rows.Count > 0 Then
                             ' The array is indexed directly by field code, so codes used here must
                             ' lie in 0..4000.
-                            Dim dp(4000) As UtilDatabaseGen.T_GenDP 'Array in cui caricare i dati storicizzati relativi all'anno e mese selezionato 
+                            Dim dp(MaxDP) As UtilDatabaseGen.T_GenDP 'Array in cui caricare i dati storicizzati relativi all'anno e mese selezionato 
                             CaricaDPGen(GlobConnString, codErog, CSelezione.TipoArch, dp, codPerc)
 
                             indirizzo = objIndirizzi.EstraiIndirizzo(codErog, codPerc, 2, Date.MinValue)
@@ -298,7 +298,7 @@ Public Class frmMainXML
                     End If
                     xmlElementLavoratore.AppendChild(xmlElement)
 
-                    Dim dp(4000) As UtilDatabaseGen.T_GenDP 'Array in cui caricare i dati storicizzati relativi all'anno e mese selezionato 
+                    Dim dp(MaxDP) As UtilDatabaseGen.T_GenDP 'Array in cui caricare i dati storicizzati relativi all'anno e mese selezionato 
                     CaricaDPGen(GlobConnString, codErog, CSelezione.TipoArch, dp, codPerc)
 
                     Dim codCampo As String
@@ -371,7 +371,7 @@ Public Class frmMainXML
                     End If
                     xmlElementLavoratore.AppendChild(xmlElement)
 
-                    Dim dp(4000) As UtilDatabaseGen.T_GenDP 'Array in cui caricare i dati storicizzati relativi all'anno e mese selezionato 
+                    Dim dp(MaxDP) As UtilDatabaseGen.T_GenDP 'Array in cui caricare i dati storicizzati relativi all'anno e mese selezionato 
                     CaricaDPGen(GlobConnString, codErog, CSelezione.TipoArch, dp, codPerc)
 
                     Dim codCampo As String
