@@ -43,7 +43,7 @@ Public Class frmAggiungi
             chkAssociati.Text = "Mostra solo brani non associati"
         Catch ex As Exception
             MsgBox("initBrani - frmAggiungi - " & ex.Message, MsgBoxStyle.Exclamation)
-            RegistraEvento(2000, "", "", "", "initBrani - frmAggiungi", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "initBrani - frmAggiungi", ex.Message, True)
         End Try
     End Sub
     Public Sub initCantanti(ByVal campo As String)
@@ -81,7 +81,7 @@ Public Class frmAggiungi
             chkAssociati.Text = "Mostra solo cantanti non associati"
         Catch ex As Exception
             MsgBox("initCantanti - frmAggiungi - " & ex.Message, MsgBoxStyle.Exclamation)
-            RegistraEvento(2000, "", "", "", "initCantanti - frmAggiungi", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "initCantanti - frmAggiungi", ex.Message, True)
         End Try
     End Sub
     Public Sub initLabelCopy(ByVal campo As String)
@@ -109,7 +109,7 @@ Public Class frmAggiungi
 
         Catch ex As Exception
             MsgBox("initLabelCopy - frmAggiungi - " & ex.Message, MsgBoxStyle.Exclamation)
-            RegistraEvento(2000, "", "", "", "initLabelCopy - frmAggiungi", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "initLabelCopy - frmAggiungi", ex.Message, True)
         End Try
     End Sub
 
@@ -175,7 +175,7 @@ Public Class frmAggiungi
                 selezionati = False
             End If
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "selezionati - frmAggiungi", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "selezionati - frmAggiungi", ex.Message, True)
         End Try
 
     End Function
@@ -184,7 +184,7 @@ Public Class frmAggiungi
         Try
             caricaTabella(fonte, anagrafica, chkAssociati.Checked)
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "chkAssociati_CheckedChanged - frmAggiungi", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "chkAssociati_CheckedChanged - frmAggiungi", ex.Message, True)
 
         End Try
     End Sub
@@ -243,7 +243,7 @@ Public Class frmAggiungi
             Next
 
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "chkAssociati_CheckedChanged - frmAggiungi", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "chkAssociati_CheckedChanged - frmAggiungi", ex.Message, True)
 
         End Try
     End Sub

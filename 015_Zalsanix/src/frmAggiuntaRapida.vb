@@ -47,7 +47,7 @@ Public Class frmAggiuntaRapida
                 .SetCellStyle(1, 0, White)
             End With
         Catch ex As Exception
-            mdlEventi.RegistraEvento(2000, "", "", "", "frmAggiuntaRapida_Load - frmAggiuntaRapida - ", ex.Message, True)
+            mdlEventi.RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "frmAggiuntaRapida_Load - frmAggiuntaRapida - ", ex.Message, True)
         End Try
     End Sub
 
@@ -81,7 +81,7 @@ Public Class frmAggiuntaRapida
                     Call Esci()
             End Select
         Catch ex As Exception
-            mdlEventi.RegistraEvento(2000, "", "", "", "UcPulsantiera1_TastoPremuto - frmAggiuntaRapida - ", ex.Message, True)
+            mdlEventi.RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "UcPulsantiera1_TastoPremuto - frmAggiuntaRapida - ", ex.Message, True)
         End Try
     End Sub
 
@@ -100,7 +100,7 @@ Public Class frmAggiuntaRapida
                 app.salva_link(isrc, codiceLC)
             Next
         Catch ex As Exception
-            mdlEventi.RegistraEvento(2000, "", "", "", "Salva - frmAggiuntaRapida - ", ex.Message, True)
+            mdlEventi.RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "Salva - frmAggiuntaRapida - ", ex.Message, True)
         Finally
             app.Dispose()
         End Try
@@ -148,7 +148,7 @@ Public Class frmAggiuntaRapida
             Next
 
         Catch ex As Exception
-            mdlEventi.RegistraEvento(2000, "", "", "", "controlloDati - frmAggiuntaRapida - ", ex.Message, True)
+            mdlEventi.RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "controlloDati - frmAggiuntaRapida - ", ex.Message, True)
         End Try
 
         Return valoreRitorno
@@ -167,7 +167,7 @@ Public Class frmAggiuntaRapida
             fgrid.Rows(posizione).Item(1) = VarGlob.CodicePreferito
             fgrid.Rows(posizione).Item(3) = dataRegistrazione
         Catch ex As Exception
-            mdlEventi.RegistraEvento(2000, "", "", "", "fgrid_AfterAddRow - frmAggiuntaRapida - ", ex.Message, True)
+            mdlEventi.RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "fgrid_AfterAddRow - frmAggiuntaRapida - ", ex.Message, True)
         End Try
 
     End Sub
@@ -187,7 +187,7 @@ Public Class frmAggiuntaRapida
                 End If
             End If
         Catch ex As Exception
-            mdlEventi.RegistraEvento(2000, "", "", "", "fgrid_AfterEdit - frmAggiuntaRapida - ", ex.Message, True)
+            mdlEventi.RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "fgrid_AfterEdit - frmAggiuntaRapida - ", ex.Message, True)
         End Try
     End Sub
 End Class

@@ -62,7 +62,7 @@ Public Class frmAnaBrani
             End If
         Catch ex As Exception
             MsgBox("Chiudi - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "Chiudi - frmAnaBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "Chiudi - frmAnaBrani", ex.Message, True)
         End Try
     End Sub
 
@@ -118,7 +118,7 @@ Public Class frmAnaBrani
 
         Catch ex As Exception
             MsgBox("Salva - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "Salva - frmAnaBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "Salva - frmAnaBrani", ex.Message, True)
             Return False
         End Try
 
@@ -153,7 +153,7 @@ Public Class frmAnaBrani
 
         Catch ex As Exception
             MsgBox("Salva(4 parametri) - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "Salva - frmAnaBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "Salva - frmAnaBrani", ex.Message, True)
         End Try
     End Sub
 
@@ -181,7 +181,7 @@ Public Class frmAnaBrani
 
         Catch ex As Exception
             MsgBox("salva_link - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "salva_link - frmAnaBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "salva_link - frmAnaBrani", ex.Message, True)
         End Try
     End Sub
 
@@ -218,7 +218,7 @@ Public Class frmAnaBrani
 
         Catch ex As Exception
             MsgBox("AggiungiScheda - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "AggiungiScheda - frmAnaBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "AggiungiScheda - frmAnaBrani", ex.Message, True)
         End Try
     End Sub
 
@@ -243,7 +243,7 @@ Public Class frmAnaBrani
 
         Catch ex As Exception
             MsgBox("AggiungiLC - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "AggiungiLC - frmAnaBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "AggiungiLC - frmAnaBrani", ex.Message, True)
         End Try
     End Sub
 
@@ -283,7 +283,7 @@ Public Class frmAnaBrani
 
         Catch ex As Exception
             MsgBox("RimuoviLC - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "RimuoviLC - frmAnaBrani" & vbCrLf & ex.Message, True, False)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "RimuoviLC - frmAnaBrani" & vbCrLf & ex.Message, True, False)
         End Try
     End Sub
     ''' <summary>
@@ -302,7 +302,7 @@ Public Class frmAnaBrani
             RegistraEvento(2103, ch, CoFi, "", "Riferimento tra Artista e Brano Creato", "", False)
         Catch ex As Exception
             MsgBox("AggiungiCantanti - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "AggiungiCantanti - frmAnaBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "AggiungiCantanti - frmAnaBrani", ex.Message, True)
         End Try
     End Sub
     ''' <summary>
@@ -337,7 +337,7 @@ Public Class frmAnaBrani
             RegistraEvento(2204, txtISRC.Text, CoFi, "", "Riferimento tra Brano e Artista Rimosso", "", False)
         Catch ex As Exception
             MsgBox("RimuoviCantanti - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "RimuoviCantanti - frmAnaBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "RimuoviCantanti - frmAnaBrani", ex.Message, True)
         End Try
     End Sub
 
@@ -374,7 +374,7 @@ Public Class frmAnaBrani
             RegistraEvento(2106, txtISRC.Text, "", "", "Riferimento Storico Rilevazione Rimosso", "", False)
         Catch ex As Exception
             MsgBox("RimuoviStoricoB - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "RimuoviStoricoB - frmAnaBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "RimuoviStoricoB - frmAnaBrani", ex.Message, True)
         End Try
     End Sub
 
@@ -399,7 +399,7 @@ Public Class frmAnaBrani
             RegistraEvento(2101, txtISRC.Text, "", "", "Rimosso Brano", "", False)
         Catch ex As Exception
             MsgBox("Operazione di eliminazione fallita", MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "EliminaScheda - frmAnaBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "EliminaScheda - frmAnaBrani", ex.Message, True)
         End Try
 
 
@@ -466,7 +466,7 @@ Public Class frmAnaBrani
             CaricaDatiGriglie()
         Catch ex As Exception
             MsgBox("CaricaDati - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "CaricaDati - frmAnaBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "CaricaDati - frmAnaBrani", ex.Message, True)
         End Try
     End Sub
 
@@ -488,7 +488,7 @@ Public Class frmAnaBrani
             End If
         Catch ex As Exception
             MsgBox("CaricaDatiGriglie - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "CaricaDatiGriglie - frmAnaBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "CaricaDatiGriglie - frmAnaBrani", ex.Message, True)
         End Try
     End Sub
 
@@ -544,7 +544,7 @@ Public Class frmAnaBrani
 
         Catch ex As Exception
             MsgBox("ApplicaFiltro - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "ApplicaFiltro - frmAnaBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "ApplicaFiltro - frmAnaBrani", ex.Message, True)
         End Try
     End Sub
 
@@ -593,7 +593,7 @@ Public Class frmAnaBrani
             BindingNavigatorPositionItem.Focus()
         Catch ex As Exception
             MsgBox("BindingNavigatorMove_Click - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "BindingNavigatorMove_Click - frmAnaBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "BindingNavigatorMove_Click - frmAnaBrani", ex.Message, True)
         End Try
     End Sub
 
@@ -609,7 +609,7 @@ Public Class frmAnaBrani
 
         Catch ex As Exception
             MsgBox("UpdateTotals - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "UpdateTotals - frmAnaBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "UpdateTotals - frmAnaBrani", ex.Message, True)
         End Try
     End Sub
 

@@ -51,7 +51,7 @@ Public Class frmAnaLabelCopy
 
         Catch ex As Exception
             MsgBox("Chiudi - frmAnaLabelCopy - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "Chiudi - frmAnaLabelCopy", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "Chiudi - frmAnaLabelCopy", ex.Message, True)
         End Try
     End Sub
 
@@ -117,7 +117,7 @@ Public Class frmAnaLabelCopy
             End If
         Catch ex As Exception
             MsgBox("Salva - frmAnaLabelCopy - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "Salva - frmAnaLabelCopy", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "Salva - frmAnaLabelCopy", ex.Message, True)
             Salva = False
         End Try
 
@@ -134,7 +134,7 @@ Public Class frmAnaLabelCopy
             RegistraEvento(2303, ISRC, "", CodLC, "Riferimento tra Brano e Label Copy Creato", "", False)
         Catch ex As Exception
             MsgBox("AggiungiBrano - frmAnaLabelCopy - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "AggiungiBrano - frmAnaLabelCopy", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "AggiungiBrano - frmAnaLabelCopy", ex.Message, True)
         End Try
     End Sub
 
@@ -170,7 +170,7 @@ Public Class frmAnaLabelCopy
             RegistraEvento(2104, ISRC, "", Me.txtCodLCopy.Text, "Riferimento tra Brano e LabelCopy rimosso", "", False)
         Catch ex As Exception
             MsgBox("RimuoviBrani - frmAnaLabelCopy - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "RimuoviBrani - frmAnaLabelCopy", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "RimuoviBrani - frmAnaLabelCopy", ex.Message, True)
         End Try
     End Sub
 
@@ -198,7 +198,7 @@ Public Class frmAnaLabelCopy
             PrimoFocus()
         Catch ex As Exception
             MsgBox("AggiungiScheda - frmAnaLabelCopy - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "AggiungiScheda - frmAnaLabelCopy", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "AggiungiScheda - frmAnaLabelCopy", ex.Message, True)
         End Try
     End Sub
 
@@ -220,7 +220,7 @@ Public Class frmAnaLabelCopy
             RegistraEvento(2301, "", "", txtCodLCopy.Text, "Rimossa LabelCopy", "", False)
         Catch ex As Exception
             MsgBox("Operazione di eliminazione fallita", MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "EliminaScheda - frmAnaLabelCopy", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "EliminaScheda - frmAnaLabelCopy", ex.Message, True)
         End Try
     End Sub
 
@@ -290,7 +290,7 @@ Public Class frmAnaLabelCopy
             CaricaDatiGriglie()
         Catch ex As Exception
             MsgBox("CaricaDati - frmAnaLabelCopy - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "CaricaDati - frmAnaLabelCopy", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "CaricaDati - frmAnaLabelCopy", ex.Message, True)
         End Try
 
     End Sub
@@ -313,7 +313,7 @@ Public Class frmAnaLabelCopy
 
         Catch ex As Exception
             MsgBox("CaricaDatiGriglie - frmAnaLabelCopy - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "CaricaDatiGriglie - frmAnaLabelCopy", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "CaricaDatiGriglie - frmAnaLabelCopy", ex.Message, True)
         End Try
     End Sub
 
@@ -329,7 +329,7 @@ Public Class frmAnaLabelCopy
             Me.GridRilevazioni.AutoSizeCols()
         Catch ex As Exception
             MsgBox("UpdateTotals - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "UpdateTotals - frmAnaBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "UpdateTotals - frmAnaBrani", ex.Message, True)
         End Try
     End Sub
 
@@ -386,7 +386,7 @@ Public Class frmAnaLabelCopy
 
         Catch ex As Exception
             MsgBox("ApplicaFiltro - frmAnaLabelCopy - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "ApplicaFiltro - frmAnaLabelCopy", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "ApplicaFiltro - frmAnaLabelCopy", ex.Message, True)
 
         End Try
 
@@ -449,7 +449,7 @@ Public Class frmAnaLabelCopy
 
         Catch ex As Exception
             MsgBox("CambiarePrimaRilevazione - frmAnaLabelCopy - " & ex.Message, MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "ApplicaFiltro - frmAnaLabelCopy", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "ApplicaFiltro - frmAnaLabelCopy", ex.Message, True)
         End Try
     End Function
 

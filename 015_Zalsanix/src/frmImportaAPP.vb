@@ -195,7 +195,7 @@ Public Class frmImportaAPP
             ImportaPercipienti = True
         Catch ex As Exception
             MsgBox("CSelezione_SceltaEffettuata - frmImportaAPP - " & ex.Message)
-            RegistraEvento(2000, "", "", "", "CSelezione_SceltaEffettuata - frmImportaAPP", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "CSelezione_SceltaEffettuata - frmImportaAPP", ex.Message, True)
             If Rs IsNot Nothing AndAlso Not Rs.IsClosed Then Rs.Close()
             If Rs2 IsNot Nothing AndAlso Not Rs2.IsClosed Then Rs2.Close()
             If Rs3 IsNot Nothing AndAlso Not Rs3.IsClosed Then Rs3.Close()

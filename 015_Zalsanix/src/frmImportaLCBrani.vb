@@ -68,7 +68,7 @@ Public Class frmImportaLCBrani
 
 
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "Init - frmImportaLCBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "Init - frmImportaLCBrani", ex.Message, True)
         End Try
 
     End Sub
@@ -224,7 +224,7 @@ Public Class frmImportaLCBrani
             Me.Cursor = Cursors.Default
 
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "CaricaDaTracciato - frmImportaLCBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "CaricaDaTracciato - frmImportaLCBrani", ex.Message, True)
         Finally
             streamReader.Close()
         End Try
@@ -459,7 +459,7 @@ Public Class frmImportaLCBrani
 
         Catch ex As Exception
             MsgBox("PulsantieraTastoPremuto - frmImportaLCBrani - " & ex.Message, MsgBoxStyle.Exclamation)
-            RegistraEvento(2000, "", "", "", "PulsantieraTastoPremuto - frmImportaLCBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "PulsantieraTastoPremuto - frmImportaLCBrani", ex.Message, True)
         End Try
 
         Me.Cursor = Cursors.Default
@@ -497,7 +497,7 @@ Public Class frmImportaLCBrani
 
         Catch ex As Exception
             MsgBox("cercaCoFi - frmImportaLCBrani - " & ex.Message, MsgBoxStyle.Exclamation)
-            RegistraEvento(2000, "", "", "", "cercaCoFi - frmImportaLCBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "cercaCoFi - frmImportaLCBrani", ex.Message, True)
         Finally
             Conn.Close()
         End Try
@@ -538,7 +538,7 @@ Public Class frmImportaLCBrani
                 EstraiSelezionatiRicorsivo(SelNodo)
             Next
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "EstraiSelezionatiRicorsivo - frmImportaLCBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "EstraiSelezionatiRicorsivo - frmImportaLCBrani", ex.Message, True)
         End Try
 
     End Sub
@@ -550,7 +550,7 @@ Public Class frmImportaLCBrani
                 EstraiSelezionatiRicorsivo(n)
             Next n
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "EstraiSelezionati - frmImportaLCBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "EstraiSelezionati - frmImportaLCBrani", ex.Message, True)
         End Try
     End Sub
 
@@ -566,7 +566,7 @@ Public Class frmImportaLCBrani
                 MiaVar = True
             Next childNode
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "GetAllChildren - frmImportaLCBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "GetAllChildren - frmImportaLCBrani", ex.Message, True)
         End Try
         Return MiaVar
     End Function
@@ -584,7 +584,7 @@ Public Class frmImportaLCBrani
                 childNode.Checked = checkStatus
             Next childNode
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "CheckAllChildren - frmImportaLCBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "CheckAllChildren - frmImportaLCBrani", ex.Message, True)
         End Try
     End Sub
 
@@ -609,7 +609,7 @@ Public Class frmImportaLCBrani
             End If
             m_Testa = True
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "TV1_TestAfterCheck - frmImportaLCBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "TV1_TestAfterCheck - frmImportaLCBrani", ex.Message, True)
         End Try
     End Sub
 
@@ -623,7 +623,7 @@ Public Class frmImportaLCBrani
             Next
 
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "controllaTuttiFigli - frmImportaLCBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "controllaTuttiFigli - frmImportaLCBrani", ex.Message, True)
         End Try
         Return MyVar
     End Function
@@ -636,7 +636,7 @@ Public Class frmImportaLCBrani
                 ParseAnnullaCheck(n)
             Next
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "AnnullaCheck - frmImportaLCBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "AnnullaCheck - frmImportaLCBrani", ex.Message, True)
         End Try
     End Sub
 
@@ -649,7 +649,7 @@ Public Class frmImportaLCBrani
                 ParseAnnullaCheck(SelNodo)
             Next
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "ParseAnnullaCheck - frmImportaLCBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "ParseAnnullaCheck - frmImportaLCBrani", ex.Message, True)
         End Try
     End Sub
 
@@ -871,7 +871,7 @@ Public Class frmImportaLCBrani
 
         Catch ex As Exception
             MsgBox(ex.Message & " in CaricaDaExcel", MsgBoxStyle.Exclamation)
-            RegistraEvento(2000, "", "", "", "CaricaDaExcel - frmImportaLCBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "CaricaDaExcel - frmImportaLCBrani", ex.Message, True)
         Finally
             Conn4.Close()
             Conn3.Close()

@@ -4,7 +4,7 @@ Public Class frmImpostaServer
       UcImpostaServer1.Init("RalviLorPLUS")
     Catch ex As Exception
       ' A failed Init is logged under event 2000 and not rethrown, so the form still opens.
-      mdlEventi.RegistraEvento(2000, "", "", "", "frmImpostaServer_Load - frmImpostaServer", ex.Message, True)
+      mdlEventi.RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "frmImpostaServer_Load - frmImpostaServer", ex.Message, True)
     End Try
   End Sub
   Private Sub UcImpostaServer1_Chiudi() Handles UcImpostaServer1.Chiudi

@@ -26,7 +26,7 @@ Public Class frmLog
 
             ' On failure the error is logged and the form stays open with whatever tables were
             ' filled before it.
-            mdlEventi.RegistraEvento(2000, "", "", "", "CaricaDati - frmLog", ex.Message, True)
+            mdlEventi.RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "CaricaDati - frmLog", ex.Message, True)
         End Try
 
 
@@ -83,7 +83,7 @@ Public Class frmLog
 
         Catch ex As System.Exception
 
-            mdlEventi.RegistraEvento(2000, "", "", "", "GridLog_DoubleClick - frmLog", ex.Message, True)
+            mdlEventi.RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "GridLog_DoubleClick - frmLog", ex.Message, True)
         End Try
 
     End Sub
@@ -141,7 +141,7 @@ Public Class frmLog
 
         Catch ex As System.Exception
 
-            mdlEventi.RegistraEvento(2000, "", "", "", "FiltroDesc_SelectedIndexChanged - frmLog", ex.Message, True)
+            mdlEventi.RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "FiltroDesc_SelectedIndexChanged - frmLog", ex.Message, True)
         End Try
 
     End Sub

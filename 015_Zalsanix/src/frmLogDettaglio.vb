@@ -37,7 +37,7 @@ Public Class frmLogDettaglio
 
         Catch ex As Exception
             ' The error is logged and then rethrown, so the caller receives no half-loaded form.
-            RegistraEvento(2000, "", "", "", "NEW - frmLogDettaglio - ", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "NEW - frmLogDettaglio - ", ex.Message, True)
             Throw
         End Try
 

@@ -53,7 +53,7 @@ Partial Public Class frmMain
 
             br.AggiungiStoricoB()
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "rb_AB_StoricoB_Manuale_Click - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "rb_AB_StoricoB_Manuale_Click - frmMain", ex.Message, True)
         End Try
     End Sub
     Private Sub rb_AB_StoricoB_Rimuovi_Click(sender As Object, e As EventArgs) Handles rb_AB_StoricoB_Rimuovi.Click
@@ -66,7 +66,7 @@ Partial Public Class frmMain
 
             br.RimuoviStoricoB()
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "rb_AB_StoricoB_Rimuovi_Click - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "rb_AB_StoricoB_Rimuovi_Click - frmMain", ex.Message, True)
         End Try
     End Sub
 #Region "BRANI"
@@ -91,7 +91,7 @@ Partial Public Class frmMain
             rb_AB_Salva.Enabled = True
             rb_AB_GeneraReport.Enabled = False
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "rb_AB_AggiungiScheda_Click - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "rb_AB_AggiungiScheda_Click - frmMain", ex.Message, True)
         End Try
     End Sub
 
@@ -147,7 +147,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "rb_ALC_Salva_Click - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "rb_ALC_Salva_Click - frmMain", ex.Message, True)
         End Try
 
     End Sub
@@ -166,7 +166,7 @@ Partial Public Class frmMain
             frmAgg_sd.ShowDialog()
 
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "rb_ALC_B_AggiungiBrano_Click - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "rb_ALC_B_AggiungiBrano_Click - frmMain", ex.Message, True)
         End Try
 
     End Sub
@@ -185,7 +185,7 @@ Partial Public Class frmMain
             aggr.ShowDialog()
             bra.ApplicaFiltro()
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "rb_ALC_B_AggiuntaRapida_Click - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "rb_ALC_B_AggiuntaRapida_Click - frmMain", ex.Message, True)
         End Try
 
     End Sub
@@ -352,7 +352,7 @@ Partial Public Class frmMain
             rep = Nothing
         Catch ex As Exception
             ' Failures are logged only, with no message box, unlike CallForm.
-            RegistraEvento(2000, "", "", "", "CallVisualizzaReport - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "CallVisualizzaReport - frmMain", ex.Message, True)
         End Try
     End Sub
 
@@ -447,7 +447,7 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             MsgBox("frmMain_MdiChildActivate - " & ex.Message, MsgBoxStyle.Exclamation)
-            mdlEventi.RegistraEvento(2000, "", "", "", "frmMain_MdiChildActivate - frmMain", ex.Message, True)
+            mdlEventi.RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "frmMain_MdiChildActivate - frmMain", ex.Message, True)
         End Try
     End Sub
     ''' <summary>
@@ -570,7 +570,7 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             MsgBox("CallForm - " & ex.Message, MsgBoxStyle.Exclamation)
-            mdlEventi.RegistraEvento(2000, "", "", "", "CallForm - frmMain", ex.Message, True)
+            mdlEventi.RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "CallForm - frmMain", ex.Message, True)
         End Try
     End Sub
     Sub ConnectionCloseDB()
@@ -583,7 +583,7 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             MsgBox("ConnectionCloseDB - " & ex.Message, MsgBoxStyle.Exclamation)
-            mdlEventi.RegistraEvento(2000, "", "", "", "ConnectionCloseDB - frmMain", ex.Message, True)
+            mdlEventi.RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "ConnectionCloseDB - frmMain", ex.Message, True)
         End Try
     End Sub
 End Class

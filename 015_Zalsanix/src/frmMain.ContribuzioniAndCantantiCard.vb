@@ -153,13 +153,13 @@ Partial Public Class frmMain
             ' everything as it is.
             If Me.MdiChildren.Length = 0 Then
                 Call ConnectionCloseDB()
-                RegistraEvento(2002)
+                RegistraEvento(E_Eventi.Reg_Chiudi)
                 Me.Close()
             Else
                 Select Case MsgBox("Si desidera veramente uscire dall'applicazione?" & vbCrLf & "I dati non salvati andranno persi.", MsgBoxStyle.Exclamation Or MsgBoxStyle.YesNo)
                     Case MsgBoxResult.Yes
                         Call ConnectionCloseDB()
-                        RegistraEvento(2002)
+                        RegistraEvento(E_Eventi.Reg_Chiudi)
                         Me.Close()
                     Case MsgBoxResult.No
                 End Select
@@ -167,7 +167,7 @@ Partial Public Class frmMain
 
         Catch ex As Exception
             ' Errors from closing are logged as event 2000, and the form stays open.
-            RegistraEvento(2000,,,, "rb_AdL_Esci_Click - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico,,,, "rb_AdL_Esci_Click - frmMain", ex.Message, True)
         End Try
     End Sub
 
@@ -372,7 +372,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            RegistraEvento(2000,,,, "rb_AC_Salva_Click - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico,,,, "rb_AC_Salva_Click - frmMain", ex.Message, True)
         End Try
 
     End Sub
@@ -385,7 +385,7 @@ Partial Public Class frmMain
             uc.EliminaScheda()
 
         Catch ex As Exception
-            RegistraEvento(2000,,,, "rb_AC_eliminaScheda_Click_1 - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico,,,, "rb_AC_eliminaScheda_Click_1 - frmMain", ex.Message, True)
         End Try
     End Sub
 
@@ -408,7 +408,7 @@ Partial Public Class frmMain
             rb_AC_GeneraReport.Enabled = False
 
         Catch ex As Exception
-            RegistraEvento(2000,,,, "rb_AC_AggiungiScheda_Click - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico,,,, "rb_AC_AggiungiScheda_Click - frmMain", ex.Message, True)
         End Try
     End Sub
 
@@ -423,7 +423,7 @@ Partial Public Class frmMain
             frmAgg_sd.initBrani("form_Cantanti", uc.getChiave)
             frmAgg_sd.ShowDialog()
         Catch ex As Exception
-            RegistraEvento(2000,,,, "rb_AC_B_AggiungiBrano_Click - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico,,,, "rb_AC_B_AggiungiBrano_Click - frmMain", ex.Message, True)
         End Try
     End Sub
 
@@ -436,7 +436,7 @@ Partial Public Class frmMain
             frmAgg_sd.initLabelCopy(uc.getChiave)
             frmAgg_sd.ShowDialog()
         Catch ex As Exception
-            RegistraEvento(2000,,,, "rb_AC_LC_AggiungiLC_Click - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico,,,, "rb_AC_LC_AggiungiLC_Click - frmMain", ex.Message, True)
         End Try
     End Sub
 
@@ -451,7 +451,7 @@ Partial Public Class frmMain
 
             RegistraEvento(2003)
         Catch ex As Exception
-            RegistraEvento(2000,,,, "rb_AC_Importa_Click - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico,,,, "rb_AC_Importa_Click - frmMain", ex.Message, True)
         End Try
     End Sub
 
@@ -463,7 +463,7 @@ Partial Public Class frmMain
 
             uc.RimuoviBrani()
         Catch ex As Exception
-            RegistraEvento(2000,,,, "rb_AC_B_RimuoviBrani_Click - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico,,,, "rb_AC_B_RimuoviBrani_Click - frmMain", ex.Message, True)
         End Try
     End Sub
 
@@ -525,7 +525,7 @@ Partial Public Class frmMain
             End If
 
         Catch ex As Exception
-            RegistraEvento(2000,,,, "rb_AB_Salva_Click - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico,,,, "rb_AB_Salva_Click - frmMain", ex.Message, True)
         End Try
 
     End Sub
@@ -540,7 +540,7 @@ Partial Public Class frmMain
             frmAgg_sd.ShowDialog()
 
         Catch ex As Exception
-            RegistraEvento(2000,,,, "rb_AB_C_AggiungiCantanti_Click - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico,,,, "rb_AB_C_AggiungiCantanti_Click - frmMain", ex.Message, True)
         End Try
     End Sub
 
@@ -552,7 +552,7 @@ Partial Public Class frmMain
             uc.RimuoviCantanti()
 
         Catch ex As Exception
-            RegistraEvento(2000,,,, "rb_AB_C_RimuoviCantanti_Click - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico,,,, "rb_AB_C_RimuoviCantanti_Click - frmMain", ex.Message, True)
         End Try
     End Sub
 
@@ -565,7 +565,7 @@ Partial Public Class frmMain
             frmAgg_sd.initLabelCopy(uc.getChiave)
             frmAgg_sd.ShowDialog()
         Catch ex As Exception
-            RegistraEvento(2000,,,, "rb_AB_LC_AggiungiLabelCopy_Click - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico,,,, "rb_AB_LC_AggiungiLabelCopy_Click - frmMain", ex.Message, True)
         End Try
     End Sub
 
@@ -577,7 +577,7 @@ Partial Public Class frmMain
             uc.RimuoviLC()
 
         Catch ex As Exception
-            RegistraEvento(2000,,,, "rb_AB_LC_RimuoviLabelCopy_Click - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico,,,, "rb_AB_LC_RimuoviLabelCopy_Click - frmMain", ex.Message, True)
         End Try
     End Sub
 

@@ -24,7 +24,7 @@ Partial Public Class frmMain
             End If
             ' Hidden while the splash is up, then shown at the end of the load.
             Me.Hide()
-            RegistraEvento(2001, "", "", "", "", "", False)
+            RegistraEvento(E_Eventi.Reg_Avvio, "", "", "", "", "", False)
             '   necessario qua x visualizzare lo splash prima del form principale
             fSplash = New frmSplash
 
@@ -98,7 +98,7 @@ Partial Public Class frmMain
                 fSplash = Nothing
             End If
             MsgBox("Form1_Load - frmMain" & ControlChars.CrLf & ex.Message)
-            RegistraEvento(2000, "", "", "", "Form1_Load - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "Form1_Load - frmMain", ex.Message, True)
         End Try
 
     End Sub

@@ -94,7 +94,7 @@ Partial Public Class frmMain
             ' The first exception stops the loop, so any remaining windows keep their old filter
             ' and buttons. The error is shown and logged, not rethrown.
             MsgBox("CSelettore_SceltaEffettuata - " & ex.Message, MsgBoxStyle.Exclamation)
-            RegistraEvento(2000, "", "", "", "CSelettore_SceltaEffettuata - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "CSelettore_SceltaEffettuata - frmMain", ex.Message, True)
         End Try
     End Sub
 
@@ -103,7 +103,7 @@ Partial Public Class frmMain
             AvviaAPPServiziCore("", 26, 0, 0, "", "", "", "", 0, "", 0, 0, False, "", -1, "", "", False)
         Catch ex As Exception
             MsgBox("ImportaBraniLC_Click - " & ex.Message, MsgBoxStyle.Exclamation)
-            RegistraEvento(2000, "", "", "", "ImportaBraniLC_Click - frmMain", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "ImportaBraniLC_Click - frmMain", ex.Message, True)
         End Try
     End Sub
 

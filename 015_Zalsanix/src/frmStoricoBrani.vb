@@ -37,7 +37,7 @@ Public Class frmStoricoBrani
             dataReg = dataR
 
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "NEW - frmStoricoBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "NEW - frmStoricoBrani", ex.Message, True)
         End Try
     End Sub
 
@@ -73,7 +73,7 @@ Public Class frmStoricoBrani
 
         Catch ex As Exception
             MsgBox("Attenzione, inserire un periodo di riferimento valido.", MsgBoxStyle.Critical)
-            RegistraEvento(2000, "", "", "", "Pulsantiera_TastoPremuto - frmStoricoBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "Pulsantiera_TastoPremuto - frmStoricoBrani", ex.Message, True)
         End Try
 
     End Sub
@@ -125,7 +125,7 @@ Public Class frmStoricoBrani
 
 
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "campiCompletati - frmStoricoBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "campiCompletati - frmStoricoBrani", ex.Message, True)
             ' An error while checking counts as incomplete input, so nothing is saved.
             result = False
         End Try
@@ -150,7 +150,7 @@ Public Class frmStoricoBrani
             Me.LabelCopy1TableAdapter.Fill_1filtro_Brani(Me.DataSet1.LabelCopy1, txtLC.Text)
 
         Catch ex As Exception
-            RegistraEvento(2000, "", "", "", "frmStoricoBrani_Load - frmStoricoBrani", ex.Message, True)
+            RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "frmStoricoBrani_Load - frmStoricoBrani", ex.Message, True)
         End Try
     End Sub
 End Class
