@@ -105,7 +105,7 @@ Public Class frmAnaBrani
                     bnBrani.Visible = True
                     ' Clearing registrato lets the next edit log event 2102 again.
                     registrato = False
-                    RegistraEvento(2102, txtISRC.Text, "", "", "Modifiche Brano Salvate", "", False)
+                    RegistraEvento(E_Eventi.Reg_M_Brano_Scheda, txtISRC.Text, "", "", "Modifiche Brano Salvate", "", False)
                     Return True
                 Else
                     MsgBox("Impossibile inserire prima rilevazione per mancanza data di registrazione del brano!", MsgBoxStyle.Exclamation)
@@ -149,7 +149,7 @@ Public Class frmAnaBrani
                 MsgBox("Attenzione, l'ISRC " & ISRC & " è già presente nella lista dei brani.", MsgBoxStyle.Information)
             End If
 
-            RegistraEvento(2102, ISRC, "", "", "Modifiche Brano Salvate", "", False)
+            RegistraEvento(E_Eventi.Reg_M_Brano_Scheda, ISRC, "", "", "Modifiche Brano Salvate", "", False)
 
         Catch ex As Exception
             MsgBox("Salva(4 parametri) - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
@@ -177,7 +177,7 @@ Public Class frmAnaBrani
                 'inserisco il legame
                 taLabelCopyBrani.Insert(codLC, ISRC)
             End If
-            RegistraEvento(2103, ISRC, "", codLC, "Riferimento tra Brano e Label Copy Salvato", "", False)
+            RegistraEvento(E_Eventi.Reg_A_Brano_Link, ISRC, "", codLC, "Riferimento tra Brano e Label Copy Salvato", "", False)
 
         Catch ex As Exception
             MsgBox("salva_link - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
@@ -207,7 +207,7 @@ Public Class frmAnaBrani
 
             ' Logged before the preferred prefix is written, so the recorded code is the new row's
             ' initial value.
-            RegistraEvento(2100, txtISRC.Text, "", "", "Aggiunto nuovo Brano", "", False)
+            RegistraEvento(E_Eventi.Reg_A_Brano_Scheda, txtISRC.Text, "", "", "Aggiunto nuovo Brano", "", False)
 
             txtISRC.Text = VarGlob.CodicePreferito
             ' Puts the caret after the prefix so the user can keep typing the code.
@@ -239,7 +239,7 @@ Public Class frmAnaBrani
             ' The link uses the code of the record currently shown.
             Dim ch As String = txtISRC.Text
             taLabelCopyBrani.Insert(CodLabelCopy, ch)
-            RegistraEvento(2303, ch, "", CodLabelCopy, "Riferimento tra LabelCopy e Brano Creato", "", False)
+            RegistraEvento(E_Eventi.Reg_A_LC_Link, ch, "", CodLabelCopy, "Riferimento tra LabelCopy e Brano Creato", "", False)
 
         Catch ex As Exception
             MsgBox("AggiungiLC - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
@@ -279,7 +279,7 @@ Public Class frmAnaBrani
                 bsBrani1.Position = pos 'ripristino la posizione 
             End If
             ' Logged whether or not the user confirmed.
-            RegistraEvento(2304, txtISRC.Text, "", CodLabel, "Riferimento tra Brano e Label Copy Rimosso", "", False)
+            RegistraEvento(E_Eventi.Reg_R_LC_Link, txtISRC.Text, "", CodLabel, "Riferimento tra Brano e Label Copy Rimosso", "", False)
 
         Catch ex As Exception
             MsgBox("RimuoviLC - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
@@ -299,7 +299,7 @@ Public Class frmAnaBrani
             Dim ch As String = txtISRC.Text
             taBraniCantanti.Insert(ch, CoFi)
 
-            RegistraEvento(2103, ch, CoFi, "", "Riferimento tra Artista e Brano Creato", "", False)
+            RegistraEvento(E_Eventi.Reg_A_Brano_Link, ch, CoFi, "", "Riferimento tra Artista e Brano Creato", "", False)
         Catch ex As Exception
             MsgBox("AggiungiCantanti - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
             RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "AggiungiCantanti - frmAnaBrani", ex.Message, True)
@@ -334,7 +334,7 @@ Public Class frmAnaBrani
                 ApplicaFiltro()
                 bsBrani1.Position = pos 'ripristino la posizione 
             End If
-            RegistraEvento(2204, txtISRC.Text, CoFi, "", "Riferimento tra Brano e Artista Rimosso", "", False)
+            RegistraEvento(E_Eventi.Reg_R_Cantante_Link, txtISRC.Text, CoFi, "", "Riferimento tra Brano e Artista Rimosso", "", False)
         Catch ex As Exception
             MsgBox("RimuoviCantanti - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
             RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "RimuoviCantanti - frmAnaBrani", ex.Message, True)
@@ -371,7 +371,7 @@ Public Class frmAnaBrani
                 ApplicaFiltro()
                 bsBrani1.Position = pos 'ripristino la posizione
             End If
-            RegistraEvento(2106, txtISRC.Text, "", "", "Riferimento Storico Rilevazione Rimosso", "", False)
+            RegistraEvento(E_Eventi.Reg_R_Brano_Rilevazioni, txtISRC.Text, "", "", "Riferimento Storico Rilevazione Rimosso", "", False)
         Catch ex As Exception
             MsgBox("RimuoviStoricoB - frmAnaBrani - " & ex.Message, MsgBoxStyle.Critical)
             RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "RimuoviStoricoB - frmAnaBrani", ex.Message, True)
@@ -396,7 +396,7 @@ Public Class frmAnaBrani
                        "Se sei sicuro di voler eliminare questa voce rimuovi i collegamenti.", MsgBoxStyle.Exclamation)
             End If
             ' Logged whether or not the row was removed.
-            RegistraEvento(2101, txtISRC.Text, "", "", "Rimosso Brano", "", False)
+            RegistraEvento(E_Eventi.Reg_R_Brano_Scheda, txtISRC.Text, "", "", "Rimosso Brano", "", False)
         Catch ex As Exception
             MsgBox("Operazione di eliminazione fallita", MsgBoxStyle.Critical)
             RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "EliminaScheda - frmAnaBrani", ex.Message, True)
@@ -568,7 +568,7 @@ Public Class frmAnaBrani
         If BranoCaricato Then
             flagModifiche = True
             If Not registrato Then
-                RegistraEvento(2102, txtISRC.Text, "", "", "", "", False)
+                RegistraEvento(E_Eventi.Reg_M_Brano_Scheda, txtISRC.Text, "", "", "", "", False)
                 registrato = True
             End If
 

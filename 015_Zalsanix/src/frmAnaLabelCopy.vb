@@ -131,7 +131,7 @@ Public Class frmAnaLabelCopy
             taLC1.Connection.ConnectionString = GlobUtente.ConStr
             Dim CodLC As String = txtCodLCopy.Text
             taLC1.Insert(CodLC, ISRC)
-            RegistraEvento(2303, ISRC, "", CodLC, "Riferimento tra Brano e Label Copy Creato", "", False)
+            RegistraEvento(E_Eventi.Reg_A_LC_Link, ISRC, "", CodLC, "Riferimento tra Brano e Label Copy Creato", "", False)
         Catch ex As Exception
             MsgBox("AggiungiBrano - frmAnaLabelCopy - " & ex.Message, MsgBoxStyle.Critical)
             RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "AggiungiBrano - frmAnaLabelCopy", ex.Message, True)
@@ -167,7 +167,7 @@ Public Class frmAnaLabelCopy
                 ApplicaFiltro()
                 bsLabelCopy1.Position = rigaCorrente 'Posiziono il bindingsource sulla riga che avevo prima dell'eliminazione
             End If
-            RegistraEvento(2104, ISRC, "", Me.txtCodLCopy.Text, "Riferimento tra Brano e LabelCopy rimosso", "", False)
+            RegistraEvento(E_Eventi.Reg_R_Brano_Link, ISRC, "", Me.txtCodLCopy.Text, "Riferimento tra Brano e LabelCopy rimosso", "", False)
         Catch ex As Exception
             MsgBox("RimuoviBrani - frmAnaLabelCopy - " & ex.Message, MsgBoxStyle.Critical)
             RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "RimuoviBrani - frmAnaLabelCopy", ex.Message, True)
@@ -194,7 +194,7 @@ Public Class frmAnaLabelCopy
             nuovaScheda = True
             ApplicaFiltro()
             LabelCopyCaricato = True
-            RegistraEvento(2300, "", "", txtCodLCopy.Text, "Aggiunta nuova LabelCopy", "", False)
+            RegistraEvento(E_Eventi.Reg_A_LC_Scheda, "", "", txtCodLCopy.Text, "Aggiunta nuova LabelCopy", "", False)
             PrimoFocus()
         Catch ex As Exception
             MsgBox("AggiungiScheda - frmAnaLabelCopy - " & ex.Message, MsgBoxStyle.Critical)
@@ -217,7 +217,7 @@ Public Class frmAnaLabelCopy
 
                 MsgBox("Attenzione! non è possibile eliminare la scheda corrente fintanto che esistono brani legati ad essa." & vbCrLf & "Se sei sicuro di voler eliminare questa voce rimuovi i collegamenti.", MsgBoxStyle.Exclamation)
             End If
-            RegistraEvento(2301, "", "", txtCodLCopy.Text, "Rimossa LabelCopy", "", False)
+            RegistraEvento(E_Eventi.Reg_R_LC_Scheda, "", "", txtCodLCopy.Text, "Rimossa LabelCopy", "", False)
         Catch ex As Exception
             MsgBox("Operazione di eliminazione fallita", MsgBoxStyle.Critical)
             RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "EliminaScheda - frmAnaLabelCopy", ex.Message, True)

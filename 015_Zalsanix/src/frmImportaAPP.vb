@@ -189,7 +189,7 @@ Public Class frmImportaAPP
             End If
 
             If DBConnesso Then
-                RegistraEvento(2003, "", "", "", "Importati Cantanti dagli archivi Alapag", "", False)
+                RegistraEvento(E_Eventi.Reg_Importa_Percipienti, "", "", "", "Importati Cantanti dagli archivi Alapag", "", False)
             End If
 
             ImportaPercipienti = True

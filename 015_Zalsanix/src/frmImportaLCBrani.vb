@@ -441,7 +441,7 @@ Public Class frmImportaLCBrani
                                & "n. " & conta_lc & " nuove Label Copy" & vbNewLine _
                                & "n. " & conta_brani & " nuovi Brani", MsgBoxStyle.Information)
                         End If
-                        RegistraEvento(2004, "", "", "", "Importazione da tracciato", "Tracciato importato da " & name_file, False)
+                        RegistraEvento(E_Eventi.Reg_Importa_Tracciato, "", "", "", "Importazione da tracciato", "Tracciato importato da " & name_file, False)
                     End If
 
                     Finally

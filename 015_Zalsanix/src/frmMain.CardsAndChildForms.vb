@@ -48,7 +48,7 @@ Partial Public Class frmMain
         Try
             Dim br As frmAnaBrani = CType(ActiveMdiChild, frmAnaBrani)
 
-            RegistraEvento(2105, "", "", "", "", "", False)
+            RegistraEvento(E_Eventi.Reg_A_Brano_Rilevazioni, "", "", "", "", "", False)
 
 
             br.AggiungiStoricoB()
@@ -62,7 +62,7 @@ Partial Public Class frmMain
 
             Dim br As frmAnaBrani = CType(ActiveMdiChild, frmAnaBrani)
 
-            RegistraEvento(2106, "", "", "", "", "", False)
+            RegistraEvento(E_Eventi.Reg_R_Brano_Rilevazioni, "", "", "", "", "", False)
 
             br.RimuoviStoricoB()
         Catch ex As Exception
@@ -76,7 +76,7 @@ Partial Public Class frmMain
     ''' </summary>
     Private Sub rb_AB_AggiungiScheda_Click(sender As Object, e As EventArgs) Handles rb_AB_AggiungiScheda.Click
         Try
-            RegistraEvento(2100, "", "", "", "", "", False)
+            RegistraEvento(E_Eventi.Reg_A_Brano_Scheda, "", "", "", "", "", False)
             Dim br As frmAnaBrani = CType(ActiveMdiChild, frmAnaBrani)
 
             CSelettore.Enabled = False
@@ -129,7 +129,7 @@ Partial Public Class frmMain
         Dim chiave As String = bra.getChiave()
 
         Try
-            RegistraEvento(2302, "", "", chiave, "", "", False)
+            RegistraEvento(E_Eventi.Reg_M_LC_Scheda, "", "", chiave, "", "", False)
             ' Buttons and the selector are restored only when Salva returns True. On a failed save
             ' the window stays in add mode.
             If bra.Salva() Then

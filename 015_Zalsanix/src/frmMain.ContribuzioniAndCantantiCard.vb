@@ -381,7 +381,7 @@ Partial Public Class frmMain
         Try
             Dim uc As frmAnaCantanti = ActiveMdiChild
 
-            RegistraEvento(2201)
+            RegistraEvento(E_Eventi.Reg_R_Cantante_Scheda)
             uc.EliminaScheda()
 
         Catch ex As Exception
@@ -397,7 +397,7 @@ Partial Public Class frmMain
             ' actions stay disabled. Only a successful Salva or Chiudi enables them again.
             CSelettore.Enabled = False
 
-            RegistraEvento(2200)
+            RegistraEvento(E_Eventi.Reg_A_Cantante_Scheda)
             uc.AggiungiScheda()
 
             rb_AC_Importa.Enabled = False
@@ -419,7 +419,7 @@ Partial Public Class frmMain
             ' A new frmAggiungi replaces the previous one on each click. It is held in a
             ' WithEvents field so its events reach handlers on this form.
             frmAgg_sd = New frmAggiungi
-            RegistraEvento(2103,, uc.getChiave)
+            RegistraEvento(E_Eventi.Reg_A_Brano_Link,, uc.getChiave)
             frmAgg_sd.initBrani("form_Cantanti", uc.getChiave)
             frmAgg_sd.ShowDialog()
         Catch ex As Exception
@@ -432,7 +432,7 @@ Partial Public Class frmMain
             Dim uc As frmAnaCantanti = ActiveMdiChild
 
             frmAgg_sd = New frmAggiungi
-            RegistraEvento(2103,, uc.getChiave)
+            RegistraEvento(E_Eventi.Reg_A_Brano_Link,, uc.getChiave)
             frmAgg_sd.initLabelCopy(uc.getChiave)
             frmAgg_sd.ShowDialog()
         Catch ex As Exception
@@ -449,7 +449,7 @@ Partial Public Class frmMain
             ' Reloads the singer list so records just imported appear in the selector.
             CSelettore.CaricaCantanti()
 
-            RegistraEvento(2003)
+            RegistraEvento(E_Eventi.Reg_Importa_Percipienti)
         Catch ex As Exception
             RegistraEvento(E_Eventi.Reg_ErrGenerico,,,, "rb_AC_Importa_Click - frmMain", ex.Message, True)
         End Try
@@ -459,7 +459,7 @@ Partial Public Class frmMain
         Dim uc As frmAnaCantanti = ActiveMdiChild
 
         Try
-            RegistraEvento(2104)
+            RegistraEvento(E_Eventi.Reg_R_Brano_Link)
 
             uc.RimuoviBrani()
         Catch ex As Exception
@@ -510,7 +510,7 @@ Partial Public Class frmMain
             ' Event 2102 is logged before Salva, whether or not the save succeeds.
             Chiave = uc.getChiave
 
-            RegistraEvento(2102, Chiave)
+            RegistraEvento(E_Eventi.Reg_M_Brano_Scheda, Chiave)
 
             If uc.Salva = True Then
                 rb_AB_Cantante.Enabled = True
@@ -535,7 +535,7 @@ Partial Public Class frmMain
             Dim uc As frmAnaBrani = ActiveMdiChild
 
             frmAgg_sd = New frmAggiungi
-            RegistraEvento(2203)
+            RegistraEvento(E_Eventi.Reg_A_Cantante_Link)
             frmAgg_sd.initCantanti(uc.getChiave)
             frmAgg_sd.ShowDialog()
 
@@ -548,7 +548,7 @@ Partial Public Class frmMain
         Try
             Dim uc As frmAnaBrani = ActiveMdiChild
 
-            RegistraEvento(2204)
+            RegistraEvento(E_Eventi.Reg_R_Cantante_Link)
             uc.RimuoviCantanti()
 
         Catch ex As Exception
@@ -561,7 +561,7 @@ Partial Public Class frmMain
             Dim uc As frmAnaBrani = ActiveMdiChild
 
             frmAgg_sd = New frmAggiungi
-            RegistraEvento(2303)
+            RegistraEvento(E_Eventi.Reg_A_LC_Link)
             frmAgg_sd.initLabelCopy(uc.getChiave)
             frmAgg_sd.ShowDialog()
         Catch ex As Exception
@@ -573,7 +573,7 @@ Partial Public Class frmMain
         Try
             Dim uc As frmAnaBrani = ActiveMdiChild
 
-            RegistraEvento(2304)
+            RegistraEvento(E_Eventi.Reg_R_LC_Link)
             uc.RimuoviLC()
 
         Catch ex As Exception
