@@ -18,8 +18,8 @@ Public Class frmMain
         cmbTipoRetribuzione.SelectedIndex = 0
         ' For example, with CodErogante 12 and CodProduzione 345 the name becomes AGIB0120345_
         ' followed by today's date as yyyyMMdd and ".xml".
-        txtPercorso.Text = PercorsoEsportazione & "\AGIB" & Format(CodErogante, "000") & Format(CodProduzione, "0000") & _
-            "_" & Format(Now, "yyyyMMdd") & ".xml"
+        txtPercorso.Text = PercorsoEsportazione & "\" & PrefissoFile & Format(CodErogante, "000") & Format(CodProduzione, "0000") & _
+            "_" & Format(Now, "yyyyMMdd") & EstensioneFile
 
         FilialiTableAdapter.Connection.ConnectionString = GlobConnString
         FilialiTableAdapter.FillByCodErogante(DataSet1.Filiali, CodErogante)
@@ -94,8 +94,8 @@ Public Class frmMain
         Try
             ' The old report is deleted first so that VerificaXML never reads the result of an
             ' earlier run when this validation writes nothing.
-            If System.IO.File.Exists(Path.GetDirectoryName(txtPercorso.Text) & "\RisultatoValidazione.txt") Then
-                Kill(Path.GetDirectoryName(txtPercorso.Text) & "\RisultatoValidazione.txt")
+            If System.IO.File.Exists(Path.GetDirectoryName(txtPercorso.Text) & stRisultatiXML) Then
+                Kill(Path.GetDirectoryName(txtPercorso.Text) & stRisultatiXML)
             End If
             ' When the user chooses the dates, exactly one period is exported, taken from the two
             ' pickers.
@@ -264,7 +264,7 @@ Public Class frmMain
             Errore = Not Errore
         End Try
         ' The report is looked for in the same folder as the exported XML.
-        Dim RisultatoValidazione As String = Path.GetDirectoryName(txtPercorso.Text) & "\RisultatoValidazione.txt"
+        Dim RisultatoValidazione As String = Path.GetDirectoryName(txtPercorso.Text) & stRisultatiXML
         Dim CartellaFile As String = Path.GetDirectoryName(txtPercorso.Text)
 
         ' After a failed export the validation report is not checked.
