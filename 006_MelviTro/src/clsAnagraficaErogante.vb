@@ -36,9 +36,9 @@ Public Class clsAnagraficaErogante
 
     Public Function CreaEroganteStringa(CodErogante As Integer) As String
         Dim s As String = String.Empty
-        Dim sutente As String = String.Empty
+        Dim sVersione As String = String.Empty
         Try
-            s = "EXEC IN_Erogante " & CodErogante & ", 0, '" & sutente & "', '" & MyInstr(Parametri.UserName) & "'"
+            s = "EXEC IN_Erogante " & CodErogante & ", 0, '" & sVersione & "', '" & MyInstr(Parametri.UserName) & "'"
         Catch ex As Exception
             StampaErr(0, ex.Message & " in procedure CreaEroganteStringa of clsAnagraficaErogante", "", "")
         End Try

@@ -83,18 +83,18 @@ Public Class clsDB
     ''' Returns 0 on any failure, the same as an empty table.
     ''' </summary>
     Public Function NumeroPercipienti(ConnString As String) As Integer
-        Dim eroganti As Integer = 0
+        Dim percipienti As Integer = 0
 
         Try
             Using ctx As APWCORRENTEContext = New APWCORRENTEContext(ConnString)
-                eroganti = ctx.ZAnaDps.Count()
+                percipienti = ctx.ZAnaDps.Count()
             End Using
 
         Catch ex As Exception
 
         End Try
 
-        Return eroganti
+        Return percipienti
     End Function
 
 
