@@ -7,13 +7,13 @@ Public Class frmMsgBox
 
     Private Sub FrmMsgBox_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim Txt(5) As String
-        Dim txtWidth(5) As Integer
+        Dim StatoTasto(5) As Integer
         Dim i As Integer
 
         ' Slot 0 is never used; slots 1 to 5 match the key numbers raised by TastoPremuto.
         For i = LBound(Txt) To UBound(Txt)
             Txt(i) = ""
-            txtWidth(i) = 8
+            StatoTasto(i) = 8
         Next
 
         txMex.Text = mMex
@@ -31,16 +31,16 @@ Public Class frmMsgBox
         End If
 
         Txt(3) = "OK"
-        txtWidth(3) = 5
+        StatoTasto(3) = 5
 
         ' The button bits must equal YesNo (4): RetryCancel (5) shares its bit. YesNoCancel is handled below.
         If (mButton And (MsgBoxStyle.YesNo Or MsgBoxStyle.YesNoCancel)) = MsgBoxStyle.YesNo Then
             Txt(1) = "SI"
             Txt(2) = "NO"
             Txt(3) = ""
-            txtWidth(1) = 5
-            txtWidth(2) = 5
-            txtWidth(3) = 8
+            StatoTasto(1) = 5
+            StatoTasto(2) = 5
+            StatoTasto(3) = 8
         End If
 
         If (mButton And MsgBoxStyle.YesNoCancel) = MsgBoxStyle.YesNoCancel Then
@@ -48,14 +48,14 @@ Public Class frmMsgBox
             Txt(2) = "NO"
             Txt(3) = ""
             Txt(5) = "ANNULLA"
-            txtWidth(1) = 5
-            txtWidth(2) = 5
-            txtWidth(3) = 8
-            txtWidth(5) = 5
+            StatoTasto(1) = 5
+            StatoTasto(2) = 5
+            StatoTasto(3) = 8
+            StatoTasto(5) = 5
         End If
 
         With Pulsantiera
-            .Init({Txt(1), Txt(2), Txt(3), Txt(4), Txt(5)}, {txtWidth(1), txtWidth(2), txtWidth(3), txtWidth(4), txtWidth(5)}, New Image(4) {}, {"", "", "", "", ""}, {"", "", "", "", ""}, 91, 0, 51)
+            .Init({Txt(1), Txt(2), Txt(3), Txt(4), Txt(5)}, {StatoTasto(1), StatoTasto(2), StatoTasto(3), StatoTasto(4), StatoTasto(5)}, New Image(4) {}, {"", "", "", "", ""}, {"", "", "", "", ""}, 91, 0, 51)
         End With
 
         Me.KeyPreview = mKeyPrev
