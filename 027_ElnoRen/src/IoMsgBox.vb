@@ -223,22 +223,22 @@ Public Class IoMsgBox
     Private Sub CaricaMsgBox()
 
         Dim Tasto() As String
-        Dim ColoreTasto() As Integer
+        Dim StatoTasto() As Integer
         Dim mTasti As Integer
         Dim Cont As Integer
 
         ' Index 0 is never passed on. Slots 1 to 5 map one-to-one to the buttons and to the
         ' numbers handled in Pulsantiera_TastoPremuto.
         ReDim Tasto(5)
-        ReDim ColoreTasto(5)
+        ReDim StatoTasto(5)
 
         mTasti = 1
 
         For Cont = LBound(Tasto) To UBound(Tasto)
             Tasto(Cont) = ""
-            ' Only slots given a default caption below switch to colour 5. A slot captioned only
+            ' Only slots given a default caption below switch to state 5. A slot captioned only
             ' through a TestoBtn argument keeps 8.
-            ColoreTasto(Cont) = 8
+            StatoTasto(Cont) = 8
         Next Cont
 
         txMex.Text = mMex
@@ -261,15 +261,15 @@ Public Class IoMsgBox
         End If
 
         Tasto(3) = "OK"
-        ColoreTasto(3) = 5
+        StatoTasto(3) = 5
 
         If (mButton And &H7) = MsgBoxStyle.YesNo Then
             Tasto(1) = "SI"
             Tasto(2) = "NO"
             Tasto(3) = ""
-            ColoreTasto(1) = 5
-            ColoreTasto(2) = 5
-            ColoreTasto(3) = 8
+            StatoTasto(1) = 5
+            StatoTasto(2) = 5
+            StatoTasto(3) = 8
         End If
 
 
@@ -280,14 +280,14 @@ Public Class IoMsgBox
             Tasto(2) = "NO"
             Tasto(3) = ""
             Tasto(5) = "ANNULLA"
-            ColoreTasto(1) = 5
-            ColoreTasto(2) = 5
-            ColoreTasto(3) = 8
-            ColoreTasto(5) = 5
+            StatoTasto(1) = 5
+            StatoTasto(2) = 5
+            StatoTasto(3) = 8
+            StatoTasto(5) = 5
         End If
         If (mButton And &H7) = MsgBoxStyle.OkCancel Then
             Tasto(5) = "ANNULLA"
-            ColoreTasto(5) = 5
+            StatoTasto(5) = 5
         End If
 
 
@@ -314,7 +314,7 @@ Public Class IoMsgBox
         'Inizializzazione pulsantiera
         With Pulsantiera
             .Init(New String() {Tasto(1), Tasto(2), Tasto(3), Tasto(4), Tasto(5)} _
-                  , New Byte() {ColoreTasto(1), ColoreTasto(2), ColoreTasto(3), ColoreTasto(4), ColoreTasto(5)} _
+                  , New Byte() {StatoTasto(1), StatoTasto(2), StatoTasto(3), StatoTasto(4), StatoTasto(5)} _
                   , New Image() {Nothing, Nothing, Nothing, Nothing, Nothing} _
                   , New String() {"", "", "", "", ""} _
                   , Me.mLarghezzaTasto, 0, 51)
