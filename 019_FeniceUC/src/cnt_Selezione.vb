@@ -343,7 +343,7 @@ Public Class cnt_Selezione
 
                     ' Only exactly one selected company loads payees. Zero or several clear the
                     ' payee side and disable it.
-                    If CType(i, Integer) = 1 Then
+                    If i = 1 Then
                         ' The formatted string, e.g. "042", is converted back to the integer 42.
                         CodErogante = Format(CType(CType(List1.SelectedItem, System.Data.DataRowView).Row, DataSet1.G_AnaErogRow).CodErogante, "000")
                         If CaricaPerc Then

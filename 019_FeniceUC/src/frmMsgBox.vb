@@ -13,7 +13,7 @@ Public Class frmMsgBox
         ' Slot 0 is never used; slots 1 to 5 match the key numbers raised by TastoPremuto.
         For i = LBound(Txt) To UBound(Txt)
             Txt(i) = ""
-            StatoTasto(i) = 8
+            StatoTasto(i) = ucPulsantiera.StatoBottone.NonVisibile
         Next
 
         txMex.Text = mMex
@@ -31,16 +31,16 @@ Public Class frmMsgBox
         End If
 
         Txt(3) = "OK"
-        StatoTasto(3) = 5
+        StatoTasto(3) = ucPulsantiera.StatoBottone.AbilitatoVisibile
 
         ' The button bits must equal YesNo (4): RetryCancel (5) shares its bit. YesNoCancel is handled below.
         If (mButton And (MsgBoxStyle.YesNo Or MsgBoxStyle.YesNoCancel)) = MsgBoxStyle.YesNo Then
             Txt(1) = "SI"
             Txt(2) = "NO"
             Txt(3) = ""
-            StatoTasto(1) = 5
-            StatoTasto(2) = 5
-            StatoTasto(3) = 8
+            StatoTasto(1) = ucPulsantiera.StatoBottone.AbilitatoVisibile
+            StatoTasto(2) = ucPulsantiera.StatoBottone.AbilitatoVisibile
+            StatoTasto(3) = ucPulsantiera.StatoBottone.NonVisibile
         End If
 
         If (mButton And MsgBoxStyle.YesNoCancel) = MsgBoxStyle.YesNoCancel Then
@@ -48,10 +48,10 @@ Public Class frmMsgBox
             Txt(2) = "NO"
             Txt(3) = ""
             Txt(5) = "ANNULLA"
-            StatoTasto(1) = 5
-            StatoTasto(2) = 5
-            StatoTasto(3) = 8
-            StatoTasto(5) = 5
+            StatoTasto(1) = ucPulsantiera.StatoBottone.AbilitatoVisibile
+            StatoTasto(2) = ucPulsantiera.StatoBottone.AbilitatoVisibile
+            StatoTasto(3) = ucPulsantiera.StatoBottone.NonVisibile
+            StatoTasto(5) = ucPulsantiera.StatoBottone.AbilitatoVisibile
         End If
 
         With Pulsantiera
