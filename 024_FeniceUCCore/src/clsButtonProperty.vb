@@ -15,7 +15,7 @@ Public Class clsButtonProperty
   ''' <summary>
   ''' Livello di abilitazione del tasto
   ''' </summary>
-  Public Abilitazione As Byte = 8
+  Public Abilitazione As Byte = ucPulsantiera.StatoBottone.NonVisibile
   ''' <summary>
   ''' Immagine inserita sul tasto
   ''' </summary>

@@ -32,8 +32,8 @@ Public Class frmGriglia
     Private Sub frmDate_Load(sender As Object, e As EventArgs) Handles Me.Load
         Me.ShowIcon = False
         Dim AppoLstProp As New List(Of clsButtonProperty) From {
-            New clsButtonProperty(E_Pulsanti.Conferma, "Conferma", 5, Nothing, String.Empty, String.Empty),
-            New clsButtonProperty(E_Pulsanti.Chiudi, "Chiudi", 5, Nothing, String.Empty, String.Empty)
+            New clsButtonProperty(E_Pulsanti.Conferma, "Conferma", ucPulsantiera.StatoBottone.AbilitatoVisibile, Nothing, String.Empty, String.Empty),
+            New clsButtonProperty(E_Pulsanti.Chiudi, "Chiudi", ucPulsantiera.StatoBottone.AbilitatoVisibile, Nothing, String.Empty, String.Empty)
         }
         ' The default Conferma and Chiudi buttons replace any list set before Load.
         ' EConfiguraPulsantiera runs after this, so handlers can still edit Proprietà before

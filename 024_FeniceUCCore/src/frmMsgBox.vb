@@ -35,22 +35,22 @@ Public Class frmMsgBox
 
     ' Buttons are fixed by position: 1 Yes, 2 No, 3 OK, 5 Cancel. Slot 4 maps to no result.
     If (mButton And (vbYesNoCancel Or vbYesNo)) = vbYesNo Then
-      lButtonProperty.Add(New clsButtonProperty(1, CStr(IIf(mTestoBtn1 <> String.Empty, mTestoBtn1, "SI")), 5, Nothing, String.Empty, String.Empty))
-      lButtonProperty.Add(New clsButtonProperty(2, CStr(IIf(mTestoBtn2 <> String.Empty, mTestoBtn2, "NO")), 5, Nothing, String.Empty, String.Empty))
-      lButtonProperty.Add(New clsButtonProperty(3, mTestoBtn3, 8, Nothing, String.Empty, String.Empty))
-      lButtonProperty.Add(New clsButtonProperty(4, mTestoBtn4, 8, Nothing, String.Empty, String.Empty))
-      lButtonProperty.Add(New clsButtonProperty(5, mTestoBtn5, 8, Nothing, String.Empty, String.Empty))
+      lButtonProperty.Add(New clsButtonProperty(1, CStr(IIf(mTestoBtn1 <> String.Empty, mTestoBtn1, "SI")), ucPulsantiera.StatoBottone.AbilitatoVisibile, Nothing, String.Empty, String.Empty))
+      lButtonProperty.Add(New clsButtonProperty(2, CStr(IIf(mTestoBtn2 <> String.Empty, mTestoBtn2, "NO")), ucPulsantiera.StatoBottone.AbilitatoVisibile, Nothing, String.Empty, String.Empty))
+      lButtonProperty.Add(New clsButtonProperty(3, mTestoBtn3, ucPulsantiera.StatoBottone.NonVisibile, Nothing, String.Empty, String.Empty))
+      lButtonProperty.Add(New clsButtonProperty(4, mTestoBtn4, ucPulsantiera.StatoBottone.NonVisibile, Nothing, String.Empty, String.Empty))
+      lButtonProperty.Add(New clsButtonProperty(5, mTestoBtn5, ucPulsantiera.StatoBottone.NonVisibile, Nothing, String.Empty, String.Empty))
     ElseIf (mButton And (vbYesNoCancel Or vbYesNo)) = vbYesNoCancel Then
-      lButtonProperty.Add(New clsButtonProperty(1, CStr(IIf(mTestoBtn1 <> String.Empty, mTestoBtn1, "SI")), 5, Nothing, String.Empty, String.Empty))
-      lButtonProperty.Add(New clsButtonProperty(2, CStr(IIf(mTestoBtn2 <> String.Empty, mTestoBtn2, "NO")), 5, Nothing, String.Empty, String.Empty))
-      lButtonProperty.Add(New clsButtonProperty(3, mTestoBtn3, 8, Nothing, String.Empty, String.Empty))
-      lButtonProperty.Add(New clsButtonProperty(4, mTestoBtn4, 8, Nothing, String.Empty, String.Empty))
-      lButtonProperty.Add(New clsButtonProperty(5, CStr(IIf(mTestoBtn5 <> String.Empty, mTestoBtn5, "ANNULLA")), 5, Nothing, String.Empty, String.Empty))
+      lButtonProperty.Add(New clsButtonProperty(1, CStr(IIf(mTestoBtn1 <> String.Empty, mTestoBtn1, "SI")), ucPulsantiera.StatoBottone.AbilitatoVisibile, Nothing, String.Empty, String.Empty))
+      lButtonProperty.Add(New clsButtonProperty(2, CStr(IIf(mTestoBtn2 <> String.Empty, mTestoBtn2, "NO")), ucPulsantiera.StatoBottone.AbilitatoVisibile, Nothing, String.Empty, String.Empty))
+      lButtonProperty.Add(New clsButtonProperty(3, mTestoBtn3, ucPulsantiera.StatoBottone.NonVisibile, Nothing, String.Empty, String.Empty))
+      lButtonProperty.Add(New clsButtonProperty(4, mTestoBtn4, ucPulsantiera.StatoBottone.NonVisibile, Nothing, String.Empty, String.Empty))
+      lButtonProperty.Add(New clsButtonProperty(5, CStr(IIf(mTestoBtn5 <> String.Empty, mTestoBtn5, "ANNULLA")), ucPulsantiera.StatoBottone.AbilitatoVisibile, Nothing, String.Empty, String.Empty))
     Else
-      lButtonProperty.Add(New clsButtonProperty(1, mTestoBtn1, 8, Nothing, String.Empty, String.Empty))
-      lButtonProperty.Add(New clsButtonProperty(2, mTestoBtn2, 8, Nothing, String.Empty, String.Empty))
-      lButtonProperty.Add(New clsButtonProperty(3, CStr(IIf(mTestoBtn3 <> String.Empty, mTestoBtn3, "OK")), 5, Nothing, String.Empty, String.Empty))
-      lButtonProperty.Add(New clsButtonProperty(4, mTestoBtn4, 8, Nothing, String.Empty, String.Empty))
+      lButtonProperty.Add(New clsButtonProperty(1, mTestoBtn1, ucPulsantiera.StatoBottone.NonVisibile, Nothing, String.Empty, String.Empty))
+      lButtonProperty.Add(New clsButtonProperty(2, mTestoBtn2, ucPulsantiera.StatoBottone.NonVisibile, Nothing, String.Empty, String.Empty))
+      lButtonProperty.Add(New clsButtonProperty(3, CStr(IIf(mTestoBtn3 <> String.Empty, mTestoBtn3, "OK")), ucPulsantiera.StatoBottone.AbilitatoVisibile, Nothing, String.Empty, String.Empty))
+      lButtonProperty.Add(New clsButtonProperty(4, mTestoBtn4, ucPulsantiera.StatoBottone.NonVisibile, Nothing, String.Empty, String.Empty))
       lButtonProperty.Add(New clsButtonProperty(5, CStr(IIf(mTestoBtn5 <> String.Empty, mTestoBtn5, "ANNULLA")), IIf((mButton And vbOKCancel) <> 0, 5, 8), Nothing, String.Empty, String.Empty))
     End If
 

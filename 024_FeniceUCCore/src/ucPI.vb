@@ -34,8 +34,7 @@ Public Class ucPI
 
     Public Shadows Property Testo() As String
         Get
-            Dim ret As String = Me.C1CF.Text
-            Return ret
+            Return Me.C1CF.Text
         End Get
         Set(ByVal value As String)
             Me.C1CF.Text = value
