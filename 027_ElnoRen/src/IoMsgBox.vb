@@ -236,9 +236,9 @@ Public Class IoMsgBox
 
         For Cont = LBound(Tasto) To UBound(Tasto)
             Tasto(Cont) = ""
-            ' Only slots given a default caption below switch to state 5. A slot captioned only
-            ' through a TestoBtn argument keeps 8.
-            StatoTasto(Cont) = 8
+            ' Only slots given a default caption below switch to AbilitatoVisibile. A slot captioned
+            ' only through a TestoBtn argument keeps NonVisibile.
+            StatoTasto(Cont) = cntPulsantiera.StatoBottone.NonVisibile
         Next Cont
 
         txMex.Text = mMex
@@ -261,15 +261,15 @@ Public Class IoMsgBox
         End If
 
         Tasto(3) = "OK"
-        StatoTasto(3) = 5
+        StatoTasto(3) = cntPulsantiera.StatoBottone.AbilitatoVisibile
 
         If (mButton And &H7) = MsgBoxStyle.YesNo Then
             Tasto(1) = "SI"
             Tasto(2) = "NO"
             Tasto(3) = ""
-            StatoTasto(1) = 5
-            StatoTasto(2) = 5
-            StatoTasto(3) = 8
+            StatoTasto(1) = cntPulsantiera.StatoBottone.AbilitatoVisibile
+            StatoTasto(2) = cntPulsantiera.StatoBottone.AbilitatoVisibile
+            StatoTasto(3) = cntPulsantiera.StatoBottone.NonVisibile
         End If
 
 
@@ -280,14 +280,14 @@ Public Class IoMsgBox
             Tasto(2) = "NO"
             Tasto(3) = ""
             Tasto(5) = "ANNULLA"
-            StatoTasto(1) = 5
-            StatoTasto(2) = 5
-            StatoTasto(3) = 8
-            StatoTasto(5) = 5
+            StatoTasto(1) = cntPulsantiera.StatoBottone.AbilitatoVisibile
+            StatoTasto(2) = cntPulsantiera.StatoBottone.AbilitatoVisibile
+            StatoTasto(3) = cntPulsantiera.StatoBottone.NonVisibile
+            StatoTasto(5) = cntPulsantiera.StatoBottone.AbilitatoVisibile
         End If
         If (mButton And &H7) = MsgBoxStyle.OkCancel Then
             Tasto(5) = "ANNULLA"
-            StatoTasto(5) = 5
+            StatoTasto(5) = cntPulsantiera.StatoBottone.AbilitatoVisibile
         End If
 
 

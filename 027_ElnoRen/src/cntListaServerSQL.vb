@@ -76,8 +76,7 @@ Public Class cntListaServerSQL
 
 
         Function GetInteger(ByVal Section As String, ByVal Key As String, ByVal [Default] As Integer) As Integer
-            Dim tmp As Integer = GetPrivateProfileInt(Section, Key, [Default], strFilename)
-            Return tmp
+            Return GetPrivateProfileInt(Section, Key, [Default], strFilename)
         End Function
 
 
@@ -430,8 +429,7 @@ Public Class cntListaServerSQL
     Function ReadINI(ByVal Sezione As String, ByVal Chiave As String, ByVal lpDefault As String) As String
         Dim strFileini As String = m_PercorsoExe & "\ALAPAGPLUS.ini"
         Dim ini As New IniFile(strFileini)
-        Dim tmp As String = ini.GetString(Sezione, Chiave, lpDefault)
-        Return tmp
+        Return ini.GetString(Sezione, Chiave, lpDefault)
     End Function
 
     Private Sub cmbServer_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbServer.SelectedIndexChanged

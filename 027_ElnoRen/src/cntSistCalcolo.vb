@@ -400,8 +400,7 @@ Public Class cntSistCalcolo
             Dim s As Stream = New DeflaterOutputStream(ms)
             s.Write(bytData, 0, bytData.Length)
             s.Close()
-            Dim compressedData As Byte() = CType(ms.ToArray(), Byte())
-            Return compressedData
+            Return ms.ToArray()
         Catch ex As Exception
             Throw
         End Try
