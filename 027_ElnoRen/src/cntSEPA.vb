@@ -685,7 +685,7 @@ Public Class cntSEPA
                                 writer.WriteStartElement("RmtInf")
                                 writer.WriteStartElement("Ustrd")
 
-                                Dim rsText2 As String = String.Empty
+                                Dim TestoCausale As String = String.Empty
 
                                 If Descrizione <> String.Empty Then
 
@@ -697,16 +697,16 @@ Public Class cntSEPA
                                     If n22 > 0 Then
                                         TestoRimpiazzo = " " & m_GenDP(n22).valore & " "
                                     End If
-                                    rsText2 = SostituisciSegnaposti(Descrizione, TestoRimpiazzo, " periodo " & Periodo & " ")
-                                    rsText2 = rsText2.Trim
+                                    TestoCausale = SostituisciSegnaposti(Descrizione, TestoRimpiazzo, " periodo " & Periodo & " ")
+                                    TestoCausale = TestoCausale.Trim
 
                                 Else
 
-                                    rsText2 = "Accredito stipendi-emolumenti periodo " & Periodo
+                                    TestoCausale = "Accredito stipendi-emolumenti periodo " & Periodo
 
                                 End If
 
-                                writer.WriteString(rsText2)
+                                writer.WriteString(TestoCausale)
 
                                 writer.WriteEndElement()
                                 writer.WriteEndElement()
