@@ -18,28 +18,28 @@ Public Class frmVisualizzaReport
             Dim xml As XmlDocument = New XmlDocument()
             xml.Load(PercorsoReport)
 
-            Dim nodoErrato As XmlNode
-            Dim nodoRegistroNominativo As XmlNode
+            Dim nodoConnectionString As XmlNode
+            Dim nodoReport As XmlNode
             Dim nodoDataSource As XmlNode
             Dim nodoConnection As XmlNode
             Dim nodoStatement As XmlNode
 
-            Dim listofDBConnectionConstants As XmlNode = xml.SelectSingleNode("Reports")
-            Dim listofDBConstants As XmlNodeList = listofDBConnectionConstants.SelectNodes("Report")
+            Dim nodoReports As XmlNode = xml.SelectSingleNode("Reports")
+            Dim elencoReport As XmlNodeList = nodoReports.SelectNodes("Report")
 
             'CICLO FOR PER CAMBIARE LA STRINGA DI CONNESSIONE E LA STRINGA SQL
             Dim x As Integer = 0
-            Do While x < listofDBConstants.Count
+            Do While x < elencoReport.Count
                 'RICERCA delle singole informazioni de cambiare ed e la ConnectionString
-                nodoRegistroNominativo = listofDBConstants(x) 'report attuale
+                nodoReport = elencoReport(x) 'report attuale
 
-                nodoDataSource = nodoRegistroNominativo.SelectSingleNode("DataSources") 'nodo DataSources
+                nodoDataSource = nodoReport.SelectSingleNode("DataSources") 'nodo DataSources
                 nodoConnection = nodoDataSource.SelectSingleNode("DataSource") 'nodo DataSource
 
                 'CAMBIO DEL NODO CONNECTIONSTRING
-                nodoErrato = nodoConnection.SelectSingleNode("ConnectionString")
+                nodoConnectionString = nodoConnection.SelectSingleNode("ConnectionString")
                 'sistemo la stringa di connessione
-                nodoErrato.InnerText = ConnectionString &
+                nodoConnectionString.InnerText = ConnectionString &
                                        ";Provider=SQLOLEDB.1;" &
                                        "Persist Security Info=True;Auto Translate=True"
 

@@ -195,13 +195,13 @@ Public Class selPercipiente
     ''' </summary>
     Public Sub AggiungiNuovo(Optional ByVal CodFisc As String = "")
         Dim miotimer As Stopwatch = Stopwatch.StartNew
-        Dim e As Single
+        Dim msTrascorsi As Single
         Do
             CaricaDati()
             cmbPerc.SelectedValue = CodFisc
             miotimer.Stop()
-            e = miotimer.ElapsedMilliseconds.ToString
-            If e > 5000 Then
+            msTrascorsi = miotimer.ElapsedMilliseconds.ToString
+            If msTrascorsi > 5000 Then
                 Exit Do
             Else
                 miotimer.Start()
@@ -216,15 +216,15 @@ Public Class selPercipiente
     ''' </summary>
     Public Sub AggiornaDip(ByVal CoNo As String, Optional ByVal CodFisc As String = "")
         Dim miotimer As Stopwatch = Stopwatch.StartNew
-        Dim e As Single
-        Dim NN As String
-        NN = CoNo & " - " & CodFisc
-        Do While cmbPerc.Text <> NN
+        Dim msTrascorsi As Single
+        Dim TestoAtteso As String
+        TestoAtteso = CoNo & " - " & CodFisc
+        Do While cmbPerc.Text <> TestoAtteso
             CaricaDati()
             cmbPerc.SelectedValue = CodFisc
             miotimer.Stop()
-            e = miotimer.ElapsedMilliseconds.ToString
-            If e > 5000 Then
+            msTrascorsi = miotimer.ElapsedMilliseconds.ToString
+            If msTrascorsi > 5000 Then
                 Exit Do
             Else
                 miotimer.Start()
