@@ -80,9 +80,8 @@ Public Class frmLoginUtente
 #Region "Gestione dei Keypress"
 
 	Private Sub frmLogin_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyUp
-		Dim c As Boolean = True
 		' KeyPreview is set, so Shift+Space is caught from any control in the form.
-		If e.Shift = c Then
+		If e.Shift Then
 			If e.KeyCode = System.Windows.Forms.Keys.Space Then
 				'Comportamento spazio come nella form originale
 				CLogin.CompilaPassword()

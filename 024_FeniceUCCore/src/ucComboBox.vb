@@ -14,7 +14,6 @@ Public Class ucComboBox
     Private mConnstring As String
     Dim VociComboBoxTA
     Public Sub Init(ConnString As String, NomeOggetto As String, Optional DisplayMember As String = "Descrizione", Optional Larghezza As Integer = 0, Optional DataSet As List(Of EvmeLin.Models.TVociComboBox) = Nothing)
-        Dim bt As String = NomeOggetto
 
         If Larghezza > 0 Then
             cmbBox.Width = Larghezza
@@ -38,7 +37,7 @@ Public Class ucComboBox
                 cmbBox.Text = String.Empty
             Else
                 Using DBGEN As APWGENContext = New APWGENContext(ConnString)
-                    VociComboBoxTA = DBGEN.TVociComboBoxs.Where(Function(x) x.Oggetto.Equals(bt)).ToList
+                    VociComboBoxTA = DBGEN.TVociComboBoxs.Where(Function(x) x.Oggetto.Equals(NomeOggetto)).ToList
                     cmbBox.ItemsValueMember = "Valore"
                     cmbBox.ItemsDisplayMember = DisplayMember
                     cmbBox.ItemsDataSource = VociComboBoxTA

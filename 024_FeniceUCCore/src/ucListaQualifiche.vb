@@ -15,7 +15,6 @@ Public Class ucListaQualifiche
 
     Public Sub Init(CodErogante As Integer, ConnString As String, Optional Larghezza As Integer = 0)
 
-        Dim db As Integer = CodErogante
         If Larghezza > 0 Then cmbQualifiche.Width = Larghezza
         mConnstring = ConnString
 
@@ -26,10 +25,10 @@ Public Class ucListaQualifiche
                 ' Non specificata entry. Sorting is on display text as strings, so code 10 comes
                 ' before 2.
                 QualificheTA = (From q In x.ZTabQualifiches.AsEnumerable()
-                                Where q.CodErogante.Equals(db)
+                                Where q.CodErogante.Equals(CodErogante)
                                 Select Codice = "0", Descrizione = "Non specificata", C = "0 - Non specificata").Union(
                                (From a In x.ZTabQualifiches
-                                Where a.CodErogante.Equals(db)
+                                Where a.CodErogante.Equals(CodErogante)
                                 Select Codice = a.Codice, Descrizione = a.Descrizione, C = String.Concat(a.Codice, " - ", a.Descrizione))).OrderBy(Function(a) a.C).ToList
 
 
