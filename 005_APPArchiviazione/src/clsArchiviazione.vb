@@ -567,10 +567,10 @@ Public Class clsArchiviazione
                         wr.Close()
                         DRead.Close()
 
-                        Dim obj1 As New clsMergePDF
+                        Dim objMergePDF As New clsMergePDF
                         ' GetTempPath already ends with a backslash, so this path has a doubled
                         ' separator. Windows resolves it to the same file written above.
-                        obj1.MergePDF(Path.GetTempPath & "\ZalberixPagPLUS\" & NomeArchivio, DestinazioneFile & "\" & NomeArchivio)
+                        objMergePDF.MergePDF(Path.GetTempPath & "\ZalberixPagPLUS\" & NomeArchivio, DestinazioneFile & "\" & NomeArchivio)
 
                     Else
                         Dim fs As New FileStream(DestinazioneFile & "\" & NomeArchivio, FileMode.Create, FileAccess.ReadWrite)
