@@ -295,12 +295,12 @@ Partial Public Class cntDuplicheDett
     End Function
 
     Function EseguiSQL(ByVal stSQL As String) As Boolean
-        Dim rs As New Data.SqlClient.SqlCommand
+        Dim cmd As New Data.SqlClient.SqlCommand
         Try
-            rs.CommandText = stSQL
-            rs.Connection = GlobERO
-            rs.ExecuteNonQuery()
-            rs = Nothing
+            cmd.CommandText = stSQL
+            cmd.Connection = GlobERO
+            cmd.ExecuteNonQuery()
+            cmd = Nothing
             EseguiSQL = True
         Catch E As Exception
             MsgBox(E.Message & " in EseguiSQL")
