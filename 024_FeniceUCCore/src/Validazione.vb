@@ -120,28 +120,28 @@ Public Class Validazione
     Private Shared Sub StampaCappello()
 
         Dim RisValorizzato As String
-        Dim NomeFileUtgPieg As String = PathFileDaValidare & "\" & NomeFileValidazione
+        Dim PercorsoRisultato As String = PathFileDaValidare & "\" & NomeFileValidazione
         Try
 
             ' The result file is both a plain log and an INI store. A missing ERRORI key means no
             ' totals exist yet, so zeros are written.
-            RisValorizzato = Ini_Log_File.INIRead(NomeFileUtgPieg, "RISULTATI", "ERRORI", "", NomeFileValidazione)
+            RisValorizzato = Ini_Log_File.INIRead(PercorsoRisultato, "RISULTATI", "ERRORI", "", NomeFileValidazione)
             If RisValorizzato = "" Then
                 errorcount = 0
                 filecount = 0
                 nonvalidati = 0
-                Ini_Log_File.INIWrite(NomeFileUtgPieg, "RISULTATI", "ERRORI", "0", NomeFileValidazione)
-                Ini_Log_File.INIWrite(NomeFileUtgPieg, "RISULTATI", "CONTAFILE", "0", NomeFileValidazione)
-                Ini_Log_File.INIWrite(NomeFileUtgPieg, "RISULTATI", "NON VALIDATI", "0", NomeFileValidazione)
+                Ini_Log_File.INIWrite(PercorsoRisultato, "RISULTATI", "ERRORI", "0", NomeFileValidazione)
+                Ini_Log_File.INIWrite(PercorsoRisultato, "RISULTATI", "CONTAFILE", "0", NomeFileValidazione)
+                Ini_Log_File.INIWrite(PercorsoRisultato, "RISULTATI", "NON VALIDATI", "0", NomeFileValidazione)
             Else
                 ' A non-numeric stored value makes CInt throw. The message is shown and the header
                 ' line is skipped.
                 errorcount = CInt(RisValorizzato)
-                filecount = CInt(Ini_Log_File.INIRead(NomeFileUtgPieg, "RISULTATI", "CONTAFILE", "0", NomeFileValidazione))
-                nonvalidati = CInt(Ini_Log_File.INIRead(NomeFileUtgPieg, "RISULTATI", "NON VALIDATI", "0", NomeFileValidazione))
+                filecount = CInt(Ini_Log_File.INIRead(PercorsoRisultato, "RISULTATI", "CONTAFILE", "0", NomeFileValidazione))
+                nonvalidati = CInt(Ini_Log_File.INIRead(PercorsoRisultato, "RISULTATI", "NON VALIDATI", "0", NomeFileValidazione))
             End If
 
-            Dim Scrivi As System.IO.StreamWriter = New System.IO.StreamWriter(NomeFileUtgPieg, True)
+            Dim Scrivi As System.IO.StreamWriter = New System.IO.StreamWriter(PercorsoRisultato, True)
             Scrivi.Write(vbCrLf)
             Scrivi.Write(Format(Date.Now, "dd/MM/yyyy hh:mm") + " " + fileXML + vbCrLf)
             Scrivi.Close()
@@ -155,9 +155,9 @@ Public Class Validazione
     ''' Scrive l'epilogo del documento di validazione
     ''' </summary>
     Private Shared Sub StampaCoda()
-        Dim NomeFileUtgPieg As String = PathFileDaValidare & "\" & NomeFileValidazione
+        Dim PercorsoRisultato As String = PathFileDaValidare & "\" & NomeFileValidazione
         Try
-            Dim Scrivi As New System.IO.StreamWriter(NomeFileUtgPieg, True)
+            Dim Scrivi As New System.IO.StreamWriter(PercorsoRisultato, True)
             ' A file counts once as not valid, however many errors it has.
             If errori <> 0 Then
                 nonvalidati = nonvalidati + 1
@@ -175,9 +175,9 @@ Public Class Validazione
             errorcount = errorcount + errori
             filecount = filecount + 1
 
-            Ini_Log_File.INIWrite(NomeFileUtgPieg, "RISULTATI", "ERRORI", CStr(errorcount), NomeFileValidazione)
-            Ini_Log_File.INIWrite(NomeFileUtgPieg, "RISULTATI", "CONTAFILE", CStr(filecount), NomeFileValidazione)
-            Ini_Log_File.INIWrite(NomeFileUtgPieg, "RISULTATI", "NON VALIDATI", CStr(nonvalidati), NomeFileValidazione)
+            Ini_Log_File.INIWrite(PercorsoRisultato, "RISULTATI", "ERRORI", CStr(errorcount), NomeFileValidazione)
+            Ini_Log_File.INIWrite(PercorsoRisultato, "RISULTATI", "CONTAFILE", CStr(filecount), NomeFileValidazione)
+            Ini_Log_File.INIWrite(PercorsoRisultato, "RISULTATI", "NON VALIDATI", CStr(nonvalidati), NomeFileValidazione)
 
         Catch ex As Exception
             MsgBox(ex.Message)
