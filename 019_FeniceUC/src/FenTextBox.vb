@@ -39,10 +39,10 @@ Public Class FenTextBox
     ''' " passes as five digits. Empty text always has the wrong length, so it is coloured as an
     ''' error whatever CampoObbligatorio says.
     ''' </summary>
-    Private Sub ControlloSemplice(ByVal v As Integer, soloNumeri As TipoFiltro)
+    Private Sub ControlloSemplice(ByVal Lunghezza As Integer, Filtro As TipoFiltro)
 
-        If Len(Trim(Me.Text)) = v Then
-            Select Case soloNumeri
+        If Len(Trim(Me.Text)) = Lunghezza Then
+            Select Case Filtro
                 Case TipoFiltro.none
                     Me.BackColor = Control.DefaultBackColor
                 Case TipoFiltro.soloCaratteri
