@@ -6,7 +6,7 @@
 Partial Public Module UniDM
 
     ''' <summary>
-    ''' DP codes: the same as UniDM.7 reads by number for the same record (company body 1065, worker and
+    ''' DP codes: the same as UniDM.Trascodifica500-600.vb reads by number for the same record (company body 1065, worker and
     ''' employer tribute 160 and 149, instalment 152; 1026 the DP that TotalizzaPercipiente compares).
     ''' TipoRecordTotali: the repository names no DP for the record type, so 0 (an empty DP) leaves every
     ''' "T" rule on its plain branch.
@@ -28,7 +28,7 @@ Partial Public Module UniDM
     End Enum
 
     ''' <summary>
-    ''' Model of the temporary print rows: the UniEMENS detail, model 18 (as UniDM.6 writes it).
+    ''' Model of the temporary print rows: the UniEMENS detail, model 18 (as UniDM.Trascodifica1500-1600.vb writes it).
     ''' </summary>
     Private Enum TStampeTemporanee
         Emens = 18
