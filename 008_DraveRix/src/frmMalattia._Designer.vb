@@ -1,4 +1,0 @@
-Partial Class frmMalattia
-    Inherits System.Windows.Forms.Form
-
-End Class
