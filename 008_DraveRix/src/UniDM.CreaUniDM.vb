@@ -16,9 +16,8 @@ Partial Public Module UniDM
 
     'Gestione dei dati per tabelle comuni UniEMENS
 
-    'CR193 Passaggio a UniEMENS 7.1.0
+    'Passaggio a UniEMENS 7.1.0
 
-    'Sistemazione definitiva selezione combo erogante abilitati SP - fase3 - att3 - CR 08/02/2023
 
 
 #End Region
@@ -39,14 +38,14 @@ Partial Public Module UniDM
                 ' These report codes are cleared before anything is written, so rows from an
                 ' earlier run never mix with this one. Rows written below use code 18.
                 Dim eventiAttesi() As Integer = {17, 18, 37, 58, 99}
-                'CR193 Passaggio a UniEMENS 7.1.0
+                'Passaggio a UniEMENS 7.1.0
                 Dim tmp As New ClsStampeTemporanee(Parametri.ConnStringGen, Parametri.IDUtente)
                 tmp.Delete(eventiAttesi.ToList, 0)
                 'Initialize progress bar
                 frmAvanz.Init(My.Resources.Resource1.Splash, My.Resources.Resource1.LogoBRAVOLIN, ElencoErog_perc.Count, 6, 0, "Erogante", "Percipiente", Nothing, Nothing, New Font("Arial", 10, FontStyle.Bold))
                 'Ciclo 1: Erogante
                 For Each E In ElencoErog_perc
-                    'CR1182 Resolve Cannot access a disposed object error
+                    'Resolve Cannot access a disposed object error
                     'These exceptions occur after you dispose the context object and then try to access
                     'a query variable. In EF the query variable has a reference to the context object,
                     'so when it is disposed EF cannot execute the query so it throws this exception.
@@ -59,13 +58,13 @@ Partial Public Module UniDM
                         frmAvanz.Max2 = E.ListaPercipienti.Count + 1
                         frmAvanz.IncBar("P", 1, $"{E.CodErogante} - {AE(0).Rags}", "")
 
-                        'CR193 Passaggio a UniEMENS 7.1.0
+                        'Passaggio a UniEMENS 7.1.0
                         If Nz(AE(0).Stdm, False, True) Then
                             'Imposta il totalizzatore iniziale per erogante
                             Dim TotalizzatoriENPALS As New List(Of clsNumeratoriENPALS)
                             'sistemazione periodo di riferimento dell'ente
                             Periodo = String.Empty
-                            'CR193 Passaggio a UniEMENS 7.1.0
+                            'Passaggio a UniEMENS 7.1.0
                             AM = dbCORRENTE.ZAusMeseTabs.Where(Function(x) x.CodErogante = E.CodErogante).ToList
                             If AM.Any Then
                                 ' Drops the first three characters of Dat2. A Dat2 shorter than
@@ -82,7 +81,7 @@ Partial Public Module UniDM
                                 Else
                                     DPOrdinamento = 1026
                                 End If
-                                'CR1182 Resolve Cannot access a disposed object error
+                                'Resolve Cannot access a disposed object error
                                 Using dbGEN = New APWGENContext(Parametri.ConnStringGen)
                                     'Ciclo 2: Percipiente
                                     For Each P In E.ListaPercipienti
@@ -108,7 +107,6 @@ Partial Public Module UniDM
                                                     QD = Nz(qQ2(0).DescBreve, "", True)
                                                 End If
                                                 With mGenDP
-                                                    'Sistemazione definitiva segnalazione 501 - Fase3 - att11 - CR 08/02/2023
                                                     Dim Operatore As String = Left(QF, 50) & " - " & Left(QD, 40)
                                                     Dim Sottotipo_Op As String = String.Empty
                                                     ' The "(NO DS)" suffix and a subtype are set only
@@ -186,7 +184,7 @@ Partial Public Module UniDM
                                 ' with empty totals.
                                 StampaErr(0, "Ausiliaria mese non trovata per l'erogante " & E.CodErogante, "CreaUniDM", "")
                             End If
-                            'CR1182 Resolve Cannot access a disposed object error
+                            'Resolve Cannot access a disposed object error
                             StampaAnteprimaRiepilogo(E, TotalizzatoriENPALS)
                         Else
                             StampaErr(0, "Erogante " & E.CodErogante & " non abilitato alla generazione UniEMENS", "CreaUniDM", "")
