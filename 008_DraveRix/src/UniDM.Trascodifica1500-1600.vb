@@ -148,7 +148,7 @@ Partial Public Module UniDM
                               }.ToList
 
                                 InserisciDPRicorrenti(imp)
-                                stamp.InserisciRecord(CodErogante, CodPercipiente, 18, 0, Key, Record, imp, {False}.ToList)
+                                stamp.InserisciRecord(CodErogante, CodPercipiente, TStampeTemporanee.Emens, 0, Key, Record, imp, {False}.ToList)
                             End With
                         End If
                     End If

@@ -133,7 +133,7 @@ Partial Public Class frmMalattia
 
             CaricaSchemaScaricoDati()
 
-            cGestInput.CancColor(DirectCast(Me, Control), visMsgBoxStop)
+            cGestInput.CancColor(Me, visMsgBoxStop)
 
             m_SemaforoRetribuzione = E_Semaforo.Verde
             m_SemaforoINPS = E_Semaforo.Verde
