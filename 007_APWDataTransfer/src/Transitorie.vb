@@ -108,7 +108,7 @@ Public Class Transitorie
     ''' </summary>
     Public Sub RipristinoTransitoria(ByRef Ava As FeniceUCCore.frmAvanzamento, Optional ByVal PathZip As String = "")
 
-        Dim FileFileNonAbilitato As Boolean = False
+        Dim FileNonAbilitato As Boolean = False
 
         ' Sized to the IncBar steps that follow; adding or removing a table changes that count.
         Ava.Max2 = 92
@@ -145,7 +145,7 @@ Public Class Transitorie
 
 
                     ' The employer code stored in the file must equal the target code, otherwise
-                    ' FileFileNonAbilitato is set and nothing is restored. A file whose gErogante
+                    ' FileNonAbilitato is set and nothing is restored. A file whose gErogante
                     ' is Nothing makes this comparison throw, and the catch shows the message.
                     If datasave.erogante.gErogante.CodErogante = mCodErogante Then
                         ' controllo se è un file ditta base da ripristinare
@@ -609,15 +609,15 @@ Public Class Transitorie
                             End If
                         End If
                     Else
-                        FileFileNonAbilitato = True
+                        FileNonAbilitato = True
                     End If
                 End If
             Else
-                FileFileNonAbilitato = True
+                FileNonAbilitato = True
             End If
             ' This message is shown only for a base-company restore. An ordinary restore with a
             ' missing file or another employer's data ends without any message.
-            If FileFileNonAbilitato AndAlso mRipristinoDittaBase Then
+            If FileNonAbilitato AndAlso mRipristinoDittaBase Then
                 Dim f As New frmMsgBox
                 f.Init("Il file specificato non contiene dati congrui!", MsgBoxStyle.Exclamation, TitoloFMBR)
             End If
@@ -637,7 +637,7 @@ Public Class Transitorie
     Public Sub CopiaTransitoria(ByRef Ava As FeniceUCCore.frmAvanzamento)
         Dim datasave As New APWEntityExt.ClsTransitorie
         Dim erogante As APWEntityExt.ClsErogante
-        Dim FileFileNonAbilitato As Boolean = False
+        Dim FileNonAbilitato As Boolean = False
         Dim NomeErogante As String = String.Empty
 
         ' Sized to the IncBar steps that follow; adding or removing a table changes that count.
