@@ -11,10 +11,10 @@ Public Class Uniemens
         Public documento As XmlDocument
         Public indirizzo As String
     End Structure
-    Private Uniemenstemp As New List(Of Uniemen)
+    Private ListaUniemens As New List(Of Uniemen)
     Public Property mittente(Index As Integer) As String
         Get
-            Return Uniemenstemp.Item(Index).mittente
+            Return ListaUniemens.Item(Index).mittente
         End Get
         Set(value As String)
             ' The changed entry stays at its index, so the caller's index keeps pointing at it.
@@ -23,12 +23,12 @@ Public Class Uniemens
             temp.documento = documento(Index)
             temp.indirizzo = indirizzo(Index)
             temp.mittente = value
-            Uniemenstemp(Index) = temp
+            ListaUniemens(Index) = temp
         End Set
     End Property
     Public Property documento(Index As Integer) As XmlDocument
         Get
-            Return Uniemenstemp.Item(Index).documento
+            Return ListaUniemens.Item(Index).documento
         End Get
         Set(value As XmlDocument)
             Dim temp As Uniemen
@@ -36,15 +36,15 @@ Public Class Uniemens
             temp.documento = documento(Index)
             temp.indirizzo = indirizzo(Index)
             temp.documento = value
-            Uniemenstemp(Index) = temp
+            ListaUniemens(Index) = temp
         End Set
     End Property
     Public ReadOnly Property index(mittente As String) As Integer
         Get
             ' Returns the first match. With no match the getter ends without Return and yields 0,
             ' so call contains first to tell a miss from position 0.
-            For i = 0 To Uniemenstemp.Count - 1
-                If Uniemenstemp.Item(i).mittente = mittente Then
+            For i = 0 To ListaUniemens.Count - 1
+                If ListaUniemens.Item(i).mittente = mittente Then
                     Return i
                 End If
             Next
@@ -52,7 +52,7 @@ Public Class Uniemens
     End Property
     Public Property indirizzo(Index As Integer) As String
         Get
-            Return Uniemenstemp.Item(Index).indirizzo
+            Return ListaUniemens.Item(Index).indirizzo
         End Get
         Set(value As String)
             Dim temp As Uniemen
@@ -60,7 +60,7 @@ Public Class Uniemens
             temp.documento = documento(Index)
             temp.indirizzo = indirizzo(Index)
             temp.indirizzo = value
-            Uniemenstemp(Index) = temp
+            ListaUniemens(Index) = temp
 
         End Set
     End Property
@@ -69,32 +69,32 @@ Public Class Uniemens
         temp.mittente = mittente
         temp.documento = document
         temp.indirizzo = indirizzo
-        Uniemenstemp.Add(temp)
+        ListaUniemens.Add(temp)
     End Sub
     Public Sub removeAt(index As Integer)
-        Uniemenstemp.RemoveAt(index)
+        ListaUniemens.RemoveAt(index)
     End Sub
     Public Function contains(mittente As String) As Boolean
         contains = False
-        For i = 0 To Uniemenstemp.Count - 1
-            If Uniemenstemp.Item(i).mittente = mittente Then
+        For i = 0 To ListaUniemens.Count - 1
+            If ListaUniemens.Item(i).mittente = mittente Then
                 contains = True
             End If
         Next
     End Function
     Public Sub remove(mittente As String)
-        Dim temp As Boolean = False
+        Dim Rimosso As Boolean = False
         Dim index As Integer = 0
         ' Only the first entry with this sender is removed; later duplicates stay.
-        While Not temp And index < Uniemenstemp.Count
-            If Uniemenstemp.Item(index).mittente = mittente Then
-                temp = True
-                Uniemenstemp.RemoveAt(index)
+        While Not Rimosso And index < ListaUniemens.Count
+            If ListaUniemens.Item(index).mittente = mittente Then
+                Rimosso = True
+                ListaUniemens.RemoveAt(index)
             End If
             index += 1
         End While
     End Sub
     Public Function count() As Integer
-        Return Uniemenstemp.Count
+        Return ListaUniemens.Count
     End Function
 End Class

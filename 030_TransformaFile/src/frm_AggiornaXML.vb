@@ -34,7 +34,7 @@ Public Class frm_AggiornaXML
     '
     ' Sub EsaminaGiorno_G (DenunciaIndividuale As XmlNode, DatiRetributivi As XmlNode,  nodi_Giorno As XmlNodeList, AnnoMeseDenuncia As String, gCond As Boolean, conLav As Boolean)
     '
-    ' Sub ggContr_Lavor (Giorno_Selezionato As XmlNode, data As DateTime, test As String, stringaLav As String, AnnoMeseDenuncia As String, ByRef lavoratoreIns As Boolean)
+    ' Sub ggContr_Lavor (Giorno_Selezionato As XmlNode, data As DateTime, primoFiglio As String, stringaLav As String, AnnoMeseDenuncia As String, ByRef lavoratoreIns As Boolean)
     '
     ' Sub compilaLog_utente (s As String, lavoratoreIns As Boolean) 
     '
@@ -287,40 +287,40 @@ Public Class frm_AggiornaXML
 
     End Sub
 
-    Private Function OrdinaFile(p As XmlDocument) As XmlDocument
+    Private Function OrdinaFile(documento As XmlDocument) As XmlDocument
         Dim list As List(Of XmlNode) = New List(Of XmlNode)()
-        Dim iti As XmlNode = Nothing
-        Dim z As String
-        Dim max As String = Nothing
+        Dim scambio As XmlNode = Nothing
+        Dim annoMese As String
+        Dim annoMeseMinimo As String = Nothing
         Dim nodes As XmlNodeList
-        Dim x As New XmlDocument()
-        Dim Y As XmlNode
-        Dim root As XmlNode = p.DocumentElement
+        Dim ordinato As New XmlDocument()
+        Dim nodoImportato As XmlNode
+        Dim root As XmlNode = documento.DocumentElement
         Try
-            nodes = p.SelectNodes("//Azienda")
+            nodes = documento.SelectNodes("//Azienda")
 
             For i As Integer = 0 To nodes.Count - 1
                 list.Add(nodes(i))
             Next
             For i As Integer = 0 To list.Count - 1
                 For j As Integer = i + 1 To list.Count - 1
-                    If IsNothing(max) Then
-                        max = list(i).SelectSingleNode("AnnoMeseDenuncia").InnerText
+                    If IsNothing(annoMeseMinimo) Then
+                        annoMeseMinimo = list(i).SelectSingleNode("AnnoMeseDenuncia").InnerText
                     End If
-                    z = list(j).SelectSingleNode("AnnoMeseDenuncia").InnerText
+                    annoMese = list(j).SelectSingleNode("AnnoMeseDenuncia").InnerText
                     ' This is a plain text comparison. A year-month written with four and two
                     ' digits orders the same as text and as time. A smaller value found later is
                     ' swapped into position i and becomes the new bound, so after each inner loop
                     ' position i holds the earliest month.
-                    If max > z Then
-                        max = z
-                        iti = list(i)
+                    If annoMeseMinimo > annoMese Then
+                        annoMeseMinimo = annoMese
+                        scambio = list(i)
                         list.Item(i) = list(j)
-                        list.Item(j) = iti
+                        list.Item(j) = scambio
                     End If
                 Next
                 ' Reset so the next pass takes its bound from the element now at position i.
-                max = Nothing
+                annoMeseMinimo = Nothing
             Next
             ' Azienda nodes must be direct children of the root, or RemoveChild raises and the
             ' Catch returns an empty document. Removing and re-appending places every Azienda
@@ -329,17 +329,17 @@ Public Class frm_AggiornaXML
                 root.RemoveChild(nodes(j))
             Next
             For y_i As Integer = 0 To list.Count - 1
-                Y = p.ImportNode(list(y_i), True)
-                root.AppendChild(Y)
+                nodoImportato = documento.ImportNode(list(y_i), True)
+                root.AppendChild(nodoImportato)
             Next
             ' The result is a new document built from the root element only. The XML declaration
             ' and anything outside the root are not carried over.
-            x.LoadXml(root.OuterXml)
+            ordinato.LoadXml(root.OuterXml)
         Catch t As Exception
             MsgBox("Errore nell'ordinamento del file Uniemens", vbOKOnly + vbCritical)
         End Try
-        ' On error x is still empty, so the caller receives a document with no root.
-        Return x
+        ' On error ordinato is still empty, so the caller receives a document with no root.
+        Return ordinato
     End Function
 
     ''' <summary>
@@ -350,15 +350,15 @@ Public Class frm_AggiornaXML
     Private Function UnisciperMittente(primoFile As XmlDocument, secondoFile As XmlDocument) As XmlDocument
         Dim root As XmlNode = primoFile.DocumentElement, yItem As XmlNode
         Dim yItemList = secondoFile.SelectNodes("//Azienda")
-        Dim nodesToAdd As XmlNodeList, x As New XmlDocument()
+        Dim nodesToAdd As XmlNodeList, unito As New XmlDocument()
         If yItemList.Count <> 0 Then
             For y_i As Integer = 0 To yItemList.Count - 1
                 yItem = primoFile.ImportNode(yItemList(y_i), True)
                 root.AppendChild(yItem)
             Next
         End If
-        x.LoadXml(root.OuterXml)
-        Return x
+        unito.LoadXml(root.OuterXml)
+        Return unito
     End Function
 
     Private Function EsaminaMittente(fileEstratto As XmlDocument) As String
@@ -601,10 +601,10 @@ Public Class frm_AggiornaXML
 
             For i As Integer = 0 To iNumGiorni - 1
                 Dim Giorno_Selezionato As XmlNode = nodi_Giorno.Item(i)
-                Dim test As XmlNodeList = Giorno_Selezionato.ChildNodes
+                Dim figliGiorno As XmlNodeList = Giorno_Selezionato.ChildNodes
                 ' Every Giorno needs at least one child, or Item(0) is Nothing and the Catch ends
                 ' the loop for this worker.
-                Dim test2 As String = test.Item(0).OuterXml
+                Dim primoFiglio As String = figliGiorno.Item(0).OuterXml
                 'crea il nodo "TipoCoperturaGiorn" per l'inserimento nella denuncia
                 Dim xmlTipoCoperturaGiorn As XmlNode = fileEstratto.CreateNode("element", "TipoCoperturaGiorn", "")
                 ' The year comes from characters 0-3 and the month from characters 5-6 of
@@ -616,7 +616,7 @@ Public Class frm_AggiornaXML
                         ' Only a day whose sole child is the exact text <Lavorato>N</Lavorato> is
                         ' removed. The name line is logged before lavoratoreIns is set, so it
                         ' appears once, above the first change.
-                        If (test2.IndexOf("<Lavorato>N</Lavorato>") <> -1) And test.Count = 1 Then
+                        If (primoFiglio.IndexOf("<Lavorato>N</Lavorato>") <> -1) And figliGiorno.Count = 1 Then
                             datiRetributivi.RemoveChild(Giorno_Selezionato)
                             modificato = True
                             compilaLog_utente(stringaLav, lavoratoreIns)
@@ -624,11 +624,11 @@ Public Class frm_AggiornaXML
                             compilaLog(vbTab & "Rimosso nodo Data:" & AnnoMeseDenuncia & "-" & Giorno_Selezionato.Attributes(0).Value)
                         End If
                     Else
-                        ggContr_Lavor(Giorno_Selezionato, data, test2, stringaLav, AnnoMeseDenuncia, lavoratoreIns)
+                        ggContr_Lavor(Giorno_Selezionato, data, primoFiglio, stringaLav, AnnoMeseDenuncia, lavoratoreIns)
                     End If
                 Else
 
-                    ggContr_Lavor(Giorno_Selezionato, data, test2, stringaLav, AnnoMeseDenuncia, lavoratoreIns)
+                    ggContr_Lavor(Giorno_Selezionato, data, primoFiglio, stringaLav, AnnoMeseDenuncia, lavoratoreIns)
                 End If
 
             Next
@@ -653,16 +653,16 @@ Public Class frm_AggiornaXML
 
             For i As Integer = 0 To iNumGiorni - 1
                 Dim Giorno_Selezionato As XmlNode = nodi_Giorno.Item(i)
-                Dim test As XmlNodeList = Giorno_Selezionato.ChildNodes
+                Dim figliGiorno As XmlNodeList = Giorno_Selezionato.ChildNodes
                 Dim data As DateTime = New DateTime(AnnoMeseDenuncia.Substring(0, 4), AnnoMeseDenuncia.Substring(5, 2), Giorno_Selezionato.Attributes(0).Value)
 
-                Dim test2 As String = test.Item(0).OuterXml 'In questo nodo si ricavano le informazioni necessarie per determinare il valore da inserire in "TipoCoperturaGiorn"
+                Dim primoFiglio As String = figliGiorno.Item(0).OuterXml 'In questo nodo si ricavano le informazioni necessarie per determinare il valore da inserire in "TipoCoperturaGiorn"
                 If gCond Then
-                    ggContr_Lavor(Giorno_Selezionato, data, test2, stringaLav, AnnoMeseDenuncia, lavoratoreIns)
+                    ggContr_Lavor(Giorno_Selezionato, data, primoFiglio, stringaLav, AnnoMeseDenuncia, lavoratoreIns)
                 Else
                     If conLav Then
                         ' Same removal rule as in EsaminaGiorno_M.
-                        If (test2.IndexOf("<Lavorato>N</Lavorato>") <> -1) And test.Count = 1 Then
+                        If (primoFiglio.IndexOf("<Lavorato>N</Lavorato>") <> -1) And figliGiorno.Count = 1 Then
                             DatiRetributivi.RemoveChild(Giorno_Selezionato)
                             modificato = True
                             compilaLog_utente(stringaLav, lavoratoreIns)
@@ -670,7 +670,7 @@ Public Class frm_AggiornaXML
                             compilaLog(vbTab & "Rimosso nodo Data:" & AnnoMeseDenuncia & "-" & Giorno_Selezionato.Attributes(0).Value)
                         End If
                     Else
-                        ggContr_Lavor(Giorno_Selezionato, data, test2, stringaLav, AnnoMeseDenuncia, lavoratoreIns)
+                        ggContr_Lavor(Giorno_Selezionato, data, primoFiglio, stringaLav, AnnoMeseDenuncia, lavoratoreIns)
                     End If
                 End If
 
@@ -682,7 +682,7 @@ Public Class frm_AggiornaXML
         End Try
     End Sub
 
-    Private Sub ggContr_Lavor(Giorno_Selezionato As XmlNode, data As DateTime, test As String, stringaLav As String, AnnoMeseDenuncia As String, ByRef lavoratoreIns As Boolean)
+    Private Sub ggContr_Lavor(Giorno_Selezionato As XmlNode, data As DateTime, primoFiglio As String, stringaLav As String, AnnoMeseDenuncia As String, ByRef lavoratoreIns As Boolean)
         Dim xmlTipoCoperturaGiorn As XmlNode = fileEstratto.CreateNode("element", "TipoCoperturaGiorn", "")
         Dim xmlLavStat As XmlNodeList = Giorno_Selezionato.ChildNodes
         xmlTipoCoperturaGiorn.InnerText = "X"
@@ -704,7 +704,7 @@ Public Class frm_AggiornaXML
             If lavoratoreIns = True Then
                 modificato = True
             End If
-        ElseIf (test.IndexOf("<Lavorato>N</Lavorato>") <> -1) And xmlLavStat.Count = 1 Then
+        ElseIf (primoFiglio.IndexOf("<Lavorato>N</Lavorato>") <> -1) And xmlLavStat.Count = 1 Then
             If data.DayOfWeek = DayOfWeek.Sunday Then xmlTipoCoperturaGiorn.InnerText = "0"
             Giorno_Selezionato.AppendChild(xmlTipoCoperturaGiorn)
             modificato = True
@@ -738,13 +738,13 @@ Public Class frm_AggiornaXML
     ''' or File.Create raises.
     ''' </summary>
     Sub salvaLog(s1 As String) ' salva tutte le righe di log contenute nella variabile 'rapporto' sul file in memoria che, essendo 'Append' si aggiunge ai precedenti.
-        Dim IUser As Integer
+        Dim Esiste As Integer
         Dim s As FileStream
-        IUser = 0
+        Esiste = 0
         If File.Exists(NFile) Then
-            IUser = 1
+            Esiste = 1
         End If
-        If IUser = 1 Then ' appende
+        If Esiste = 1 Then ' appende
             s = File.Open(NFile, FileMode.Append)
         Else ' crea il nuovo file
             s = File.Create(NFile)
