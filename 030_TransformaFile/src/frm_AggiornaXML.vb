@@ -729,8 +729,7 @@ Public Class frm_AggiornaXML
     ''' Nothing reaches disk until salvaLog; the caller clears rapporto at the start of each run.
     ''' </summary>
     Sub compilaLog(S1 As String) ' compila una riga nel log File. La riga di log viene tenuta in memoria sino al salvataggio del file
-        Dim s As String = S1
-        rapporto = rapporto & s + vbCrLf
+        rapporto = rapporto & S1 + vbCrLf
     End Sub
 
     ''' <summary>
