@@ -23,23 +23,23 @@ Partial Public Class ClsF24Tributi
 
                 For Each Tributo In TrbEnti
 
-                    Dim aa As New QUARETROEntity.Models.FF24enti
+                    Dim RigaEnte As New QUARETROEntity.Models.FF24enti
 
-                    aa.CodErogante = Tributo.CodErogante
+                    RigaEnte.CodErogante = Tributo.CodErogante
                     ' The key is the period followed by the page as two digits, for example Peri
                     ' "2403" on page 2 gives "240302".
-                    aa.Peri = Tributo.Peri & Format(Tributo.Foglio, "00")
-                    aa.Nuri = Tributo.Nuri
-                    aa.CoSe = Tributo.CoSe
-                    aa.CaCo = Tributo.CaCo
-                    aa.CoPo = Tributo.CoPo
-                    aa.Peda = Tributo.Peda
-                    aa.Peal = Tributo.Peal
+                    RigaEnte.Peri = Tributo.Peri & Format(Tributo.Foglio, "00")
+                    RigaEnte.Nuri = Tributo.Nuri
+                    RigaEnte.CoSe = Tributo.CoSe
+                    RigaEnte.CaCo = Tributo.CaCo
+                    RigaEnte.CoPo = Tributo.CoPo
+                    RigaEnte.Peda = Tributo.Peda
+                    RigaEnte.Peal = Tributo.Peal
                     ' Amounts are rounded to 2 decimals before they are stored.
-                    aa.ImDe = Utilità.Arrotonda(Tributo.ImDe, 2)
-                    aa.ImCr = Utilità.Arrotonda(Tributo.ImCr, 2)
+                    RigaEnte.ImDe = Utilità.Arrotonda(Tributo.ImDe, 2)
+                    RigaEnte.ImCr = Utilità.Arrotonda(Tributo.ImCr, 2)
 
-                    _dbCorrente.FF24entis.Add(aa)
+                    _dbCorrente.FF24entis.Add(RigaEnte)
 
                 Next
 

@@ -136,7 +136,7 @@ Partial Public Class ClsF24Tributi
     'CALCOLA I DATI DI INAIL
     Public Sub CalcolaTributiINAIL()
         Dim Inail As Double = 0
-        Dim temp As String = Trim(CStr(Nz(F24.AE.S11, "", True)))
+        Dim PosizioneInail As String = Trim(CStr(Nz(F24.AE.S11, "", True)))
         Dim PoNu, PoCC As String
         PoNu = String.Empty : PoCC = String.Empty
         Try
@@ -144,11 +144,11 @@ Partial Public Class ClsF24Tributi
             ' characters become PoCC and the middle becomes PoNu. Example: "A12345BC" gives
             ' PoNu "12345" and PoCC "BC". A code one character long, or empty, leaves both
             ' fields empty.
-            If temp.Length > 2 Then
-                PoNu = temp.Substring(1, temp.Length - 3)
-                PoCC = temp.Substring(temp.Length - 2)
-            ElseIf temp.Length = 2 Then
-                PoCC = temp
+            If PosizioneInail.Length > 2 Then
+                PoNu = PosizioneInail.Substring(1, PosizioneInail.Length - 3)
+                PoCC = PosizioneInail.Substring(PosizioneInail.Length - 2)
+            ElseIf PosizioneInail.Length = 2 Then
+                PoCC = PosizioneInail
             End If
             If Mese = "01" And Nz(F24.AE.N05, 0, True) < 0 Then
                 ' Capacity is debits minus credits over every row already in ListaTributi, so

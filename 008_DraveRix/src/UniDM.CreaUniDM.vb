@@ -39,8 +39,8 @@ Partial Public Module UniDM
                 ' earlier run never mix with this one. Rows written below use code 18.
                 Dim eventiAttesi() As Integer = {17, 18, 37, 58, 99}
                 'Passaggio a UniEMENS 7.1.0
-                Dim tmp As New ClsStampeTemporanee(Parametri.ConnStringGen, Parametri.IDUtente)
-                tmp.Delete(eventiAttesi.ToList, 0)
+                Dim stampe As New ClsStampeTemporanee(Parametri.ConnStringGen, Parametri.IDUtente)
+                stampe.Delete(eventiAttesi.ToList, 0)
                 'Initialize progress bar
                 frmAvanz.Init(My.Resources.Resource1.Splash, My.Resources.Resource1.LogoBRAVOLIN, ElencoErog_perc.Count, 6, 0, "Erogante", "Percipiente", Nothing, Nothing, New Font("Arial", 10, FontStyle.Bold))
                 'Ciclo 1: Erogante
@@ -131,7 +131,7 @@ Partial Public Module UniDM
                                                     ValDou.Add(.CercaElemento(604).Valore)
                                                     ValDou.Add(.CercaElemento(605).Valore)
                                                     ValDou.Add(.CercaElemento(833).Valore)
-                                                    tmp.InserisciRecord(E.CodErogante, P, 18, 0, Vals, ValStr, ValDou, (New Boolean() {False}).ToList)
+                                                    stampe.InserisciRecord(E.CodErogante, P, 18, 0, Vals, ValStr, ValDou, (New Boolean() {False}).ToList)
 
                                                     'Cerco se ci sono movimentazioni per il percipiente
                                                     Dim QMov As IQueryable(Of MUniemen)

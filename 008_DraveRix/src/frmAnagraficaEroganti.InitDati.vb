@@ -236,7 +236,7 @@ Partial Public Class frmAnagraficaEroganti
         End Try
     End Sub
     ' ==========================================================================
-    Private Sub Button11_TastoPremuto() Handles Button1.TastoPremuto
+    Private Sub Button1_TastoPremuto() Handles Button1.TastoPremuto
         ' The text shows both directions, but the copy goes only from Codice Fiscale to Partita
         ' IVA.
         If MsgBoxResult.Yes = GestioneMessaggi.FinestraMessaggio($"Codice Fiscale <--> Partita IVA{vbCrLf}Si desidera veramente duplicare i dati?",
@@ -248,7 +248,7 @@ Partial Public Class frmAnagraficaEroganti
         End If
     End Sub
     ' ==========================================================================
-    Private Sub Button12_TastoPremuto() Handles Button2.TastoPremuto
+    Private Sub Button2_TastoPremuto() Handles Button2.TastoPremuto
         If MsgBoxResult.Yes = GestioneMessaggi.FinestraMessaggio($"Sede Operativa <--> Sede Fiscale{vbCrLf}Si desidera veramente duplicare i dati?",
                                                              MsgBoxStyle.YesNo + MsgBoxStyle.Question, Me.Text).TastoPremuto Then
             ' Copies operating address to fiscal address, field by field. The old fiscal values
@@ -267,7 +267,7 @@ Partial Public Class frmAnagraficaEroganti
         End If
     End Sub
     ' ==========================================================================
-    Private Sub Button13_TastoPremuto() Handles Button3.TastoPremuto
+    Private Sub Button3_TastoPremuto() Handles Button3.TastoPremuto
         If MsgBoxResult.Yes = GestioneMessaggi.FinestraMessaggio($"Sede Fiscale <--> Sede Legale{vbCrLf}Si desidera veramente duplicare i dati?",
                                                      MsgBoxStyle.YesNo + MsgBoxStyle.Question, Me.Text).TastoPremuto Then
             ' Copies fiscal address to legal address. Running Button2 first carries the operating

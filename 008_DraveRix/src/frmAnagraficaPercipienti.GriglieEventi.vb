@@ -14,7 +14,7 @@ Imports ToolTip = C1.Win.SuperTooltip.C1SuperTooltip
 Partial Public Class frmAnagraficaPercipienti
     Inherits System.Windows.Forms.Form
 
-    Private Sub Grid1_CellChanged(sender As Object, e As C1.Win.FlexGrid.RowColEventArgs) Handles GridDP.GridCellChanged
+    Private Sub GridDP_CellChanged(sender As Object, e As C1.Win.FlexGrid.RowColEventArgs) Handles GridDP.GridCellChanged
         Try
             Dim GestGriglia As FeniceUCCore.GestioneGriglie = GridDP.GestGriglia
             Dim cValoreCella As String

@@ -244,7 +244,7 @@ Public Class frmNuovoErogPerc
     ''' Starts at DateTime.MinValue, so the first key always begins a new search.
     ''' </summary>
     Private mUltimoTasto As DateTime
-    Private Sub DataGridView1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DG1.KeyPress
+    Private Sub DG1_KeyPress(sender As Object, e As KeyPressEventArgs) Handles DG1.KeyPress
         ' Controlla se è passato più di 1 secondo dall’ultimo tasto
         If (Now - mUltimoTasto).TotalSeconds > 1.0 Then
             mRicerca = String.Empty

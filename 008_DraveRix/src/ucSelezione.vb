@@ -357,7 +357,7 @@ Public Class ucSelezione
         End Try
         AbilitaGetEroganti = True
     End Sub
-    Private Sub ListErog2_SelChange(sender As Object, e As EventArgs) Handles GridErog.SelChange
+    Private Sub GridErog_SelChange(sender As Object, e As EventArgs) Handles GridErog.SelChange
         GetErogantiSelezionati()
         CaricaListaPercipienti()
         ContaSelezionati()
@@ -387,7 +387,7 @@ Public Class ucSelezione
         ImpostaDataSourceEroganti()
     End Sub
     Dim ig As String
-    Private Sub ListErog_KeyPress(sender As Object, e As KeyPressEventArgs) Handles GridErog.KeyPress
+    Private Sub GridErog_KeyPress(sender As Object, e As KeyPressEventArgs) Handles GridErog.KeyPress
         ' 13 is Enter and 48 to 57 are the digits; any other key clears the typed code.
         Select Case Asc(e.KeyChar)
             Case 13
@@ -517,7 +517,7 @@ Public Class ucSelezione
         Next
         AbilitaGetPercipienti = True
     End Sub
-    Private Sub ListPerc_SelChange(sender As Object, e As EventArgs) Handles GridPerc.SelChange
+    Private Sub GridPerc_SelChange(sender As Object, e As EventArgs) Handles GridPerc.SelChange
         GetPercipientiSelezionati()
         ContaSelezionati()
     End Sub
