@@ -131,7 +131,7 @@ Partial Public Module UniDM
                                                     ValDou.Add(.CercaElemento(604).Valore)
                                                     ValDou.Add(.CercaElemento(605).Valore)
                                                     ValDou.Add(.CercaElemento(833).Valore)
-                                                    stampe.InserisciRecord(E.CodErogante, P, 18, 0, Vals, ValStr, ValDou, (New Boolean() {False}).ToList)
+                                                    stampe.InserisciRecord(E.CodErogante, P, TStampeTemporanee.Emens, 0, Vals, ValStr, ValDou, (New Boolean() {False}).ToList)
 
                                                     'Cerco se ci sono movimentazioni per il percipiente
                                                     Dim QMov As IQueryable(Of MUniemen)
