@@ -12,14 +12,14 @@ Public Module Utilità
     Public Const CR As String = vbCrLf
 
     ''' <summary>
-    ''' Ritorna b quando a è Nothing o DBNull, altrimenti a. Con Trim ogni risultato String viene
+    ''' Ritorna SeNullo quando Valore è Nothing o DBNull, altrimenti Valore. Con Trim ogni risultato String viene
     ''' ripulito dagli spazi, anche il default: Nz(DBNull.Value) dà "" e Nz(" x ") dà "x".
     ''' </summary>
-    Public Function Nz(ByVal a As Object, Optional ByVal b As Object = "", Optional ByVal Trim As Boolean = True) As Object
-        If Not (IsNothing(a)) AndAlso Not (System.DBNull.Value.Equals(a)) Then
-            Nz = a
+    Public Function Nz(ByVal Valore As Object, Optional ByVal SeNullo As Object = "", Optional ByVal Trim As Boolean = True) As Object
+        If Not (IsNothing(Valore)) AndAlso Not (System.DBNull.Value.Equals(Valore)) Then
+            Nz = Valore
         Else
-            Nz = b
+            Nz = SeNullo
         End If
         If Trim = True Then
             If TypeOf (Nz) Is String Then Nz = Nz.ToString.Trim
