@@ -4,8 +4,8 @@
 ''' </summary>
 Partial Public Module Utilità
 
-    Public Function Nz(ByVal a As Object, Optional ByVal b As Object = "", Optional ByVal Trim As Boolean = True) As Object
-        Return APWUtility.Utilità.Nz(a, b, Trim)
+    Public Function Nz(ByVal Valore As Object, Optional ByVal SeNullo As Object = "", Optional ByVal Trim As Boolean = True) As Object
+        Return APWUtility.Utilità.Nz(Valore, SeNullo, Trim)
     End Function
 
     Public Function StampaErr(Optional ByVal Numero As Object = 0, Optional ByVal Descrizione As String = "", Optional ByVal Procedura As String = "", Optional ByVal Modulo As String = "") As MsgBoxResult
