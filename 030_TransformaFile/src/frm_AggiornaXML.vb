@@ -455,7 +455,7 @@ Public Class frm_AggiornaXML
 
     Public Sub EsaminaDenunciaIndividuale(nodi_DenunciaIndividuale As XmlNodeList, AnnoMeseDenuncia As String) ' Esamina le DenunciaIndividuali e chiama la rutine per aggiornare i Percipienti
 
-        Dim i2 As Integer
+        Dim iDenunciaInEsame As Integer
         Dim iNumDenunce As Integer = nodi_DenunciaIndividuale.Count
         Dim TipoPaga As String = ""
         Dim giorniCond As Boolean = False
@@ -471,7 +471,7 @@ Public Class frm_AggiornaXML
                 giorniCond = False
                 numMeCond = False
                 numMens = False
-                i2 = i ' serve per gestione errore
+                iDenunciaInEsame = i ' serve per gestione errore
 
                 Dim DenunciaIndividualeSelezionata As XmlNode = nodi_DenunciaIndividuale.Item(i)
                 'verifica tipo paga
@@ -568,7 +568,7 @@ Public Class frm_AggiornaXML
             Next
 
         Catch ex As Exception
-            MsgBox("ATTENZIONE! uno dei files selezionati non è un xml valido - EsaminaDenunciaIndividuale " & i2, vbOKOnly + vbCritical)
+            MsgBox("ATTENZIONE! uno dei files selezionati non è un xml valido - EsaminaDenunciaIndividuale " & iDenunciaInEsame, vbOKOnly + vbCritical)
 
         End Try
 
