@@ -422,8 +422,8 @@ Public Module F24
                         End If
                     End If
 
-                    Dim clsTC4 As New ClsF24Tributi(Parametri.CodErogante, Parametri.Periodo, Parametri.sCentriCosto, Parametri.Complessivo, Parametri.ConnStringLav)
-                    With clsTC4
+                    Dim clsTributi As New ClsF24Tributi(Parametri.CodErogante, Parametri.Periodo, Parametri.sCentriCosto, Parametri.Complessivo, Parametri.ConnStringLav)
+                    With clsTributi
                         ' Rows from the sheets about to be replaced are collected before anything
                         ' else. CancellaDatiEsistenti deletes those sheets further down, and their
                         ' rows would otherwise be lost.
@@ -431,7 +431,7 @@ Public Module F24
 
                         .CalcolaTributiErario()
                         .CalcolaTributiComuni()
-                        CalcolaTributiINPS(clsTC4, ListaPercipienti)
+                        CalcolaTributiINPS(clsTributi, ListaPercipienti)
                         .CalcolaTributiRegioni()
                         .CalcolaTributiAltriEnti()
                         .CalcolaTributiINAIL()
