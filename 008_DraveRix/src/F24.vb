@@ -599,12 +599,12 @@ Public Module F24
                 ' Model 17 rows are grouped by N01 and carry six amounts, v1 to v6. Each amount is
                 ' paired with the causale in CodViin at the same index, and only positive amounts
                 ' produce a row.
-                Dim GR9 = (From g In dbP.WTmpStampas
+                Dim RigheTmp17 = (From g In dbP.WTmpStampas
                            Where g.Idutente = Parametri.IDUtente AndAlso
                            g.CodErogante = Parametri.CodErogante AndAlso
                            g.Modello = 17).AsEnumerable.GroupBy(Function(x) x.N01)
 
-                Dim GR1 = (From g In GR9
+                Dim GR17 = (From g In RigheTmp17
                            Select v1 = g.Sum(Function(x) x.N02),
                                   v2 = g.Sum(Function(x) x.N03),
                                   v3 = g.Sum(Function(x) x.N04),
@@ -614,7 +614,7 @@ Public Module F24
                                   n01 = g.Key
                            Order By n01).ToList
 
-                For Each g In GR1
+                For Each g In GR17
                     Dim pxG = g
                     Filiale_Main = String.Empty
 
