@@ -491,11 +491,11 @@ internal partial class AppMenuButton : DropDownElementBase
 
             style = themeSet[C1.Win.C1Ribbon.RibbonStyles.App7MenuButton];
             style = RibbonUtilities.CreateItemStyle(style, Element2, true, false, false);
-            style.BackImage = C1.Win.C1Ribbon.ThemeImages.ea(buttonColor, C1.Win.C1Ribbon.AppButtonState.Normal);
+            style.BackImage = C1.Win.C1Ribbon.ThemeImages.GetAppButtonImage(buttonColor, C1.Win.C1Ribbon.AppButtonState.Normal);
             // The disabled state reuses the normal back image, so only the hot state looks
             // different.
             style.Disabled.BackImage = style.BackImage;
-            style.Hot.BackImage = C1.Win.C1Ribbon.ThemeImages.ea(buttonColor, C1.Win.C1Ribbon.AppButtonState.Hot);
+            style.Hot.BackImage = C1.Win.C1Ribbon.ThemeImages.GetAppButtonImage(buttonColor, C1.Win.C1Ribbon.AppButtonState.Hot);
             ((C1.Framework.Element)CheckButton).Style = style;
             ((C1.Framework.Element)CheckButton).Height = DpiHelper.ToDevice(23);
             ((C1.Framework.Element)CheckButton).Width = -1;

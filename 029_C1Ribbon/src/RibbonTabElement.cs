@@ -975,9 +975,9 @@ internal partial class RibbonTabElement : RadioButtonElement, IRibbonElementHold
 		{
 			ThemeImages ti = ThemeImages.l(themeSet.VisualStyle);
 
-			s.Hot.BackImage = ti.db(rt, RibbonTabState.Hot);
-			s.Pressed.BackImage = ti.db(rt, RibbonTabState.Selected);
-			s.HotPressed.BackImage = ti.db(rt, RibbonTabState.HotSelected);
+			s.Hot.BackImage = ti.GetTabImage(rt, RibbonTabState.Hot);
+			s.Pressed.BackImage = ti.GetTabImage(rt, RibbonTabState.Selected);
+			s.HotPressed.BackImage = ti.GetTabImage(rt, RibbonTabState.HotSelected);
 		}
 
 		this.Style = s;

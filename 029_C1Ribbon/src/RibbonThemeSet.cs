@@ -179,20 +179,20 @@ internal class RibbonThemeSet : C1.Framework.Theme
         // null, and the styles below then carry null fore brushes.
         InitTextBrushes();
 
-        Image buttonHot = images.ck(C1.Win.C1Ribbon.ButtonState.Hot);
-        Image buttonPressed = images.ck(C1.Win.C1Ribbon.ButtonState.Pressed);
-        Image largeButtonHot = images.be(C1.Win.C1Ribbon.ButtonState.Hot);
-        Image largeButtonPressed = images.be(C1.Win.C1Ribbon.ButtonState.Pressed);
-        Image smallSplitButtonHot = images.cl(SplitButtonState.Hot);
-        Image smallSplitDropDownHot = images.cm(SplitDropDownState.Hot);
+        Image buttonHot = images.GetButtonImage(C1.Win.C1Ribbon.ButtonState.Hot);
+        Image buttonPressed = images.GetButtonImage(C1.Win.C1Ribbon.ButtonState.Pressed);
+        Image largeButtonHot = images.GetLargeButtonImage(C1.Win.C1Ribbon.ButtonState.Hot);
+        Image largeButtonPressed = images.GetLargeButtonImage(C1.Win.C1Ribbon.ButtonState.Pressed);
+        Image smallSplitButtonHot = images.GetSmallSplitButtonImage(SplitButtonState.Hot);
+        Image smallSplitDropDownHot = images.GetSmallSplitDropDownImage(SplitDropDownState.Hot);
         // 2010 looks draw toolbar buttons with a single position-independent image, while the
         // other looks use the standalone Single image for a lone button.
-        Image toolBarButtonHot = images.dv(isOffice2010 ? ToolBarItemPosition.Default : ToolBarItemPosition.Single, ToolBarButtonState.Hot);
-        Image toolBarButtonPressed = images.dv(isOffice2010 ? ToolBarItemPosition.Default : ToolBarItemPosition.Single, ToolBarButtonState.Pressed);
-        Image imageCellNormal = images.bc(ImageCellStyle.Normal);
-        Image imageCellPressedHot = images.bc(ImageCellStyle.PressedHotImage);
-        Image imageCellPressedHotNoImage = images.bc(ImageCellStyle.PressedHotNoImage);
-        Image imageCellPressedRtlHotNoImage = images.bc(ImageCellStyle.PressedRtlHotNoImage);
+        Image toolBarButtonHot = images.GetToolBarButtonImage(isOffice2010 ? ToolBarItemPosition.Default : ToolBarItemPosition.Single, ToolBarButtonState.Hot);
+        Image toolBarButtonPressed = images.GetToolBarButtonImage(isOffice2010 ? ToolBarItemPosition.Default : ToolBarItemPosition.Single, ToolBarButtonState.Pressed);
+        Image imageCellNormal = images.GetImageCellImage(ImageCellStyle.Normal);
+        Image imageCellPressedHot = images.GetImageCellImage(ImageCellStyle.PressedHotImage);
+        Image imageCellPressedHotNoImage = images.GetImageCellImage(ImageCellStyle.PressedHotNoImage);
+        Image imageCellPressedRtlHotNoImage = images.GetImageCellImage(ImageCellStyle.PressedRtlHotNoImage);
 
         // Indexed directly by System.Windows.Forms.VisualStyles.CheckBoxState, whose values run
         // from 1 to 12. Slot 0 stays null because that enum has no zero member, so the array needs
@@ -200,113 +200,113 @@ internal class RibbonThemeSet : C1.Framework.Theme
         checkBoxImages = new Image[13];
         // CheckBoxState 1 maps to source image 0, so each slot holds the image one below its
         // index.
-        checkBoxImages[1] = images.z(0);
-        checkBoxImages[2] = images.z(1);
-        checkBoxImages[3] = images.z(2);
-        checkBoxImages[4] = images.z(3);
-        checkBoxImages[5] = images.z(4);
-        checkBoxImages[6] = images.z(5);
-        checkBoxImages[7] = images.z(6);
-        checkBoxImages[8] = images.z(7);
-        checkBoxImages[9] = images.z(8);
-        checkBoxImages[10] = images.z(9);
-        checkBoxImages[11] = images.z(10);
-        checkBoxImages[12] = images.z(11);
+        checkBoxImages[1] = images.GetCheckBoxImage(0);
+        checkBoxImages[2] = images.GetCheckBoxImage(1);
+        checkBoxImages[3] = images.GetCheckBoxImage(2);
+        checkBoxImages[4] = images.GetCheckBoxImage(3);
+        checkBoxImages[5] = images.GetCheckBoxImage(4);
+        checkBoxImages[6] = images.GetCheckBoxImage(5);
+        checkBoxImages[7] = images.GetCheckBoxImage(6);
+        checkBoxImages[8] = images.GetCheckBoxImage(7);
+        checkBoxImages[9] = images.GetCheckBoxImage(8);
+        checkBoxImages[10] = images.GetCheckBoxImage(9);
+        checkBoxImages[11] = images.GetCheckBoxImage(10);
+        checkBoxImages[12] = images.GetCheckBoxImage(11);
 
-        plainBackground = images.bh();
-        splitButtonLightHot = images.bf(SplitButtonState.LightHot);
-        splitLargeDropDownLightHot = images.bg(SplitLargeDropDownState.LightHot);
-        plainButton = images.cn();
-        splitButtonAltLightHot = images.cl(SplitButtonState.LightHot);
-        pressedDisabledButton = images.bc(ImageCellStyle.PressedDisabledButtonImage);
-        pressedDisabledButtonNoImage = images.bc(ImageCellStyle.PressedDisabledButtonNoImage);
-        pressedRtlDisabledButtonNoImage = images.bc(ImageCellStyle.PressedRtlDisabledButtonNoImage);
+        plainBackground = images.GetPlainBackgroundImage();
+        splitButtonLightHot = images.GetSplitButtonImage(SplitButtonState.LightHot);
+        splitLargeDropDownLightHot = images.GetSplitLargeDropDownImage(SplitLargeDropDownState.LightHot);
+        plainButton = images.GetPlainButtonImage();
+        splitButtonAltLightHot = images.GetSmallSplitButtonImage(SplitButtonState.LightHot);
+        pressedDisabledButton = images.GetImageCellImage(ImageCellStyle.PressedDisabledButtonImage);
+        pressedDisabledButtonNoImage = images.GetImageCellImage(ImageCellStyle.PressedDisabledButtonNoImage);
+        pressedRtlDisabledButtonNoImage = images.GetImageCellImage(ImageCellStyle.PressedRtlDisabledButtonNoImage);
         // 2010 looks have no first, middle, last or single variants for toolbar split parts. Every
         // position field points at the same Default image, so callers can ask by position for any
         // look without branching.
         if (isOffice2010)
         {
-            toolBarOuterNormal = images.dy(ToolBarItemPosition.Default, ToolBarSplitOuterState.Normal);
+            toolBarOuterNormal = images.GetToolBarSplitOuterImage(ToolBarItemPosition.Default, ToolBarSplitOuterState.Normal);
             // Shares the same Image object as toolBarOuterNormal; changing one shared image
             // changes all positions.
             toolBarOuterNormalLast = toolBarOuterNormal;
             toolBarOuterNormalMiddle = toolBarOuterNormal;
             toolBarOuterNormalSingle = toolBarOuterNormal;
-            toolBarOuterLightHotFirst = images.dy(ToolBarItemPosition.Default, ToolBarSplitOuterState.LightHot);
+            toolBarOuterLightHotFirst = images.GetToolBarSplitOuterImage(ToolBarItemPosition.Default, ToolBarSplitOuterState.LightHot);
             toolBarOuterLightHotLast = toolBarOuterLightHotFirst;
             toolBarOuterLightHotMiddle = toolBarOuterLightHotFirst;
             toolBarOuterLightHotSingle = toolBarOuterLightHotFirst;
-            toolBarSplitButtonFirst = images.dw(ToolBarItemPosition.Default, ToolBarSplitButtonState.LightHot);
+            toolBarSplitButtonFirst = images.GetToolBarSplitButtonImage(ToolBarItemPosition.Default, ToolBarSplitButtonState.LightHot);
             toolBarSplitButtonMiddle = toolBarSplitButtonFirst;
         }
         else
         {
             // Other looks draw distinct end caps, so each position gets its own image.
-            toolBarOuterNormal = images.dy(ToolBarItemPosition.First, ToolBarSplitOuterState.Normal);
-            toolBarOuterNormalLast = images.dy(ToolBarItemPosition.Last, ToolBarSplitOuterState.Normal);
-            toolBarOuterNormalMiddle = images.dy(ToolBarItemPosition.Middle, ToolBarSplitOuterState.Normal);
-            toolBarOuterNormalSingle = images.dy(ToolBarItemPosition.Single, ToolBarSplitOuterState.Normal);
-            toolBarOuterLightHotFirst = images.dy(ToolBarItemPosition.First, ToolBarSplitOuterState.LightHot);
-            toolBarOuterLightHotLast = images.dy(ToolBarItemPosition.Last, ToolBarSplitOuterState.LightHot);
-            toolBarOuterLightHotMiddle = images.dy(ToolBarItemPosition.Middle, ToolBarSplitOuterState.LightHot);
-            toolBarOuterLightHotSingle = images.dy(ToolBarItemPosition.Single, ToolBarSplitOuterState.LightHot);
-            toolBarSplitButtonFirst = images.dw(ToolBarItemPosition.First, ToolBarSplitButtonState.LightHot);
-            toolBarSplitButtonMiddle = images.dw(ToolBarItemPosition.Middle, ToolBarSplitButtonState.LightHot);
+            toolBarOuterNormal = images.GetToolBarSplitOuterImage(ToolBarItemPosition.First, ToolBarSplitOuterState.Normal);
+            toolBarOuterNormalLast = images.GetToolBarSplitOuterImage(ToolBarItemPosition.Last, ToolBarSplitOuterState.Normal);
+            toolBarOuterNormalMiddle = images.GetToolBarSplitOuterImage(ToolBarItemPosition.Middle, ToolBarSplitOuterState.Normal);
+            toolBarOuterNormalSingle = images.GetToolBarSplitOuterImage(ToolBarItemPosition.Single, ToolBarSplitOuterState.Normal);
+            toolBarOuterLightHotFirst = images.GetToolBarSplitOuterImage(ToolBarItemPosition.First, ToolBarSplitOuterState.LightHot);
+            toolBarOuterLightHotLast = images.GetToolBarSplitOuterImage(ToolBarItemPosition.Last, ToolBarSplitOuterState.LightHot);
+            toolBarOuterLightHotMiddle = images.GetToolBarSplitOuterImage(ToolBarItemPosition.Middle, ToolBarSplitOuterState.LightHot);
+            toolBarOuterLightHotSingle = images.GetToolBarSplitOuterImage(ToolBarItemPosition.Single, ToolBarSplitOuterState.LightHot);
+            toolBarSplitButtonFirst = images.GetToolBarSplitButtonImage(ToolBarItemPosition.First, ToolBarSplitButtonState.LightHot);
+            toolBarSplitButtonMiddle = images.GetToolBarSplitButtonImage(ToolBarItemPosition.Middle, ToolBarSplitButtonState.LightHot);
         }
-        mdiCloseButton = images.bj(MaximizedMdiButton.Close);
-        mdiMinimizeButton = images.bj(MaximizedMdiButton.Minimize);
-        mdiRestoreButton = images.bj(MaximizedMdiButton.Restore);
+        mdiCloseButton = images.GetMdiButtonImage(MaximizedMdiButton.Close);
+        mdiMinimizeButton = images.GetMdiButtonImage(MaximizedMdiButton.Minimize);
+        mdiRestoreButton = images.GetMdiButtonImage(MaximizedMdiButton.Restore);
         // The flipped set is fetched by separate calls and then mirrored horizontally. RotateFlip
         // changes the Image object it is called on, so these fields must not share an object with
         // the unflipped buttons.
-        mdiCloseButtonFlipped = images.bj(MaximizedMdiButton.Close);
+        mdiCloseButtonFlipped = images.GetMdiButtonImage(MaximizedMdiButton.Close);
         // Mirrored copies serve right-to-left layouts.
         mdiCloseButtonFlipped.RotateFlip(RotateFlipType.RotateNoneFlipX);
-        mdiMinimizeButtonFlipped = images.bj(MaximizedMdiButton.Minimize);
+        mdiMinimizeButtonFlipped = images.GetMdiButtonImage(MaximizedMdiButton.Minimize);
         mdiMinimizeButtonFlipped.RotateFlip(RotateFlipType.RotateNoneFlipX);
-        mdiRestoreButtonFlipped = images.bj(MaximizedMdiButton.Restore);
+        mdiRestoreButtonFlipped = images.GetMdiButtonImage(MaximizedMdiButton.Restore);
         mdiRestoreButtonFlipped.RotateFlip(RotateFlipType.RotateNoneFlipX);
         // Taken from the shared resource set rather than from this look's images, so it is the
         // same across every theme.
         fallbackImage = ImageResources.AppMenuArrowImage;
-        dropDownArrow = images.al(DropDownArrowState.Normal);
-        dropDownArrowSplitHotOnQat = images.al(DropDownArrowState.SplitButtonHotOnQat);
-        dropDownArrowDisabled = images.al(DropDownArrowState.Disabled);
-        dropDownArrowHotPressed = images.al(DropDownArrowState.HotPressed);
-        scrollBarButton = images.cc(ScrollBarButtonState.Normal);
-        scrollBarButtonHot = images.cc(ScrollBarButtonState.ScrollBarHot);
-        scrollBarThumb = images.ce(ScrollBarThumbState.Normal);
-        scrollBarThumbHot = images.ce(ScrollBarThumbState.ScrollBarHot);
-        scrollBarGripper = images.cd(ScrollBarGripperState.Normal);
-        scrollBarTrack = images.ad();
-        comboBoxDropDown = images.ab(ComboBoxDropDownState.Normal);
-        comboBoxDropDownDisabled = images.ab(ComboBoxDropDownState.Disabled);
-        comboBoxDropDownEditorHot = images.ab(ComboBoxDropDownState.EditorHot);
-        comboBoxDropDownHot = images.ab(ComboBoxDropDownState.Hot);
-        comboBoxDropDownPressed = images.ab(ComboBoxDropDownState.Pressed);
-        comboBoxArrow = images.ac(ComboBoxDropDownState.Normal);
-        comboBoxArrowDisabled = images.ac(ComboBoxDropDownState.Disabled);
-        comboBoxArrowEditorHot = images.ac(ComboBoxDropDownState.EditorHot);
-        comboBoxArrowHot = images.ac(ComboBoxDropDownState.Hot);
-        comboBoxArrowPressed = images.ac(ComboBoxDropDownState.Pressed);
-        textAreaNormal = images.af(TextAreaState.Normal);
-        textAreaDisabled = images.af(TextAreaState.Disabled);
-        textAreaActive = images.af(TextAreaState.Active);
-        textAreaOuterNormal = images.ag(TextAreaState.Normal);
-        textAreaOuterDisabled = images.ag(TextAreaState.Disabled);
-        textAreaOuterActive = images.ag(TextAreaState.Active);
-        numericTextAreaNormal = images.dh(TextAreaState.Normal);
-        numericTextAreaDisabled = images.dh(TextAreaState.Disabled);
-        numericTextAreaActive = images.dh(TextAreaState.Active);
-        spinUpHot = images.cq(SpinUpDownButtonState.UpHot);
-        spinUpEditorHot = images.cq(SpinUpDownButtonState.UpEditorHot);
-        spinUpPressed = images.cq(SpinUpDownButtonState.UpPressed);
-        spinDownHot = images.cq(SpinUpDownButtonState.DownHot);
-        spinDownEditorHot = images.cq(SpinUpDownButtonState.DownEditorHot);
-        spinDownPressed = images.cq(SpinUpDownButtonState.DownPressed);
-        keyTipBackground = images.bd(KeyTipBackgroundState.Normal);
-        keyTipBackgroundDisabled = images.bd(KeyTipBackgroundState.Disabled);
-        keyTipBackgroundLayered = images.bd(KeyTipBackgroundState.Layered);
+        dropDownArrow = images.GetDropDownArrowImage(DropDownArrowState.Normal);
+        dropDownArrowSplitHotOnQat = images.GetDropDownArrowImage(DropDownArrowState.SplitButtonHotOnQat);
+        dropDownArrowDisabled = images.GetDropDownArrowImage(DropDownArrowState.Disabled);
+        dropDownArrowHotPressed = images.GetDropDownArrowImage(DropDownArrowState.HotPressed);
+        scrollBarButton = images.GetScrollBarButtonImage(ScrollBarButtonState.Normal);
+        scrollBarButtonHot = images.GetScrollBarButtonImage(ScrollBarButtonState.ScrollBarHot);
+        scrollBarThumb = images.GetScrollBarThumbImage(ScrollBarThumbState.Normal);
+        scrollBarThumbHot = images.GetScrollBarThumbImage(ScrollBarThumbState.ScrollBarHot);
+        scrollBarGripper = images.GetScrollBarGripperImage(ScrollBarGripperState.Normal);
+        scrollBarTrack = images.GetScrollBarTrackImage();
+        comboBoxDropDown = images.GetComboBoxDropDownImage(ComboBoxDropDownState.Normal);
+        comboBoxDropDownDisabled = images.GetComboBoxDropDownImage(ComboBoxDropDownState.Disabled);
+        comboBoxDropDownEditorHot = images.GetComboBoxDropDownImage(ComboBoxDropDownState.EditorHot);
+        comboBoxDropDownHot = images.GetComboBoxDropDownImage(ComboBoxDropDownState.Hot);
+        comboBoxDropDownPressed = images.GetComboBoxDropDownImage(ComboBoxDropDownState.Pressed);
+        comboBoxArrow = images.GetComboBoxArrowImage(ComboBoxDropDownState.Normal);
+        comboBoxArrowDisabled = images.GetComboBoxArrowImage(ComboBoxDropDownState.Disabled);
+        comboBoxArrowEditorHot = images.GetComboBoxArrowImage(ComboBoxDropDownState.EditorHot);
+        comboBoxArrowHot = images.GetComboBoxArrowImage(ComboBoxDropDownState.Hot);
+        comboBoxArrowPressed = images.GetComboBoxArrowImage(ComboBoxDropDownState.Pressed);
+        textAreaNormal = images.GetTextAreaImage(TextAreaState.Normal);
+        textAreaDisabled = images.GetTextAreaImage(TextAreaState.Disabled);
+        textAreaActive = images.GetTextAreaImage(TextAreaState.Active);
+        textAreaOuterNormal = images.GetTextAreaOuterImage(TextAreaState.Normal);
+        textAreaOuterDisabled = images.GetTextAreaOuterImage(TextAreaState.Disabled);
+        textAreaOuterActive = images.GetTextAreaOuterImage(TextAreaState.Active);
+        numericTextAreaNormal = images.GetNumericTextAreaImage(TextAreaState.Normal);
+        numericTextAreaDisabled = images.GetNumericTextAreaImage(TextAreaState.Disabled);
+        numericTextAreaActive = images.GetNumericTextAreaImage(TextAreaState.Active);
+        spinUpHot = images.GetSpinButtonImage(SpinUpDownButtonState.UpHot);
+        spinUpEditorHot = images.GetSpinButtonImage(SpinUpDownButtonState.UpEditorHot);
+        spinUpPressed = images.GetSpinButtonImage(SpinUpDownButtonState.UpPressed);
+        spinDownHot = images.GetSpinButtonImage(SpinUpDownButtonState.DownHot);
+        spinDownEditorHot = images.GetSpinButtonImage(SpinUpDownButtonState.DownEditorHot);
+        spinDownPressed = images.GetSpinButtonImage(SpinUpDownButtonState.DownPressed);
+        keyTipBackground = images.GetKeyTipBackgroundImage(KeyTipBackgroundState.Normal);
+        keyTipBackgroundDisabled = images.GetKeyTipBackgroundImage(KeyTipBackgroundState.Disabled);
+        keyTipBackgroundLayered = images.GetKeyTipBackgroundImage(KeyTipBackgroundState.Layered);
 
         // The three brushes reused by almost every style below. They are read once here, so they
         // must already be set by InitTextBrushes.
@@ -361,8 +361,8 @@ internal class RibbonThemeSet : C1.Framework.Theme
         // Taken before BackImage is set on s, so the hot style carries only the hot image and
         // never the normal one.
         Style hot = s.Clone();
-        hot.BackImage = ThemeImages.ea(ColoredButton.Default, AppButtonState.Hot);
-        s.BackImage = ThemeImages.ea(ColoredButton.Default, AppButtonState.Normal);
+        hot.BackImage = ThemeImages.GetAppButtonImage(ColoredButton.Default, AppButtonState.Hot);
+        s.BackImage = ThemeImages.GetAppButtonImage(ColoredButton.Default, AppButtonState.Normal);
         // Added after the normal BackImage is set, so the disabled style keeps that image but
         // draws text with disabledBrush.
         AddDisabled(s, disabledBrush);
@@ -370,7 +370,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         // appButtonBase itself becomes the pressed style. It must not be cloned again after this
         // point, because it now holds the pressed image.
         s = appButtonBase;
-        s.BackImage = ThemeImages.ea(ColoredButton.Default, AppButtonState.Pressed);
+        s.BackImage = ThemeImages.GetAppButtonImage(ColoredButton.Default, AppButtonState.Pressed);
         this[RibbonStyles.App7MenuPressedButton] = s;
 
         s = new Style();
@@ -436,15 +436,15 @@ internal class RibbonThemeSet : C1.Framework.Theme
         // The pressed style is copied before the normal image is set, so it holds only its own
         // pressed image.
         s.Pressed = s.Clone();
-        s.BackImage = images.bw(QatShevronArrowState.Normal);
-        s.Pressed.BackImage = images.bw(QatShevronArrowState.Pressed);
+        s.BackImage = images.GetQatChevronArrowImage(QatShevronArrowState.Normal);
+        s.Pressed.BackImage = images.GetQatChevronArrowImage(QatShevronArrowState.Pressed);
 
         s = new Style();
         s.BackImageScaling = ImageScaling.Scale;
         this[RibbonStyles.QatDropDownArrow] = s;
         s.Pressed = s.Clone();
-        s.BackImage = images.bv(QatDropDownArrowState.Normal);
-        s.Pressed.BackImage = images.bv(QatDropDownArrowState.Pressed);
+        s.BackImage = images.GetQatDropDownArrowImage(QatDropDownArrowState.Normal);
+        s.Pressed.BackImage = images.GetQatDropDownArrowImage(QatDropDownArrowState.Pressed);
 
         s = new Style();
         s.HorizontalAlignment = Alignment.Spread;
@@ -464,8 +464,8 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.ImageScaling = ImageScaling.Stretch;
         s.Padding = DpiHelper.ToDeviceThickness(3);
         this[RibbonStyles.QatGroupButtonImage] = s;
-        s.BackImage = images.ba(GroupOnQatState.Normal);
-        SetHotPressed(s, images.ba(GroupOnQatState.Hot), images.ba(GroupOnQatState.Pressed), disabledBrush);
+        s.BackImage = images.GetGroupOnQatImage(GroupOnQatState.Normal);
+        SetHotPressed(s, images.GetGroupOnQatImage(GroupOnQatState.Hot), images.GetGroupOnQatImage(GroupOnQatState.Pressed), disabledBrush);
 
         s = new Style();
         s.HorizontalAlignment = Alignment.Spread;
@@ -527,12 +527,12 @@ internal class RibbonThemeSet : C1.Framework.Theme
         Style pressed = s.Clone();
         s.ForeBrush = outerBrush;
         hot = s.Clone();
-        hot.BackImage = images.db(RibbonTabColor.Default, RibbonTabState.Hot);
-        pressed.BackImage = images.db(RibbonTabColor.Default, RibbonTabState.Selected);
+        hot.BackImage = images.GetTabImage(RibbonTabColor.Default, RibbonTabState.Hot);
+        pressed.BackImage = images.GetTabImage(RibbonTabColor.Default, RibbonTabState.Selected);
         // Copied from the selected style, so hot-and-selected keeps the inner text brush and takes
         // its own image.
         Style hotPressed = pressed.Clone();
-        hotPressed.BackImage = images.db(RibbonTabColor.Default, RibbonTabState.HotSelected);
+        hotPressed.BackImage = images.GetTabImage(RibbonTabColor.Default, RibbonTabState.HotSelected);
         s.Hot = hot;
         s.Pressed = pressed;
         s.HotPressed = hotPressed;
@@ -666,22 +666,22 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s = innerBase.Clone();
         s.Padding = DpiHelper.ToDeviceThicknessSides(2, 2, 2, 1);
         this[RibbonStyles.LargeSplitButton] = s;
-        SetHotPressed(s, images.bf(SplitButtonState.Hot), images.bf(SplitButtonState.Pressed), disabledBrush);
+        SetHotPressed(s, images.GetSplitButtonImage(SplitButtonState.Hot), images.GetSplitButtonImage(SplitButtonState.Pressed), disabledBrush);
 
         s = innerBase.Clone();
         s.Padding = DpiHelper.ToDeviceThicknessHV(2, 0);
         this[RibbonStyles.LargeSplitDropDown] = s;
-        SetHotPressed(s, images.bg(SplitLargeDropDownState.Hot), images.bg(SplitLargeDropDownState.Pressed), disabledBrush);
+        SetHotPressed(s, images.GetSplitLargeDropDownImage(SplitLargeDropDownState.Hot), images.GetSplitLargeDropDownImage(SplitLargeDropDownState.Pressed), disabledBrush);
 
         s = innerBase.Clone();
         s.Padding = DpiHelper.ToDeviceThicknessHV(3, 2);
         this[RibbonStyles.SmallSplitButton] = s;
-        SetHotPressed(s, smallSplitButtonHot, images.cl(SplitButtonState.Pressed), disabledBrush);
+        SetHotPressed(s, smallSplitButtonHot, images.GetSmallSplitButtonImage(SplitButtonState.Pressed), disabledBrush);
 
         s = innerBase.Clone();
         s.Padding = DpiHelper.ToDeviceThicknessSides(2, 2, 4, 2);
         this[RibbonStyles.SmallSplitDropDown] = s;
-        SetHotPressed(s, smallSplitDropDownHot, images.cm(SplitDropDownState.Pressed), disabledBrush);
+        SetHotPressed(s, smallSplitDropDownHot, images.GetSmallSplitDropDownImage(SplitDropDownState.Pressed), disabledBrush);
 
         s = new Style();
         s.HorizontalAlignment = Alignment.Spread;
@@ -747,15 +747,15 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.BackImageScaling = ImageScaling.Scale;
         this[RibbonStyles.SpinUpArrow] = s;
         s.Disabled = s.Clone();
-        s.BackImage = images.cp(SpinUpDownArrowState.UpNormal);
-        s.Disabled.BackImage = images.cp(SpinUpDownArrowState.UpDisabled);
+        s.BackImage = images.GetSpinArrowImage(SpinUpDownArrowState.UpNormal);
+        s.Disabled.BackImage = images.GetSpinArrowImage(SpinUpDownArrowState.UpDisabled);
 
         s = new Style();
         s.BackImageScaling = ImageScaling.Scale;
         this[RibbonStyles.SpinDownArrow] = s;
         s.Disabled = s.Clone();
-        s.BackImage = images.cp(SpinUpDownArrowState.DownNormal);
-        s.Disabled.BackImage = images.cp(SpinUpDownArrowState.DownDisabled);
+        s.BackImage = images.GetSpinArrowImage(SpinUpDownArrowState.DownNormal);
+        s.Disabled.BackImage = images.GetSpinArrowImage(SpinUpDownArrowState.DownDisabled);
 
         s = new Style();
         s.HorizontalAlignment = Alignment.Center;
@@ -914,17 +914,17 @@ internal class RibbonThemeSet : C1.Framework.Theme
         this[GroupStyles.LauncherOuter] = s;
 
         s = new Style();
-        s.BackImage = images.ak(DialogLauncherState.Normal);
+        s.BackImage = images.GetDialogLauncherImage(DialogLauncherState.Normal);
         s.BackImageScaling = ImageScaling.Scale;
         this[GroupStyles.LauncherInner] = s;
         // Hot and pressed are cloned from s while it still holds the normal image, and each then
         // gets its own image.
         hot = s.Clone();
-        hot.BackImage = images.ak(DialogLauncherState.Hot);
+        hot.BackImage = images.GetDialogLauncherImage(DialogLauncherState.Hot);
         pressed = s.Clone();
-        pressed.BackImage = images.ak(DialogLauncherState.Pressed);
+        pressed.BackImage = images.GetDialogLauncherImage(DialogLauncherState.Pressed);
         s.Disabled = s.Clone();
-        s.Disabled.BackImage = images.ak(DialogLauncherState.Disabled);
+        s.Disabled.BackImage = images.GetDialogLauncherImage(DialogLauncherState.Disabled);
         s.Hot = hot;
         s.Pressed = pressed;
 
@@ -968,7 +968,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.VerticalAlignment = Alignment.Center;
         // 2010 looks use the Default image for every toolbar position; the others use Single here
         // for a standalone item.
-        s.BackImage = images.dv(isOffice2010 ? ToolBarItemPosition.Default : ToolBarItemPosition.Single, ToolBarButtonState.Normal);
+        s.BackImage = images.GetToolBarButtonImage(isOffice2010 ? ToolBarItemPosition.Default : ToolBarItemPosition.Single, ToolBarButtonState.Normal);
         this[ToolBarStyles.Item] = s;
         // Taken before the disabled state is added, so the positioned items below start from a
         // copy without it and each adds its own.
@@ -983,30 +983,30 @@ internal class RibbonThemeSet : C1.Framework.Theme
         // Middle for buttons between others, or Default for 2010 looks.
         ToolBarItemPosition position = isOffice2010 ? ToolBarItemPosition.Default : ToolBarItemPosition.Middle;
         s = toolBarItem.Clone();
-        s.BackImage = images.dv(position, ToolBarButtonState.Normal);
+        s.BackImage = images.GetToolBarButtonImage(position, ToolBarButtonState.Normal);
         this[ToolBarStyles.ItemCenter] = s;
         AddDisabled(s, disabledBrush);
         s = s.Clone();
         this[ToolBarStyles.ButtonCenter] = s;
-        SetHotPressed(s, images.dv(position, ToolBarButtonState.Hot), images.dv(position, ToolBarButtonState.Pressed), disabledBrush);
+        SetHotPressed(s, images.GetToolBarButtonImage(position, ToolBarButtonState.Hot), images.GetToolBarButtonImage(position, ToolBarButtonState.Pressed), disabledBrush);
 
         position = isOffice2010 ? ToolBarItemPosition.Default : ToolBarItemPosition.First;
         s = toolBarItem.Clone();
-        s.BackImage = images.dv(position, ToolBarButtonState.Normal);
+        s.BackImage = images.GetToolBarButtonImage(position, ToolBarButtonState.Normal);
         this[ToolBarStyles.ItemLeft] = s;
         AddDisabled(s, disabledBrush);
         s = s.Clone();
         this[ToolBarStyles.ButtonLeft] = s;
-        SetHotPressed(s, images.dv(position, ToolBarButtonState.Hot), images.dv(position, ToolBarButtonState.Pressed), disabledBrush);
+        SetHotPressed(s, images.GetToolBarButtonImage(position, ToolBarButtonState.Hot), images.GetToolBarButtonImage(position, ToolBarButtonState.Pressed), disabledBrush);
 
         position = isOffice2010 ? ToolBarItemPosition.Default : ToolBarItemPosition.Last;
         s = toolBarItem.Clone();
-        s.BackImage = images.dv(position, ToolBarButtonState.Normal);
+        s.BackImage = images.GetToolBarButtonImage(position, ToolBarButtonState.Normal);
         this[ToolBarStyles.ItemRight] = s;
         AddDisabled(s, disabledBrush);
         s = s.Clone();
         this[ToolBarStyles.ButtonRight] = s;
-        SetHotPressed(s, images.dv(position, ToolBarButtonState.Hot), images.dv(position, ToolBarButtonState.Pressed), disabledBrush);
+        SetHotPressed(s, images.GetToolBarButtonImage(position, ToolBarButtonState.Hot), images.GetToolBarButtonImage(position, ToolBarButtonState.Pressed), disabledBrush);
 
         s = toolBarItem.Clone();
         // Split halves draw no image in the normal state and show one only when hot or pressed.
@@ -1017,12 +1017,12 @@ internal class RibbonThemeSet : C1.Framework.Theme
         // hot and pressed images.
         Style splitButtonBase = s.Clone();
         position = isOffice2010 ? ToolBarItemPosition.Default : ToolBarItemPosition.Middle;
-        SetHotPressed(s, images.dw(position, ToolBarSplitButtonState.Hot), images.dw(position, ToolBarSplitButtonState.Pressed), disabledBrush);
+        SetHotPressed(s, images.GetToolBarSplitButtonImage(position, ToolBarSplitButtonState.Hot), images.GetToolBarSplitButtonImage(position, ToolBarSplitButtonState.Pressed), disabledBrush);
 
         s = splitButtonBase.Clone();
         this[ToolBarStyles.SplitButtonLeft] = s;
         position = isOffice2010 ? ToolBarItemPosition.Default : ToolBarItemPosition.First;
-        SetHotPressed(s, images.dw(position, ToolBarSplitButtonState.Hot), images.dw(position, ToolBarSplitButtonState.Pressed), disabledBrush);
+        SetHotPressed(s, images.GetToolBarSplitButtonImage(position, ToolBarSplitButtonState.Hot), images.GetToolBarSplitButtonImage(position, ToolBarSplitButtonState.Pressed), disabledBrush);
 
         // Built from the split button base, so drop-down halves also have no normal image; only
         // the padding differs.
@@ -1031,12 +1031,12 @@ internal class RibbonThemeSet : C1.Framework.Theme
         this[ToolBarStyles.SplitDropDownCenter] = s;
         Style splitDropDownBase = s.Clone();
         position = isOffice2010 ? ToolBarItemPosition.Default : ToolBarItemPosition.Middle;
-        SetHotPressed(s, images.dx(position, ToolBarSplitDropDownState.Hot), images.dx(position, ToolBarSplitDropDownState.Pressed), disabledBrush);
+        SetHotPressed(s, images.GetToolBarSplitDropDownImage(position, ToolBarSplitDropDownState.Hot), images.GetToolBarSplitDropDownImage(position, ToolBarSplitDropDownState.Pressed), disabledBrush);
 
         s = splitDropDownBase.Clone();
         this[ToolBarStyles.SplitDropDownRight] = s;
         position = isOffice2010 ? ToolBarItemPosition.Default : ToolBarItemPosition.Last;
-        SetHotPressed(s, images.dx(position, ToolBarSplitDropDownState.Hot), images.dx(position, ToolBarSplitDropDownState.Pressed), disabledBrush);
+        SetHotPressed(s, images.GetToolBarSplitDropDownImage(position, ToolBarSplitDropDownState.Hot), images.GetToolBarSplitDropDownImage(position, ToolBarSplitDropDownState.Pressed), disabledBrush);
 
         s = new Style();
         s.BackImage = images.dj();
@@ -1072,12 +1072,12 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s = outerItem.Clone();
         this[OuterStyles.SplitButton] = s;
         position = isOffice2010 ? ToolBarItemPosition.Default : ToolBarItemPosition.First;
-        SetHotPressed(s, images.dw(position, ToolBarSplitButtonState.Hot), images.dw(position, ToolBarSplitButtonState.Pressed), disabledBrush, outerBrush);
+        SetHotPressed(s, images.GetToolBarSplitButtonImage(position, ToolBarSplitButtonState.Hot), images.GetToolBarSplitButtonImage(position, ToolBarSplitButtonState.Pressed), disabledBrush, outerBrush);
 
         s = outerItem.Clone();
         this[OuterStyles.SplitDropDown] = s;
         position = isOffice2010 ? ToolBarItemPosition.Default : ToolBarItemPosition.Last;
-        SetHotPressed(s, images.dx(position, ToolBarSplitDropDownState.Hot), images.dx(position, ToolBarSplitDropDownState.Pressed), disabledBrush, outerBrush);
+        SetHotPressed(s, images.GetToolBarSplitDropDownImage(position, ToolBarSplitDropDownState.Hot), images.GetToolBarSplitDropDownImage(position, ToolBarSplitDropDownState.Pressed), disabledBrush, outerBrush);
 
         // Status bar
         s = new Style();
@@ -1102,7 +1102,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.Padding = DpiHelper.ToDeviceThicknessSides(4, 0, 3, 0);
         s.ChildSpacing = DpiHelper.ToDeviceSize(3, 0);
         this[StatusBarStyles.SmallSplitButton] = s;
-        SetHotPressed(s, smallSplitButtonHot, images.cl(SplitButtonState.Pressed), disabledBrush, outerBrush);
+        SetHotPressed(s, smallSplitButtonHot, images.GetSmallSplitButtonImage(SplitButtonState.Pressed), disabledBrush, outerBrush);
 
         s = new Style();
         s.ForeBrush = innerBrush;
@@ -1111,7 +1111,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.Padding = DpiHelper.ToDeviceThicknessSides(2, 0, 3, 0);
         s.ChildSpacing = DpiHelper.ToDeviceSize(3, 0);
         this[StatusBarStyles.SmallSplitDropDown] = s;
-        SetHotPressed(s, smallSplitDropDownHot, images.cm(SplitDropDownState.Pressed), disabledBrush, outerBrush);
+        SetHotPressed(s, smallSplitDropDownHot, images.GetSmallSplitDropDownImage(SplitDropDownState.Pressed), disabledBrush, outerBrush);
 
         s = new Style();
         s.ForeBrush = innerBrush;
@@ -1249,7 +1249,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.Disabled = s.Clone();
         s.Disabled.BackImage = dropDownArrowDisabled;
         s.BackImage = dropDownArrow;
-        hot.BackImage = images.al(DropDownArrowState.ComboBoxHotPressed);
+        hot.BackImage = images.GetDropDownArrowImage(DropDownArrowState.ComboBoxHotPressed);
         s.Hot = hot;
         // Hot and pressed share one Style object, so a change to either changes both.
         s.Pressed = hot;
@@ -1271,9 +1271,9 @@ internal class RibbonThemeSet : C1.Framework.Theme
         this[ComboTextStyles.DropDownDateArrow] = s;
         hot = s.Clone();
         s.Disabled = s.Clone();
-        s.Disabled.BackImage = images.ai(DatePickerDropDownArrowState.Disabled);
-        s.BackImage = images.ai(DatePickerDropDownArrowState.Normal);
-        hot.BackImage = images.ai(DatePickerDropDownArrowState.HotPressed);
+        s.Disabled.BackImage = images.GetDatePickerDropDownArrowImage(DatePickerDropDownArrowState.Disabled);
+        s.BackImage = images.GetDatePickerDropDownArrowImage(DatePickerDropDownArrowState.Normal);
+        hot.BackImage = images.GetDatePickerDropDownArrowImage(DatePickerDropDownArrowState.HotPressed);
         s.Hot = hot;
         s.Pressed = hot;
 
@@ -1283,9 +1283,9 @@ internal class RibbonThemeSet : C1.Framework.Theme
         this[ComboTextStyles.DropDownDateArrowRtl] = s;
         hot = s.Clone();
         s.Disabled = s.Clone();
-        s.Disabled.BackImage = images.ai(DatePickerDropDownArrowState.DisabledRtl);
-        s.BackImage = images.ai(DatePickerDropDownArrowState.NormalRtl);
-        hot.BackImage = images.ai(DatePickerDropDownArrowState.HotPressedRtl);
+        s.Disabled.BackImage = images.GetDatePickerDropDownArrowImage(DatePickerDropDownArrowState.DisabledRtl);
+        s.BackImage = images.GetDatePickerDropDownArrowImage(DatePickerDropDownArrowState.NormalRtl);
+        hot.BackImage = images.GetDatePickerDropDownArrowImage(DatePickerDropDownArrowState.HotPressedRtl);
         s.Hot = hot;
         s.Pressed = hot;
 
@@ -1395,7 +1395,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         this[DropDownStyles.ToggleButtonImageCell] = s;
         // The normal image and all four states are set by SetToggleStates; the hot state takes no
         // image of its own.
-        SetToggleStates(s, imageCellNormal, images.bc(ImageCellStyle.PressedImage), imageCellPressedHot, images.bc(ImageCellStyle.PressedDisabledImage), disabledBrush);
+        SetToggleStates(s, imageCellNormal, images.GetImageCellImage(ImageCellStyle.PressedImage), imageCellPressedHot, images.GetImageCellImage(ImageCellStyle.PressedDisabledImage), disabledBrush);
 
         s = new Style();
         s.Padding = DpiHelper.ToDeviceThicknessSides(4, 4, 3, 4);
@@ -1403,7 +1403,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.BackImageAlignment = ImageAlignment.CenterCenter;
         s.BackImageScaling = ImageScaling.Scale;
         this[DropDownStyles.ToggleButtonNoImageCell] = s;
-        SetToggleStates(s, imageCellNormal, images.bc(ImageCellStyle.PressedNoImage), imageCellPressedHotNoImage, images.bc(ImageCellStyle.PressedDisabledNoImage), disabledBrush);
+        SetToggleStates(s, imageCellNormal, images.GetImageCellImage(ImageCellStyle.PressedNoImage), imageCellPressedHotNoImage, images.GetImageCellImage(ImageCellStyle.PressedDisabledNoImage), disabledBrush);
 
         s = new Style();
         s.Padding = DpiHelper.ToDeviceThicknessSides(4, 4, 3, 4);
@@ -1411,7 +1411,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.BackImageAlignment = ImageAlignment.CenterCenter;
         s.BackImageScaling = ImageScaling.Scale;
         this[DropDownStyles.ToggleButtonRtlNoImageCell] = s;
-        SetToggleStates(s, imageCellNormal, images.bc(ImageCellStyle.PressedRtlNoImage), imageCellPressedRtlHotNoImage, images.bc(ImageCellStyle.PressedRtlDisabledNoImage), disabledBrush);
+        SetToggleStates(s, imageCellNormal, images.GetImageCellImage(ImageCellStyle.PressedRtlNoImage), imageCellPressedRtlHotNoImage, images.GetImageCellImage(ImageCellStyle.PressedRtlDisabledNoImage), disabledBrush);
 
         s = new Style();
         s.HorizontalAlignment = Alignment.Near;
@@ -1445,8 +1445,8 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.Margins = DpiHelper.ToDeviceThicknessSides(4, 7, 4, 8);
         this[DropDownStyles.ArrowElement] = s;
         s.Disabled = s.Clone();
-        s.Disabled.BackImage = images.da(SubMenuArrowState.Disabled);
-        s.BackImage = images.da(SubMenuArrowState.Normal);
+        s.Disabled.BackImage = images.GetSubMenuArrowImage(SubMenuArrowState.Disabled);
+        s.BackImage = images.GetSubMenuArrowImage(SubMenuArrowState.Normal);
 
         s = new Style();
         s.ImageScaling = ImageScaling.Scale;
@@ -1488,7 +1488,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.HorizontalAlignment = Alignment.Center;
         s.VerticalAlignment = Alignment.Near;
         s.Padding = DpiHelper.ToDeviceThicknessSides(0, 4, 0, 0);
-        s.BackImage = images.bp(GripPanelStyle.Bottom);
+        s.BackImage = images.GetComboGripPanelImage(GripPanelStyle.Bottom);
         // North-south resize cursor over the grip, since this grip only changes height.
         s.Cursor = System.Windows.Forms.Cursors.SizeNS;
         this[DropDownStyles.ComboGripPanel] = s;
@@ -1497,7 +1497,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.HorizontalAlignment = Alignment.Center;
         s.VerticalAlignment = Alignment.Near;
         s.Padding = DpiHelper.ToDeviceThicknessSides(0, 2, 0, 0);
-        s.BackImage = images.bp(GripPanelStyle.Top);
+        s.BackImage = images.GetComboGripPanelImage(GripPanelStyle.Top);
         s.Cursor = System.Windows.Forms.Cursors.SizeNS;
         this[DropDownStyles.ComboGripTopPanel] = s;
 
@@ -1510,7 +1510,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.HorizontalAlignment = Alignment.Center;
         s.VerticalAlignment = Alignment.Near;
         s.Padding = DpiHelper.ToDeviceThicknessSides(0, 4, 0, 0);
-        s.BackImage = images.bp(GripPanelStyle.Bottom);
+        s.BackImage = images.GetComboGripPanelImage(GripPanelStyle.Bottom);
         s.Cursor = System.Windows.Forms.Cursors.SizeNS;
         this[DropDownStyles.MenuGripPanel] = s;
 
@@ -1518,7 +1518,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.HorizontalAlignment = Alignment.Center;
         s.VerticalAlignment = Alignment.Near;
         s.Padding = DpiHelper.ToDeviceThicknessSides(0, 2, 0, 0);
-        s.BackImage = images.bp(GripPanelStyle.Top);
+        s.BackImage = images.GetComboGripPanelImage(GripPanelStyle.Top);
         s.Cursor = System.Windows.Forms.Cursors.SizeNS;
         this[DropDownStyles.MenuGripTopPanel] = s;
 
@@ -1578,15 +1578,15 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.BackImageScaling = ImageScaling.Scale;
         this[DropDownStyles.ScrollArrowUp] = s;
         s.Disabled = s.Clone();
-        s.Disabled.BackImage = images.cb(ScrollBarArrowState.UpDisabled);
-        s.BackImage = images.cb(ScrollBarArrowState.UpNormal);
+        s.Disabled.BackImage = images.GetScrollBarArrowImage(ScrollBarArrowState.UpDisabled);
+        s.BackImage = images.GetScrollBarArrowImage(ScrollBarArrowState.UpNormal);
 
         s = new Style();
         s.BackImageScaling = ImageScaling.Scale;
         this[DropDownStyles.ScrollArrowDown] = s;
         s.Disabled = s.Clone();
-        s.Disabled.BackImage = images.cb(ScrollBarArrowState.DownDisabled);
-        s.BackImage = images.cb(ScrollBarArrowState.DownNormal);
+        s.Disabled.BackImage = images.GetScrollBarArrowImage(ScrollBarArrowState.DownDisabled);
+        s.BackImage = images.GetScrollBarArrowImage(ScrollBarArrowState.DownNormal);
 
         s = new Style();
         s.HorizontalAlignment = Alignment.Center;
@@ -1597,9 +1597,9 @@ internal class RibbonThemeSet : C1.Framework.Theme
         // A separate disabled copy so it can take its own image before being attached.
         Style disabled = s.Clone();
         s.BackImage = scrollBarButton;
-        hot.BackImage = images.cc(ScrollBarButtonState.Hot);
-        pressed.BackImage = images.cc(ScrollBarButtonState.Pressed);
-        disabled.BackImage = images.cc(ScrollBarButtonState.Disabled);
+        hot.BackImage = images.GetScrollBarButtonImage(ScrollBarButtonState.Hot);
+        pressed.BackImage = images.GetScrollBarButtonImage(ScrollBarButtonState.Pressed);
+        disabled.BackImage = images.GetScrollBarButtonImage(ScrollBarButtonState.Disabled);
         s.Hot = hot;
         s.Pressed = pressed;
         s.Disabled = disabled;
@@ -1607,8 +1607,8 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s = new Style();
         this[DropDownStyles.ScrollBarPage] = s;
         s.Pressed = s.Clone();
-        s.Pressed.BackImage = images.cf(ScrollBarTrackState.Pressed);
-        s.BackImage = images.cf(ScrollBarTrackState.Normal);
+        s.Pressed.BackImage = images.GetScrollBarTrackImage(ScrollBarTrackState.Pressed);
+        s.BackImage = images.GetScrollBarTrackImage(ScrollBarTrackState.Normal);
 
         s = new Style();
         s.ImageAlignment = ImageAlignment.CenterCenter;
@@ -1618,8 +1618,8 @@ internal class RibbonThemeSet : C1.Framework.Theme
         hot = s.Clone();
         pressed = s.Clone();
         s.BackImage = scrollBarThumb;
-        hot.BackImage = images.ce(ScrollBarThumbState.Hot);
-        pressed.BackImage = images.ce(ScrollBarThumbState.Pressed);
+        hot.BackImage = images.GetScrollBarThumbImage(ScrollBarThumbState.Hot);
+        pressed.BackImage = images.GetScrollBarThumbImage(ScrollBarThumbState.Pressed);
         s.Hot = hot;
         s.Pressed = pressed;
 
@@ -1639,8 +1639,8 @@ internal class RibbonThemeSet : C1.Framework.Theme
         this[DropDownStyles.StackScrollButton] = s;
         hot = s.Clone();
         pressed = s.Clone();
-        s.BackImage = images.ct(StackScrollButtonState.Normal);
-        hot.BackImage = images.ct(StackScrollButtonState.Hot);
+        s.BackImage = images.GetStackScrollButtonImage(StackScrollButtonState.Normal);
+        hot.BackImage = images.GetStackScrollButtonImage(StackScrollButtonState.Hot);
         // Pressed reuses the hot image object, so the scroll button looks the same while pressed
         // as while hovered.
         pressed.BackImage = hot.BackImage;
@@ -1648,22 +1648,22 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.Pressed = pressed;
 
         s = new Style();
-        s.BackImage = images.cr(StackScrollArrowState.NearNormal);
+        s.BackImage = images.GetStackScrollArrowHImage(StackScrollArrowState.NearNormal);
         this[DropDownStyles.StackScrollArrowHPrev] = s;
 
         s = new Style();
         s.Margins = DpiHelper.ToDeviceThicknessSides(2, 0, 0, 0);
-        s.BackImage = images.cr(StackScrollArrowState.FarNormal);
+        s.BackImage = images.GetStackScrollArrowHImage(StackScrollArrowState.FarNormal);
         this[DropDownStyles.StackScrollArrowHNext] = s;
 
         s = new Style();
-        s.BackImage = images.cs(StackScrollArrowState.NearNormal);
+        s.BackImage = images.GetStackScrollArrowVImage(StackScrollArrowState.NearNormal);
         s.BackImageScaling = ImageScaling.Scale;
         this[DropDownStyles.StackScrollArrowVPrev] = s;
 
         s = new Style();
         s.Margins = DpiHelper.ToDeviceThicknessSides(0, 2, 0, 0);
-        s.BackImage = images.cs(StackScrollArrowState.FarNormal);
+        s.BackImage = images.GetStackScrollArrowVImage(StackScrollArrowState.FarNormal);
         s.BackImageScaling = ImageScaling.Scale;
         this[DropDownStyles.StackScrollArrowVNext] = s;
 
@@ -1727,12 +1727,12 @@ internal class RibbonThemeSet : C1.Framework.Theme
         AddDisabled(s, disabledBrush);
 
         s = new Style();
-        s.BackImage = images.o(AppMenuBorder.LeftBorder);
+        s.BackImage = images.GetAppMenuBorderImage(AppMenuBorder.LeftBorder);
         s.BackImageScaling = ImageScaling.TileStretchVertical;
         this[AppMenuStyles.LeftBorder] = s;
 
         s = new Style();
-        s.BackImage = images.o(AppMenuBorder.RightBorder);
+        s.BackImage = images.GetAppMenuBorderImage(AppMenuBorder.RightBorder);
         s.BackImageScaling = ImageScaling.TileStretchVertical;
         this[AppMenuStyles.RightBorder] = s;
 
@@ -1823,8 +1823,8 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.HotkeyPrefix = HotkeyPrefix.Hide;
         s.WordWrap = false;
         this[AppMenuStyles.BottomButtonInner] = s;
-        s.BackImage = images.q(AppMenuBottomButtonState.Normal);
-        SetHotPressed(s, images.q(AppMenuBottomButtonState.Hot), images.q(AppMenuBottomButtonState.Pressed), disabledBrush);
+        s.BackImage = images.GetAppMenuBottomButtonImage(AppMenuBottomButtonState.Normal);
+        SetHotPressed(s, images.GetAppMenuBottomButtonImage(AppMenuBottomButtonState.Hot), images.GetAppMenuBottomButtonImage(AppMenuBottomButtonState.Pressed), disabledBrush);
 
         s = new Style();
         s.ForeBrush = innerBrush;
@@ -1892,8 +1892,8 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.Margins = DpiHelper.ToDeviceThicknessSides(4, 7, 4, 8);
         this[AppMenuStyles.ArrowElement] = s;
         s.Disabled = s.Clone();
-        s.Disabled.BackImage = images.da(SubMenuArrowState.Disabled);
-        s.BackImage = images.da(SubMenuArrowState.Normal);
+        s.Disabled.BackImage = images.GetSubMenuArrowImage(SubMenuArrowState.Disabled);
+        s.BackImage = images.GetSubMenuArrowImage(SubMenuArrowState.Normal);
 
         s = new Style();
         s.Padding = DpiHelper.ToDeviceThickness(2);
@@ -2028,8 +2028,8 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.Margins = DpiHelper.ToDeviceThicknessSides(4, 7, 4, 8);
         this[AppSubMenuStyles.ArrowElement] = s;
         s.Disabled = s.Clone();
-        s.Disabled.BackImage = images.da(SubMenuArrowState.Disabled);
-        s.BackImage = images.da(SubMenuArrowState.Normal);
+        s.Disabled.BackImage = images.GetSubMenuArrowImage(SubMenuArrowState.Disabled);
+        s.BackImage = images.GetSubMenuArrowImage(SubMenuArrowState.Normal);
 
         // List items
         s = new Style();
@@ -2079,10 +2079,10 @@ internal class RibbonThemeSet : C1.Framework.Theme
         hot = s.Clone();
         pressed = s.Clone();
         s.Disabled = s.Clone();
-        s.BackImage = images.cg(SliderButtonState.PrevNormal);
-        s.Disabled.BackImage = images.cg(SliderButtonState.PrevDisabled);
-        hot.BackImage = images.cg(SliderButtonState.PrevHot);
-        pressed.BackImage = images.cg(SliderButtonState.PrevPressed);
+        s.BackImage = images.GetSliderButtonImage(SliderButtonState.PrevNormal);
+        s.Disabled.BackImage = images.GetSliderButtonImage(SliderButtonState.PrevDisabled);
+        hot.BackImage = images.GetSliderButtonImage(SliderButtonState.PrevHot);
+        pressed.BackImage = images.GetSliderButtonImage(SliderButtonState.PrevPressed);
         s.Hot = hot;
         s.Pressed = pressed;
 
@@ -2093,10 +2093,10 @@ internal class RibbonThemeSet : C1.Framework.Theme
         hot = s.Clone();
         pressed = s.Clone();
         s.Disabled = s.Clone();
-        s.BackImage = images.cg(SliderButtonState.NextNormal);
-        s.Disabled.BackImage = images.cg(SliderButtonState.NextDisabled);
-        hot.BackImage = images.cg(SliderButtonState.NextHot);
-        pressed.BackImage = images.cg(SliderButtonState.NextPressed);
+        s.BackImage = images.GetSliderButtonImage(SliderButtonState.NextNormal);
+        s.Disabled.BackImage = images.GetSliderButtonImage(SliderButtonState.NextDisabled);
+        hot.BackImage = images.GetSliderButtonImage(SliderButtonState.NextHot);
+        pressed.BackImage = images.GetSliderButtonImage(SliderButtonState.NextPressed);
         s.Hot = hot;
         s.Pressed = pressed;
 
@@ -2111,7 +2111,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         this[TrackBarStyles.DockPanel] = s;
 
         s = new Style();
-        s.BackImage = images.cj();
+        s.BackImage = images.GetSliderTrackImage();
         s.BackImageScaling = ImageScaling.TileStretchHorizontal;
         s.VerticalAlignment = Alignment.Center;
         s.HorizontalAlignment = Alignment.Near;
@@ -2123,11 +2123,11 @@ internal class RibbonThemeSet : C1.Framework.Theme
         hot = s.Clone();
         pressed = s.Clone();
         s.Disabled = s.Clone();
-        s.BackImage = images.ch(SliderThumbState.BottomNormal);
+        s.BackImage = images.GetSliderThumbImage(SliderThumbState.BottomNormal);
         // A disabled slider draws no thumb at all.
         s.Disabled.BackImage = null;
-        hot.BackImage = images.ch(SliderThumbState.BottomHot);
-        pressed.BackImage = images.ch(SliderThumbState.BottomPressed);
+        hot.BackImage = images.GetSliderThumbImage(SliderThumbState.BottomHot);
+        pressed.BackImage = images.GetSliderThumbImage(SliderThumbState.BottomPressed);
         s.Hot = hot;
         s.Pressed = pressed;
 
@@ -2146,8 +2146,8 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.BackImageScaling = ImageScaling.TileStretch;
         this[ProgressBarStyles.Progress] = s;
         s.Disabled = s.Clone();
-        s.Disabled.BackImage = images.bt(ProgressBarProgressState.Disabled);
-        s.BackImage = images.bt(ProgressBarProgressState.Normal);
+        s.Disabled.BackImage = images.GetProgressBarProgressImage(ProgressBarProgressState.Disabled);
+        s.BackImage = images.GetProgressBarProgressImage(ProgressBarProgressState.Normal);
 
         // Gallery
         s = new Style();
@@ -2156,28 +2156,28 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s = new Style();
         this[GalleryStyles.GalleryOuterPanel] = s;
         s.Hot = s.Clone();
-        s.BackImage = images.ao(GalleryBackgroundState.Normal);
-        s.Hot.BackImage = images.ao(GalleryBackgroundState.Hot);
+        s.BackImage = images.GetGalleryBackgroundImage(GalleryBackgroundState.Normal);
+        s.Hot.BackImage = images.GetGalleryBackgroundImage(GalleryBackgroundState.Hot);
 
         s = new Style();
         s.BackImageAlignment = ImageAlignment.CenterCenter;
         s.BackImageScaling = ImageScaling.TileStretch;
         this[GalleryStyles.GalleryItemOuter] = s;
         s.Hot = s.Clone();
-        s.Hot.BackImage = images.bi(ToggleButtonState.Hot);
+        s.Hot.BackImage = images.GetToggleButtonImage(ToggleButtonState.Hot);
         // Pressed copies the hot style, then replaces the image, so it keeps the hot layout.
         s.Pressed = s.Hot.Clone();
-        s.Pressed.BackImage = images.bi(ToggleButtonState.Pressing);
+        s.Pressed.BackImage = images.GetToggleButtonImage(ToggleButtonState.Pressing);
 
         s = new Style();
         s.BackImageAlignment = ImageAlignment.CenterCenter;
         s.BackImageScaling = ImageScaling.TileStretch;
         this[GalleryStyles.GalleryItemOuterSelected] = s;
         s.Hot = s.Clone();
-        s.Hot.BackImage = images.bi(ToggleButtonState.PressedHot);
+        s.Hot.BackImage = images.GetToggleButtonImage(ToggleButtonState.PressedHot);
         // Selected items draw the pressed image even when not hovered; hover shows the pressed-hot
         // image.
-        s.BackImage = images.bi(ToggleButtonState.Pressed);
+        s.BackImage = images.GetToggleButtonImage(ToggleButtonState.Pressed);
 
         s = new Style();
         s.BackColor = Color.White;
@@ -2198,10 +2198,10 @@ internal class RibbonThemeSet : C1.Framework.Theme
         pressed = s.Clone();
         // Reuses the disabled variable from the scroll bar block for a new copy.
         disabled = s.Clone();
-        s.BackImage = images.av(GalleryButtonState.Normal);
-        hot.BackImage = images.av(GalleryButtonState.Hot);
-        pressed.BackImage = images.av(GalleryButtonState.Pressed);
-        disabled.BackImage = images.av(GalleryButtonState.Disabled);
+        s.BackImage = images.GetGalleryUpScrollButtonImage(GalleryButtonState.Normal);
+        hot.BackImage = images.GetGalleryUpScrollButtonImage(GalleryButtonState.Hot);
+        pressed.BackImage = images.GetGalleryUpScrollButtonImage(GalleryButtonState.Pressed);
+        disabled.BackImage = images.GetGalleryUpScrollButtonImage(GalleryButtonState.Disabled);
         s.Hot = hot;
         s.Pressed = pressed;
         s.Disabled = disabled;
@@ -2209,43 +2209,43 @@ internal class RibbonThemeSet : C1.Framework.Theme
         // Down and drop-down buttons are copies of the up button with their images replaced, so
         // they share its scaling and state layout.
         s = s.Clone();
-        s.BackImage = images.aq(GalleryButtonState.Normal);
-        s.Hot.BackImage = images.aq(GalleryButtonState.Hot);
-        s.Pressed.BackImage = images.aq(GalleryButtonState.Pressed);
-        s.Disabled.BackImage = images.aq(GalleryButtonState.Disabled);
+        s.BackImage = images.GetGalleryDownScrollButtonImage(GalleryButtonState.Normal);
+        s.Hot.BackImage = images.GetGalleryDownScrollButtonImage(GalleryButtonState.Hot);
+        s.Pressed.BackImage = images.GetGalleryDownScrollButtonImage(GalleryButtonState.Pressed);
+        s.Disabled.BackImage = images.GetGalleryDownScrollButtonImage(GalleryButtonState.Disabled);
         this[GalleryStyles.DownScrollButton] = s;
 
         s = s.Clone();
-        s.BackImage = images.ar(GalleryButtonState.Normal);
-        s.Hot.BackImage = images.ar(GalleryButtonState.Hot);
-        s.Pressed.BackImage = images.ar(GalleryButtonState.Pressed);
-        s.Disabled.BackImage = images.ar(GalleryButtonState.Disabled);
+        s.BackImage = images.GetGalleryDropDownButtonImage(GalleryButtonState.Normal);
+        s.Hot.BackImage = images.GetGalleryDropDownButtonImage(GalleryButtonState.Hot);
+        s.Pressed.BackImage = images.GetGalleryDropDownButtonImage(GalleryButtonState.Pressed);
+        s.Disabled.BackImage = images.GetGalleryDropDownButtonImage(GalleryButtonState.Disabled);
         this[GalleryStyles.DropDownButton] = s;
 
         s = new Style();
         s.HorizontalAlignment = Alignment.Far;
         s.VerticalAlignment = Alignment.Far;
         s.Padding = DpiHelper.ToDeviceThicknessSides(0, 1, 2, 1);
-        s.BackImage = images.@as(GripPanelStyle.Bottom);
+        s.BackImage = images.GetGalleryGripPanelImage(GripPanelStyle.Bottom);
         this[GalleryStyles.GalleryGripPanelBottom] = s;
 
         s = new Style();
         s.HorizontalAlignment = Alignment.Far;
         s.VerticalAlignment = Alignment.Near;
         s.Padding = DpiHelper.ToDeviceThicknessSides(0, 2, 2, 1);
-        s.BackImage = images.@as(GripPanelStyle.Top);
+        s.BackImage = images.GetGalleryGripPanelImage(GripPanelStyle.Top);
         this[GalleryStyles.GalleryGripPanelTop] = s;
 
         s = new Style();
         s.BackImageScaling = ImageScaling.Scale;
-        s.BackImage = images.au(GalleryResizeGripperStyle.Bottom);
+        s.BackImage = images.GetGalleryResizeGripperImage(GalleryResizeGripperStyle.Bottom);
         // Diagonal resize cursors, since these grips change width and height together.
         s.Cursor = System.Windows.Forms.Cursors.SizeNWSE;
         this[GalleryStyles.GalleryGripHandleBottom] = s;
 
         s = new Style();
         s.BackImageScaling = ImageScaling.Scale;
-        s.BackImage = images.au(GalleryResizeGripperStyle.Top);
+        s.BackImage = images.GetGalleryResizeGripperImage(GalleryResizeGripperStyle.Top);
         s.Cursor = System.Windows.Forms.Cursors.SizeNESW;
         this[GalleryStyles.GalleryGripHandleTop] = s;
 
@@ -2264,11 +2264,11 @@ internal class RibbonThemeSet : C1.Framework.Theme
         // hovered trailing days.
         Brush hotDayBrush = new SolidBrush(Color.FromArgb(0, 102, 204));
         Brush hotTrailDayBrush = new SolidBrush(Color.FromArgb(177, 197, 252));
-        Image dayFocused = images.aj(DayCellState.Focused);
-        Image dayHot = images.aj(DayCellState.Hot);
-        Image dayHotSelected = images.aj(DayCellState.HotSelected);
-        Image daySelected = images.aj(DayCellState.Selected);
-        Image dayToday = images.aj(DayCellState.Today);
+        Image dayFocused = images.GetDayCellImage(DayCellState.Focused);
+        Image dayHot = images.GetDayCellImage(DayCellState.Hot);
+        Image dayHotSelected = images.GetDayCellImage(DayCellState.HotSelected);
+        Image daySelected = images.GetDayCellImage(DayCellState.Selected);
+        Image dayToday = images.GetDayCellImage(DayCellState.Today);
 
         s = dayBase.Clone();
         this[CalendarStyles.Day] = s;
@@ -2341,29 +2341,29 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.BackImageScaling = ImageScaling.Scale;
         this[CalendarStyles.PrevMonth] = s;
         s.Hot = s.Clone();
-        s.BackImage = images.bo(MonthYearButtonState.Prev);
-        s.Hot.BackImage = images.bo(MonthYearButtonState.PrevHot);
+        s.BackImage = images.GetMonthButtonImage(MonthYearButtonState.Prev);
+        s.Hot.BackImage = images.GetMonthButtonImage(MonthYearButtonState.PrevHot);
 
         s = new Style();
         s.BackImageScaling = ImageScaling.Scale;
         this[CalendarStyles.NextMonth] = s;
         s.Hot = s.Clone();
-        s.BackImage = images.bo(MonthYearButtonState.Next);
-        s.Hot.BackImage = images.bo(MonthYearButtonState.NextHot);
+        s.BackImage = images.GetMonthButtonImage(MonthYearButtonState.Next);
+        s.Hot.BackImage = images.GetMonthButtonImage(MonthYearButtonState.NextHot);
 
         s = new Style();
         s.BackImageScaling = ImageScaling.Scale;
         this[CalendarStyles.PrevYear] = s;
         s.Hot = s.Clone();
-        s.BackImage = images.du(MonthYearButtonState.Prev);
-        s.Hot.BackImage = images.du(MonthYearButtonState.PrevHot);
+        s.BackImage = images.GetYearButtonImage(MonthYearButtonState.Prev);
+        s.Hot.BackImage = images.GetYearButtonImage(MonthYearButtonState.PrevHot);
 
         s = new Style();
         s.BackImageScaling = ImageScaling.Scale;
         this[CalendarStyles.NextYear] = s;
         s.Hot = s.Clone();
-        s.BackImage = images.du(MonthYearButtonState.Next);
-        s.Hot.BackImage = images.du(MonthYearButtonState.NextHot);
+        s.BackImage = images.GetYearButtonImage(MonthYearButtonState.Next);
+        s.Hot.BackImage = images.GetYearButtonImage(MonthYearButtonState.NextHot);
 
         s = new Style();
         s.Border = DpiHelper.ToDeviceThicknessSides(0, 1, 0, 0);
@@ -2537,8 +2537,8 @@ internal class RibbonThemeSet : C1.Framework.Theme
     /// <summary>
     /// Read from the image set on every call rather than cached in a field.
     /// </summary>
-    internal Image ThemeDefaultImage { get { return themeImages.aw(); } }
-    internal Image ThemeSeparatorImage { get { return themeImages.ci(); } }
+    internal Image ThemeDefaultImage { get { return themeImages.GetDefaultImage(); } }
+    internal Image ThemeSeparatorImage { get { return themeImages.GetSeparatorImage(); } }
     internal Image FallbackImage { get { return fallbackImage; } }
     internal Image DropDownArrow { get { return dropDownArrow; } }
     internal Image DropDownArrowSplitHotOnQat { get { return dropDownArrowSplitHotOnQat; } }
@@ -2581,9 +2581,9 @@ internal class RibbonThemeSet : C1.Framework.Theme
     internal Image KeyTipBackground { get { return keyTipBackground; } }
     internal Image KeyTipBackgroundDisabled { get { return keyTipBackgroundDisabled; } }
     internal Image KeyTipBackgroundLayered { get { return keyTipBackgroundLayered; } }
-    internal Image ThemeBackdropImage { get { return themeImages.ae(); } }
-    internal Image ThemeHeaderImage { get { return themeImages.at(); } }
-    internal Image ThemeFooterImage { get { return themeImages.bm(); } }
+    internal Image ThemeBackdropImage { get { return themeImages.GetBackdropImage(); } }
+    internal Image ThemeHeaderImage { get { return themeImages.GetHeaderImage(); } }
+    internal Image ThemeFooterImage { get { return themeImages.GetFooterImage(); } }
 
     internal Color ThemeAccentColor
     {

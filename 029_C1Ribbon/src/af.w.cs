@@ -612,7 +612,7 @@ internal partial class AppMenuPanel2 : RibbonPanelBase
             //PopupMenu BackButton
             style = m_r[RibbonStyles.App7MenuPressedButton];
             style = RibbonUtilities.CreateItemStyle(style, m_handler.Element2, true, false, false);
-            style.BackImage = ThemeImages.ea(m_handler.ButtonColor, AppButtonState.Pressed);
+            style.BackImage = ThemeImages.GetAppButtonImage(m_handler.ButtonColor, AppButtonState.Pressed);
             m_AppPaneButton.Style = style;
             m_AppPaneButton.Height = height;
             m_AppPaneButton.Width = -1;

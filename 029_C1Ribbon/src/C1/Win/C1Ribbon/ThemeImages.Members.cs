@@ -60,7 +60,7 @@ namespace C1.Win.C1Ribbon
 			}
 		}
 
-		internal static System.Drawing.Image ea(C1.Win.C1Ribbon.ColoredButton buttonColor, C1.Win.C1Ribbon.AppButtonState normal) { return Blank(); }
+		internal static System.Drawing.Image GetAppButtonImage(C1.Win.C1Ribbon.ColoredButton buttonColor, C1.Win.C1Ribbon.AppButtonState normal) { return Blank(); }
 		internal static C1.Win.C1Ribbon.ThemeImages Get(C1.Win.C1Ribbon.VisualStyle vs) { return Neutral; }
 		internal System.Drawing.Image GetHeaderAreaImage(C1.Win.C1Ribbon.RibbonTabColor tabColor) { return Blank(); }
 		internal System.Drawing.Image GetImage(object a0) { return Blank(); }
@@ -83,58 +83,58 @@ namespace C1.Win.C1Ribbon
 		internal System.Drawing.Image GetRightImage() { return Blank(); }
 		internal static C1.Win.C1Ribbon.ThemeImages FromVisualStyle(C1.Win.C1Ribbon.VisualStyle visualStyle) { return Neutral; }
 		internal System.Drawing.Image GetCollapsedGroupImage(C1.Win.C1Ribbon.RibbonTabColor tabColor, object hot) { return Blank(); }
-		internal System.Drawing.Image db(C1.Win.C1Ribbon.RibbonTabColor rt, object hot) { return Blank(); }
+		internal System.Drawing.Image GetTabImage(C1.Win.C1Ribbon.RibbonTabColor rt, object hot) { return Blank(); }
 		internal static C1.Win.C1Ribbon.ThemeImages Cache(C1.Win.C1Ribbon.VisualStyle visualStyle) { return Neutral; }
 		internal System.Drawing.Image GetPopupTop(C1.Win.C1Ribbon.RibbonTabColor tabColor) { return Blank(); }
 		internal static C1.Win.C1Ribbon.ThemeImages GetTheme(C1.Win.C1Ribbon.VisualStyle visualStyle) { return Neutral; }
 		internal System.Drawing.Image GetExpandedGroupCenterFillImage(C1.Win.C1Ribbon.RibbonTabColor tc, object hot) { return Blank(); }
 		internal System.Drawing.Image GetExpandedGroupCaptionFillImage(C1.Win.C1Ribbon.RibbonTabColor tc, object hot) { return Blank(); }
-		internal System.Drawing.Image ck(C1.Win.C1Ribbon.ButtonState hot) { return Blank(); }
-		internal System.Drawing.Image be(C1.Win.C1Ribbon.ButtonState hot) { return Blank(); }
-		internal System.Drawing.Image cl(object pressed) { return Blank(); }
-		internal System.Drawing.Image cm(object pressed) { return Blank(); }
-		internal System.Drawing.Image dv(object position, object hot) { return Blank(); }
-		internal System.Drawing.Image bc(object normal) { return Blank(); }
-		internal System.Drawing.Image z(int a0) { return Blank(); }
-		internal System.Drawing.Image bh() { return Blank(); }
-		internal System.Drawing.Image bf(object lightHot) { return Blank(); }
-		internal System.Drawing.Image bg(object lightHot) { return Blank(); }
-		internal System.Drawing.Image cn() { return Blank(); }
-		internal System.Drawing.Image dy(object a0, object normal) { return Blank(); }
-		internal System.Drawing.Image dw(object position, object lightHot) { return Blank(); }
-		internal System.Drawing.Image bj(object close) { return Blank(); }
-		internal System.Drawing.Image al(object normal) { return Blank(); }
-		internal System.Drawing.Image cc(object normal) { return Blank(); }
-		internal System.Drawing.Image ce(object normal) { return Blank(); }
-		internal System.Drawing.Image cd(object normal) { return Blank(); }
-		internal System.Drawing.Image ad() { return Blank(); }
-		internal System.Drawing.Image ab(object normal) { return Blank(); }
-		internal System.Drawing.Image ac(object normal) { return Blank(); }
-		internal System.Drawing.Image af(object normal) { return Blank(); }
-		internal System.Drawing.Image ag(object normal) { return Blank(); }
-		internal System.Drawing.Image dh(object normal) { return Blank(); }
+		internal System.Drawing.Image GetButtonImage(C1.Win.C1Ribbon.ButtonState hot) { return Blank(); }
+		internal System.Drawing.Image GetLargeButtonImage(C1.Win.C1Ribbon.ButtonState hot) { return Blank(); }
+		internal System.Drawing.Image GetSmallSplitButtonImage(object pressed) { return Blank(); }
+		internal System.Drawing.Image GetSmallSplitDropDownImage(object pressed) { return Blank(); }
+		internal System.Drawing.Image GetToolBarButtonImage(object position, object hot) { return Blank(); }
+		internal System.Drawing.Image GetImageCellImage(object normal) { return Blank(); }
+		internal System.Drawing.Image GetCheckBoxImage(int a0) { return Blank(); }
+		internal System.Drawing.Image GetPlainBackgroundImage() { return Blank(); }
+		internal System.Drawing.Image GetSplitButtonImage(object lightHot) { return Blank(); }
+		internal System.Drawing.Image GetSplitLargeDropDownImage(object lightHot) { return Blank(); }
+		internal System.Drawing.Image GetPlainButtonImage() { return Blank(); }
+		internal System.Drawing.Image GetToolBarSplitOuterImage(object a0, object normal) { return Blank(); }
+		internal System.Drawing.Image GetToolBarSplitButtonImage(object position, object lightHot) { return Blank(); }
+		internal System.Drawing.Image GetMdiButtonImage(object close) { return Blank(); }
+		internal System.Drawing.Image GetDropDownArrowImage(object normal) { return Blank(); }
+		internal System.Drawing.Image GetScrollBarButtonImage(object normal) { return Blank(); }
+		internal System.Drawing.Image GetScrollBarThumbImage(object normal) { return Blank(); }
+		internal System.Drawing.Image GetScrollBarGripperImage(object normal) { return Blank(); }
+		internal System.Drawing.Image GetScrollBarTrackImage() { return Blank(); }
+		internal System.Drawing.Image GetComboBoxDropDownImage(object normal) { return Blank(); }
+		internal System.Drawing.Image GetComboBoxArrowImage(object normal) { return Blank(); }
+		internal System.Drawing.Image GetTextAreaImage(object normal) { return Blank(); }
+		internal System.Drawing.Image GetTextAreaOuterImage(object normal) { return Blank(); }
+		internal System.Drawing.Image GetNumericTextAreaImage(object normal) { return Blank(); }
 		// A numeric box's spin button (shown hot, pressed, or while the box is hot or focused): 15 wide as the custom styles
 		// lay it out (RibbonStyler SpinUpButton: a 5 px arrow with 1 px and the button's 4 px padding on each side), 10 high:
 		// half of a small item's 22 px row less the box's 1 px border.
-		internal System.Drawing.Image cq(object upHot) { return Plain(15, 10, upHot, false); }
-		internal System.Drawing.Image bd(object normal) { return Blank(); }
+		internal System.Drawing.Image GetSpinButtonImage(object upHot) { return Plain(15, 10, upHot, false); }
+		internal System.Drawing.Image GetKeyTipBackgroundImage(object normal) { return Blank(); }
 		internal System.Drawing.Image w(C1.Win.C1Ribbon.AppButtonState normal) { return Blank(); }
-		internal System.Drawing.Image bw(object normal) { return Blank(); }
-		internal System.Drawing.Image bv(object normal) { return Blank(); }
-		internal System.Drawing.Image ba(object normal) { return Blank(); }
+		internal System.Drawing.Image GetQatChevronArrowImage(object normal) { return Blank(); }
+		internal System.Drawing.Image GetQatDropDownArrowImage(object normal) { return Blank(); }
+		internal System.Drawing.Image GetGroupOnQatImage(object normal) { return Blank(); }
 		internal System.Drawing.Image bu() { return Blank(); }
 		internal System.Drawing.Image dc(C1.Win.C1Ribbon.RibbonTabColor a0) { return Blank(); }
 		internal System.Drawing.Image dg(C1.Win.C1Ribbon.RibbonTabColor a0) { return Blank(); }
 		internal System.Drawing.Image de(C1.Win.C1Ribbon.RibbonTabColor a0) { return Blank(); }
 		internal System.Drawing.Image az() { return Blank(); }
 		// A spin button's arrow, 5 px wide as the custom styles' small arrow.
-		internal System.Drawing.Image cp(object upNormal) { bool up = upNormal.ToString().StartsWith("Up"); return Plain(5, 3, upNormal, false, new System.Drawing.Rectangle(2, up ? 0 : 2, 1, 1), new System.Drawing.Rectangle(1, 1, 3, 1), new System.Drawing.Rectangle(0, up ? 2 : 0, 5, 1)); }
+		internal System.Drawing.Image GetSpinArrowImage(object upNormal) { bool up = upNormal.ToString().StartsWith("Up"); return Plain(5, 3, upNormal, false, new System.Drawing.Rectangle(2, up ? 0 : 2, 1, 1), new System.Drawing.Rectangle(1, 1, 3, 1), new System.Drawing.Rectangle(0, up ? 2 : 0, 5, 1)); }
 		internal System.Drawing.Image am(C1.Win.C1Ribbon.RibbonTabColor a0, object hot) { return Blank(); }
 		internal System.Drawing.Image ax(C1.Win.C1Ribbon.RibbonTabColor a0, object hot) { return Blank(); }
-		internal System.Drawing.Image ak(object normal) { return Blank(); }
+		internal System.Drawing.Image GetDialogLauncherImage(object normal) { return Blank(); }
 		internal System.Drawing.Image aa(C1.Win.C1Ribbon.RibbonTabColor a0, object normal) { return Blank(); }
 		internal System.Drawing.Image ay() { return Blank(); }
-		internal System.Drawing.Image dx(object position, object hot) { return Blank(); }
+		internal System.Drawing.Image GetToolBarSplitDropDownImage(object position, object hot) { return Blank(); }
 		internal System.Drawing.Image dj() { return Blank(); }
 		internal System.Drawing.Image di() { return Blank(); }
 		internal System.Drawing.Image cz() { return Blank(); }
@@ -142,54 +142,54 @@ namespace C1.Win.C1Ribbon
 		internal System.Drawing.Image cu() { return Blank(); }
 		internal System.Drawing.Image cw() { return Blank(); }
 		internal System.Drawing.Image by() { return Blank(); }
-		internal System.Drawing.Image ai(object disabled) { return Blank(); }
-		internal System.Drawing.Image da(object disabled) { return Blank(); }
+		internal System.Drawing.Image GetDatePickerDropDownArrowImage(object disabled) { return Blank(); }
+		internal System.Drawing.Image GetSubMenuArrowImage(object disabled) { return Blank(); }
 		internal System.Drawing.Image bq() { return Blank(); }
-		internal System.Drawing.Image bp(object bottom) { return Blank(); }
+		internal System.Drawing.Image GetComboGripPanelImage(object bottom) { return Blank(); }
 		internal System.Drawing.Image br() { return Blank(); }
 		internal System.Drawing.Image bn() { return Blank(); }
 		internal System.Drawing.Image bl() { return Blank(); }
-		internal System.Drawing.Image cb(object upDisabled) { return Blank(); }
-		internal System.Drawing.Image cf(object pressed) { return Blank(); }
-		internal System.Drawing.Image ct(object normal) { return Blank(); }
-		internal System.Drawing.Image cr(object nearNormal) { return Blank(); }
-		internal System.Drawing.Image cs(object nearNormal) { return Blank(); }
+		internal System.Drawing.Image GetScrollBarArrowImage(object upDisabled) { return Blank(); }
+		internal System.Drawing.Image GetScrollBarTrackImage(object pressed) { return Blank(); }
+		internal System.Drawing.Image GetStackScrollButtonImage(object normal) { return Blank(); }
+		internal System.Drawing.Image GetStackScrollArrowHImage(object nearNormal) { return Blank(); }
+		internal System.Drawing.Image GetStackScrollArrowVImage(object nearNormal) { return Blank(); }
 		internal System.Drawing.Image bx() { return Blank(); }
 		internal System.Drawing.Image u() { return Blank(); }
 		internal System.Drawing.Image p() { return Blank(); }
 		internal System.Drawing.Image x() { return Blank(); }
-		internal System.Drawing.Image o(object leftBorder) { return Blank(); }
+		internal System.Drawing.Image GetAppMenuBorderImage(object leftBorder) { return Blank(); }
 		internal System.Drawing.Image s() { return Blank(); }
 		internal static System.Drawing.Color b(C1.Win.C1Ribbon.ThemeBrushColor color) { return NeutralColor(color); }
 		internal static System.Drawing.Color c(C1.Win.C1Ribbon.ThemeBrushColor color) { return NeutralColor(color); }
 		internal static System.Drawing.Color d(C1.Win.C1Ribbon.ThemeBrushColor color) { return NeutralColor(color); }
-		internal System.Drawing.Image q(object normal) { return Blank(); }
+		internal System.Drawing.Image GetAppMenuBottomButtonImage(object normal) { return Blank(); }
 		internal System.Drawing.Image t() { return Blank(); }
 		// The track bar's -/+ buttons, as large as the layout makes them (RibbonSizes.TrackBarButton).
-		internal System.Drawing.Image cg(object prevNormal) { var r = new System.Drawing.Rectangle(4, 7, 10, 2); return Plain(RibbonSizes.TrackBarButton.Width, RibbonSizes.TrackBarButton.Height, prevNormal, false, prevNormal.ToString().StartsWith("Next") ? new[] { r, new System.Drawing.Rectangle(8, 3, 2, 10) } : new[] { r }); }
+		internal System.Drawing.Image GetSliderButtonImage(object prevNormal) { var r = new System.Drawing.Rectangle(4, 7, 10, 2); return Plain(RibbonSizes.TrackBarButton.Width, RibbonSizes.TrackBarButton.Height, prevNormal, false, prevNormal.ToString().StartsWith("Next") ? new[] { r, new System.Drawing.Rectangle(8, 3, 2, 10) } : new[] { r }); }
 		// The track: a line across the middle of the slider, which is as high as the -/+ buttons (wide, so that its ends
 		// stay sharp when it is stretched over the slider).
-		internal System.Drawing.Image cj() { return Plain(100, RibbonSizes.TrackBarButton.Height, "", false, new System.Drawing.Rectangle(0, RibbonSizes.TrackBarButton.Height / 2 - 1, 100, 2)); }
+		internal System.Drawing.Image GetSliderTrackImage() { return Plain(100, RibbonSizes.TrackBarButton.Height, "", false, new System.Drawing.Rectangle(0, RibbonSizes.TrackBarButton.Height / 2 - 1, 100, 2)); }
 		// The thumb, as large as the custom styles make it (StyleConst.TrackBarThumbWidth/Height).
-		internal System.Drawing.Image ch(object bottomNormal) { return Plain(StyleConstSet.DefaultValue(StyleConst.TrackBarThumbWidth), StyleConstSet.DefaultValue(StyleConst.TrackBarThumbHeight), bottomNormal, true); }
+		internal System.Drawing.Image GetSliderThumbImage(object bottomNormal) { return Plain(StyleConstSet.DefaultValue(StyleConst.TrackBarThumbWidth), StyleConstSet.DefaultValue(StyleConst.TrackBarThumbHeight), bottomNormal, true); }
 		internal System.Drawing.Image bs() { return Blank(); }
-		internal System.Drawing.Image bt(object disabled) { return Blank(); }
-		internal System.Drawing.Image ao(object normal) { return Blank(); }
-		internal System.Drawing.Image bi(object hot) { return Blank(); }
-		internal System.Drawing.Image av(object normal) { return Blank(); }
-		internal System.Drawing.Image aq(object normal) { return Blank(); }
-		internal System.Drawing.Image ar(object normal) { return Blank(); }
-		internal System.Drawing.Image @as(object bottom) { return Blank(); }
-		internal System.Drawing.Image au(object bottom) { return Blank(); }
-		internal System.Drawing.Image aj(object focused) { return Blank(); }
+		internal System.Drawing.Image GetProgressBarProgressImage(object disabled) { return Blank(); }
+		internal System.Drawing.Image GetGalleryBackgroundImage(object normal) { return Blank(); }
+		internal System.Drawing.Image GetToggleButtonImage(object hot) { return Blank(); }
+		internal System.Drawing.Image GetGalleryUpScrollButtonImage(object normal) { return Blank(); }
+		internal System.Drawing.Image GetGalleryDownScrollButtonImage(object normal) { return Blank(); }
+		internal System.Drawing.Image GetGalleryDropDownButtonImage(object normal) { return Blank(); }
+		internal System.Drawing.Image GetGalleryGripPanelImage(object bottom) { return Blank(); }
+		internal System.Drawing.Image GetGalleryResizeGripperImage(object bottom) { return Blank(); }
+		internal System.Drawing.Image GetDayCellImage(object focused) { return Blank(); }
 		internal System.Drawing.Image y() { return Blank(); }
-		internal System.Drawing.Image bo(object prev) { return Blank(); }
-		internal System.Drawing.Image du(object prev) { return Blank(); }
-		internal System.Drawing.Image aw() { return Blank(); }
-		internal System.Drawing.Image ci() { return Blank(); }
-		internal System.Drawing.Image ae() { return Blank(); }
-		internal System.Drawing.Image at() { return Blank(); }
-		internal System.Drawing.Image bm() { return Blank(); }
+		internal System.Drawing.Image GetMonthButtonImage(object prev) { return Blank(); }
+		internal System.Drawing.Image GetYearButtonImage(object prev) { return Blank(); }
+		internal System.Drawing.Image GetDefaultImage() { return Blank(); }
+		internal System.Drawing.Image GetSeparatorImage() { return Blank(); }
+		internal System.Drawing.Image GetBackdropImage() { return Blank(); }
+		internal System.Drawing.Image GetHeaderImage() { return Blank(); }
+		internal System.Drawing.Image GetFooterImage() { return Blank(); }
 		internal static System.Drawing.Color GetThemeColor(C1.Win.C1Ribbon.ThemeBrushColor color) { return NeutralColor(color); }
 		internal static System.Drawing.Color GetThemeColor2(C1.Win.C1Ribbon.ThemeBrushColor color) { return NeutralColor(color); }
 		internal static System.Drawing.Color GetThemeColor3(C1.Win.C1Ribbon.ThemeBrushColor color) { return NeutralColor(color); }
