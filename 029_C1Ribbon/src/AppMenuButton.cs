@@ -537,7 +537,7 @@ internal partial class AppMenuButton : DropDownElementBase
             RibbonHost host = Element2.Renderer;
             if (host != null)
             {
-                host.cz(true, true);
+                host.InvalidateLayout(true, true);
             }
         }
     }

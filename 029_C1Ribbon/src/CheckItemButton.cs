@@ -1101,7 +1101,7 @@ internal partial class CheckItemButton : RibbonButtonElement
 				RibbonHost host = this.Element2.Renderer;
 				if (host != null)
 				{
-					imageList = host.dr;
+					imageList = host.LargeImages;
 				}
 				if (imageList != null)
 				{
@@ -1172,7 +1172,7 @@ internal partial class CheckItemButton : RibbonButtonElement
 				RibbonHost host = this.Element2.Renderer;
 				if (host != null)
 				{
-					imageList = host.ds;
+					imageList = host.SmallImages;
 				}
 				if (imageList != null)
 				{

@@ -711,10 +711,10 @@ internal static class DpiHelper
 
     internal static bool TakePendingFocus(RibbonHost host)
     {
-        Control ctrl = host.dy;
+        Control ctrl = host.PendingFocus;
         if (ctrl != null)
         {
-            host.dy = null;
+            host.PendingFocus = null;
             if (!ctrl.IsDisposed && ctrl.Visible && ctrl.Enabled)
             {
                 ctrl.Focus();

@@ -1319,7 +1319,7 @@ internal abstract partial class RibbonElement : StackPanel, IRibbonElementHolder
 				RibbonHost host = owner.Renderer;
 				if (host != null)
 				{
-					imageList = host.dr;
+					imageList = host.LargeImages;
 				}
 				if (imageList != null)
 				{
@@ -1388,7 +1388,7 @@ internal abstract partial class RibbonElement : StackPanel, IRibbonElementHolder
 				RibbonHost host = owner.Renderer;
 				if (host != null)
 				{
-					imageList = host.ds;
+					imageList = host.SmallImages;
 				}
 				if (imageList != null)
 				{
@@ -1478,7 +1478,7 @@ internal abstract partial class RibbonElement : StackPanel, IRibbonElementHolder
 				RibbonHost host = owner.Renderer;
 				if (host != null)
 				{
-					imageList = host.ds;
+					imageList = host.SmallImages;
 				}
 				if (imageList != null)
 				{
@@ -2402,7 +2402,7 @@ internal abstract partial class RibbonElement : StackPanel, IRibbonElementHolder
 		{
 			if (host.dj)
 			{
-				host.cz(true, true);
+				host.InvalidateLayout(true, true);
 				return;
 			}
 			RibbonUtilities.NotifyLayoutPass(8);
@@ -2450,7 +2450,7 @@ internal abstract partial class RibbonElement : StackPanel, IRibbonElementHolder
 		}
 		if (host.dj || HasSeparatorChild)
 		{
-			host.cz(false, true);
+			host.InvalidateLayout(false, true);
 			return;
 		}
 		if (host is C1Ribbon)
@@ -2465,7 +2465,7 @@ internal abstract partial class RibbonElement : StackPanel, IRibbonElementHolder
 			}
 			if (parent is RibbonGroup || parent is RibbonConfigToolBar || parent is RibbonTopToolBar || parent is RibbonBottomToolBar)
 			{
-				host.cz(false, true);
+				host.InvalidateLayout(false, true);
 			}
 		}
 	}

@@ -14,8 +14,8 @@ partial interface RibbonHost
 	void PerformLayout(bool a0);
 	void PerformLayout(bool a0, bool a1);
 	RibbonThemeSet Theme { get; }
-	void cz(bool a0, bool a1);
-	void cz(bool a0);
+	void InvalidateLayout(bool a0, bool a1);
+	void InvalidateLayout(bool a0);
 	RibbonThemeSet dp { get; }
 	void SetDirty(bool a0, bool a1);
 	void SetDirty(bool a0);
@@ -27,8 +27,8 @@ partial interface RibbonHost
 	bool eh { get; }
 	bool dk { get; }
 	bool IsDisposed { get; }
-	System.Windows.Forms.ImageList dr { get; }
-	System.Windows.Forms.ImageList ds { get; }
+	System.Windows.Forms.ImageList LargeImages { get; }
+	System.Windows.Forms.ImageList SmallImages { get; }
 	bool StyleChanging { get; }
 	void InvalidateRibbon(bool a0, bool a1);
 	void InvalidateRibbon(bool a0);
@@ -38,7 +38,7 @@ partial interface RibbonHost
 	bool dj { get; }
 	bool UsesCustomStyle { get; }
 	bool IsStylerBased { get; }
-	System.Windows.Forms.Control dy { get; set; }
+	System.Windows.Forms.Control PendingFocus { get; set; }
 	RibbonThemeSet ScrollBarButton { get; }
 	bool UseSharedDesign { get; }
 	C1.Win.C1Ribbon.RibbonStyler SharedStyles { get; }

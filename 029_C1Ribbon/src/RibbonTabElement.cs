@@ -320,7 +320,7 @@ internal partial class RibbonTabElement : RadioButtonElement, IRibbonElementHold
 
 				if (owner != null && IsVisible)
 				{
-					owner.cz(false, true);
+					owner.InvalidateLayout(false, true);
 				}
 			}
 		}
@@ -699,7 +699,7 @@ internal partial class RibbonTabElement : RadioButtonElement, IRibbonElementHold
             RibbonHost owner = ribbonItem.Renderer;
             
             if (owner != null)
-                ilst = owner.dr;
+                ilst = owner.LargeImages;
 
             if (ilst != null)
             {
@@ -1050,9 +1050,9 @@ internal partial class RibbonTabElement : RadioButtonElement, IRibbonElementHold
 		if (r != null)
 		{
 			if (IsVisible)
-				r.cz(true, true);
+				r.InvalidateLayout(true, true);
 			else
-				r.cz(true);
+				r.InvalidateLayout(true);
 		}
 	}
 	/// <summary>
@@ -1064,7 +1064,7 @@ internal partial class RibbonTabElement : RadioButtonElement, IRibbonElementHold
 		RibbonHost r = ribbonItem.Renderer;
 		if (r != null && (! r.di))
 		{
-			r.cz(false);
+			r.InvalidateLayout(false);
 			this.ContentPanel.SetDirty();
 			SetDirty();
 		}

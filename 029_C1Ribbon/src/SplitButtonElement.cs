@@ -1484,7 +1484,7 @@ internal partial class SplitButtonElement : DropDownElementBase
                 host = Element2.Renderer;
                 if (host != null)
                 {
-                    imageList = host.dr;
+                    imageList = host.LargeImages;
                 }
 
                 if (imageList != null)
@@ -1569,7 +1569,7 @@ internal partial class SplitButtonElement : DropDownElementBase
                 host = Element2.Renderer;
                 if (host != null)
                 {
-                    imageList = host.ds;
+                    imageList = host.SmallImages;
                 }
 
                 if (imageList != null)

@@ -205,8 +205,8 @@ namespace C1.Win.C1Ribbon
 		ImageList RibbonHost.LargeImageList { get { return _largeImages; } }
 		ImageList RibbonHost.InternalSmallImageList { get { return _smallImages; } }
 		ImageList RibbonHost.InternalLargeImageList { get { return _largeImages; } }
-		ImageList RibbonHost.ds { get { return _smallImages; } }
-		ImageList RibbonHost.dr { get { return _largeImages; } }
+		ImageList RibbonHost.SmallImages { get { return _smallImages; } }
+		ImageList RibbonHost.LargeImages { get { return _largeImages; } }
 		ImageList RibbonHost.Images { get { return _smallImages; } }
 		ImageList RibbonHost.ImageList { get { return _smallImages; } }
 		bool RibbonHost.HasToolTip { get { return EffectiveTooltip != null; } }

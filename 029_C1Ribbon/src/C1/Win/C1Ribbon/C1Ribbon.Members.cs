@@ -108,8 +108,8 @@ namespace C1.Win.C1Ribbon
 		private bool _hasChromeImpl; bool RibbonHost.HasChrome { get { return _hasChromeImpl; } }
 		private bool _isSizingContentImpl; bool RibbonHost.IsSizingContent { get { return _isSizingContentImpl; } }
 		RibbonThemeSet RibbonHost.Theme { get { return ((RibbonHost)this).ThemeSet; } }
-		void RibbonHost.cz(bool a0, bool a1) { }
-		void RibbonHost.cz(bool a0) { }
+		void RibbonHost.InvalidateLayout(bool a0, bool a1) { }
+		void RibbonHost.InvalidateLayout(bool a0) { }
 		private bool _ignoreVisibleImpl; bool RibbonHost.IgnoreVisible { get { return _ignoreVisibleImpl; } }
 		private bool _ignoreEnabledImpl; bool RibbonHost.IgnoreEnabled { get { return _ignoreEnabledImpl; } }
 		private bool _dmImpl; bool RibbonHost.dm { get { return _dmImpl; } }
@@ -121,7 +121,7 @@ namespace C1.Win.C1Ribbon
 		private bool _djImpl; bool RibbonHost.dj { get { return _djImpl; } }
 		private bool _usesCustomStyleImpl; bool RibbonHost.UsesCustomStyle { get { return _usesCustomStyleImpl; } }
 		private bool _isStylerBasedImpl; bool RibbonHost.IsStylerBased { get { return _isStylerBasedImpl; } }
-		private System.Windows.Forms.Control _dyImpl; System.Windows.Forms.Control RibbonHost.dy { get { return _dyImpl; } set { _dyImpl = value; } }
+		private System.Windows.Forms.Control _pendingFocus; System.Windows.Forms.Control RibbonHost.PendingFocus { get { return _pendingFocus; } set { _pendingFocus = value; } }
 		RibbonThemeSet RibbonHost.ScrollBarButton { get { return ((RibbonHost)this).ThemeSet; } }
 		private bool _useSharedDesignImpl; bool RibbonHost.UseSharedDesign { get { return _useSharedDesignImpl; } }
 		private C1.Win.C1Ribbon.RibbonStyler _sharedStylesImpl; C1.Win.C1Ribbon.RibbonStyler RibbonHost.SharedStyles { get { return _sharedStylesImpl; } }

@@ -51,8 +51,8 @@ namespace C1.Win.C1Ribbon
 		void RibbonHost.PerformLayout(bool a0) { }
 		void RibbonHost.PerformLayout(bool a0, bool a1) { }
 		RibbonThemeSet RibbonHost.Theme { get { return ((RibbonHost)this).ThemeSet; } }
-		void RibbonHost.cz(bool a0, bool a1) { }
-		void RibbonHost.cz(bool a0) { }
+		void RibbonHost.InvalidateLayout(bool a0, bool a1) { }
+		void RibbonHost.InvalidateLayout(bool a0) { }
 		private RibbonThemeSet _dpImpl; RibbonThemeSet RibbonHost.dp { get { return _dpImpl; } }
 		void RibbonHost.SetDirty(bool a0, bool a1) { }
 		void RibbonHost.SetDirty(bool a0) { }
@@ -63,8 +63,8 @@ namespace C1.Win.C1Ribbon
 		private C1.Win.C1Ribbon.RibbonStyle _dnImpl; C1.Win.C1Ribbon.RibbonStyle RibbonHost.dn { get { return _dnImpl; } }
 		private bool _ehImpl; bool RibbonHost.eh { get { return _ehImpl; } }
 		private bool _dkImpl; bool RibbonHost.dk { get { return _dkImpl; } }
-		private System.Windows.Forms.ImageList _drImpl; System.Windows.Forms.ImageList RibbonHost.dr { get { return _drImpl; } }
-		private System.Windows.Forms.ImageList _dsImpl; System.Windows.Forms.ImageList RibbonHost.ds { get { return _dsImpl; } }
+		private System.Windows.Forms.ImageList _largeImages; System.Windows.Forms.ImageList RibbonHost.LargeImages { get { return _largeImages; } }
+		private System.Windows.Forms.ImageList _smallImages; System.Windows.Forms.ImageList RibbonHost.SmallImages { get { return _smallImages; } }
 		private bool _styleChangingImpl; bool RibbonHost.StyleChanging { get { return _styleChangingImpl; } }
 		void RibbonHost.InvalidateRibbon(bool a0, bool a1) { }
 		void RibbonHost.InvalidateRibbon(bool a0) { }
@@ -73,7 +73,7 @@ namespace C1.Win.C1Ribbon
 		private bool _djImpl; bool RibbonHost.dj { get { return _djImpl; } }
 		private bool _usesCustomStyleImpl; bool RibbonHost.UsesCustomStyle { get { return _usesCustomStyleImpl; } }
 		private bool _isStylerBasedImpl; bool RibbonHost.IsStylerBased { get { return _isStylerBasedImpl; } }
-		private System.Windows.Forms.Control _dyImpl; System.Windows.Forms.Control RibbonHost.dy { get { return _dyImpl; } set { _dyImpl = value; } }
+		private System.Windows.Forms.Control _pendingFocus; System.Windows.Forms.Control RibbonHost.PendingFocus { get { return _pendingFocus; } set { _pendingFocus = value; } }
 		RibbonThemeSet RibbonHost.ScrollBarButton { get { return ((RibbonHost)this).ThemeSet; } }
 		private bool _useSharedDesignImpl; bool RibbonHost.UseSharedDesign { get { return _useSharedDesignImpl; } }
 		private C1.Win.C1Ribbon.RibbonStyler _sharedStylesImpl; C1.Win.C1Ribbon.RibbonStyler RibbonHost.SharedStyles { get { return _sharedStylesImpl; } }
