@@ -1575,8 +1575,8 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
             }
         }
 
-        positiveFormat.a(numberFormat, positiveSection, isStandard, false);
-        negativeFormat.a(numberFormat, negativeSection, isStandard, negativeFromPositive);
+        positiveFormat.CompileSection(numberFormat, positiveSection, isStandard, false);
+        negativeFormat.CompileSection(numberFormat, negativeSection, isStandard, negativeFromPositive);
         number.Format(currentFormat, parts);
         cursorOffset = 0;
         cursorZone = NumericBoxElement.CursorZone.Unset;
@@ -1602,7 +1602,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
         }
         else
         {
-            int templateLength = currentFormat.ac.Length;
+            int templateLength = currentFormat.Template.Length;
             System.Text.StringBuilder textBuilder = new System.Text.StringBuilder(templateLength);
             System.Text.StringBuilder mapBuilder = new System.Text.StringBuilder(templateLength);
             int integerPos = -1;
@@ -1611,7 +1611,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
             bool exponentFirst = false;
             for (int i = 0; i < templateLength; i++)
             {
-                char c = currentFormat.ac[i];
+                char c = currentFormat.Template[i];
                 switch (c)
                 {
                     case '\u0001':
@@ -1655,7 +1655,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
                 int remaining = integerText.Length;
                 System.Text.StringBuilder integerMap = new System.Text.StringBuilder(remaining);
                 integerMap.Append('1', remaining);
-                int[] groupSizes = currentFormat.@as;
+                int[] groupSizes = currentFormat.GroupSizes;
                 // Group separators are inserted from the right. With Caption "1234567" and sizes
                 // {3}, remaining goes 7, then 4 giving "1234,567", then 1 giving "1,234,567", then
                 // -2 and the loop stops. The last size repeats because the index stays on the
@@ -1674,8 +1674,8 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
                         // Inserting the separator at the same index in both builders keeps charMap
                         // aligned with the text. The separator is tagged '0' so that cursor logic
                         // skips over it.
-                        integerText.Insert(remaining, currentFormat.ar);
-                        integerMap.Insert(remaining, new string('0', currentFormat.ar.Length));
+                        integerText.Insert(remaining, currentFormat.GroupSeparator);
+                        integerMap.Insert(remaining, new string('0', currentFormat.GroupSeparator.Length));
                         if (groupIndex != groupSizes.Length - 1)
                         {
                             groupIndex++;
@@ -1700,11 +1700,11 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
 
             if (fractionPos >= 0)
             {
-                string value = currentFormat.aq + parts.Tooltip;
+                string value = currentFormat.DecimalSeparator + parts.Tooltip;
                 // The separator characters are tagged '5' and the fraction digits '2'.
                 // LocateCursor finds the first '5' to tell the integer zone from the fraction
                 // zone.
-                string value2 = new string('5', currentFormat.aq.Length) + new string('2', parts.Tooltip.Length);
+                string value2 = new string('5', currentFormat.DecimalSeparator.Length) + new string('2', parts.Tooltip.Length);
                 textBuilder.Insert(fractionPos, value);
                 mapBuilder.Insert(fractionPos, value2);
                 if (exponentPos >= 0 && !exponentFirst)
@@ -1715,7 +1715,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
 
             if (exponentPos >= 0)
             {
-                string value3 = (parts.IsChecked ? currentFormat.ap : currentFormat.ao);
+                string value3 = (parts.IsChecked ? currentFormat.NegativeExponentText : currentFormat.PositiveExponentText);
                 textBuilder.Insert(exponentPos, value3 + parts.Description);
                 mapBuilder.Insert(exponentPos, new string('3', value3.Length) + new string('4', parts.Description.Length));
             }
@@ -2209,7 +2209,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
 
     private bool TryRemoveLeadingSign(int start, int end, bool forward, bool modified)
     {
-        if (currentFormat.at)
+        if (currentFormat.HasLeadingSign)
         {
             int index = Text.IndexOf(numberFormat.NegativeSign);
             // When end is negative this is a single-key delete with no selection. Forward delete
@@ -2227,7 +2227,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
 
     private bool TryRemoveTrailingSign(int start, int end, bool forward, bool modified)
     {
-        if (currentFormat.au)
+        if (currentFormat.HasTrailingSign)
         {
             int index = Text.LastIndexOf(numberFormat.NegativeSign);
             // A trailing sign has to be followed only by literals up to the end of the text.
@@ -2358,7 +2358,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
     {
         // An exponent can be started only on a non-empty value and only when the format allows
         // one. Any existing exponent digits are cleared.
-        if (IsEmpty || !currentFormat.am)
+        if (IsEmpty || !currentFormat.AllowsExponent)
         {
             return false;
         }
@@ -2553,7 +2553,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
         }
 
         // Hex letters are accepted as digits only when the current format allows them.
-        if (currentFormat.aw && ((c >= 'A' && c <= 'F') || (c >= 'a' && c <= 'f')))
+        if (currentFormat.AcceptsHexDigits && ((c >= 'A' && c <= 'F') || (c >= 'a' && c <= 'f')))
         {
             InsertDigit(c);
             return;
@@ -2567,7 +2567,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
 
         // This matches only the first character of the separator. A separator longer than one
         // character is recognised by its first key.
-        if (!decimalKeyPressed && currentFormat.al && currentFormat.aq.Length > 0 && c == currentFormat.aq[0])
+        if (!decimalKeyPressed && currentFormat.AllowsFraction && currentFormat.DecimalSeparator.Length > 0 && c == currentFormat.DecimalSeparator[0])
         {
             StartFraction();
             return;
@@ -2593,13 +2593,13 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
         string value = parts.Caption;
         // Each part stops taking digits at its maximum length. The exponent takes at most 2
         // digits. A digit that does not fit is dropped without any change or notification.
-        if ((cursorZone == NumericBoxElement.CursorZone.Integer || cursorZone == NumericBoxElement.CursorZone.Unset) && value.Length < currentFormat.ad)
+        if ((cursorZone == NumericBoxElement.CursorZone.Integer || cursorZone == NumericBoxElement.CursorZone.Unset) && value.Length < currentFormat.MaxIntegerLength)
         {
             // Integer digits are inserted at the same distance from the right end. Typing
             // therefore leaves the cursor in place relative to the digits on its right.
             parts.Caption = value.Insert(value.Length - cursorOffset, new string(c, 1));
         }
-        else if (cursorZone == NumericBoxElement.CursorZone.Fraction && (value = parts.Tooltip).Length < currentFormat.af)
+        else if (cursorZone == NumericBoxElement.CursorZone.Fraction && (value = parts.Tooltip).Length < currentFormat.MaxFractionLength)
         {
             parts.Tooltip = value.Insert(cursorOffset, new string(c, 1));
             cursorOffset++;
@@ -2806,7 +2806,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
                 break;
             case System.Windows.Forms.Keys.Decimal:
                 decimalKeyPressed = true;
-                if (!IsInputLocked && currentFormat.al && StartFraction())
+                if (!IsInputLocked && currentFormat.AllowsFraction && StartFraction())
                 {
                     args.Handled = true;
                 }

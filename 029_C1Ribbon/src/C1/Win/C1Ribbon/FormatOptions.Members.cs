@@ -15,21 +15,21 @@ namespace C1.Win.C1Ribbon
 		/// fraction, \u0003 exponent) and the limits that typing keeps. Written for the general format (empty, or G with a
 		/// precision), the one the hosts' boxes use: every section is compiled as general.
 		/// </summary>
-		internal void a(System.Globalization.NumberFormatInfo numberFormat, string positiveSection, bool isStandard, bool a3)
+		internal void CompileSection(System.Globalization.NumberFormatInfo numberFormat, string positiveSection, bool isStandard, bool a3)
 		{
-			IsGeneral = UseExponent = al = am = true;
+			IsGeneral = UseExponent = AllowsFraction = AllowsExponent = true;
 			int precision;
 			Precision = positiveSection.Length > 1 && int.TryParse(positiveSection.Substring(1), out precision) && precision > 0 ? precision : 29;
 			MinIntegerDigits = 1;
 			ExponentDigits = 2;
-			ad = af = 29;
-			at = IsNegative;
-			ac = (IsNegative ? numberFormat.NegativeSign : string.Empty) + "\u0001\u0002\u0003";
-			@as = new int[0];
-			ar = numberFormat.NumberGroupSeparator;
-			aq = numberFormat.NumberDecimalSeparator;
-			ao = "E+";
-			ap = "E-";
+			MaxIntegerLength = MaxFractionLength = 29;
+			HasLeadingSign = IsNegative;
+			Template = (IsNegative ? numberFormat.NegativeSign : string.Empty) + "\u0001\u0002\u0003";
+			GroupSizes = new int[0];
+			GroupSeparator = numberFormat.NumberGroupSeparator;
+			DecimalSeparator = numberFormat.NumberDecimalSeparator;
+			PositiveExponentText = "E+";
+			NegativeExponentText = "E-";
 		}
 		internal bool IsBlank;
 		internal int ScaleExponent;
@@ -42,19 +42,19 @@ namespace C1.Win.C1Ribbon
 		internal int MinIntegerDigits;
 		internal int MaxFractionDigits;
 		internal int ExponentDigits;
-		internal string ac;
-		internal int[] @as;
-		internal string ar;
-		internal string aq;
-		internal string ap;
-		internal string ao;
-		internal bool at;
-		internal bool au;
-		internal bool am;
-		internal bool aw;
-		internal bool al;
-		internal int ad;
-		internal int af;
+		internal string Template;
+		internal int[] GroupSizes;
+		internal string GroupSeparator;
+		internal string DecimalSeparator;
+		internal string NegativeExponentText;
+		internal string PositiveExponentText;
+		internal bool HasLeadingSign;
+		internal bool HasTrailingSign;
+		internal bool AllowsExponent;
+		internal bool AcceptsHexDigits;
+		internal bool AllowsFraction;
+		internal int MaxIntegerLength;
+		internal int MaxFractionLength;
 		internal int ImageIndex;
 		internal bool IsDefault;
 	}
