@@ -78,11 +78,11 @@ internal class ColorPaletteTemplate : RibbonItemGroup
 		isSelectedColorChanged = true;
 		// The palette comes from the ColorPalette property, which reads the first linked element
 		// when one exists, so a new element takes the palette already shown by the others.
-		picker.Palette.r = ColorPalette;
-		picker.Palette.t = numberOfColumns;
-		picker.Palette.s = recentColors;
-		picker.Palette.u = noColorOption;
-		picker.Palette.v = moreColors;
+		picker.Palette.ColorPalette = ColorPalette;
+		picker.Palette.NumberOfColumns = numberOfColumns;
+		picker.Palette.RecentColors = recentColors;
+		picker.Palette.NoColorOption = noColorOption;
+		picker.Palette.MoreColors = moreColors;
 		// The selected color is written last, after the palette and layout options it depends on.
 		picker.Palette.q = selectedColor;
 		// If one of the writes above throws, the flag is left true.
@@ -127,7 +127,7 @@ internal class ColorPaletteTemplate : RibbonItemGroup
 			if (items.Count == 0)
 				return RibbonColorPalette.GetColorPalette(colorPalette);
 			else
-				return ((RibbonColorPickerElement)items[0]).Palette.r;
+				return ((RibbonColorPickerElement)items[0]).Palette.ColorPalette;
 		}
 		set
 		{
@@ -135,7 +135,7 @@ internal class ColorPaletteTemplate : RibbonItemGroup
 			// effect and a later get rebuilds the palette from the stored kind.
 			foreach (RibbonColorPickerElement element in items)
 			{
-				element.Palette.r = value;
+				element.Palette.ColorPalette = value;
 			}
 		}
 	}
@@ -156,7 +156,7 @@ internal class ColorPaletteTemplate : RibbonItemGroup
 
 				foreach (RibbonColorPickerElement element in items)
 				{
-					element.Palette.t = value;
+					element.Palette.NumberOfColumns = value;
 				}
 			}
 		}
@@ -178,7 +178,7 @@ internal class ColorPaletteTemplate : RibbonItemGroup
 				
 				foreach (RibbonColorPickerElement element in items)
 				{
-					element.Palette.s = value;
+					element.Palette.RecentColors = value;
 				}
 			}
 		}
@@ -201,7 +201,7 @@ internal class ColorPaletteTemplate : RibbonItemGroup
 										
 				foreach (RibbonColorPickerElement element in items)
 				{
-					element.Palette.u = value;
+					element.Palette.NoColorOption = value;
 				}
 			}
 		}
@@ -224,7 +224,7 @@ internal class ColorPaletteTemplate : RibbonItemGroup
 				
 				foreach (RibbonColorPickerElement element in items)
 				{
-					element.Palette.v = value;
+					element.Palette.MoreColors = value;
 				}
 			}
 		}

@@ -39,7 +39,7 @@ internal class RibbonButton2 : RibbonDropDownBase2
 		value.Text = Text;
 		value.Indent = KeyTip4;
 		value.Spacing = Padding2;
-		((RibbonElement)value).ez_ = isChecked;
+		((RibbonElement)value).Checked = isChecked;
 		((Element)value.SplitButton).Enabled = enabled;
 		value.IsDrawnWithBorder = drawnWithBorder;
 		value.IsToggled = toggled;
@@ -139,7 +139,7 @@ internal class RibbonButton2 : RibbonDropDownBase2
 				isChecked = value;
 				foreach (RibbonElement item in base.items)
 				{
-					((RibbonElement)(SplitButtonElement)item).ez_ = value;
+					((RibbonElement)(SplitButtonElement)item).Checked = value;
 				}
 			}
 		}

@@ -9,7 +9,7 @@ partial class RibbonElement
 {
 	internal event System.EventHandler BottomMargin;
 	internal bool ShowSelectionOnToolTip;
-	internal bool ez_;
+	internal bool Checked;
 	internal bool QatItemVisible;
 	internal bool Wrap;
 	internal bool DefaultToolTip;

@@ -23,10 +23,10 @@ partial class RibbonLayout
 	internal void m() { }
 	internal RibbonThemeSet ThemeSet;
 	internal RibbonElement bj;
-	internal bool bk;
+	internal bool QatMenuVisible;
 	/// <summary>The quick access tool bar is shown (RibbonQat.Visible): its area takes no room when not.</summary>
-	internal bool bg { get { return IsContentVisible; } set { qat.Visible = value; IsContentVisible = value; } }
-	internal bool bh;
+	internal bool QatVisible { get { return IsContentVisible; } set { qat.Visible = value; IsContentVisible = value; } }
+	internal bool QatEnabled;
 }
 
 namespace C1.Win.C1Ribbon

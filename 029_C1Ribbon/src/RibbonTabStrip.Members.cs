@@ -9,5 +9,5 @@ partial class RibbonTabStrip
 {
 	internal void c(System.Windows.Forms.MouseEventArgs e) { }
 	internal void d(System.Windows.Forms.MouseEventArgs e) { }
-	internal C1.Framework.Element e { get { return _qatOverflow; } }
+	internal C1.Framework.Element QatOverflow { get { return _qatOverflow; } }
 }

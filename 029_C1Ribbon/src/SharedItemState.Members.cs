@@ -8,7 +8,7 @@ using C1.Win.C1Ribbon;
 partial class SharedItemState
 {
 	internal System.Collections.Generic.List<RibbonGroupElement> MergeList { get { return Items; } }
-	internal int an;
+	internal int Order;
 }
 
 partial class SharedItemState

@@ -969,9 +969,9 @@ internal partial class AppMenuPanel2 : RibbonPanelBase
             m_CaptionPanel.Visible = true;
             m_WindowButtons.Visible = true;
             m_WindowButtons.SetButtonStates(form.HelpButton,
-                form.MinimizeButton.j, form.MinimizeButton.k,
-                form.MaximizeButton.j, form.MaximizeButton.k,
-                form.CloseButton.j, form.CloseButton.k);
+                form.MinimizeButton.IsShown, form.MinimizeButton.k,
+                form.MaximizeButton.IsShown, form.MaximizeButton.k,
+                form.CloseButton.IsShown, form.CloseButton.k);
         }
     }
 
@@ -1126,7 +1126,7 @@ internal partial class AppMenuPanel2 : RibbonPanelBase
             C1Ribbon ribbon = this.Ribbon;
 
             // caption
-            string caption = RibbonForm.TitleBar.g;
+            string caption = RibbonForm.TitleBar.Caption;
             if ((caption.Length == 0) || !ribbon.IsInHostForm)
             {
                 return;

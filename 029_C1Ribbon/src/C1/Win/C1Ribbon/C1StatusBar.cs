@@ -84,7 +84,7 @@ namespace C1.Win.C1Ribbon
 		/// This is created lazily by EP. While it is null, the getters report their defaults
 		/// (Inherit padding, Transparent colors) without allocating it.
 		/// </summary>
-		private ItemFontInfo ep;
+		private ItemFontInfo itemFontInfo;
 
 		#endregion
 
@@ -1627,11 +1627,11 @@ namespace C1.Win.C1Ribbon
         {
             get
             {
-                if (this.ep == null)
+                if (this.itemFontInfo == null)
                 {
-                    this.ep = new ItemFontInfo();
+                    this.itemFontInfo = new ItemFontInfo();
                 }
-                return this.ep;
+                return this.itemFontInfo;
             }
         }
 
@@ -1652,7 +1652,7 @@ namespace C1.Win.C1Ribbon
             {
                 // These properties share one ItemFontInfo lazily. Reading a property never creates
                 // it.
-                return this.ep == null ? FontPadding.Inherit : this.ep.Padding;
+                return this.itemFontInfo == null ? FontPadding.Inherit : this.itemFontInfo.Padding;
             }
             set
             {
@@ -1681,7 +1681,7 @@ namespace C1.Win.C1Ribbon
 				// ForeColorDisabled is stored in the BackColor slot of ItemFontInfo. The other
 				// ForeColor properties also use slots with different names, so keep the mapping
 				// when editing.
-				return this.ep == null ? Color.Transparent : this.ep.BackColor;
+				return this.itemFontInfo == null ? Color.Transparent : this.itemFontInfo.BackColor;
 			}
 			set
 			{
@@ -1725,7 +1725,7 @@ namespace C1.Win.C1Ribbon
 		{
 			get
 			{
-				return this.ep == null ? Color.Transparent : this.ep.ForeColor;
+				return this.itemFontInfo == null ? Color.Transparent : this.itemFontInfo.ForeColor;
 			}
 			set
 			{
@@ -1767,7 +1767,7 @@ namespace C1.Win.C1Ribbon
 		{
 			get
 			{
-				return this.ep == null ? Color.Transparent : this.ep.BorderColor;
+				return this.itemFontInfo == null ? Color.Transparent : this.itemFontInfo.BorderColor;
 			}
 			set
 			{
@@ -1809,7 +1809,7 @@ namespace C1.Win.C1Ribbon
 		{
 			get
 			{
-				return this.ep == null ? Color.Transparent : this.ep.HoverColor;
+				return this.itemFontInfo == null ? Color.Transparent : this.itemFontInfo.HoverColor;
 			}
 			set
 			{
@@ -1851,7 +1851,7 @@ namespace C1.Win.C1Ribbon
 		{
 			get
 			{
-				return this.ep == null ? Color.Transparent : this.ep.PressedColor;
+				return this.itemFontInfo == null ? Color.Transparent : this.itemFontInfo.PressedColor;
 			}
 			set
 			{

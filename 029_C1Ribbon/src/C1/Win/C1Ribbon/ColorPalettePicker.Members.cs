@@ -9,11 +9,11 @@ namespace C1.Win.C1Ribbon
 {
 	partial class ColorPalettePicker
 	{
-		internal C1.Win.C1Ribbon.RibbonColorPalette r;
-		internal int t;
-		internal bool s;
-		internal bool u;
-		internal bool v;
+		internal C1.Win.C1Ribbon.RibbonColorPalette ColorPalette;
+		internal int NumberOfColumns;
+		internal bool RecentColors;
+		internal bool NoColorOption;
+		internal bool MoreColors;
 		internal System.Drawing.Color q;
 		internal GridRowCollection _rows { get { return Rows; } }
 		internal GridColumnCollection _cols { get { return Columns; } }

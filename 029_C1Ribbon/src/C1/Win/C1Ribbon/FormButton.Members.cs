@@ -9,9 +9,9 @@ namespace C1.Win.C1Ribbon
 {
 	partial class FormButton
 	{
-		internal bool j;
-		/// <summary>A form button counts as present when it is shown (j).</summary>
-		public static implicit operator bool(FormButton button) { return button != null && button.j; }
+		internal bool IsShown;
+		/// <summary>A form button counts as present when it is shown (IsShown).</summary>
+		public static implicit operator bool(FormButton button) { return button != null && button.IsShown; }
 		internal bool k;
 	}
 }

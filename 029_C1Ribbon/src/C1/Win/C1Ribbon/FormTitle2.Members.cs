@@ -9,6 +9,6 @@ namespace C1.Win.C1Ribbon
 {
 	partial class FormTitle2
 	{
-		internal string g;
+		internal string Caption;
 	}
 }

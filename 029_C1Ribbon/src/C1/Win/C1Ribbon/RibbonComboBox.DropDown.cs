@@ -802,12 +802,12 @@ namespace C1.Win.C1Ribbon
 	/// </summary>
 	internal abstract class RibbonPanelBase : StackPanel
 	{
-		private DropDownElementBase al;
+		private DropDownElementBase ownerControl;
 		internal DropDownElementBase OwnerControl
 		{
 			get
 			{
-				return al;
+				return ownerControl;
 			}
 		}
 		internal RibbonStyle CurrentRibbonStyle
@@ -831,7 +831,7 @@ namespace C1.Win.C1Ribbon
 
 		internal RibbonPanelBase(DropDownElementBase au)
 		{
-			this.al = au;
+			this.ownerControl = au;
 		}
 		internal abstract ElementList GetElementList(ItemCollectionKind loc);
 

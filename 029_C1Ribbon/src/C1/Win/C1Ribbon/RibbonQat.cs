@@ -209,8 +209,8 @@ namespace C1.Win.C1Ribbon
 				// The order value packs two keys. The low 16 bits give the toolbar position, and
 				// the high 16 bits, used by HotSortOrderComparer, give the menu position. For
 				// example, 0x00030002 is toolbar position 2 and menu position 3.
-				int x2 = (x is RibbonGroup) ? ((RibbonGroup)x).StateInternal.an : ((RibbonItem)x).StateValue.Order;
-				int y2 = (y is RibbonGroup) ? ((RibbonGroup)y).StateInternal.an : ((RibbonItem)y).StateValue.Order;
+				int x2 = (x is RibbonGroup) ? ((RibbonGroup)x).StateInternal.Order : ((RibbonItem)x).StateValue.Order;
+				int y2 = (y is RibbonGroup) ? ((RibbonGroup)y).StateInternal.Order : ((RibbonItem)y).StateValue.Order;
 
 				// Both operands are masked to 0..65535, so the subtraction cannot overflow.
 				return (x2 & 0xFFFF) - (y2 & 0xFFFF);
@@ -225,8 +225,8 @@ namespace C1.Win.C1Ribbon
 
 			public int Compare(object x, object y)
 			{
-				int x2 = (x is RibbonGroup) ? ((RibbonGroup)x).StateInternal.an : ((RibbonItem)x).StateValue.Order;
-				int y2 = (y is RibbonGroup) ? ((RibbonGroup)y).StateInternal.an : ((RibbonItem)y).StateValue.Order;
+				int x2 = (x is RibbonGroup) ? ((RibbonGroup)x).StateInternal.Order : ((RibbonItem)x).StateValue.Order;
+				int y2 = (y is RibbonGroup) ? ((RibbonGroup)y).StateInternal.Order : ((RibbonItem)y).StateValue.Order;
 
 				return (x2 >> 16) - (y2 >> 16);
 			}
@@ -258,7 +258,7 @@ namespace C1.Win.C1Ribbon
 					RibbonGroup group = c as RibbonGroup;
 					((RibbonQatItemCollection)this.ChildItems).Add(group);
 					// reset index
-					group.StateInternal.an = 0;
+					group.StateInternal.Order = 0;
 				}
 			}
 			Items.SuppressItemEvents = false;
@@ -278,7 +278,7 @@ namespace C1.Win.C1Ribbon
 					RibbonGroup group = c as RibbonGroup;
 					this.menuItems.Add(group);
 					// reset index
-					group.StateInternal.an = 0;
+					group.StateInternal.Order = 0;
 				}
 			}
 			MenuItems.SuppressItemEvents = false;
@@ -438,7 +438,7 @@ namespace C1.Win.C1Ribbon
 				C1Ribbon ribbon = Ribbon;
 				if (ribbon is not null && ribbon.HasRootElement())
 				{
-					ribbon.RootElementLazy.bk = value;
+					ribbon.RootElementLazy.QatMenuVisible = value;
 				}
 			}
 		}
@@ -458,7 +458,7 @@ namespace C1.Win.C1Ribbon
 				C1Ribbon ribbon = Ribbon;
 				if (ribbon is not null && ribbon.HasRootElement())
 				{
-					ribbon.RootElementLazy.bg = value;
+					ribbon.RootElementLazy.QatVisible = value;
 				}
 			}
 		}
@@ -478,7 +478,7 @@ namespace C1.Win.C1Ribbon
 				C1Ribbon ribbon = Ribbon;
 				if (ribbon is not null && ribbon.HasRootElement())
 				{
-					ribbon.RootElementLazy.bh = value;
+					ribbon.RootElementLazy.QatEnabled = value;
 				}
 			}
 		}

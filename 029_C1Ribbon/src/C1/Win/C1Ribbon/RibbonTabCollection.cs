@@ -56,7 +56,7 @@ namespace C1.Win.C1Ribbon
             {
                 if (this.ownerIsRibbon)
                 {
-                    return ((C1Ribbon) this.owner.Renderer).TabRowAccess.e.Children;
+                    return ((C1Ribbon) this.owner.Renderer).TabRowAccess.QatOverflow.Children;
                 }
                 RibbonContextualTabGroup group = this.owner as RibbonContextualTabGroup;
                 if (group != null)
