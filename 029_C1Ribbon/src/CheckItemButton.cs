@@ -707,12 +707,12 @@ internal partial class CheckItemButton : RibbonButtonElement
 				this.LabelText.Height = this.LabelText.Style.InflateHeight(styler.TextFontHeight);
 				this.LabelText.Visible = true;
 			}
-			// fn_ marks a tooltip generated here. It is refreshed from Text on every pass, but a
+			// ToolTipFromLabel marks a tooltip generated here. It is refreshed from Text on every pass, but a
 			// user-set tooltip is never overwritten.
-			if (this.fn_ || this.ToolTip.Length == 0)
+			if (this.ToolTipFromLabel || this.ToolTip.Length == 0)
 			{
 				this.ToolTip = DpiHelper.RemoveAccessKeyMarkers(this.Text);
-				this.fn_ = true;
+				this.ToolTipFromLabel = true;
 			}
 		}
 		else if (this.HasSeparatorChild)
@@ -990,10 +990,10 @@ internal partial class CheckItemButton : RibbonButtonElement
 						this.LabelText.e = true;
 						this.LabelText.f = true;
 					}
-					if (this.fn_ || this.ToolTip.Length == 0)
+					if (this.ToolTipFromLabel || this.ToolTip.Length == 0)
 					{
 						this.ToolTip = DpiHelper.RemoveAccessKeyMarkers(this.Text);
-						this.fn_ = true;
+						this.ToolTipFromLabel = true;
 					}
 				}
 				else if (this.IsTopToolBarVisible)

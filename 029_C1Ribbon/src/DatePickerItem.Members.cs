@@ -7,9 +7,9 @@ using C1.Win.C1Ribbon;
 
 partial class DatePickerItem
 {
-	internal bool fn_;
-	internal bool fv_;
-	internal bool fd_;
+	internal bool ToolTipFromLabel;
+	internal bool SuppressEditorUpdate;
+	internal bool InGotFocus;
 	internal bool ScriptUserValue;
 	internal string _formatString;
 	internal bool _monitor;

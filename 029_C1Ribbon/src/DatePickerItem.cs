@@ -407,7 +407,7 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 		{
 			// Outside of focus and popup the committed empty flag is used; while editing, the
 			// pending state decides.
-			if (!fa_ && !IsPopupOpen)
+			if (!HasTextFocus && !IsPopupOpen)
 			{
 				return IsDefaultSize;
 			}
@@ -518,22 +518,22 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 	internal override bool AcceptsStyleRequest(LayoutFlags a, RibbonStyler b)
 	{
 		// The label is shown unless the layout flags hide it in a non-sized group. When hidden,
-		// its text becomes the tooltip, and fn_ marks that tooltip as generated so it is cleared
+		// its text becomes the tooltip, and ToolTipFromLabel marks that tooltip as generated so it is cleared
 		// again when the label returns.
 		bool showLabel = (a & LayoutFlags.h) == 0 || GroupSizingMode != 0;
 		label.Visible = showLabel && Label.Length > 0;
 		if (showLabel)
 		{
-			if (fn_)
+			if (ToolTipFromLabel)
 			{
 				ToolTip = string.Empty;
-				fn_ = false;
+				ToolTipFromLabel = false;
 			}
 		}
-		else if (fn_ || ToolTip.Length == 0)
+		else if (ToolTipFromLabel || ToolTip.Length == 0)
 		{
 			ToolTip = DpiHelper.RemoveAccessKeyMarkers(Label);
-			fn_ = true;
+			ToolTipFromLabel = true;
 		}
 
 		Style panelStyle = comboPanel.Style;
@@ -608,7 +608,7 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 					a.BorderBrush = colors.GetBrush(StyleColor.BoxDisabledBorder);
 					a.BackBrushProvider = colors.b(StyleColor.BoxDisabledBackground);
 				}
-				else if (comboPanel.IsHot || IsPopupOpen || fa_ && (!fj_ || IsHot))
+				else if (comboPanel.IsHot || IsPopupOpen || HasTextFocus && (!fj_ || IsHot))
 				{
 					a.BorderBrush = colors.GetBrush(StyleColor.BoxHotBorder);
 					a.BackBrushProvider = colors.b(StyleColor.BoxBackground);
@@ -661,7 +661,7 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 				{
 					glyphColor = StyleColor.BoxGlyphDisabled;
 				}
-				else if (CheckButton.IsHot || IsDropDownOpen && fa_)
+				else if (CheckButton.IsHot || IsDropDownOpen && HasTextFocus)
 				{
 					glyphColor = StyleColor.BoxGlyphHot;
 				}
@@ -827,10 +827,10 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 			comboPanel.Style = a[XComboEditStyles.ComboPanel];
 			imageElement.Visible = false;
 			label.Visible = false;
-			if (fn_ || ToolTip.Length == 0)
+			if (ToolTipFromLabel || ToolTip.Length == 0)
 			{
 				ToolTip = DpiHelper.RemoveAccessKeyMarkers(Label);
-				fn_ = true;
+				ToolTipFromLabel = true;
 			}
 		}
 	}
@@ -841,16 +841,16 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 		label.Visible = showLabel && Label.Length > 0;
 		if (showLabel)
 		{
-			if (fn_)
+			if (ToolTipFromLabel)
 			{
 				ToolTip = string.Empty;
-				fn_ = false;
+				ToolTipFromLabel = false;
 			}
 		}
-		else if (fn_ || ToolTip.Length == 0)
+		else if (ToolTipFromLabel || ToolTip.Length == 0)
 		{
 			ToolTip = DpiHelper.RemoveAccessKeyMarkers(Label);
-			fn_ = true;
+			ToolTipFromLabel = true;
 		}
 
 		Style panelStyle = comboPanel.Style;
@@ -973,10 +973,10 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 				{
 					imageElement.Visible = false;
 					label.Visible = false;
-					if (fn_ || ToolTip.Length == 0)
+					if (ToolTipFromLabel || ToolTip.Length == 0)
 					{
 						ToolTip = DpiHelper.RemoveAccessKeyMarkers(Label);
-						fn_ = true;
+						ToolTipFromLabel = true;
 					}
 				}
 				else if (IsTopToolBarVisible)
@@ -1042,7 +1042,7 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 		{
 			RibbonThemeSet theme = host.dp;
 			bool changed = false;
-			if (comboPanel.IsHot || IsPopupOpen || fa_)
+			if (comboPanel.IsHot || IsPopupOpen || HasTextFocus)
 			{
 				if (HasSeparatorChild || IsInQat)
 				{
@@ -1116,7 +1116,7 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 				EditBox.Focus();
 			}
 
-			fm_ = false;
+			SelectAllOnMouseUp = false;
 			EditBox.SelectAll();
 		}
 	}
@@ -1150,7 +1150,7 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 
 		// Return and Escape are taken by the box only while focused with uncommitted changes, so
 		// they commit or cancel instead of reaching the form.
-		if (fa_ && state.IsDirty)
+		if (HasTextFocus && state.IsDirty)
 		{
 			if (a == Keys.Return || a == Keys.Escape)
 			{
@@ -1186,12 +1186,12 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 
 	internal override void OnAttached()
 	{
-		// fv_ is set while parsing so UpdateText does not attach and refresh the popup during
+		// SuppressEditorUpdate is set while parsing so UpdateText does not attach and refresh the popup during
 		// setup; its old value is restored afterwards.
-		bool oldValue = fv_;
-		fv_ = true;
+		bool oldValue = SuppressEditorUpdate;
+		SuppressEditorUpdate = true;
 		ParseFormat();
-		fv_ = oldValue;
+		SuppressEditorUpdate = oldValue;
 	}
 
 	internal void DeactivateDropDown()
@@ -1294,12 +1294,12 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 
 		if (Text != text)
 		{
-			// ff_ marks this text change as internal so EditBox_TextChanged does not reparse it.
-			bool oldValue = ff_;
-			ff_ = true;
+			// InternalTextChange marks this text change as internal so EditBox_TextChanged does not reparse it.
+			bool oldValue = InternalTextChange;
+			InternalTextChange = true;
 			EditBox.Text = text;
-			ff_ = oldValue;
-			if (!fv_)
+			InternalTextChange = oldValue;
+			if (!SuppressEditorUpdate)
 			{
 				Picker.AttachElement(this);
 				RefreshPopup();
@@ -1726,7 +1726,7 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 
 	private void EditBox_TextChanged(object sender, EventArgs e)
 	{
-		if (!ff_)
+		if (!InternalTextChange)
 		{
 			DateTime parsed;
 			string text = EditBox.Text;
@@ -1734,7 +1734,7 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 			{
 				// While unfocused, text set from outside writes the picker value directly; while
 				// focused it only updates the pending state.
-				if (!fa_)
+				if (!HasTextFocus)
 				{
 					Picker.ValueIsNull = true;
 					return;
@@ -1743,7 +1743,7 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 				LeaveSegment(false);
 				state.IsDateEmpty = true;
 				state.IsDirty = true;
-				if (!fv_)
+				if (!SuppressEditorUpdate)
 				{
 					Picker.AttachElement(this);
 					RefreshPopup();
@@ -1753,7 +1753,7 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 			{
 				if (DateTime.TryParse(text, DateFormatInfo, DateTimeStyles.NoCurrentDateDefault, out parsed))
 				{
-					if (!fa_)
+					if (!HasTextFocus)
 					{
 						Picker.Value = parsed;
 						return;
@@ -1762,7 +1762,7 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 					LeaveSegment(false);
 					state.Load(parsed, false);
 					state.IsDirty = true;
-					if (!fv_)
+					if (!SuppressEditorUpdate)
 					{
 						Picker.AttachElement(this);
 						RefreshPopup();
@@ -1964,7 +1964,7 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 
 	private void EditBox_GotFocus(object sender, EventArgs e)
 	{
-		if (fd_ || IsPopupRequested || EditBox.Parent == null)
+		if (InGotFocus || IsPopupRequested || EditBox.Parent == null)
 		{
 			return;
 		}
@@ -1974,15 +1974,15 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 			return;
 		}
 
-		fd_ = true;
-		fa_ = true;
+		InGotFocus = true;
+		HasTextFocus = true;
 		OnEnabledChanged(true);
 		Picker.RaiseGotFocus();
-		// fm_ marks a focus gained by a mouse click inside the box, so MouseUp selects all instead
+		// SelectAllOnMouseUp marks a focus gained by a mouse click inside the box, so MouseUp selects all instead
 		// of a segment.
 		if (IsFocusPending || IsPopupOpen)
 		{
-			fm_ = false;
+			SelectAllOnMouseUp = false;
 		}
 		else if (!DpiHelper.IsMouseDownInside(EditBox))
 		{
@@ -1990,15 +1990,15 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 		}
 		else
 		{
-			fm_ = true;
+			SelectAllOnMouseUp = true;
 		}
 
-		fd_ = false;
+		InGotFocus = false;
 	}
 
 	private void EditBox_LostFocus(object sender, EventArgs e)
 	{
-		if (fd_)
+		if (InGotFocus)
 		{
 			return;
 		}
@@ -2007,9 +2007,9 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 		// the pending edit.
 		if (IsPopupRequested || Popup != null && Popup.ChainVisited)
 		{
-			if (fa_)
+			if (HasTextFocus)
 			{
-				fa_ = false;
+				HasTextFocus = false;
 				OnEnabledChanged(false);
 				Picker.RaiseLostFocus();
 			}
@@ -2024,9 +2024,9 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 		}
 
 		EditBox.Select(0, 0);
-		if (fa_)
+		if (HasTextFocus)
 		{
-			fa_ = false;
+			HasTextFocus = false;
 			OnEnabledChanged(true);
 			Picker.RaiseLostFocus();
 		}
@@ -2038,7 +2038,7 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 		if (e.Button == MouseButtons.Left)
 		{
 			IsLargeLayout = true;
-			if (!fm_)
+			if (!SelectAllOnMouseUp)
 			{
 				// A double-click commits, fills an empty date and selects the whole text;
 				// IsCompactLayout keeps that selection through MouseUp.
@@ -2068,7 +2068,7 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 		if (IsLargeLayout && e.Button == MouseButtons.Left)
 		{
 			IsLargeLayout = false;
-			if (fm_ || IsCompactLayout)
+			if (SelectAllOnMouseUp || IsCompactLayout)
 			{
 				EditBox.SelectAll();
 				IsCompactLayout = false;
@@ -2079,7 +2079,7 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 			}
 		}
 
-		fm_ = false;
+		SelectAllOnMouseUp = false;
 	}
 
 	private void EditBox_ParentChanged(object sender, EventArgs e)

@@ -8,14 +8,14 @@ using C1.Win.C1Ribbon;
 partial class DropDownElementBase
 {
 	internal bool fj_;
-	internal bool ff_;
+	internal bool InternalTextChange;
 	internal bool fl_;
 	internal bool fe_;
 	internal bool fb_;
-	internal bool fa_;
+	internal bool HasTextFocus;
 	internal bool ResizeGrip;
 	internal bool IsClassicMenu;
-	internal bool fm_;
+	internal bool SelectAllOnMouseUp;
 }
 
 partial class DropDownElementBase

@@ -7,14 +7,14 @@ using C1.Win.C1Ribbon;
 
 partial class NumericBoxElement
 {
-	internal bool fv_;
-	internal bool fw_;
-	internal bool fn_;
-	internal bool fa_;
+	internal bool SuppressEditorUpdate;
+	internal bool IsEditing;
+	internal bool ToolTipFromLabel;
+	internal bool HasTextFocus;
 	internal bool fj_;
-	internal bool fm_;
-	internal bool ff_;
-	internal bool fd_;
+	internal bool SelectAllOnMouseUp;
+	internal bool InternalTextChange;
+	internal bool InGotFocus;
 	internal void l() { }
 	internal void PasteText() { }
 	internal void ClearText() { }

@@ -323,8 +323,8 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
         get => TextBox.Text;
         set
         {
-            bool flag = fv_;
-            fv_ = true;
+            bool flag = SuppressEditorUpdate;
+            SuppressEditorUpdate = true;
             if (currentFormat.ak)
             {
                 ApplyNumberFormat();
@@ -339,7 +339,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
                 ProcessChar(value[i]);
             }
 
-            fv_ = flag;
+            SuppressEditorUpdate = flag;
         }
     }
 
@@ -430,7 +430,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
         {
             savedValue = value;
             savedIsEmpty = false;
-            fw_ = false;
+            IsEditing = false;
             // A value equal to the current one is not reapplied unless the box is empty, so that
             // no extra text update happens.
             if (IsEmpty || value != Value2)
@@ -625,16 +625,16 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
         labelElement.Visible = showLabel && Label.Length > 0;
         if (showLabel)
         {
-            if (fn_)
+            if (ToolTipFromLabel)
             {
                 ToolTip = string.Empty;
-                fn_ = false;
+                ToolTipFromLabel = false;
             }
         }
-        else if (fn_ || ToolTip.Length == 0)
+        else if (ToolTipFromLabel || ToolTip.Length == 0)
         {
             ToolTip = DpiHelper.RemoveAccessKeyMarkers(Label);
-            fn_ = true;
+            ToolTipFromLabel = true;
         }
 
         C1.Framework.Style style = outerPanel.Style;
@@ -706,7 +706,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
                     style.BorderBrush = colorSet.GetBrush(C1.Win.C1Ribbon.StyleColor.BoxDisabledBorder);
                     style.BackBrushProvider = colorSet.b(C1.Win.C1Ribbon.StyleColor.BoxDisabledBackground);
                 }
-                else if (outerPanel.IsHot || (fa_ && (!fj_ || IsHot)))
+                else if (outerPanel.IsHot || (HasTextFocus && (!fj_ || IsHot)))
                 {
                     style.BorderBrush = colorSet.GetBrush(C1.Win.C1Ribbon.StyleColor.BoxHotBorder);
                     style.BackBrushProvider = colorSet.b(C1.Win.C1Ribbon.StyleColor.BoxBackground);
@@ -905,10 +905,10 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
             height = appliedStyle.ConstSet[C1.Win.C1Ribbon.StyleConst.QatItemHeight];
             imageElement.Visible = false;
             labelElement.Visible = false;
-            if (fn_ || ToolTip.Length == 0)
+            if (ToolTipFromLabel || ToolTip.Length == 0)
             {
                 ToolTip = DpiHelper.RemoveAccessKeyMarkers(Label);
-                fn_ = true;
+                ToolTipFromLabel = true;
             }
         }
 
@@ -947,16 +947,16 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
         labelElement.Visible = showLabel && Label.Length > 0;
         if (showLabel)
         {
-            if (fn_)
+            if (ToolTipFromLabel)
             {
                 ToolTip = string.Empty;
-                fn_ = false;
+                ToolTipFromLabel = false;
             }
         }
-        else if (fn_ || ToolTip.Length == 0)
+        else if (ToolTipFromLabel || ToolTip.Length == 0)
         {
             ToolTip = DpiHelper.RemoveAccessKeyMarkers(Label);
-            fn_ = true;
+            ToolTipFromLabel = true;
         }
 
         C1.Framework.Style style = outerPanel.Style;
@@ -1064,10 +1064,10 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
                 {
                     imageElement.Visible = false;
                     labelElement.Visible = false;
-                    if (fn_ || ToolTip.Length == 0)
+                    if (ToolTipFromLabel || ToolTip.Length == 0)
                     {
                         ToolTip = DpiHelper.RemoveAccessKeyMarkers(Label);
-                        fn_ = true;
+                        ToolTipFromLabel = true;
                     }
                 }
                 else if (IsTopToolBarVisible)
@@ -1151,7 +1151,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
             bool changed = false;
             // Images and brushes are reset only when the outer image actually changes, which
             // avoids repeated invalidation.
-            if (outerPanel.IsHot || fa_)
+            if (outerPanel.IsHot || HasTextFocus)
             {
                 if (HasSeparatorChild || IsInQat)
                 {
@@ -1229,7 +1229,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
                 TextBox.Focus();
             }
 
-            fm_ = false;
+            SelectAllOnMouseUp = false;
             TextBox.SelectAll();
         }
     }
@@ -1245,7 +1245,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
 
     public override bool IsInputKey(System.Windows.Forms.Keys keyData)
     {
-        if (fw_ && (keyData == System.Windows.Forms.Keys.Return || keyData == System.Windows.Forms.Keys.Escape))
+        if (IsEditing && (keyData == System.Windows.Forms.Keys.Return || keyData == System.Windows.Forms.Keys.Escape))
         {
             return true;
         }
@@ -1255,10 +1255,10 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
 
     internal override void OnAttached()
     {
-        bool flag = fv_;
-        fv_ = true;
+        bool flag = SuppressEditorUpdate;
+        SuppressEditorUpdate = true;
         ApplyNumberFormat();
-        fv_ = flag;
+        SuppressEditorUpdate = flag;
     }
 
     private C1.Win.C1Ribbon.RibbonNumericBox NumericBox => (C1.Win.C1Ribbon.RibbonNumericBox)(object)Element2;
@@ -1295,9 +1295,9 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
             }
         }
 
-        fw_ = editing;
+        IsEditing = editing;
         UpdateText();
-        if (fa_)
+        if (HasTextFocus)
         {
             TextBox.SelectAll();
         }
@@ -1348,7 +1348,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
 
     internal void CommitValue()
     {
-        fw_ = false;
+        IsEditing = false;
         bool isEmpty = IsEmpty;
         decimal value = Value2;
         bool changed = false;
@@ -1395,7 +1395,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
         }
         else
         {
-            fw_ = false;
+            IsEditing = false;
             number.Format(currentFormat, parts);
             cursorOffset = 0;
             cursorZone = NumericBoxElement.CursorZone.Unset;
@@ -1729,11 +1729,11 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
         // OnTextBoxTextChanged ignores this change instead of parsing it again.
         if (Text != text)
         {
-            bool flag = ff_;
-            ff_ = true;
+            bool flag = InternalTextChange;
+            InternalTextChange = true;
             TextBox.Text = text;
-            ff_ = flag;
-            if (!fv_)
+            InternalTextChange = flag;
+            if (!SuppressEditorUpdate)
             {
                 NumericBox.a(this);
             }
@@ -1945,13 +1945,13 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
     {
         if (modified)
         {
-            fw_ = true;
+            IsEditing = true;
         }
 
         // In this state the refresh is done without the notification at the end. A caller that
         // raises the flag, such as PasteFromClipboard, gets a single notification when it
         // finishes.
-        if (fv_)
+        if (SuppressEditorUpdate)
         {
             if (refresh)
             {
@@ -1964,13 +1964,13 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
 
         if (refresh)
         {
-            fv_ = true;
+            SuppressEditorUpdate = true;
             UpdateText();
-            fv_ = false;
+            SuppressEditorUpdate = false;
             RestoreCursor();
         }
 
-        if (selectAll && fa_)
+        if (selectAll && HasTextFocus)
         {
             TextBox.SelectAll();
         }
@@ -2030,8 +2030,8 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
                 bool wasEmpty = IsEmpty;
                 decimal oldValue = Value2;
                 decimalKeyPressed = false;
-                bool flag = fv_;
-                fv_ = true;
+                bool flag = SuppressEditorUpdate;
+                SuppressEditorUpdate = true;
                 // Pasted text is fed through the same per-character path as typing. Characters
                 // that are not accepted are dropped, and a single notification is raised at the
                 // end.
@@ -2041,7 +2041,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
                     ProcessChar(text[i]);
                 }
 
-                fv_ = flag;
+                SuppressEditorUpdate = flag;
                 bool changed = wasEmpty != IsEmpty || (!wasEmpty && oldValue != Value2);
                 FinishEdit(oldText, false, false, changed);
             }
@@ -2243,8 +2243,8 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
     private void ToggleSign(bool toggle, bool negative, bool deleteSelection)
     {
         string text = Text;
-        bool flag = fv_;
-        fv_ = true;
+        bool flag = SuppressEditorUpdate;
+        SuppressEditorUpdate = true;
         if (deleteSelection)
         {
             DeleteSelection();
@@ -2299,7 +2299,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
             }
         }
 
-        fv_ = flag;
+        SuppressEditorUpdate = flag;
         FinishEdit(text, true, false, modified);
     }
 
@@ -2334,8 +2334,8 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
         {
             string text = Text;
             bool modified = false;
-            bool flag = fv_;
-            fv_ = true;
+            bool flag = SuppressEditorUpdate;
+            SuppressEditorUpdate = true;
             DeleteSelection();
             cursorZone = NumericBoxElement.CursorZone.Fraction;
             cursorOffset = 0;
@@ -2346,7 +2346,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
                 modified = true;
             }
 
-            fv_ = flag;
+            SuppressEditorUpdate = flag;
             FinishEdit(text, true, false, modified);
             return true;
         }
@@ -2365,8 +2365,8 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
 
         string text = Text;
         bool modified = false;
-        bool flag = fv_;
-        fv_ = true;
+        bool flag = SuppressEditorUpdate;
+        SuppressEditorUpdate = true;
         DeleteSelection();
         cursorZone = NumericBoxElement.CursorZone.Exponent;
         cursorOffset = 0;
@@ -2377,7 +2377,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
             modified = true;
         }
 
-        fv_ = flag;
+        SuppressEditorUpdate = flag;
         FinishEdit(text, true, false, modified);
         return true;
     }
@@ -2585,8 +2585,8 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
 
     private void InsertDigit(char c)
     {
-        bool flag = fv_;
-        fv_ = true;
+        bool flag = SuppressEditorUpdate;
+        SuppressEditorUpdate = true;
         DeleteSelection();
         LocateCursor();
         bool result = true;
@@ -2613,7 +2613,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
             result = false;
         }
 
-        fv_ = flag;
+        SuppressEditorUpdate = flag;
         if (result)
         {
             number.SetFromParts(parts, false);
@@ -2705,7 +2705,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
 
     private void OnTextBoxTextChanged(object sender, System.EventArgs e)
     {
-        if (!ff_)
+        if (!InternalTextChange)
         {
             // Clearing the TextBox from outside empties the value. Any other outside change is
             // overwritten with the formatted text.
@@ -2737,7 +2737,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
                 InvokeClicked();
                 // Enter commits only when an edit is pending. The value is clamped first, so an
                 // out-of-range entry is stored as the nearest limit.
-                if (fw_)
+                if (IsEditing)
                 {
                     ClampToRange();
                     CommitValue();
@@ -2747,7 +2747,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
                 args.Handled = true;
                 break;
             case System.Windows.Forms.Keys.Escape:
-                if (fw_)
+                if (IsEditing)
                 {
                     CancelEdit();
                     NumericBox.j();
@@ -2852,16 +2852,16 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
 
     private void OnTextBoxGotFocus(object sender, System.EventArgs e)
     {
-        if (fd_ || TextBox.Parent == null)
+        if (InGotFocus || TextBox.Parent == null)
         {
             return;
         }
 
-        fd_ = true;
-        fa_ = true;
+        InGotFocus = true;
+        HasTextFocus = true;
         // The rollback point is not overwritten when an edit is still pending from an earlier
         // focus.
-        if (!fw_)
+        if (!IsEditing)
         {
             savedIsEmpty = IsEmpty;
             savedValue = Value2;
@@ -2871,7 +2871,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
         NumericBox.c();
         if (IsFocusPending)
         {
-            fm_ = false;
+            SelectAllOnMouseUp = false;
         }
         else if (!DpiHelper.IsMouseDownInside(TextBox))
         {
@@ -2879,25 +2879,25 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
         }
         else
         {
-            fm_ = true;
+            SelectAllOnMouseUp = true;
         }
 
-        fd_ = false;
+        InGotFocus = false;
     }
 
     private void OnTextBoxLostFocus(object sender, System.EventArgs e)
     {
         // Losing focus commits like Enter does, including clamping to the range.
-        if (fw_)
+        if (IsEditing)
         {
             ClampToRange();
             CommitValue();
         }
 
         TextBox.Select(0, 0);
-        if (fa_)
+        if (HasTextFocus)
         {
-            fa_ = false;
+            HasTextFocus = false;
             OnEnabledChanged(true);
             NumericBox.d();
         }
@@ -2905,7 +2905,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
 
     private void OnTextBoxMouseDown(object sender, System.Windows.Forms.MouseEventArgs e)
     {
-        if (e.Button == System.Windows.Forms.MouseButtons.Left && fm_)
+        if (e.Button == System.Windows.Forms.MouseButtons.Left && SelectAllOnMouseUp)
         {
             TextBox.SelectAll();
         }
@@ -2913,9 +2913,9 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
 
     private void OnTextBoxMouseUp(object sender, System.Windows.Forms.MouseEventArgs e)
     {
-        if (e.Button == System.Windows.Forms.MouseButtons.Left && fm_)
+        if (e.Button == System.Windows.Forms.MouseButtons.Left && SelectAllOnMouseUp)
         {
-            fm_ = false;
+            SelectAllOnMouseUp = false;
             TextBox.SelectAll();
         }
     }

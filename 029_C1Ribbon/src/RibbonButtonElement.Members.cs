@@ -14,7 +14,7 @@ partial class RibbonButtonElement
 	internal bool fg_;
 	internal bool fh_;
 	internal bool fj_;
-	internal bool fn_;
+	internal bool ToolTipFromLabel;
 	internal bool fk_;
 	internal bool fi_;
 	internal bool IsSplit;

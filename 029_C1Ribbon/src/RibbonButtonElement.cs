@@ -1248,11 +1248,11 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 			}
 
 			// Regenerate the tooltip if it was generated before or is empty. A tooltip set by the
-			// user (fn_ false, non-empty) is kept.
-			if (this.fn_ || this.ToolTip.Length == 0)
+			// user (ToolTipFromLabel false, non-empty) is kept.
+			if (this.ToolTipFromLabel || this.ToolTip.Length == 0)
 			{
 				this.ToolTip = DpiHelper.RemoveAccessKeyMarkers(this.Text);
-				this.fn_ = true;
+				this.ToolTipFromLabel = true;
 			}
 		}
 		else if (HasSeparatorChild)
@@ -1379,12 +1379,12 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 		if (GroupSizingMode == SupportedGroupSizing.LargeImageOnly)
 			flag = false;
 
-		// fn_ means the current ToolTip was generated from Text. Clear it before the layout is
+		// ToolTipFromLabel means the current ToolTip was generated from Text. Clear it before the layout is
 		// chosen again, so it is generated only when the new layout hides the label.
-		if (fn_)
+		if (ToolTipFromLabel)
 		{
 			this.ToolTip = string.Empty;
-			fn_ = false;
+			ToolTipFromLabel = false;
 		}
 
 		if (TextImageRelation != default(C1.Win.C1Ribbon.TextImageRelation))
@@ -1496,7 +1496,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 			if (this.ToolTip.Length == 0)
 			{
 				this.ToolTip = DpiHelper.RemoveAccessKeyMarkers(this.Text);
-				this.fn_ = true;
+				this.ToolTipFromLabel = true;
 			}
 		}
 		this.SecondaryText.Visible = false;
@@ -1521,10 +1521,10 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 		if (GroupSizingMode == SupportedGroupSizing.LargeImageOnly)
 			flag = false;
 
-		if (fn_)
+		if (ToolTipFromLabel)
 		{
 			this.ToolTip = string.Empty;
-			fn_ = false;
+			ToolTipFromLabel = false;
 		}
 
 		if (TextImageRelation != default(C1.Win.C1Ribbon.TextImageRelation))
@@ -1620,7 +1620,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 			if (this.ToolTip.Length == 0)
 			{
 				this.ToolTip = DpiHelper.RemoveAccessKeyMarkers(this.Text);
-				this.fn_ = true;
+				this.ToolTipFromLabel = true;
 			}
 		}
 		this.SecondaryText.Visible = false;
@@ -1865,10 +1865,10 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 						LabelText.InsetEnabled = true;
 					}
 
-					if (this.fn_ || this.ToolTip.Length == 0)
+					if (this.ToolTipFromLabel || this.ToolTip.Length == 0)
 					{
 						this.ToolTip = DpiHelper.RemoveAccessKeyMarkers(this.Text);
-						this.fn_ = true;
+						this.ToolTipFromLabel = true;
 					}
 				}
 				else

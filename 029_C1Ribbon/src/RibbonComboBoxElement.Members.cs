@@ -14,9 +14,9 @@ partial class RibbonComboBoxElement
 	internal bool IsSplit;
 	internal bool fu_;
 	internal bool ft_;
-	internal bool fn_;
+	internal bool ToolTipFromLabel;
 	internal bool ey_;
-	internal bool fd_;
+	internal bool InGotFocus;
 	internal bool ga_;
 	internal bool gb_;
 	internal bool fz_;

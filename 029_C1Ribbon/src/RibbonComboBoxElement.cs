@@ -488,12 +488,12 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 
 	internal void SetText(string text)
 	{
-		// ff_ is raised around the text change so OnTextBoxTextChanged ignores it and does not
+		// InternalTextChange is raised around the text change so OnTextBoxTextChanged ignores it and does not
 		// treat the programmatic text as user input.
-		base.ff_ = true;
+		base.InternalTextChange = true;
 		TextBox.Text = text;
 		textLabel.Text = text;
-		base.ff_ = false;
+		base.InternalTextChange = false;
 	}
 
 	internal void SelectItem(RibbonButtonElement item, bool commit)
@@ -940,10 +940,10 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 			if (IsDropDownOpen)
 			{
 				// Removes the selected, auto-appended tail before the typed character is inserted;
-				// ff_ keeps this removal from being handled as an edit.
-				ff_ = true;
+				// InternalTextChange keeps this removal from being handled as an edit.
+				InternalTextChange = true;
 				TextBox.SelectedText = string.Empty;
-				ff_ = false;
+				InternalTextChange = false;
 				// Marks the next TextChanged as a typed character, so OnTextBoxTextChanged tries
 				// auto-append only in Append mode.
 				IsPressed = autoCompleteMode == ComboBoxAutoCompleteMode.Append;
@@ -992,22 +992,22 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 	internal override bool AcceptsStyleRequest(LayoutFlags flags, RibbonStyler styler)
 	{
 		// The label shows unless the layout asks for compact sizing in a group; when hidden, the
-		// label text is used as the tooltip, and fn_ marks that tooltip as generated so it is
+		// label text is used as the tooltip, and ToolTipFromLabel marks that tooltip as generated so it is
 		// removed again once the label returns.
 		bool flag = (flags & LayoutFlags.h) == 0 || GroupSizingMode != 0;
 		labelElement.Visible = flag && Label.Length > 0;
 		if (flag)
 		{
-			if (fn_)
+			if (ToolTipFromLabel)
 			{
 				ToolTip = string.Empty;
-				fn_ = false;
+				ToolTipFromLabel = false;
 			}
 		}
-		else if (fn_ || ToolTip.Length == 0)
+		else if (ToolTipFromLabel || ToolTip.Length == 0)
 		{
 			ToolTip = DpiHelper.RemoveAccessKeyMarkers(Label);
-			fn_ = true;
+			ToolTipFromLabel = true;
 		}
 		Style style = hoverPanel.Style;
 		Thickness margins = (flag ? new Thickness(DpiHelper.ToDevice(labelIndent), 0, 0, 0) : Thickness.Empty);
@@ -1073,7 +1073,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 					style.BorderBrush = colorSet.GetBrush(StyleColor.BoxDisabledBorder);
 					style.BackBrushProvider = colorSet.b(StyleColor.BoxDisabledBackground);
 				}
-				else if (hoverPanel.IsHot || base.IsPopupOpen || (IsDropDownOpen && base.fa_ && (!base.fj_ || IsHot)))
+				else if (hoverPanel.IsHot || base.IsPopupOpen || (IsDropDownOpen && base.HasTextFocus && (!base.fj_ || IsHot)))
 				{
 					style.BorderBrush = colorSet.GetBrush(StyleColor.BoxHotBorder);
 					style.BackBrushProvider = colorSet.b(StyleColor.BoxBackground);
@@ -1122,7 +1122,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 					{
 						if (IsEnabled)
 						{
-							if (!CheckButton.IsHot && (!IsDropDownOpen || !base.fa_))
+							if (!CheckButton.IsHot && (!IsDropDownOpen || !base.HasTextFocus))
 							{
 								backImage = colorGlyphSet.GetColored(StyleGlyph.SmallArrowDown, colorSet[StyleColor.SlateText], false);
 							}
@@ -1296,10 +1296,10 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 			hoverPanel.Style = styler[XComboEditStyles.ComboPanel];
 			imageElement.Visible = false;
 			labelElement.Visible = false;
-			if (fn_ || ToolTip.Length == 0)
+			if (ToolTipFromLabel || ToolTip.Length == 0)
 			{
 				ToolTip = DpiHelper.RemoveAccessKeyMarkers(Label);
-				fn_ = true;
+				ToolTipFromLabel = true;
 			}
 			return;
 		}
@@ -1349,16 +1349,16 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 		labelElement.Visible = flag && Label.Length > 0;
 		if (flag)
 		{
-			if (fn_)
+			if (ToolTipFromLabel)
 			{
 				ToolTip = string.Empty;
-				fn_ = false;
+				ToolTipFromLabel = false;
 			}
 		}
-		else if (fn_ || ToolTip.Length == 0)
+		else if (ToolTipFromLabel || ToolTip.Length == 0)
 		{
 			ToolTip = DpiHelper.RemoveAccessKeyMarkers(Label);
-			fn_ = true;
+			ToolTipFromLabel = true;
 		}
 		Style style = hoverPanel.Style;
 		Thickness margins = (flag ? new Thickness(DpiHelper.ToDevice(labelIndent), 0, 0, 0) : Thickness.Empty);
@@ -1508,10 +1508,10 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 				{
 					imageElement.Visible = false;
 					labelElement.Visible = false;
-					if (fn_ || ToolTip.Length == 0)
+					if (ToolTipFromLabel || ToolTip.Length == 0)
 					{
 						ToolTip = DpiHelper.RemoveAccessKeyMarkers(Label);
-						fn_ = true;
+						ToolTipFromLabel = true;
 					}
 				}
 				style = GetHotStyle(theme[ComboTextStyles.ComboEditBoxOuter]);
@@ -1566,7 +1566,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 		{
 			RibbonThemeSet theme = host.dp;
 			bool flag = false;
-			if (hoverPanel.IsHot || base.IsPopupOpen || (IsDropDownOpen && base.fa_ && (!base.fj_ || base.IsHot)))
+			if (hoverPanel.IsHot || base.IsPopupOpen || (IsDropDownOpen && base.HasTextFocus && (!base.fj_ || base.IsHot)))
 			{
 				if (HasSeparatorChild)
 				{
@@ -1662,7 +1662,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 				textBoxElement.FocusAndSelectAll();
 				// Focusing the text box here has already selected all, so the mouse-up select-all
 				// is dropped.
-				fm_ = false;
+				SelectAllOnMouseUp = false;
 			}
 			else
 			{
@@ -1803,7 +1803,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 
 	private void OnTextBoxTextChanged(object sender, EventArgs e)
 	{
-		if (!ff_)
+		if (!InternalTextChange)
 		{
 			bool flag = false;
 			// A typed character in Append mode completes the text against the items; only when no
@@ -1826,14 +1826,14 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 
 	private void OnTextBoxGotFocus(object sender, EventArgs e)
 	{
-		// fd_ blocks re-entry; focus that arrives while a popup is requested, while the text box
+		// InGotFocus blocks re-entry; focus that arrives while a popup is requested, while the text box
 		// is detached, or during popup chaining is ignored and does not start a new edit.
-		if (fd_ || base.IsPopupRequested || TextBox.Parent == null || (base.Popup != null && base.Popup.ChainVisited))
+		if (InGotFocus || base.IsPopupRequested || TextBox.Parent == null || (base.Popup != null && base.Popup.ChainVisited))
 		{
 			return;
 		}
-		fd_ = true;
-		base.fa_ = true;
+		InGotFocus = true;
+		base.HasTextFocus = true;
 		ClearTypedText();
 		// The text at focus time is what Escape restores in OnPopupOpening.
 		originalText = Text;
@@ -1842,7 +1842,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 		EnsureItemsLoaded(true);
 		if (base.IsPopupOpen)
 		{
-			fm_ = false;
+			SelectAllOnMouseUp = false;
 		}
 		else if (!DpiHelper.IsMouseDownInside(TextBox))
 		{
@@ -1850,22 +1850,22 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 		}
 		else
 		{
-			fm_ = true;
+			SelectAllOnMouseUp = true;
 		}
-		fd_ = false;
+		InGotFocus = false;
 	}
 
 	private void OnTextBoxLostFocus(object sender, EventArgs e)
 	{
-		if (!fd_)
+		if (!InGotFocus)
 		{
 			// When focus goes to the popup the edit is kept open and only the focused look and the
 			// lost-focus notification change.
 			if (base.IsPopupRequested || (base.Popup != null && base.Popup.ChainVisited))
 			{
-				if (base.fa_)
+				if (base.HasTextFocus)
 				{
-					base.fa_ = false;
+					base.HasTextFocus = false;
 					OnEnabledChanged(false);
 					OwnerComboBox.NotifyLostFocus();
 				}
@@ -1874,9 +1874,9 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 			{
 				EndEdit(Element.ThreadHasFocus(TextBox.Handle));
 				TextBox.Select(0, 0);
-				if (base.fa_)
+				if (base.HasTextFocus)
 				{
-					base.fa_ = false;
+					base.HasTextFocus = false;
 					OnEnabledChanged(true);
 					OwnerComboBox.NotifyLostFocus();
 				}
@@ -1943,7 +1943,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 
 	private void OnTextBoxMouseDown(object sender, MouseEventArgs e)
 	{
-		if (e.Button == MouseButtons.Left && base.fm_)
+		if (e.Button == MouseButtons.Left && base.SelectAllOnMouseUp)
 		{
 			textBoxElement.SelectAllText();
 		}
@@ -1951,9 +1951,9 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 
 	private void OnTextBoxMouseUp(object sender, MouseEventArgs e)
 	{
-		if (e.Button == MouseButtons.Left && base.fm_)
+		if (e.Button == MouseButtons.Left && base.SelectAllOnMouseUp)
 		{
-			fm_ = false;
+			SelectAllOnMouseUp = false;
 			textBoxElement.SelectAllText();
 		}
 	}

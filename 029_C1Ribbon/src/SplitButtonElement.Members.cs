@@ -13,7 +13,7 @@ partial class SplitButtonElement
 	internal bool fh_;
 	internal bool fs_;
 	internal bool fo_;
-	internal bool fn_;
+	internal bool ToolTipFromLabel;
 	internal bool fk_;
 }
 

@@ -785,13 +785,13 @@ internal partial class SplitButtonElement : DropDownElementBase
         useSmallImage = (flags & LayoutFlags.g) != 0;
         if (GroupSizingMode == C1.Win.C1Ribbon.SupportedGroupSizing.LargeImageOnly)
             useSmallImage = false;
-        // A tooltip filled in only because the label was hidden (marked by fn_) is cleared first.
+        // A tooltip filled in only because the label was hidden (marked by ToolTipFromLabel) is cleared first.
         // It is set again below only if the label stays hidden, so a user-set tooltip is never
         // overwritten.
-        if (fn_)
+        if (ToolTipFromLabel)
         {
             ToolTip = string.Empty;
-            fn_ = false;
+            ToolTipFromLabel = false;
         }
 
         ribbonStyle = styler.AppliedStyle;
@@ -912,11 +912,11 @@ internal partial class SplitButtonElement : DropDownElementBase
         {
             LabelElement.Visible = false;
             // When the caption is hidden, it is shown as the tooltip without access-key markers,
-            // unless a tooltip is already set. fn_ records that this tooltip was generated here.
+            // unless a tooltip is already set. ToolTipFromLabel records that this tooltip was generated here.
             if (ToolTip.Length == 0)
             {
                 ToolTip = DpiHelper.RemoveAccessKeyMarkers(Text);
-                fn_ = true;
+                ToolTipFromLabel = true;
             }
         }
 
@@ -1960,10 +1960,10 @@ internal partial class SplitButtonElement : DropDownElementBase
             DropDownArrowElement.Height = LabelElement.Height;
             // The tooltip is refreshed from the caption when it was generated here before or is
             // empty, so a changed caption updates it.
-            if (fn_ || ToolTip.Length == 0)
+            if (ToolTipFromLabel || ToolTip.Length == 0)
             {
                 ToolTip = DpiHelper.RemoveAccessKeyMarkers(Text);
-                fn_ = true;
+                ToolTipFromLabel = true;
             }
 
             return;
@@ -2012,10 +2012,10 @@ internal partial class SplitButtonElement : DropDownElementBase
         useSmallImage = (flags & LayoutFlags.g) != 0;
         if (GroupSizingMode == C1.Win.C1Ribbon.SupportedGroupSizing.LargeImageOnly)
             useSmallImage = false;
-        if (fn_)
+        if (ToolTipFromLabel)
         {
             ToolTip = string.Empty;
-            fn_ = false;
+            ToolTipFromLabel = false;
         }
 
         if (TextImageRelation != C1.Win.C1Ribbon.TextImageRelation.Automatic)
@@ -2150,7 +2150,7 @@ internal partial class SplitButtonElement : DropDownElementBase
         if (!LabelElement.Visible && ToolTip.Length == 0)
         {
             ToolTip = DpiHelper.RemoveAccessKeyMarkers(Text);
-            fn_ = true;
+            ToolTipFromLabel = true;
         }
         IconElement.Size = DpiHelper.ToDeviceSize(16, 16);
         IconImage = GetCurrentSmallImage();
@@ -2281,10 +2281,10 @@ internal partial class SplitButtonElement : DropDownElementBase
                     LabelElement.InsetEnabled = true;
                 }
 
-                if (fn_ || ToolTip.Length == 0)
+                if (ToolTipFromLabel || ToolTip.Length == 0)
                 {
                     ToolTip = DpiHelper.RemoveAccessKeyMarkers(Text);
-                    fn_ = true;
+                    ToolTipFromLabel = true;
                 }
 
                 return;

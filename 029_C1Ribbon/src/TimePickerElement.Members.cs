@@ -7,13 +7,13 @@ using C1.Win.C1Ribbon;
 
 partial class TimePickerElement
 {
-	internal bool fa_;
-	internal bool fn_;
+	internal bool HasTextFocus;
+	internal bool ToolTipFromLabel;
 	internal bool fj_;
-	internal bool fm_;
-	internal bool fv_;
-	internal bool ff_;
-	internal bool fd_;
+	internal bool SelectAllOnMouseUp;
+	internal bool SuppressEditorUpdate;
+	internal bool InternalTextChange;
+	internal bool InGotFocus;
 	internal bool MaskValueModified;
 	internal bool Modified;
 }

@@ -456,9 +456,9 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
     {
         get
         {
-            // While fa_ is set the answer comes from the edit state, which may already hold a
+            // While HasTextFocus is set the answer comes from the edit state, which may already hold a
             // typed or cleared value; otherwise it comes from the stored flag.
-            if( fa_ == false )
+            if( HasTextFocus == false )
                 return IsDefaultSize;
             else
                 return state.isNull;
@@ -621,24 +621,24 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
 
         if( visible == true )
         {
-            // fn_ marks a tooltip that was copied from the label. It is removed again once the
+            // ToolTipFromLabel marks a tooltip that was copied from the label. It is removed again once the
             // label is visible, while a tooltip set by the user is never cleared here.
-            if( fn_ == true )
+            if( ToolTipFromLabel == true )
             {
                 // Put the ToolTip back.
                 this.ToolTip = string.Empty;
-                fn_ = false;
+                ToolTipFromLabel = false;
             }
         }
         else
         {
             // The label text becomes the tooltip only if there is no tooltip yet or the current
             // one came from the label.
-            if( fn_ == true || this.ToolTip.Length == 0 )
+            if( ToolTipFromLabel == true || this.ToolTip.Length == 0 )
             {
                 // Put the Label back as the ToolTip.
                 this.ToolTip = DpiHelper.RemoveAccessKeyMarkers( this.Label );
-                fn_ = true;
+                ToolTipFromLabel = true;
             }
         }
 
@@ -721,9 +721,9 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
             }
             else
             {
-                // The border is drawn hot when the pointer is over the panel, or when fa_ is set
+                // The border is drawn hot when the pointer is over the panel, or when HasTextFocus is set
                 // and either fj_ is clear or the item is hot.
-                if( outerPanel.IsHot == true || ( fa_ == true && ( fj_ == false || IsHot == true ) ) )
+                if( outerPanel.IsHot == true || ( HasTextFocus == true && ( fj_ == false || IsHot == true ) ) )
                 {
                     a.BorderBrush = cs.GetBrush( StyleColor.BoxHotBorder );
                     a.BackBrushProvider = cs.b( StyleColor.BoxBackground );
@@ -931,11 +931,11 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
             icon.Visible = false;
             label.Visible = false;
 
-            if( fn_ == true || this.ToolTip.Length == 0 )
+            if( ToolTipFromLabel == true || this.ToolTip.Length == 0 )
             {
                 // Put the Label back as the ToolTip.
                 this.ToolTip = DpiHelper.RemoveAccessKeyMarkers( this.Label );
-                fn_ = true;
+                ToolTipFromLabel = true;
             }
         }
 
@@ -984,20 +984,20 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
 
         if( visible == true )
         {
-            if( fn_ == true )
+            if( ToolTipFromLabel == true )
             {
                 // Put the ToolTip back.
                 this.ToolTip = string.Empty;
-                fn_ = false;
+                ToolTipFromLabel = false;
             }
         }
         else
         {
-            if( fn_ == true || this.ToolTip.Length == 0 )
+            if( ToolTipFromLabel == true || this.ToolTip.Length == 0 )
             {
                 // Put the Label back as the ToolTip.
                 this.ToolTip = DpiHelper.RemoveAccessKeyMarkers( this.Label );
-                fn_ = true;
+                ToolTipFromLabel = true;
             }
         }
 
@@ -1107,10 +1107,10 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
                     label.Visible = false;
 
                     // Put the Label back as the ToolTip.
-                    if( fn_ == true || this.ToolTip.Length == 0 )
+                    if( ToolTipFromLabel == true || this.ToolTip.Length == 0 )
                     {
                         this.ToolTip = DpiHelper.RemoveAccessKeyMarkers( this.Label );
-                        fn_ = true;
+                        ToolTipFromLabel = true;
                     }
                 }
                 else if( IsTopToolBarVisible == true )
@@ -1196,8 +1196,8 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
             RibbonThemeSet theme = host.dp;
             bool changed = false;
 
-            // Hot or fa_ both select the active images; outerPanel.IsHot is checked first.
-            if( outerPanel.IsHot == true || fa_ == true ) // Hot logic should _always_ take precidence over Focused logic.
+            // Hot or HasTextFocus both select the active images; outerPanel.IsHot is checked first.
+            if( outerPanel.IsHot == true || HasTextFocus == true ) // Hot logic should _always_ take precidence over Focused logic.
             {
                 if( HasSeparatorChild == true || IsInQat == true )
                 {
@@ -1275,12 +1275,12 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
     {
         if( IsEnabled == true )
         {
-            // On detach an enabled box takes focus with everything selected. fm_ is cleared so a
+            // On detach an enabled box takes focus with everything selected. SelectAllOnMouseUp is cleared so a
             // following mouse-up does not reselect.
             if( TextBox.Focused == false )
                 TextBox.Focus();
 
-            fm_ = false;
+            SelectAllOnMouseUp = false;
             TextBox.SelectAll();
         }
     }
@@ -1308,7 +1308,7 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
             return true;
 
         // Let Enter and Escape through while an edit is pending.
-        if( fa_ == true && state.isDirty == true && ( keyData == Keys.Return || keyData == Keys.Escape ) )
+        if( HasTextFocus == true && state.isDirty == true && ( keyData == Keys.Return || keyData == Keys.Escape ) )
             return true;
 
         return base.IsInputKey( keyData );
@@ -1316,14 +1316,14 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
 
     internal override void OnAttached()
     {
-        // fv_ is raised while the pattern is reparsed so that UpdateText does not call SetEditor.
+        // SuppressEditorUpdate is raised while the pattern is reparsed so that UpdateText does not call SetEditor.
         // The previous value is restored rather than cleared, so nested calls keep it.
-        bool wasSuspended = fv_;
-        fv_ = true;
+        bool wasSuspended = SuppressEditorUpdate;
+        SuppressEditorUpdate = true;
 
         ResetItems();
 
-        fv_ = wasSuspended;
+        SuppressEditorUpdate = wasSuspended;
     }
     #endregion
 
@@ -1474,12 +1474,12 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
 
         if( Text != text )
         {
-            bool wasUpdating = ff_;
-            ff_ = true;
+            bool wasUpdating = InternalTextChange;
+            InternalTextChange = true;
             TextBox.Text = text;
-            ff_ = wasUpdating;
+            InternalTextChange = wasUpdating;
 
-            if( fv_ == false )
+            if( SuppressEditorUpdate == false )
                 TimePicker.SetEditor( this );
         }
 
@@ -1826,9 +1826,9 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
 
     private void OnTextChanged( object sender, EventArgs e )
     {
-        // ff_ is set only while UpdateText writes the text, so only user input or pasted text is
+        // InternalTextChange is set only while UpdateText writes the text, so only user input or pasted text is
         // parsed here.
-        if( ff_ == false )
+        if( InternalTextChange == false )
         {
             // Update the value.
 
@@ -1837,7 +1837,7 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
             {
                 // Save the value as null.
 
-                if( fa_ == false )
+                if( HasTextFocus == false )
                     TimePicker.ValueIsNull = true;
                 else
                 {
@@ -1845,7 +1845,7 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
                     state.isNull = true;
                     state.isDirty = true;
 
-                    if( fv_ == false )
+                    if( SuppressEditorUpdate == false )
                         TimePicker.SetEditor( this );
                 }
             }
@@ -1855,10 +1855,10 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
 
                 DateTime parsed;
                 // NoCurrentDateDefault keeps the date from being filled in with today; only
-                // TimeOfDay is taken when fa_ is clear.
+                // TimeOfDay is taken when HasTextFocus is clear.
                 if( DateTime.TryParse( text, FormatInfo, DateTimeStyles.NoCurrentDateDefault, out parsed ) == true )
                 {
-                    if( fa_ == false )
+                    if( HasTextFocus == false )
                         TimePicker.Value = parsed.TimeOfDay;
                     else
                     {
@@ -1866,7 +1866,7 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
                         state.SetValue( parsed, false );
                         state.isDirty = true;
 
-                        if( fv_ == false )
+                        if( SuppressEditorUpdate == false )
                             TimePicker.SetEditor( this );
 
                         TextBox.SelectAll();
@@ -2095,13 +2095,13 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
 
     private void OnTextBoxGotFocus( object sender, EventArgs e )
     {
-        // fd_ guards against reentry while this handler runs. A text box without a parent is
+        // InGotFocus guards against reentry while this handler runs. A text box without a parent is
         // skipped.
-        if( fd_ == true || TextBox.Parent == null )
+        if( InGotFocus == true || TextBox.Parent == null )
             return;
 
-        fd_ = true;
-        fa_ = true;
+        InGotFocus = true;
+        HasTextFocus = true;
 
         OnEnabledChanged( true );
 
@@ -2111,7 +2111,7 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
 
         if( IsFocusPending == true )
         {
-            fm_ = false;
+            SelectAllOnMouseUp = false;
         }
         else if( ( DpiHelper.IsMouseDownInside( TextBox ) == false ) )
         {
@@ -2121,10 +2121,10 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
         {
             // This cancels the mouse up selection.
 
-            fm_ = true;
+            SelectAllOnMouseUp = true;
         }
 
-        fd_ = false;
+        InGotFocus = false;
     }
 
     private void OnTextBoxLostFocus( object sender, EventArgs e )
@@ -2138,9 +2138,9 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
         // The selection is cleared so an unfocused box shows no highlighted segment.
         TextBox.Select( 0, 0 );
 
-        if( fa_ == true )
+        if( HasTextFocus == true )
         {
-            fa_ = false;
+            HasTextFocus = false;
             OnEnabledChanged( true );
             TimePicker.NotifyLostFocus();
         }
@@ -2156,7 +2156,7 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
         {
             IsLargeLayout = true;
 
-            if( fm_ == false )
+            if( SelectAllOnMouseUp == false )
             {
                 // Handle double-clicks.
 
@@ -2190,7 +2190,7 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
 
             // After a double-click or a focusing click, keep the whole text selected.
 
-            if( fm_ == true || IsCompactLayout == true )
+            if( SelectAllOnMouseUp == true || IsCompactLayout == true )
             {
                 TextBox.SelectAll();
                 IsCompactLayout = false;
@@ -2204,7 +2204,7 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
             }
         }
 
-        fm_ = false;
+        SelectAllOnMouseUp = false;
     }
 
     private void OnTextBoxParentChanged( object sender, EventArgs e )

@@ -54,10 +54,10 @@ namespace C1.Win.C1Ribbon
 			box.TextAlignment = this.textAlignment;
 			box.TextBox.ContextMenuStrip = this.contextMenu;
 			box.IsInputLocked = this.inputLocked;
-			// fv_ stays raised only while the stored empty flag or value is copied, and it is
+			// SuppressEditorUpdate stays raised only while the stored empty flag or value is copied, and it is
 			// lowered again before the range and format settings. Keep the value step between
 			// these two lines so the flag covers it and nothing else.
-			box.fv_ = true;
+			box.SuppressEditorUpdate = true;
 			// An empty holder marks the copy empty and does not pass currentValue. A value is sent
 			// only after IsActive or IsInQat has cleared isEmpty.
 			if (this.isEmpty)
@@ -68,7 +68,7 @@ namespace C1.Win.C1Ribbon
 			{
 				box.Value2 = this.currentValue;
 			}
-			box.fv_ = false;
+			box.SuppressEditorUpdate = false;
 			box.MinValue = this.minValue;
 			box.MaxValue = this.maxValue;
 			box.Step = this.step;
@@ -313,13 +313,13 @@ namespace C1.Win.C1Ribbon
 				NumericBoxElement grp = (NumericBoxElement)item;
 				if (grp != source)
 				{
-					// ff_ is raised only around the assignment and then restored to its earlier
+					// InternalTextChange is raised only around the assignment and then restored to its earlier
 					// value rather than cleared. This way a flag that was already set by an outer
 					// call survives.
-					bool old = grp.ff_;
-					grp.ff_ = true;
+					bool old = grp.InternalTextChange;
+					grp.InternalTextChange = true;
 					grp.TextBox.Text = text;
-					grp.ff_ = old;
+					grp.InternalTextChange = old;
 				}
 			}
 		}
@@ -353,7 +353,7 @@ namespace C1.Win.C1Ribbon
 		}
 
 		/// <summary>
-		/// Calls l() on every copy whose fw_ flag is set. Returns true if at least one copy was
+		/// Calls l() on every copy whose IsEditing flag is set. Returns true if at least one copy was
 		/// handled, and false for an empty group.
 		/// </summary>
 		internal bool CommitPending()
@@ -361,7 +361,7 @@ namespace C1.Win.C1Ribbon
 			bool result = false;
 			foreach (NumericBoxElement grp in this.items)
 			{
-				if (grp.fw_)
+				if (grp.IsEditing)
 				{
 					grp.l();
 					result = true;
