@@ -219,10 +219,10 @@ internal partial class CheckItemButton : RibbonButtonElement
 			}
 			if (this.checkedLargeImage != null && (this.checkedImage == null || !smallOnly))
 			{
-				// The image is kept at its own size when fs_ is set or when IsImageAboveText is
+				// The image is kept at its own size when IsTextCompact is set or when IsImageAboveText is
 				// set, which happens for images taller than about 0.34 inch. Only other images are
 				// resized to 32 device pixels.
-				if (this.fs_ || this.IsImageAboveText)
+				if (this.IsTextCompact || this.IsImageAboveText)
 				{
 					return true;
 				}
@@ -542,9 +542,9 @@ internal partial class CheckItemButton : RibbonButtonElement
 		this.LabelText.e = false;
 		this.LabelText.f = false;
 		base.Style = styler[C1.Win.C1Ribbon.XCommonStyles.SpreadContents];
-		// fs_ is cleared on every pass. Only the group path can set it again, and CanArrange reads
+		// IsTextCompact is cleared on every pass. Only the group path can set it again, and CanArrange reads
 		// it.
-		this.fs_ = false;
+		this.IsTextCompact = false;
 		if (this.IsInGroup)
 		{
 			this.ReloadImages(ribbonStyle);

@@ -8,9 +8,9 @@ using C1.Win.C1Ribbon;
 partial class RibbonButtonElement
 {
 	internal bool IsKeyboardSelected;
-	internal bool fo_;
-	internal bool fp_;
-	internal bool fs_;
+	internal bool TextSplitPending;
+	internal bool IsOwnerDraw;
+	internal bool IsTextCompact;
 	internal bool fg_;
 	internal bool fh_;
 	internal bool fj_;

@@ -452,7 +452,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 				{
 					// Entering the large layout asks for a text split on the next Layout or
 					// Render.
-					fo_ = true;
+					TextSplitPending = true;
 					this.Button.Orientation = System.Windows.Forms.Orientation.Vertical;
 					this.isLarge = true;
 				}
@@ -493,20 +493,20 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 
 	internal void SetOwnerDraw(bool ownerDraw)
 	{
-		if (this.fp_ != ownerDraw)
+		if (this.IsOwnerDraw != ownerDraw)
 		{
-			this.fp_ = ownerDraw;
+			this.IsOwnerDraw = ownerDraw;
 			Invalidate();
 		}
 	}
 
 	internal void RequestTextSplit()
 	{
-		// A split is requested only in the large layout and only when the text is not compact. fo_
+		// A split is requested only in the large layout and only when the text is not compact. TextSplitPending
 		// defers the split until a Graphics is available.
-		if (this.IsSelectable && !this.fs_)
+		if (this.IsSelectable && !this.IsTextCompact)
 		{
-			this.fo_ = true;
+			this.TextSplitPending = true;
 		}
 	}
 
@@ -514,11 +514,11 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 	{
 		// A pending split is cancelled. If no split is pending and the text is not compact, undo
 		// an earlier split by restoring the full text to LabelText.
-		if (this.fo_)
+		if (this.TextSplitPending)
 		{
-			this.fo_ = false;
+			this.TextSplitPending = false;
 		}
-		else if (!this.fs_)
+		else if (!this.IsTextCompact)
 		{
 			this.LabelText.Text = this.text;
 			this.SecondaryText.Text = string.Empty;
@@ -641,7 +641,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 			{
 				// When the text is compact or HasSmallImage is set, report true so the whole
 				// element is laid out again rather than only resized.
-				if (fs_ || HasSmallImage)
+				if (IsTextCompact || HasSmallImage)
 					return true;
 				ResizeSmallImage();
 			}
@@ -1038,7 +1038,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 		this.Style = styler[C1.Win.C1Ribbon.XCommonStyles.SpreadContents];
 		// Compact text is reset for every style request. The group path sets it again through
 		// AcceptsStyleRequest.
-		fs_ = false;
+		IsTextCompact = false;
 
 		if (IsInGroup)
 		{
@@ -1560,7 +1560,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 					this.LabelText.Visible = true;
 					this.SecondaryText.Visible = false;
 					// Small and minimum layouts never use compact text.
-					fs_ = false;
+					IsTextCompact = false;
 
 					if (LargeImage != null)
 					{
@@ -1625,7 +1625,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 		}
 		this.SecondaryText.Visible = false;
 
-		fs_ = false;
+		IsTextCompact = false;
 		Icon = GetMainImage();
 
 		return true;
@@ -1892,12 +1892,12 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 
 	#region HIGH DPI SCALING
 	/// <summary>
-	/// When owner-drawn (fp_), the size comes from the MeasureItem handler. Height and Width are
+	/// When owner-drawn (IsOwnerDraw), the size comes from the MeasureItem handler. Height and Width are
 	/// written only when they differ, to avoid needless layout invalidation.
 	/// </summary>
 	public override void Layout()
 	{
-		if (this.fp_)
+		if (this.IsOwnerDraw)
 		{
 			using (Graphics g = this.HostControl.CreateGraphics())
 			{
@@ -1918,15 +1918,15 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 
 	public override void Layout(System.Drawing.Graphics g)
 	{
-		// Perform the deferred split here, where a Graphics exists to measure the text. fo_ is
+		// Perform the deferred split here, where a Graphics exists to measure the text. TextSplitPending is
 		// cleared first so the split runs only once per request.
-		if (this.fo_)
+		if (this.TextSplitPending)
 		{
-			this.fo_ = false;
+			this.TextSplitPending = false;
 			DpiHelper.SplitTextAcrossElements(g, this.text, this.LabelText, this.SecondaryText);
 		}
 
-		if (this.fp_)
+		if (this.IsOwnerDraw)
 		{
 			Size s = Size;
 			RibbonButton button = this.Element2 as RibbonButton;
@@ -1960,7 +1960,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 	#region OWNERDRAWN ITEMS
 	public override void Render(System.Drawing.Graphics g, Rectangle bounds)
 	{
-		if (this.fp_)
+		if (this.IsOwnerDraw)
 		{
 			RibbonButton button = this.Element2 as RibbonButton;
 			// HotLight and Selected map the hot and pressed states onto the standard DrawItemState
@@ -2001,9 +2001,9 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 		{
 			// Render repeats the deferred split, in case Render runs before any Layout(Graphics)
 			// has consumed the request.
-			if (this.fo_)
+			if (this.TextSplitPending)
 			{
-				this.fo_ = false;
+				this.TextSplitPending = false;
 				DpiHelper.SplitTextAcrossElements(g, this.text, this.LabelText, this.SecondaryText);
 			}
 
@@ -2300,29 +2300,29 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 		else
 		{
 			LabelText.Visible = true;
-			SecondaryText.Visible = !this.fs_;
+			SecondaryText.Visible = !this.IsTextCompact;
 		}
 	}
 
 	/// <summary>
-	/// fs_ records the compact state. Compact text cancels any split and hides the second line.
+	/// IsTextCompact records the compact state. Compact text cancels any split and hides the second line.
 	/// Non-compact text shows the second line only in the large layout with non-empty text, and
 	/// asks for a new split.
 	/// </summary>
 	private void SetTextCompact(bool compact)
 	{
-		if (compact != fs_)
+		if (compact != IsTextCompact)
 		{
 			if (compact)
 			{
 				ResetTextSplit();
 				SecondaryText.Visible = false;
-				fs_ = true;
+				IsTextCompact = true;
 			}
 			else
 			{
 				SecondaryText.Visible = IsSelectable && text.Length > 0;
-				fs_ = false;
+				IsTextCompact = false;
 				RequestTextSplit();
 			}
 		}

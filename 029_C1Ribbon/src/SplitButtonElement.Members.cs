@@ -11,8 +11,8 @@ partial class SplitButtonElement
 	internal bool IsSplit;
 	internal bool fg_;
 	internal bool fh_;
-	internal bool fs_;
-	internal bool fo_;
+	internal bool IsLabelWrapped;
+	internal bool TextSplitPending;
 	internal bool ToolTipFromLabel;
 	internal bool fk_;
 }

@@ -235,7 +235,7 @@ internal partial class SplitButtonElement : DropDownElementBase
     }
 
     /// <summary>
-    /// Caption text. In wrapped mode (fs_) it goes to TextElement. Otherwise it goes to the label
+    /// Caption text. In wrapped mode (IsLabelWrapped) it goes to TextElement. Otherwise it goes to the label
     /// and the second text line is emptied. ClosePopupWindow then re-arms the caption split for the
     /// large layout.
     /// </summary>
@@ -251,13 +251,13 @@ internal partial class SplitButtonElement : DropDownElementBase
             if (this.text != value)
             {
                 this.text = value;
-                if (fs_)
+                if (IsLabelWrapped)
                     TextElement.Text = value;
                 else
                 {
                     LabelElement.Text = value;
                     TextElement.Text = string.Empty;
-                    ClosePopupWindow();
+                    RequestTextSplit();
                 }
 
                 RequestRepaint();
@@ -339,7 +339,7 @@ internal partial class SplitButtonElement : DropDownElementBase
                 // leaves.
                 if (!value)
                 {
-                    NotifyPressedChanged();
+                    ResetTextSplit();
                     CheckButton.Children.RemoveAt(0);
                     SplitButton.Children.Insert(1, LabelElement);
                     CheckButton.Orientation = System.Windows.Forms.Orientation.Horizontal;
@@ -350,7 +350,7 @@ internal partial class SplitButtonElement : DropDownElementBase
                 {
                     // Sets the pending flag so the next Layout or Render splits the caption across
                     // the label and the text element.
-                    fo_ = true;
+                    TextSplitPending = true;
                     SplitButton.Children.RemoveAt(1);
                     CheckButton.Children.Insert(0, LabelElement);
                     CheckButton.Orientation = System.Windows.Forms.Orientation.Vertical;
@@ -365,12 +365,12 @@ internal partial class SplitButtonElement : DropDownElementBase
     /// In the large layout without wrapping, this marks the caption to be split again on the next
     /// Layout or Render.
     /// </summary>
-    internal void ClosePopupWindow()
+    internal void RequestTextSplit()
     {
         if (IsSelectable)
         {
-            if (!fs_)
-                fo_ = true;
+            if (!IsLabelWrapped)
+                TextSplitPending = true;
         }
     }
 
@@ -378,15 +378,15 @@ internal partial class SplitButtonElement : DropDownElementBase
     /// Consumes a pending split request if there is one. Otherwise, in the large layout without
     /// wrapping, it puts the whole caption back into the label and empties the second line.
     /// </summary>
-    internal void NotifyPressedChanged()
+    internal void ResetTextSplit()
     {
-        if (fo_)
+        if (TextSplitPending)
         {
-            fo_ = false;
+            TextSplitPending = false;
         }
         else if (IsSelectable)
         {
-            if (!fs_)
+            if (!IsLabelWrapped)
             {
                 LabelElement.Text = this.text;
                 TextElement.Text = string.Empty;
@@ -607,7 +607,7 @@ internal partial class SplitButtonElement : DropDownElementBase
                 // A large image that went through the physical-size path in LoadPressedLargeImage
                 // sets IsImageAboveText. Such an image, or wrapped text, needs a new measure
                 // rather than an in-place resize.
-                if (fs_ || IsImageAboveText)
+                if (IsLabelWrapped || IsImageAboveText)
                     return true;
                 ApplyPressedLargeImageSize();
             }
@@ -663,7 +663,7 @@ internal partial class SplitButtonElement : DropDownElementBase
             {
                 // Wrapped text or a small image already in use means the layout must be rebuilt,
                 // not only resized.
-                if (fs_ || HasSmallImage)
+                if (IsLabelWrapped || HasSmallImage)
                     return true;
                 ApplyLargeImageSize();
             }
@@ -1755,7 +1755,7 @@ internal partial class SplitButtonElement : DropDownElementBase
         DropDownArrowElement.Image = null;
         TextRow.Style = styler[XElementStyles.Text2ArrowCell];
         // Wrapped mode is reset here. Group layouts set it again through the label placement.
-        fs_ = false;
+        IsLabelWrapped = false;
         Style = styler[XCommonStyles.SpreadContents];
         if (IsInGroup)
         {
@@ -2305,14 +2305,14 @@ internal partial class SplitButtonElement : DropDownElementBase
     }
 
     /// <summary>
-    /// A pending caption split (fo_) is done once, before layout, so both text parts are measured
+    /// A pending caption split (TextSplitPending) is done once, before layout, so both text parts are measured
     /// with their final text. The flag is cleared first so it is not repeated.
     /// </summary>
     public override void Layout(Graphics graphics)
     {
-        if (fo_)
+        if (TextSplitPending)
         {
-            fo_ = false;
+            TextSplitPending = false;
             DpiHelper.SplitTextAcrossElements(graphics, text, LabelElement, TextElement);
         }
 
@@ -2341,9 +2341,9 @@ internal partial class SplitButtonElement : DropDownElementBase
     /// </summary>
     public override void Render(Graphics graphics, Rectangle bounds)
     {
-        if (fo_)
+        if (TextSplitPending)
         {
-            fo_ = false;
+            TextSplitPending = false;
             DpiHelper.SplitTextAcrossElements(graphics, text, LabelElement, TextElement);
         }
 
@@ -2358,7 +2358,7 @@ internal partial class SplitButtonElement : DropDownElementBase
     {
         Rectangle retVal;
         retVal = Rectangle.Empty;
-        if (fs_)
+        if (IsLabelWrapped)
         {
             retVal = view.GetBounds(TextElement);
         }
@@ -2450,7 +2450,7 @@ internal partial class SplitButtonElement : DropDownElementBase
     /// </summary>
     void SetLabelWrapped(bool wrapped, bool labelVisible)
     {
-        if (fs_ == wrapped)
+        if (IsLabelWrapped == wrapped)
         {
             LabelElement.Visible = !wrapped & labelVisible;
         }
@@ -2458,19 +2458,19 @@ internal partial class SplitButtonElement : DropDownElementBase
         {
             // Before the label's text is copied into TextElement, any pending split is consumed or
             // the full caption is restored to the label.
-            this.NotifyPressedChanged();
+            this.ResetTextSplit();
             LabelElement.Visible = false;
             TextElement.Text = LabelElement.Text;
-            fs_ = true;
+            IsLabelWrapped = true;
         }
         else
         {
             LabelElement.Text = TextElement.Text;
             TextElement.Text = string.Empty;
             LabelElement.Visible = labelVisible;
-            fs_ = false;
+            IsLabelWrapped = false;
             // Returning to the label re-arms the caption split for the large layout.
-            ClosePopupWindow();
+            RequestTextSplit();
         }
     }
 
