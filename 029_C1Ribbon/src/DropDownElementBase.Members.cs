@@ -9,9 +9,9 @@ partial class DropDownElementBase
 {
 	internal bool fj_;
 	internal bool InternalTextChange;
-	internal bool fl_;
-	internal bool fe_;
-	internal bool fb_;
+	internal bool ItemsLoaded;
+	internal bool LoadingItems;
+	internal bool ItemsHaveImages;
 	internal bool HasTextFocus;
 	internal bool ResizeGrip;
 	internal bool IsClassicMenu;

@@ -1295,9 +1295,9 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 
 			this.ContentDock.Style = styler[C1.Win.C1Ribbon.XCommonStyles.SpreadContents];
 
-			// fb_ on the combo decides whether items have an image column. Without it the image
+			// ItemsHaveImages on the combo decides whether items have an image column. Without it the image
 			// cell is hidden and the label uses the image-less cell style.
-			if (!((RibbonComboBoxElement)this.Element2.Parent2.Surface).fb_)
+			if (!((RibbonComboBoxElement)this.Element2.Parent2.Surface).ItemsHaveImages)
 			{
 				this.LabelCell.Style = styler[C1.Win.C1Ribbon.XDropDownStyles.ComboLabelCell];
 				ImageCell.Visible = false;

@@ -12,14 +12,14 @@ partial class RibbonComboBoxElement
 	internal bool IsKeyboardSelected;
 	internal bool IsEditing;
 	internal bool IsSplit;
-	internal bool fu_;
-	internal bool ft_;
+	internal bool SelectionTextApplied;
+	internal bool TextEdited;
 	internal bool ToolTipFromLabel;
-	internal bool ey_;
+	internal bool OpeningFromKeyboard;
 	internal bool InGotFocus;
-	internal bool ga_;
-	internal bool gb_;
-	internal bool fz_;
+	internal bool AutoCompleteEnabled;
+	internal bool AutoCompleteSuspended;
+	internal bool AutoCompleteApplied;
 	internal void SetGapFromPreviousCombobox(int gap) { }
 	internal void SetTextAreaMaxLength(int length) { }
 	internal bool AllowDropDownResize;

@@ -523,7 +523,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 			// The model gets the index in ItemElements, which includes hidden and non-button
 			// elements, not the index in the enabled list.
 			OwnerComboBox.Model.b(index, this);
-			fu_ = false;
+			SelectionTextApplied = false;
 			CommitSelection(commit, true);
 			OwnerComboBox.NotifySelectedIndexChanged();
 			return;
@@ -531,10 +531,10 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 		string text = ((item == null) ? string.Empty : item.Text);
 		if (TextBox.Text != text)
 		{
-			fu_ = false;
+			SelectionTextApplied = false;
 			CommitSelection(commit, true);
 		}
-		else if (commit && ft_)
+		else if (commit && TextEdited)
 		{
 			EndEdit(false);
 			MoveFocusAway(TextBox);
@@ -543,18 +543,18 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 
 	internal void EnsureItemsLoaded(bool syncText)
 	{
-		if (!base.fl_ && !base.fe_)
+		if (!base.ItemsLoaded && !base.LoadingItems)
 		{
-			// fe_ guards against re-entry: SyncTextWithSelection raises notifications whose
+			// LoadingItems guards against re-entry: SyncTextWithSelection raises notifications whose
 			// handlers may read SelectedIndex and would otherwise rebuild again in the middle of
 			// this call.
-			base.fe_ = true;
+			base.LoadingItems = true;
 			RebuildItems();
 			if (syncText)
 			{
 				SyncTextWithSelection(false);
 			}
-			base.fe_ = false;
+			base.LoadingItems = false;
 			ClearTypedText();
 		}
 	}
@@ -562,7 +562,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 	internal void RebuildItems()
 	{
 		firstVisibleElement = (lastVisibleElement = null);
-		base.fb_ = false;
+		base.ItemsHaveImages = false;
 		enabledItems.Clear();
 		// Suggestions are detached while the source collection is cleared and refilled, then
 		// reattached by EnableAutoComplete at the end of the rebuild.
@@ -594,7 +594,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 					buttonChild.PrepareLayout();
 					if(buttonChild.Icon != null)
 					{
-						base.fb_ = true;
+						base.ItemsHaveImages = true;
 					}
 					if(buttonChild.Enabled)
 					{
@@ -609,7 +609,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 		EnableAutoComplete();
 		// Items count as loaded only once a host exists; without one the next EnsureItemsLoaded
 		// rebuilds again, so images are reloaded once the styles are known.
-		base.fl_ = host != null;
+		base.ItemsLoaded = host != null;
 	}
 
 	internal int IsRibbonFlagged()
@@ -1716,7 +1716,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 		{
 			// A change in visibility marks the items as not loaded, so the next access rebuilds
 			// the enabled list and auto-complete source.
-			base.fl_ = false;
+			base.ItemsLoaded = false;
 		}
 		if (IsHot ^ ((oldFlags & ElementFlags.IsHot) == ElementFlags.IsHot))
 		{
@@ -1744,10 +1744,10 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 
 	internal override void OnPopupOpening()
 	{
-		// ft_ means the text was edited since the last commit. Escape or closing restores the text
-		// saved at focus and reports the change as canceled; fu_ is set so no later commit
+		// TextEdited means the text was edited since the last commit. Escape or closing restores the text
+		// saved at focus and reports the change as canceled; SelectionTextApplied is set so no later commit
 		// rewrites the text.
-		if (ft_)
+		if (TextEdited)
 		{
 			if (TextBox.Text != originalText)
 			{
@@ -1755,8 +1755,8 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 				OwnerComboBox.NotifyTextChanged();
 				SyncTextWithSelection(true);
 			}
-			ft_ = false;
-			fu_ = true;
+			TextEdited = false;
+			SelectionTextApplied = true;
 			OwnerComboBox.NotifyChangeCanceled();
 		}
 		MoveFocusAway(TextBox);
@@ -1767,7 +1767,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 	{
 		base.ShowPopup();
 		EnsureItemsLoaded(false);
-		if (!ey_ && !IsReadOnly)
+		if (!OpeningFromKeyboard && !IsReadOnly)
 		{
 			textBoxElement.SelectAllText();
 		}
@@ -1818,9 +1818,9 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 			{
 				OwnerComboBox.NotifyTextChanged();
 				SyncTextWithSelection(true);
-				fu_ = false;
+				SelectionTextApplied = false;
 			}
-			ft_ = true;
+			TextEdited = true;
 		}
 	}
 
@@ -1986,14 +1986,14 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 	{
 		TextBox textBox = textBoxElement.TextBox;
 		// The suggestion list is attached only when suggest mode is enabled, it is not suspended
-		// while the popup is shown, and the text box has a parent; fz_ records what was applied so
+		// while the popup is shown, and the text box has a parent; AutoCompleteApplied records what was applied so
 		// the TextBox properties are written only on a change.
-		bool flag = ga_ && !gb_ && textBox.Parent != null;
-		if (flag != fz_)
+		bool flag = AutoCompleteEnabled && !AutoCompleteSuspended && textBox.Parent != null;
+		if (flag != AutoCompleteApplied)
 		{
 			if (flag)
 			{
-				fz_ = true;
+				AutoCompleteApplied = true;
 				// The custom source is assigned before AutoCompleteSource and Mode are turned on,
 				// and cleared only after they are turned off, so the TextBox never runs suggest
 				// mode without a source.
@@ -2003,7 +2003,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 			}
 			else
 			{
-				fz_ = false;
+				AutoCompleteApplied = false;
 				textBox.AutoCompleteMode = System.Windows.Forms.AutoCompleteMode.None;
 				textBox.AutoCompleteSource = AutoCompleteSource.None;
 				textBox.AutoCompleteCustomSource = null;
@@ -2013,36 +2013,36 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 
 	private void SuspendAutoComplete()
 	{
-		if (!gb_)
+		if (!AutoCompleteSuspended)
 		{
-			gb_ = true;
+			AutoCompleteSuspended = true;
 			UpdateAutoComplete();
 		}
 	}
 
 	private void ResumeAutoComplete()
 	{
-		if (gb_)
+		if (AutoCompleteSuspended)
 		{
-			gb_ = false;
+			AutoCompleteSuspended = false;
 			UpdateAutoComplete();
 		}
 	}
 
 	private void EnableAutoComplete()
 	{
-		if (!ga_ && autoCompleteMode == ComboBoxAutoCompleteMode.Suggest)
+		if (!AutoCompleteEnabled && autoCompleteMode == ComboBoxAutoCompleteMode.Suggest)
 		{
-			ga_ = true;
+			AutoCompleteEnabled = true;
 			UpdateAutoComplete();
 		}
 	}
 
 	private void DisableAutoComplete()
 	{
-		if (ga_)
+		if (AutoCompleteEnabled)
 		{
-			ga_ = false;
+			AutoCompleteEnabled = false;
 			UpdateAutoComplete();
 		}
 	}
@@ -2088,11 +2088,11 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 	{
 		if (!base.IsPopupOpen)
 		{
-			// ey_ is raised while opening from the keyboard so ShowPopup leaves the current text
+			// OpeningFromKeyboard is raised while opening from the keyboard so ShowPopup leaves the current text
 			// selection as it is.
-			ey_ = true;
+			OpeningFromKeyboard = true;
 			base.IsPopupOpen = true;
-			ey_ = false;
+			OpeningFromKeyboard = false;
 		}
 		else
 		{
@@ -2173,24 +2173,24 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 
 	private void CommitSelection(bool endEdit, bool clearIfNone)
 	{
-		// fu_ makes the text update happen at most once per selection change; SelectItem clears it
+		// SelectionTextApplied makes the text update happen at most once per selection change; SelectItem clears it
 		// before calling here.
-		if (!fu_)
+		if (!SelectionTextApplied)
 		{
-			fu_ = true;
+			SelectionTextApplied = true;
 			if (selectedItem != null)
 			{
 				string text = selectedItem.Text;
 				if (Text != text)
 				{
-					ft_ = true;
+					TextEdited = true;
 					SetText(text);
 					OwnerComboBox.NotifyTextChanged();
 				}
 			}
 			else if (clearIfNone && TextBox.Text != string.Empty)
 			{
-				ft_ = true;
+				TextEdited = true;
 				SetText(string.Empty);
 				OwnerComboBox.NotifyTextChanged();
 			}
@@ -2211,9 +2211,9 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 		if (!keepFocus)
 		{
 			base.IsPopupOpen = false;
-			if (ft_)
+			if (TextEdited)
 			{
-				ft_ = false;
+				TextEdited = false;
 				originalText = Text;
 				OwnerComboBox.NotifyChangeCommitted();
 			}
