@@ -163,7 +163,7 @@ internal partial class CheckItemButton : RibbonButtonElement
 				this.PrepareLayout();
 			}
 		}
-		else if (this.fg_ || this.fh_)
+		else if (this.HasAppMenuLayout || this.HasLargeMenuLayout)
 		{
 			if (this.checkedLargeImage == null)
 			{
@@ -229,7 +229,7 @@ internal partial class CheckItemButton : RibbonButtonElement
 				this.ResizeSmallImage();
 			}
 		}
-		else if (this.fg_ || this.fh_)
+		else if (this.HasAppMenuLayout || this.HasLargeMenuLayout)
 		{
 			if (this.checkedLargeImage != null)
 			{
@@ -597,7 +597,7 @@ internal partial class CheckItemButton : RibbonButtonElement
 		}
 		else if (this.IsInAppMenuList)
 		{
-			if (!this.fg_)
+			if (!this.HasAppMenuLayout)
 			{
 				this.g();
 			}
@@ -623,9 +623,9 @@ internal partial class CheckItemButton : RibbonButtonElement
 		}
 		else if (this.IsLargeMenuEntry)
 		{
-			if (!this.fh_)
+			if (!this.HasLargeMenuLayout)
 			{
-				this.IsRibbonFlagged();
+				this.BuildLargeMenuLayout();
 			}
 			this.ReloadImages(ribbonStyle, global::SlotKind.Slot3);
 			this.IconElement.SetFlags(C1.Framework.Element.ElementFlags.Hot, val: true);
@@ -663,7 +663,7 @@ internal partial class CheckItemButton : RibbonButtonElement
 		}
 		else if (this.IsInDropDownMenu)
 		{
-			if (!this.fj_)
+			if (!this.HasDropDownMenuLayout)
 			{
 				this.j();
 			}
@@ -717,7 +717,7 @@ internal partial class CheckItemButton : RibbonButtonElement
 		}
 		else if (this.HasSeparatorChild)
 		{
-			if (!this.fk_)
+			if (!this.HasStatusBarLayout)
 			{
 				this.f();
 			}
@@ -797,7 +797,7 @@ internal partial class CheckItemButton : RibbonButtonElement
 		}
 		if (this.HasSeparatorChild)
 		{
-			if (!this.fk_)
+			if (!this.HasStatusBarLayout)
 			{
 				this.f();
 			}
@@ -808,7 +808,7 @@ internal partial class CheckItemButton : RibbonButtonElement
 		}
 		else if (this.IsInAppMenuList)
 		{
-			if (!this.fg_)
+			if (!this.HasAppMenuLayout)
 			{
 				this.g();
 			}
@@ -851,9 +851,9 @@ internal partial class CheckItemButton : RibbonButtonElement
 		}
 		else if (this.IsLargeMenuEntry)
 		{
-			if (!this.fh_)
+			if (!this.HasLargeMenuLayout)
 			{
-				this.IsRibbonFlagged();
+				this.BuildLargeMenuLayout();
 			}
 			this.ImageCell.SetFlags(C1.Framework.Element.ElementFlags.Hot, val: true);
 			this.ImageCell.SetFlags(C1.Framework.Element.ElementFlags.Pressed, val: true);
@@ -900,7 +900,7 @@ internal partial class CheckItemButton : RibbonButtonElement
 		}
 		else if (this.IsInDropDownMenu)
 		{
-			if (!this.fj_)
+			if (!this.HasDropDownMenuLayout)
 			{
 				this.j();
 			}

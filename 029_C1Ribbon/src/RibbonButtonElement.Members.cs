@@ -11,12 +11,12 @@ partial class RibbonButtonElement
 	internal bool TextSplitPending;
 	internal bool IsOwnerDraw;
 	internal bool IsTextCompact;
-	internal bool fg_;
-	internal bool fh_;
-	internal bool fj_;
+	internal bool HasAppMenuLayout;
+	internal bool HasLargeMenuLayout;
+	internal bool HasDropDownMenuLayout;
 	internal bool ToolTipFromLabel;
-	internal bool fk_;
-	internal bool fi_;
+	internal bool HasStatusBarLayout;
+	internal bool HasComboItemLayout;
 	internal bool IsSplit;
 	internal void a(bool a0) { }
 	internal System.Drawing.Rectangle GetBounds(C1.Framework.ScrollablePanel scrollablePanel) { return default(System.Drawing.Rectangle); }

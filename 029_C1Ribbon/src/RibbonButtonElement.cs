@@ -539,7 +539,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 	{
 		// ImageCell exists only in the app menu, large menu entry and drop-down layouts. It
 		// mirrors the hot and pressed state only there.
-		if (this.fg_ || this.fh_ || this.fj_)
+		if (this.HasAppMenuLayout || this.HasLargeMenuLayout || this.HasDropDownMenuLayout)
 			this.ImageCell.IsHot = IsHot;
 	}
 
@@ -550,7 +550,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 
 	protected virtual void OnPressedStateChanged()
 	{
-		if (this.fg_ || this.fh_ || this.fj_)
+		if (this.HasAppMenuLayout || this.HasLargeMenuLayout || this.HasDropDownMenuLayout)
 			this.ImageCell.IsPressed = IsPressed;
 	}
 	#endregion
@@ -595,7 +595,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 			if (largeImage == null || smallImage != null && flag)
 				PrepareLayout();
 		}
-		else if (fg_ || fh_)
+		else if (HasAppMenuLayout || HasLargeMenuLayout)
 		{
 			if (largeImage == null)
 				this.Icon = smallImage;
@@ -646,7 +646,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 				ResizeSmallImage();
 			}
 		}
-		else if (fg_ || fh_)
+		else if (HasAppMenuLayout || HasLargeMenuLayout)
 		{
 			if (largeImage != null)
 				this.Icon = largeImage;
@@ -1025,7 +1025,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 
 	#region STYLE
 	/// <summary>
-	/// Each placement builds its child tree once, guarded by fk_, fg_, fh_, fi_ and fj_, before
+	/// Each placement builds its child tree once, guarded by its own Has...Layout flag, before
 	/// styling it. ClearLayout resets all five guards, so switching placement rebuilds the tree.
 	/// </summary>
 	internal override void PropagateStyleRequest(RibbonStyler styler)
@@ -1103,7 +1103,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 		}
 		else if (IsInAppMenuList)
 		{
-			if (!this.fg_)
+			if (!this.HasAppMenuLayout)
 				BuildAppMenuLayout();
 
 			ReloadImages(ribbonStyle, SlotKind.Slot3);
@@ -1137,8 +1137,8 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 		}
 		else if (IsLargeMenuEntry)
 		{
-			if (!this.fh_)
-				IsRibbonFlagged();
+			if (!this.HasLargeMenuLayout)
+				BuildLargeMenuLayout();
 
 			ReloadImages(ribbonStyle, SlotKind.Slot3);
 
@@ -1188,7 +1188,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 		}
 		else if (IsInDropDownMenu)
 		{
-			if (!this.fj_)
+			if (!this.HasDropDownMenuLayout)
 				BuildDropDownMenuLayout();
 
 			ReloadImages(ribbonStyle, SlotKind.Slot3);
@@ -1257,7 +1257,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 		}
 		else if (HasSeparatorChild)
 		{
-			if (!this.fk_)
+			if (!this.HasStatusBarLayout)
 				BuildStatusBarLayout();
 
 			ReloadImages(ribbonStyle, SlotKind.Slot4);
@@ -1283,8 +1283,8 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 		}
 		else if (IsInComboBox)
 		{
-			if (!this.fi_)
-				HideWithMemory();
+			if (!this.HasComboItemLayout)
+				BuildComboItemLayout();
 
 			ReloadImages(ribbonStyle, SlotKind.Slot3);
 
@@ -1672,7 +1672,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 		}
 		else if (HasSeparatorChild)
 		{
-			if (!this.fk_)
+			if (!this.HasStatusBarLayout)
 				BuildStatusBarLayout();
 
 			PrepareLayout();
@@ -1684,7 +1684,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 		}
 		else if (IsInAppMenuList)
 		{
-			if (!this.fg_)
+			if (!this.HasAppMenuLayout)
 				BuildAppMenuLayout();
 
 			ImageCell.SetFlags(FlagBit2, true, false);
@@ -1711,8 +1711,8 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 		}
 		else if (IsLargeMenuEntry)
 		{
-			if (!this.fh_)
-				IsRibbonFlagged();
+			if (!this.HasLargeMenuLayout)
+				BuildLargeMenuLayout();
 
 			ImageCell.SetFlags(FlagBit2, true, false);
 			ImageCell.SetFlags(FlagBit3, true, false);
@@ -1751,8 +1751,8 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 		}
 		else if (IsInComboBox)
 		{
-			if (!this.fi_)
-				HideWithMemory();
+			if (!this.HasComboItemLayout)
+				BuildComboItemLayout();
 
 			PrepareLayout();
 
@@ -1776,7 +1776,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 		}
 		else if (IsInDropDownMenu)
 		{
-			if (!this.fj_)
+			if (!this.HasDropDownMenuLayout)
 				BuildDropDownMenuLayout();
 
 			PrepareLayout();
@@ -1939,9 +1939,9 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 				Width = args.ItemWidth;
 		}
 
-		// Only the large menu entry layout (fh_) has a description. Other layouts take the plain
+		// Only the large menu entry layout (HasLargeMenuLayout) has a description. Other layouts take the plain
 		// path.
-		if (!this.fh_)
+		if (!this.HasLargeMenuLayout)
 		{
 			base.Layout(g);
 			return;
@@ -2038,9 +2038,9 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 
 	internal override void InvokeClicked()
 	{
-		// fi_ marks the combo layout. A click there is passed on only when the combo is not
+		// HasComboItemLayout marks the combo layout. A click there is passed on only when the combo is not
 		// read-only.
-		if (!this.fi_ || !((RibbonComboBox)this.Element2.Parent2).ReadOnly)
+		if (!this.HasComboItemLayout || !((RibbonComboBox)this.Element2.Parent2).ReadOnly)
 			base.InvokeClicked();
 	}
 
@@ -2094,11 +2094,11 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 		if (this.ShortcutPanel != null)
 			this.ShortcutPanel.Children.Clear();
 
-		this.fk_ = false;
-		this.fg_ = false;
-		this.fh_ = false;
-		this.fi_ = false;
-		this.fj_ = false;
+		this.HasStatusBarLayout = false;
+		this.HasAppMenuLayout = false;
+		this.HasLargeMenuLayout = false;
+		this.HasComboItemLayout = false;
+		this.HasDropDownMenuLayout = false;
 	}
 
 	protected void BuildStatusBarLayout()
@@ -2112,7 +2112,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 
 		this.LabelCell.Children.Add(this.LabelText);
 
-		this.fk_ = true;
+		this.HasStatusBarLayout = true;
 	}
 
 	protected void BuildAppMenuLayout()
@@ -2132,14 +2132,14 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 		ImageCell.Children.Add(IconElement);
 		this.LabelCell.Children.Add(this.LabelText);
 
-		this.fg_ = true;
+		this.HasAppMenuLayout = true;
 		this.ImageCell.IsPressed = IsPressed;
 		// IconElement is shown even without an image in these menu layouts. The Icon setter keeps
 		// that rule for menus and combos.
 		this.IconElement.Visible = true;
 	}
 
-	protected void IsRibbonFlagged()
+	protected void BuildLargeMenuLayout()
 	{
 		ClearLayout();
 
@@ -2162,12 +2162,12 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 		this.LabelCell.Children.Add(this.LabelText);
 		this.DescriptionCell.Children.Add(this.DescriptionElement);
 
-		this.fh_ = true;
+		this.HasLargeMenuLayout = true;
 		ImageCell.IsPressed = IsPressed;
 		this.IconElement.Visible = true;
 	}
 
-	protected void HideWithMemory()
+	protected void BuildComboItemLayout()
 	{
 		ClearLayout();
 
@@ -2183,7 +2183,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 		this.LabelCell.Children.Add(this.LabelText);
 
 		IconElement.Visible = true;
-		this.fi_ = true;
+		this.HasComboItemLayout = true;
 	}
 
 	protected void BuildDropDownMenuLayout()
@@ -2211,7 +2211,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 
 		this.ShortcutCell.Children.Add(this.ShortcutText);
 
-		this.fj_ = true;
+		this.HasDropDownMenuLayout = true;
 		ImageCell.IsPressed = IsPressed;
 		IconElement.Visible = true;
 		// The shortcut text element exists only in the drop-down layout. Fill it as soon as it is

@@ -9,12 +9,12 @@ partial class SplitButtonElement
 {
 	internal bool IsKeyboardSelected;
 	internal bool IsSplit;
-	internal bool fg_;
-	internal bool fh_;
+	internal bool HasAppMenuLayout;
+	internal bool HasAppSubMenuLayout;
 	internal bool IsLabelWrapped;
 	internal bool TextSplitPending;
 	internal bool ToolTipFromLabel;
-	internal bool fk_;
+	internal bool HasStatusBarLayout;
 }
 
 partial class SplitButtonElement

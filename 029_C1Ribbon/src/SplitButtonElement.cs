@@ -105,7 +105,7 @@ internal partial class SplitButtonElement : DropDownElementBase
     {
         get
         {
-            return fj_ || fg_ || fh_;
+            return fj_ || HasAppMenuLayout || HasAppSubMenuLayout;
         }
     }
 
@@ -514,7 +514,7 @@ internal partial class SplitButtonElement : DropDownElementBase
             if (pressedLargeImage == null || pressedSmallImage != null & useSmallImage)
                 ApplyPressedSmallImageSize();
         }
-        else if (fg_ || fh_)
+        else if (HasAppMenuLayout || HasAppSubMenuLayout)
         {
             if (pressedLargeImage == null)
                 IconImage = pressedSmallImage;
@@ -563,7 +563,7 @@ internal partial class SplitButtonElement : DropDownElementBase
             if (largeImage == null || smallImage != null & useSmallImage)
                 PrepareLayout();
         }
-        else if (fg_ || fh_)
+        else if (HasAppMenuLayout || HasAppSubMenuLayout)
         {
             if (largeImage == null)
                 IconImage = smallImage;
@@ -612,7 +612,7 @@ internal partial class SplitButtonElement : DropDownElementBase
                 ApplyPressedLargeImageSize();
             }
         }
-        else if (fg_ || fh_)
+        else if (HasAppMenuLayout || HasAppSubMenuLayout)
         {
             if (pressedLargeImage != null)
                 IconImage = pressedLargeImage;
@@ -668,7 +668,7 @@ internal partial class SplitButtonElement : DropDownElementBase
                 ApplyLargeImageSize();
             }
         }
-        else if (fg_ || fh_)
+        else if (HasAppMenuLayout || HasAppSubMenuLayout)
         {
             if (largeImage != null)
                 IconImage = largeImage;
@@ -1844,7 +1844,7 @@ internal partial class SplitButtonElement : DropDownElementBase
         {
             // The menu tree is built only once. Build* sets the matching flag and ClearLayout
             // resets it.
-            if (!fg_)
+            if (!HasAppMenuLayout)
                 BuildAppMenuLayout();
             LoadAllImages(style, SlotKind.Slot3);
             IconElement.SetFlags(C1.Framework.Element.ElementFlags.Visible, true, false);
@@ -1872,7 +1872,7 @@ internal partial class SplitButtonElement : DropDownElementBase
 
         if (IsLargeMenuEntry)
         {
-            if (!fh_)
+            if (!HasAppSubMenuLayout)
                 BuildAppSubMenuLayout();
             LoadAllImages(style, SlotKind.Slot3);
             IconElement.SetFlags(C1.Framework.Element.ElementFlags.Visible, true, false);
@@ -1971,7 +1971,7 @@ internal partial class SplitButtonElement : DropDownElementBase
 
         if (HasSeparatorChild)
         {
-            if (!fk_)
+            if (!HasStatusBarLayout)
                 BuildStatusBarLayout();
             LoadAllImages(style, SlotKind.Slot4);
             Height = style.ConstSet[StyleConst.StatusBarHeight];
@@ -2210,7 +2210,7 @@ internal partial class SplitButtonElement : DropDownElementBase
 
         // The menu layouts keep their image column visible even without an icon, so the captions
         // stay aligned.
-        if (fg_)
+        if (HasAppMenuLayout)
         {
             ImageRow.SetFlags(C1.Framework.Element.ElementFlags.Visible, true, false);
             ImageRow.SetFlags(C1.Framework.Element.ElementFlags.Measure, true, false);
@@ -2223,7 +2223,7 @@ internal partial class SplitButtonElement : DropDownElementBase
             return;
         }
 
-        if (fh_)
+        if (HasAppSubMenuLayout)
         {
             ImageRow.SetFlags(C1.Framework.Element.ElementFlags.Visible, true, false);
             ImageRow.SetFlags(C1.Framework.Element.ElementFlags.Measure, true, false);
@@ -2316,7 +2316,7 @@ internal partial class SplitButtonElement : DropDownElementBase
             DpiHelper.SplitTextAcrossElements(graphics, text, LabelElement, TextElement);
         }
 
-        if (!fh_)
+        if (!HasAppSubMenuLayout)
         {
             base.Layout(graphics);
         }
@@ -2377,7 +2377,7 @@ internal partial class SplitButtonElement : DropDownElementBase
 
     protected override void OnStateRefresh()
     {
-        if (fg_ || fh_ || fj_)
+        if (HasAppMenuLayout || HasAppSubMenuLayout || fj_)
         {
             ImageRow.IsHot = SplitButton.IsHot;
         }
@@ -2385,7 +2385,7 @@ internal partial class SplitButtonElement : DropDownElementBase
 
     protected override void OnPressedStateChanged()
     {
-        if (fg_ || fh_ || fj_)
+        if (HasAppMenuLayout || HasAppSubMenuLayout || fj_)
         {
             ImageRow.IsPressed = SplitButton.IsPressed;
         }
@@ -2496,17 +2496,17 @@ internal partial class SplitButtonElement : DropDownElementBase
         }
         else if (HasSeparatorChild)
         {
-            if (!fk_)
+            if (!HasStatusBarLayout)
                 BuildStatusBarLayout();
         }
         else if (IsInAppMenuList)
         {
-            if (!fg_)
+            if (!HasAppMenuLayout)
                 BuildAppMenuLayout();
         }
         else if (IsLargeMenuEntry)
         {
-            if (!fh_)
+            if (!HasAppSubMenuLayout)
                 BuildAppSubMenuLayout();
         }
         else if (IsInDropDownMenu)
@@ -2848,9 +2848,9 @@ internal partial class SplitButtonElement : DropDownElementBase
             ArrowRow.Children.Clear();
         }
 
-        fk_ = false;
-        fg_ = false;
-        fh_ = false;
+        HasStatusBarLayout = false;
+        HasAppMenuLayout = false;
+        HasAppSubMenuLayout = false;
         fj_ = false;
     }
 
@@ -2867,7 +2867,7 @@ internal partial class SplitButtonElement : DropDownElementBase
         SplitButton.Children.Add(IconElement);
         SplitButton.Children.Add(LabelRow);
         IconElement.Visible = false;
-        fk_ = true;
+        HasStatusBarLayout = true;
     }
 
     void BuildAppMenuLayout()
@@ -2893,7 +2893,7 @@ internal partial class SplitButtonElement : DropDownElementBase
         // straight away.
         if (IsDrawnWithBorder || IsToggled)
             ImageRow.IsPressed = IsPressed;
-        fg_ = true;
+        HasAppMenuLayout = true;
     }
 
     void BuildAppSubMenuLayout()
@@ -2921,7 +2921,7 @@ internal partial class SplitButtonElement : DropDownElementBase
         IconElement.Visible = true;
         if (IsDrawnWithBorder || IsToggled)
             ImageRow.IsPressed = IsPressed;
-        fh_ = true;
+        HasAppSubMenuLayout = true;
     }
 
     void BuildDropDownLayout()
