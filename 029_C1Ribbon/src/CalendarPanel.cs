@@ -471,7 +471,7 @@ internal partial class CalendarPanel : GridPanel
       this.m_calendarPane = calendarPane;
       this.m_change = change;
       this.m_arrow = new Element();
-      this.Children.Add((Element) this.m_arrow);
+      this.Children.Add(this.m_arrow);
     }
 
     protected override bool UpdateStyle(DynamicStyle style, Element e)
@@ -543,7 +543,7 @@ internal partial class CalendarPanel : GridPanel
       this.m_calendarPane = calendarPane;
       this.m_change = change;
       this.m_arrow = new Element();
-      this.Children.Add((Element) this.m_arrow);
+      this.Children.Add(this.m_arrow);
     }
 
     protected override bool UpdateStyle(DynamicStyle style, Element e)

@@ -72,7 +72,7 @@ internal class ConfigToolBarElement : RibbonElement
         {
             // The shared theme style is cloned before the margins change, so other users of that
             // style keep their margins.
-            stl = (Style)stl.Clone();
+            stl = stl.Clone();
             stl.Margins = DpiHelper.ToDeviceThicknessSides(0, 1, 0, 2);
         }
 
@@ -417,7 +417,7 @@ internal partial class ContextualTabGroupElement : StackPanel, IRibbonElementHol
         {
             // The shared text style is cloned before the font is replaced, so other groups keep
             // the theme font.
-            textStyle = (Style)textStyle.Clone();
+            textStyle = textStyle.Clone();
             textStyle.Font = this.TabFont;
         }
         _text.Style = textStyle;
@@ -442,7 +442,7 @@ internal partial class ContextualTabGroupElement : StackPanel, IRibbonElementHol
         _text.Height = DpiHelper.ToDevice(20) + 2;
         // The theme text style is cloned so that the alignment, hotkey and padding changes below
         // stay local to this group.
-        stl = (Style)style[RibbonStyles.TabText].Clone();
+        stl = style[RibbonStyles.TabText].Clone();
         _text.Style = stl;
         stl.HotkeyPrefix = HotkeyPrefix.None;
         if (ribbon.IsFormExpanded)

@@ -900,7 +900,7 @@ internal partial class GalleryPopup2 : PopupWindow
 				RibbonButton3 rmb = (RibbonButton3)this._activeItem;
 				RibbonElement.SetHotQuietly(rmb.CheckButton, false);
 				if (rmb.IsSplit)
-					((Element)rmb.ImageCellPanel).IsHot = false;
+					rmb.ImageCellPanel.IsHot = false;
 			}
 			else if (this._activeItem is RibbonGalleryElement)
 			{
@@ -1121,7 +1121,7 @@ internal partial class TabPopup2 : PopupWindow
 
 		top = rTabGrand.Bottom;
 		if (top + height > screen.Bottom)
-			top = rTabGrand.Bottom - ((Element)ribbon.RootElementLazy.BottomBar).Height - height; // to position above button in floatating strip
+			top = rTabGrand.Bottom - ribbon.RootElementLazy.BottomBar.Height - height; // to position above button in floatating strip
 	}
 
 	internal override AccessibleRole Role

@@ -42,7 +42,7 @@ internal class RibbonGroup2 : RibbonElement
 		pt.Offset(-Bounds.X, -Bounds.Y);
 		for (int i = this.Children.Count - 1; i >= 0; i--)
 		{
-			Element el = (Element)this.Children[i];
+			Element el = this.Children[i];
 			if (el is RibbonElement)
 			{
 				Element found = el.HitTest(pt);
@@ -178,7 +178,7 @@ internal class RibbonToolBar2 : RibbonElement
 		pt.Offset(-Bounds.X, -Bounds.Y);
 		for (int i = this.Children.Count - 1; i >= 0; i--)
 		{
-			Element el = (Element)this.Children[i];
+			Element el = this.Children[i];
 			if (el is RibbonElement)
 			{
 				Element found = el.HitTest(pt);
@@ -290,7 +290,7 @@ internal class RibbonTopToolBar2 : RibbonElement
 		pt.Offset(-Bounds.X, -Bounds.Y);
 		for (int i = this.Children.Count - 1; i >= 0; i--)
 		{
-			Element el = (Element)this.Children[i];
+			Element el = this.Children[i];
 			if (el is RibbonElement)
 			{
 				Element found = el.HitTest(pt);

@@ -74,7 +74,7 @@ internal partial class RibbonLayout : ColumnPanel
 		headerArea = new RibbonHeaderPanel(this);
 		captionBar = new RibbonCaptionBar(aRibbon);
 		appMenuPanel = new AppMenuIconPanel(captionBar);
-		appMenu = (AppMenuButton)aRibbon.ApplicationMenu.ViewElement;
+		appMenu = aRibbon.ApplicationMenu.ViewElement;
 		appMenuPanel.Children.Add(appMenu);
 		headerArea.AddChild(appMenuPanel, DockStyle.Left);
 
@@ -93,7 +93,7 @@ internal partial class RibbonLayout : ColumnPanel
 		appMenuCompactArea.Visible = false;
 		topToolBarRow = new RowPanel();
 		ribbonDock.AddChild(topToolBarRow, DockStyle.Right);
-		topToolBar = (RibbonTopToolBar2)aRibbon.TopToolBar.ViewElement;
+		topToolBar = aRibbon.TopToolBar.ViewElement;
 		topToolBarRow.Children.Add(topToolBar);
 		qatArea = new DockPanel();
 		ribbonDock.AddChild(qatArea, DockStyle.Left);
@@ -103,7 +103,7 @@ internal partial class RibbonLayout : ColumnPanel
 		tabArea = new DockPanel();
 		mdiButtons = new MdiWindowButtons(aRibbon);
 		tabArea.AddChild(mdiButtons, DockStyle.Right);
-		configToolBar = (ConfigToolBarElement)aRibbon.ConfigToolBar.ViewElement;
+		configToolBar = aRibbon.ConfigToolBar.ViewElement;
 		tabArea.AddChild(configToolBar, DockStyle.Right);
 		appMenuArea = new RowPanel();
 		tabArea.AddChild(appMenuArea, DockStyle.Left);
@@ -124,7 +124,7 @@ internal partial class RibbonLayout : ColumnPanel
 
 		// bottom Area
 		bottomArea = new DockPanel();
-		bottomToolBar = (BottomToolbar)aRibbon.BottomToolBar.ViewElement;
+		bottomToolBar = aRibbon.BottomToolBar.ViewElement;
 		bottomArea.AddChild(bottomToolBar, DockStyle.Right);
 		bottomQatArea = new DockPanel();
 		bottomArea.AddChild(bottomQatArea, DockStyle.Left);
@@ -135,7 +135,7 @@ internal partial class RibbonLayout : ColumnPanel
 		this.Children.Add(qatContextMenu);
 		qatContextMenu.Visible = false;
 
-		qat = (QuickAccessToolbarItem)aRibbon.Qat.ViewElement;
+		qat = aRibbon.Qat.ViewElement;
 		qatDropDownRow = new RowPanel();
 		qatRow = new RowPanel();
 		qatRow.Children.Add(qat);

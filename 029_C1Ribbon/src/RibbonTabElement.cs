@@ -564,7 +564,7 @@ internal partial class RibbonTabElement : RadioButtonElement, IRibbonElementHold
 	internal void ClearGroupElements()
 	{
 		foreach (GroupButtonElement contextTab1 in groupElements)
-			((ElementList)contextTab1.Elements.Children).RemoveAt(0);
+			contextTab1.Elements.Children.RemoveAt(0);
 
 		groupElements.Clear();
 	}
@@ -573,7 +573,7 @@ internal partial class RibbonTabElement : RadioButtonElement, IRibbonElementHold
 	{
 		if (OverflowPanel != null)
 		{
-			((ElementList)OverflowPanel.Elements.Children).Clear();
+			OverflowPanel.Elements.Children.Clear();
 			OverflowPanel.Dispose();
 			overflowPanel = null;
 		}

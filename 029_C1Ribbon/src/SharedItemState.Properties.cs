@@ -206,7 +206,7 @@ internal partial class SharedItemState
             // A toolbar copy also hides its button, and the toolbar reports whether its collapsed
             // state changed.
             if (qgb != null) {
-                ((C1.Framework.Element) qgb.ButtonElement).Visible = value;
+                qgb.ButtonElement.Visible = value;
                 if (qgb.Parent is RibbonQat)
                     isSetVisible |= ((RibbonQat) qgb.Parent).UpdateCollapsedState(false);
             }

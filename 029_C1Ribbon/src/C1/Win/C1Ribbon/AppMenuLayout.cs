@@ -62,7 +62,7 @@ namespace C1.Win.C1Ribbon
 				}
 				ScrollablePanel scrollablePanel = Owner2.ScrollPanel;
 				scrollablePanel.ScrollPosition = Point.Empty;
-				((Element)Owner2.TopElement).Width = bounds.Width;
+				Owner2.TopElement.Width = bounds.Width;
 				((Element)scrollablePanel).Width = bounds.Width;
 				a = bounds.X;
 				b = bounds.Y;
@@ -72,12 +72,12 @@ namespace C1.Win.C1Ribbon
 				// far as the bottom of the work area.
 				if (!ribbon.ApplicationMenu.AllowExtendedSubmenuHeight)
 				{
-					((Element)Owner2.ContentArea).Size = bounds.Size;
+					Owner2.ContentArea.Size = bounds.Size;
 					d = bounds.Height + 4;
 				}
 				else
 				{
-					((Element)Owner2.ContentArea).Width = bounds.Width;
+					Owner2.ContentArea.Width = bounds.Width;
 					if (!((Control)View).IsDisposed)
 					{
 						((Element)scrollablePanel).Height = -1;
@@ -96,18 +96,18 @@ namespace C1.Win.C1Ribbon
 					}
 					if (((Element)scrollablePanel).Height < bounds.Height)
 					{
-						((Element)Owner2.ContentArea).Height = bounds.Height;
+						Owner2.ContentArea.Height = bounds.Height;
 						d = bounds.Height + 4;
 					}
 					else
 					{
-						((Element)Owner2.ContentArea).Height = ((Element)scrollablePanel).Height;
+						Owner2.ContentArea.Height = ((Element)scrollablePanel).Height;
 						d = ((Element)scrollablePanel).Height + 4;
 						Rectangle workingArea = Screen.FromRectangle(e).WorkingArea;
 						if (b + d > workingArea.Bottom)
 						{
 							d = workingArea.Bottom - b;
-							((Element)Owner2.ContentArea).Height = d - 4;
+							Owner2.ContentArea.Height = d - 4;
 						}
 					}
 				}

@@ -3284,7 +3284,7 @@ namespace C1.Win.C1Ribbon
 				RibbonStyle rs = this.RibbonStyle;
 
 				//Gradient
-				ve.InternalBackgroundGradient = (ToolTipGradient)(int)rs.ConstSet[StyleConst.TooltipGradient];
+				ve.InternalBackgroundGradient = (ToolTipGradient)rs.ConstSet[StyleConst.TooltipGradient];
 
 				// Font
 				ve.InternalFont = rs.FontSet[StyleFont.Tooltip].GetFont(this.Font);

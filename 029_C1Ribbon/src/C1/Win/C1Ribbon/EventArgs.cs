@@ -161,7 +161,7 @@ namespace C1.Win.C1Ribbon
 				{
 					this.pendingText = value;
 					foreach (NumericBoxElement box in this.items)
-						((NumericBoxElement)box).PendingText = value;
+						box.PendingText = value;
 				}
 			}
 		}
@@ -244,7 +244,7 @@ namespace C1.Win.C1Ribbon
 				{
 					this.textBoxTag = value;
 					foreach (NumericBoxElement box in this.items)
-						((NumericBoxElement)box).TextBoxTag = value;
+						box.TextBoxTag = value;
 				}
 			}
 		}
@@ -386,13 +386,13 @@ namespace C1.Win.C1Ribbon
 				{
 					this.isEmpty = true;
 					foreach (NumericBoxElement box in this.items)
-						((NumericBoxElement)box).IsEmpty = true;
+						box.IsEmpty = true;
 				}
 				else
 				{
 					this.isEmpty = false;
 					foreach (NumericBoxElement box in this.items)
-						((NumericBoxElement)box).Value2 = this.currentValue;
+						box.Value2 = this.currentValue;
 				}
 			}
 		}
@@ -411,7 +411,7 @@ namespace C1.Win.C1Ribbon
 			{
 				this.minValue = value;
 				foreach (NumericBoxElement box in this.items)
-					((NumericBoxElement)box).MinValue = value;
+					box.MinValue = value;
 			}
 		}
 
@@ -425,7 +425,7 @@ namespace C1.Win.C1Ribbon
 			{
 				this.maxValue = value;
 				foreach (NumericBoxElement box in this.items)
-					((NumericBoxElement)box).MaxValue = value;
+					box.MaxValue = value;
 			}
 		}
 
@@ -444,7 +444,7 @@ namespace C1.Win.C1Ribbon
 				{
 					this.step = value;
 					foreach (NumericBoxElement box in this.items)
-						((NumericBoxElement)box).Step = value;
+						box.Step = value;
 				}
 			}
 		}
@@ -462,7 +462,7 @@ namespace C1.Win.C1Ribbon
 			{
 				this.formatSpec = value;
 				foreach (NumericBoxElement box in this.items)
-					((NumericBoxElement)box).FormatSpec = value;
+					box.FormatSpec = value;
 			}
 		}
 
@@ -476,7 +476,7 @@ namespace C1.Win.C1Ribbon
 			{
 				this.percentPattern = value;
 				foreach (NumericBoxElement box in this.items)
-					((NumericBoxElement)box).PercentPattern = value;
+					box.PercentPattern = value;
 			}
 		}
 
@@ -490,7 +490,7 @@ namespace C1.Win.C1Ribbon
 			{
 				this.currencySymbol = value;
 				foreach (NumericBoxElement box in this.items)
-					((NumericBoxElement)box).CurrencySymbol = value;
+					box.CurrencySymbol = value;
 			}
 		}
 
@@ -504,7 +504,7 @@ namespace C1.Win.C1Ribbon
 			{
 				this.positivePattern = value;
 				foreach (NumericBoxElement box in this.items)
-					((NumericBoxElement)box).PositivePattern = value;
+					box.PositivePattern = value;
 			}
 		}
 
@@ -518,7 +518,7 @@ namespace C1.Win.C1Ribbon
 			{
 				this.negativePattern = value;
 				foreach (NumericBoxElement box in this.items)
-					((NumericBoxElement)box).NegativePattern = value;
+					box.NegativePattern = value;
 			}
 		}
 
@@ -532,7 +532,7 @@ namespace C1.Win.C1Ribbon
 			{
 				this.spinDelay = value;
 				foreach (NumericBoxElement box in this.items)
-					((NumericBoxElement)box).SpinDelay = value;
+					box.SpinDelay = value;
 			}
 		}
 
@@ -546,7 +546,7 @@ namespace C1.Win.C1Ribbon
 			{
 				this.spinInterval = value;
 				foreach (NumericBoxElement box in this.items)
-					((NumericBoxElement)box).SpinInterval = value;
+					box.SpinInterval = value;
 			}
 		}
 		#endregion

@@ -173,7 +173,7 @@ namespace C1.Win.C1Ribbon
                 int width = DpiHelper.ToDevice(16);
                 // Drawn at the stored offsets as a 16-unit square scaled to device pixels, not at
                 // the bounds rectangle.
-                g.DrawImage(_form.CaptionIconImage, _dxIcon, (int)_dyIcon, width, width);
+                g.DrawImage(_form.CaptionIconImage, _dxIcon, _dyIcon, width, width);
             }
 		}
 

@@ -315,7 +315,7 @@ namespace C1.Win.C1Ribbon
 		{
 			this.Height = -1;
 
-			Style style = (Style)theme[RibbonStyles.ChildWindowButtonArea].Clone();
+			Style style = theme[RibbonStyles.ChildWindowButtonArea].Clone();
 
 			if (theme.IsAltLayout)
 			{

@@ -329,7 +329,7 @@ namespace C1.Win.C1Ribbon
 			e.ItemHeight = DpiHelper.ToDevice(24);
 			// ItemWidth only grows, so the list ends up as wide as the widest name.
 			if (width > e.ItemWidth)
-				e.ItemWidth = (int)width;
+				e.ItemWidth = width;
 		}
 		private void OnDrawItem(object sender, DrawItemEventArgs e)
 		{

@@ -1454,7 +1454,7 @@ namespace C1.Win.C1Ribbon
         [Localization.C1Description("RibbonGroup.SmallImageIndex", "The index of the image in the SmallImageList.")]
         [System.ComponentModel.TypeConverter(typeof(System.Windows.Forms.ImageIndexConverter))]
         [System.ComponentModel.Editor("System.Windows.Forms.Design.ImageIndexEditor, System.Design", typeof(System.Drawing.Design.UITypeEditor))]
-        [System.ComponentModel.DefaultValue((Int32)(-1))]
+        [System.ComponentModel.DefaultValue(-1)]
         [System.ComponentModel.Localizable(true)]
         [System.Windows.Forms.RelatedImageList("SmallImageList")]
         [System.ComponentModel.RefreshPropertiesAttribute(System.ComponentModel.RefreshProperties.Repaint)]

@@ -80,7 +80,7 @@ namespace C1.Win.C1Ribbon
 			{
 				// An unknown name gives IndexOf -1, so the list indexer throws rather than
 				// returning null.
-				return (RibbonGroup)List[IndexOf((string)name)];
+				return (RibbonGroup)List[IndexOf(name)];
 			}
 		}
 

@@ -374,7 +374,7 @@ namespace C1.Win.C1Ribbon
             // RibbonLabel.
             if (this._children.Count > 0)
             {
-                RibbonItem item = (RibbonItem)this._children[0];
+                RibbonItem item = this._children[0];
                 if (item is RibbonButton)
                 {
                     return ((RibbonButton)item).Text;
