@@ -74,8 +74,7 @@ internal partial class RibbonTabStrip : RowPanel, IAccessibleElement
 	{
 		get
 		{
-			AccessibleStates states = AccessibleStates.None;
-			return states;
+			return AccessibleStates.None;
 		}
 	}
 
