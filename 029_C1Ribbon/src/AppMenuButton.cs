@@ -511,7 +511,7 @@ internal partial class AppMenuButton : DropDownElementBase
 
         ((C1.Framework.Element)CheckButton).Style = themeSet[C1.Win.C1Ribbon.RibbonStyles.AppMenu];
         ((C1.Framework.Element)imageElement).Style = themeSet[C1.Win.C1Ribbon.RibbonStyles.AppMenuImage];
-        System.Drawing.Size size = DpiHelper.ScaleSize(RibbonSizes.cm);
+        System.Drawing.Size size = DpiHelper.ScaleSize(RibbonSizes.AppButtonSize);
         ((C1.Framework.Element)CheckButton).Size = size;
         ((C1.Framework.Element)glyphElement).Visible = false;
         // The image is sized to the button size minus the style's padding only when visible;

@@ -841,8 +841,8 @@ internal partial class CheckItemButton : RibbonButtonElement
 			this.ImageCell.Style = style;
 			this.LabelCell.Style = theme[C1.Win.C1Ribbon.AppMenuStyles.LabelCell];
 			this.IconElement.Style = theme[this.IsOverflowing ? C1.Win.C1Ribbon.AppMenuStyles.SmallImageHot : C1.Win.C1Ribbon.AppMenuStyles.SmallImage];
-			this.IconElement.Size = DpiHelper.ScaleSize(RibbonSizes.cl);
-			System.Drawing.Size size = DpiHelper.ScaleSize(RibbonSizes.cu);
+			this.IconElement.Size = DpiHelper.ScaleSize(RibbonSizes.LargeImageSize);
+			System.Drawing.Size size = DpiHelper.ScaleSize(RibbonSizes.ArrowCellSize);
 			C1.Framework.Thickness padding = theme[C1.Win.C1Ribbon.AppMenuStyles.ArrowCell].Padding;
 			// The arrow cell is widened by the theme padding. For example, an 8-pixel arrow plus
 			// 3+3 padding gives 14.
@@ -893,8 +893,8 @@ internal partial class CheckItemButton : RibbonButtonElement
 			this.DescriptionCell.Style = this.GetSelectedStyle(theme[C1.Win.C1Ribbon.AppSubMenuStyles.DescriptionCell]);
 			this.DescriptionElement.Style = theme[C1.Win.C1Ribbon.AppSubMenuStyles.DescriptionElement];
 			this.IconElement.Style = theme[this.IsOverflowing ? C1.Win.C1Ribbon.AppSubMenuStyles.LargeImageHot : C1.Win.C1Ribbon.AppSubMenuStyles.LargeImage];
-			this.IconElement.Size = DpiHelper.ScaleSize(RibbonSizes.cl);
-			int arrowWidth = DpiHelper.ToDevice(RibbonSizes.cu.Width);
+			this.IconElement.Size = DpiHelper.ScaleSize(RibbonSizes.LargeImageSize);
+			int arrowWidth = DpiHelper.ToDevice(RibbonSizes.ArrowCellSize.Width);
 			arrowWidth += theme[C1.Win.C1Ribbon.AppSubMenuStyles.ArrowCell].Padding.Width;
 			this.SubmenuArrowCell.Width = arrowWidth;
 		}
@@ -929,7 +929,7 @@ internal partial class CheckItemButton : RibbonButtonElement
 			this.ImageCell.Style = style;
 			this.LabelCell.Style = theme[C1.Win.C1Ribbon.DropDownStyles.LabelCell];
 			this.ShortcutCell.Style = theme[C1.Win.C1Ribbon.DropDownStyles.ShortcutCell];
-			this.SubmenuArrowCell.Size = DpiHelper.ScaleSize(RibbonSizes.cu);
+			this.SubmenuArrowCell.Size = DpiHelper.ScaleSize(RibbonSizes.ArrowCellSize);
 			this.IconElement.Style = theme[this.IsOverflowing ? C1.Win.C1Ribbon.DropDownStyles.SmallImageHot : C1.Win.C1Ribbon.DropDownStyles.SmallImage];
 		}
 		else if (this.IsInListItem)

@@ -30,11 +30,11 @@ internal class ColorPickerTemplate : RibbonButton2
 	/// <summary>
 	/// The private field for <see cref="KeyTip4"/> property.
 	/// </summary>
-	private Color firstColor = RibbonSizes.cy;
+	private Color firstColor = RibbonSizes.DefaultFirstColor;
 	/// <summary>
 	/// The private field for <see cref="Padding2"/> property.
 	/// </summary>
-	private Color secondColor = RibbonSizes.cx;
+	private Color secondColor = RibbonSizes.DefaultSecondColor;
 	#endregion Private Members
 
 	#region Constructors

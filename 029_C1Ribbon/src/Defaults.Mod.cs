@@ -58,20 +58,20 @@ internal static partial class RibbonSizes
 	internal const int at = 20;
 	internal const int au = -1;
 	internal static readonly string a = PA.PaDefault;
-	internal static readonly Size cl = new Size(32, 32);
-	internal static readonly Size cm = new Size(46, 44);
-	internal static readonly Size cn = new Size(16, 16);
-	internal static readonly Size co = new Size(5, 4);
-	internal static readonly Size cp = new Size(5, 4);
+	internal static readonly Size LargeImageSize = new Size(32, 32);
+	internal static readonly Size AppButtonSize = new Size(46, 44);
+	internal static readonly Size SmallImageSize = new Size(16, 16);
+	internal static readonly Size ComboArrowSize = new Size(5, 4);
+	internal static readonly Size SplitDropDownArrowSize = new Size(5, 4);
 	internal static readonly Size cq = new Size(72, 60);
 	internal static readonly Size cr = Size.Empty;
 	internal static readonly Size cs = new Size(25, 24);
 	internal static readonly Size ct = new Size(13, 22);
-	internal static readonly Size cu = new Size(12, 22);
+	internal static readonly Size ArrowCellSize = new Size(12, 22);
 	internal static readonly Size cv = new Size(7, 22);
 	internal static readonly Size cw = new Size(17, 16);
-	internal static readonly Color cx = Color.Red;
-	internal static readonly Color cy = Color.Black;
+	internal static readonly Color DefaultSecondColor = Color.Red;
+	internal static readonly Color DefaultFirstColor = Color.Black;
 	/// <summary>
 	/// The decimal range is converted to double so it can be compared with double values. The
 	/// conversion rounds, so the bounds are approximate.

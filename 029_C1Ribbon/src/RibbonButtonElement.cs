@@ -1702,9 +1702,9 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 
 			// App menu icons use the fixed RibbonSizes size scaled to device pixels. The arrow
 			// cell adds the theme's arrow padding to its width.
-			IconElement.Size = DpiHelper.ScaleSize(RibbonSizes.cl);
+			IconElement.Size = DpiHelper.ScaleSize(RibbonSizes.LargeImageSize);
 
-			Size arrowSize = DpiHelper.ScaleSize(RibbonSizes.cu);
+			Size arrowSize = DpiHelper.ScaleSize(RibbonSizes.ArrowCellSize);
 			Thickness arrowPadding = theme[C1.Win.C1Ribbon.AppMenuStyles.ArrowCell].Padding;
 			arrowSize.Width += arrowPadding.Width;
 			this.SubmenuArrowCell.Size = arrowSize;
@@ -1742,9 +1742,9 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 			this.DescriptionElement.Style = theme[C1.Win.C1Ribbon.AppSubMenuStyles.DescriptionElement];
 
 			IconElement.Style = theme[IsOverflowing ? C1.Win.C1Ribbon.AppSubMenuStyles.ListOptionImage : C1.Win.C1Ribbon.AppSubMenuStyles.OptionImage];
-			IconElement.Size = DpiHelper.ScaleSize(RibbonSizes.cl);
+			IconElement.Size = DpiHelper.ScaleSize(RibbonSizes.LargeImageSize);
 
-			int arrowWidth = DpiHelper.ToDevice(RibbonSizes.cu.Width);
+			int arrowWidth = DpiHelper.ToDevice(RibbonSizes.ArrowCellSize.Width);
 			arrowWidth += theme[C1.Win.C1Ribbon.AppSubMenuStyles.ArrowCell].Padding.Width;
 
 			this.SubmenuArrowCell.Width = arrowWidth;
@@ -1768,7 +1768,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 			this.ContentDock.Style = theme[C1.Win.C1Ribbon.RibbonStyles.OuterElement];
 
 			ImageCell.Style = theme[C1.Win.C1Ribbon.DropDownStyles.OptionImageCell];
-			ImageCell.Size = ImageCell.Style.Inflate(DpiHelper.ScaleSize(RibbonSizes.cn));
+			ImageCell.Size = ImageCell.Style.Inflate(DpiHelper.ScaleSize(RibbonSizes.SmallImageSize));
 
 			this.LabelCell.Style = theme[C1.Win.C1Ribbon.DropDownStyles.OptionLabelCell];
 
@@ -1793,7 +1793,7 @@ internal partial class RibbonButtonElement : RibbonElement, C1.Framework.IMnemon
 
 			this.LabelCell.Style = theme[C1.Win.C1Ribbon.DropDownStyles.LabelCell];
 			this.ShortcutCell.Style = theme[C1.Win.C1Ribbon.DropDownStyles.ShortcutCell];
-			this.SubmenuArrowCell.Size = DpiHelper.ScaleSize(RibbonSizes.cu);
+			this.SubmenuArrowCell.Size = DpiHelper.ScaleSize(RibbonSizes.ArrowCellSize);
 
 			IconElement.Style = theme[IsOverflowing ? C1.Win.C1Ribbon.DropDownStyles.ListOptionImage : C1.Win.C1Ribbon.DropDownStyles.OptionImage];
 		}

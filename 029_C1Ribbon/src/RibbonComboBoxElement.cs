@@ -1392,7 +1392,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 		hoverPanel.Style = theme[ComboTextStyles.ComboBoxOuterPanel].Clone();
 		textBoxElement.Style = GetDisabledStyle(theme[ComboTextStyles.TextBoxInner]);
 		arrowElement.Style = theme[ComboTextStyles.DropDownArrow];
-		arrowElement.Size = DpiHelper.ScaleSize(RibbonSizes.co);
+		arrowElement.Size = DpiHelper.ScaleSize(RibbonSizes.ComboArrowSize);
 		Style style = theme[ComboTextStyles.DropDownButton].Clone();
 		base.CheckButton.Style = style;
 		base.CheckButton.Width = DpiHelper.ToDevice(14);

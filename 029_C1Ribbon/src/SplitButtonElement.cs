@@ -2217,9 +2217,9 @@ internal partial class SplitButtonElement : DropDownElementBase
             MenuDock.Style = theme[RibbonStyles.OuterElement];
             LabelRow.Style = theme[AppMenuStyles.LabelCell];
             IconElement.Style = theme[AppMenuStyles.TextLeftImage + (IsOverflowing ? 1 : 0)];
-            IconElement.Size = DpiHelper.ScaleSize(RibbonSizes.cl);
+            IconElement.Size = DpiHelper.ScaleSize(RibbonSizes.LargeImageSize);
             ArrowRow.Style = theme[AppMenuStyles.ArrowElement];
-            ArrowRow.Size = DpiHelper.ScaleSize(RibbonSizes.cu);
+            ArrowRow.Size = DpiHelper.ScaleSize(RibbonSizes.ArrowCellSize);
             return;
         }
 
@@ -2242,9 +2242,9 @@ internal partial class SplitButtonElement : DropDownElementBase
             DescriptionRow.Style = GetSelectedStyle(theme[AppSubMenuStyles.DescriptionCell]);
             DescriptionParagraph.Style = theme[AppSubMenuStyles.DescriptionElement];
             IconElement.Style = theme[AppSubMenuStyles.TextLeftImage + (IsOverflowing ? 1 : 0)];
-            IconElement.Size = DpiHelper.ScaleSize(RibbonSizes.cl);
+            IconElement.Size = DpiHelper.ScaleSize(RibbonSizes.LargeImageSize);
             ArrowRow.Style = theme[AppSubMenuStyles.ArrowElement];
-            ArrowRow.Size = DpiHelper.ScaleSize(RibbonSizes.cu);
+            ArrowRow.Size = DpiHelper.ScaleSize(RibbonSizes.ArrowCellSize);
             return;
         }
 
@@ -2255,13 +2255,13 @@ internal partial class SplitButtonElement : DropDownElementBase
             IconElement.Style = theme[DropDownStyles.TextLeftImage + (IsOverflowing ? 1 : 0)];
             LabelRow.Style = theme[DropDownStyles.LabelCell];
             ArrowRow.Style = theme[DropDownStyles.ArrowElement];
-            ArrowRow.Size = DpiHelper.ScaleSize(RibbonSizes.cu);
+            ArrowRow.Size = DpiHelper.ScaleSize(RibbonSizes.ArrowCellSize);
             return;
         }
 
         this.TextRow.Style = theme[RibbonStyles.Text2ArrowCell];
         DropDownArrowElement.Style = theme[RibbonStyles.DropDown];
-        DropDownArrowElement.Size = DpiHelper.ScaleSizeWithMargin(RibbonSizes.cp, 1);
+        DropDownArrowElement.Size = DpiHelper.ScaleSizeWithMargin(RibbonSizes.SplitDropDownArrowSize, 1);
         DropDownArrowElement.Image = theme.DropDownArrow;
         if (!IsInGroup)
         {
