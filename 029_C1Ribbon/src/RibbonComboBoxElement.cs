@@ -298,7 +298,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 				if (hoveredItem != null)
 				{
 					// The previous item's highlight is switched off before the new one is set.
-					hoveredItem.a(false);
+					hoveredItem.SetHighlighted(false);
 				}
 				SetHoveredItem(value, false);
 				OwnerComboBox.NotifyHighlightedIndexChanged();
@@ -509,7 +509,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 			{
 				if (hoveredItem != null)
 				{
-					hoveredItem.a(false);
+					hoveredItem.SetHighlighted(false);
 				}
 				SetHoveredItem(item, true);
 				OwnerComboBox.NotifyHighlightedIndexChanged();
@@ -522,7 +522,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 			}
 			// The model gets the index in ItemElements, which includes hidden and non-button
 			// elements, not the index in the enabled list.
-			OwnerComboBox.Model.b(index, this);
+			OwnerComboBox.Model.SetSelectedIndex(index, this);
 			SelectionTextApplied = false;
 			CommitSelection(commit, true);
 			OwnerComboBox.NotifySelectedIndexChanged();
@@ -645,8 +645,8 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 		RibbonButtonElement previousHovered = hoveredItem;
 		if (hoveredItem != null)
 		{
-			hoveredItem.a(false);
-			OwnerComboBox.Model.a(-1, this);
+			hoveredItem.SetHighlighted(false);
+			OwnerComboBox.Model.SetHoveredIndex(-1, this);
 			hoveredItem = null;
 		}
 		string text = Text;
@@ -668,7 +668,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 		{
 			num = dropDownPanel.ItemElements.IndexOf(selectedItem);
 		}
-		OwnerComboBox.Model.b(num, this);
+		OwnerComboBox.Model.SetSelectedIndex(num, this);
 		if (previousHovered != hoveredItem)
 		{
 			OwnerComboBox.NotifyHighlightedIndexChanged();
@@ -2109,7 +2109,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 		{
 			num = dropDownPanel.ItemElements.IndexOf(item);
 		}
-		OwnerComboBox.Model.a(num, this);
+		OwnerComboBox.Model.SetHoveredIndex(num, this);
 		if (item != null && base.IsPopupOpen)
 		{
 			Rectangle rectangle = item.GetBounds(dropDownPanel.ScrollablePanel);
@@ -2134,7 +2134,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 				}
 			}
 			dropDownPanel.ScrollablePanel.ScrollIntoView(rectangle);
-			hoveredItem.a(true);
+			hoveredItem.SetHighlighted(true);
 		}
 	}
 

@@ -1269,7 +1269,7 @@ internal partial class RibbonTabElement : RadioButtonElement, IRibbonElementHold
 				C1Ribbon c1Ribbon = ribbonItem.Renderer as C1Ribbon;
 				if (c1Ribbon != null)
 				{
-					c1Ribbon.RootElementLazy.TabControl.c(e);
+					c1Ribbon.RootElementLazy.TabControl.OnTabRightMouseDown(e);
 				}
 			}
 		}
@@ -1294,7 +1294,7 @@ internal partial class RibbonTabElement : RadioButtonElement, IRibbonElementHold
 				C1Ribbon c1Ribbon = ribbonItem.Renderer as C1Ribbon;
 				if (c1Ribbon != null)
 				{
-					c1Ribbon.RootElementLazy.TabControl.d(e);
+					c1Ribbon.RootElementLazy.TabControl.OnTabRightMouseUp(e);
 				}
 			}
 		}

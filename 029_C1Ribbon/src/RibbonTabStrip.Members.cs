@@ -7,7 +7,7 @@ using C1.Win.C1Ribbon;
 
 partial class RibbonTabStrip
 {
-	internal void c(System.Windows.Forms.MouseEventArgs e) { }
-	internal void d(System.Windows.Forms.MouseEventArgs e) { }
+	internal void OnTabRightMouseDown(System.Windows.Forms.MouseEventArgs e) { }
+	internal void OnTabRightMouseUp(System.Windows.Forms.MouseEventArgs e) { }
 	internal C1.Framework.Element QatOverflow { get { return _qatOverflow; } }
 }

@@ -10,7 +10,7 @@ namespace C1.Win.C1Ribbon
 	partial class RibbonComboBox2
 	{
 		/// <summary>Stores the selected index reported by one of the combo box elements.</summary>
-		internal void b(int index, RibbonComboBoxElement sender) { currCombobox = index; }
-		internal void a(int a0, RibbonComboBoxElement a1) { }
+		internal void SetSelectedIndex(int index, RibbonComboBoxElement sender) { currCombobox = index; }
+		internal void SetHoveredIndex(int a0, RibbonComboBoxElement a1) { }
 	}
 }
