@@ -15,7 +15,7 @@ partial class NumericBoxElement
 	internal bool SelectAllOnMouseUp;
 	internal bool InternalTextChange;
 	internal bool InGotFocus;
-	internal void l() { }
+	internal void CommitPendingEdit() { }
 	internal void PasteText() { }
 	internal void ClearText() { }
 	internal void CopyText() { }

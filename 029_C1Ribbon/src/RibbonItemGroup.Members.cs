@@ -10,5 +10,5 @@ partial class RibbonItemGroup
 {
 	/// <summary>The elements that share these settings.</summary>
 	internal List<RibbonElement> MergeList { get { return items; } }
-	internal List<RibbonElement> bq { get { return items; } }
+	internal List<RibbonElement> Elements { get { return items; } }
 }

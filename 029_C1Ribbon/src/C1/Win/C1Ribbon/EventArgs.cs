@@ -353,7 +353,7 @@ namespace C1.Win.C1Ribbon
 		}
 
 		/// <summary>
-		/// Calls l() on every copy whose IsEditing flag is set. Returns true if at least one copy was
+		/// Calls CommitPendingEdit() on every copy whose IsEditing flag is set. Returns true if at least one copy was
 		/// handled, and false for an empty group.
 		/// </summary>
 		internal bool CommitPending()
@@ -363,7 +363,7 @@ namespace C1.Win.C1Ribbon
 			{
 				if (grp.IsEditing)
 				{
-					grp.l();
+					grp.CommitPendingEdit();
 					result = true;
 				}
 			}

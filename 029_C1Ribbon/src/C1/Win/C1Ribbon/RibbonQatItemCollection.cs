@@ -182,7 +182,7 @@ namespace C1.Win.C1Ribbon
             }
             // A count of 1 in state.bq means the item is linked only to itself. Only in that case
             // is it handed to the holder.
-            if (!this.skipHolderSync && (item.state.bq.Count == 1))
+            if (!this.skipHolderSync && (item.state.Elements.Count == 1))
             {
                 ChangeNotifier notifier = ((RibbonHost) this.qat.Ribbon).dt;
                 if (notifier == null)
@@ -259,7 +259,7 @@ namespace C1.Win.C1Ribbon
                 else
                 {
                     linked = null;
-                    foreach (RibbonElement element in item.state.bq)
+                    foreach (RibbonElement element in item.state.Elements)
                     {
                         if (((element.Element2.Parent2 != null) && !(element.Element2.Parent2 is RibbonQat)))
                         {
@@ -346,7 +346,7 @@ namespace C1.Win.C1Ribbon
                 }
                 else
                 {
-                    foreach (RibbonElement element in item.state.bq)
+                    foreach (RibbonElement element in item.state.Elements)
                     {
                         if (((element.Element2.Parent2 != null) && !(element.Element2.Parent2 is RibbonQat)))
                         {
@@ -369,7 +369,7 @@ namespace C1.Win.C1Ribbon
                 // Walks the other elements that share this item's state. One whose parent is the
                 // ribbon is the holder copy. Any other one means the item is still in use
                 // elsewhere, so the holder copy must stay.
-                foreach (RibbonElement element in item.state.bq)
+                foreach (RibbonElement element in item.state.Elements)
                 {
                     IRibbonElement linked = element.Element2;
                     if (!object.ReferenceEquals(linked, item))
