@@ -18,7 +18,7 @@ partial class RibbonButtonElement
 	internal bool HasStatusBarLayout;
 	internal bool HasComboItemLayout;
 	internal bool IsSplit;
-	internal void SetHighlighted(bool a0) { }
+	internal void SetHighlighted(bool highlighted) { }
 	internal System.Drawing.Rectangle GetBounds(C1.Framework.ScrollablePanel scrollablePanel) { return default(System.Drawing.Rectangle); }
 }
 

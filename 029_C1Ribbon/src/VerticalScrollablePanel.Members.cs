@@ -7,7 +7,7 @@ using C1.Win.C1Ribbon;
 
 partial class VerticalScrollablePanel
 {
-	internal void SetActiveItem(RibbonElement a0) { }
+	internal void SetActiveItem(RibbonElement item) { }
 	internal int ButtonSize;
 	internal bool ForceScrollButtons;
 	internal int ScrollStep;

@@ -15,7 +15,7 @@ namespace C1.Win.C1Ribbon
 		/// fraction, \u0003 exponent) and the limits that typing keeps. Written for the general format (empty, or G with a
 		/// precision), the one the hosts' boxes use: every section is compiled as general.
 		/// </summary>
-		internal void CompileSection(System.Globalization.NumberFormatInfo numberFormat, string positiveSection, bool isStandard, bool a3)
+		internal void CompileSection(System.Globalization.NumberFormatInfo numberFormat, string positiveSection, bool isStandard, bool negativeFromPositive)
 		{
 			IsGeneral = UseExponent = AllowsFraction = AllowsExponent = true;
 			int precision;

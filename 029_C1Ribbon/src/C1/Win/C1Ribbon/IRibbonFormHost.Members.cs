@@ -15,7 +15,7 @@ namespace C1.Win.C1Ribbon
 		bool Enabled { get; }
 		void SetMinimized(bool a0);
 		void ApplyWindowState(C1.Win.C1Ribbon.C1RibbonForm a0, bool windowActive, System.Windows.Forms.FormWindowState currentWindowState, System.Windows.Forms.FormBorderStyle a3, System.Drawing.Image ttbarImage, string titleText, bool isVisible, bool isVisible7, bool isEnabled, bool isVisible9, bool isEnabled10, bool isVisible11, bool isEnabled12);
-		void ApplyVisualStyle(C1.Win.C1Ribbon.VisualStyle a0);
+		void ApplyVisualStyle(C1.Win.C1Ribbon.VisualStyle visualStyle);
 		void AttachToForm(System.Windows.Forms.Form a0);
 		void RefreshLayout();
 		bool IsCollapsed { get; }
@@ -24,7 +24,7 @@ namespace C1.Win.C1Ribbon
 		void ResetStyle();
 		bool IsTopMost { get; }
 		void ApplyDisplayFlags(bool isVisible, bool isVisible1, bool isEnabled, bool isVisible3, bool isEnabled4, bool isVisible5, bool isEnabled6);
-		void ApplyWindowMode(System.Windows.Forms.FormWindowState a0, System.Windows.Forms.FormBorderStyle a1, bool windowActive);
+		void ApplyWindowMode(System.Windows.Forms.FormWindowState windowState, System.Windows.Forms.FormBorderStyle borderStyle, bool windowActive);
 		int CaptionHeight { get; }
 		void SetSize(int a0, int height);
 		void SetCaption(string titleText);

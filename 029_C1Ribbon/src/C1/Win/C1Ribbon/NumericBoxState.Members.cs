@@ -20,7 +20,7 @@ namespace C1.Win.C1Ribbon
 		internal bool ClearPendingEdit() { return CommitPending(); }
 		internal decimal Minimum { get { return Font; } set { Font = value; } }
 		internal decimal Maximum { get { return TextColor; } set { TextColor = value; } }
-		internal void SetValueSilently(decimal a0) { SetFixedValueSilently(a0); }
+		internal void SetValueSilently(decimal value) { SetFixedValueSilently(value); }
 		internal decimal Increment { get { return Step; } set { Step = value; } }
 		internal string Format { get { return Prefix; } set { Prefix = value; } }
 		internal new int DecimalPlaces { get { return ImageIndex; } set { ImageIndex = value; } }

@@ -9,10 +9,10 @@ namespace C1.Win.C1Ribbon
 {
 	partial class RibbonColorPalette
 	{
-		internal static System.Drawing.Color ColorFromInt(int a0) { return default(System.Drawing.Color); }
-		internal static System.Drawing.Color ToColor(int a0) { return default(System.Drawing.Color); }
-		internal static System.Drawing.Color FromHexString(int a0) { return default(System.Drawing.Color); }
-		internal static System.Drawing.Color FromArgb(int a0) { return default(System.Drawing.Color); }
-		internal static System.Drawing.Color Convert(int a0) { return default(System.Drawing.Color); }
+		internal static System.Drawing.Color ColorFromInt(int value) { return default(System.Drawing.Color); }
+		internal static System.Drawing.Color ToColor(int value) { return default(System.Drawing.Color); }
+		internal static System.Drawing.Color FromHexString(int value) { return default(System.Drawing.Color); }
+		internal static System.Drawing.Color FromArgb(int value) { return default(System.Drawing.Color); }
+		internal static System.Drawing.Color Convert(int value) { return default(System.Drawing.Color); }
 	}
 }

@@ -11,6 +11,6 @@ namespace C1.Win.C1Ribbon
 	{
 		/// <summary>Stores the selected index reported by one of the combo box elements.</summary>
 		internal void SetSelectedIndex(int index, RibbonComboBoxElement sender) { currCombobox = index; }
-		internal void SetHoveredIndex(int a0, RibbonComboBoxElement a1) { }
+		internal void SetHoveredIndex(int index, RibbonComboBoxElement sender) { }
 	}
 }

@@ -74,9 +74,9 @@ namespace C1.Win.C1Ribbon
 		internal System.Drawing.Image n(object a0) { return Blank(); }
 		internal System.Drawing.Image m(object part10, object part35) { return Blank(); }
 		internal static C1.Win.C1Ribbon.ThemeImages GetThemeImages(C1.Win.C1Ribbon.VisualStyle visualStyle) { return Neutral; }
-		internal System.Drawing.Image GetContextTabGroup(C1.Win.C1Ribbon.RibbonTabColor a0) { return Blank(); }
+		internal System.Drawing.Image GetContextTabGroup(C1.Win.C1Ribbon.RibbonTabColor tabColor) { return Blank(); }
 		internal static C1.Win.C1Ribbon.ThemeImages Instance(C1.Win.C1Ribbon.VisualStyle visualStyle) { return Neutral; }
-		internal System.Drawing.Image GetTabGroupImage(C1.Win.C1Ribbon.RibbonTabColor a0) { return Blank(); }
+		internal System.Drawing.Image GetTabGroupImage(C1.Win.C1Ribbon.RibbonTabColor tabColor) { return Blank(); }
 		internal static System.Drawing.Image GetQatImage(C1.Win.C1Ribbon.QatStyle qatStyle, object qatBackground, bool useLightImages) { return Blank(); }
 		internal static C1.Win.C1Ribbon.ThemeImages GetImages(C1.Win.C1Ribbon.VisualStyle visualStyle) { return Neutral; }
 		internal System.Drawing.Image GetLeftImage() { return Blank(); }
@@ -95,12 +95,12 @@ namespace C1.Win.C1Ribbon
 		internal System.Drawing.Image GetSmallSplitDropDownImage(object pressed) { return Blank(); }
 		internal System.Drawing.Image GetToolBarButtonImage(object position, object hot) { return Blank(); }
 		internal System.Drawing.Image GetImageCellImage(object normal) { return Blank(); }
-		internal System.Drawing.Image GetCheckBoxImage(int a0) { return Blank(); }
+		internal System.Drawing.Image GetCheckBoxImage(int index) { return Blank(); }
 		internal System.Drawing.Image GetPlainBackgroundImage() { return Blank(); }
 		internal System.Drawing.Image GetSplitButtonImage(object lightHot) { return Blank(); }
 		internal System.Drawing.Image GetSplitLargeDropDownImage(object lightHot) { return Blank(); }
 		internal System.Drawing.Image GetPlainButtonImage() { return Blank(); }
-		internal System.Drawing.Image GetToolBarSplitOuterImage(object a0, object normal) { return Blank(); }
+		internal System.Drawing.Image GetToolBarSplitOuterImage(object position, object normal) { return Blank(); }
 		internal System.Drawing.Image GetToolBarSplitButtonImage(object position, object lightHot) { return Blank(); }
 		internal System.Drawing.Image GetMdiButtonImage(object close) { return Blank(); }
 		internal System.Drawing.Image GetDropDownArrowImage(object normal) { return Blank(); }
@@ -123,16 +123,16 @@ namespace C1.Win.C1Ribbon
 		internal System.Drawing.Image GetQatDropDownArrowImage(object normal) { return Blank(); }
 		internal System.Drawing.Image GetGroupOnQatImage(object normal) { return Blank(); }
 		internal System.Drawing.Image bu() { return Blank(); }
-		internal System.Drawing.Image dc(C1.Win.C1Ribbon.RibbonTabColor a0) { return Blank(); }
-		internal System.Drawing.Image dg(C1.Win.C1Ribbon.RibbonTabColor a0) { return Blank(); }
-		internal System.Drawing.Image de(C1.Win.C1Ribbon.RibbonTabColor a0) { return Blank(); }
+		internal System.Drawing.Image dc(C1.Win.C1Ribbon.RibbonTabColor tabColor) { return Blank(); }
+		internal System.Drawing.Image dg(C1.Win.C1Ribbon.RibbonTabColor tabColor) { return Blank(); }
+		internal System.Drawing.Image de(C1.Win.C1Ribbon.RibbonTabColor tabColor) { return Blank(); }
 		internal System.Drawing.Image az() { return Blank(); }
 		// A spin button's arrow, 5 px wide as the custom styles' small arrow.
 		internal System.Drawing.Image GetSpinArrowImage(object upNormal) { bool up = upNormal.ToString().StartsWith("Up"); return Plain(5, 3, upNormal, false, new System.Drawing.Rectangle(2, up ? 0 : 2, 1, 1), new System.Drawing.Rectangle(1, 1, 3, 1), new System.Drawing.Rectangle(0, up ? 2 : 0, 5, 1)); }
-		internal System.Drawing.Image am(C1.Win.C1Ribbon.RibbonTabColor a0, object hot) { return Blank(); }
-		internal System.Drawing.Image ax(C1.Win.C1Ribbon.RibbonTabColor a0, object hot) { return Blank(); }
+		internal System.Drawing.Image am(C1.Win.C1Ribbon.RibbonTabColor tabColor, object hot) { return Blank(); }
+		internal System.Drawing.Image ax(C1.Win.C1Ribbon.RibbonTabColor tabColor, object hot) { return Blank(); }
 		internal System.Drawing.Image GetDialogLauncherImage(object normal) { return Blank(); }
-		internal System.Drawing.Image aa(C1.Win.C1Ribbon.RibbonTabColor a0, object normal) { return Blank(); }
+		internal System.Drawing.Image aa(C1.Win.C1Ribbon.RibbonTabColor tabColor, object normal) { return Blank(); }
 		internal System.Drawing.Image ay() { return Blank(); }
 		internal System.Drawing.Image GetToolBarSplitDropDownImage(object position, object hot) { return Blank(); }
 		internal System.Drawing.Image dj() { return Blank(); }
@@ -193,6 +193,6 @@ namespace C1.Win.C1Ribbon
 		internal static System.Drawing.Color GetThemeColor(C1.Win.C1Ribbon.ThemeBrushColor color) { return NeutralColor(color); }
 		internal static System.Drawing.Color GetThemeColor2(C1.Win.C1Ribbon.ThemeBrushColor color) { return NeutralColor(color); }
 		internal static System.Drawing.Color GetThemeColor3(C1.Win.C1Ribbon.ThemeBrushColor color) { return NeutralColor(color); }
-		internal static C1.Win.C1Ribbon.ThemeImages ForVisualStyle(C1.Win.C1Ribbon.VisualStyle a0) { return Neutral; }
+		internal static C1.Win.C1Ribbon.ThemeImages ForVisualStyle(C1.Win.C1Ribbon.VisualStyle visualStyle) { return Neutral; }
 	}
 }
