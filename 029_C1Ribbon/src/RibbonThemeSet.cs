@@ -391,8 +391,8 @@ internal class RibbonThemeSet : C1.Framework.Theme
         // margins with no back image.
         if (isOffice2007)
         {
-            s.BackImage = images.w(AppButtonState.Normal);
-            SetHotPressed(s, images.w(AppButtonState.Hot), images.w(AppButtonState.Pressed), disabledBrush);
+            s.BackImage = images.GetAppMenuImage(AppButtonState.Normal);
+            SetHotPressed(s, images.GetAppMenuImage(AppButtonState.Hot), images.GetAppMenuImage(AppButtonState.Pressed), disabledBrush);
         }
 
         s = new Style();
@@ -499,7 +499,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
 
         s = new Style();
         s.Padding = DpiHelper.ToDeviceThicknessSides(0, 2, 1, 0);
-        s.BackImage = images.bu();
+        s.BackImage = images.GetBottomAreaImage();
         this[RibbonStyles.BottomArea] = s;
 
         s = new Style();
@@ -690,7 +690,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         this[RibbonStyles.Text2ArrowCell] = s;
 
         s = new Style();
-        s.BackImage = images.az();
+        s.BackImage = images.GetGroupItemSeparatorImage();
         s.Margins = DpiHelper.ToDeviceThicknessSides(1, 8, 1, 10);
         this[RibbonStyles.GroupItemSeparator] = s;
         AddDisabled(s, disabledBrush);
@@ -954,7 +954,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.Padding = DpiHelper.ToDeviceThicknessSides(7, 5, 8, 10);
         s.ImageAlignment = ImageAlignment.LeftCenter;
         s.ImageScaling = ImageScaling.Stretch;
-        s.BackImage = images.ay();
+        s.BackImage = images.GetGroupButtonImage();
         s.BackImageAlignment = ImageAlignment.CenterCenter;
         s.BackImageScaling = ImageScaling.Stretch;
         this[GroupStyles.ButtonImage] = s;
@@ -1039,7 +1039,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         SetHotPressed(s, images.GetToolBarSplitDropDownImage(position, ToolBarSplitDropDownState.Hot), images.GetToolBarSplitDropDownImage(position, ToolBarSplitDropDownState.Pressed), disabledBrush);
 
         s = new Style();
-        s.BackImage = images.dj();
+        s.BackImage = images.GetToolBarSeparatorImage();
         this[ToolBarStyles.Separator] = s;
 
         // Outer items
@@ -1065,7 +1065,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         SetHotPressed(s, toolBarButtonHot, toolBarButtonPressed, disabledBrush, outerBrush);
 
         s = new Style();
-        s.BackImage = images.di();
+        s.BackImage = images.GetOuterSeparatorImage();
         s.Margins = DpiHelper.ToDeviceThicknessHV(2, 0);
         this[OuterStyles.Separator] = s;
 
@@ -1141,7 +1141,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s = new Style();
         s.VerticalAlignment = Alignment.Center;
         s.HorizontalAlignment = Alignment.Near;
-        s.BackImage = images.cz();
+        s.BackImage = images.GetNotificationsAreaImage();
         this[StatusBarStyles.NotificationsArea] = s;
 
         s = new Style();
@@ -1164,11 +1164,11 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s = new Style();
         s.VerticalAlignment = Alignment.Spread;
         s.Margins = DpiHelper.ToDeviceThicknessHV(1, 0);
-        s.BackImage = images.cy();
+        s.BackImage = images.GetStatusBarItemSeparatorImage();
         this[StatusBarStyles.ItemSeparator] = s;
 
         s = new Style();
-        s.BackImage = images.cu();
+        s.BackImage = images.GetStatusBarAreaSeparatorImage();
         this[StatusBarStyles.AreaSeparator] = s;
 
         s = new Style();
@@ -1183,7 +1183,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         this[StatusBarStyles.SizingGripArea] = s;
 
         s = new Style();
-        s.BackImage = images.by();
+        s.BackImage = images.GetSizingGripImage();
         s.BackImageScaling = ImageScaling.Scale;
         this[StatusBarStyles.SizingGrip] = s;
 
@@ -1477,7 +1477,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.Hot = hot;
 
         s = new Style();
-        s.BackImage = images.bq();
+        s.BackImage = images.GetPopupPanelSeparatorImage();
         this[DropDownStyles.PopupPanelSeparator] = s;
 
         s = new Style();
@@ -1502,7 +1502,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         this[DropDownStyles.ComboGripTopPanel] = s;
 
         s = new Style();
-        s.BackImage = images.br();
+        s.BackImage = images.GetGripHandleImage();
         s.BackImageScaling = ImageScaling.Scale;
         this[DropDownStyles.ComboGripHandle] = s;
 
@@ -1523,11 +1523,11 @@ internal class RibbonThemeSet : C1.Framework.Theme
         this[DropDownStyles.MenuGripTopPanel] = s;
 
         s = new Style();
-        s.BackImage = images.br();
+        s.BackImage = images.GetGripHandleImage();
         this[DropDownStyles.MenuGripHandle] = s;
 
         s = new Style();
-        s.BackImage = images.bn();
+        s.BackImage = images.GetDropDownSeparatorImage();
         // Only the left margin is DPI-scaled; the other sides are zero, which needs no scaling.
         s.Margins = new Thickness(DpiHelper.ToDevice(6), 0, 0, 0);
         this[DropDownStyles.Separator] = s;
@@ -1538,7 +1538,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.Margins = DpiHelper.ToDeviceThicknessHV(0, 1);
         s.HorizontalAlignment = Alignment.Near;
         s.VerticalAlignment = Alignment.Center;
-        s.BackImage = images.bl();
+        s.BackImage = images.GetDropDownLabelImage();
         this[DropDownStyles.Label] = s;
         AddDisabled(s, disabledBrush);
 
@@ -1676,7 +1676,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         this[DropDownStyles.TabPopup] = s;
 
         s = new Style();
-        s.BackImage = images.bx();
+        s.BackImage = images.GetDropDownChevronImage();
         s.Padding = DpiHelper.ToDeviceThickness(2);
         this[DropDownStyles.Shevron] = s;
 
@@ -1686,7 +1686,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         this[AppMenuStyles.AppMenu] = s;
 
         s = new Style();
-        s.BackImage = images.u();
+        s.BackImage = images.GetAppMenuTopAreaImage();
         s.HorizontalAlignment = Alignment.Near;
         s.VerticalAlignment = Alignment.Near;
         this[AppMenuStyles.TopArea] = s;
@@ -1697,7 +1697,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         this[AppMenuStyles.MiddleArea] = s;
 
         s = new Style();
-        s.BackImage = images.p();
+        s.BackImage = images.GetAppMenuBottomAreaImage();
         // 2007 looks get 5 pixels at the top and 4 at the bottom; the others 3 on each, before DPI
         // scaling.
         if (isOffice2007)
@@ -1712,7 +1712,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         // Only 2007 looks give the app menu's button its own image and side padding.
         if (isOffice2007)
         {
-            s.BackImage = images.x();
+            s.BackImage = images.GetAppMenuButtonImage();
             s.BackImageAlignment = ImageAlignment.RightCenter;
             s.BackImageScaling = ImageScaling.Scale;
             s.Padding = DpiHelper.ToDeviceThicknessSides(4, 0, 4, 0);
@@ -1737,7 +1737,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         this[AppMenuStyles.RightBorder] = s;
 
         s = new Style();
-        s.BackImage = images.s();
+        s.BackImage = images.GetAppMenuPanelSeparatorImage();
         s.BackImageScaling = ImageScaling.TileStretchVertical;
         this[AppMenuStyles.PanelSeparator] = s;
 
@@ -1861,7 +1861,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         this[AppMenuStyles.LabelCell] = s;
 
         s = new Style();
-        s.BackImage = images.t();
+        s.BackImage = images.GetMenuSeparatorImage();
         this[AppMenuStyles.Separator] = s;
 
         s = new Style();
@@ -1997,7 +1997,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         this[AppSubMenuStyles.DescriptionElement] = s;
 
         s = new Style();
-        s.BackImage = images.t();
+        s.BackImage = images.GetMenuSeparatorImage();
         this[AppSubMenuStyles.Separator] = s;
 
         s = new Style();
@@ -2137,7 +2137,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         this[ProgressBarStyles.Element] = s;
 
         s = new Style();
-        s.BackImage = images.bs();
+        s.BackImage = images.GetProgressBarImage();
         s.Padding = DpiHelper.ToDeviceThickness(2);
         this[ProgressBarStyles.ProgressBar] = s;
         AddDisabled(s, disabledBrush);
@@ -2314,7 +2314,7 @@ internal class RibbonThemeSet : C1.Framework.Theme
         s.Padding = DpiHelper.ToDeviceThicknessHV(0, 3);
         s.HorizontalAlignment = Alignment.Center;
         s.VerticalAlignment = Alignment.Far;
-        s.BackImage = images.y();
+        s.BackImage = images.GetCalendarHeaderImage();
         s.BackImageScaling = ImageScaling.TileStretch;
         s.ChildSpacing = DpiHelper.ToDeviceSize(6, 0);
         this[CalendarStyles.Header] = s;

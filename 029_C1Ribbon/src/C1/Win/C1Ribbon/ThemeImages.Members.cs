@@ -118,53 +118,53 @@ namespace C1.Win.C1Ribbon
 		// half of a small item's 22 px row less the box's 1 px border.
 		internal System.Drawing.Image GetSpinButtonImage(object upHot) { return Plain(15, 10, upHot, false); }
 		internal System.Drawing.Image GetKeyTipBackgroundImage(object normal) { return Blank(); }
-		internal System.Drawing.Image w(C1.Win.C1Ribbon.AppButtonState normal) { return Blank(); }
+		internal System.Drawing.Image GetAppMenuImage(C1.Win.C1Ribbon.AppButtonState normal) { return Blank(); }
 		internal System.Drawing.Image GetQatChevronArrowImage(object normal) { return Blank(); }
 		internal System.Drawing.Image GetQatDropDownArrowImage(object normal) { return Blank(); }
 		internal System.Drawing.Image GetGroupOnQatImage(object normal) { return Blank(); }
-		internal System.Drawing.Image bu() { return Blank(); }
+		internal System.Drawing.Image GetBottomAreaImage() { return Blank(); }
 		internal System.Drawing.Image dc(C1.Win.C1Ribbon.RibbonTabColor tabColor) { return Blank(); }
 		internal System.Drawing.Image dg(C1.Win.C1Ribbon.RibbonTabColor tabColor) { return Blank(); }
 		internal System.Drawing.Image de(C1.Win.C1Ribbon.RibbonTabColor tabColor) { return Blank(); }
-		internal System.Drawing.Image az() { return Blank(); }
+		internal System.Drawing.Image GetGroupItemSeparatorImage() { return Blank(); }
 		// A spin button's arrow, 5 px wide as the custom styles' small arrow.
 		internal System.Drawing.Image GetSpinArrowImage(object upNormal) { bool up = upNormal.ToString().StartsWith("Up"); return Plain(5, 3, upNormal, false, new System.Drawing.Rectangle(2, up ? 0 : 2, 1, 1), new System.Drawing.Rectangle(1, 1, 3, 1), new System.Drawing.Rectangle(0, up ? 2 : 0, 5, 1)); }
 		internal System.Drawing.Image am(C1.Win.C1Ribbon.RibbonTabColor tabColor, object hot) { return Blank(); }
 		internal System.Drawing.Image ax(C1.Win.C1Ribbon.RibbonTabColor tabColor, object hot) { return Blank(); }
 		internal System.Drawing.Image GetDialogLauncherImage(object normal) { return Blank(); }
 		internal System.Drawing.Image aa(C1.Win.C1Ribbon.RibbonTabColor tabColor, object normal) { return Blank(); }
-		internal System.Drawing.Image ay() { return Blank(); }
+		internal System.Drawing.Image GetGroupButtonImage() { return Blank(); }
 		internal System.Drawing.Image GetToolBarSplitDropDownImage(object position, object hot) { return Blank(); }
-		internal System.Drawing.Image dj() { return Blank(); }
-		internal System.Drawing.Image di() { return Blank(); }
-		internal System.Drawing.Image cz() { return Blank(); }
-		internal System.Drawing.Image cy() { return Blank(); }
-		internal System.Drawing.Image cu() { return Blank(); }
+		internal System.Drawing.Image GetToolBarSeparatorImage() { return Blank(); }
+		internal System.Drawing.Image GetOuterSeparatorImage() { return Blank(); }
+		internal System.Drawing.Image GetNotificationsAreaImage() { return Blank(); }
+		internal System.Drawing.Image GetStatusBarItemSeparatorImage() { return Blank(); }
+		internal System.Drawing.Image GetStatusBarAreaSeparatorImage() { return Blank(); }
 		internal System.Drawing.Image cw() { return Blank(); }
-		internal System.Drawing.Image by() { return Blank(); }
+		internal System.Drawing.Image GetSizingGripImage() { return Blank(); }
 		internal System.Drawing.Image GetDatePickerDropDownArrowImage(object disabled) { return Blank(); }
 		internal System.Drawing.Image GetSubMenuArrowImage(object disabled) { return Blank(); }
-		internal System.Drawing.Image bq() { return Blank(); }
+		internal System.Drawing.Image GetPopupPanelSeparatorImage() { return Blank(); }
 		internal System.Drawing.Image GetComboGripPanelImage(object bottom) { return Blank(); }
-		internal System.Drawing.Image br() { return Blank(); }
-		internal System.Drawing.Image bn() { return Blank(); }
-		internal System.Drawing.Image bl() { return Blank(); }
+		internal System.Drawing.Image GetGripHandleImage() { return Blank(); }
+		internal System.Drawing.Image GetDropDownSeparatorImage() { return Blank(); }
+		internal System.Drawing.Image GetDropDownLabelImage() { return Blank(); }
 		internal System.Drawing.Image GetScrollBarArrowImage(object upDisabled) { return Blank(); }
 		internal System.Drawing.Image GetScrollBarTrackImage(object pressed) { return Blank(); }
 		internal System.Drawing.Image GetStackScrollButtonImage(object normal) { return Blank(); }
 		internal System.Drawing.Image GetStackScrollArrowHImage(object nearNormal) { return Blank(); }
 		internal System.Drawing.Image GetStackScrollArrowVImage(object nearNormal) { return Blank(); }
-		internal System.Drawing.Image bx() { return Blank(); }
-		internal System.Drawing.Image u() { return Blank(); }
-		internal System.Drawing.Image p() { return Blank(); }
-		internal System.Drawing.Image x() { return Blank(); }
+		internal System.Drawing.Image GetDropDownChevronImage() { return Blank(); }
+		internal System.Drawing.Image GetAppMenuTopAreaImage() { return Blank(); }
+		internal System.Drawing.Image GetAppMenuBottomAreaImage() { return Blank(); }
+		internal System.Drawing.Image GetAppMenuButtonImage() { return Blank(); }
 		internal System.Drawing.Image GetAppMenuBorderImage(object leftBorder) { return Blank(); }
-		internal System.Drawing.Image s() { return Blank(); }
+		internal System.Drawing.Image GetAppMenuPanelSeparatorImage() { return Blank(); }
 		internal static System.Drawing.Color b(C1.Win.C1Ribbon.ThemeBrushColor color) { return NeutralColor(color); }
 		internal static System.Drawing.Color c(C1.Win.C1Ribbon.ThemeBrushColor color) { return NeutralColor(color); }
 		internal static System.Drawing.Color d(C1.Win.C1Ribbon.ThemeBrushColor color) { return NeutralColor(color); }
 		internal System.Drawing.Image GetAppMenuBottomButtonImage(object normal) { return Blank(); }
-		internal System.Drawing.Image t() { return Blank(); }
+		internal System.Drawing.Image GetMenuSeparatorImage() { return Blank(); }
 		// The track bar's -/+ buttons, as large as the layout makes them (RibbonSizes.TrackBarButton).
 		internal System.Drawing.Image GetSliderButtonImage(object prevNormal) { var r = new System.Drawing.Rectangle(4, 7, 10, 2); return Plain(RibbonSizes.TrackBarButton.Width, RibbonSizes.TrackBarButton.Height, prevNormal, false, prevNormal.ToString().StartsWith("Next") ? new[] { r, new System.Drawing.Rectangle(8, 3, 2, 10) } : new[] { r }); }
 		// The track: a line across the middle of the slider, which is as high as the -/+ buttons (wide, so that its ends
@@ -172,7 +172,7 @@ namespace C1.Win.C1Ribbon
 		internal System.Drawing.Image GetSliderTrackImage() { return Plain(100, RibbonSizes.TrackBarButton.Height, "", false, new System.Drawing.Rectangle(0, RibbonSizes.TrackBarButton.Height / 2 - 1, 100, 2)); }
 		// The thumb, as large as the custom styles make it (StyleConst.TrackBarThumbWidth/Height).
 		internal System.Drawing.Image GetSliderThumbImage(object bottomNormal) { return Plain(StyleConstSet.DefaultValue(StyleConst.TrackBarThumbWidth), StyleConstSet.DefaultValue(StyleConst.TrackBarThumbHeight), bottomNormal, true); }
-		internal System.Drawing.Image bs() { return Blank(); }
+		internal System.Drawing.Image GetProgressBarImage() { return Blank(); }
 		internal System.Drawing.Image GetProgressBarProgressImage(object disabled) { return Blank(); }
 		internal System.Drawing.Image GetGalleryBackgroundImage(object normal) { return Blank(); }
 		internal System.Drawing.Image GetToggleButtonImage(object hot) { return Blank(); }
@@ -182,7 +182,7 @@ namespace C1.Win.C1Ribbon
 		internal System.Drawing.Image GetGalleryGripPanelImage(object bottom) { return Blank(); }
 		internal System.Drawing.Image GetGalleryResizeGripperImage(object bottom) { return Blank(); }
 		internal System.Drawing.Image GetDayCellImage(object focused) { return Blank(); }
-		internal System.Drawing.Image y() { return Blank(); }
+		internal System.Drawing.Image GetCalendarHeaderImage() { return Blank(); }
 		internal System.Drawing.Image GetMonthButtonImage(object prev) { return Blank(); }
 		internal System.Drawing.Image GetYearButtonImage(object prev) { return Blank(); }
 		internal System.Drawing.Image GetDefaultImage() { return Blank(); }
