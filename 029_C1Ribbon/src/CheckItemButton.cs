@@ -599,7 +599,7 @@ internal partial class CheckItemButton : RibbonButtonElement
 		{
 			if (!this.HasAppMenuLayout)
 			{
-				this.g();
+				this.BuildAppMenuLayout();
 			}
 			this.ReloadImages(ribbonStyle, global::SlotKind.Slot3);
 			this.IconElement.SetFlags(C1.Framework.Element.ElementFlags.Hot, val: true);
@@ -665,7 +665,7 @@ internal partial class CheckItemButton : RibbonButtonElement
 		{
 			if (!this.HasDropDownMenuLayout)
 			{
-				this.j();
+				this.BuildDropDownMenuLayout();
 			}
 			this.ReloadImages(ribbonStyle, global::SlotKind.Slot3);
 			this.PrepareLayout();
@@ -719,7 +719,7 @@ internal partial class CheckItemButton : RibbonButtonElement
 		{
 			if (!this.HasStatusBarLayout)
 			{
-				this.f();
+				this.BuildStatusBarLayout();
 			}
 			this.ReloadImages(ribbonStyle, global::SlotKind.Slot4);
 			this.Height = ribbonStyle.ConstSet[C1.Win.C1Ribbon.StyleConst.StatusBarHeight];
@@ -799,7 +799,7 @@ internal partial class CheckItemButton : RibbonButtonElement
 		{
 			if (!this.HasStatusBarLayout)
 			{
-				this.f();
+				this.BuildStatusBarLayout();
 			}
 			this.PrepareLayout();
 			base.ClickTarget.Style = this.GetHotStyle(theme[C1.Win.C1Ribbon.StatusBarStyles.ButtonInner]);
@@ -810,7 +810,7 @@ internal partial class CheckItemButton : RibbonButtonElement
 		{
 			if (!this.HasAppMenuLayout)
 			{
-				this.g();
+				this.BuildAppMenuLayout();
 			}
 			this.ImageCell.SetFlags(C1.Framework.Element.ElementFlags.Hot, val: true);
 			this.ImageCell.SetFlags(C1.Framework.Element.ElementFlags.Pressed, val: true);
@@ -902,7 +902,7 @@ internal partial class CheckItemButton : RibbonButtonElement
 		{
 			if (!this.HasDropDownMenuLayout)
 			{
-				this.j();
+				this.BuildDropDownMenuLayout();
 			}
 			this.PrepareLayout();
 			base.ClickTarget.Style = this.GetSelectedStyle(theme[C1.Win.C1Ribbon.DropDownStyles.ButtonInner]);

@@ -76,8 +76,8 @@ internal static partial class RibbonSizes
 	/// The decimal range is converted to double so it can be compared with double values. The
 	/// conversion rounds, so the bounds are approximate.
 	/// </summary>
-	internal static readonly double cz = Convert.ToDouble(decimal.MinValue);
-	internal static readonly double da = Convert.ToDouble(decimal.MaxValue);
+	internal static readonly double MinDecimalAsDouble = Convert.ToDouble(decimal.MinValue);
+	internal static readonly double MaxDecimalAsDouble = Convert.ToDouble(decimal.MaxValue);
 	internal static readonly decimal db = 1M;
 	internal static readonly decimal dc = 100M;
 	internal static readonly decimal dd = decimal.Zero;

@@ -19,8 +19,6 @@ static partial class RibbonSizes
 	internal static System.Drawing.Size GalleryItemSpacing;
 	internal static System.Drawing.Size MenuImageSize;
 	internal static System.Drawing.Size MenuArrowSize;
-	internal static double MinDecimalAsDouble;
-	internal static double MaxDecimalAsDouble;
 	internal static System.Drawing.Size DropDownArrowSize;
 	internal static System.Drawing.Size LargeMenuImageSize;
 	internal static System.Drawing.Size SubmenuArrowSize;
