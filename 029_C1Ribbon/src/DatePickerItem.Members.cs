@@ -15,10 +15,3 @@ partial class DatePickerItem
 	internal bool _monitor;
 }
 
-partial class DatePickerItem
-{
-}
-
-partial class DatePickerItem
-{
-}

@@ -20,10 +20,6 @@ partial class DropDownElementBase
 
 partial class DropDownElementBase
 {
-}
-
-partial class DropDownElementBase
-{
 	System.Drawing.Point AccessibleChild.GetCenteredLocation(System.Drawing.Size size, System.Drawing.Rectangle targetBounds) { return default(System.Drawing.Point); }
 }
 

@@ -10,10 +10,3 @@ partial class GroupButtonElement
 	internal bool TextSplitPending;
 }
 
-partial class GroupButtonElement
-{
-}
-
-partial class GroupButtonElement
-{
-}

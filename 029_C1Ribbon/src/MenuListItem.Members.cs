@@ -7,13 +7,5 @@ using C1.Win.C1Ribbon;
 
 partial class MenuListItem
 {
-}
-
-partial class MenuListItem
-{
-}
-
-partial class MenuListItem
-{
 	System.Drawing.Point AccessibleChild.GetCenteredLocation(System.Drawing.Size size, System.Drawing.Rectangle targetBounds) { return default(System.Drawing.Point); }
 }

@@ -23,9 +23,5 @@ partial class NumericBoxElement
 
 partial class NumericBoxElement
 {
-}
-
-partial class NumericBoxElement
-{
 	System.Drawing.Point AccessibleChild.GetCenteredLocation(System.Drawing.Size size, System.Drawing.Rectangle targetBounds) { return default(System.Drawing.Point); }
 }

@@ -24,9 +24,5 @@ partial class RibbonButtonElement
 
 partial class RibbonButtonElement
 {
-}
-
-partial class RibbonButtonElement
-{
 	System.Drawing.Point AccessibleChild.GetCenteredLocation(System.Drawing.Size size, System.Drawing.Rectangle targetBounds) { return default(System.Drawing.Point); }
 }

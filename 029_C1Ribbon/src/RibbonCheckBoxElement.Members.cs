@@ -10,10 +10,3 @@ partial class RibbonCheckBoxElement
 	internal bool IsToolTipGenerated;
 }
 
-partial class RibbonCheckBoxElement
-{
-}
-
-partial class RibbonCheckBoxElement
-{
-}

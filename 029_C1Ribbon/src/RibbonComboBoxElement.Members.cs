@@ -26,10 +26,3 @@ partial class RibbonComboBoxElement
 	internal bool ShowItemImages;
 }
 
-partial class RibbonComboBoxElement
-{
-}
-
-partial class RibbonComboBoxElement
-{
-}

@@ -21,19 +21,6 @@ partial class RibbonGalleryElement
 
 partial class RibbonGalleryElement
 {
-}
-partial class RibbonGalleryElement
-{
-	partial class ScrollButtonAccessor
-	{
-	}
-}
-
-partial class RibbonGalleryElement
-{
-}
-partial class RibbonGalleryElement
-{
 	partial class ScrollButtonAccessor
 	{
 		private string _nameImpl; string IAccessibleElement.Name { get { return _nameImpl; } }

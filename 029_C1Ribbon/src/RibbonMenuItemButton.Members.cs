@@ -19,9 +19,5 @@ partial class RibbonMenuItemButton
 
 partial class RibbonMenuItemButton
 {
-}
-
-partial class RibbonMenuItemButton
-{
 	System.Drawing.Point AccessibleChild.GetCenteredLocation(System.Drawing.Size size, System.Drawing.Rectangle targetBounds) { return default(System.Drawing.Point); }
 }

@@ -12,14 +12,6 @@ partial class RibbonQatContextMenu
 
 partial class RibbonQatContextMenu
 {
-}
-
-partial class RibbonQatContextMenu
-{
-}
-
-partial class RibbonQatContextMenu
-{
 	/// <summary>Shows the quick access tool bar menu of the ribbon at a screen point.</summary>
 		internal void Show(C1.Win.C1Ribbon.C1Ribbon ribbon, bool isContextMenu, bool collapsed, System.Drawing.Point location, Control control) { ShowContextMenu(control, location, collapsed); }
 		/// <summary>Shows the context menu of an item at a screen point.</summary>

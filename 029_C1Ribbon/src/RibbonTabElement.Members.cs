@@ -12,10 +12,6 @@ partial class RibbonTabElement
 
 partial class RibbonTabElement
 {
-}
-
-partial class RibbonTabElement
-{
 	System.Drawing.Point AccessibleChild.GetCenteredLocation(System.Drawing.Size size, System.Drawing.Rectangle targetBounds) { return default(System.Drawing.Point); }
 }
 

@@ -17,9 +17,5 @@ partial class RibbonTextBoxItem
 
 partial class RibbonTextBoxItem
 {
-}
-
-partial class RibbonTextBoxItem
-{
 	System.Drawing.Point AccessibleChild.GetCenteredLocation(System.Drawing.Size size, System.Drawing.Rectangle targetBounds) { return default(System.Drawing.Point); }
 }

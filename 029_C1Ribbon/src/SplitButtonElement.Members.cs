@@ -17,10 +17,3 @@ partial class SplitButtonElement
 	internal bool HasStatusBarLayout;
 }
 
-partial class SplitButtonElement
-{
-}
-
-partial class SplitButtonElement
-{
-}

@@ -20,9 +20,5 @@ partial class TimePickerElement
 
 partial class TimePickerElement
 {
-}
-
-partial class TimePickerElement
-{
 	System.Drawing.Point AccessibleChild.GetCenteredLocation(System.Drawing.Size size, System.Drawing.Rectangle targetBounds) { return default(System.Drawing.Point); }
 }

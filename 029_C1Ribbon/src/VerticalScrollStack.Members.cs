@@ -17,6 +17,3 @@ partial class VerticalScrollStack
 	internal C1.Framework.Element ContentArea;
 }
 
-partial class VerticalScrollStack
-{
-}

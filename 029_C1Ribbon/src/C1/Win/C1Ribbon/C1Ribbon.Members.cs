@@ -81,13 +81,6 @@ namespace C1.Win.C1Ribbon
 {
 	partial class C1Ribbon
 	{
-	}
-}
-
-namespace C1.Win.C1Ribbon
-{
-	partial class C1Ribbon
-	{
 		void IRibbonHostView.ApplyPartState(IRibbonPart part) { }
 		C1.Win.C1Ribbon.RibbonStyle RibbonHost.RibbonStyle { get { return RibbonStyle; } }
 		RibbonThemeSet RibbonHost.ThemeSet { get { return ThemeSet; } }
@@ -201,9 +194,3 @@ namespace C1.Win.C1Ribbon
 	}
 }
 
-namespace C1.Win.C1Ribbon
-{
-	partial class C1Ribbon
-	{
-	}
-}

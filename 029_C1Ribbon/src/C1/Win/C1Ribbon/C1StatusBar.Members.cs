@@ -37,13 +37,6 @@ namespace C1.Win.C1Ribbon
 {
 	partial class C1StatusBar
 	{
-	}
-}
-
-namespace C1.Win.C1Ribbon
-{
-	partial class C1StatusBar
-	{
 		private bool _enableClassicStyleImpl; bool RibbonHost.EnableClassicStyle { get { return _enableClassicStyleImpl; } }
 		private bool _hasChromeImpl; bool RibbonHost.HasChrome { get { return _hasChromeImpl; } }
 		private bool _isSizingContentImpl; bool RibbonHost.IsSizingContent { get { return _isSizingContentImpl; } }
@@ -125,9 +118,3 @@ namespace C1.Win.C1Ribbon
 	}
 }
 
-namespace C1.Win.C1Ribbon
-{
-	partial class C1StatusBar
-	{
-	}
-}

@@ -17,16 +17,3 @@ namespace C1.Win.C1Ribbon
 	}
 }
 
-namespace C1.Win.C1Ribbon
-{
-	partial class NumericTextEditor
-	{
-	}
-}
-
-namespace C1.Win.C1Ribbon
-{
-	partial class NumericTextEditor
-	{
-	}
-}

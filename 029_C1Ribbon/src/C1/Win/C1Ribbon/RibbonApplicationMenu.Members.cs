@@ -9,20 +9,6 @@ namespace C1.Win.C1Ribbon
 {
 	partial class RibbonApplicationMenu
 	{
-	}
-}
-
-namespace C1.Win.C1Ribbon
-{
-	partial class RibbonApplicationMenu
-	{
-	}
-}
-
-namespace C1.Win.C1Ribbon
-{
-	partial class RibbonApplicationMenu
-	{
 		internal AppMenuButton ViewElement { get { return (AppMenuButton)element; } }
 		/// <summary>The button stands in the tab row (or the caption row) instead of its own panel.</summary>
 		internal bool IsInCaption { get { return e.IsInApplicationMenu; } }

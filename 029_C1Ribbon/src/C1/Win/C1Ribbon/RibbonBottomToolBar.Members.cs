@@ -9,20 +9,6 @@ namespace C1.Win.C1Ribbon
 {
 	partial class RibbonBottomToolBar
 	{
-	}
-}
-
-namespace C1.Win.C1Ribbon
-{
-	partial class RibbonBottomToolBar
-	{
-	}
-}
-
-namespace C1.Win.C1Ribbon
-{
-	partial class RibbonBottomToolBar
-	{
 		internal C1.Win.C1Ribbon.BottomToolbar ViewElement { get { return (C1.Win.C1Ribbon.BottomToolbar)element; } }
 	}
 }

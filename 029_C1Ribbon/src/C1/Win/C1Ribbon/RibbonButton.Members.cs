@@ -20,16 +20,3 @@ namespace C1.Win.C1Ribbon
 	}
 }
 
-namespace C1.Win.C1Ribbon
-{
-	partial class RibbonButton
-	{
-	}
-}
-
-namespace C1.Win.C1Ribbon
-{
-	partial class RibbonButton
-	{
-	}
-}

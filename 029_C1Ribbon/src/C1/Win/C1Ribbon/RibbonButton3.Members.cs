@@ -18,16 +18,3 @@ namespace C1.Win.C1Ribbon
 	}
 }
 
-namespace C1.Win.C1Ribbon
-{
-	partial class RibbonButton3
-	{
-	}
-}
-
-namespace C1.Win.C1Ribbon
-{
-	partial class RibbonButton3
-	{
-	}
-}

@@ -9,20 +9,6 @@ namespace C1.Win.C1Ribbon
 {
 	partial class RibbonConfigToolBar
 	{
-	}
-}
-
-namespace C1.Win.C1Ribbon
-{
-	partial class RibbonConfigToolBar
-	{
-	}
-}
-
-namespace C1.Win.C1Ribbon
-{
-	partial class RibbonConfigToolBar
-	{
 		internal ConfigToolBarElement ViewElement { get { return (ConfigToolBarElement)element; } }
 	}
 }

@@ -13,16 +13,3 @@ namespace C1.Win.C1Ribbon
 	}
 }
 
-namespace C1.Win.C1Ribbon
-{
-	partial class RibbonControlHost
-	{
-	}
-}
-
-namespace C1.Win.C1Ribbon
-{
-	partial class RibbonControlHost
-	{
-	}
-}

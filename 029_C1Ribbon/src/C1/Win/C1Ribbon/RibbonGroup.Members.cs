@@ -9,13 +9,6 @@ namespace C1.Win.C1Ribbon
 {
 	partial class RibbonGroup
 	{
-	}
-}
-
-namespace C1.Win.C1Ribbon
-{
-	partial class RibbonGroup
-	{
 		RibbonHost IRibbonElement.Host { get { return ((IRibbonElement)this).Renderer; } }
 		RibbonHost IRibbonElement.RibbonHost { get { return ((IRibbonElement)this).Renderer; } }
 	}

@@ -24,16 +24,3 @@ namespace C1.Win.C1Ribbon
 	}
 }
 
-namespace C1.Win.C1Ribbon
-{
-	partial class RibbonNumericBox
-	{
-	}
-}
-
-namespace C1.Win.C1Ribbon
-{
-	partial class RibbonNumericBox
-	{
-	}
-}

@@ -15,16 +15,3 @@ namespace C1.Win.C1Ribbon
 	}
 }
 
-namespace C1.Win.C1Ribbon
-{
-	partial class RibbonQatGroupButton
-	{
-	}
-}
-
-namespace C1.Win.C1Ribbon
-{
-	partial class RibbonQatGroupButton
-	{
-	}
-}

@@ -9,20 +9,6 @@ namespace C1.Win.C1Ribbon
 {
 	partial class RibbonTopToolBar
 	{
-	}
-}
-
-namespace C1.Win.C1Ribbon
-{
-	partial class RibbonTopToolBar
-	{
-	}
-}
-
-namespace C1.Win.C1Ribbon
-{
-	partial class RibbonTopToolBar
-	{
 		internal RibbonTopToolBar2 ViewElement { get { return (RibbonTopToolBar2)element; } }
 	}
 }
