@@ -1040,7 +1040,7 @@ internal partial class DatePickerItem : DropDownElementBase, IFocusableItem
 		RibbonHost host = Element2.Renderer;
 		if (host != null && panelStyle != null && textStyle != null && buttonStyle != null)
 		{
-			RibbonThemeSet theme = host.dp;
+			RibbonThemeSet theme = host.ThemeSet;
 			bool changed = false;
 			if (comboPanel.IsHot || IsPopupOpen || HasTextFocus)
 			{

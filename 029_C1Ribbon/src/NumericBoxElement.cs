@@ -1147,7 +1147,7 @@ internal partial class NumericBoxElement : RibbonElement, C1.Framework.IMnemonic
         RibbonHost host = Element2.Renderer;
         if (host != null && textStyle != null && outerStyle != null)
         {
-            RibbonThemeSet theme = host.dp;
+            RibbonThemeSet theme = host.ThemeSet;
             bool changed = false;
             // Images and brushes are reset only when the outer image actually changes, which
             // avoids repeated invalidation.

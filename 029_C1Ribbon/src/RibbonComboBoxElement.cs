@@ -572,7 +572,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 		RibbonHost host = Element2.Renderer;
 		if (host != null && host.dm)
 		{
-			ribbonStyle = host.dq.AppliedStyle;
+			ribbonStyle = host.Styler.AppliedStyle;
 		}
 
 		foreach (Element child in dropDownPanel.ItemElements)
@@ -1564,7 +1564,7 @@ internal partial class RibbonComboBoxElement : DropDownElementBase, IFocusableIt
 		RibbonHost host = Element2.Renderer;
 		if (host != null && backStyle != null && style != null && style2 != null && style.BackBrushProvider != null)
 		{
-			RibbonThemeSet theme = host.dp;
+			RibbonThemeSet theme = host.ThemeSet;
 			bool flag = false;
 			if (hoverPanel.IsHot || base.IsPopupOpen || (IsDropDownOpen && base.HasTextFocus && (!base.fj_ || base.IsHot)))
 			{

@@ -1058,7 +1058,7 @@ internal abstract partial class RibbonElement : StackPanel, IRibbonElementHolder
 		get
 		{
 			RibbonHost host = owner.Renderer;
-			return host?.dn;
+			return host?.RibbonStyle;
 		}
 	}
 
@@ -2375,7 +2375,7 @@ internal abstract partial class RibbonElement : StackPanel, IRibbonElementHolder
 				lock (RibbonUtilities.SyncRoot)
 				{
 					RibbonUtilities.NotifyStateChange(7);
-					result = ((!host.dm) ? AcceptsLayoutRequest(flags, host.dp) : AcceptsStyleRequest(flags, host.dq));
+					result = ((!host.dm) ? AcceptsLayoutRequest(flags, host.ThemeSet) : AcceptsStyleRequest(flags, host.Styler));
 				}
 				RibbonUtilities.NotifyRenderPass(7);
 			}
@@ -2411,11 +2411,11 @@ internal abstract partial class RibbonElement : StackPanel, IRibbonElementHolder
 				RibbonUtilities.NotifyStateChange(8);
 				if (host.dm)
 				{
-					PropagateStyleRequest(host.dq);
+					PropagateStyleRequest(host.Styler);
 				}
 				else
 				{
-					PropagateLayoutRequest(host.dp);
+					PropagateLayoutRequest(host.ThemeSet);
 				}
 			}
 			RibbonUtilities.NotifyRenderPass(8);

@@ -16,14 +16,12 @@ partial interface RibbonHost
 	RibbonThemeSet Theme { get; }
 	void InvalidateLayout(bool a0, bool a1);
 	void InvalidateLayout(bool a0);
-	RibbonThemeSet dp { get; }
 	void SetDirty(bool a0, bool a1);
 	void SetDirty(bool a0);
 	bool IgnoreVisible { get; }
 	bool IgnoreEnabled { get; }
 	C1.Win.C1Ribbon.RibbonStyle Style { get; }
 	bool dm { get; }
-	C1.Win.C1Ribbon.RibbonStyle dn { get; }
 	bool eh { get; }
 	bool dk { get; }
 	bool IsDisposed { get; }
@@ -34,7 +32,6 @@ partial interface RibbonHost
 	void InvalidateRibbon(bool a0);
 	bool SharedSizeScope { get; }
 	bool Selectable { get; }
-	C1.Win.C1Ribbon.RibbonStyler dq { get; }
 	bool dj { get; }
 	bool UsesCustomStyle { get; }
 	bool IsStylerBased { get; }

@@ -552,7 +552,7 @@ internal partial class RibbonTabElement : RadioButtonElement, IRibbonElementHold
 		get
 		{
 			RibbonHost owner = ribbonItem.Renderer;
-			return (owner == null) ? null : owner.dn;
+			return (owner == null) ? null : owner.RibbonStyle;
 		}
 	}
 	#endregion

@@ -436,11 +436,11 @@ internal partial class SplitButtonElement : DropDownElementBase
                 RibbonUtilities.NotifyStateChange(14);
                 if (host.dm)
                 {
-                    ApplyRibbonLayout(host.dq);
+                    ApplyRibbonLayout(host.Styler);
                 }
                 else
                 {
-                    RibbonThemeSet theme = host.dp;
+                    RibbonThemeSet theme = host.ThemeSet;
                     if ((object)theme != null)
                         ApplyThemeStyles(theme);
                 }

@@ -1193,7 +1193,7 @@ partial class TimePickerElement: RibbonElement, IMnemonicElement, AccessibleChil
         RibbonHost host = Element2.Renderer;
         if( host != null && textStyle != null && panelStyle != null )
         {
-            RibbonThemeSet theme = host.dp;
+            RibbonThemeSet theme = host.ThemeSet;
             bool changed = false;
 
             // Hot or HasTextFocus both select the active images; outerPanel.IsHot is checked first.

@@ -46,14 +46,12 @@ namespace C1.Win.C1Ribbon
 		RibbonThemeSet RibbonHost.Theme { get { return ((RibbonHost)this).ThemeSet; } }
 		void RibbonHost.InvalidateLayout(bool a0, bool a1) { }
 		void RibbonHost.InvalidateLayout(bool a0) { }
-		private RibbonThemeSet _dpImpl; RibbonThemeSet RibbonHost.dp { get { return _dpImpl; } }
 		void RibbonHost.SetDirty(bool a0, bool a1) { }
 		void RibbonHost.SetDirty(bool a0) { }
 		private bool _ignoreVisibleImpl; bool RibbonHost.IgnoreVisible { get { return _ignoreVisibleImpl; } }
 		private bool _ignoreEnabledImpl; bool RibbonHost.IgnoreEnabled { get { return _ignoreEnabledImpl; } }
 		private C1.Win.C1Ribbon.RibbonStyle _styleImpl; C1.Win.C1Ribbon.RibbonStyle RibbonHost.Style { get { return _styleImpl; } }
 		private bool _dmImpl; bool RibbonHost.dm { get { return _dmImpl; } }
-		private C1.Win.C1Ribbon.RibbonStyle _dnImpl; C1.Win.C1Ribbon.RibbonStyle RibbonHost.dn { get { return _dnImpl; } }
 		private bool _ehImpl; bool RibbonHost.eh { get { return _ehImpl; } }
 		private bool _dkImpl; bool RibbonHost.dk { get { return _dkImpl; } }
 		private System.Windows.Forms.ImageList _largeImages; System.Windows.Forms.ImageList RibbonHost.LargeImages { get { return _largeImages; } }
@@ -62,7 +60,6 @@ namespace C1.Win.C1Ribbon
 		void RibbonHost.InvalidateRibbon(bool a0, bool a1) { }
 		void RibbonHost.InvalidateRibbon(bool a0) { }
 		private bool _sharedSizeScopeImpl; bool RibbonHost.SharedSizeScope { get { return _sharedSizeScopeImpl; } }
-		private C1.Win.C1Ribbon.RibbonStyler _dqImpl; C1.Win.C1Ribbon.RibbonStyler RibbonHost.dq { get { return _dqImpl; } }
 		private bool _djImpl; bool RibbonHost.dj { get { return _djImpl; } }
 		private bool _usesCustomStyleImpl; bool RibbonHost.UsesCustomStyle { get { return _usesCustomStyleImpl; } }
 		private bool _isStylerBasedImpl; bool RibbonHost.IsStylerBased { get { return _isStylerBasedImpl; } }
