@@ -279,7 +279,7 @@ internal partial class ContextualTabGroupElement : StackPanel, IRibbonElementHol
         {
             RibbonHost rv = _owner.Renderer;
             if (rv == null) return null;
-            return rv.Style;
+            return rv.RibbonStyle;
         }
     }
     internal Rectangle GetTabGroupBounds(RibbonStyle style)

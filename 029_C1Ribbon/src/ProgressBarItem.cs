@@ -201,7 +201,7 @@ internal partial class ProgressBarItem : RibbonElement
 			{
 				RibbonHost container = Element2.Renderer;
 				if (container != null && !container.IsSizingContent)
-					PropagateLayoutRequest(container.Styles);
+					PropagateLayoutRequest(container.ThemeSet);
 			}
 		}
 	}

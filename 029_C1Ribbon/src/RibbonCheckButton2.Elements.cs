@@ -18,7 +18,7 @@ internal class RibbonCheckButton2 : CheckButtonElement
 
     public override Image GetCheckboxImage(CheckBoxState state)
     {
-        return ((CheckItemButton)Parent).Element2.Renderer.ScrollBarButton.GetCheckBoxImage(state);
+        return ((CheckItemButton)Parent).Element2.Renderer.ThemeSet.GetCheckBoxImage(state);
     }
 
     protected override Image GetCheckboxImage()

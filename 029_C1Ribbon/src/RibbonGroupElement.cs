@@ -563,7 +563,7 @@ internal partial class RibbonGroupElement : DockPanel, IRibbonElementHolder, IAc
         get
         {
             RibbonHost host = _owner.Renderer;
-            return host != null ? host.Style : null;
+            return host != null ? host.RibbonStyle : null;
         }
     }
 

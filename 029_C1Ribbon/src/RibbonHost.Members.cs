@@ -10,17 +10,14 @@ partial interface RibbonHost
 	bool EnableClassicStyle { get; }
 	bool HasChrome { get; }
 	bool IsSizingContent { get; }
-	RibbonThemeSet Styles { get; }
 	void PerformLayout(bool a0);
 	void PerformLayout(bool a0, bool a1);
-	RibbonThemeSet Theme { get; }
 	void InvalidateLayout(bool a0, bool a1);
 	void InvalidateLayout(bool a0);
 	void SetDirty(bool a0, bool a1);
 	void SetDirty(bool a0);
 	bool IgnoreVisible { get; }
 	bool IgnoreEnabled { get; }
-	C1.Win.C1Ribbon.RibbonStyle Style { get; }
 	bool dm { get; }
 	bool eh { get; }
 	bool dk { get; }
@@ -36,7 +33,6 @@ partial interface RibbonHost
 	bool UsesCustomStyle { get; }
 	bool IsStylerBased { get; }
 	System.Windows.Forms.Control PendingFocus { get; set; }
-	RibbonThemeSet ScrollBarButton { get; }
 	bool UseSharedDesign { get; }
 	C1.Win.C1Ribbon.RibbonStyler SharedStyles { get; }
 	bool di { get; }
@@ -85,5 +81,4 @@ partial interface RibbonHost
 
 partial interface RibbonHost
 {
-	C1.Win.C1Ribbon.RibbonStyle CurrentRibbonStyle { get; }
 }

@@ -341,7 +341,7 @@ internal partial class RibbonTrackBarElement : RibbonElement
 			}
 			else
 			{
-				Image var_25 = ((RibbonHost)var_12).Theme.ThemeSeparatorImage;
+				Image var_25 = ((RibbonHost)var_12).ThemeSet.ThemeSeparatorImage;
 				int var_26 = var_25.Width;
 				int var_27 = var_25.Height;
 				int var_21 = (var_14.Height - var_27) / 2 + var_14.Y;

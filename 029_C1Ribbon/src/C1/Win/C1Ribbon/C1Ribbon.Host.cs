@@ -195,9 +195,6 @@ namespace C1.Win.C1Ribbon
 		bool RibbonHost.IsRightToLeft { get { return RightToLeft == RightToLeft.Yes; } }
 		bool RibbonHost.IsCustomStyle { get { return _visualStyle == VisualStyle.Custom; } }
 		RibbonStyler RibbonHost.Styler { get { return Styler; } }
-		RibbonThemeSet RibbonHost.Styles { get { return ThemeSet; } }
-		RibbonStyle RibbonHost.Style { get { return RibbonStyle; } }
-		RibbonStyle RibbonHost.CurrentRibbonStyle { get { return RibbonStyle; } }
 		ImageList RibbonHost.SmallImageList { get { return _smallImages; } }
 		ImageList RibbonHost.LargeImageList { get { return _largeImages; } }
 		ImageList RibbonHost.InternalSmallImageList { get { return _smallImages; } }

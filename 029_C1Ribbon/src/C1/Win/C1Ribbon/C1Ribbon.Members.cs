@@ -100,7 +100,6 @@ namespace C1.Win.C1Ribbon
 		private bool _enableClassicStyleImpl; bool RibbonHost.EnableClassicStyle { get { return _enableClassicStyleImpl; } }
 		private bool _hasChromeImpl; bool RibbonHost.HasChrome { get { return _hasChromeImpl; } }
 		private bool _isSizingContentImpl; bool RibbonHost.IsSizingContent { get { return _isSizingContentImpl; } }
-		RibbonThemeSet RibbonHost.Theme { get { return ((RibbonHost)this).ThemeSet; } }
 		void RibbonHost.InvalidateLayout(bool a0, bool a1) { }
 		void RibbonHost.InvalidateLayout(bool a0) { }
 		private bool _ignoreVisibleImpl; bool RibbonHost.IgnoreVisible { get { return _ignoreVisibleImpl; } }
@@ -115,7 +114,6 @@ namespace C1.Win.C1Ribbon
 		private bool _usesCustomStyleImpl; bool RibbonHost.UsesCustomStyle { get { return _usesCustomStyleImpl; } }
 		private bool _isStylerBasedImpl; bool RibbonHost.IsStylerBased { get { return _isStylerBasedImpl; } }
 		private System.Windows.Forms.Control _pendingFocus; System.Windows.Forms.Control RibbonHost.PendingFocus { get { return _pendingFocus; } set { _pendingFocus = value; } }
-		RibbonThemeSet RibbonHost.ScrollBarButton { get { return ((RibbonHost)this).ThemeSet; } }
 		private bool _useSharedDesignImpl; bool RibbonHost.UseSharedDesign { get { return _useSharedDesignImpl; } }
 		private C1.Win.C1Ribbon.RibbonStyler _sharedStylesImpl; C1.Win.C1Ribbon.RibbonStyler RibbonHost.SharedStyles { get { return _sharedStylesImpl; } }
 		private bool _diImpl; bool RibbonHost.di { get { return _diImpl; } }

@@ -40,17 +40,14 @@ namespace C1.Win.C1Ribbon
 		private bool _enableClassicStyleImpl; bool RibbonHost.EnableClassicStyle { get { return _enableClassicStyleImpl; } }
 		private bool _hasChromeImpl; bool RibbonHost.HasChrome { get { return _hasChromeImpl; } }
 		private bool _isSizingContentImpl; bool RibbonHost.IsSizingContent { get { return _isSizingContentImpl; } }
-		private RibbonThemeSet _stylesImpl; RibbonThemeSet RibbonHost.Styles { get { return _stylesImpl; } }
 		void RibbonHost.PerformLayout(bool a0) { }
 		void RibbonHost.PerformLayout(bool a0, bool a1) { }
-		RibbonThemeSet RibbonHost.Theme { get { return ((RibbonHost)this).ThemeSet; } }
 		void RibbonHost.InvalidateLayout(bool a0, bool a1) { }
 		void RibbonHost.InvalidateLayout(bool a0) { }
 		void RibbonHost.SetDirty(bool a0, bool a1) { }
 		void RibbonHost.SetDirty(bool a0) { }
 		private bool _ignoreVisibleImpl; bool RibbonHost.IgnoreVisible { get { return _ignoreVisibleImpl; } }
 		private bool _ignoreEnabledImpl; bool RibbonHost.IgnoreEnabled { get { return _ignoreEnabledImpl; } }
-		private C1.Win.C1Ribbon.RibbonStyle _styleImpl; C1.Win.C1Ribbon.RibbonStyle RibbonHost.Style { get { return _styleImpl; } }
 		private bool _dmImpl; bool RibbonHost.dm { get { return _dmImpl; } }
 		private bool _ehImpl; bool RibbonHost.eh { get { return _ehImpl; } }
 		private bool _dkImpl; bool RibbonHost.dk { get { return _dkImpl; } }
@@ -64,7 +61,6 @@ namespace C1.Win.C1Ribbon
 		private bool _usesCustomStyleImpl; bool RibbonHost.UsesCustomStyle { get { return _usesCustomStyleImpl; } }
 		private bool _isStylerBasedImpl; bool RibbonHost.IsStylerBased { get { return _isStylerBasedImpl; } }
 		private System.Windows.Forms.Control _pendingFocus; System.Windows.Forms.Control RibbonHost.PendingFocus { get { return _pendingFocus; } set { _pendingFocus = value; } }
-		RibbonThemeSet RibbonHost.ScrollBarButton { get { return ((RibbonHost)this).ThemeSet; } }
 		private bool _useSharedDesignImpl; bool RibbonHost.UseSharedDesign { get { return _useSharedDesignImpl; } }
 		private C1.Win.C1Ribbon.RibbonStyler _sharedStylesImpl; C1.Win.C1Ribbon.RibbonStyler RibbonHost.SharedStyles { get { return _sharedStylesImpl; } }
 		private bool _diImpl; bool RibbonHost.di { get { return _diImpl; } }
@@ -108,7 +104,6 @@ namespace C1.Win.C1Ribbon
 		private bool _enableScalingImpl; bool RibbonHost.EnableScaling { get { return _enableScalingImpl; } }
 		private C1.Win.C1Ribbon.RibbonStyler _defaultFontImpl; C1.Win.C1Ribbon.RibbonStyler RibbonHost.DefaultFont { get { return _defaultFontImpl; } }
 		void RibbonHost.UpdateLayoutDirection() { }
-		private C1.Win.C1Ribbon.RibbonStyle _currentRibbonStyleImpl; C1.Win.C1Ribbon.RibbonStyle RibbonHost.CurrentRibbonStyle { get { return _currentRibbonStyleImpl; } }
 		RibbonHost IRibbonElement.Host { get { return this; } }
 		private C1.Win.C1Ribbon.C1Ribbon _ribbonImpl; C1.Win.C1Ribbon.C1Ribbon IRibbonElement.Ribbon { get { return _ribbonImpl; } }
 		RibbonHost IRibbonElement.RibbonHost { get { return this; } }

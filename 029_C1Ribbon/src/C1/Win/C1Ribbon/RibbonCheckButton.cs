@@ -29,7 +29,7 @@ namespace C1.Win.C1Ribbon
 
         public override Image GetCheckboxImage(CheckBoxState states)
         {
-            return ((RibbonMenuItemButton)this.Parent).Element2.Renderer.ScrollBarButton.GetCheckBoxImage(states);
+            return ((RibbonMenuItemButton)this.Parent).Element2.Renderer.ThemeSet.GetCheckBoxImage(states);
         }
 
         protected override Image GetCheckboxImage()

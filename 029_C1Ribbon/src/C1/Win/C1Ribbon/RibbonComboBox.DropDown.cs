@@ -812,7 +812,7 @@ namespace C1.Win.C1Ribbon
 		}
 		internal RibbonStyle CurrentRibbonStyle
 		{
-			get { return OwnerControl.Element2.RibbonHost.CurrentRibbonStyle; }
+			get { return OwnerControl.Element2.RibbonHost.RibbonStyle; }
 		}
 		internal bool IsDisabledState
 		{
