@@ -173,6 +173,23 @@ Public Class MonitorTests
         End Try
     End Sub
 
+    ' The list of an employer (its own prices and the standard ones it lacks) comes in order of description.
+    <Fact>
+    Public Sub GuidaAllaFattura_ListinoDiUnErogante_InOrdineDiDescrizione()
+        Esegui(csGen, "DELETE FROM GF_AttivitaSvolte", "DELETE FROM GF_Listino", "DELETE FROM GF_Attivita",
+               "INSERT INTO GF_Attivita (Descrizione, Prezzo, isPeriodo, isPercentuale) VALUES ('Zeta', 50, 0, 0)",
+               "INSERT INTO GF_Attivita (Descrizione, Prezzo, isPeriodo, isPercentuale) VALUES ('Beta', 50, 0, 0)",
+               "INSERT INTO GF_Attivita (Descrizione, Prezzo, isPeriodo, isPercentuale) VALUES ('Alfa', 50, 0, 0)",
+               "INSERT INTO GF_Listino (IDattivita, CodErogante, Prezzo) SELECT ID, 1, 40 FROM GF_Attivita WHERE Descrizione = 'Alfa'")
+        Dim ta As New APWGEN_GFTableAdapters.vw_GF_AttivitaListinoTableAdapter
+        CType(Membro(ta, "Connection"), SqlConnection).ConnectionString = csGen
+        Dim dt As New APWGEN_GF.vw_GF_AttivitaListinoDataTable
+        ta.FillByErog(dt, 1)
+        For Each t In {dt, ta.GetDataByErog(1)}
+            Assert.Equal({"Alfa", "Beta", "Zeta"}, t.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("Descrizione"))).ToArray())
+        Next
+    End Sub
+
     <Fact>
     Public Sub DettaglioLavoro_RimuoviAttivita_EseguiDE_ChiamateServer()
         Dim cs = Guid.NewGuid()
