@@ -73,4 +73,18 @@ public class C1DateEditTests
             Assert.Equal(1, changed);
         }
     }
+
+    [Fact]
+    public void FirstItemMapFillsTheListAndCaption()
+    {
+        var panelType = typeof(C1DateEdit).Assembly.GetType("C1.Win.Calendar.DropDownListPanel");
+        var panel = Activator.CreateInstance(panelType, true);
+        var map = new System.Collections.Generic.Dictionary<int, string> { { 7, "luglio" }, { 8, "agosto" } };
+
+        panelType.GetProperty("ItemMap", BindingFlags.Instance | BindingFlags.NonPublic).SetValue(panel, map);
+
+        Assert.Equal(7, panelType.GetProperty("SelectedKey").GetValue(panel));
+        var toggle = panelType.GetProperty("ToggleButton", BindingFlags.Instance | BindingFlags.NonPublic).GetValue(panel);
+        Assert.Equal("luglio", toggle.GetType().GetProperty("Text").GetValue(toggle));
+    }
 }

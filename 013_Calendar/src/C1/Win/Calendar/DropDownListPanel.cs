@@ -140,13 +140,12 @@ namespace C1.Win.Calendar
 			if (this.updatesSuspended)
 				return;
 
-			// The caption is taken before the list is rebuilt, so it is read from the previous
-			// item list.
-			this.UpdateDisplayText();
-
 			this.ItemsPanel.ClearItems();
 			foreach (int i in this.ItemMap.Keys)
 				this.ItemsPanel.AddItem(new ListItemElement(this.ItemMap[i], i));
+
+			// The caption is taken after the list is rebuilt, so it is read from the new item list.
+			this.UpdateDisplayText();
 		}
 
 		// Summary:
