@@ -332,7 +332,7 @@ internal partial class DateTimeEditor : DateFieldController
                     _selectedPart?.Enter();
                 }
             }
-            else if (complete == MatchResult.Rejected && _partIndex + 1 < _parts.Count &&
+            else if (complete == MatchResult.Rejected && _selectedPart.IsEdited && _partIndex + 1 < _parts.Count &&
                 _parts[_partIndex + 1].MatchesChar(e.KeyChar) && !MoveToNextPart(false))
             {
                 _selectedPart?.Enter();

@@ -56,6 +56,17 @@ public class C1DateEditTests
     }
 
     [Fact]
+    public void SeparatorAfterAFullFieldKeepsTheNextField()
+    {
+        var (form, edit, box) = Open();
+        using (form)
+        {
+            Type(box, "20/04/2025");
+            Assert.Equal("20/04/2025", box.Text);
+        }
+    }
+
+    [Fact]
     public void ValueNothingEmptiesTheEditor()
     {
         var (form, edit, box) = Open();
