@@ -253,16 +253,16 @@ internal partial class C1DateEditorHost : InputTextEditor,
 	{
 		switch (m.Msg)
 		{
-			case 0x0303:
+			case 0x0300:
 				if (!ReadOnly && _calendarEditor.ProcessCut())
 					return;
 				break;
-			case 0x0300:
+			case 0x0303:
 
 				if (!ReadOnly && _calendarEditor.ProcessClear())
 					return;
 				break;
-			case 0x0301:
+			case 0x0302:
 				if (!ReadOnly && _calendarEditor.ProcessPaste())
 					return;
 				break;
@@ -277,7 +277,7 @@ internal partial class C1DateEditorHost : InputTextEditor,
 					}
 				}
 				break;
-			case 0x0302:
+			case 0x0301:
 			default:
 				break;
 		}

@@ -85,6 +85,34 @@ public class C1DateEditTests
         }
     }
 
+    static void Send(Control box, int msg)
+    {
+        var m = Message.Create(box.Handle, msg, IntPtr.Zero, IntPtr.Zero);
+        typeof(TextBox).GetMethod("WndProc", BindingFlags.Instance | BindingFlags.NonPublic).Invoke(box, new object[] { m });
+    }
+
+    [Fact]
+    public void ClipboardMessagesReachTheirHandlers()
+    {
+        var (form, edit, box) = Open();
+        using (form)
+        {
+            Type(box, "15032024");
+            Clipboard.SetText("20/04/2025");
+
+            Send(box, 0x0301); // WM_COPY leaves the date alone
+            Assert.Equal("15/03/2024", box.Text);
+
+            Send(box, 0x0302); // WM_PASTE types the clipboard into the fields
+            Assert.Equal("20/04/2025", box.Text);
+
+            box.SelectAll();
+            Send(box, 0x0300); // WM_CUT puts the text on the clipboard
+            Assert.Equal("", box.Text);
+            Assert.Equal("20/04/2025", Clipboard.GetText());
+        }
+    }
+
     [Fact]
     public void FirstItemMapFillsTheListAndCaption()
     {
