@@ -106,6 +106,7 @@ public class C1DateEditTests
             Send(box, 0x0302); // WM_PASTE types the clipboard into the fields
             Assert.Equal("20/04/2025", box.Text);
 
+            Clipboard.SetText("-");
             box.SelectAll();
             Send(box, 0x0300); // WM_CUT puts the text on the clipboard
             Assert.Equal("", box.Text);
