@@ -182,7 +182,7 @@ Partial Public Class ClsF24Tributi
             Dim nF24 As F24.F24Dati = Nothing
             ' Positive amounts always get a line. A nonzero negative gets one only before 201512,
             ' with the payable clamped to 0. Negative 1105 is also read by Genera1627 (before
-            ' 201706) and Genera1629 (201512 to 201705).
+            ' 201512) and Genera1629 (201512 to 201705).
             If TotCC.TNumDP(1105) > 0 Or (TotCC.TNumDP(1105) <> 0 And Parametri.Periodo < "201512") Then
                 nF24 = New F24.F24Dati(Variabili.F24Sezione.Erario, "", "1053", Mese, Anno, TotCC.TNumDP(1105), IIf((Math.Round(TotCC.TNumDP(1105), 2) >= 0), Math.Round(TotCC.TNumDP(1105), 2), 0), 0, 0, 0, 0, False, False, True) With {
                     .CentriDiCosto = TotCC.CodiceCC
@@ -291,7 +291,7 @@ Partial Public Class ClsF24Tributi
             End If
 
             nF24 = Nothing
-            If Parametri.Periodo < "201706" Then
+            If Parametri.Periodo < "201512" Then
                 If TotCC.TNumDP(1105) < 0 Then
                     nF24 = New F24.F24Dati(Variabili.F24Sezione.Erario, "", "1627", "", Anno, TotCC.TNumDP(1105), 0, IIf((Math.Abs(Math.Round(TotCC.TNumDP(1105), 2)) >= 0), Math.Abs(Math.Round(TotCC.TNumDP(1105), 2)), 0), 0, 0, 0, False, False, True) With {
                     .CentriDiCosto = TotCC.CodiceCC

@@ -27,6 +27,22 @@ Public Class F24Tests
         Assert.Equal(150.0, CDbl(Leggi(csLav, "SELECT Sald FROM F_F24Gen WHERE CodErogante = 183 AND Peri LIKE '20250301'")))
     End Sub
 
+    ' March 2016: a negative 1105 (-80) goes out once, as a 1629 credit, set against the 200 withheld (1101).
+    <Fact>
+    Public Sub CreaF24_1105NegativoNel2016VaACreditoSoloIn1629()
+        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags, Stdm) VALUES (184, 'BIANCHI SRL', 1)")
+        Esegui(csLav, "INSERT INTO F_F24Gen (CodErogante, PERI, Azcr) VALUES (184, '20160301', 'BIANCHI SRL')")
+        Esegui(csLav, "INSERT INTO Z_AusMeseTab (CodErogante, Dat2) VALUES (184, '01/03/2016')")
+        Esegui(csLav, "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd) VALUES (184, 1, 1, 'DELTA', 'QUATTRO')")
+        Esegui(csLav, "INSERT INTO Z_NumDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (184, 1, 1101, 200), (184, 1, 1105, -80), (184, 1, 3035, 160)")
+
+        F24.CreaF24(184, csLav, csGen, "201603", "", F24.ListaCentriCosto(), False, 1)
+
+        Assert.Equal("", String.Join(vbLf, Variabili.ListaErrori))
+        Assert.Equal(80.0, CDbl(Leggi(csLav, "SELECT SUM(ImCr) FROM F_F24Erario WHERE CodErogante = 184 AND CoTr IN ('1627', '1629')")))
+        Assert.Equal(120.0, CDbl(Leggi(csLav, "SELECT Sald FROM F_F24Gen WHERE CodErogante = 184 AND Peri LIKE '20160301'")))
+    End Sub
+
     <Fact>
     Public Sub CreaF24_RiportaLeRitenuteDelMeseInErarioETotali()
         Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags, Stdm) VALUES (88, 'ROSSI SRL', 1)")
