@@ -173,7 +173,6 @@ Public Class frmDuplicheAutoEdita
             If GridDuplicheDett.RigheSelezionate.Count > 0 Then
                 For Each rig As C1.Win.FlexGrid.Row In GridDuplicheDett.RigheSelezionate
                     Dim Oggetto = GridDuplicheDett.listaDatiGriglia.FirstOrDefault(Function(x) x.Riga.Equals(CInt(GridDuplicheDett.OutGrid(rig.Index, Colonne.Riga))))
-                    Oggetto.DaDB = False
                     If Not IsNothing(Oggetto) Then
                         'Aggiungo l'oggetto alle righe copiate
                         RigheSelezionate.Add(Oggetto)
@@ -195,7 +194,9 @@ Public Class frmDuplicheAutoEdita
         Try
             ' If nothing has been copied, the user gets a message and the grid is left unchanged.
             If RigheSelezionate.Count > 0 Then
-                For Each rig In RigheSelezionate
+                For Each copiata In RigheSelezionate
+                    ' Each paste adds a new object, so the copied rows and earlier pastes stay as they are.
+                    Dim rig As New DuplicheDettGrid With {.Modificata = copiata.Modificata, .CodErogante = copiata.CodErogante, .Tabella = copiata.Tabella, .D1 = copiata.D1, .A1 = copiata.A1, .D2 = copiata.D2, .A2 = copiata.A2, .No = copiata.No, .Protette = copiata.Protette, .Errore = copiata.Errore}
                     ' DaDB = False marks the row as not coming from the database.
                     rig.DaDB = False
                     ' Pasted rows get Riga and Nuri past the current maximum, so they never

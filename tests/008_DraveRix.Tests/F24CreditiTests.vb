@@ -154,6 +154,32 @@ Public Class F24CreditiTests
         Assert.Equal(2, CInt(Leggi(csLav, "SELECT COUNT(*) FROM Z_TabDuplicheDett WHERE CodErogante = 91 AND Tabella IN (1, 2)")))
     End Sub
 
+    ' Row 1 copied and pasted twice, then saved: the stored rows stay and two new ones follow them.
+    <Fact>
+    Public Sub Funz27_CopiaEIncollaDueVolte_AggiungeDueRighe()
+        Esegui(csLav, "INSERT INTO Z_TabDupliche (CodErogante, ID, Versione, Descrizione) VALUES (95, 1, 'V1', 'MENSILE')")
+        Esegui(csLav, "INSERT INTO Z_TabDuplicheDett (CodErogante, ID, Nuri, Tabella, D1, A1, No, Protette) VALUES (95, 1, 1, 1, '1', '10', 0, 0), (95, 1, 2, 2, '1', '10', 0, 0)")
+
+        Risposte.Start()
+        Using f As New frmDuplicheAutoEdita
+            AddHandler f.Shown, Sub()
+                                    Trova(Of ucComboBox)(f, "cmbVersioneSchema").Valore = "1"
+                                    Dim g = Griglia(f, "GridDuplicheDett")
+                                    g.Select(1, 7)
+                                    g.ContextMenuStrip.Items("CopiaToolStripMenuItem1").PerformClick()
+                                    g.ContextMenuStrip.Items("IncollaToolStripMenuItem1").PerformClick()
+                                    g.ContextMenuStrip.Items("IncollaToolStripMenuItem1").PerformClick()
+                                    Pulsantiera(f, "cmd_1")
+                                    Pulsantiera(f, "cmd_2")
+                                End Sub
+            f.Init(95, csLav, csGen, True)
+        End Using
+        Risposte.Stop()
+
+        Assert.Equal(4, CInt(Leggi(csLav, "SELECT COUNT(*) FROM Z_TabDuplicheDett WHERE CodErogante = 95 AND ID = 1")))
+        Assert.Equal(3, CInt(Leggi(csLav, "SELECT COUNT(*) FROM Z_TabDuplicheDett WHERE CodErogante = 95 AND ID = 1 AND Tabella = 1 AND Nuri IN (1, 3, 4)")))
+    End Sub
+
     ' The table is chosen by its name in the Tabella column's list: Conferma stores its code.
     <Fact>
     Public Sub Funz27_TabellaSceltaPerNome_SalvaIlCodice()
