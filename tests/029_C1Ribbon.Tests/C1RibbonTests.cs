@@ -456,4 +456,34 @@ public class C1RibbonTests
             Assert.False(box.TextBox.Visible);
         }
     }
+
+    // An accessibility client activates the edit part of a numeric box: it takes the focus with its text selected;
+    // deactivating it leaves the focus where it is.
+    [Fact]
+    public void AnAccessibilityClientActivatesTheBoxOfANumericBox()
+    {
+        var (ribbon, tab, _) = Ribbon();
+        var box = new RibbonNumericBox { Label = "Distanza GOTO" };
+        tab.Groups[0].Items.Add(box);
+        box.Value = 60;
+        var other = new TextBox();
+        using (var form = Show(ribbon))
+        {
+            form.Controls.Add(other);
+            form.Activate();
+            other.Focus();
+            Application.DoEvents();
+            var edit = All(ribbon.Element).First(e => e.GetType().Name == "RibbonTextBox2");
+            var accessible = typeof(C1Ribbon).Assembly.GetType("IAccessibleElement");
+
+            accessible.GetMethod("Deactivate").Invoke(edit, null);
+            Application.DoEvents();
+            Assert.False(box.TextBox.Focused);
+
+            accessible.GetMethod("Activate").Invoke(edit, null);
+            Application.DoEvents();
+            Assert.True(box.TextBox.Focused);
+            Assert.Equal(box.TextBox.Text.Length, box.TextBox.SelectionLength);
+        }
+    }
 }

@@ -121,16 +121,16 @@ namespace C1.Win.C1Ribbon
 
 		void IAccessibleElement.Activate()
 		{
-		}
-
-		void IAccessibleElement.Deactivate()
-		{
-			// Deactivation focuses the box and selects all its text, but only when it is enabled
+			// Activation focuses the box and selects all its text, but only when it is enabled
 			// and visible.
 			if (this.IsEnabled && this.IsVisible)
 			{
 				this.FocusAndSelectAll();
 			}
+		}
+
+		void IAccessibleElement.Deactivate()
+		{
 		}
 		#endregion
 
