@@ -411,6 +411,12 @@ Public Class frmAnaLabelCopy
         End If
     End Sub
 
+    ' Binding also changes these boxes when moving between records: only a change in the box that has
+    ' focus counts as a user edit.
+    Private Sub testoModificato(sender As Object, e As EventArgs) Handles txtCodLCopy.TextChanged, txtTitolo.TextChanged, C1DateEdit1.ValueChanged, ComboBox1.SelectedIndexChanged
+        If sender.Focused Then effettuataModifica()
+    End Sub
+
     ''' <returns>Numero di schede LabelCopy1 trovate a seguito del filtro delle varie liste di ricerca</returns>
     Public Function getNumeroSchede() As Integer
         getNumeroSchede = Me.DataSet1.LabelCopy1.Rows.Count
@@ -454,12 +460,14 @@ Public Class frmAnaLabelCopy
     End Function
 
     Private Sub BindingNavigatorPositionItem_TextChanged(sender As System.Object, e As System.EventArgs) Handles BindingNavigatorPositionItem.TextChanged
-        ' The position box text changes on every navigation. Clearing LabelCopyCaricato means
-        ' edits are not flagged until CaricaDati loads rows again.
+        ' The position box text changes on every navigation and refill. LabelCopyCaricato is cleared
+        ' while the grids reload and then set back, so edits to the record moved to are flagged.
+        Dim caricato As Boolean = LabelCopyCaricato
         LabelCopyCaricato = False
         ' Under Mono the position box changes before the bound boxes: the code box takes the current record first.
         txtCodLCopy.DataBindings("Text").ReadValue()
         CaricaDatiGriglie()
+        LabelCopyCaricato = caricato
     End Sub
 
     Private Sub BindingNavigatorMove_Click(sender As System.Object, e As System.EventArgs) Handles BindingNavigatorMoveFirstItem.Click,

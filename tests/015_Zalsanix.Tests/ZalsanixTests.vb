@@ -912,4 +912,34 @@ Public Class ZalsanixTests
         End Using
     End Sub
 
+    ' The album card from the ribbon showing two albums, stepped with its navigator, then a title typed in: closing
+    ' the card asks to save the change, and Yes stores it.
+    <Fact>
+    Public Sub SchedaAlbum_Navigatore_LaModificaChiedeDiSalvareAllaChiusura()
+        Dim codice As String = ""
+        Esegui(Cs, "INSERT INTO LabelCopy (CodLabelCopy, Titolo, Data) VALUES ('LC001', 'PRIMO', '2024-05-02')",
+               "INSERT INTO LabelCopy (CodLabelCopy, Titolo, Data) VALUES ('LC002', 'SECONDO', '2024-05-02')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaLabelCopy")
+                    Selettore(f).SetCodLC("  Tutti")
+                    Application.DoEvents()
+                    Dim scheda As Form = f.ActiveMdiChild
+                    Campo(Of BindingNavigator)(scheda, "bnLCopy").MoveNextItem.PerformClick()
+                    Application.DoEvents()
+                    Dim titolo = Campo(Of TextBox)(scheda, "txtTitolo")
+                    titolo.Focus()
+                    Application.DoEvents()
+                    codice = Campo(Of TextBox)(scheda, "txtCodLCopy").Text
+                    titolo.Text = "NUOVO"
+                    Clic(f, "rb_ALC_Chiudi")
+                End Sub)
+
+            Assert.True(aperti.Count = 1 AndAlso aperti(0).StartsWith("Alcune modifiche non sono state salvate"), String.Join(vbLf, aperti))
+        End Using
+        Assert.Equal("NUOVO", Leggi(Cs, "SELECT Titolo FROM LabelCopy WHERE CodLabelCopy = '" & codice & "'").Rows(0)(0))
+    End Sub
+
 End Class
