@@ -575,17 +575,25 @@ Public Class frmAnaBrani
         End If
     End Sub
 
+    ' Binding also changes these boxes when moving between records: only a change in the box that has
+    ' focus counts as a user edit.
+    Private Sub testoModificato(ByVal sender As Object, ByVal e As EventArgs) Handles txtISRC.TextChanged, txtTitolo.TextChanged, DataRegistrazione.ValueChanged, cbDisabilita.ValueChanged
+        If sender.Focused Then effettuataModifica()
+    End Sub
+
     Public Function getNumeroSchede() As Integer
         Return DataSet1.Brani1.Rows.Count
     End Function
 
     Private Sub BindingNavigatorPositionItem_TextChanged(ByVal sender As System.Object, ByVal e As EventArgs) Handles BindingNavigatorPositionItem.TextChanged
-        ' Moving to another record stops edits from being flagged until CaricaDati or
-        ' AggiungiScheda sets BranoCaricato again.
+        ' Moving to another record stops edits from being flagged while the grids reload;
+        ' BranoCaricato is then set back, so edits to the record moved to are flagged.
+        Dim caricato As Boolean = BranoCaricato
         BranoCaricato = False
         ' Under Mono the position box changes before the bound boxes: the code box takes the current record first.
         txtISRC.DataBindings("Text").ReadValue()
         CaricaDatiGriglie()
+        BranoCaricato = caricato
     End Sub
 
     Private Sub BindingNavigatorMove_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BindingNavigatorMoveLastItem.Click, BindingNavigatorMoveNextItem.Click, BindingNavigatorMovePreviousItem.Click, BindingNavigatorMoveFirstItem.Click

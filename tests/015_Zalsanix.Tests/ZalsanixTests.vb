@@ -942,4 +942,33 @@ Public Class ZalsanixTests
         Assert.Equal("NUOVO", Leggi(Cs, "SELECT Titolo FROM LabelCopy WHERE CodLabelCopy = '" & codice & "'").Rows(0)(0))
     End Sub
 
+    ' The same on the track card: two tracks, stepped with the navigator, a title typed in; closing asks to save.
+    <Fact>
+    Public Sub SchedaBrano_Navigatore_LaModificaChiedeDiSalvareAllaChiusura()
+        Dim codice As String = ""
+        Esegui(Cs, "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400001', '2024-05-02', 'ALBA')",
+               "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400002', '2024-05-02', 'TRAMONTO')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaBrani")
+                    Selettore(f).SetISRC("  Tutti")
+                    Application.DoEvents()
+                    Dim scheda As Form = f.ActiveMdiChild
+                    Campo(Of BindingNavigator)(scheda, "bnBrani").MoveNextItem.PerformClick()
+                    Application.DoEvents()
+                    Dim titolo = Campo(Of TextBox)(scheda, "txtTitolo")
+                    titolo.Focus()
+                    Application.DoEvents()
+                    codice = Campo(Of TextBox)(scheda, "txtISRC").Text
+                    titolo.Text = "NUOVO"
+                    Clic(f, "rbn_AB_Chiudi")
+                End Sub)
+
+            Assert.True(aperti.Count = 1 AndAlso aperti(0).StartsWith("Alcune modifiche non sono state salvate"), String.Join(vbLf, aperti))
+        End Using
+        Assert.Equal("NUOVO", Leggi(Cs, "SELECT Titolo FROM Brani WHERE ISRC = '" & codice & "'").Rows(0)(0))
+    End Sub
+
 End Class
