@@ -610,9 +610,9 @@ Public Class frmXLSEsegui
 
                         For Each comando As Comandi In listaComandi
 
-                            ' Positive codes are written verbatim. The closing EXEC carries
-                            ' tipoCampo, so it is also written whenever a value in this row was
-                            ' rejected.
+                            ' Positive codes are written verbatim and not run. The closing EXEC
+                            ' carries tipoCampo, so it is written instead of run whenever a value
+                            ' in this row was rejected. Every other statement is run.
                             If comando.errore > 0 Then
 
                                 LOGWrite(logName, comando.istruzione, False)
@@ -636,6 +636,11 @@ Public Class frmXLSEsegui
                                         End If
 
                                 End Select
+
+                                Using cn As New Microsoft.Data.SqlClient.SqlConnection(GlobParametri.ConnStrings.Lav), cmd As New Microsoft.Data.SqlClient.SqlCommand(comando.istruzione, cn)
+                                    cn.Open()
+                                    cmd.ExecuteNonQuery()
+                                End Using
 
                                 contatore += 1
 

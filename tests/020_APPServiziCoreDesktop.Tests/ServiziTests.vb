@@ -585,6 +585,33 @@ Public Class ServiziTests
         Assert.Contains("EXEC UP_IndirizziMigraDipendente 93, 1, ", log)
     End Sub
 
+    ' FUNZ=11 runs the statements it makes for a row of a new employer and employee: both are created, the
+    ' mapped DP 13 (tax code) updates the employee and DP 150 gets its text value.
+    <Fact>
+    Public Sub Funz11_EsegueLeIstruzioniDelloSchema()
+        Esegui("APWGEN", "INSERT INTO T_CampiDP (IDDP, Deco, Campo, Tipo, Lung) VALUES (13, 'Codice fiscale', 'Cofi', 'CF', 16)")
+        Esegui("APWCORRENTE", "INSERT INTO Z_TabPersonaliEx (CodErogante, IDTab, Riga, Descri, DP) VALUES (13, 9, 1, 'Ditta', -2), (13, 9, 2, 'Matricola', -1), (13, 9, 3, 'CF', 13), (13, 9, 4, 'Note', 150)")
+        Dim file As String = Foglio("esegui11.xlsx", {New Object() {"Ditta", "Matricola", "CF", "Note"}, New Object() {95, 1, "BNCLRA85B41F205X", "PART TIME"}})
+        Dim fatto As Boolean = False
+
+        AvviaInterno("FUNZ=11 EROG=13", Sub(f)
+                                             If Not fatto AndAlso f.GetType.Name = "frmXLSEsegui" AndAlso f.Visible Then
+                                                 fatto = True
+                                                 CType(Controllo(f, "txtPercorso"), Windows.Forms.Control).Text = file
+                                                 CType(Controllo(f, "txtCodiceSchema"), Windows.Forms.Control).Text = "9"
+                                                 Premi(f, 4)
+                                                 Premi(f, 1)
+                                                 Premi(f, 2)
+                                             ElseIf f.Modal AndAlso f.GetType.Name <> "frmXLSEsegui" Then
+                                                 f.Close()
+                                             End If
+                                         End Sub)
+
+        Assert.Equal(1, CInt(Leggi("APWCORRENTE", "SELECT COUNT(*) FROM G_AnaErog WHERE CodErogante = 95")))
+        Assert.Equal("BNCLRA85B41F205X", CStr(Leggi("APWCORRENTE", "SELECT Cofi FROM Z_AnaDP WHERE CodErogante = 95 AND CodDipendente = 1")))
+        Assert.Equal("PART TIME", CStr(Leggi("APWCORRENTE", "SELECT ValoreDP FROM Z_TestiDP_Per WHERE CodErogante = 95 AND CodDipendente = 1 AND CodDP = 150")))
+    End Sub
+
     ' FUNZ=11: the schema's code and name are typed into their boxes and Salva schema saves the sheet's columns
     ' mapped on the grid under them (Z_TabPersonaliEx).
     <Fact>
