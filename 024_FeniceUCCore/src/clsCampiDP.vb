@@ -115,14 +115,14 @@ in CaricaTCampiDP of clsCampiDP")
 
   ''' <summary>
   ''' The overload taking a Double targets the numeric table. CStr formats the value with the
-  ''' current culture before PuntoToVirgola.
+  ''' current culture; PuntoToVirgola with VirgolaInPunto gives it the decimal point that SQL reads.
   ''' </summary>
   Public Function InserisciDPStringa(CodErogante As Integer, CodPercipiente As Integer, DP As Integer, valore As Double) As String
     Dim Sql As String = ""
     Try
       'valore DP
       Sql = "INSERT INTO Z_NumDP_Per (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES ("
-      Sql &= CodErogante & ", " & CodPercipiente & ", " & DP & ", " & PuntoToVirgola(CStr(valore)) & ")"
+      Sql &= CodErogante & ", " & CodPercipiente & ", " & DP & ", " & PuntoToVirgola(CStr(valore), True) & ")"
     Catch ex As Exception
       MsgBox(ex.Message & vbCrLf & "in procedure InserisciDPStringa of clsCampiDP", MsgBoxStyle.Exclamation)
     End Try

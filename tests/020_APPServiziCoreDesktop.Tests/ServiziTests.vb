@@ -590,8 +590,8 @@ Public Class ServiziTests
     <Fact>
     Public Sub Funz11_EsegueLeIstruzioniDelloSchema()
         Esegui("APWGEN", "INSERT INTO T_CampiDP (IDDP, Deco, Campo, Tipo, Lung) VALUES (13, 'Codice fiscale', 'Cofi', 'CF', 16)")
-        Esegui("APWCORRENTE", "INSERT INTO Z_TabPersonaliEx (CodErogante, IDTab, Riga, Descri, DP) VALUES (13, 9, 1, 'Ditta', -2), (13, 9, 2, 'Matricola', -1), (13, 9, 3, 'CF', 13), (13, 9, 4, 'Note', 150)")
-        Dim file As String = Foglio("esegui11.xlsx", {New Object() {"Ditta", "Matricola", "CF", "Note"}, New Object() {95, 1, "BNCLRA85B41F205X", "PART TIME"}})
+        Esegui("APWCORRENTE", "INSERT INTO Z_TabPersonaliEx (CodErogante, IDTab, Riga, Descri, DP) VALUES (13, 9, 1, 'Ditta', -2), (13, 9, 2, 'Matricola', -1), (13, 9, 3, 'CF', 13), (13, 9, 4, 'Note', 150), (13, 9, 5, 'Ore', 1500)")
+        Dim file As String = Foglio("esegui11.xlsx", {New Object() {"Ditta", "Matricola", "CF", "Note", "Ore"}, New Object() {95, 1, "BNCLRA85B41F205X", "PART TIME", 12.5}})
         Dim fatto As Boolean = False
 
         AvviaInterno("FUNZ=11 EROG=13", Sub(f)
@@ -610,6 +610,7 @@ Public Class ServiziTests
         Assert.Equal(1, CInt(Leggi("APWCORRENTE", "SELECT COUNT(*) FROM G_AnaErog WHERE CodErogante = 95")))
         Assert.Equal("BNCLRA85B41F205X", CStr(Leggi("APWCORRENTE", "SELECT Cofi FROM Z_AnaDP WHERE CodErogante = 95 AND CodDipendente = 1")))
         Assert.Equal("PART TIME", CStr(Leggi("APWCORRENTE", "SELECT ValoreDP FROM Z_TestiDP_Per WHERE CodErogante = 95 AND CodDipendente = 1 AND CodDP = 150")))
+        Assert.Equal(12.5, CDbl(Leggi("APWCORRENTE", "SELECT ValoreDP FROM Z_NumDP_Per WHERE CodErogante = 95 AND CodDipendente = 1 AND CodDP = 1500")))
     End Sub
 
     ' FUNZ=11: the schema's code and name are typed into their boxes and Salva schema saves the sheet's columns
