@@ -371,7 +371,7 @@ Public Class cntSEPA
                     If Microsoft.VisualBasic.Right(destin, 1) = "\" Then destin = Microsoft.VisualBasic.Left(destin, Microsoft.VisualBasic.Len(destin) - 1)
                     ' The file is created in destin, and an existing file of the same name is
                     ' overwritten.
-                    Using writer As New Xml.XmlTextWriter(destin & "\" & FileName, New System.Text.UTF8Encoding(NoBOM))
+                    Using writer As New Xml.XmlTextWriter(destin & "\" & FileName, New System.Text.UTF8Encoding(Not NoBOM))
 
                     ' True writes standalone="yes" in the XML declaration.
                     writer.WriteStartDocument(True)

@@ -1064,4 +1064,9 @@ Partial Public Class cntXMLArchibox
 
         End If
     End Sub
+
+    Private Sub cntXMLArchibox_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        If GlobERO IsNot Nothing Then GlobERO.Dispose()
+        If GlobGEN IsNot Nothing Then GlobGEN.Dispose()
+    End Sub
 End Class

@@ -284,6 +284,8 @@ Public Class cntZenlario
             End If
         Catch ex As Exception
             MsgBox("Error " & Err.Number & " (" & Err.Description & ") in procedure GetValore")
+        Finally
+            cn.Close()
         End Try
     End Function
     Public Function GetAbilitazione(ByVal IDProg As Integer) As String

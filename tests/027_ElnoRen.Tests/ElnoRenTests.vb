@@ -126,6 +126,10 @@ Public Class ElnoRenTests
             Assert.Equal({"ROSSI MARIO", "VERDI MARIO"}, bonifici.Select(Function(b) b.Element(ns + "Cdtr").Element(ns + "Nm").Value).ToArray())
             Assert.Equal("IT60X0542811101000000654321", bonifici(1).Descendants(ns + "IBAN").First().Value)
             Assert.Equal("1500.5", bonifici(0).Descendants(ns + "InstdAmt").First().Value)
+            ' the byte order mark by default, none with NoBOM
+            Assert.Equal({&HEF, &HBB, &HBF}, File.ReadAllBytes(Path.Combine(cartella, nome)).Take(3).Select(Function(b) CInt(b)).ToArray())
+            ctl.CreaXMLSEPA("821", cartella, "2026-03-31", "2026-03-31", "0000100002", NoBOM:=True)
+            Assert.Equal(AscW("<"), CInt(File.ReadAllBytes(Path.Combine(cartella, nome))(0)))
         End Using
         Directory.Delete(cartella, True)
     End Sub
@@ -466,9 +470,10 @@ Public Class ElnoRenTests
         Esegui(csLav, "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd) VALUES (871, 4, 1, 'ROSSI', 'MARIO')")
         Dim testi As New List(Of String)
         Dim ctl As New cntXMLArchibox
+        Const piccolo As String = "Max Pool Size=2;Connect Timeout=3"
         Using f As Form = SuForm(ctl), t As Timer = Messaggi(testi)
-            ctl.ImpostaConnectionString = csLav
-            ctl.ImpostaConnectionStringGEN = csGen
+            ctl.ImpostaConnectionString = csLav & piccolo
+            ctl.ImpostaConnectionStringGEN = csGen & piccolo
             ctl.ALAPAGPLUSPath = Path.Combine(radice.FullName, "027_ElnoRen")
             ctl.IDUtente = 8711 : ctl.CodErogante = 871 : ctl.CodDipendente = 4 : ctl.IDStudio = "S1" : ctl.Utente = "mario"
             ctl.NomeArchivio = "Paghe" : ctl.TipoDocumento = "CE" : ctl.NomeFile = "CE871-4" : ctl.Periodo = "01/03/2026"
@@ -487,7 +492,27 @@ Public Class ElnoRenTests
             Assert.Equal("F24", f24.Descendants("Field").Single(Function(c) c.Element("FieldId").Value = "TPDOC").Element("FieldValue").Value)
             Assert.Equal("MODELLO F24", f24.Descendants("Description").Single().Value)
         End Using
+        ' the control gone, its connections are back in the pools
+        For Each cs In {csLav & piccolo, csGen & piccolo}
+            Using a As New SqlConnection(cs), b As New SqlConnection(cs)
+                a.Open() : b.Open()
+            End Using
+        Next
         Directory.Delete(condivisione, True)
+    End Sub
+
+    <Fact>
+    Public Sub cntZenlario_LoginEPasswordLettiUnoDopoLAltro_ConUnaSolaConnessione()
+        Esegui(csGen, "INSERT INTO A_TBConf (Chiave, IDUtente, Valore) VALUES ('zenlaRioLogin', 8731, 'mario')")
+        Esegui(csGen, "INSERT INTO A_TBConf (Chiave, IDUtente, Valore) VALUES ('zenlaRioPassword', 8731, 'segreta')")
+        Dim testi As New List(Of String)
+        Dim ctl As New cntZenlario
+        Using f As Form = SuForm(ctl), t As Timer = Messaggi(testi)
+            ' a pool of one connection: each reading gives it back
+            ctl.ParametriConnessione = csGen & "Max Pool Size=1;Connect Timeout=3"
+            Assert.Equal({"mario", "segreta"}, {ctl.GetValore("zenlaRioLogin", 8731), ctl.GetValore("zenlaRioPassword", 8731)})
+            Assert.Empty(testi)
+        End Using
     End Sub
 
     <Fact>
