@@ -466,6 +466,7 @@ Public Class clsArchiviazione
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         End Try
+        Connessione.Close()
 
         ' Returns the file name only, not the full path. The result is "" when no row matches.
         Return NomeArchivio
@@ -586,6 +587,7 @@ Public Class clsArchiviazione
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         End Try
+        Connessione.Close()
 
         Return NomeArchivio
 
@@ -663,6 +665,7 @@ Public Class clsArchiviazione
         Catch ex As Exception
             MsgBox(Err.Description, MsgBoxStyle.Exclamation)
         End Try
+        Connessione.Close()
 
         Return NomeFile
 

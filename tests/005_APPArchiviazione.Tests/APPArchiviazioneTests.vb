@@ -50,6 +50,22 @@ Public Class APPArchiviazioneTests
         Assert.Equal(dati, File.ReadAllBytes(Path.Combine(uscita, nome)))
     End Sub
 
+    ' The extract calls give their connection back, also when no row matches: with a pool of one connection
+    ' (one pool each), a second call still gets it.
+    <Fact>
+    Public Sub EstraiFile_SenzaRiga_RilasciaLaConnessione()
+        Dim cs As String = SqlStandIn.Shared.ConnectionString("APWARCH1") & "Connect Timeout=5;Max Pool Size=1;Application Name="
+        Dim csGen As String = SqlStandIn.Shared.ConnectionString("APWGEN") & "Connect Timeout=5;Max Pool Size=1;"
+        Dim uscita As String = NuovaCartella()
+        Leggi(SqlStandIn.Shared.ConnectionString("APWARCH1"), "SELECT 1")
+        Leggi(SqlStandIn.Shared.ConnectionString("APWGEN"), "SELECT 1")
+        For i As Integer = 1 To 2
+            Assert.Equal("", clsArchiviazione.APPEstraiFile(cs & "Estrai", "999999", uscita))
+            Assert.Equal("", clsArchiviazione.APPEstraiFileVela(cs & "Vela", "999999", uscita))
+            Assert.Equal("x.pdf", clsArchiviazione.APPEstraiFileMonitor(csGen, "nessuna", "x.pdf"))
+        Next
+    End Sub
+
     ' APPDeleteFile removes the rows of that employee, period and type only.
     <Fact>
     Public Sub DeleteFile_CancellaSoloIlDocumentoIndicato()
