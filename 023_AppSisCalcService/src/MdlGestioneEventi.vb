@@ -37,7 +37,7 @@ Module MdlGestioneEventi
         Reg_StampaLU = 31
         Reg_ModUNIEMENS = 32
         Reg_ArchiviaLU = 33
-        Reg_ArchiviaTabPer = 34
+        Reg_ArchiviaTabPer = 48
         Reg_ForzaDuplicheAuto = 35
         Reg_ModificaAliquota = 36
         Reg_ArchiviaModifiche = 37
