@@ -13,10 +13,6 @@ Public Class RegistroEventi
         Reg_Avvio = 1
         Reg_Chiudi = 2
         Reg_ModOpzioni = 3
-        ''' <summary>
-        ''' Reg_ArchiviaTabPer has the same value, 34, so both are logged through the empty-text
-        ''' branch.
-        ''' </summary>
         Reg_ModOpzioniU = 34
 
         'Sezione anagrafica
@@ -49,7 +45,7 @@ Public Class RegistroEventi
         Reg_StampaLU = 31
         Reg_ModUNIEMENS = 32
         Reg_ArchiviaLU = 33
-        Reg_ArchiviaTabPer = 34
+        Reg_ArchiviaTabPer = 48
         Reg_ForzaDuplicheAuto = 35
         Reg_ModificaAliquota = 36
         Reg_ArchiviaModifiche = 37
@@ -165,7 +161,7 @@ Public Class RegistroEventi
                     stTesto = "Erogante: " & Format(n1, "000") & " - Percipiente: " & Format(n2, "00000") & " " & stringa
                 Case E_Eventi.Reg_ModTabella, E_Eventi.Reg_RipristinoArchivi, E_Eventi.Reg_InviaMailValidazione, E_Eventi.Reg_InviaMailEmissDoc, E_Eventi.Reg_GF_Errore, E_Eventi.Reg_GF_AttivitaSvolta, E_Eventi.Reg_GF_CreataFattura, E_Eventi.Reg_GF_Elimina_AttivitaSvolta, E_Eventi.Reg_GF_Elimina_VoceListinoPers
                     stTesto = stringa & " - Erogante: " & Format(n1, "000")
-                Case E_Eventi.Reg_CreaUtente, E_Eventi.Reg_ModUtente, E_Eventi.Reg_CancUtente, E_Eventi.Reg_InsSelettivo, E_Eventi.Reg_StampaLU, E_Eventi.Reg_ModUNIEMENS, E_Eventi.Reg_ArchiviaLU, E_Eventi.Reg_ModificaAliquota, E_Eventi.Reg_ArchiviaModifiche, E_Eventi.Reg_RichiestaServizio, E_Eventi.Reg_BackupDBSQL, E_Eventi.Reg_CambioDBLavoro, E_Eventi.Reg_AggiornaDB, E_Eventi.Reg_IndiciDB
+                Case E_Eventi.Reg_CreaUtente, E_Eventi.Reg_ModUtente, E_Eventi.Reg_CancUtente, E_Eventi.Reg_InsSelettivo, E_Eventi.Reg_StampaLU, E_Eventi.Reg_ModUNIEMENS, E_Eventi.Reg_ArchiviaLU, E_Eventi.Reg_ModificaAliquota, E_Eventi.Reg_ArchiviaModifiche, E_Eventi.Reg_RichiestaServizio, E_Eventi.Reg_ArchiviaTabPer, E_Eventi.Reg_BackupDBSQL, E_Eventi.Reg_CambioDBLavoro, E_Eventi.Reg_AggiornaDB, E_Eventi.Reg_IndiciDB
                     stTesto = stringa
                 Case E_Eventi.Reg_DuplicaArchivi, E_Eventi.Reg_Storicizza, E_Eventi.Reg_Elaborazione, E_Eventi.Reg_SalvaF24, E_Eventi.Reg_EliminaF24, E_Eventi.Reg_CreaF24, E_Eventi.Reg_Inizializza, E_Eventi.Reg_ForzaDuplicheAuto, E_Eventi.Reg_ModificaSC, E_Eventi.Reg_CreaSC, E_Eventi.Reg_EliminaSC, E_Eventi.Reg_SostituisciSC, E_Eventi.Reg_ModificaPresenzeENPALS, E_Eventi.Reg_GenerazioneFileZip, E_Eventi.Reg_SbloccaPresenzeWEB, E_Eventi.Reg_BloccaPresenzeWEB, E_Eventi.Reg_CancellaIndirizziCessati, E_Eventi.Reg_ImportaDati770
                     stTesto = "Erogante: " & Format(n1, "000") & " " & stringa

@@ -61,11 +61,13 @@ Public Class RegistroEventiTests
         Dim server As String = SqlStandIn.Shared.Server
         RegistroEventi.RegistraEvento(7, 5, 1, server, "APWTMP", 12, 42)
         RegistroEventi.RegistraEvento(14, 5, 1, server, "", 3, -1, "", "", "Tabella IRPEF")
+        RegistroEventi.RegistraEvento(RegistroEventi.E_Eventi.Reg_ArchiviaTabPer, 5, 1, server, "", -1, -1, "", "", "Tabella percipienti")
 
         Dim dt = Leggi(SqlStandIn.Shared.ConnectionString("FENGEN"), "SELECT IDEvento, Descrizione, DB FROM E_RegistroEventi ORDER BY IDRegistro")
         Assert.Equal("Erogante: 012 - Percipiente: 00042", dt.Rows(0)("Descrizione"))
         Assert.Equal(1, CInt(dt.Rows(0)("DB")))
         Assert.Equal("Tabella IRPEF - Erogante: 003", dt.Rows(1)("Descrizione"))
+        Assert.Equal("Tabella percipienti", dt.Rows(2)("Descrizione"))
     End Sub
 
     <Fact>
