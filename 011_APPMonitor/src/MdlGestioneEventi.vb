@@ -98,7 +98,7 @@ Module MdlGestioneEventi
     ' 302 archivia uni.l.
     Reg_ArchiviaLU = 33
     ' 303 archivia Tabella Percipienti
-    Reg_ArchiviaTabPer = 34
+    Reg_ArchiviaTabPer = 48
     ' 304 Forza duplice Automatico
     Reg_ForzaDuplicheAuto = 35
     ' 307 Modificata aliquota percipiente

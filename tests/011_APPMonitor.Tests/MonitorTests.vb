@@ -458,4 +458,13 @@ Public Class MonitorTests
         Assert.Equal({"fic_CompanyID=1", "fic_Token=token"}, salvate.Rows.Cast(Of DataRow).Select(Function(r) r("Chiave") & "=" & r("Valore")).ToArray())
     End Sub
 
+    ' The archive-table event has a code of its own, apart from the options change (34), and is logged with its text.
+    <Fact>
+    Public Sub RegistraEvento_ArchiviaTabPer_RegistraIlTestoPassato()
+        Dim evento = [Enum].Parse(programma.GetType("APP_Monitor.MdlGestioneEventi+E_Eventi"), "Reg_ArchiviaTabPer")
+        programma.GetType("APP_Monitor.MdlGestioneEventi").GetMethod("RegistraEvento").Invoke(Nothing, {evento, -1, -1, "Tabella percipienti", "", False, Nothing, "APWCORRENTE"})
+
+        Assert.Equal(1, Leggi(csGen, "SELECT IDRegistro FROM E_RegistroEventi WHERE IDEvento = " & CInt(evento) & " AND Descrizione = 'Tabella percipienti'").Rows.Count)
+    End Sub
+
 End Class
