@@ -45,12 +45,8 @@ Module MdlGestioneEventi
         Reg_StampaLU
         Reg_ModUNIEMENS
         Reg_ArchiviaLU
-        ''' <summary>
-        ''' Counting up from Reg_ModCollocamento = 18, this member also equals 34, the value of
-        ''' Reg_ModOpzioniU.
-        ''' </summary>
-        Reg_ArchiviaTabPer
-        Reg_ForzaDuplicheAuto
+        Reg_ArchiviaTabPer = 48
+        Reg_ForzaDuplicheAuto = 35
         Reg_ModificaAliquota
         Reg_ArchiviaModifiche
         Reg_EliminaCertificazioni
@@ -116,8 +112,6 @@ Module MdlGestioneEventi
                     SQL = SQL & "'" & MyInstr(Left(stringa, 200), "'") & " '"
                     Dettaglio = stringa
 
-                ' 34 also lies in 31 To 34 below, but Select Case runs only the first matching
-                ' branch, so code 34 always logs an empty summary.
                 Case 1 To 3, 34
                     SQL = SQL & "''"
 
@@ -132,7 +126,7 @@ Module MdlGestioneEventi
                 Case 14, 226
                     SQL = SQL & "'" & MyInstr(stringa, "'") & " - Erogante: " & strEr & "'"
 
-                Case 15 To 17, 29, 31 To 34, 36 To 37, 227, 237 To 238
+                Case 15 To 17, 29, 31 To 33, 36 To 37, 48, 227, 237 To 238
                     SQL = SQL & "'" & MyInstr(stringa, "'") & "'"
 
                 Case 22 To 28, 35, 39 To 42, 301, 303, 400 To 403

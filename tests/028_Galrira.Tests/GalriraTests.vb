@@ -514,4 +514,14 @@ UPDATE Z_SCaTe SET Totalizzatori = 'AB', Inib = 2 WHERE CodErogante = 298 AND Co
         End Using
     End Sub
 
+    ' The archive-table event has a code of its own, apart from the options change (34), and is logged with its text.
+    <Fact>
+    Public Sub RegistraEvento_ArchiviaTabPer_RegistraIlTestoPassato()
+        CreaErogante(300)
+
+        RegistraEvento(E_Eventi.Reg_ArchiviaTabPer, -1, -1, "Tabella percipienti")
+
+        Assert.Equal(1, CInt(Leggi(csGen, "SELECT COUNT(*) FROM E_RegistroEventi WHERE IDEvento = " & E_Eventi.Reg_ArchiviaTabPer & " AND Descrizione = 'Tabella percipienti'")))
+    End Sub
+
 End Class
