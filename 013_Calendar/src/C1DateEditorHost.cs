@@ -88,7 +88,7 @@ internal partial class C1DateEditorHost : InputTextEditor,
 			if (_calendarEditor.HasActiveSegment || _calendarEditor.SelectField(_dateEditor.InitialField, false))
 				return true;
 		}
-		return _calendarEditor.SelectField(DateTimeField.DayOfMonth, false);
+		return _calendarEditor.SelectField(field == DateTimeField.None ? DateTimeField.DayOfMonth : field, false);
 	}
 
 	#endregion

@@ -115,6 +115,19 @@ public class C1DateEditTests
     }
 
     [Fact]
+    public void SpinChangesTheFieldAskedFor()
+    {
+        var (form, edit, box) = Open();
+        using (form)
+        {
+            Type(box, "15032024");
+            var spin = typeof(C1DateEdit).Assembly.GetType("DateTextBox").GetMethod("SpinUp");
+            spin.Invoke(box, new object[] { C1.Win.Calendar.DateEdit.DateTimeField.Month });
+            Assert.Equal("15/04/2024", box.Text);
+        }
+    }
+
+    [Fact]
     public void FirstItemMapFillsTheListAndCaption()
     {
         var panelType = typeof(C1DateEdit).Assembly.GetType("C1.Win.Calendar.DropDownListPanel");
