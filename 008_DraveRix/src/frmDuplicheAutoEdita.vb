@@ -532,7 +532,7 @@ Public Class frmDuplicheAutoEdita
                         Case Colonne.D1, Colonne.A1
                             ' Unlike the other database ranges, this one is not filtered by
                             ' CodErogante, so it covers every contract code in the table.
-                            Using ctx As New EvmeLin.APWGENContext(Parametri.ConnStringLav)
+                            Using ctx As New EvmeLin.APWGENContext(Parametri.ConnStringGen)
                                 Dim min = ctx.TTabContrattis.Min(Function(x) x.Codice)
                                 Dim max = ctx.TTabContrattis.Max(Function(x) x.Codice)
                                 DictionaryValoriConsentiti(min) = "Valore minimo: " & min

@@ -132,6 +132,32 @@ Public Class F24CreditiTests
         Assert.Contains(Messaggi, Function(m) m.StartsWith("Impossibile salvare"))
     End Sub
 
+    ' A contracts row (Tabella 14): its range is read from the contracts of the general catalog passed in (here on a
+    ' server of its own, as the stand-in finds a table of any catalog on one server), so a code in it is saved.
+    <Fact>
+    Public Sub Funz27_Contratti_IntervalloDalCatalogoGenerale()
+        Esegui(csLav, "INSERT INTO Z_TabDupliche (CodErogante, ID, Versione, Descrizione) VALUES (96, 1, 'V1', 'MENSILE')")
+        Esegui(csLav, "INSERT INTO Z_TabDuplicheDett (CodErogante, ID, Nuri, Tabella, D1, A1, No, Protette) VALUES (96, 1, 1, 14, '1', '10', 0, 0)")
+
+        Risposte.Start()
+        Using Gen As SqlStandIn = SqlStandIn.Start(), f As New frmDuplicheAutoEdita
+            Esegui(Gen.ConnectionString("APWGEN"), "INSERT INTO T_TabContratti (Codice, Descrizione) VALUES (1, 'COMMERCIO'), (30, 'METALMECCANICI')")
+            AddHandler f.Shown, Sub()
+                                    Trova(Of ucComboBox)(f, "cmbVersioneSchema").Valore = "1"
+                                    Dim g = Griglia(f, "GridDuplicheDett")
+                                    g.Select(1, 9)
+                                    GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(g, {EventArgs.Empty})
+                                    Scrivi(g, 1, 9, "25")
+                                    Pulsantiera(f, "cmd_1")
+                                    Pulsantiera(f, "cmd_2")
+                                End Sub
+            f.Init(96, csLav, Gen.ConnectionString("APWGEN"), True)
+        End Using
+        Risposte.Stop()
+
+        Assert.Equal("25", CStr(Leggi(csLav, "SELECT A1 FROM Z_TabDuplicheDett WHERE CodErogante = 96 AND ID = 1 AND Nuri = 1")))
+    End Sub
+
     ' A row inserted from the grid's menu, saved twice in the same window: the schema keeps both rows.
     <Fact>
     Public Sub Funz27_DueConferme_TengonoOgniRiga()
