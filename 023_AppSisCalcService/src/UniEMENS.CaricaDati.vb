@@ -168,7 +168,7 @@ Partial Module UniEMENS
                     ' An empty S07 is looked up as "ITALIA". The code found is converted to
                     ' Integer and formatted to three digits, so 1 becomes "001".
                     Dim pSearch As String = IIf(ps07 = "", "ITALIA", Nz(AP.AnagraficaDP.Rows(0).Item("S07"), ""))
-                    cod_cittadinanza = Trim(cCONazioni.L_CO_Nazioni.Find(AddressOf pSearch.Equals).Cod_Cittadinanza)
+                    cod_cittadinanza = Trim(cCONazioni.L_CO_Nazioni.Find(Function(n) pSearch.Equals(n.Des_Nazione)).Cod_Cittadinanza)
                     RetVal = Format(cod_cittadinanza, "000")
 
                 Case "612", "1026"  ' matricola impresa

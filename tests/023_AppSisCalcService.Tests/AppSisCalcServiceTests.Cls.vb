@@ -31,4 +31,26 @@ Partial Public Class AppSisCalcServiceTests
         Assert.Equal("Tabella percipienti", Leggi(csGen, "SELECT Descrizione FROM E_RegistroEventi WHERE IDUtente = 69"))
     End Sub
 
+    <Fact>
+    Public Sub Attivita10_Cittadinanza_CercaLaNazioneDelDipendente_ItaliaSeVuota()
+        ' The layout of TipoXML 8 (a bit no other test asks for) is db/'s TipoXML 1 plus Cittadinanza (S07, computed).
+        Esegui(csGen, "INSERT INTO CO_Nazioni (Cod_Cittadinanza, Des_Nazione) VALUES ('000', 'ITALIA'), ('203', 'SPAGNA');
+INSERT INTO M_UniEMENS (Livello, Ordinamento, Sottolivello, Chiave, Sottochiave, Tipo, Obbligatorio, LunghMax, DP, OrigineDP, Attributo, TipoAttributo, DPAttributo, TipoXML)
+SELECT Livello, Ordinamento, Sottolivello, Chiave, Sottochiave, Tipo, Obbligatorio, LunghMax, DP, OrigineDP, Attributo, TipoAttributo, DPAttributo, 8 FROM M_UniEMENS WHERE TipoXML = 1;
+INSERT INTO M_UniEMENS (Livello, Ordinamento, Sottolivello, Chiave, Sottochiave, Tipo, Obbligatorio, LunghMax, DP, OrigineDP, TipoXML) VALUES (5, 4, 0, 'Cittadinanza', 'Cittadinanza', 2, 1, 3, 'S07', 4, 8)")
+        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags, PiCf, Stdm, s30) VALUES (32, 'DITTA UNIEMENS', '01234567890', 1, '2');
+INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi) VALUES (32, 1, 1, 'VERDI', 'ANNA', 'VRDNNA85M41H501Z');
+INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi, s07) VALUES (32, 2, 1, 'GARCIA', 'LUIS', 'GRCLSU80A01Z131X', 'SPAGNA');
+INSERT INTO Z_AusMeseTab (CodErogante, Desp, Dat1, Dat2) VALUES (32, 'MARZO 2024', '01/03/2024', '31/03/2024');
+INSERT INTO P_TabCauPre (CodErogante, Codi, Caus, Tipo) VALUES (32, 1, 'ORDINARIO', 'ORD');
+INSERT INTO Z_TabOrdEla (CodErogante, Nuri, Liv1, Liv2, Liv3, Dett, Cres) VALUES (32, 16, 0, 0, 0, 'C', 'C');
+INSERT INTO Z_NumDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (32, 1, 1065, 1), (32, 2, 1065, 1)")
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "uniemens_" & Guid.NewGuid().ToString("N"), "uniemens.xml")
+
+        Assert.Equal(2000, Elabora(70, 10, "032", "0000100002", "PERIODO=202403&TIPOXML=8&DESTINAZIONE=" & file))
+
+        Dim denunce = XDocument.Load(file).Root.Element("Azienda").Elements("DenunciaIndividuale")
+        Assert.Equal({"000", "203"}, denunce.Select(Function(d) d.Element("Cittadinanza").Value))
+    End Sub
+
 End Class
