@@ -222,8 +222,9 @@ Partial Module UniEMENS
                 Msg = g_chiamata.p_Parametri.Destinazione
             End If
 
-            AE = Nothing
-            AP = Nothing
+            ' Module fields: the next request of the same run goes on with fresh objects.
+            AE = New clsAnagraficaEroganti(0, 0, "", "")
+            AP = New clsAnagraficaPercipienti
 
         Catch ex As Exception
             ListaErrori.Add(ex.Message + " in DenunciaMensileUnificata")

@@ -53,4 +53,21 @@ INSERT INTO Z_NumDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (32
         Assert.Equal({"000", "203"}, denunce.Select(Function(d) d.Element("Cittadinanza").Value))
     End Sub
 
+    <Fact>
+    Public Sub Attivita10_DueRichiesteNellaStessaEsecuzione_ScrivonoEntrambeIlFile()
+        ' The worker drains its queue in one process, so the module's state must serve a second UniEMENS request.
+        Esegui(csLav, "INSERT INTO G_AnaErog (CodErogante, Rags, PiCf, Stdm, s30) VALUES (33, 'DITTA DUE', '01234567890', 1, '2');
+INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi) VALUES (33, 1, 1, 'BIANCHI', 'ELSA', 'BNCLSE85M41H501X');
+INSERT INTO Z_AusMeseTab (CodErogante, Desp, Dat1, Dat2) VALUES (33, 'MARZO 2024', '01/03/2024', '31/03/2024');
+INSERT INTO P_TabCauPre (CodErogante, Codi, Caus, Tipo) VALUES (33, 1, 'ORDINARIO', 'ORD');
+INSERT INTO Z_TabOrdEla (CodErogante, Nuri, Liv1, Liv2, Liv3, Dett, Cres) VALUES (33, 16, 0, 0, 0, 'C', 'C');
+INSERT INTO Z_NumDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (33, 1, 1065, 1)")
+        Dim cartella As String = IO.Path.Combine(IO.Path.GetTempPath(), "uniemens_" & Guid.NewGuid().ToString("N"))
+
+        Assert.Equal(2000, Elabora(71, 10, "033", "00001", "PERIODO=202403&TIPOXML=1&DESTINAZIONE=" & IO.Path.Combine(cartella, "1.xml")))
+        Assert.Equal(2000, Elabora(71, 10, "033", "00001", "PERIODO=202403&TIPOXML=1&DESTINAZIONE=" & IO.Path.Combine(cartella, "2.xml")))
+
+        Assert.True(IO.File.Exists(IO.Path.Combine(cartella, "2.xml")))
+    End Sub
+
 End Class
