@@ -5,7 +5,7 @@ Imports System.Text
 
 ''' <summary>
 ''' Builds the XML export for the payroll portal. CreaXML must run before CreaXMLLUL, because
-''' CreaXML creates the Writer that CreaXMLLUL writes into.
+''' CreaXML creates the Writer that CreaXMLLUL writes into and then closes, ending the file.
 ''' </summary>
 Public Class clsArchiviazioneZalberixData
 
@@ -209,6 +209,7 @@ Public Class clsArchiviazioneZalberixData
             Writer.WriteStartElement("PasswordPerc") : Writer.WriteString("") : Writer.WriteEndElement()
 
             Writer.WriteEndElement()
+            Writer.Close()
 
         Catch ex As Exception
             ' Errors are shown and not rethrown, so the caller continues without knowing that the

@@ -117,6 +117,28 @@ Public Class APPArchiviazioneTests
         End Using
     End Sub
 
+    ' An export (CreaXML, then CreaXMLLUL for the document) leaves the whole XML file on disk.
+    <Fact>
+    Public Sub CreaXMLLUL_IlFileEsportatoECompleto()
+        Dim cs As String = SqlStandIn.Shared.ConnectionString("APWCORRENTE")
+        Using cn As New SqlConnection(cs)
+            cn.Open()
+            Using cmd As New SqlCommand("INSERT INTO G_AnaErog (CodErogante, Rags, PiCf) VALUES (905, 'ROSSI SRL', '01234567890'); " &
+                                        "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Cogd, Nomd, Cofi) VALUES (905, 1, 'VERDI', 'LUCA', 'VRDLCU80A01H501U')", cn)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Dim nome As String = Path.Combine(NuovaCartella(), "LUL_905_1")
+        Dim x As New clsArchiviazioneZalberixData
+
+        x.CreaXML(nome & ".xml")
+        x.CreaXMLLUL(cs, 905, 1, "03", "2024", "LUL", 1, nome)
+
+        Dim doc As XDocument = XDocument.Load(nome & ".xml")
+        Assert.Equal("VRDLCU80A01H501U", doc.Root.Element("EsportazioneZalberixPag").Element("CFPerc").Value)
+        Assert.Equal("LUL_905_1.pdf", doc.Root.Element("EsportazioneZalberixPag").Element("NomeFile").Value)
+    End Sub
+
     ' InviaMail sends through the SMTP server given, with the attachment; the SMTP sink of stubs/Web keeps it.
     <Fact>
     Public Sub InviaMail_ConsegnaAlServerSmtp()
