@@ -216,6 +216,7 @@ Public Class clsArchiviazioneZalberixData
             ' element may be incomplete.
             MsgBox(ex.Message & " in CreaXMLLUL of clsArchiviazioneZalberixData", MsgBoxStyle.Exclamation)
         End Try
+        m_Connection.Close()
 
     End Sub
 

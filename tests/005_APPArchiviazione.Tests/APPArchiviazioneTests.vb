@@ -139,6 +139,17 @@ Public Class APPArchiviazioneTests
         Assert.Equal("LUL_905_1.pdf", doc.Root.Element("EsportazioneZalberixPag").Element("NomeFile").Value)
     End Sub
 
+    ' CreaXMLLUL gives its connection back: with a pool of one connection, the next open still gets it.
+    <Fact>
+    Public Sub CreaXMLLUL_RilasciaLaConnessione()
+        Dim cs As String = SqlStandIn.Shared.ConnectionString("APWCORRENTE") & "Connect Timeout=5;Max Pool Size=1;Application Name=LUL"
+        Dim x As New clsArchiviazioneZalberixData
+        x.CreaXML(Path.Combine(NuovaCartella(), "LUL_906_1.xml"))
+        x.CreaXMLLUL(cs, 906, 1, "03", "2024", "LUL", 1, "LUL_906_1")
+
+        Assert.Equal(1, CInt(Leggi(cs, "SELECT 1")))
+    End Sub
+
     ' InviaMail sends through the SMTP server given, with the attachment; the SMTP sink of stubs/Web keeps it.
     <Fact>
     Public Sub InviaMail_ConsegnaAlServerSmtp()
