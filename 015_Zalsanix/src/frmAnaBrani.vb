@@ -48,8 +48,11 @@ Public Class frmAnaBrani
                         ' Set before saving so that ApplicaFiltro returns at once and neither
                         ' reloads nor asks again while the form is closing.
                         inChiusura = True
-                        ' If the save is refused or fails, the form stays open.
-                        If Not Salva() Then Exit Sub
+                        ' If the save is refused or fails, the form stays open and filtering works again.
+                        If Not Salva() Then
+                            inChiusura = False
+                            Exit Sub
+                        End If
                         Me.Close()
 
                     Case MsgBoxResult.No
@@ -525,8 +528,8 @@ Public Class frmAnaBrani
                     Select Case MsgBox("Alcune modifiche non sono state salvate, " & vbCrLf & "vuoi salvare le modifiche apportate all'anagrafica brani?", _
                                    MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question, "Chiusura l'anagrafica Brani")
                         Case MsgBoxResult.Yes
-                            Salva()
-                            CaricaDati(cantante, label, isrc)
+                            ' A refused or failed save reloads nothing, keeping the edits.
+                            If Salva() Then CaricaDati(cantante, label, isrc)
                         Case MsgBoxResult.No
                             CaricaDati(cantante, label, isrc)
                             ' In the Yes branch the flag is cleared by Salva itself.

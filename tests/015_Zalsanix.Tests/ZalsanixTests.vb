@@ -971,4 +971,75 @@ Public Class ZalsanixTests
         Assert.Equal("NUOVO", Leggi(Cs, "SELECT Titolo FROM Brani WHERE ISRC = '" & codice & "'").Rows(0)(0))
     End Sub
 
+
+    ' The track card: a track with no recording date, its title changed; closing with Yes is refused (no date) and the
+    ' card stays open. A track then chosen in the selector asks again about the change and, answered No, is shown.
+    <Fact>
+    Public Sub SchedaBrano_ChiusuraColSalvataggioRifiutato_IlSelettoreRicaricaAncora()
+        Esegui(Cs, "INSERT INTO Brani (ISRC, Titolo) VALUES ('ITABC2400001', 'ALBA')",
+               "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400002', '2024-05-02', 'TRAMONTO')")
+        Dim chiesto As Integer
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaBrani")
+                    Selettore(f).SetISRC("ITABC2400001")
+                    Application.DoEvents()
+                    Dim scheda As Form = f.ActiveMdiChild
+                    Dim titolo = Campo(Of TextBox)(scheda, "txtTitolo")
+                    titolo.Focus()
+                    Application.DoEvents()
+                    titolo.Text = "NUOVO"
+                    Clic(f, "rbn_AB_Chiudi")
+                    Selettore(f).SetISRC("ITABC2400002")
+                    Application.DoEvents()
+                    Assert.Equal("ITABC2400002", Campo(Of TextBox)(scheda, "txtISRC").Text)
+                End Sub,
+                Function(d) Modifiche(d, chiesto, DialogResult.Yes, DialogResult.No))
+
+            Assert.Equal({"Alcune modifiche", "Impossibile inserire prima rilevazione per mancanza data di registrazione del brano!", "Alcune modifiche"},
+                         From t In aperti Select If(t.StartsWith("Alcune modifiche"), "Alcune modifiche", t))
+        End Using
+    End Sub
+
+    ' The track card: a track with no recording date, its title changed, then another track chosen in the selector;
+    ' Yes to saving is refused (no date): the card keeps the track and its change.
+    <Fact>
+    Public Sub SchedaBrano_CambioDiSelettoreColSalvataggioRifiutato_TieneLaModifica()
+        Esegui(Cs, "INSERT INTO Brani (ISRC, Titolo) VALUES ('ITABC2400001', 'ALBA')",
+               "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400002', '2024-05-02', 'TRAMONTO')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaBrani")
+                    Selettore(f).SetISRC("ITABC2400001")
+                    Application.DoEvents()
+                    Dim scheda As Form = f.ActiveMdiChild
+                    Dim titolo = Campo(Of TextBox)(scheda, "txtTitolo")
+                    titolo.Focus()
+                    Application.DoEvents()
+                    titolo.Text = "NUOVO"
+                    Selettore(f).SetISRC("ITABC2400002")
+                    Application.DoEvents()
+                    Assert.Equal({"ITABC2400001", "NUOVO"}, {Campo(Of TextBox)(scheda, "txtISRC").Text, titolo.Text})
+                End Sub)
+
+            Assert.Equal(2, aperti.Count)
+            Assert.Equal("Impossibile inserire prima rilevazione per mancanza data di registrazione del brano!", aperti(1))
+        End Using
+    End Sub
+
+    ' The "unsaved changes" question answered in turn with the given buttons; other dialogs are left to Dialoghi.
+    Private Shared Function Modifiche(ByVal d As Form, ByRef chiesto As Integer, ByVal ParamArray risposte() As DialogResult) As Boolean
+        Dim testo = d.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If testo Is Nothing OrElse Not CStr(testo.GetValue(d)).StartsWith("Alcune modifiche") Then Return False
+        Dim r As DialogResult = risposte(chiesto)
+        chiesto += 1
+        ' (Mono's message box names its buttons' results loosely: found by their text)
+        d.Controls.OfType(Of Button).First(Function(b) b.Text = r.ToString()).PerformClick()
+        Return True
+    End Function
+
 End Class
