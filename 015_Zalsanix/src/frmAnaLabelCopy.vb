@@ -29,21 +29,26 @@ Public Class frmAnaLabelCopy
 
     Sub Chiudi()
         ' Set first so that any ApplicaFiltro call made while saving or closing neither reloads
-        ' nor asks again.
+        ' nor asks again; cleared where the form stays open.
         inChiusura = True
         Try
             If flagModifiche Then ' in modifica o in inserimento
 
                 ' OkCancel (1) plus AbortRetryIgnore (2) adds up to YesNoCancel (3), so the dialog
-                ' offers Yes, No and Cancel; Cancel matches no case and the form stays open.
+                ' offers Yes, No and Cancel; on Cancel the form stays open.
                 Select Case MsgBox("Alcune modifiche non sono state salvate," & Chr(13) & Chr(10) & "vuoi salvare le modifiche apportate all'anagrafica delle label copy?", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.AbortRetryIgnore, "Chiusura l'anagrafica Brani")
                     Case MsgBoxResult.Yes
                         inChiusura = True
                         ' If the save fails, the form stays open with the changes kept.
-                        If Not Salva() Then Exit Sub 'Salva gli elementi controllati e rimuove gli elementi spuntati 
+                        If Not Salva() Then 'Salva gli elementi controllati e rimuove gli elementi spuntati 
+                            inChiusura = False
+                            Exit Sub
+                        End If
                         Me.Close()
                     Case MsgBoxResult.No
                         Me.Close()
+                    Case MsgBoxResult.Cancel
+                        inChiusura = False
                 End Select
             Else
                 Me.Close()
@@ -362,8 +367,8 @@ Public Class frmAnaLabelCopy
                             ' the data is not reloaded and the current record stays on screen.
                             Select Case MsgBox("Alcune modifiche non sono state salvate," & Chr(13) & Chr(10) & "vuoi salvare le modifiche apportate all'anagrafica delle label copy?", MsgBoxStyle.Question + MsgBoxStyle.OkCancel + MsgBoxStyle.AbortRetryIgnore, "Chiusura l'anagrafica Brani")
                                 Case MsgBoxResult.Yes
-                                    Salva()
-                                    CaricaDati(CFCantante, CodLabelCopy, ISRC)
+                                    ' A failed save reloads nothing, keeping the edits.
+                                    If Salva() Then CaricaDati(CFCantante, CodLabelCopy, ISRC)
 
                                 Case MsgBoxResult.No
                                     CaricaDati(CFCantante, CodLabelCopy, ISRC)

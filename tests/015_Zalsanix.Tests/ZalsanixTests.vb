@@ -1031,6 +1031,36 @@ Public Class ZalsanixTests
         End Using
     End Sub
 
+    ' The album card: a title changed, closing cancelled; an album then chosen in the selector asks again about the
+    ' change and, answered No, is shown.
+    <Fact>
+    Public Sub SchedaAlbum_ChiusuraAnnullata_IlSelettoreRicaricaAncora()
+        Esegui(Cs, "INSERT INTO LabelCopy (CodLabelCopy, Titolo, Data) VALUES ('LC001', 'PRIMO', '2024-05-02')",
+               "INSERT INTO LabelCopy (CodLabelCopy, Titolo, Data) VALUES ('LC002', 'SECONDO', '2024-05-02')")
+        Dim chiesto As Integer
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaLabelCopy")
+                    Selettore(f).SetCodLC("LC001")
+                    Application.DoEvents()
+                    Dim scheda As Form = f.ActiveMdiChild
+                    Dim titolo = Campo(Of TextBox)(scheda, "txtTitolo")
+                    titolo.Focus()
+                    Application.DoEvents()
+                    titolo.Text = "NUOVO"
+                    Clic(f, "rb_ALC_Chiudi")
+                    Selettore(f).SetCodLC("LC002")
+                    Application.DoEvents()
+                    Assert.Equal("LC002", Campo(Of TextBox)(scheda, "txtCodLCopy").Text)
+                End Sub,
+                Function(d) Modifiche(d, chiesto, DialogResult.Cancel, DialogResult.No))
+
+            Assert.Equal(2, chiesto)
+        End Using
+    End Sub
+
     ' The "unsaved changes" question answered in turn with the given buttons; other dialogs are left to Dialoghi.
     Private Shared Function Modifiche(ByVal d As Form, ByRef chiesto As Integer, ByVal ParamArray risposte() As DialogResult) As Boolean
         Dim testo = d.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
