@@ -61,9 +61,9 @@ Public Class frmAggiuntaRapida
                         Case "Yellow"
                             Select Case MsgBox("Alcuni ISRC inseriti non contengono il codice dell'erogante predefinito: " & VarGlob.CodicePreferito & vbCrLf & "Procedere comunque con l'inserimento dei dati?", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
                                 Case MsgBoxResult.Yes
-                                    ' Salva logs its own errors without rethrowing, so the log
-                                    ' entry and Close still run.
-                                    Call Salva()
+                                    ' Salva shows and logs its own errors without rethrowing; after
+                                    ' one the form stays open with its rows.
+                                    If Not Salva() Then Exit Sub
                                     mdlEventi.RegistraEvento(2100, "", "", "", "Utilizzo ISRC non predefinito", "I seguenti brani hanno un ISRC non conforme all'erogante predefinito: " & vbCrLf & isrcInseritiYellow, False)
                                     Me.Close()
                                 Case MsgBoxResult.No
@@ -72,7 +72,7 @@ Public Class frmAggiuntaRapida
                         Case "White"
                             Select Case MsgBox("Procedere con l'inserimento dei dati?", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
                                 Case MsgBoxResult.Yes
-                                    Call Salva()
+                                    If Not Salva() Then Exit Sub
                                     Me.Close()
                                 Case MsgBoxResult.No
                             End Select
@@ -85,7 +85,7 @@ Public Class frmAggiuntaRapida
         End Try
     End Sub
 
-    Private Sub Salva()
+    Private Function Salva() As Boolean
         Dim app As New frmAnaBrani
         Dim isrc As String = ""
         Dim dataRegistraz As Date = Nothing
@@ -99,12 +99,14 @@ Public Class frmAggiuntaRapida
                 app.Salva(isrc, dataRegistraz, titoloBrano, False)
                 app.salva_link(isrc, codiceLC)
             Next
+            Salva = True
         Catch ex As Exception
+            MsgBox("Salva - frmAggiuntaRapida - " & ex.Message, MsgBoxStyle.Critical)
             mdlEventi.RegistraEvento(E_Eventi.Reg_ErrGenerico, "", "", "", "Salva - frmAggiuntaRapida - ", ex.Message, True)
         Finally
             app.Dispose()
         End Try
-    End Sub
+    End Function
 
     Private Function controlloDati() As String
         Dim valoreRitorno As String = ""

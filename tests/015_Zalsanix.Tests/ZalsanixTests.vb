@@ -1072,4 +1072,35 @@ Public Class ZalsanixTests
         Return True
     End Function
 
+    ' Quick add on an album: three tracks typed in, the second with a date that is no date. The save stops there:
+    ' the error is shown and the form stays open with the rows (the first track is saved, the third is not).
+    <Fact>
+    Public Sub AggiuntaRapida_UnaDataErrata_MostraLErroreENonChiude()
+        Esegui(Cs, "INSERT INTO LabelCopy (CodLabelCopy, Titolo, Data) VALUES ('LC009', 'ALBUM PROVA', '2024-05-02')")
+        Using d = AggiuntaRapida({"ITUM71234561", "UNO", "02/05/2024"}, {"ITUM71234562", "DUE", "31/02/2024"}, {"ITUM71234563", "TRE", "02/05/2024"})
+            Dim aperti = Chiudendo(Sub() d.UcPulsantiera1_TastoPremuto(1))
+
+            Assert.Equal(2, aperti.Count)
+            Assert.StartsWith("Salva - frmAggiuntaRapida - ", aperti(1))
+            Assert.True(d.Visible)
+        End Using
+        Assert.Equal({"ITUM71234561"}, From r As DataRow In Leggi(Cs, "SELECT ISRC FROM Brani").Rows Select r(0))
+    End Sub
+
+    ' frmAggiuntaRapida on album LC009, shown, its grid holding the rows typed in (code, title, date) and the new-row
+    ' line below them; each code checked as its edit does.
+    Private Shared Function AggiuntaRapida(ByVal ParamArray righe()() As String) As Zalsanix.frmAggiuntaRapida
+        Dim d As New Zalsanix.frmAggiuntaRapida("LC009", New Date(2024, 5, 2))
+        d.Show()
+        Dim g = Campo(Of C1.Win.C1FlexGrid.C1FlexGrid)(d, "fgrid")
+        g.Rows.Count = righe.Length + 2
+        For r As Integer = 1 To righe.Length
+            For c As Integer = 1 To 3
+                If righe(r - 1)(c - 1) IsNot Nothing Then g(r, c) = righe(r - 1)(c - 1)
+            Next
+            ChiamaForm(d, "fgrid_AfterEdit", g, New C1.Win.C1FlexGrid.RowColEventArgs(r, 1))
+        Next
+        Return d
+    End Function
+
 End Class
