@@ -94,7 +94,7 @@ Public Class frmAggiuntaRapida
             ' Same row range as controlloDati, so only rows that passed the check are saved.
             For i As Integer = 1 To fgrid.Rows.Count - 2
                 isrc = fgrid.Rows(i).Item(1)
-                titoloBrano = fgrid.Rows(i).Item(2)
+                titoloBrano = Convert.ToString(fgrid.Rows(i).Item(2))
                 dataRegistraz = fgrid.Rows(i).Item(3)
                 app.Salva(isrc, dataRegistraz, titoloBrano, False)
                 app.salva_link(isrc, codiceLC)

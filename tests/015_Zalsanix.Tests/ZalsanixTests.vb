@@ -1087,6 +1087,21 @@ Public Class ZalsanixTests
         Assert.Equal({"ITUM71234561"}, From r As DataRow In Leggi(Cs, "SELECT ISRC FROM Brani").Rows Select r(0))
     End Sub
 
+    ' Quick add on an album: a track typed in with its code and date only (the title is not asked for) is saved with
+    ' an empty title and linked to the album.
+    <Fact>
+    Public Sub AggiuntaRapida_BranoSenzaTitolo_Salvato()
+        Esegui(Cs, "INSERT INTO LabelCopy (CodLabelCopy, Titolo, Data) VALUES ('LC009', 'ALBUM PROVA', '2024-05-02')")
+        Using d = AggiuntaRapida({"ITUM71234561", Nothing, "02/05/2024"})
+            Dim aperti = Chiudendo(Sub() d.UcPulsantiera1_TastoPremuto(1))
+
+            Assert.Equal({"Procedere con l'inserimento dei dati?"}, aperti)
+        End Using
+        Assert.Equal({"ITUM71234561  2024-05-02"}, From r As DataRow In Leggi(Cs, "SELECT ISRC, Titolo, Data FROM Brani").Rows
+                                                  Select r(0) & " " & r(1).ToString() & " " & CDate(r(2)).ToString("yyyy-MM-dd"))
+        Assert.Equal({"LC009 ITUM71234561"}, From r As DataRow In Leggi(Cs, "SELECT CodLabelCopy, ISRC FROM LabelCopyBrani").Rows Select r(0) & " " & r(1))
+    End Sub
+
     ' frmAggiuntaRapida on album LC009, shown, its grid holding the rows typed in (code, title, date) and the new-row
     ' line below them; each code checked as its edit does.
     Private Shared Function AggiuntaRapida(ByVal ParamArray righe()() As String) As Zalsanix.frmAggiuntaRapida
