@@ -95,12 +95,13 @@ Public Class frmAnaLabelCopy
                     StoricoBraniTableAdapter.InsertRiv(txtCodLCopy.Text, Date.Now.Date, 0, C1DateEdit1.Text, C1DateEdit1.Text)
                 End If
 
-                ' A nonzero index means that survey row gets the registration date as both ends of
-                ' its period. Zero with a date set adds a new row instead.
+                ' A positive index means that survey row gets the registration date as both ends of
+                ' its period. Zero with a date set adds a new row instead, except for a new record, whose
+                ' row was just inserted above and is not in the grid yet; -1 means it has the date already.
                 Dim indicePrimaRil As Integer = CambiarePrimaRilevazione()
-                If C1DateEdit1.Text <> "" And indicePrimaRil = 0 Then
+                If C1DateEdit1.Text <> "" And indicePrimaRil = 0 And Not nuovaScheda Then
                     StoricoBraniTableAdapter.InsertRiv(txtCodLCopy.Text, Date.Now.Date(), 0, C1DateEdit1.Text, C1DateEdit1.Text)
-                ElseIf C1DateEdit1.Text <> "" Then
+                ElseIf C1DateEdit1.Text <> "" And indicePrimaRil > 0 Then
                     ' Column 1 of the matching grid row identifies the history record to update.
                     StoricoBraniTableAdapter.UpdateDataPeriodo(Date.Now.Date(), C1DateEdit1.Text, C1DateEdit1.Text, GridRilevazioni.Item(indicePrimaRil, 1))
 
@@ -432,8 +433,8 @@ Public Class frmAnaLabelCopy
     End Sub
     ''' <effetto>Modifica la prima rilevazione per avere soltanto un prezzo</effetto>
     Private Function CambiarePrimaRilevazione() As Integer
-        ' Returns 0 when no row matches, or when the matching row already has the registration
-        ' date. Callers read 0 as "none", which works because row 0 is the fixed header.
+        ' Returns 0 when no row matches (row 0 is the fixed header, so no survey row has that index),
+        ' or -1 when the matching row already has the registration date.
         CambiarePrimaRilevazione = 0
         Dim isAtoB As Boolean = False
         Dim i As Integer = 1
@@ -441,9 +442,10 @@ Public Class frmAnaLabelCopy
             If GridRilevazioni.Rows.Count > 1 Then
                 ' Scans the data rows from 1 and stops at the first one whose columns 4 and 5 are
                 ' equal. For example, if row 2 is the first such row and its column 4 differs from
-                ' the date box, the result is 2.
+                ' the date box, the result is 2. The "Totale" row of UpdateTotals (a node, its cells
+                ' empty) is no survey.
                 While Not isAtoB And i < GridRilevazioni.Rows.Count
-                    If GridRilevazioni(i, 4) = GridRilevazioni(i, 5) Then
+                    If Not GridRilevazioni.Rows(i).IsNode AndAlso GridRilevazioni(i, 4) = GridRilevazioni(i, 5) Then
                         isAtoB = True
 
                     End If
@@ -454,6 +456,8 @@ Public Class frmAnaLabelCopy
             If isAtoB Then
                 If C1DateEdit1.Text <> GridRilevazioni(i, 4) Then
                     CambiarePrimaRilevazione = i
+                Else
+                    CambiarePrimaRilevazione = -1
                 End If
             End If
 

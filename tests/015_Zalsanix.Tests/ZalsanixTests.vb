@@ -726,6 +726,9 @@ Public Class ZalsanixTests
         Assert.Equal({"ALBUM NUOVO 2024-05-02 VIN"},
                      From r As DataRow In Leggi(Cs, "SELECT Titolo, Data, TipoSupporto FROM LabelCopy WHERE CodLabelCopy = 'LC010'").Rows
                      Select r(0) & " " & CDate(r(1)).ToString("yyyy-MM-dd") & " " & r(2).ToString())
+        ' its first sale: one, on the album's date
+        Assert.Equal({"0 2024-05-02 2024-05-02"}, From r As DataRow In Leggi(Cs, "SELECT Quantita, PeriodoDal, PeriodoAl FROM StoricoBrani WHERE CodLabelCopy = 'LC010'").Rows
+                                                  Select r(0) & " " & CDate(r(1)).ToString("yyyy-MM-dd") & " " & CDate(r(2)).ToString("yyyy-MM-dd"))
     End Sub
 
     ' frmMain as Main's Application.Run shows it, past its Load (single-instance check, splash, update check),
@@ -1117,5 +1120,33 @@ Public Class ZalsanixTests
         Next
         Return d
     End Function
+
+    ' The album card: the album chosen in the selector, its date corrected and saved: its first sale (the one-day
+    ' period) moves to the new date; the later sale stays.
+    <Fact>
+    Public Sub SchedaAlbum_DataCorretta_SpostaLaPrimaRilevazione()
+        Esegui(Cs, "INSERT INTO LabelCopy (CodLabelCopy, Titolo, Data) VALUES ('LC009', 'ALBUM PROVA', '2024-05-02')",
+               "INSERT INTO StoricoBrani (CodLabelCopy, DataInserimento, Quantita, PeriodoDal, PeriodoAl) VALUES ('LC009', '2024-05-12', 0, '2024-05-02', '2024-05-02')",
+               "INSERT INTO StoricoBrani (CodLabelCopy, DataInserimento, Quantita, PeriodoDal, PeriodoAl) VALUES ('LC009', '2024-07-12', 300, '2024-06-01', '2024-06-30')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaLabelCopy")
+                    Selettore(f).SetCodLC("LC009")
+                    Application.DoEvents()
+                    Dim data = Campo(Of C1.Win.C1Input.C1DateEdit)(f.ActiveMdiChild, "C1DateEdit1")
+                    data.Focus()
+                    Application.DoEvents()
+                    data.Value = New Date(2024, 4, 20)
+                    Clic(f, "rb_ALC_Salva")
+                End Sub)
+
+            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
+        End Using
+        Assert.Equal({"0 2024-04-20 2024-04-20", "300 2024-06-01 2024-06-30"},
+                     From r As DataRow In Leggi(Cs, "SELECT Quantita, PeriodoDal, PeriodoAl FROM StoricoBrani ORDER BY ID").Rows
+                     Select r(0) & " " & CDate(r(1)).ToString("yyyy-MM-dd") & " " & CDate(r(2)).ToString("yyyy-MM-dd"))
+    End Sub
 
 End Class
