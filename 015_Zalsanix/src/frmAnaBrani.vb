@@ -357,17 +357,18 @@ Public Class frmAnaBrani
             Dim res As MsgBoxResult = MsgBox("Si desidera veramente rimuovere le rilevazioni selezionate?", MsgBoxStyle.YesNo + MsgBoxStyle.Question)
             If MsgBoxResult.Yes = res Then
 
-                Dim taStoricoBrani As New DataSet1TableAdapters.StoricoBraniTableAdapter
+                Dim taStoricoBrani As New DataSet2TableAdapters.StoricoBraniTableAdapter
 
                 taStoricoBrani.Connection.ConnectionString = VarGlob.GlobUtente.ConStr
                 'il mark è l'azione che permette di selezionare la riga particolare dunque 
                 'itero le righe per vedere quella selezionata
                 Dim ch As String = txtISRC.Text
                 For i = 0 To GridStorico.Rows.Count - 1
-                    If GridStorico.IsCellSelected(i, 1) Then
-                        ' Each sales record is identified by the track code together with its
-                        ' DataInserimento value.
-                        taStoricoBrani.Delete1(ch, GridStorico.Rows(i)("DataInserimento"))
+                    If GridStorico.IsCellSelected(i, 1) AndAlso Convert.ToString(GridStorico.Rows(i)("CodLabelCopy")) = "" Then
+                        ' Each of the track's own sales records is identified by its ID (two entered
+                        ' the same day share DataInserimento); an album's sales, shown for its tracks,
+                        ' are the album's.
+                        taStoricoBrani.Delete(GridStorico.Rows(i)("ID"))
                     End If
                 Next
                 Dim pos As Integer = bsBrani1.Position 'salvo la posizione

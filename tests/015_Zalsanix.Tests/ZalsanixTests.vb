@@ -1149,4 +1149,33 @@ Public Class ZalsanixTests
                      Select r(0) & " " & CDate(r(1)).ToString("yyyy-MM-dd") & " " & CDate(r(2)).ToString("yyyy-MM-dd"))
     End Sub
 
+    ' The track card, a sale removed: of two sales entered the same day (May and June), the June one is clicked and
+    ' removed (confirmed); the May one stays.
+    <Fact>
+    Public Sub SchedaBrano_RimuoviLaRilevazioneCliccata_NonQuellaDelloStessoGiorno()
+        Esegui(Cs, "INSERT INTO Brani (ISRC, Data, Titolo) VALUES ('ITABC2400010', '2024-05-02', 'BRANO SOLO')",
+               "INSERT INTO StoricoBrani (ISRC, DataInserimento, Quantita, PeriodoDal, PeriodoAl) VALUES ('ITABC2400010', '2024-07-01', 100, '2024-05-01', '2024-05-31')",
+               "INSERT INTO StoricoBrani (ISRC, DataInserimento, Quantita, PeriodoDal, PeriodoAl) VALUES ('ITABC2400010', '2024-07-01', 250, '2024-06-01', '2024-06-30')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaBrani")
+                    Selettore(f).SetISRC("ITABC2400010")
+                    Application.DoEvents()
+                    Dim vista = Campo(Of C1.Win.C1FlexGrid.C1FlexGrid)(f.ActiveMdiChild, "GridStorico").Controls.OfType(Of DataGridView).Single()
+                    Dim riga = vista.Rows.Cast(Of DataGridViewRow).First(Function(r) Convert.ToString(r.Cells("Quantita").Value) = "250")
+                    Dim prima = vista.Columns.Cast(Of DataGridViewColumn).Where(Function(c) c.Visible).OrderBy(Function(c) c.DisplayIndex).First()
+                    Dim cella = vista.GetCellDisplayRectangle(prima.Index, riga.Index, False)
+                    For Each evento In {"OnMouseDown", "OnMouseUp"}
+                        GetType(DataGridView).GetMethod(evento, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(vista, {New MouseEventArgs(MouseButtons.Left, 1, cella.X + 5, cella.Y + 5, 0)})
+                    Next
+                    Clic(f, "rb_AB_StoricoB_Rimuovi")
+                End Sub)
+
+            Assert.Equal({"Si desidera veramente rimuovere le rilevazioni selezionate?"}, aperti)
+        End Using
+        Assert.Equal({"100"}, From r As DataRow In Leggi(Cs, "SELECT Quantita FROM StoricoBrani").Rows Select CStr(r(0)))
+    End Sub
+
 End Class
