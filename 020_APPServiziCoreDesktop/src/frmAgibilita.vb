@@ -40,7 +40,6 @@ Public Class frmAgibilita
                 Dim tipPro = From x In DBCorrente.PTabCollocTesta Where x.CodErogante.Equals(GlobParametri.CodErogante) And x.CodProduzione.Equals(GlobParametri.CodProduzione)
                 If tipPro.Any Then
                     lblProduzione.Text = tipPro(0).Produzione
-                    cmbINPS.SelectedValue = tipPro(0).Inps
                 Else
                     lblProduzione.Text = ""
                 End If
@@ -68,6 +67,7 @@ Public Class frmAgibilita
                 For Each riga As ZTabFiliali In tab
                     cmbINPS.Items.Add(riga.Main & " - " & Format(riga.Codice, "000"))
                 Next riga
+                If tipPro.Any Then cmbINPS.SelectedItem = tipPro(0).Inps
             End Using
         Catch ex As Exception
             APWUtilityCore.Utilità.StampaErr(0, ex.Message, "FrmAgibilita_Load of frmAgibilita", "")

@@ -489,6 +489,27 @@ Public Class ServiziTests
         Assert.Equal("2222222222", doc.SelectSingleNode("//Agibilita/Matricola").InnerText)
     End Sub
 
+    ' FUNZ=8 for a production whose INPS entry is stored (P_TabCollocTesta.Inps, as the list shows it): the form
+    ' opens with that entry chosen.
+    <Fact>
+    Public Sub Funz8_ApreConLaFilialeMemorizzata()
+        Esegui("APWCORRENTE", "INSERT INTO G_AnaErog (CodErogante, Rags, PiCf, Main) VALUES (82, 'CIRCO SRL', '01234567892', '1111111111')")
+        Esegui("APWCORRENTE", "INSERT INTO Z_TabFiliali (CodErogante, Codice, Main) VALUES (82, 2, '2222222222')")
+        Esegui("APWCORRENTE", "INSERT INTO P_TabCollocTesta (CodErogante, CodProduzione, Produzione, Inps) VALUES (82, 5, 'CIRCO', '2222222222 - 002')")
+        Dim scelta As Object = Nothing
+
+        AvviaInterno("FUNZ=8 EROG=82 PRODUZIONE=5 PERCORSO=" & NuovaCartella("agib82"), Sub(f)
+                                                                                            If f.GetType.Name = "frmAgibilita" AndAlso f.Visible Then
+                                                                                                scelta = CType(Controllo(f, "cmbINPS"), Windows.Forms.ComboBox).SelectedItem
+                                                                                                f.Close()
+                                                                                            ElseIf f.Modal Then
+                                                                                                f.Close()
+                                                                                            End If
+                                                                                        End Sub)
+
+        Assert.Equal("2222222222 - 002", scelta)
+    End Sub
+
     ' FUNZ=9 writes the TPL Salute XML of the employees chosen (permanent archive): their data (birth date, DP 266, as
     ' yyyy-MM-dd), the address and the working time (DP 407: 100 % gives FT).
     <Fact>
