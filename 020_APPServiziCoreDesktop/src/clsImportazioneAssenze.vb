@@ -382,14 +382,14 @@ Public Class clsImportazioneAssenze
                 If CntBody > ICol.RigaIntestazione Then
                     Dim nElem As New DatiImport
                     With nElem
-                        If ICol.CoNo > -1 Then .CoNo = _datarow(ICol.CoNo)
+                        If ICol.CoNo > -1 Then .CoNo = CStr(Utilità.Nz(_datarow(ICol.CoNo), "", True))
                         If ICol.CodDipendente > -1 Then .CodDipendente = _datarow(ICol.CodDipendente)
                         If ICol.Data > -1 Then .Data = _datarow(ICol.Data)
                         If ICol.DescCausale > -1 Then .DescCausale = CStr(Utilità.Nz(_datarow(ICol.DescCausale), "", True))
                         If ICol.PUC > -1 Then .PUC = CStr(Utilità.Nz(_datarow(ICol.PUC), "", True))
-                        ' An empty value cell makes CDbl throw. The loop ends and the list is
-                        ' emptied, so a partial file is not imported.
-                        If ICol.Valore > -1 Then .Valore = CDbl(Utilità.Nz(_datarow(ICol.Valore), "", True))
+                        ' An empty value cell gives 0. A value that is not a number makes CDbl throw:
+                        ' the loop ends and the list is emptied, so a partial file is not imported.
+                        If ICol.Valore > -1 Then .Valore = CDbl(Utilità.Nz(_datarow(ICol.Valore), 0, True))
                         ' The last column may be missing from short rows, so the index is checked
                         ' against the row length first.
                         If (ICol.NonDecrementare > -1) AndAlso (_datarow.ItemArray.Count > ICol.NonDecrementare) Then

@@ -400,6 +400,23 @@ Public Class ServiziTests
         Assert.Equal(3.0, CDbl(Leggi("APWCORRENTE", "SELECT tVmgg FROM P_GesPresenzeLU WHERE CodErogante = 27 AND Codi = 3")))
     End Sub
 
+    ' FUNZ=20 with empty cells in a row (the name and the hours of a day of a reason that counts days): the row is
+    ' read with no hours and its day is counted, with the other rows of the file.
+    <Fact>
+    Public Sub Funz20_RigaConCelleVuote()
+        Esegui("APWCORRENTE", "INSERT INTO G_AnaErog2 (CodErogante, AssenzeCol1, AssenzeCol2, AssenzeCol3, AssenzeCol4, AssenzeCol6, AssenzeRigaIntestazione) VALUES (28, 'A', 'B', 'C', 'D', 'E', 1)")
+        Esegui("APWCORRENTE", "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Cogd, N37) VALUES (28, 1, 'NERI', 1)")
+        Esegui("APWCORRENTE", "INSERT INTO P_TabCauPre (CodErogante, Codi, Caus, Vmgg, Ope, Cagg, Sessantesimi) VALUES (28, 1, 'Ordinarie', 0, '', '', 0), (28, 3, 'Malattia', 1, 'X', 'M', 0)")
+        Dim file As String = Foglio("vuote.xlsx", {New Object() {"Nome", "Dip", "Data", "Causale", "Ore"},
+            New Object() {"NERI ANNA", "1", "03/02/2025", "Malattia", "1"}, New Object() {Nothing, "1", "04/02/2025", "Malattia", Nothing}})
+        Dim finito As Boolean
+
+        Avvia("IDU=20 FUNZ=20 EROG=28 PERIODO=202502 PERCORSO=" & file, finito, 60)
+
+        Assert.True(finito)
+        Assert.Equal(2.0, CDbl(Leggi("APWCORRENTE", "SELECT tVmgg FROM P_GesPresenzeLU WHERE CodErogante = 28 AND Codi = 3")))
+    End Sub
+
     ' FUNZ=5 restores the base company (employer 1) from 001ARC99.jdt when the user accepts the newer version it
     ' carries (G_AnaErog.Atfr) and then deletes the file.
     <Fact>
