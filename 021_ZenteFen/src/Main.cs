@@ -132,7 +132,7 @@ namespace ZenteFen
                                                 xmlA = AggiungiDenunciaIndividuale(xmlA, T1, T2, nodiB_DenunciaIndividuale[v]);
                                             }
 
-                                            xmlA = AggiornaDenunciaAziendale(xmlA, xmlB, T1, T2);
+                                            xmlA = AggiornaDenunciaAziendale(xmlA, nodiB_Azienda[w], T1, T2);
 
                                         }
                                         else
@@ -251,7 +251,7 @@ namespace ZenteFen
         /// <summary>
         /// Riscrive la denuncia aziendale aggiornandone i conteggi della quadratura
         /// </summary>
-        private static XmlDocument AggiornaDenunciaAziendale(XmlDocument fileA, XmlDocument fileB, int t1, int t2)
+        private static XmlDocument AggiornaDenunciaAziendale(XmlDocument fileA, XmlNode nodoFileB_Azienda, int t1, int t2)
         {
             XmlNode newNode;
 
@@ -260,7 +260,6 @@ namespace ZenteFen
             XmlNode nodoFileB_DenAziendale = null;
 
             nodoFileA_DenAziendale = fileA.DocumentElement.SelectNodes("//Azienda")[t1].SelectNodes("PosContributiva")[t2].SelectSingleNode("DenunciaAziendale");
-            XmlNode nodoFileB_Azienda = fileB.DocumentElement.SelectNodes("//Azienda")[ConfrontoAzienda(fileA.DocumentElement.SelectNodes("//Azienda")[t1], fileB.DocumentElement.SelectNodes("//Azienda"))];
             nodoFileB_DenAziendale = nodoFileB_Azienda.SelectNodes("PosContributiva")[ConfrontoMatricola(fileA.DocumentElement.SelectNodes("//Azienda")[t1].SelectNodes("PosContributiva")[t2], nodoFileB_Azienda.SelectNodes("PosContributiva"))].SelectSingleNode("DenunciaAziendale");
 
             // The company declaration is detached and later re-appended, so it ends up as the last
@@ -288,7 +287,7 @@ namespace ZenteFen
 
         public static XmlDocument PUB_AggiornaDenunciaAziendale(XmlDocument fileA, XmlDocument fileB, int t1, int t2)
         {
-            return AggiornaDenunciaAziendale(fileA, fileB, t1, t2);
+            return AggiornaDenunciaAziendale(fileA, fileB.DocumentElement.SelectNodes("//Azienda")[ConfrontoAzienda(fileA.DocumentElement.SelectNodes("//Azienda")[t1], fileB.DocumentElement.SelectNodes("//Azienda"))], t1, t2);
         }
 
         /// <summary>
