@@ -74,6 +74,26 @@ public class IntegraFileTests
     }
 
     [Fact]
+    public void ACompanyAddedByAnEarlierPassGainsTheDenunceOfItsLaterBlock()
+    {
+        var dir = NuovaCartella();
+        var main = Scrivi(dir, "main.xml", "MTT01", Azienda("11111111111", Posizione("M1", Denuncia("AAA"), 1, 1500, 100)));
+        var second = Scrivi(dir, "second.xml", "MTT01", Azienda("33333333333", Posizione("M3", Denuncia("DDD"), 1, 90, 0))
+            + Azienda("11111111111", Posizione("M1", Denuncia("BBB"), 1, 250, 50)) + Azienda("33333333333", Posizione("M3", Denuncia("EEE"), 1, 60, 0)));
+
+        Assert.Equal("", Main.IntegraFile(main, second, dir, "out.xml"));
+
+        var doc = new XmlDocument();
+        doc.Load(Path.Combine(dir, "out.xml"));
+        var aziende = doc.SelectNodes("//Azienda");
+        Assert.Equal(2, aziende.Count);
+        var pos = aziende[1].SelectSingleNode("PosContributiva");
+        Assert.Equal("DDD EEE", string.Join(" ", pos.SelectNodes("DenunciaIndividuale").Cast<XmlNode>().Select(n => n.InnerText)));
+        Assert.Equal("2", pos.SelectSingleNode("DenunciaAziendale/DatiQuadraturaRetrContr/NumDenIndiv").InnerText);
+        Assert.Equal("150", pos.SelectSingleNode("DenunciaAziendale/DatiQuadraturaRetrContr/TotaleADebito").InnerText);
+    }
+
+    [Fact]
     public void AnotherSenderIsRefusedWithAnErrorText()
     {
         var dir = NuovaCartella();
