@@ -1178,4 +1178,31 @@ Public Class ZalsanixTests
         Assert.Equal({"100"}, From r As DataRow In Leggi(Cs, "SELECT Quantita FROM StoricoBrani").Rows Select CStr(r(0)))
     End Sub
 
+    ' The album card: an album whose one sale spans a month (no one-day first sale) gets a date and is saved: the
+    ' first sale is added on that date, the "Totale" row above the sales is no first sale to update (find 54).
+    <Fact>
+    Public Sub SchedaAlbum_SenzaPrimaRilevazione_LaAggiunge()
+        Esegui(Cs, "INSERT INTO LabelCopy (CodLabelCopy, Titolo, Data) VALUES ('LC009', 'ALBUM PROVA', '2024-05-02')",
+               "INSERT INTO StoricoBrani (CodLabelCopy, DataInserimento, Quantita, PeriodoDal, PeriodoAl) VALUES ('LC009', '2024-07-12', 300, '2024-06-01', '2024-06-30')")
+
+        Using f = Principale()
+            Dim aperti = Chiudendo(
+                Sub()
+                    Clic(f, "rb_AdL_AnaLabelCopy")
+                    Selettore(f).SetCodLC("LC009")
+                    Application.DoEvents()
+                    Dim data = Campo(Of C1.Win.C1Input.C1DateEdit)(f.ActiveMdiChild, "C1DateEdit1")
+                    data.Focus()
+                    Application.DoEvents()
+                    data.Value = New Date(2024, 4, 20)
+                    Clic(f, "rb_ALC_Salva")
+                End Sub)
+
+            Assert.True(aperti.Count = 0, String.Join(vbLf, aperti))
+        End Using
+        Assert.Equal({"300 2024-06-01 2024-06-30", "0 2024-04-20 2024-04-20"},
+                     From r As DataRow In Leggi(Cs, "SELECT Quantita, PeriodoDal, PeriodoAl FROM StoricoBrani ORDER BY ID").Rows
+                     Select r(0) & " " & CDate(r(1)).ToString("yyyy-MM-dd") & " " & CDate(r(2)).ToString("yyyy-MM-dd"))
+    End Sub
+
 End Class
