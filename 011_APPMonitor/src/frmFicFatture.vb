@@ -588,7 +588,7 @@ Public Class frmFicFatture
                     ' Must run before amount_net is read, since it rewrites numPrezzo_Netto or the single line.
                     istanziaArticoli()
 
-                    .payment_method.id = cmbModPagamento.SelectedItem.id
+                    .payment_method.id = If(cmbModPagamento.SelectedIndex > 0, cmbModPagamento.SelectedItem.id, 0)
 
                     If chkRitenutaAcconto.Checked = True Then
                         .withholding_tax = fic.ritAcconto

@@ -345,6 +345,32 @@ Public Class MonitorTests
         Assert.Equal("2/" & Date.Today.Year, Leggi(csGen, "SELECT FatturaNumero FROM GF_AttivitaSvolte").Rows(0)(0))
     End Sub
 
+    ' No payment method chosen (the blank entry of the list): the document is uploaded without one and the activity marked.
+    <Fact>
+    Public Sub CaricaFattura_SenzaModalitaDiPagamento_CaricaSenzaMetodo()
+        Dim fic = FattureInCloud()
+        Risultato(fic.ClienteInserisciV2(New FattureInCloud.ClienteV2Send With {.name = "GAMMA SRL", .vat_number = "01234567890", .tax_code = "01234567890"}))
+        Esegui(csEro, "DELETE FROM G_AnaErog", "INSERT INTO G_AnaErog (CodErogante, Debr, Rags, PiCf, Piva) VALUES (3, 'GAMMA', 'GAMMA SRL', '01234567890', '01234567890')")
+        Esegui(csGen, "DELETE FROM GF_AttivitaSvolte",
+               "INSERT INTO GF_AttivitaSvolte (CodErogante, DataInserimento, IdUtente, Attivita, Quantita, IsPeriodo, Periodo, Fatturato, Prezzo_Applicato) VALUES (3, GETDATE(), 7, 'Consulenza', 2, 0, '01/03/2026', 0, 40)")
+        Dim id = Leggi(csGen, "SELECT ID FROM GF_AttivitaSvolte").Rows(0)(0).ToString()
+
+        Using f As New frmFicFatture(New List(Of String) From {id}, 3)
+            f.Show()
+            Dim carica = CType(Membro(f, "btnCaricaFattura"), Button)
+            Attendi(Function() carica.Visible AndAlso carica.Enabled)
+            CType(Membro(f, "cmbModPagamento"), ComboBox).SelectedIndex = 0
+            CType(Membro(f, "chkEsportaDettaglioPDF"), CheckBox).Checked = False
+            carica.PerformClick()
+            Attendi(Function() messaggi.Count > 0)
+        End Using
+
+        Assert.True(messaggi.Any(Function(m) m.Contains("successo")), String.Join("|", messaggi))
+        Assert.Equal("1/" & Date.Today.Year, Leggi(csGen, "SELECT FatturaNumero FROM GF_AttivitaSvolte").Rows(0)(0))
+        Dim documento = Newtonsoft.Json.Linq.JArray.Parse(Risultato(fic.FIC_GET("/c/1/issued_documents"))).Single()
+        Assert.Equal(0, CInt(documento("payment_method")("id")))
+    End Sub
+
     ' The invoice form as the monitor opens it (Carica fattura on two activities chosen in its grid): the total row sums
     ' Totale (2 x 40 + 1 x 50) and the net price starts at it.
     <Fact>
