@@ -510,6 +510,7 @@ Public Class frmFicFatture
                 numerazione.date = UD.date
             End If
 
+            dtDataDocumento.MaxDate = DateTimePicker.MaximumDateTime
             dtDataDocumento.MinDate = numerazione.date
             dtDataDocumento.MaxDate = CDate("31/12/" & cmbAnno.Text)
 

@@ -371,6 +371,27 @@ Public Class MonitorTests
         Assert.Equal(0, CInt(documento("payment_method")("id")))
     End Sub
 
+    ' The previous year chosen and then the current one again: the document date is back in the current year (today).
+    <Fact>
+    Public Sub CaricaFattura_AnnoPrecedenteEPoiCorrente_DataDelDocumentoOggi()
+        Dim fic = FattureInCloud()
+        Risultato(fic.ClienteInserisciV2(New FattureInCloud.ClienteV2Send With {.name = "GAMMA SRL", .vat_number = "01234567890", .tax_code = "01234567890"}))
+        Esegui(csEro, "DELETE FROM G_AnaErog", "INSERT INTO G_AnaErog (CodErogante, Debr, Rags, PiCf, Piva) VALUES (3, 'GAMMA', 'GAMMA SRL', '01234567890', '01234567890')")
+        Dim data As DateTimePicker = Nothing
+        Using f As New frmFicFatture(New List(Of String), 3)
+            f.Show()
+            Dim carica = CType(Membro(f, "btnCaricaFattura"), Button)
+            Attendi(Function() carica.Visible AndAlso carica.Enabled)
+            data = CType(Membro(f, "dtDataDocumento"), DateTimePicker)
+            For Each anno In {Date.Today.Year - 1, Date.Today.Year}
+                CType(Membro(f, "cmbAnno"), ComboBox).Text = anno.ToString()
+                Attendi(Function() data.Value.Year = anno, 5)
+            Next
+            Assert.Equal(Date.Today, data.Value.Date)
+        End Using
+        Assert.DoesNotContain(messaggi, Function(m) m.Contains("impostaDate"))
+    End Sub
+
     ' The invoice form as the monitor opens it (Carica fattura on two activities chosen in its grid): the total row sums
     ' Totale (2 x 40 + 1 x 50) and the net price starts at it.
     <Fact>
