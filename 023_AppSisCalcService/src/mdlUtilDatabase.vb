@@ -755,19 +755,20 @@ Module mdlUtilDatabase
         Dim AppTa As New AppEroTableAdapters.P_GesPresenzeLUTableAdapter
         AppTa.Connection.ConnectionString = scGlobEro
 
+        ' An employee whose sheets are to be copied onto himself already has them.
+        If PercO = PercD Then Exit Sub
         Try
             ' The target's sheets are deleted before the source is read, so repeated copies do not
             ' pile up rows. If the read or an insert then fails, PercD is left with no rows or
-            ' only part of them. With PercO equal to PercD the sheets are deleted and nothing is
-            ' copied back. CInt fails for a CodErogante above the Integer range.
+            ' only part of them. CInt fails for a CodErogante above the Integer range.
             If Not EseguiSQL("DELETE FROM p_GesPresenzeLU WHERE CodErogante = " & CInt(CodErogante) & " AND CodDipendente =" & PercD, GlobEro.CreateCommand, True) Then Exit Sub
             EseguiSQLRS("SELECT * FROM p_GesPresenzeLU WHERE CodErogante = " & CInt(CodErogante) & " AND CodDipendente =" & PercO, rsT, GlobEro.CreateCommand)
 
             Do While rsT.Read()
                 With rsT
                     ' Inserts go through the table adapter's own connection on scGlobEro, so the
-                    ' reader on GlobEro stays open during the loop.
-                    AppTa.InsertQuery(CodErogante, .Item("Peri"), PercD, .Item("Codi"), .Item("tVmor"), .Item("tVmgg"), .Item("g01"), .Item("g02"), .Item("g03"), .Item("g04"), .Item("g05"), .Item("g06"), .Item("g07"), .Item("g08"), .Item("g09"), .Item("g10"), .Item("g11"), .Item("g12"), .Item("g13"), .Item("g14"), .Item("g15"), .Item("g16"), .Item("g17"), .Item("g18"), .Item("g19"), .Item("g20"), .Item("g21"), .Item("g22"), .Item("g23"), .Item("g24"), .Item("g25"), .Item("g26"), .Item("g27"), .Item("g28"), .Item("g29"), .Item("g30"), .Item("g31"), .Item("Cofi"), .Item("Blocco"), .Item("Descrizione"))
+                    ' reader on GlobEro stays open during the loop. A blank cell (NULL) goes in as NULL.
+                    AppTa.InsertQuery(CodErogante, .Item("Peri"), PercD, .Item("Codi"), Nz(.Item("tVmor"), Nothing, False), Nz(.Item("tVmgg"), Nothing, False), Nz(.Item("g01"), Nothing, False), Nz(.Item("g02"), Nothing, False), Nz(.Item("g03"), Nothing, False), Nz(.Item("g04"), Nothing, False), Nz(.Item("g05"), Nothing, False), Nz(.Item("g06"), Nothing, False), Nz(.Item("g07"), Nothing, False), Nz(.Item("g08"), Nothing, False), Nz(.Item("g09"), Nothing, False), Nz(.Item("g10"), Nothing, False), Nz(.Item("g11"), Nothing, False), Nz(.Item("g12"), Nothing, False), Nz(.Item("g13"), Nothing, False), Nz(.Item("g14"), Nothing, False), Nz(.Item("g15"), Nothing, False), Nz(.Item("g16"), Nothing, False), Nz(.Item("g17"), Nothing, False), Nz(.Item("g18"), Nothing, False), Nz(.Item("g19"), Nothing, False), Nz(.Item("g20"), Nothing, False), Nz(.Item("g21"), Nothing, False), Nz(.Item("g22"), Nothing, False), Nz(.Item("g23"), Nothing, False), Nz(.Item("g24"), Nothing, False), Nz(.Item("g25"), Nothing, False), Nz(.Item("g26"), Nothing, False), Nz(.Item("g27"), Nothing, False), Nz(.Item("g28"), Nothing, False), Nz(.Item("g29"), Nothing, False), Nz(.Item("g30"), Nothing, False), Nz(.Item("g31"), Nothing, False), Nz(.Item("Cofi"), Nothing, False), Nz(.Item("Blocco"), Nothing, False), Nz(.Item("Descrizione"), Nothing, False))
                 End With
             Loop
             rsT.Close()

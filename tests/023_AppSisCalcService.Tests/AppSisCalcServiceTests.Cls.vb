@@ -70,4 +70,40 @@ INSERT INTO Z_NumDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (33
         Assert.True(IO.File.Exists(IO.Path.Combine(cartella, "2.xml")))
     End Sub
 
+    ' Activity 10 with duplication on (A_GlobSetup o10) copies the presence sheets of the employee named in Enda.
+    Private Shared Sub CreaEroganteDuplica(ByVal erog As Integer, ByVal idUtente As Integer)
+        Esegui(csGen, $"INSERT INTO A_GlobSetup (ID, t1, t9, t10, t12, n3, o10) VALUES ({idUtente}, 'STUDIO PROVA', '01234567890', 'RSSMRA80A01H501U', '7000', 1, 1)")
+        Esegui(csLav, $"INSERT INTO G_AnaErog (CodErogante, Rags, PiCf, Stdm, s30) VALUES ({erog}, 'DITTA PRESENZE', '01234567890', 1, '2');
+INSERT INTO Z_AusMeseTab (CodErogante, Desp, Dat1, Dat2) VALUES ({erog}, 'MARZO 2024', '01/03/2024', '31/03/2024');
+INSERT INTO P_TabCauPre (CodErogante, Codi, Caus, Tipo) VALUES ({erog}, 1, 'ORDINARIO', 'ORD');
+INSERT INTO Z_TabOrdEla (CodErogante, Nuri, Liv1, Liv2, Liv3, Dett, Cres) VALUES ({erog}, 16, 0, 0, 0, 'C', 'C');
+INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi) VALUES ({erog}, 1, 1, 'VERDI', 'ANNA', 'VRDNNA85M41H501Z');
+INSERT INTO Z_NumDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES ({erog}, 1, 1065, 1);
+INSERT INTO P_GesPresenzeLU (CodErogante, Peri, CodDipendente, Codi, tVmor, tVmgg, g01, g04, Cofi, Blocco, Descrizione) VALUES ({erog}, '03/2024', 1, 1, 8, 1, '8', '8', 'VRDNNA85M41H501Z', 0, 'ORDINARIO')")
+    End Sub
+
+    <Fact>
+    Public Sub Attivita10_DuplicaPresenze_DipendenteSuSeStesso_TieneIFogli()
+        ' Employee 1 names himself in Enda: his sheet is the copy already.
+        CreaEroganteDuplica(34, 72)
+        Esegui(csLav, "UPDATE Z_AnaDP SET Enda = '1' WHERE CodErogante = 34")
+
+        Assert.Equal(2000, Elabora(72, 10, "034", "00001", "PERIODO=202403&TIPOXML=1&DESTINAZIONE=" & IO.Path.Combine(IO.Path.GetTempPath(), "uniemens_" & Guid.NewGuid().ToString("N"), "u.xml")))
+
+        Assert.Equal("8", CStr(Leggi(csLav, "SELECT g04 FROM P_GesPresenzeLU WHERE CodErogante = 34 AND CodDipendente = 1")))
+    End Sub
+
+    <Fact>
+    Public Sub Attivita10_DuplicaPresenze_CopiaIFogliSulDipendente()
+        ' Employee 2 takes employee 1's sheet (blank days included) in place of his own.
+        CreaEroganteDuplica(35, 73)
+        Esegui(csLav, "INSERT INTO Z_AnaDP (CodErogante, CodDipendente, Flst, Cogd, Nomd, Cofi, Enda) VALUES (35, 2, 1, 'NERI', 'ELIO', 'NREELI80A01H501X', '1');
+INSERT INTO Z_NumDP_Ela (CodErogante, CodDipendente, CodDP, ValoreDP) VALUES (35, 2, 1065, 1);
+INSERT INTO P_GesPresenzeLU (CodErogante, Peri, CodDipendente, Codi, tVmor, tVmgg, g01, g04, Cofi, Blocco, Descrizione) VALUES (35, '02/2024', 2, 1, 4, 1, '4', '4', 'NREELI80A01H501X', 0, 'ORDINARIO')")
+
+        Assert.Equal(2000, Elabora(73, 10, "035", "0000100002", "PERIODO=202403&TIPOXML=1&DESTINAZIONE=" & IO.Path.Combine(IO.Path.GetTempPath(), "uniemens_" & Guid.NewGuid().ToString("N"), "u.xml")))
+
+        Assert.Equal("03/2024 8", CStr(Leggi(csLav, "SELECT Peri + ' ' + g04 FROM P_GesPresenzeLU WHERE CodErogante = 35 AND CodDipendente = 2")))
+    End Sub
+
 End Class
