@@ -150,17 +150,15 @@ Public Class clsArchiviazione
                     End If
                     Comando.Parameters.Add("@Stato", SqlDbType.Int).Value = Stato
                     If PercorsoRete = String.Empty Then Comando.Parameters.Add("@pdf", SqlDbType.Binary).Value = pdfBytes
-                    ' The row is committed before the file is copied. A copy that fails later
-                    ' still leaves a row whose GuidFile has no file, because the result of
-                    ' SalvaFile is not checked.
-                    Connessione.Open()
-                    Comando.ExecuteNonQuery()
-                    Connessione.Close()
-
-                    If PercorsoRete <> "" Then
-                        ' On the share the file is named by the GUID alone, with no extension. The
-                        ' original name survives only in the NomeFile column.
-                        Call SalvaFile(Path.GetDirectoryName(FiledaArchiviare), PercorsoRete, Path.GetFileName(FiledaArchiviare), GuidFile)
+                    ' On the share the file is named by the GUID alone, with no extension. The
+                    ' original name survives only in the NomeFile column. The file is copied before
+                    ' the row is written: a copy that fails is told and leaves no row without its file.
+                    If PercorsoRete <> "" AndAlso SalvaFile(Path.GetDirectoryName(FiledaArchiviare), PercorsoRete, Path.GetFileName(FiledaArchiviare), GuidFile) <> "True" Then
+                        MsgBox("Il file da archiviare non è stato copiato nell'archivio!" & vbCrLf & FiledaArchiviare & vbCrLf & vbCrLf & "Si consiglia di ripetere l'operazione!", MsgBoxStyle.Exclamation)
+                    Else
+                        Connessione.Open()
+                        Comando.ExecuteNonQuery()
+                        Connessione.Close()
                     End If
 
                 End If

@@ -25,6 +25,35 @@ Public Class APPArchiviazioneTests
         End Using
     End Function
 
+    ' A stand-in of its own whose A_TBConf ArchPath names a new share folder.
+    Private Shared Function ConArchPath(ByRef condivisione As String) As SqlStandIn
+        Dim sql As SqlStandIn = SqlStandIn.Start()
+        condivisione = NuovaCartella()
+        Using cn As New SqlConnection(sql.ConnectionString("APWGEN"))
+            cn.Open()
+            Using cmd As New SqlCommand("INSERT INTO A_TBConf (Chiave, Valore, IDUtente) VALUES ('ArchPath', @v, 0)", cn)
+                cmd.Parameters.AddWithValue("@v", condivisione)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Return sql
+    End Function
+
+    ' Runs the calls, closing the message boxes that the library shows (they would wait for a user); gives their count.
+    Private Shared Function Messaggi(ByVal chiamate As Action) As Integer
+        Dim n As Integer = 0
+        Using t As New Timer With {.Interval = 100}
+            AddHandler t.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       If f.GetType().Name.Contains("MessageBox") Then n += 1 : f.Close()
+                                   Next
+                               End Sub
+            t.Start()
+            chiamate()
+        End Using
+        Return n
+    End Function
+
     Private Shared Sub CreaPdf(ByVal nome As String)
         Dim doc As New PdfDocument()
         doc.AddPage()
@@ -86,16 +115,9 @@ Public Class APPArchiviazioneTests
     ' names two CU documents of one tax code and year alike and merges the second into the first.
     <Fact>
     Public Sub ConArchPath_IlFileStaSullaCondivisione_EVelaUnisceLeCU()
-        Using sql As SqlStandIn = SqlStandIn.Start()
+        Dim condivisione As String = Nothing
+        Using sql As SqlStandIn = ConArchPath(condivisione)
             Dim cs As String = sql.ConnectionString("APWARCH1")
-            Dim condivisione As String = NuovaCartella()
-            Using cn As New SqlConnection(sql.ConnectionString("APWGEN"))
-                cn.Open()
-                Using cmd As New SqlCommand("INSERT INTO A_TBConf (Chiave, Valore, IDUtente) VALUES ('ArchPath', @v, 0)", cn)
-                    cmd.Parameters.AddWithValue("@v", condivisione)
-                    cmd.ExecuteNonQuery()
-                End Using
-            End Using
             Dim cartella As String = NuovaCartella()
             Dim origine As String = Path.Combine(cartella, "cu.pdf")
             CreaPdf(origine)
@@ -114,6 +136,22 @@ Public Class APPArchiviazioneTests
 
             Assert.Equal("CU_BNCMRA70A01H501X_2023.pdf", nome)
             Assert.Equal(2, PdfReader.Open(Path.Combine(uscita, nome), PdfDocumentOpenMode.Import).PageCount)
+        End Using
+    End Sub
+
+    ' With ArchPath, a document whose copy to the share fails (here the file is still held by its writer) is told to
+    ' the user and leaves no row that points to no file.
+    <Fact>
+    Public Sub ConArchPath_CopiaNonRiuscita_AvvisaENonScriveLaRiga()
+        Dim condivisione As String = Nothing
+        Using sql As SqlStandIn = ConArchPath(condivisione)
+            Dim cs As String = sql.ConnectionString("APWARCH1")
+            Dim origine As String = Path.Combine(NuovaCartella(), "cedolino.pdf")
+            File.WriteAllBytes(origine, {1, 2, 3})
+            Using f As New FileStream(origine, FileMode.Open, FileAccess.ReadWrite, FileShare.None)
+                Assert.Equal(1, Messaggi(Sub() clsArchiviazione.APPSalvaDocumento(cs, "ST4", origine, 8, 1, "03", "2024", "CE", True, "01234567890", False, "", "", "", "BNCMRA70A01H501X")))
+            End Using
+            Assert.Equal(0, CInt(Leggi(cs, "SELECT COUNT(*) FROM D_Archiviazione")))
         End Using
     End Sub
 
