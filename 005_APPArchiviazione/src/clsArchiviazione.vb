@@ -324,13 +324,12 @@ Public Class clsArchiviazione
                         If DestinazionedaRete <> String.Empty Then
 
                             ' This overwrites the file with the row's existing GuidFile name, so
-                            ' the row needs no new GUID. The copy result is not checked before
-                            ' ModificaPronta is set.
-                            SalvaFile(Path.GetDirectoryName(NomeFile), DestinazionedaRete, Path.GetFileName(NomeFile), DRead.GetValue(3))
-                            ModificaPronta = True
+                            ' the row needs no new GUID. The row is updated only if the copy succeeded.
+                            ModificaPronta = (SalvaFile(Path.GetDirectoryName(NomeFile), DestinazionedaRete, Path.GetFileName(NomeFile), DRead.GetValue(3)) = "True")
                             pdfBytes = Nothing
 
                         End If
+                        If Not ModificaPronta Then MsgBox("Il file modificato non è stato copiato nell'archivio!" & vbCrLf & NomeFile & vbCrLf & vbCrLf & "Si consiglia di ripetere l'operazione!", MsgBoxStyle.Exclamation)
 
                     End If
                     ' The reader must be closed before the UPDATE runs on the same connection,

@@ -155,6 +155,25 @@ Public Class APPArchiviazioneTests
         End Using
     End Sub
 
+    ' With ArchPath, a modified document whose copy to the share fails (the archived file is held open) is told to
+    ' the user and its row stays as it was.
+    <Fact>
+    Public Sub ConArchPath_ModificatoNonCopiato_AvvisaELasciaLaRiga()
+        Dim condivisione As String = Nothing
+        Using sql As SqlStandIn = ConArchPath(condivisione)
+            Dim cs As String = sql.ConnectionString("APWARCH1")
+            Dim origine As String = Path.Combine(NuovaCartella(), "cedolino.pdf")
+            File.WriteAllBytes(origine, {1, 2, 3})
+            clsArchiviazione.APPSalvaDocumento(cs, "ST5", origine, 9, 1, "03", "2024", "CE", True, "01234567890", False, "", "", "", "BNCMRA70A01H501X", "mario")
+            Dim archiviato As String = Directory.GetFiles(Path.Combine(condivisione, "01234567890", "BNCMRA70A01H501X", "202403")).Single()
+            File.WriteAllBytes(origine, {4, 5, 6})
+            Using f As New FileStream(archiviato, FileMode.Open, FileAccess.Read, FileShare.None)
+                Assert.Equal(1, Messaggi(Sub() clsArchiviazione.APPSalvaFileModificato(cs, 1, origine, "luca")))
+            End Using
+            Assert.Equal("mario", Leggi(cs, "SELECT Utente FROM D_Archiviazione WHERE ID = 1"))
+        End Using
+    End Sub
+
     ' An export (CreaXML, then CreaXMLLUL for the document) leaves the whole XML file on disk.
     <Fact>
     Public Sub CreaXMLLUL_IlFileEsportatoECompleto()
