@@ -83,12 +83,14 @@ Public Class clsArchiviazione
                     ' 2), so Mese must be two characters.
                     PercorsoRete = CreaCartellaDestinazioneFinale(PercorsoRete, CFErog, CFPerc, Anno & Mese)
                     ' If the folder cannot be created, TrovataDestinazione stays False and nothing
-                    ' is inserted or copied, with no message.
+                    ' is inserted or copied; the user is told.
                     If PercorsoRete <> String.Empty Then
                         ' Imposta il percorso per copiare il file nella directory finale
                         ' e annullo l'array che sarebbe andato nell'archivio
                         TrovataDestinazione = True
                         pdfBytes = Nothing
+                    Else
+                        MsgBox("La cartella di archiviazione non è stata creata!" & vbCrLf & FiledaArchiviare & vbCrLf & vbCrLf & "Si consiglia di ripetere l'operazione!", MsgBoxStyle.Exclamation)
                     End If
                 Else
                     ' Rimane il vecchio modo per effettuare l'archiviazione, ovvero

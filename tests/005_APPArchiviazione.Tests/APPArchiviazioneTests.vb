@@ -174,6 +174,26 @@ Public Class APPArchiviazioneTests
         End Using
     End Sub
 
+    ' With ArchPath, a folder that can't be made on the share (a file stands where the employer's folder goes) is
+    ' told to the user, both for a new document and for a modified one.
+    <Fact>
+    Public Sub ConArchPath_CartellaNonCreata_Avvisa()
+        Dim condivisione As String = Nothing
+        Using sql As SqlStandIn = ConArchPath(condivisione)
+            Dim cs As String = sql.ConnectionString("APWARCH1")
+            Dim origine As String = Path.Combine(NuovaCartella(), "cedolino.pdf")
+            File.WriteAllBytes(origine, {1, 2, 3})
+            clsArchiviazione.APPSalvaDocumento(cs, "ST6", origine, 10, 1, "03", "2024", "CE", True, "01234567890", False, "", "", "", "BNCMRA70A01H501X", "mario")
+            Directory.Delete(Path.Combine(condivisione, "01234567890"), True)
+            File.WriteAllText(Path.Combine(condivisione, "01234567890"), "")
+
+            Assert.Equal(1, Messaggi(Sub() clsArchiviazione.APPSalvaDocumento(cs, "ST6", origine, 10, 2, "03", "2024", "CE", True, "01234567890", False, "", "", "", "BNCMRA70A01H501X")))
+            Assert.Equal(1, Messaggi(Sub() clsArchiviazione.APPSalvaFileModificato(cs, 1, origine, "luca")))
+            Assert.Equal(1, CInt(Leggi(cs, "SELECT COUNT(*) FROM D_Archiviazione")))
+            Assert.Equal("mario", Leggi(cs, "SELECT Utente FROM D_Archiviazione WHERE ID = 1"))
+        End Using
+    End Sub
+
     ' An export (CreaXML, then CreaXMLLUL for the document) leaves the whole XML file on disk.
     <Fact>
     Public Sub CreaXMLLUL_IlFileEsportatoECompleto()
