@@ -106,8 +106,6 @@ namespace ZenteFen
                         {
                             for (int w = 0; w <= (nodiB_Azienda.Count - 1); w++)
                             {
-                                // Each pass replaces xmlA, so its companies are taken again from the current document.
-                                nodiA_Azienda = xmlA.SelectNodes("//Azienda");
                                 //Viene confrontato il nodo corrente del file secondario con i nodi del file principale
                                 //per capire se l'azienda risulta tra quelle già presenti.
                                 T1 = ConfrontoAzienda(nodiB_Azienda[w], nodiA_Azienda);
@@ -149,6 +147,9 @@ namespace ZenteFen
                                     //Se l'azienda non esiste la inserisce interamente
                                     xmlA = AggiungiAzienda(xmlA, nodiB_Azienda[w]);
                                 }
+
+                                // Each pass replaces xmlA, so the next pass takes its companies again from the current document.
+                                nodiA_Azienda = xmlA.SelectNodes("//Azienda");
 
                             }
 
